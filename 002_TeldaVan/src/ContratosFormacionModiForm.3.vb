@@ -1,0 +1,4 @@
+Partial Public Class ContratosFormacionModiForm
+    Inherits Recursos.Comun.ControlUX.GalvaraFormModi
+
+End Class

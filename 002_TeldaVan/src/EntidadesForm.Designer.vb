@@ -1,0 +1,86 @@
+Imports Recursos.Comun.ControlEntidad
+Imports Recursos.Comun.Extensiones
+Imports Recursos.Comun.ControlUX
+Partial Public Class EntidadesForm
+    Inherits Recursos.Comun.ControlUX.GalvaraFormBusqueda
+
+    Friend WithEvents uxToolStripContainer As System.Windows.Forms.ToolStripContainer
+    Friend WithEvents uxStatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents uxToolStripStatusLabelFiltro As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents uxToolStripStatusLabelRegistros As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents uxToolStripProgressBar As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents uxgrdEntidades As System.Windows.Forms.DataGridView
+    Friend WithEvents uxGroupBoxFiltros As System.Windows.Forms.GroupBox
+    Friend WithEvents uxcmbProvincia As System.Windows.Forms.ComboBox
+    Friend WithEvents uxchkProvincia As System.Windows.Forms.CheckBox
+    Friend WithEvents uxchkDocumentoIdentificacion As System.Windows.Forms.CheckBox
+    Friend WithEvents uxtxtNombre As System.Windows.Forms.TextBox
+    Friend WithEvents uxchkNombre As System.Windows.Forms.CheckBox
+    Friend WithEvents uxToolStripGeneral As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonNuevo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonModificar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonEliminar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents uxToolStripButtonSalir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripDatos As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonFiltrar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonBuscar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonVer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxbtnBuscar As System.Windows.Forms.Button
+    Friend WithEvents uxMenuGrid As Recursos.MenuGrid
+    Friend WithEvents uxtxtDocumentoIdentificacion As System.Windows.Forms.TextBox
+    Friend WithEvents uxcmbPais As System.Windows.Forms.ComboBox
+    Friend WithEvents uxchkPais As System.Windows.Forms.CheckBox
+    Friend WithEvents uxtxtObservaciones As System.Windows.Forms.TextBox
+    Friend WithEvents uxchkObservaciones As System.Windows.Forms.CheckBox
+    Friend WithEvents uxcmbTipoEntidad As System.Windows.Forms.ComboBox
+    Friend WithEvents uxchkTipoEntidad As System.Windows.Forms.CheckBox
+    Friend WithEvents uxcmbIdEntidadEmpresaColaboradora As System.Windows.Forms.ComboBox
+    Friend WithEvents uxchkIdEntidadEmpresaColaboradora As System.Windows.Forms.CheckBox
+    Friend WithEvents uxToolStripFacturacion As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonTarifasProveedor As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxcmbMarcoColaboracion As Recursos.ComboBoxI
+    Friend WithEvents uxchkMarcoColaboracion As System.Windows.Forms.CheckBox
+    Friend WithEvents uxcmbUsuarioEnviado As Recursos.ComboBoxI
+    Friend WithEvents uxchkUsuarioEnviado As System.Windows.Forms.CheckBox
+    Friend WithEvents uxToolStripOtros As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonAbrirSeguridad As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxlstProvinciasAsignadas As System.Windows.Forms.ListBox
+    Friend WithEvents uxchkProvinciasAsignadas As System.Windows.Forms.CheckBox
+    Friend WithEvents uxToolStripContactos As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonVerContactosComerciales As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripExportacionGlobe As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonInformes As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxLabelExisteGlobeDiferencias As System.Windows.Forms.Label
+    Friend WithEvents uxLabelNoExisteGlobe As System.Windows.Forms.Label
+    Friend WithEvents uxchkEstadoExportacion As System.Windows.Forms.CheckBox
+    Friend WithEvents uxlstEstadoExportacion As Recursos.ListBoxI
+    Friend WithEvents uxfltExportable As Recursos.FiltroCombo
+    Friend WithEvents uxfltPrescriptor As Recursos.FiltroCombo
+    Friend WithEvents uxfltConsultor As Recursos.FiltroCombo
+    Friend WithEvents uxToolStripButtonCambiarConsultor As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonConfiguracionesExportaciones As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxfltRazonSocial As Recursos.FiltroText
+    Friend WithEvents uxfltEmail As Recursos.FiltroText
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents uxColumnIdEntidad As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnIdTipoEntidad As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnTipoDocumentoIdentificacion As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnDocumentoIdentificacion As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnRazonSocial As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnNombreComercial As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnDireccion As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnPoblacion As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnProvincia As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnCodigoPostal As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnEmail As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnTelefono As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnMovil As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnPais As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnTipoEntidad As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnEntidadExisteEnGlobe As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnExportable As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnIdCliente As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnNombrePrescriptor As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnConsultor As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,546 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class AvisosOrigenesEnvioAvisosForm
+    Inherits Recursos.Comun.ControlUX.GalvaraFormBusqueda20
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(AvisosOrigenesEnvioAvisosForm))
+        Me.uxToolStripContainer = New System.Windows.Forms.ToolStripContainer
+        Me.uxStatusStrip = New System.Windows.Forms.StatusStrip
+        Me.uxToolStripStatusLabelFiltro = New System.Windows.Forms.ToolStripStatusLabel
+        Me.uxToolStripStatusLabelRegistros = New System.Windows.Forms.ToolStripStatusLabel
+        Me.uxToolStripProgressBar = New System.Windows.Forms.ToolStripProgressBar
+        Me.uxgrd = New System.Windows.Forms.DataGridView
+        Me.uxMenuGrid = New Recursos.MenuGrid(Me.components)
+        Me.uxgbxFiltros = New System.Windows.Forms.GroupBox
+        Me.uxfltPredeterminado = New Recursos.FiltroCombo
+        Me.uxfltIdOrigenEnvio = New Recursos.FiltroBuscar
+        Me.uxfltIdAviso = New Recursos.FiltroBuscar
+        Me.uxbtnBuscar = New System.Windows.Forms.Button
+        Me.uxToolStripGeneral = New System.Windows.Forms.ToolStrip
+        Me.uxToolStripButtonNuevo = New System.Windows.Forms.ToolStripButton
+        Me.uxToolStripButtonVer = New System.Windows.Forms.ToolStripButton
+        Me.uxToolStripButtonModificar = New System.Windows.Forms.ToolStripButton
+        Me.uxToolStripButtonEliminar = New System.Windows.Forms.ToolStripButton
+        Me.uxToolStripSeparator = New System.Windows.Forms.ToolStripSeparator
+        Me.uxToolStripButtonSalir = New System.Windows.Forms.ToolStripButton
+        Me.uxToolStripDatos = New System.Windows.Forms.ToolStrip
+        Me.uxToolStripButtonFiltrar = New System.Windows.Forms.ToolStripButton
+        Me.uxToolStripButtonBuscar = New System.Windows.Forms.ToolStripButton
+        Me.uxColumnIdAvisoOrigenEnvio = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.uxColumnDescripcionOrigenEnvio = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.uxColumnNombreAviso = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.uxColumnPredeterminadoTexto = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.uxToolStripContainer.BottomToolStripPanel.SuspendLayout()
+        Me.uxToolStripContainer.ContentPanel.SuspendLayout()
+        Me.uxToolStripContainer.TopToolStripPanel.SuspendLayout()
+        Me.uxToolStripContainer.SuspendLayout()
+        Me.uxStatusStrip.SuspendLayout()
+        CType(Me.uxgrd, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.uxgbxFiltros.SuspendLayout()
+        Me.uxToolStripGeneral.SuspendLayout()
+        Me.uxToolStripDatos.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'uxToolStripContainer
+        '
+        '
+        'uxToolStripContainer.BottomToolStripPanel
+        '
+        Me.uxToolStripContainer.BottomToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.BottomToolStripPanel.Controls.Add(Me.uxStatusStrip)
+        Me.uxToolStripContainer.BottomToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        '
+        'uxToolStripContainer.ContentPanel
+        '
+        Me.uxToolStripContainer.ContentPanel.BackColor = System.Drawing.SystemColors.Control
+        Me.uxToolStripContainer.ContentPanel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.uxToolStripContainer.ContentPanel.Controls.Add(Me.uxgrd)
+        Me.uxToolStripContainer.ContentPanel.Controls.Add(Me.uxgbxFiltros)
+        Me.uxToolStripContainer.ContentPanel.Size = New System.Drawing.Size(1016, 685)
+        Me.uxToolStripContainer.Dock = System.Windows.Forms.DockStyle.Fill
+        '
+        'uxToolStripContainer.LeftToolStripPanel
+        '
+        Me.uxToolStripContainer.LeftToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.LeftToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripContainer.LeftToolStripPanelVisible = False
+        Me.uxToolStripContainer.Location = New System.Drawing.Point(0, 0)
+        Me.uxToolStripContainer.Name = "uxToolStripContainer"
+        '
+        'uxToolStripContainer.RightToolStripPanel
+        '
+        Me.uxToolStripContainer.RightToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.RightToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripContainer.RightToolStripPanelVisible = False
+        Me.uxToolStripContainer.Size = New System.Drawing.Size(1016, 734)
+        Me.uxToolStripContainer.TabIndex = 0
+        Me.uxToolStripContainer.Text = "ToolStripContainer1"
+        '
+        'uxToolStripContainer.TopToolStripPanel
+        '
+        Me.uxToolStripContainer.TopToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.TopToolStripPanel.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripContainer.TopToolStripPanel.Controls.Add(Me.uxToolStripGeneral)
+        Me.uxToolStripContainer.TopToolStripPanel.Controls.Add(Me.uxToolStripDatos)
+        Me.uxToolStripContainer.TopToolStripPanel.MaximumSize = New System.Drawing.Size(0, 55)
+        Me.uxToolStripContainer.TopToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        '
+        'uxStatusStrip
+        '
+        Me.uxStatusStrip.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxStatusStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripStatusLabelFiltro, Me.uxToolStripStatusLabelRegistros, Me.uxToolStripProgressBar})
+        Me.uxStatusStrip.Location = New System.Drawing.Point(0, 0)
+        Me.uxStatusStrip.Name = "uxStatusStrip"
+        Me.uxStatusStrip.ShowItemToolTips = True
+        Me.uxStatusStrip.Size = New System.Drawing.Size(1016, 22)
+        Me.uxStatusStrip.TabIndex = 0
+        '
+        'uxToolStripStatusLabelFiltro
+        '
+        Me.uxToolStripStatusLabelFiltro.AutoToolTip = True
+        Me.uxToolStripStatusLabelFiltro.BackColor = System.Drawing.SystemColors.Control
+        Me.uxToolStripStatusLabelFiltro.BorderSides = System.Windows.Forms.ToolStripStatusLabelBorderSides.All
+        Me.uxToolStripStatusLabelFiltro.BorderStyle = System.Windows.Forms.Border3DStyle.RaisedOuter
+        Me.uxToolStripStatusLabelFiltro.Name = "uxToolStripStatusLabelFiltro"
+        Me.uxToolStripStatusLabelFiltro.Size = New System.Drawing.Size(719, 17)
+        Me.uxToolStripStatusLabelFiltro.Spring = True
+        Me.uxToolStripStatusLabelFiltro.Text = "Sin filtro"
+        Me.uxToolStripStatusLabelFiltro.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        '
+        'uxToolStripStatusLabelRegistros
+        '
+        Me.uxToolStripStatusLabelRegistros.AutoSize = False
+        Me.uxToolStripStatusLabelRegistros.BackColor = System.Drawing.SystemColors.Control
+        Me.uxToolStripStatusLabelRegistros.BorderSides = System.Windows.Forms.ToolStripStatusLabelBorderSides.All
+        Me.uxToolStripStatusLabelRegistros.BorderStyle = System.Windows.Forms.Border3DStyle.RaisedOuter
+        Me.uxToolStripStatusLabelRegistros.Name = "uxToolStripStatusLabelRegistros"
+        Me.uxToolStripStatusLabelRegistros.Size = New System.Drawing.Size(180, 17)
+        Me.uxToolStripStatusLabelRegistros.Text = "Mostrando 0 registro(s)"
+        Me.uxToolStripStatusLabelRegistros.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'uxToolStripProgressBar
+        '
+        Me.uxToolStripProgressBar.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.uxToolStripProgressBar.AutoSize = False
+        Me.uxToolStripProgressBar.Name = "uxToolStripProgressBar"
+        Me.uxToolStripProgressBar.Size = New System.Drawing.Size(100, 16)
+        '
+        'uxgrd
+        '
+        Me.uxgrd.AllowUserToAddRows = False
+        Me.uxgrd.AllowUserToDeleteRows = False
+        Me.uxgrd.AllowUserToResizeRows = False
+        Me.uxgrd.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxgrd.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.uxgrd.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(120, Byte), Integer), CType(CType(167, Byte), Integer), CType(CType(184, Byte), Integer))
+        Me.uxgrd.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.uxgrd.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.uxColumnIdAvisoOrigenEnvio, Me.uxColumnDescripcionOrigenEnvio, Me.uxColumnNombreAviso, Me.uxColumnPredeterminadoTexto})
+        Me.uxgrd.ContextMenuStrip = Me.uxMenuGrid
+        Me.uxgrd.GridColor = System.Drawing.Color.LightSkyBlue
+        Me.uxgrd.Location = New System.Drawing.Point(3, 148)
+        Me.uxgrd.Name = "uxgrd"
+        Me.uxgrd.ReadOnly = True
+        Me.uxgrd.Size = New System.Drawing.Size(1006, 530)
+        Me.uxgrd.TabIndex = 1
+        '
+        'uxMenuGrid
+        '
+        Me.uxMenuGrid.AllowMerge = False
+        Me.uxMenuGrid.Grid = Me.uxgrd
+        Me.uxMenuGrid.IntegrarMenuAcciones = True
+        Me.uxMenuGrid.Name = "uxMenuGrid"
+        Me.uxMenuGrid.Size = New System.Drawing.Size(61, 4)
+        '
+        'uxgbxFiltros
+        '
+        Me.uxgbxFiltros.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxgbxFiltros.BackColor = System.Drawing.SystemColors.Control
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltPredeterminado)
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltIdOrigenEnvio)
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltIdAviso)
+        Me.uxgbxFiltros.Controls.Add(Me.uxbtnBuscar)
+        Me.uxgbxFiltros.Location = New System.Drawing.Point(3, 3)
+        Me.uxgbxFiltros.Name = "uxgbxFiltros"
+        Me.uxgbxFiltros.Size = New System.Drawing.Size(1006, 139)
+        Me.uxgbxFiltros.TabIndex = 0
+        Me.uxgbxFiltros.TabStop = False
+        '
+        'uxfltPredeterminado
+        '
+        Me.uxfltPredeterminado.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltPredeterminado.CargarConSiNo = True
+        Me.uxfltPredeterminado.CheckBox.AutoSize = True
+        Me.uxfltPredeterminado.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltPredeterminado.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltPredeterminado.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltPredeterminado.CheckBox.Size = New System.Drawing.Size(102, 17)
+        Me.uxfltPredeterminado.CheckBox.TabIndex = 0
+        Me.uxfltPredeterminado.CheckBox.Text = "Predeterminado"
+        Me.uxfltPredeterminado.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltPredeterminado.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxfltPredeterminado.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.uxfltPredeterminado.Estilo = Recursos.FiltroBase.EstiloControl.Normal
+        Me.uxfltPredeterminado.Location = New System.Drawing.Point(4, 65)
+        Me.uxfltPredeterminado.MargenPanelControles = 0
+        Me.uxfltPredeterminado.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltPredeterminado.MiembroMostrar = Nothing
+        Me.uxfltPredeterminado.MiembroValor = Nothing
+        Me.uxfltPredeterminado.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltPredeterminado.Name = "uxfltPredeterminado"
+        Me.uxfltPredeterminado.NombreParametro = "@Predeterminado"
+        Me.uxfltPredeterminado.ProcSelect = Nothing
+        Me.uxfltPredeterminado.Size = New System.Drawing.Size(155, 24)
+        Me.uxfltPredeterminado.TabIndex = 15
+        '
+        'uxfltIdOrigenEnvio
+        '
+        Me.uxfltIdOrigenEnvio.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxfltIdOrigenEnvio.AutoCargarDatos = True
+        Me.uxfltIdOrigenEnvio.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltIdOrigenEnvio.Buscador = True
+        Me.uxfltIdOrigenEnvio.CargadoDatos = Recursos.FiltroBuscar.TipoCargadoDatos.Abajo
+        Me.uxfltIdOrigenEnvio.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
+        Me.uxfltIdOrigenEnvio.CheckBox.AutoSize = True
+        Me.uxfltIdOrigenEnvio.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltIdOrigenEnvio.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltIdOrigenEnvio.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltIdOrigenEnvio.CheckBox.Size = New System.Drawing.Size(102, 17)
+        Me.uxfltIdOrigenEnvio.CheckBox.TabIndex = 0
+        Me.uxfltIdOrigenEnvio.CheckBox.Text = "Origen de envío"
+        Me.uxfltIdOrigenEnvio.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltIdOrigenEnvio.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxfltIdOrigenEnvio.ControlEnlazado = Nothing
+        Me.uxfltIdOrigenEnvio.DataTable = Nothing
+        Me.uxfltIdOrigenEnvio.EscrituraLibre = True
+        Me.uxfltIdOrigenEnvio.Estilo = Recursos.FiltroBase.EstiloControl.Normal
+        Me.uxfltIdOrigenEnvio.Location = New System.Drawing.Point(4, 41)
+        Me.uxfltIdOrigenEnvio.MargenPanelControles = 0
+        Me.uxfltIdOrigenEnvio.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltIdOrigenEnvio.MiembroMostrar = "Descripcion"
+        Me.uxfltIdOrigenEnvio.MiembroValor = "IdOrigenEnvio"
+        Me.uxfltIdOrigenEnvio.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltIdOrigenEnvio.Name = "uxfltIdOrigenEnvio"
+        Me.uxfltIdOrigenEnvio.NombreParametro = "@IdOrigenEnvio"
+        Me.uxfltIdOrigenEnvio.NombreParametroFiltrado = "@Descripcion"
+        Me.uxfltIdOrigenEnvio.ProcSelect = "up_av_OrigenesEnvio_Select"
+        Me.uxfltIdOrigenEnvio.Size = New System.Drawing.Size(611, 24)
+        Me.uxfltIdOrigenEnvio.TabIndex = 5
+        Me.uxfltIdOrigenEnvio.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.uxfltIdOrigenEnvio.TipoDatosValidacion = Recursos.TextBoxI.TipoDatos.Cadena
+        '
+        'uxfltIdAviso
+        '
+        Me.uxfltIdAviso.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxfltIdAviso.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltIdAviso.Buscador = True
+        Me.uxfltIdAviso.CargadoDatos = Recursos.FiltroBuscar.TipoCargadoDatos.Abajo
+        Me.uxfltIdAviso.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
+        Me.uxfltIdAviso.CheckBox.AutoSize = True
+        Me.uxfltIdAviso.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltIdAviso.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltIdAviso.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltIdAviso.CheckBox.Size = New System.Drawing.Size(52, 17)
+        Me.uxfltIdAviso.CheckBox.TabIndex = 0
+        Me.uxfltIdAviso.CheckBox.Text = "Aviso"
+        Me.uxfltIdAviso.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltIdAviso.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxfltIdAviso.ControlEnlazado = Nothing
+        Me.uxfltIdAviso.DataTable = Nothing
+        Me.uxfltIdAviso.EscrituraLibre = True
+        Me.uxfltIdAviso.Estilo = Recursos.FiltroBase.EstiloControl.Normal
+        Me.uxfltIdAviso.Location = New System.Drawing.Point(4, 17)
+        Me.uxfltIdAviso.MargenPanelControles = 0
+        Me.uxfltIdAviso.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltIdAviso.MiembroMostrar = "Nombre"
+        Me.uxfltIdAviso.MiembroValor = "IdAviso"
+        Me.uxfltIdAviso.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltIdAviso.Name = "uxfltIdAviso"
+        Me.uxfltIdAviso.NombreParametro = "@IdAviso"
+        Me.uxfltIdAviso.NombreParametroFiltrado = "@Nombre"
+        Me.uxfltIdAviso.ProcSelect = "up_av_Avisos_Select"
+        Me.uxfltIdAviso.Size = New System.Drawing.Size(611, 24)
+        Me.uxfltIdAviso.TabIndex = 4
+        Me.uxfltIdAviso.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.uxfltIdAviso.TipoDatosValidacion = Recursos.TextBoxI.TipoDatos.Cadena
+        '
+        'uxbtnBuscar
+        '
+        Me.uxbtnBuscar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxbtnBuscar.Location = New System.Drawing.Point(939, 78)
+        Me.uxbtnBuscar.Name = "uxbtnBuscar"
+        Me.uxbtnBuscar.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.uxbtnBuscar.Size = New System.Drawing.Size(60, 55)
+        Me.uxbtnBuscar.TabIndex = 3
+        Me.uxbtnBuscar.Tag = "Buscar"
+        Me.uxbtnBuscar.Text = "Buscar"
+        Me.uxbtnBuscar.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.uxbtnBuscar.UseVisualStyleBackColor = True
+        '
+        'uxToolStripGeneral
+        '
+        Me.uxToolStripGeneral.BackgroundImage = CType(resources.GetObject("uxToolStripGeneral.BackgroundImage"), System.Drawing.Image)
+        Me.uxToolStripGeneral.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripGeneral.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxToolStripGeneral.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.uxToolStripGeneral.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripButtonNuevo, Me.uxToolStripButtonVer, Me.uxToolStripButtonModificar, Me.uxToolStripButtonEliminar, Me.uxToolStripSeparator, Me.uxToolStripButtonSalir})
+        Me.uxToolStripGeneral.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
+        Me.uxToolStripGeneral.Location = New System.Drawing.Point(3, 0)
+        Me.uxToolStripGeneral.Name = "uxToolStripGeneral"
+        Me.uxToolStripGeneral.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripGeneral.Size = New System.Drawing.Size(128, 27)
+        Me.uxToolStripGeneral.TabIndex = 0
+        Me.uxToolStripGeneral.Text = "General"
+        '
+        'uxToolStripButtonNuevo
+        '
+        Me.uxToolStripButtonNuevo.AutoSize = False
+        Me.uxToolStripButtonNuevo.AutoToolTip = False
+        Me.uxToolStripButtonNuevo.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonNuevo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonNuevo.Name = "uxToolStripButtonNuevo"
+        Me.uxToolStripButtonNuevo.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonNuevo.Text = "Nuevo16"
+        Me.uxToolStripButtonNuevo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonNuevo.ToolTipText = "Nuevo"
+        '
+        'uxToolStripButtonVer
+        '
+        Me.uxToolStripButtonVer.AutoSize = False
+        Me.uxToolStripButtonVer.AutoToolTip = False
+        Me.uxToolStripButtonVer.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonVer.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.uxToolStripButtonVer.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonVer.Name = "uxToolStripButtonVer"
+        Me.uxToolStripButtonVer.Size = New System.Drawing.Size(23, 24)
+        Me.uxToolStripButtonVer.Text = "Ver16"
+        Me.uxToolStripButtonVer.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonVer.ToolTipText = "Ver"
+        '
+        'uxToolStripButtonModificar
+        '
+        Me.uxToolStripButtonModificar.AutoSize = False
+        Me.uxToolStripButtonModificar.AutoToolTip = False
+        Me.uxToolStripButtonModificar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonModificar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonModificar.Name = "uxToolStripButtonModificar"
+        Me.uxToolStripButtonModificar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonModificar.Text = "Modificar16"
+        Me.uxToolStripButtonModificar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonModificar.ToolTipText = "Modificar"
+        '
+        'uxToolStripButtonEliminar
+        '
+        Me.uxToolStripButtonEliminar.AutoSize = False
+        Me.uxToolStripButtonEliminar.AutoToolTip = False
+        Me.uxToolStripButtonEliminar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonEliminar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonEliminar.Name = "uxToolStripButtonEliminar"
+        Me.uxToolStripButtonEliminar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonEliminar.Text = "CheckNo16"
+        Me.uxToolStripButtonEliminar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonEliminar.ToolTipText = "Eliminar"
+        '
+        'uxToolStripSeparator
+        '
+        Me.uxToolStripSeparator.AutoSize = False
+        Me.uxToolStripSeparator.Name = "uxToolStripSeparator"
+        Me.uxToolStripSeparator.Size = New System.Drawing.Size(6, 24)
+        '
+        'uxToolStripButtonSalir
+        '
+        Me.uxToolStripButtonSalir.AutoSize = False
+        Me.uxToolStripButtonSalir.AutoToolTip = False
+        Me.uxToolStripButtonSalir.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonSalir.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonSalir.Name = "uxToolStripButtonSalir"
+        Me.uxToolStripButtonSalir.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonSalir.Text = "Salir16"
+        Me.uxToolStripButtonSalir.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonSalir.ToolTipText = "Salir"
+        '
+        'uxToolStripDatos
+        '
+        Me.uxToolStripDatos.BackgroundImage = CType(resources.GetObject("uxToolStripDatos.BackgroundImage"), System.Drawing.Image)
+        Me.uxToolStripDatos.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripDatos.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxToolStripDatos.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.uxToolStripDatos.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripButtonFiltrar, Me.uxToolStripButtonBuscar})
+        Me.uxToolStripDatos.Location = New System.Drawing.Point(131, 0)
+        Me.uxToolStripDatos.Name = "uxToolStripDatos"
+        Me.uxToolStripDatos.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripDatos.Size = New System.Drawing.Size(51, 27)
+        Me.uxToolStripDatos.TabIndex = 1
+        Me.uxToolStripDatos.Text = "Datos"
+        '
+        'uxToolStripButtonFiltrar
+        '
+        Me.uxToolStripButtonFiltrar.AutoSize = False
+        Me.uxToolStripButtonFiltrar.AutoToolTip = False
+        Me.uxToolStripButtonFiltrar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonFiltrar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonFiltrar.Name = "uxToolStripButtonFiltrar"
+        Me.uxToolStripButtonFiltrar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonFiltrar.Text = "CheckSi16"
+        Me.uxToolStripButtonFiltrar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonFiltrar.ToolTipText = "Mostrar/Ocultar Filtros"
+        '
+        'uxToolStripButtonBuscar
+        '
+        Me.uxToolStripButtonBuscar.AutoSize = False
+        Me.uxToolStripButtonBuscar.AutoToolTip = False
+        Me.uxToolStripButtonBuscar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonBuscar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonBuscar.Name = "uxToolStripButtonBuscar"
+        Me.uxToolStripButtonBuscar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonBuscar.Text = "Buscar16"
+        Me.uxToolStripButtonBuscar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonBuscar.ToolTipText = "Buscar"
+        '
+        'uxColumnIdAvisoOrigenEnvio
+        '
+        Me.uxColumnIdAvisoOrigenEnvio.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.uxColumnIdAvisoOrigenEnvio.DataPropertyName = "IdAvisoOrigenEnvio"
+        Me.uxColumnIdAvisoOrigenEnvio.HeaderText = "IdAvisoOrigenEnvio"
+        Me.uxColumnIdAvisoOrigenEnvio.Name = "uxColumnIdAvisoOrigenEnvio"
+        Me.uxColumnIdAvisoOrigenEnvio.ReadOnly = True
+        Me.uxColumnIdAvisoOrigenEnvio.Visible = False
+        '
+        'uxColumnDescripcionOrigenEnvio
+        '
+        Me.uxColumnDescripcionOrigenEnvio.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.uxColumnDescripcionOrigenEnvio.DataPropertyName = "DescripcionOrigenEnvio"
+        Me.uxColumnDescripcionOrigenEnvio.HeaderText = "Origen de envío"
+        Me.uxColumnDescripcionOrigenEnvio.Name = "uxColumnDescripcionOrigenEnvio"
+        Me.uxColumnDescripcionOrigenEnvio.ReadOnly = True
+        Me.uxColumnDescripcionOrigenEnvio.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.uxColumnDescripcionOrigenEnvio.Width = 400
+        '
+        'uxColumnNombreAviso
+        '
+        Me.uxColumnNombreAviso.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.uxColumnNombreAviso.DataPropertyName = "NombreAviso"
+        Me.uxColumnNombreAviso.HeaderText = "Aviso"
+        Me.uxColumnNombreAviso.Name = "uxColumnNombreAviso"
+        Me.uxColumnNombreAviso.ReadOnly = True
+        Me.uxColumnNombreAviso.Width = 440
+        '
+        'uxColumnPredeterminadoTexto
+        '
+        Me.uxColumnPredeterminadoTexto.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.uxColumnPredeterminadoTexto.DataPropertyName = "PredeterminadoTexto"
+        Me.uxColumnPredeterminadoTexto.HeaderText = "Predeterminado"
+        Me.uxColumnPredeterminadoTexto.Name = "uxColumnPredeterminadoTexto"
+        Me.uxColumnPredeterminadoTexto.ReadOnly = True
+        Me.uxColumnPredeterminadoTexto.Width = 90
+        '
+        'AvisosOrigenesEnvioAvisosForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BotonBuscar = Me.uxbtnBuscar
+        Me.ClientSize = New System.Drawing.Size(1016, 734)
+        Me.Controls.Add(Me.uxToolStripContainer)
+        Me.DoubleBuffered = True
+        Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridPrincipal = Me.uxgrd
+        Me.GroupBoxFiltros = Me.uxgbxFiltros
+        Me.InformacionArchivos.NombreMostrarModuloArchivos = Nothing
+        Me.InformacionArchivos.NombreValorModuloArchivos = Nothing
+        Me.InformacionAvisos.CampoCadenaParaAñadirATitulo = Nothing
+        Me.InformacionAvisos.CampoEmail = Nothing
+        Me.InformacionAvisos.CampoSms = Nothing
+        Me.InformacionAvisos.NombreOrigenEnvio = Nothing
+        Me.InformacionCriterios.CadenaValoresFiltro = Nothing
+        Me.InformacionCriterios.CampoID = Nothing
+        Me.InformacionInformes.CampoEmail = Nothing
+        Me.InformacionInformes.CampoIdentificador = Nothing
+        Me.InformacionInformes.FiltroComboSociedad = Nothing
+        Me.InformacionPunteos.CadenaValoresFiltro = Nothing
+        Me.InformacionPunteos.CampoID = Nothing
+        Me.KeyPreview = True
+        Me.MinimumSize = New System.Drawing.Size(480, 320)
+        Me.Name = "AvisosOrigenesEnvioAvisosForm"
+        Me.NombreId = "@IdAvisoOrigenEnvio"
+        Me.NombreIdRegistro = "IdAvisoOrigenEnvio"
+        Me.ProcDelete = "up_av_AvisosOrigenesEnvio_Delete"
+        Me.ProcInsert = "up_av_AvisosOrigenesEnvio_Insert"
+        Me.ProcSelect = "up_av_AvisosOrigenesEnvio_Select"
+        Me.ProcUpdate = "up_av_AvisosOrigenesEnvio_Update"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Tag = "AvisosOrigenEnvio16"
+        Me.Text = "Orígenes de envío de los avisos"
+        Me.ToolStripContainer = Me.uxToolStripContainer
+        Me.ToolStripProgressBar = Me.uxToolStripProgressBar
+        Me.ToolStripStatusLabelFiltro = Me.uxToolStripStatusLabelFiltro
+        Me.ToolStripStatusLabelRegistros = Me.uxToolStripStatusLabelRegistros
+        Me.uxToolStripContainer.BottomToolStripPanel.ResumeLayout(False)
+        Me.uxToolStripContainer.BottomToolStripPanel.PerformLayout()
+        Me.uxToolStripContainer.ContentPanel.ResumeLayout(False)
+        Me.uxToolStripContainer.TopToolStripPanel.ResumeLayout(False)
+        Me.uxToolStripContainer.TopToolStripPanel.PerformLayout()
+        Me.uxToolStripContainer.ResumeLayout(False)
+        Me.uxToolStripContainer.PerformLayout()
+        Me.uxStatusStrip.ResumeLayout(False)
+        Me.uxStatusStrip.PerformLayout()
+        CType(Me.uxgrd, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.uxgbxFiltros.ResumeLayout(False)
+        Me.uxToolStripGeneral.ResumeLayout(False)
+        Me.uxToolStripGeneral.PerformLayout()
+        Me.uxToolStripDatos.ResumeLayout(False)
+        Me.uxToolStripDatos.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents uxStatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents uxToolStripStatusLabelFiltro As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents uxToolStripStatusLabelRegistros As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents uxToolStripProgressBar As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents uxgbxFiltros As System.Windows.Forms.GroupBox
+    Friend WithEvents uxToolStripGeneral As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonNuevo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonModificar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonEliminar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents uxToolStripButtonSalir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripDatos As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonFiltrar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonBuscar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonVer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxbtnBuscar As System.Windows.Forms.Button
+    Friend WithEvents uxToolStripContainer As System.Windows.Forms.ToolStripContainer
+    Friend WithEvents uxMenuGrid As Recursos.MenuGrid
+    Friend WithEvents uxgrd As System.Windows.Forms.DataGridView
+    Protected WithEvents uxfltIdAviso As Recursos.FiltroBuscar
+    Protected WithEvents uxfltIdOrigenEnvio As Recursos.FiltroBuscar
+    Friend WithEvents uxfltPredeterminado As Recursos.FiltroCombo
+    Friend WithEvents uxColumnIdAvisoOrigenEnvio As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnDescripcionOrigenEnvio As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnNombreAviso As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnPredeterminadoTexto As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,591 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class AlertasForm
+    Inherits Recursos.Comun.ControlUX.GalvaraFormBusqueda20
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(AlertasForm))
+        Me.uxToolStripContainer = New System.Windows.Forms.ToolStripContainer()
+        Me.uxStatusStrip = New System.Windows.Forms.StatusStrip()
+        Me.uxToolStripStatusLabelFiltro = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.uxToolStripStatusLabelRegistros = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.uxToolStripProgressBar = New System.Windows.Forms.ToolStripProgressBar()
+        Me.uxgrd = New System.Windows.Forms.DataGridView()
+        Me.IdAlertaColumnIdAlerta = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ucColumnNombre = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnIdTipoAlerta = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnTipoAlerta = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnIdTipoMedio = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnTipoMedio = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnActivo = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnActivoTexto = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxMenuGrid = New Recursos.MenuGrid(Me.components)
+        Me.uxgbxFiltros = New System.Windows.Forms.GroupBox()
+        Me.uxfltActivo = New Recursos.FiltroCombo()
+        Me.uxfltTipoMedio = New Recursos.FiltroCombo()
+        Me.uxfltTipoAlerta = New Recursos.FiltroCombo()
+        Me.uxfltNombre = New Recursos.FiltroText()
+        Me.uxbtnBuscar = New System.Windows.Forms.Button()
+        Me.uxToolStripGeneral = New System.Windows.Forms.ToolStrip()
+        Me.uxToolStripButtonNuevo = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonVer = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonModificar = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonEliminar = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.uxToolStripButtonSalir = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripDatos = New System.Windows.Forms.ToolStrip()
+        Me.uxToolStripButtonFiltrar = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonBuscar = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripContainer.BottomToolStripPanel.SuspendLayout()
+        Me.uxToolStripContainer.ContentPanel.SuspendLayout()
+        Me.uxToolStripContainer.TopToolStripPanel.SuspendLayout()
+        Me.uxToolStripContainer.SuspendLayout()
+        Me.uxStatusStrip.SuspendLayout()
+        CType(Me.uxgrd, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.uxgbxFiltros.SuspendLayout()
+        Me.uxToolStripGeneral.SuspendLayout()
+        Me.uxToolStripDatos.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'uxToolStripContainer
+        '
+        Me.uxToolStripContainer.BottomToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.BottomToolStripPanel.Controls.Add(Me.uxStatusStrip)
+        Me.uxToolStripContainer.BottomToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        '
+        'uxToolStripContainer.ContentPanel
+        '
+        Me.uxToolStripContainer.ContentPanel.BackColor = System.Drawing.SystemColors.Control
+        Me.uxToolStripContainer.ContentPanel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.uxToolStripContainer.ContentPanel.Controls.Add(Me.uxgrd)
+        Me.uxToolStripContainer.ContentPanel.Controls.Add(Me.uxgbxFiltros)
+        Me.uxToolStripContainer.ContentPanel.Size = New System.Drawing.Size(1016, 685)
+        Me.uxToolStripContainer.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.uxToolStripContainer.LeftToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.LeftToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripContainer.LeftToolStripPanelVisible = False
+        Me.uxToolStripContainer.Location = New System.Drawing.Point(0, 0)
+        Me.uxToolStripContainer.Name = "uxToolStripContainer"
+        Me.uxToolStripContainer.RightToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.RightToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripContainer.RightToolStripPanelVisible = False
+        Me.uxToolStripContainer.Size = New System.Drawing.Size(1016, 734)
+        Me.uxToolStripContainer.TabIndex = 0
+        Me.uxToolStripContainer.Text = "ToolStripContainer1"
+        '
+        'uxToolStripContainer.TopToolStripPanel
+        '
+        Me.uxToolStripContainer.TopToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.TopToolStripPanel.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripContainer.TopToolStripPanel.Controls.Add(Me.uxToolStripGeneral)
+        Me.uxToolStripContainer.TopToolStripPanel.Controls.Add(Me.uxToolStripDatos)
+        Me.uxToolStripContainer.TopToolStripPanel.MaximumSize = New System.Drawing.Size(0, 55)
+        Me.uxToolStripContainer.TopToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        '
+        'uxStatusStrip
+        '
+        Me.uxStatusStrip.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxStatusStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripStatusLabelFiltro, Me.uxToolStripStatusLabelRegistros, Me.uxToolStripProgressBar})
+        Me.uxStatusStrip.Location = New System.Drawing.Point(0, 0)
+        Me.uxStatusStrip.Name = "uxStatusStrip"
+        Me.uxStatusStrip.ShowItemToolTips = True
+        Me.uxStatusStrip.Size = New System.Drawing.Size(1016, 22)
+        Me.uxStatusStrip.TabIndex = 0
+        '
+        'uxToolStripStatusLabelFiltro
+        '
+        Me.uxToolStripStatusLabelFiltro.AutoToolTip = True
+        Me.uxToolStripStatusLabelFiltro.BackColor = System.Drawing.SystemColors.Control
+        Me.uxToolStripStatusLabelFiltro.BorderSides = CType((((System.Windows.Forms.ToolStripStatusLabelBorderSides.Left Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Top) _
+            Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Right) _
+            Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Bottom), System.Windows.Forms.ToolStripStatusLabelBorderSides)
+        Me.uxToolStripStatusLabelFiltro.BorderStyle = System.Windows.Forms.Border3DStyle.RaisedOuter
+        Me.uxToolStripStatusLabelFiltro.Name = "uxToolStripStatusLabelFiltro"
+        Me.uxToolStripStatusLabelFiltro.Size = New System.Drawing.Size(719, 17)
+        Me.uxToolStripStatusLabelFiltro.Spring = True
+        Me.uxToolStripStatusLabelFiltro.Text = "Sin filtro"
+        Me.uxToolStripStatusLabelFiltro.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        '
+        'uxToolStripStatusLabelRegistros
+        '
+        Me.uxToolStripStatusLabelRegistros.AutoSize = False
+        Me.uxToolStripStatusLabelRegistros.BackColor = System.Drawing.SystemColors.Control
+        Me.uxToolStripStatusLabelRegistros.BorderSides = CType((((System.Windows.Forms.ToolStripStatusLabelBorderSides.Left Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Top) _
+            Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Right) _
+            Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Bottom), System.Windows.Forms.ToolStripStatusLabelBorderSides)
+        Me.uxToolStripStatusLabelRegistros.BorderStyle = System.Windows.Forms.Border3DStyle.RaisedOuter
+        Me.uxToolStripStatusLabelRegistros.Name = "uxToolStripStatusLabelRegistros"
+        Me.uxToolStripStatusLabelRegistros.Size = New System.Drawing.Size(180, 17)
+        Me.uxToolStripStatusLabelRegistros.Text = "Mostrando 0 registro(s)"
+        Me.uxToolStripStatusLabelRegistros.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'uxToolStripProgressBar
+        '
+        Me.uxToolStripProgressBar.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.uxToolStripProgressBar.AutoSize = False
+        Me.uxToolStripProgressBar.Name = "uxToolStripProgressBar"
+        Me.uxToolStripProgressBar.Size = New System.Drawing.Size(100, 16)
+        '
+        'uxgrd
+        '
+        Me.uxgrd.AllowUserToAddRows = False
+        Me.uxgrd.AllowUserToDeleteRows = False
+        Me.uxgrd.AllowUserToResizeRows = False
+        Me.uxgrd.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxgrd.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.uxgrd.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(120, Byte), Integer), CType(CType(167, Byte), Integer), CType(CType(184, Byte), Integer))
+        Me.uxgrd.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.uxgrd.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdAlertaColumnIdAlerta, Me.ucColumnNombre, Me.uxColumnIdTipoAlerta, Me.uxColumnTipoAlerta, Me.uxColumnIdTipoMedio, Me.uxColumnTipoMedio, Me.uxColumnActivo, Me.uxColumnActivoTexto})
+        Me.uxgrd.ContextMenuStrip = Me.uxMenuGrid
+        Me.uxgrd.GridColor = System.Drawing.Color.LightSkyBlue
+        Me.uxgrd.Location = New System.Drawing.Point(3, 148)
+        Me.uxgrd.Name = "uxgrd"
+        Me.uxgrd.ReadOnly = True
+        Me.uxgrd.Size = New System.Drawing.Size(1006, 532)
+        Me.uxgrd.TabIndex = 1
+        '
+        'IdAlertaColumnIdAlerta
+        '
+        Me.IdAlertaColumnIdAlerta.DataPropertyName = "IdAlerta"
+        Me.IdAlertaColumnIdAlerta.HeaderText = "IdAlerta"
+        Me.IdAlertaColumnIdAlerta.Name = "IdAlertaColumnIdAlerta"
+        Me.IdAlertaColumnIdAlerta.ReadOnly = True
+        Me.IdAlertaColumnIdAlerta.Visible = False
+        '
+        'ucColumnNombre
+        '
+        Me.ucColumnNombre.DataPropertyName = "Nombre"
+        Me.ucColumnNombre.HeaderText = "Nombre"
+        Me.ucColumnNombre.Name = "ucColumnNombre"
+        Me.ucColumnNombre.ReadOnly = True
+        '
+        'uxColumnIdTipoAlerta
+        '
+        Me.uxColumnIdTipoAlerta.DataPropertyName = "IdTipoAlerta"
+        Me.uxColumnIdTipoAlerta.HeaderText = "IdTipoAlerta"
+        Me.uxColumnIdTipoAlerta.Name = "uxColumnIdTipoAlerta"
+        Me.uxColumnIdTipoAlerta.ReadOnly = True
+        Me.uxColumnIdTipoAlerta.Visible = False
+        '
+        'uxColumnTipoAlerta
+        '
+        Me.uxColumnTipoAlerta.DataPropertyName = "TipoAlerta"
+        Me.uxColumnTipoAlerta.HeaderText = "Tipo de alerta"
+        Me.uxColumnTipoAlerta.Name = "uxColumnTipoAlerta"
+        Me.uxColumnTipoAlerta.ReadOnly = True
+        '
+        'uxColumnIdTipoMedio
+        '
+        Me.uxColumnIdTipoMedio.DataPropertyName = "IdTipoMedio"
+        Me.uxColumnIdTipoMedio.HeaderText = "IdTipoMedio"
+        Me.uxColumnIdTipoMedio.Name = "uxColumnIdTipoMedio"
+        Me.uxColumnIdTipoMedio.ReadOnly = True
+        Me.uxColumnIdTipoMedio.Visible = False
+        '
+        'uxColumnTipoMedio
+        '
+        Me.uxColumnTipoMedio.DataPropertyName = "TipoMedio"
+        Me.uxColumnTipoMedio.HeaderText = "Tipo de medio"
+        Me.uxColumnTipoMedio.Name = "uxColumnTipoMedio"
+        Me.uxColumnTipoMedio.ReadOnly = True
+        '
+        'uxColumnActivo
+        '
+        Me.uxColumnActivo.DataPropertyName = "Activo"
+        Me.uxColumnActivo.HeaderText = "Activo"
+        Me.uxColumnActivo.Name = "uxColumnActivo"
+        Me.uxColumnActivo.ReadOnly = True
+        Me.uxColumnActivo.Visible = False
+        '
+        'uxColumnActivoTexto
+        '
+        Me.uxColumnActivoTexto.DataPropertyName = "ActivoTexto"
+        Me.uxColumnActivoTexto.HeaderText = "Activo"
+        Me.uxColumnActivoTexto.Name = "uxColumnActivoTexto"
+        Me.uxColumnActivoTexto.ReadOnly = True
+        '
+        'uxMenuGrid
+        '
+        Me.uxMenuGrid.AllowMerge = False
+        Me.uxMenuGrid.Grid = Me.uxgrd
+        Me.uxMenuGrid.IntegrarMenuAcciones = True
+        Me.uxMenuGrid.Name = "uxMenuGrid"
+        Me.uxMenuGrid.Size = New System.Drawing.Size(61, 4)
+        '
+        'uxgbxFiltros
+        '
+        Me.uxgbxFiltros.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxgbxFiltros.BackColor = System.Drawing.SystemColors.Control
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltActivo)
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltTipoMedio)
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltTipoAlerta)
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltNombre)
+        Me.uxgbxFiltros.Controls.Add(Me.uxbtnBuscar)
+        Me.uxgbxFiltros.Location = New System.Drawing.Point(3, 3)
+        Me.uxgbxFiltros.Name = "uxgbxFiltros"
+        Me.uxgbxFiltros.Size = New System.Drawing.Size(1006, 139)
+        Me.uxgbxFiltros.TabIndex = 0
+        Me.uxgbxFiltros.TabStop = False
+        '
+        'uxfltActivo
+        '
+        Me.uxfltActivo.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltActivo.CargarConSiNo = True
+        '
+        'uxfltActivo.CheckBox
+        '
+        Me.uxfltActivo.CheckBox.AutoSize = True
+        Me.uxfltActivo.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltActivo.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltActivo.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltActivo.CheckBox.Size = New System.Drawing.Size(56, 17)
+        Me.uxfltActivo.CheckBox.TabIndex = 0
+        Me.uxfltActivo.CheckBox.Text = "Activo"
+        Me.uxfltActivo.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltActivo.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxfltActivo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
+        Me.uxfltActivo.Estilo = Recursos.FiltroBase.EstiloControl.Default
+        Me.uxfltActivo.Location = New System.Drawing.Point(15, 89)
+        Me.uxfltActivo.MargenPanelControles = -10
+        Me.uxfltActivo.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltActivo.MiembroMostrar = ""
+        Me.uxfltActivo.MiembroValor = ""
+        Me.uxfltActivo.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltActivo.Name = "uxfltActivo"
+        Me.uxfltActivo.NombreParametro = "@Activo"
+        Me.uxfltActivo.ProcSelect = ""
+        Me.uxfltActivo.SeleccionarSiempre = True
+        Me.uxfltActivo.Size = New System.Drawing.Size(164, 24)
+        Me.uxfltActivo.TabIndex = 3
+        Me.uxfltActivo.UsarComboEscribe = True
+        '
+        'uxfltTipoMedio
+        '
+        Me.uxfltTipoMedio.AutoCargarDatos = True
+        Me.uxfltTipoMedio.BackColor = System.Drawing.Color.Transparent
+        '
+        'uxfltTipoMedio.CheckBox
+        '
+        Me.uxfltTipoMedio.CheckBox.AutoSize = True
+        Me.uxfltTipoMedio.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltTipoMedio.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltTipoMedio.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltTipoMedio.CheckBox.Size = New System.Drawing.Size(92, 17)
+        Me.uxfltTipoMedio.CheckBox.TabIndex = 0
+        Me.uxfltTipoMedio.CheckBox.Text = "Tipo de medio"
+        Me.uxfltTipoMedio.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltTipoMedio.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxfltTipoMedio.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
+        Me.uxfltTipoMedio.Estilo = Recursos.FiltroBase.EstiloControl.Default
+        Me.uxfltTipoMedio.Location = New System.Drawing.Point(15, 65)
+        Me.uxfltTipoMedio.MargenPanelControles = -10
+        Me.uxfltTipoMedio.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltTipoMedio.MiembroMostrar = "Nombre"
+        Me.uxfltTipoMedio.MiembroValor = "IdTipo"
+        Me.uxfltTipoMedio.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltTipoMedio.Name = "uxfltTipoMedio"
+        Me.uxfltTipoMedio.NombreParametro = "@IdTipoMedio"
+        Me.uxfltTipoMedio.ParametrosSelect.Add(New System.Data.SqlClient.SqlParameter("@IdTipoDefinicion", System.Data.SqlDbType.Int, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "IdTipoDefinicion", System.Data.DataRowVersion.Current, "53"))
+        Me.uxfltTipoMedio.ProcSelect = "up_gf_Tipos_Select"
+        Me.uxfltTipoMedio.SeleccionarSiempre = True
+        Me.uxfltTipoMedio.Size = New System.Drawing.Size(322, 24)
+        Me.uxfltTipoMedio.TabIndex = 2
+        Me.uxfltTipoMedio.UsarComboEscribe = True
+        '
+        'uxfltTipoAlerta
+        '
+        Me.uxfltTipoAlerta.AutoCargarDatos = True
+        Me.uxfltTipoAlerta.BackColor = System.Drawing.Color.Transparent
+        '
+        'uxfltTipoAlerta.CheckBox
+        '
+        Me.uxfltTipoAlerta.CheckBox.AutoSize = True
+        Me.uxfltTipoAlerta.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltTipoAlerta.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltTipoAlerta.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltTipoAlerta.CheckBox.Size = New System.Drawing.Size(92, 17)
+        Me.uxfltTipoAlerta.CheckBox.TabIndex = 0
+        Me.uxfltTipoAlerta.CheckBox.Text = "Tipo de alerta"
+        Me.uxfltTipoAlerta.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltTipoAlerta.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxfltTipoAlerta.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
+        Me.uxfltTipoAlerta.Estilo = Recursos.FiltroBase.EstiloControl.Default
+        Me.uxfltTipoAlerta.Location = New System.Drawing.Point(15, 41)
+        Me.uxfltTipoAlerta.MargenPanelControles = -10
+        Me.uxfltTipoAlerta.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltTipoAlerta.MiembroMostrar = "Nombre"
+        Me.uxfltTipoAlerta.MiembroValor = "IdTipo"
+        Me.uxfltTipoAlerta.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltTipoAlerta.Name = "uxfltTipoAlerta"
+        Me.uxfltTipoAlerta.NombreParametro = "@IdTipoAlerta"
+        Me.uxfltTipoAlerta.ParametrosSelect.Add(New System.Data.SqlClient.SqlParameter("@IdTipoDefinicion", System.Data.SqlDbType.Int, 2, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "IdTipoDefinicion", System.Data.DataRowVersion.Current, "52"))
+        Me.uxfltTipoAlerta.ProcSelect = "up_gf_Tipos_Select"
+        Me.uxfltTipoAlerta.SeleccionarSiempre = True
+        Me.uxfltTipoAlerta.Size = New System.Drawing.Size(426, 24)
+        Me.uxfltTipoAlerta.TabIndex = 1
+        Me.uxfltTipoAlerta.UsarComboEscribe = True
+        '
+        'uxfltNombre
+        '
+        Me.uxfltNombre.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltNombre.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
+        '
+        'uxfltNombre.CheckBox
+        '
+        Me.uxfltNombre.CheckBox.AutoSize = True
+        Me.uxfltNombre.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltNombre.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltNombre.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltNombre.CheckBox.Size = New System.Drawing.Size(63, 17)
+        Me.uxfltNombre.CheckBox.TabIndex = 0
+        Me.uxfltNombre.CheckBox.Text = "Nombre"
+        Me.uxfltNombre.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltNombre.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxfltNombre.Estilo = Recursos.FiltroBase.EstiloControl.Default
+        Me.uxfltNombre.Location = New System.Drawing.Point(15, 17)
+        Me.uxfltNombre.MargenPanelControles = -10
+        Me.uxfltNombre.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltNombre.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltNombre.Name = "uxfltNombre"
+        Me.uxfltNombre.NombreParametro = "@Nombre"
+        Me.uxfltNombre.Size = New System.Drawing.Size(426, 24)
+        Me.uxfltNombre.TabIndex = 0
+        Me.uxfltNombre.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.uxfltNombre.TipoComparacion = Recursos.Comun.ControlUX.CadenaArgs.Contiene
+        Me.uxfltNombre.TipoDatosValidacion = Recursos.TextBoxI.TipoDatos.Todos
+        '
+        'uxbtnBuscar
+        '
+        Me.uxbtnBuscar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxbtnBuscar.Location = New System.Drawing.Point(939, 78)
+        Me.uxbtnBuscar.Name = "uxbtnBuscar"
+        Me.uxbtnBuscar.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.uxbtnBuscar.Size = New System.Drawing.Size(60, 55)
+        Me.uxbtnBuscar.TabIndex = 4
+        Me.uxbtnBuscar.Tag = "Buscar"
+        Me.uxbtnBuscar.Text = "Buscar"
+        Me.uxbtnBuscar.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.uxbtnBuscar.UseVisualStyleBackColor = True
+        '
+        'uxToolStripGeneral
+        '
+        Me.uxToolStripGeneral.BackgroundImage = CType(resources.GetObject("uxToolStripGeneral.BackgroundImage"), System.Drawing.Image)
+        Me.uxToolStripGeneral.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripGeneral.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxToolStripGeneral.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.uxToolStripGeneral.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripButtonNuevo, Me.uxToolStripButtonVer, Me.uxToolStripButtonModificar, Me.uxToolStripButtonEliminar, Me.uxToolStripSeparator, Me.uxToolStripButtonSalir})
+        Me.uxToolStripGeneral.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
+        Me.uxToolStripGeneral.Location = New System.Drawing.Point(3, 0)
+        Me.uxToolStripGeneral.Name = "uxToolStripGeneral"
+        Me.uxToolStripGeneral.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripGeneral.Size = New System.Drawing.Size(128, 27)
+        Me.uxToolStripGeneral.TabIndex = 0
+        Me.uxToolStripGeneral.Text = "General"
+        '
+        'uxToolStripButtonNuevo
+        '
+        Me.uxToolStripButtonNuevo.AutoSize = False
+        Me.uxToolStripButtonNuevo.AutoToolTip = False
+        Me.uxToolStripButtonNuevo.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonNuevo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonNuevo.Name = "uxToolStripButtonNuevo"
+        Me.uxToolStripButtonNuevo.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonNuevo.Text = "Nuevo16"
+        Me.uxToolStripButtonNuevo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonNuevo.ToolTipText = "Nuevo"
+        '
+        'uxToolStripButtonVer
+        '
+        Me.uxToolStripButtonVer.AutoSize = False
+        Me.uxToolStripButtonVer.AutoToolTip = False
+        Me.uxToolStripButtonVer.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonVer.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.uxToolStripButtonVer.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonVer.Name = "uxToolStripButtonVer"
+        Me.uxToolStripButtonVer.Size = New System.Drawing.Size(23, 24)
+        Me.uxToolStripButtonVer.Text = "Ver16"
+        Me.uxToolStripButtonVer.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonVer.ToolTipText = "Ver"
+        '
+        'uxToolStripButtonModificar
+        '
+        Me.uxToolStripButtonModificar.AutoSize = False
+        Me.uxToolStripButtonModificar.AutoToolTip = False
+        Me.uxToolStripButtonModificar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonModificar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonModificar.Name = "uxToolStripButtonModificar"
+        Me.uxToolStripButtonModificar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonModificar.Text = "Modificar16"
+        Me.uxToolStripButtonModificar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonModificar.ToolTipText = "Modificar"
+        '
+        'uxToolStripButtonEliminar
+        '
+        Me.uxToolStripButtonEliminar.AutoSize = False
+        Me.uxToolStripButtonEliminar.AutoToolTip = False
+        Me.uxToolStripButtonEliminar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonEliminar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonEliminar.Name = "uxToolStripButtonEliminar"
+        Me.uxToolStripButtonEliminar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonEliminar.Text = "CheckNo16"
+        Me.uxToolStripButtonEliminar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonEliminar.ToolTipText = "Eliminar"
+        '
+        'uxToolStripSeparator
+        '
+        Me.uxToolStripSeparator.AutoSize = False
+        Me.uxToolStripSeparator.Name = "uxToolStripSeparator"
+        Me.uxToolStripSeparator.Size = New System.Drawing.Size(6, 24)
+        '
+        'uxToolStripButtonSalir
+        '
+        Me.uxToolStripButtonSalir.AutoSize = False
+        Me.uxToolStripButtonSalir.AutoToolTip = False
+        Me.uxToolStripButtonSalir.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonSalir.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonSalir.Name = "uxToolStripButtonSalir"
+        Me.uxToolStripButtonSalir.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonSalir.Text = "Salir16"
+        Me.uxToolStripButtonSalir.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonSalir.ToolTipText = "Salir"
+        '
+        'uxToolStripDatos
+        '
+        Me.uxToolStripDatos.BackgroundImage = CType(resources.GetObject("uxToolStripDatos.BackgroundImage"), System.Drawing.Image)
+        Me.uxToolStripDatos.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripDatos.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxToolStripDatos.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.uxToolStripDatos.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripButtonFiltrar, Me.uxToolStripButtonBuscar})
+        Me.uxToolStripDatos.Location = New System.Drawing.Point(131, 0)
+        Me.uxToolStripDatos.Name = "uxToolStripDatos"
+        Me.uxToolStripDatos.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripDatos.Size = New System.Drawing.Size(51, 27)
+        Me.uxToolStripDatos.TabIndex = 1
+        Me.uxToolStripDatos.Text = "Datos"
+        '
+        'uxToolStripButtonFiltrar
+        '
+        Me.uxToolStripButtonFiltrar.AutoSize = False
+        Me.uxToolStripButtonFiltrar.AutoToolTip = False
+        Me.uxToolStripButtonFiltrar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonFiltrar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonFiltrar.Name = "uxToolStripButtonFiltrar"
+        Me.uxToolStripButtonFiltrar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonFiltrar.Text = "CheckSi16"
+        Me.uxToolStripButtonFiltrar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonFiltrar.ToolTipText = "Mostrar/Ocultar Filtros"
+        '
+        'uxToolStripButtonBuscar
+        '
+        Me.uxToolStripButtonBuscar.AutoSize = False
+        Me.uxToolStripButtonBuscar.AutoToolTip = False
+        Me.uxToolStripButtonBuscar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonBuscar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonBuscar.Name = "uxToolStripButtonBuscar"
+        Me.uxToolStripButtonBuscar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonBuscar.Text = "Buscar16"
+        Me.uxToolStripButtonBuscar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonBuscar.ToolTipText = "Buscar"
+        '
+        'AlertasForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BotonBuscar = Me.uxbtnBuscar
+        Me.ClientSize = New System.Drawing.Size(1016, 734)
+        Me.Controls.Add(Me.uxToolStripContainer)
+        Me.DoubleBuffered = True
+        Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridPrincipal = Me.uxgrd
+        Me.GroupBoxFiltros = Me.uxgbxFiltros
+        Me.KeyPreview = True
+        Me.MinimumSize = New System.Drawing.Size(480, 320)
+        Me.Name = "AlertasForm"
+        Me.NombreId = "@IdAlerta"
+        Me.NombreIdRegistro = "IdAlerta"
+        Me.NombreMostrarModoSeleccion = "Nombre"
+        Me.NombreValorModoSeleccion = "IdAlerta"
+        Me.ProcDelete = "up_gf_Alertas_Delete"
+        Me.ProcInsert = "up_gf_Alertas_Insert"
+        Me.ProcSelect = "up_gf_Alertas_Select"
+        Me.ProcUpdate = "up_gf_Alertas_Update"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Tag = "Atencion16"
+        Me.Text = "Alertas"
+        Me.ToolStripContainer = Me.uxToolStripContainer
+        Me.ToolStripProgressBar = Me.uxToolStripProgressBar
+        Me.ToolStripStatusLabelFiltro = Me.uxToolStripStatusLabelFiltro
+        Me.ToolStripStatusLabelRegistros = Me.uxToolStripStatusLabelRegistros
+        Me.uxToolStripContainer.BottomToolStripPanel.ResumeLayout(False)
+        Me.uxToolStripContainer.BottomToolStripPanel.PerformLayout()
+        Me.uxToolStripContainer.ContentPanel.ResumeLayout(False)
+        Me.uxToolStripContainer.TopToolStripPanel.ResumeLayout(False)
+        Me.uxToolStripContainer.TopToolStripPanel.PerformLayout()
+        Me.uxToolStripContainer.ResumeLayout(False)
+        Me.uxToolStripContainer.PerformLayout()
+        Me.uxStatusStrip.ResumeLayout(False)
+        Me.uxStatusStrip.PerformLayout()
+        CType(Me.uxgrd, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.uxgbxFiltros.ResumeLayout(False)
+        Me.uxToolStripGeneral.ResumeLayout(False)
+        Me.uxToolStripGeneral.PerformLayout()
+        Me.uxToolStripDatos.ResumeLayout(False)
+        Me.uxToolStripDatos.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents uxStatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents uxToolStripStatusLabelFiltro As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents uxToolStripStatusLabelRegistros As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents uxToolStripProgressBar As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents uxgbxFiltros As System.Windows.Forms.GroupBox
+    Friend WithEvents uxToolStripGeneral As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonNuevo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonModificar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonEliminar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents uxToolStripButtonSalir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripDatos As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonFiltrar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonBuscar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonVer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxbtnBuscar As System.Windows.Forms.Button
+    Friend WithEvents uxToolStripContainer As System.Windows.Forms.ToolStripContainer
+    Friend WithEvents uxMenuGrid As Recursos.MenuGrid
+    Friend WithEvents uxgrd As System.Windows.Forms.DataGridView
+    Friend WithEvents uxfltTipoAlerta As Recursos.FiltroCombo
+    Friend WithEvents uxfltNombre As Recursos.FiltroText
+    Friend WithEvents uxfltActivo As Recursos.FiltroCombo
+    Friend WithEvents uxfltTipoMedio As Recursos.FiltroCombo
+    Friend WithEvents IdAlertaColumnIdAlerta As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ucColumnNombre As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnIdTipoAlerta As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnTipoAlerta As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnIdTipoMedio As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnTipoMedio As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnActivo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnActivoTexto As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,733 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ContabilidadCuentasContablesForm
+    Inherits Recursos.Comun.ControlUX.GalvaraFormBusqueda20
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ContabilidadCuentasContablesForm))
+        Me.uxToolStripContainer = New System.Windows.Forms.ToolStripContainer()
+        Me.uxStatusStrip = New System.Windows.Forms.StatusStrip()
+        Me.uxToolStripStatusLabelFiltro = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.uxToolStripStatusLabelRegistros = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.uxToolStripProgressBar = New System.Windows.Forms.ToolStripProgressBar()
+        Me.uxgrd = New System.Windows.Forms.DataGridView()
+        Me.uxColumnIdCuentaContable = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnIdSociedad = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnIdEjercicio = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnSociedad = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnEjercicio = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnCodigoCuenta = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnNombre = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnDescripcion = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnCodigoCuentaNombre = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxMenuGrid = New Recursos.MenuGrid(Me.components)
+        Me.uxgbxFiltros = New System.Windows.Forms.GroupBox()
+        Me.uxfltDescripcion = New Recursos.FiltroText()
+        Me.uxfltNombre = New Recursos.FiltroText()
+        Me.uxfltCodigoCuenta = New Recursos.FiltroText()
+        Me.uxfltEjercicio = New Recursos.FiltroCombo()
+        Me.uxfltSociedad = New FiltroComboSociedad()
+        Me.uxbtnBuscar = New System.Windows.Forms.Button()
+        Me.uxToolStripGeneral = New System.Windows.Forms.ToolStrip()
+        Me.uxToolStripButtonNuevo = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonVer = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonModificar = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonEliminar = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.uxToolStripButtonSalir = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripDatos = New System.Windows.Forms.ToolStrip()
+        Me.uxToolStripButtonFiltrar = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonBuscar = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripOtros = New System.Windows.Forms.ToolStrip()
+        Me.uxToolStripButtonVerLibroDiario = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonVerLibroMayor = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonAsientosPlantillas = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonCopiarCuentasContables = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripContainer.BottomToolStripPanel.SuspendLayout()
+        Me.uxToolStripContainer.ContentPanel.SuspendLayout()
+        Me.uxToolStripContainer.TopToolStripPanel.SuspendLayout()
+        Me.uxToolStripContainer.SuspendLayout()
+        Me.uxStatusStrip.SuspendLayout()
+        CType(Me.uxgrd, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.uxgbxFiltros.SuspendLayout()
+        Me.uxToolStripGeneral.SuspendLayout()
+        Me.uxToolStripDatos.SuspendLayout()
+        Me.uxToolStripOtros.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'uxToolStripContainer
+        '
+        '
+        'uxToolStripContainer.BottomToolStripPanel
+        '
+        Me.uxToolStripContainer.BottomToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.BottomToolStripPanel.Controls.Add(Me.uxStatusStrip)
+        Me.uxToolStripContainer.BottomToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        '
+        'uxToolStripContainer.ContentPanel
+        '
+        Me.uxToolStripContainer.ContentPanel.BackColor = System.Drawing.SystemColors.Control
+        Me.uxToolStripContainer.ContentPanel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.uxToolStripContainer.ContentPanel.Controls.Add(Me.uxgrd)
+        Me.uxToolStripContainer.ContentPanel.Controls.Add(Me.uxgbxFiltros)
+        Me.uxToolStripContainer.ContentPanel.Size = New System.Drawing.Size(1016, 683)
+        Me.uxToolStripContainer.Dock = System.Windows.Forms.DockStyle.Fill
+        '
+        'uxToolStripContainer.LeftToolStripPanel
+        '
+        Me.uxToolStripContainer.LeftToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.LeftToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripContainer.LeftToolStripPanelVisible = False
+        Me.uxToolStripContainer.Location = New System.Drawing.Point(0, 0)
+        Me.uxToolStripContainer.Name = "uxToolStripContainer"
+        '
+        'uxToolStripContainer.RightToolStripPanel
+        '
+        Me.uxToolStripContainer.RightToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.RightToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripContainer.RightToolStripPanelVisible = False
+        Me.uxToolStripContainer.Size = New System.Drawing.Size(1016, 734)
+        Me.uxToolStripContainer.TabIndex = 0
+        Me.uxToolStripContainer.Text = "ToolStripContainer1"
+        '
+        'uxToolStripContainer.TopToolStripPanel
+        '
+        Me.uxToolStripContainer.TopToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.TopToolStripPanel.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripContainer.TopToolStripPanel.Controls.Add(Me.uxToolStripGeneral)
+        Me.uxToolStripContainer.TopToolStripPanel.Controls.Add(Me.uxToolStripDatos)
+        Me.uxToolStripContainer.TopToolStripPanel.Controls.Add(Me.uxToolStripOtros)
+        Me.uxToolStripContainer.TopToolStripPanel.MaximumSize = New System.Drawing.Size(0, 55)
+        Me.uxToolStripContainer.TopToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        '
+        'uxStatusStrip
+        '
+        Me.uxStatusStrip.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxStatusStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripStatusLabelFiltro, Me.uxToolStripStatusLabelRegistros, Me.uxToolStripProgressBar})
+        Me.uxStatusStrip.Location = New System.Drawing.Point(0, 0)
+        Me.uxStatusStrip.Name = "uxStatusStrip"
+        Me.uxStatusStrip.ShowItemToolTips = True
+        Me.uxStatusStrip.Size = New System.Drawing.Size(1016, 24)
+        Me.uxStatusStrip.TabIndex = 0
+        '
+        'uxToolStripStatusLabelFiltro
+        '
+        Me.uxToolStripStatusLabelFiltro.AutoToolTip = True
+        Me.uxToolStripStatusLabelFiltro.BackColor = System.Drawing.SystemColors.Control
+        Me.uxToolStripStatusLabelFiltro.BorderSides = CType((((System.Windows.Forms.ToolStripStatusLabelBorderSides.Left Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Top) _
+            Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Right) _
+            Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Bottom), System.Windows.Forms.ToolStripStatusLabelBorderSides)
+        Me.uxToolStripStatusLabelFiltro.BorderStyle = System.Windows.Forms.Border3DStyle.RaisedOuter
+        Me.uxToolStripStatusLabelFiltro.Name = "uxToolStripStatusLabelFiltro"
+        Me.uxToolStripStatusLabelFiltro.Size = New System.Drawing.Size(719, 19)
+        Me.uxToolStripStatusLabelFiltro.Spring = True
+        Me.uxToolStripStatusLabelFiltro.Text = "Sin filtro"
+        Me.uxToolStripStatusLabelFiltro.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        '
+        'uxToolStripStatusLabelRegistros
+        '
+        Me.uxToolStripStatusLabelRegistros.AutoSize = False
+        Me.uxToolStripStatusLabelRegistros.BackColor = System.Drawing.SystemColors.Control
+        Me.uxToolStripStatusLabelRegistros.BorderSides = CType((((System.Windows.Forms.ToolStripStatusLabelBorderSides.Left Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Top) _
+            Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Right) _
+            Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Bottom), System.Windows.Forms.ToolStripStatusLabelBorderSides)
+        Me.uxToolStripStatusLabelRegistros.BorderStyle = System.Windows.Forms.Border3DStyle.RaisedOuter
+        Me.uxToolStripStatusLabelRegistros.Name = "uxToolStripStatusLabelRegistros"
+        Me.uxToolStripStatusLabelRegistros.Size = New System.Drawing.Size(180, 19)
+        Me.uxToolStripStatusLabelRegistros.Text = "Mostrando 0 registro(s)"
+        Me.uxToolStripStatusLabelRegistros.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'uxToolStripProgressBar
+        '
+        Me.uxToolStripProgressBar.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.uxToolStripProgressBar.AutoSize = False
+        Me.uxToolStripProgressBar.Name = "uxToolStripProgressBar"
+        Me.uxToolStripProgressBar.Size = New System.Drawing.Size(100, 18)
+        '
+        'uxgrd
+        '
+        Me.uxgrd.AllowUserToAddRows = False
+        Me.uxgrd.AllowUserToDeleteRows = False
+        Me.uxgrd.AllowUserToResizeRows = False
+        Me.uxgrd.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxgrd.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.uxgrd.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(120, Byte), Integer), CType(CType(167, Byte), Integer), CType(CType(184, Byte), Integer))
+        Me.uxgrd.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.uxgrd.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.uxColumnIdCuentaContable, Me.uxColumnIdSociedad, Me.uxColumnIdEjercicio, Me.uxColumnSociedad, Me.uxColumnEjercicio, Me.uxColumnCodigoCuenta, Me.uxColumnNombre, Me.uxColumnDescripcion, Me.uxColumnCodigoCuentaNombre})
+        Me.uxgrd.ContextMenuStrip = Me.uxMenuGrid
+        Me.uxgrd.GridColor = System.Drawing.Color.LightSkyBlue
+        Me.uxgrd.Location = New System.Drawing.Point(3, 148)
+        Me.uxgrd.Name = "uxgrd"
+        Me.uxgrd.ReadOnly = True
+        Me.uxgrd.Size = New System.Drawing.Size(1006, 528)
+        Me.uxgrd.TabIndex = 1
+        '
+        'uxColumnIdCuentaContable
+        '
+        Me.uxColumnIdCuentaContable.DataPropertyName = "IdCuentaContable"
+        Me.uxColumnIdCuentaContable.HeaderText = "IdCuentaContable"
+        Me.uxColumnIdCuentaContable.Name = "uxColumnIdCuentaContable"
+        Me.uxColumnIdCuentaContable.ReadOnly = True
+        Me.uxColumnIdCuentaContable.Visible = False
+        '
+        'uxColumnIdSociedad
+        '
+        Me.uxColumnIdSociedad.DataPropertyName = "IdSociedad"
+        Me.uxColumnIdSociedad.HeaderText = "IdSociedad"
+        Me.uxColumnIdSociedad.Name = "uxColumnIdSociedad"
+        Me.uxColumnIdSociedad.ReadOnly = True
+        Me.uxColumnIdSociedad.Visible = False
+        '
+        'uxColumnIdEjercicio
+        '
+        Me.uxColumnIdEjercicio.DataPropertyName = "IdEjercicio"
+        Me.uxColumnIdEjercicio.HeaderText = "IdEjercicio"
+        Me.uxColumnIdEjercicio.Name = "uxColumnIdEjercicio"
+        Me.uxColumnIdEjercicio.ReadOnly = True
+        Me.uxColumnIdEjercicio.Visible = False
+        '
+        'uxColumnSociedad
+        '
+        Me.uxColumnSociedad.DataPropertyName = "Sociedad"
+        Me.uxColumnSociedad.HeaderText = "Sociedad"
+        Me.uxColumnSociedad.Name = "uxColumnSociedad"
+        Me.uxColumnSociedad.ReadOnly = True
+        '
+        'uxColumnEjercicio
+        '
+        Me.uxColumnEjercicio.DataPropertyName = "Ejercicio"
+        Me.uxColumnEjercicio.HeaderText = "Ejercicio"
+        Me.uxColumnEjercicio.Name = "uxColumnEjercicio"
+        Me.uxColumnEjercicio.ReadOnly = True
+        '
+        'uxColumnCodigoCuenta
+        '
+        Me.uxColumnCodigoCuenta.DataPropertyName = "CodigoCuenta"
+        Me.uxColumnCodigoCuenta.HeaderText = "Código"
+        Me.uxColumnCodigoCuenta.Name = "uxColumnCodigoCuenta"
+        Me.uxColumnCodigoCuenta.ReadOnly = True
+        '
+        'uxColumnNombre
+        '
+        Me.uxColumnNombre.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.uxColumnNombre.DataPropertyName = "Nombre"
+        Me.uxColumnNombre.HeaderText = "Nombre"
+        Me.uxColumnNombre.Name = "uxColumnNombre"
+        Me.uxColumnNombre.ReadOnly = True
+        Me.uxColumnNombre.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.uxColumnNombre.Width = 200
+        '
+        'uxColumnDescripcion
+        '
+        Me.uxColumnDescripcion.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.uxColumnDescripcion.DataPropertyName = "Descripcion"
+        Me.uxColumnDescripcion.HeaderText = "Descripción"
+        Me.uxColumnDescripcion.Name = "uxColumnDescripcion"
+        Me.uxColumnDescripcion.ReadOnly = True
+        Me.uxColumnDescripcion.Width = 200
+        '
+        'uxColumnCodigoCuentaNombre
+        '
+        Me.uxColumnCodigoCuentaNombre.DataPropertyName = "CodigoCuentaNombre"
+        Me.uxColumnCodigoCuentaNombre.HeaderText = "CodigoCuentaNombre"
+        Me.uxColumnCodigoCuentaNombre.Name = "uxColumnCodigoCuentaNombre"
+        Me.uxColumnCodigoCuentaNombre.ReadOnly = True
+        Me.uxColumnCodigoCuentaNombre.Visible = False
+        '
+        'uxMenuGrid
+        '
+        Me.uxMenuGrid.AllowMerge = False
+        Me.uxMenuGrid.Grid = Me.uxgrd
+        Me.uxMenuGrid.IntegrarMenuAcciones = True
+        Me.uxMenuGrid.Name = "uxMenuGrid"
+        Me.uxMenuGrid.Size = New System.Drawing.Size(61, 4)
+        '
+        'uxgbxFiltros
+        '
+        Me.uxgbxFiltros.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxgbxFiltros.BackColor = System.Drawing.SystemColors.Control
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltDescripcion)
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltNombre)
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltCodigoCuenta)
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltEjercicio)
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltSociedad)
+        Me.uxgbxFiltros.Controls.Add(Me.uxbtnBuscar)
+        Me.uxgbxFiltros.Location = New System.Drawing.Point(3, 3)
+        Me.uxgbxFiltros.Name = "uxgbxFiltros"
+        Me.uxgbxFiltros.Size = New System.Drawing.Size(1006, 139)
+        Me.uxgbxFiltros.TabIndex = 0
+        Me.uxgbxFiltros.TabStop = False
+        '
+        'uxfltDescripcion
+        '
+        Me.uxfltDescripcion.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxfltDescripcion.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltDescripcion.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
+        Me.uxfltDescripcion.CheckBox.AutoSize = True
+        Me.uxfltDescripcion.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltDescripcion.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltDescripcion.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltDescripcion.CheckBox.Size = New System.Drawing.Size(80, 17)
+        Me.uxfltDescripcion.CheckBox.TabIndex = 0
+        Me.uxfltDescripcion.CheckBox.Text = "Descripción"
+        Me.uxfltDescripcion.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltDescripcion.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxfltDescripcion.Estilo = Recursos.FiltroBase.EstiloControl.Normal
+        Me.uxfltDescripcion.Location = New System.Drawing.Point(14, 113)
+        Me.uxfltDescripcion.MargenPanelControles = -30
+        Me.uxfltDescripcion.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltDescripcion.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltDescripcion.Name = "uxfltDescripcion"
+        Me.uxfltDescripcion.NombreParametro = "@Descripcion"
+        Me.uxfltDescripcion.Size = New System.Drawing.Size(439, 24)
+        Me.uxfltDescripcion.TabIndex = 4
+        Me.uxfltDescripcion.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.uxfltDescripcion.TipoComparacion = Recursos.Comun.ControlUX.CadenaArgs.Comienza
+        Me.uxfltDescripcion.TipoDatosValidacion = Recursos.TextBoxI.TipoDatos.Cadena
+        '
+        'uxfltNombre
+        '
+        Me.uxfltNombre.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxfltNombre.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltNombre.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
+        Me.uxfltNombre.CheckBox.AutoSize = True
+        Me.uxfltNombre.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltNombre.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltNombre.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltNombre.CheckBox.Size = New System.Drawing.Size(63, 17)
+        Me.uxfltNombre.CheckBox.TabIndex = 0
+        Me.uxfltNombre.CheckBox.Text = "Nombre"
+        Me.uxfltNombre.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltNombre.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxfltNombre.Estilo = Recursos.FiltroBase.EstiloControl.Normal
+        Me.uxfltNombre.Location = New System.Drawing.Point(14, 89)
+        Me.uxfltNombre.MargenPanelControles = -30
+        Me.uxfltNombre.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltNombre.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltNombre.Name = "uxfltNombre"
+        Me.uxfltNombre.NombreParametro = "@Nombre"
+        Me.uxfltNombre.Size = New System.Drawing.Size(439, 24)
+        Me.uxfltNombre.TabIndex = 3
+        Me.uxfltNombre.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.uxfltNombre.TipoComparacion = Recursos.Comun.ControlUX.CadenaArgs.Comienza
+        Me.uxfltNombre.TipoDatosValidacion = Recursos.TextBoxI.TipoDatos.Cadena
+        '
+        'uxfltCodigoCuenta
+        '
+        Me.uxfltCodigoCuenta.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxfltCodigoCuenta.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltCodigoCuenta.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
+        Me.uxfltCodigoCuenta.CheckBox.AutoSize = True
+        Me.uxfltCodigoCuenta.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltCodigoCuenta.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltCodigoCuenta.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltCodigoCuenta.CheckBox.Size = New System.Drawing.Size(59, 17)
+        Me.uxfltCodigoCuenta.CheckBox.TabIndex = 0
+        Me.uxfltCodigoCuenta.CheckBox.Text = "Código"
+        Me.uxfltCodigoCuenta.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltCodigoCuenta.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxfltCodigoCuenta.Estilo = Recursos.FiltroBase.EstiloControl.Normal
+        Me.uxfltCodigoCuenta.Location = New System.Drawing.Point(14, 65)
+        Me.uxfltCodigoCuenta.MargenPanelControles = -30
+        Me.uxfltCodigoCuenta.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltCodigoCuenta.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltCodigoCuenta.Name = "uxfltCodigoCuenta"
+        Me.uxfltCodigoCuenta.NombreParametro = "@CodigoCuentaInicio"
+        Me.uxfltCodigoCuenta.Size = New System.Drawing.Size(439, 24)
+        Me.uxfltCodigoCuenta.TabIndex = 2
+        Me.uxfltCodigoCuenta.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.uxfltCodigoCuenta.TipoComparacion = Recursos.Comun.ControlUX.CadenaArgs.Entre_2_Cadenas
+        Me.uxfltCodigoCuenta.TipoDatosValidacion = Recursos.TextBoxI.TipoDatos.Cadena
+        '
+        'uxfltEjercicio
+        '
+        Me.uxfltEjercicio.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxfltEjercicio.AutoCargarDatos = True
+        Me.uxfltEjercicio.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltEjercicio.CheckBox.AutoSize = True
+        Me.uxfltEjercicio.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltEjercicio.CheckBox.Checked = True
+        Me.uxfltEjercicio.CheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.uxfltEjercicio.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltEjercicio.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltEjercicio.CheckBox.Size = New System.Drawing.Size(65, 17)
+        Me.uxfltEjercicio.CheckBox.TabIndex = 0
+        Me.uxfltEjercicio.CheckBox.Text = "Ejercicio"
+        Me.uxfltEjercicio.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltEjercicio.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxfltEjercicio.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
+        Me.uxfltEjercicio.Estilo = Recursos.FiltroBase.EstiloControl.Normal
+        Me.uxfltEjercicio.Location = New System.Drawing.Point(14, 41)
+        Me.uxfltEjercicio.MargenPanelControles = -30
+        Me.uxfltEjercicio.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltEjercicio.MiembroMostrar = "DescripcionEjercicio"
+        Me.uxfltEjercicio.MiembroValor = "IdEjercicio"
+        Me.uxfltEjercicio.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltEjercicio.Name = "uxfltEjercicio"
+        Me.uxfltEjercicio.NombreParametro = "@IdEjercicio"
+        Me.uxfltEjercicio.ProcSelect = "up_cb_Ejercicios_Select"
+        Me.uxfltEjercicio.Size = New System.Drawing.Size(439, 24)
+        Me.uxfltEjercicio.TabIndex = 1
+        '
+        'uxfltSociedad
+        '
+        Me.uxfltSociedad.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxfltSociedad.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltSociedad.CheckBox.AutoSize = True
+        Me.uxfltSociedad.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltSociedad.CheckBox.Checked = True
+        Me.uxfltSociedad.CheckBox.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.uxfltSociedad.CheckBox.Enabled = False
+        Me.uxfltSociedad.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltSociedad.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltSociedad.CheckBox.Size = New System.Drawing.Size(69, 17)
+        Me.uxfltSociedad.CheckBox.TabIndex = 0
+        Me.uxfltSociedad.CheckBox.Text = "Sociedad"
+        Me.uxfltSociedad.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltSociedad.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxfltSociedad.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
+        Me.uxfltSociedad.Estilo = Recursos.FiltroBase.EstiloControl.Normal
+        Me.uxfltSociedad.Location = New System.Drawing.Point(14, 17)
+        Me.uxfltSociedad.MargenPanelControles = -30
+        Me.uxfltSociedad.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltSociedad.MiembroMostrar = Nothing
+        Me.uxfltSociedad.MiembroValor = Nothing
+        Me.uxfltSociedad.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltSociedad.Name = "uxfltSociedad"
+        Me.uxfltSociedad.NombreParametro = "@IdSociedad"
+        Me.uxfltSociedad.ProcSelect = Nothing
+        Me.uxfltSociedad.SeleccionarSiempre = True
+        Me.uxfltSociedad.Size = New System.Drawing.Size(439, 24)
+        Me.uxfltSociedad.TabIndex = 0
+        '
+        'uxbtnBuscar
+        '
+        Me.uxbtnBuscar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxbtnBuscar.Location = New System.Drawing.Point(939, 78)
+        Me.uxbtnBuscar.Name = "uxbtnBuscar"
+        Me.uxbtnBuscar.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.uxbtnBuscar.Size = New System.Drawing.Size(60, 55)
+        Me.uxbtnBuscar.TabIndex = 5
+        Me.uxbtnBuscar.Tag = "Buscar"
+        Me.uxbtnBuscar.Text = "Buscar"
+        Me.uxbtnBuscar.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.uxbtnBuscar.UseVisualStyleBackColor = True
+        '
+        'uxToolStripGeneral
+        '
+        Me.uxToolStripGeneral.BackgroundImage = CType(resources.GetObject("uxToolStripGeneral.BackgroundImage"), System.Drawing.Image)
+        Me.uxToolStripGeneral.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripGeneral.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxToolStripGeneral.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.uxToolStripGeneral.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripButtonNuevo, Me.uxToolStripButtonVer, Me.uxToolStripButtonModificar, Me.uxToolStripButtonEliminar, Me.uxToolStripSeparator, Me.uxToolStripButtonSalir})
+        Me.uxToolStripGeneral.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
+        Me.uxToolStripGeneral.Location = New System.Drawing.Point(3, 0)
+        Me.uxToolStripGeneral.Name = "uxToolStripGeneral"
+        Me.uxToolStripGeneral.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripGeneral.Size = New System.Drawing.Size(128, 27)
+        Me.uxToolStripGeneral.TabIndex = 0
+        Me.uxToolStripGeneral.Text = "General"
+        '
+        'uxToolStripButtonNuevo
+        '
+        Me.uxToolStripButtonNuevo.AutoSize = False
+        Me.uxToolStripButtonNuevo.AutoToolTip = False
+        Me.uxToolStripButtonNuevo.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonNuevo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonNuevo.Name = "uxToolStripButtonNuevo"
+        Me.uxToolStripButtonNuevo.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonNuevo.Text = "Nuevo16"
+        Me.uxToolStripButtonNuevo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonNuevo.ToolTipText = "Nuevo"
+        '
+        'uxToolStripButtonVer
+        '
+        Me.uxToolStripButtonVer.AutoSize = False
+        Me.uxToolStripButtonVer.AutoToolTip = False
+        Me.uxToolStripButtonVer.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonVer.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.uxToolStripButtonVer.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonVer.Name = "uxToolStripButtonVer"
+        Me.uxToolStripButtonVer.Size = New System.Drawing.Size(23, 24)
+        Me.uxToolStripButtonVer.Text = "Ver16"
+        Me.uxToolStripButtonVer.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonVer.ToolTipText = "Ver"
+        '
+        'uxToolStripButtonModificar
+        '
+        Me.uxToolStripButtonModificar.AutoSize = False
+        Me.uxToolStripButtonModificar.AutoToolTip = False
+        Me.uxToolStripButtonModificar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonModificar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonModificar.Name = "uxToolStripButtonModificar"
+        Me.uxToolStripButtonModificar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonModificar.Text = "Modificar16"
+        Me.uxToolStripButtonModificar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonModificar.ToolTipText = "Modificar"
+        '
+        'uxToolStripButtonEliminar
+        '
+        Me.uxToolStripButtonEliminar.AutoSize = False
+        Me.uxToolStripButtonEliminar.AutoToolTip = False
+        Me.uxToolStripButtonEliminar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonEliminar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonEliminar.Name = "uxToolStripButtonEliminar"
+        Me.uxToolStripButtonEliminar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonEliminar.Text = "CheckNo16"
+        Me.uxToolStripButtonEliminar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonEliminar.ToolTipText = "Eliminar"
+        '
+        'uxToolStripSeparator
+        '
+        Me.uxToolStripSeparator.AutoSize = False
+        Me.uxToolStripSeparator.Name = "uxToolStripSeparator"
+        Me.uxToolStripSeparator.Size = New System.Drawing.Size(6, 24)
+        '
+        'uxToolStripButtonSalir
+        '
+        Me.uxToolStripButtonSalir.AutoSize = False
+        Me.uxToolStripButtonSalir.AutoToolTip = False
+        Me.uxToolStripButtonSalir.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonSalir.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonSalir.Name = "uxToolStripButtonSalir"
+        Me.uxToolStripButtonSalir.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonSalir.Text = "Salir16"
+        Me.uxToolStripButtonSalir.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonSalir.ToolTipText = "Salir"
+        '
+        'uxToolStripDatos
+        '
+        Me.uxToolStripDatos.BackgroundImage = CType(resources.GetObject("uxToolStripDatos.BackgroundImage"), System.Drawing.Image)
+        Me.uxToolStripDatos.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripDatos.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxToolStripDatos.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.uxToolStripDatos.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripButtonFiltrar, Me.uxToolStripButtonBuscar})
+        Me.uxToolStripDatos.Location = New System.Drawing.Point(162, 0)
+        Me.uxToolStripDatos.Name = "uxToolStripDatos"
+        Me.uxToolStripDatos.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripDatos.Size = New System.Drawing.Size(51, 27)
+        Me.uxToolStripDatos.TabIndex = 1
+        Me.uxToolStripDatos.Text = "Datos"
+        '
+        'uxToolStripButtonFiltrar
+        '
+        Me.uxToolStripButtonFiltrar.AutoSize = False
+        Me.uxToolStripButtonFiltrar.AutoToolTip = False
+        Me.uxToolStripButtonFiltrar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonFiltrar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonFiltrar.Name = "uxToolStripButtonFiltrar"
+        Me.uxToolStripButtonFiltrar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonFiltrar.Text = "CheckSi16"
+        Me.uxToolStripButtonFiltrar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonFiltrar.ToolTipText = "Mostrar/Ocultar Filtros"
+        '
+        'uxToolStripButtonBuscar
+        '
+        Me.uxToolStripButtonBuscar.AutoSize = False
+        Me.uxToolStripButtonBuscar.AutoToolTip = False
+        Me.uxToolStripButtonBuscar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonBuscar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonBuscar.Name = "uxToolStripButtonBuscar"
+        Me.uxToolStripButtonBuscar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonBuscar.Text = "Buscar16"
+        Me.uxToolStripButtonBuscar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonBuscar.ToolTipText = "Buscar"
+        '
+        'uxToolStripOtros
+        '
+        Me.uxToolStripOtros.BackgroundImage = CType(resources.GetObject("uxToolStripOtros.BackgroundImage"), System.Drawing.Image)
+        Me.uxToolStripOtros.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripOtros.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxToolStripOtros.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.uxToolStripOtros.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripButtonVerLibroDiario, Me.uxToolStripButtonVerLibroMayor, Me.uxToolStripButtonAsientosPlantillas, Me.uxToolStripButtonCopiarCuentasContables})
+        Me.uxToolStripOtros.Location = New System.Drawing.Point(471, 0)
+        Me.uxToolStripOtros.Name = "uxToolStripOtros"
+        Me.uxToolStripOtros.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripOtros.Size = New System.Drawing.Size(99, 27)
+        Me.uxToolStripOtros.TabIndex = 3
+        Me.uxToolStripOtros.Text = "Otros"
+        '
+        'uxToolStripButtonVerLibroDiario
+        '
+        Me.uxToolStripButtonVerLibroDiario.AutoSize = False
+        Me.uxToolStripButtonVerLibroDiario.AutoToolTip = False
+        Me.uxToolStripButtonVerLibroDiario.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonVerLibroDiario.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonVerLibroDiario.Name = "uxToolStripButtonVerLibroDiario"
+        Me.uxToolStripButtonVerLibroDiario.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonVerLibroDiario.Text = "Agenda16"
+        Me.uxToolStripButtonVerLibroDiario.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonVerLibroDiario.ToolTipText = "Ver libro diario"
+        '
+        'uxToolStripButtonVerLibroMayor
+        '
+        Me.uxToolStripButtonVerLibroMayor.AutoSize = False
+        Me.uxToolStripButtonVerLibroMayor.AutoToolTip = False
+        Me.uxToolStripButtonVerLibroMayor.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonVerLibroMayor.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonVerLibroMayor.Name = "uxToolStripButtonVerLibroMayor"
+        Me.uxToolStripButtonVerLibroMayor.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonVerLibroMayor.Text = "Libros16"
+        Me.uxToolStripButtonVerLibroMayor.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonVerLibroMayor.ToolTipText = "Ver libro mayor"
+        '
+        'uxToolStripButtonAsientosPlantillas
+        '
+        Me.uxToolStripButtonAsientosPlantillas.AutoSize = False
+        Me.uxToolStripButtonAsientosPlantillas.AutoToolTip = False
+        Me.uxToolStripButtonAsientosPlantillas.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonAsientosPlantillas.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonAsientosPlantillas.Name = "uxToolStripButtonAsientosPlantillas"
+        Me.uxToolStripButtonAsientosPlantillas.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonAsientosPlantillas.Text = "Manual16"
+        Me.uxToolStripButtonAsientosPlantillas.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonAsientosPlantillas.ToolTipText = "Ver plantillas de asientos"
+        '
+        'uxToolStripButtonCopiarCuentasContables
+        '
+        Me.uxToolStripButtonCopiarCuentasContables.AutoSize = False
+        Me.uxToolStripButtonCopiarCuentasContables.AutoToolTip = False
+        Me.uxToolStripButtonCopiarCuentasContables.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonCopiarCuentasContables.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonCopiarCuentasContables.Name = "uxToolStripButtonCopiarCuentasContables"
+        Me.uxToolStripButtonCopiarCuentasContables.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonCopiarCuentasContables.Text = "Cargar16"
+        Me.uxToolStripButtonCopiarCuentasContables.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonCopiarCuentasContables.ToolTipText = "Copiar cuentas contables"
+        '
+        'ContabilidadCuentasContablesForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BotonBuscar = Me.uxbtnBuscar
+        Me.ClientSize = New System.Drawing.Size(1016, 734)
+        Me.Controls.Add(Me.uxToolStripContainer)
+        Me.DoubleBuffered = True
+        Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridModoSeleccion = Me.uxgrd
+        Me.GridPrincipal = Me.uxgrd
+        Me.GroupBoxFiltros = Me.uxgbxFiltros
+        Me.InformacionArchivos.AltoGrids = 0
+        Me.InformacionArchivos.Delegado = Nothing
+        Me.InformacionArchivos.ListaPropiedadesArchivoForm = Nothing
+        Me.InformacionArchivos.NombreMostrarModuloArchivos = Nothing
+        Me.InformacionArchivos.NombreValorModuloArchivos = Nothing
+        Me.InformacionAvisos.CampoCadenaParaAñadirATitulo = Nothing
+        Me.InformacionAvisos.CampoEmail = Nothing
+        Me.InformacionAvisos.CampoIdPropietario = Nothing
+        Me.InformacionAvisos.CampoSms = Nothing
+        Me.InformacionAvisos.NombreOrigenEnvio = Nothing
+        Me.InformacionCriterios.CadenaValoresFiltro = Nothing
+        Me.InformacionCriterios.CampoID = Nothing
+        Me.InformacionInformes.CampoEmail = Nothing
+        Me.InformacionInformes.CampoIdentificador = Nothing
+        Me.InformacionInformes.FiltroComboSociedad = Me.uxfltSociedad
+        Me.InformacionInformes.IdOrigenImpresion = 63
+        Me.InformacionInformes.ModuloInformesActivo = True
+        Me.InformacionPunteos.CadenaValoresFiltro = Nothing
+        Me.InformacionPunteos.CampoID = Nothing
+        Me.KeyPreview = True
+        Me.MinimumSize = New System.Drawing.Size(480, 320)
+        Me.Name = "ContabilidadCuentasContablesForm"
+        Me.NombreId = "@IdCuentaContable"
+        Me.NombreIdRegistro = "IdCuentaContable"
+        Me.NombreMostrarModoSeleccion = "CodigoCuentaNombre"
+        Me.NombreValorModoSeleccion = "IdCuentaContable"
+        Me.ProcDelete = "up_cb_CuentasContables_Delete"
+        Me.ProcInsert = "up_cb_CuentasContables_Insert"
+        Me.ProcSelect = "up_cb_CuentasContables_Select"
+        Me.ProcUpdate = "up_cb_CuentasContables_Update"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Tag = "BlocLapiz16"
+        Me.Text = "Cuentas contables"
+        Me.ToolStripContainer = Me.uxToolStripContainer
+        Me.ToolStripProgressBar = Me.uxToolStripProgressBar
+        Me.ToolStripStatusLabelFiltro = Me.uxToolStripStatusLabelFiltro
+        Me.ToolStripStatusLabelRegistros = Me.uxToolStripStatusLabelRegistros
+        Me.uxToolStripContainer.BottomToolStripPanel.ResumeLayout(False)
+        Me.uxToolStripContainer.BottomToolStripPanel.PerformLayout()
+        Me.uxToolStripContainer.ContentPanel.ResumeLayout(False)
+        Me.uxToolStripContainer.TopToolStripPanel.ResumeLayout(False)
+        Me.uxToolStripContainer.TopToolStripPanel.PerformLayout()
+        Me.uxToolStripContainer.ResumeLayout(False)
+        Me.uxToolStripContainer.PerformLayout()
+        Me.uxStatusStrip.ResumeLayout(False)
+        Me.uxStatusStrip.PerformLayout()
+        CType(Me.uxgrd, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.uxgbxFiltros.ResumeLayout(False)
+        Me.uxToolStripGeneral.ResumeLayout(False)
+        Me.uxToolStripGeneral.PerformLayout()
+        Me.uxToolStripDatos.ResumeLayout(False)
+        Me.uxToolStripDatos.PerformLayout()
+        Me.uxToolStripOtros.ResumeLayout(False)
+        Me.uxToolStripOtros.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents uxStatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents uxToolStripStatusLabelFiltro As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents uxToolStripStatusLabelRegistros As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents uxToolStripProgressBar As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents uxgbxFiltros As System.Windows.Forms.GroupBox
+    Friend WithEvents uxToolStripGeneral As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonNuevo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonModificar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonEliminar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents uxToolStripButtonSalir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripDatos As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonFiltrar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonBuscar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonVer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxbtnBuscar As System.Windows.Forms.Button
+    Friend WithEvents uxToolStripContainer As System.Windows.Forms.ToolStripContainer
+    Friend WithEvents uxMenuGrid As Recursos.MenuGrid
+    Friend WithEvents uxgrd As System.Windows.Forms.DataGridView
+    Friend WithEvents uxfltSociedad As FiltroComboSociedad
+    Friend WithEvents uxfltEjercicio As Recursos.FiltroCombo
+    Friend WithEvents uxfltDescripcion As Recursos.FiltroText
+    Friend WithEvents uxfltNombre As Recursos.FiltroText
+    Friend WithEvents uxfltCodigoCuenta As Recursos.FiltroText
+    Friend WithEvents uxToolStripOtros As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonVerLibroMayor As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxColumnIdCuentaContable As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnIdSociedad As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnIdEjercicio As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnSociedad As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnEjercicio As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnCodigoCuenta As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnNombre As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnDescripcion As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnCodigoCuentaNombre As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxToolStripButtonAsientosPlantillas As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonVerLibroDiario As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonCopiarCuentasContables As System.Windows.Forms.ToolStripButton
+End Class

@@ -1,0 +1,519 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ContactosPermisosForm
+    Inherits Recursos.Comun.ControlUX.GalvaraFormBusqueda20
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ContactosPermisosForm))
+        Me.uxToolStripContainer = New System.Windows.Forms.ToolStripContainer()
+        Me.uxStatusStrip = New System.Windows.Forms.StatusStrip()
+        Me.uxToolStripStatusLabelFiltro = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.uxToolStripStatusLabelRegistros = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.uxToolStripProgressBar = New System.Windows.Forms.ToolStripProgressBar()
+        Me.uxgrd = New System.Windows.Forms.DataGridView()
+        Me.uxMenuGrid = New Recursos.MenuGrid(Me.components)
+        Me.uxgbxFiltros = New System.Windows.Forms.GroupBox()
+        Me.uxfltTipoPropietario_Realizador = New Recursos.FiltroCombo()
+        Me.uxfltPropietario_Realizador = New Recursos.FiltroBuscar()
+        Me.uxbtnBuscar = New System.Windows.Forms.Button()
+        Me.uxToolStripGeneral = New System.Windows.Forms.ToolStrip()
+        Me.uxToolStripButtonNuevo = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonVer = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonModificar = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonEliminar = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.uxToolStripButtonSalir = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripDatos = New System.Windows.Forms.ToolStrip()
+        Me.uxToolStripButtonFiltrar = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonBuscar = New System.Windows.Forms.ToolStripButton()
+        Me.uxColumnIdContactoPermiso = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnIdTipoPropietarioRealizador = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnIdPropietarioRealizador = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnRealizador = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnDescripcion = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnTipoAcceso = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxToolStripContainer.BottomToolStripPanel.SuspendLayout()
+        Me.uxToolStripContainer.ContentPanel.SuspendLayout()
+        Me.uxToolStripContainer.TopToolStripPanel.SuspendLayout()
+        Me.uxToolStripContainer.SuspendLayout()
+        Me.uxStatusStrip.SuspendLayout()
+        CType(Me.uxgrd, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.uxgbxFiltros.SuspendLayout()
+        Me.uxToolStripGeneral.SuspendLayout()
+        Me.uxToolStripDatos.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'uxToolStripContainer
+        '
+        '
+        'uxToolStripContainer.BottomToolStripPanel
+        '
+        Me.uxToolStripContainer.BottomToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.BottomToolStripPanel.Controls.Add(Me.uxStatusStrip)
+        Me.uxToolStripContainer.BottomToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        '
+        'uxToolStripContainer.ContentPanel
+        '
+        Me.uxToolStripContainer.ContentPanel.BackColor = System.Drawing.SystemColors.Control
+        Me.uxToolStripContainer.ContentPanel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.uxToolStripContainer.ContentPanel.Controls.Add(Me.uxgrd)
+        Me.uxToolStripContainer.ContentPanel.Controls.Add(Me.uxgbxFiltros)
+        Me.uxToolStripContainer.ContentPanel.Size = New System.Drawing.Size(1016, 683)
+        Me.uxToolStripContainer.Dock = System.Windows.Forms.DockStyle.Fill
+        '
+        'uxToolStripContainer.LeftToolStripPanel
+        '
+        Me.uxToolStripContainer.LeftToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.LeftToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripContainer.LeftToolStripPanelVisible = False
+        Me.uxToolStripContainer.Location = New System.Drawing.Point(0, 0)
+        Me.uxToolStripContainer.Name = "uxToolStripContainer"
+        '
+        'uxToolStripContainer.RightToolStripPanel
+        '
+        Me.uxToolStripContainer.RightToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.RightToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripContainer.RightToolStripPanelVisible = False
+        Me.uxToolStripContainer.Size = New System.Drawing.Size(1016, 734)
+        Me.uxToolStripContainer.TabIndex = 0
+        Me.uxToolStripContainer.Text = "ToolStripContainer1"
+        '
+        'uxToolStripContainer.TopToolStripPanel
+        '
+        Me.uxToolStripContainer.TopToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.TopToolStripPanel.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripContainer.TopToolStripPanel.Controls.Add(Me.uxToolStripGeneral)
+        Me.uxToolStripContainer.TopToolStripPanel.Controls.Add(Me.uxToolStripDatos)
+        Me.uxToolStripContainer.TopToolStripPanel.MaximumSize = New System.Drawing.Size(0, 55)
+        Me.uxToolStripContainer.TopToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        '
+        'uxStatusStrip
+        '
+        Me.uxStatusStrip.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxStatusStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripStatusLabelFiltro, Me.uxToolStripStatusLabelRegistros, Me.uxToolStripProgressBar})
+        Me.uxStatusStrip.Location = New System.Drawing.Point(0, 0)
+        Me.uxStatusStrip.Name = "uxStatusStrip"
+        Me.uxStatusStrip.ShowItemToolTips = True
+        Me.uxStatusStrip.Size = New System.Drawing.Size(1016, 24)
+        Me.uxStatusStrip.TabIndex = 0
+        '
+        'uxToolStripStatusLabelFiltro
+        '
+        Me.uxToolStripStatusLabelFiltro.AutoToolTip = True
+        Me.uxToolStripStatusLabelFiltro.BackColor = System.Drawing.SystemColors.Control
+        Me.uxToolStripStatusLabelFiltro.BorderSides = System.Windows.Forms.ToolStripStatusLabelBorderSides.All
+        Me.uxToolStripStatusLabelFiltro.BorderStyle = System.Windows.Forms.Border3DStyle.RaisedOuter
+        Me.uxToolStripStatusLabelFiltro.Name = "uxToolStripStatusLabelFiltro"
+        Me.uxToolStripStatusLabelFiltro.Size = New System.Drawing.Size(719, 19)
+        Me.uxToolStripStatusLabelFiltro.Spring = True
+        Me.uxToolStripStatusLabelFiltro.Text = "Sin filtro"
+        Me.uxToolStripStatusLabelFiltro.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        '
+        'uxToolStripStatusLabelRegistros
+        '
+        Me.uxToolStripStatusLabelRegistros.AutoSize = False
+        Me.uxToolStripStatusLabelRegistros.BackColor = System.Drawing.SystemColors.Control
+        Me.uxToolStripStatusLabelRegistros.BorderSides = System.Windows.Forms.ToolStripStatusLabelBorderSides.All
+        Me.uxToolStripStatusLabelRegistros.BorderStyle = System.Windows.Forms.Border3DStyle.RaisedOuter
+        Me.uxToolStripStatusLabelRegistros.Name = "uxToolStripStatusLabelRegistros"
+        Me.uxToolStripStatusLabelRegistros.Size = New System.Drawing.Size(180, 19)
+        Me.uxToolStripStatusLabelRegistros.Text = "Mostrando 0 registro(s)"
+        Me.uxToolStripStatusLabelRegistros.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'uxToolStripProgressBar
+        '
+        Me.uxToolStripProgressBar.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.uxToolStripProgressBar.AutoSize = False
+        Me.uxToolStripProgressBar.Name = "uxToolStripProgressBar"
+        Me.uxToolStripProgressBar.Size = New System.Drawing.Size(100, 18)
+        '
+        'uxgrd
+        '
+        Me.uxgrd.AllowUserToAddRows = False
+        Me.uxgrd.AllowUserToDeleteRows = False
+        Me.uxgrd.AllowUserToResizeRows = False
+        Me.uxgrd.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxgrd.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.uxgrd.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(120, Byte), Integer), CType(CType(167, Byte), Integer), CType(CType(184, Byte), Integer))
+        Me.uxgrd.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.uxgrd.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.uxColumnIdContactoPermiso, Me.uxColumnIdTipoPropietarioRealizador, Me.uxColumnIdPropietarioRealizador, Me.uxColumnRealizador, Me.uxColumnDescripcion, Me.uxColumnTipoAcceso})
+        Me.uxgrd.ContextMenuStrip = Me.uxMenuGrid
+        Me.uxgrd.GridColor = System.Drawing.Color.LightSkyBlue
+        Me.uxgrd.Location = New System.Drawing.Point(3, 105)
+        Me.uxgrd.Name = "uxgrd"
+        Me.uxgrd.ReadOnly = True
+        Me.uxgrd.Size = New System.Drawing.Size(1006, 571)
+        Me.uxgrd.TabIndex = 1
+        '
+        'uxMenuGrid
+        '
+        Me.uxMenuGrid.AllowMerge = False
+        Me.uxMenuGrid.DataTableTodo = Nothing
+        Me.uxMenuGrid.Grid = Me.uxgrd
+        Me.uxMenuGrid.IntegrarMenuAcciones = True
+        Me.uxMenuGrid.Name = "uxMenuGrid"
+        Me.uxMenuGrid.Size = New System.Drawing.Size(61, 4)
+        '
+        'uxgbxFiltros
+        '
+        Me.uxgbxFiltros.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxgbxFiltros.BackColor = System.Drawing.SystemColors.Control
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltTipoPropietario_Realizador)
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltPropietario_Realizador)
+        Me.uxgbxFiltros.Controls.Add(Me.uxbtnBuscar)
+        Me.uxgbxFiltros.Location = New System.Drawing.Point(3, 3)
+        Me.uxgbxFiltros.Name = "uxgbxFiltros"
+        Me.uxgbxFiltros.Size = New System.Drawing.Size(1006, 96)
+        Me.uxgbxFiltros.TabIndex = 0
+        Me.uxgbxFiltros.TabStop = False
+        '
+        'uxfltTipoPropietario_Realizador
+        '
+        Me.uxfltTipoPropietario_Realizador.AutoCargarDatos = True
+        Me.uxfltTipoPropietario_Realizador.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltTipoPropietario_Realizador.CheckBox.AutoSize = True
+        Me.uxfltTipoPropietario_Realizador.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltTipoPropietario_Realizador.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltTipoPropietario_Realizador.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltTipoPropietario_Realizador.CheckBox.Size = New System.Drawing.Size(91, 17)
+        Me.uxfltTipoPropietario_Realizador.CheckBox.TabIndex = 0
+        Me.uxfltTipoPropietario_Realizador.CheckBox.Text = "Realizado por"
+        Me.uxfltTipoPropietario_Realizador.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltTipoPropietario_Realizador.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxfltTipoPropietario_Realizador.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
+        Me.uxfltTipoPropietario_Realizador.Estilo = Recursos.FiltroBase.EstiloControl.Filtro
+        Me.uxfltTipoPropietario_Realizador.Location = New System.Drawing.Point(28, 28)
+        Me.uxfltTipoPropietario_Realizador.MargenPanelControles = 15
+        Me.uxfltTipoPropietario_Realizador.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltTipoPropietario_Realizador.MiembroMostrar = "Nombre"
+        Me.uxfltTipoPropietario_Realizador.MiembroValor = "IdTipoPropietario"
+        Me.uxfltTipoPropietario_Realizador.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltTipoPropietario_Realizador.Name = "uxfltTipoPropietario_Realizador"
+        Me.uxfltTipoPropietario_Realizador.NombreParametro = "@IdTipoPropietario"
+        Me.uxfltTipoPropietario_Realizador.ParametrosSelect.Add(New System.Data.SqlClient.SqlParameter("@IdTipo", System.Data.SqlDbType.Int, 1, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Current, "0"))
+        Me.uxfltTipoPropietario_Realizador.ProcSelect = "up_ContactosTiposPropietarios_Select"
+        Me.uxfltTipoPropietario_Realizador.Size = New System.Drawing.Size(608, 24)
+        Me.uxfltTipoPropietario_Realizador.TabIndex = 25
+        '
+        'uxfltPropietario_Realizador
+        '
+        Me.uxfltPropietario_Realizador.AnchoListBox = 0
+        Me.uxfltPropietario_Realizador.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltPropietario_Realizador.Buscador = True
+        Me.uxfltPropietario_Realizador.CargadoDatos = Recursos.FiltroBuscar.TipoCargadoDatos.Por_Interaccion_Usuario
+        Me.uxfltPropietario_Realizador.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
+        Me.uxfltPropietario_Realizador.CheckBox.AutoSize = True
+        Me.uxfltPropietario_Realizador.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltPropietario_Realizador.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltPropietario_Realizador.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltPropietario_Realizador.CheckBox.Size = New System.Drawing.Size(126, 17)
+        Me.uxfltPropietario_Realizador.CheckBox.TabIndex = 0
+        Me.uxfltPropietario_Realizador.CheckBox.Text = "Pertenece al registro"
+        Me.uxfltPropietario_Realizador.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltPropietario_Realizador.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxfltPropietario_Realizador.ControlEnlazado = Nothing
+        Me.uxfltPropietario_Realizador.DataTable = Nothing
+        Me.uxfltPropietario_Realizador.Enabled = False
+        Me.uxfltPropietario_Realizador.Estilo = Recursos.FiltroBase.EstiloControl.Filtro
+        Me.uxfltPropietario_Realizador.IgnorarAcentos = False
+        Me.uxfltPropietario_Realizador.LanzarClickBotonF4 = False
+        Me.uxfltPropietario_Realizador.Location = New System.Drawing.Point(28, 52)
+        Me.uxfltPropietario_Realizador.MargenPanelControles = 15
+        Me.uxfltPropietario_Realizador.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltPropietario_Realizador.MiembroFiltrar = Nothing
+        Me.uxfltPropietario_Realizador.MiembroMostrar = "ApellidosNombre"
+        Me.uxfltPropietario_Realizador.MiembroValor = "Id"
+        Me.uxfltPropietario_Realizador.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltPropietario_Realizador.Name = "uxfltPropietario_Realizador"
+        Me.uxfltPropietario_Realizador.NombreParametro = "@IdPropietarioRealizador"
+        Me.uxfltPropietario_Realizador.NombreParametroFiltrado = "@ApellidosNombre"
+        Me.uxfltPropietario_Realizador.ProcSelect = "up_fx_Autores_Select"
+        Me.uxfltPropietario_Realizador.Size = New System.Drawing.Size(608, 24)
+        Me.uxfltPropietario_Realizador.TabIndex = 26
+        Me.uxfltPropietario_Realizador.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.uxfltPropietario_Realizador.TipoDatosValidacion = Recursos.TextBoxI.TipoDatos.Todos
+        '
+        'uxbtnBuscar
+        '
+        Me.uxbtnBuscar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxbtnBuscar.Location = New System.Drawing.Point(939, 35)
+        Me.uxbtnBuscar.Name = "uxbtnBuscar"
+        Me.uxbtnBuscar.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.uxbtnBuscar.Size = New System.Drawing.Size(60, 55)
+        Me.uxbtnBuscar.TabIndex = 3
+        Me.uxbtnBuscar.Tag = "Buscar"
+        Me.uxbtnBuscar.Text = "Buscar"
+        Me.uxbtnBuscar.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.uxbtnBuscar.UseVisualStyleBackColor = True
+        '
+        'uxToolStripGeneral
+        '
+        Me.uxToolStripGeneral.BackgroundImage = CType(resources.GetObject("uxToolStripGeneral.BackgroundImage"), System.Drawing.Image)
+        Me.uxToolStripGeneral.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripGeneral.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxToolStripGeneral.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.uxToolStripGeneral.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripButtonNuevo, Me.uxToolStripButtonVer, Me.uxToolStripButtonModificar, Me.uxToolStripButtonEliminar, Me.uxToolStripSeparator, Me.uxToolStripButtonSalir})
+        Me.uxToolStripGeneral.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
+        Me.uxToolStripGeneral.Location = New System.Drawing.Point(3, 0)
+        Me.uxToolStripGeneral.Name = "uxToolStripGeneral"
+        Me.uxToolStripGeneral.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripGeneral.Size = New System.Drawing.Size(128, 27)
+        Me.uxToolStripGeneral.TabIndex = 0
+        Me.uxToolStripGeneral.Text = "General"
+        '
+        'uxToolStripButtonNuevo
+        '
+        Me.uxToolStripButtonNuevo.AutoSize = False
+        Me.uxToolStripButtonNuevo.AutoToolTip = False
+        Me.uxToolStripButtonNuevo.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonNuevo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonNuevo.Name = "uxToolStripButtonNuevo"
+        Me.uxToolStripButtonNuevo.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonNuevo.Text = "Nuevo16"
+        Me.uxToolStripButtonNuevo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonNuevo.ToolTipText = "Nuevo"
+        '
+        'uxToolStripButtonVer
+        '
+        Me.uxToolStripButtonVer.AutoSize = False
+        Me.uxToolStripButtonVer.AutoToolTip = False
+        Me.uxToolStripButtonVer.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonVer.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.uxToolStripButtonVer.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonVer.Name = "uxToolStripButtonVer"
+        Me.uxToolStripButtonVer.Size = New System.Drawing.Size(23, 24)
+        Me.uxToolStripButtonVer.Text = "Ver16"
+        Me.uxToolStripButtonVer.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonVer.ToolTipText = "Ver"
+        '
+        'uxToolStripButtonModificar
+        '
+        Me.uxToolStripButtonModificar.AutoSize = False
+        Me.uxToolStripButtonModificar.AutoToolTip = False
+        Me.uxToolStripButtonModificar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonModificar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonModificar.Name = "uxToolStripButtonModificar"
+        Me.uxToolStripButtonModificar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonModificar.Text = "Modificar16"
+        Me.uxToolStripButtonModificar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonModificar.ToolTipText = "Modificar"
+        '
+        'uxToolStripButtonEliminar
+        '
+        Me.uxToolStripButtonEliminar.AutoSize = False
+        Me.uxToolStripButtonEliminar.AutoToolTip = False
+        Me.uxToolStripButtonEliminar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonEliminar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonEliminar.Name = "uxToolStripButtonEliminar"
+        Me.uxToolStripButtonEliminar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonEliminar.Text = "CheckNo16"
+        Me.uxToolStripButtonEliminar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonEliminar.ToolTipText = "Eliminar"
+        '
+        'uxToolStripSeparator
+        '
+        Me.uxToolStripSeparator.AutoSize = False
+        Me.uxToolStripSeparator.Name = "uxToolStripSeparator"
+        Me.uxToolStripSeparator.Size = New System.Drawing.Size(6, 24)
+        '
+        'uxToolStripButtonSalir
+        '
+        Me.uxToolStripButtonSalir.AutoSize = False
+        Me.uxToolStripButtonSalir.AutoToolTip = False
+        Me.uxToolStripButtonSalir.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonSalir.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonSalir.Name = "uxToolStripButtonSalir"
+        Me.uxToolStripButtonSalir.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonSalir.Text = "Salir16"
+        Me.uxToolStripButtonSalir.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonSalir.ToolTipText = "Salir"
+        '
+        'uxToolStripDatos
+        '
+        Me.uxToolStripDatos.BackgroundImage = CType(resources.GetObject("uxToolStripDatos.BackgroundImage"), System.Drawing.Image)
+        Me.uxToolStripDatos.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripDatos.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxToolStripDatos.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.uxToolStripDatos.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripButtonFiltrar, Me.uxToolStripButtonBuscar})
+        Me.uxToolStripDatos.Location = New System.Drawing.Point(131, 0)
+        Me.uxToolStripDatos.Name = "uxToolStripDatos"
+        Me.uxToolStripDatos.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripDatos.Size = New System.Drawing.Size(51, 27)
+        Me.uxToolStripDatos.TabIndex = 1
+        Me.uxToolStripDatos.Text = "Datos"
+        '
+        'uxToolStripButtonFiltrar
+        '
+        Me.uxToolStripButtonFiltrar.AutoSize = False
+        Me.uxToolStripButtonFiltrar.AutoToolTip = False
+        Me.uxToolStripButtonFiltrar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonFiltrar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonFiltrar.Name = "uxToolStripButtonFiltrar"
+        Me.uxToolStripButtonFiltrar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonFiltrar.Text = "CheckSi16"
+        Me.uxToolStripButtonFiltrar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonFiltrar.ToolTipText = "Mostrar/Ocultar Filtros"
+        '
+        'uxToolStripButtonBuscar
+        '
+        Me.uxToolStripButtonBuscar.AutoSize = False
+        Me.uxToolStripButtonBuscar.AutoToolTip = False
+        Me.uxToolStripButtonBuscar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonBuscar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonBuscar.Name = "uxToolStripButtonBuscar"
+        Me.uxToolStripButtonBuscar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonBuscar.Text = "Buscar16"
+        Me.uxToolStripButtonBuscar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonBuscar.ToolTipText = "Buscar"
+        '
+        'uxColumnIdContactoPermiso
+        '
+        Me.uxColumnIdContactoPermiso.DataPropertyName = "IdContactoPermiso"
+        Me.uxColumnIdContactoPermiso.HeaderText = "IdContactoPermiso"
+        Me.uxColumnIdContactoPermiso.Name = "uxColumnIdContactoPermiso"
+        Me.uxColumnIdContactoPermiso.ReadOnly = True
+        Me.uxColumnIdContactoPermiso.Visible = False
+        '
+        'uxColumnIdTipoPropietarioRealizador
+        '
+        Me.uxColumnIdTipoPropietarioRealizador.DataPropertyName = "IdTipoPropietarioRealizador"
+        Me.uxColumnIdTipoPropietarioRealizador.HeaderText = "IdTipoPropietarioRealizador"
+        Me.uxColumnIdTipoPropietarioRealizador.Name = "uxColumnIdTipoPropietarioRealizador"
+        Me.uxColumnIdTipoPropietarioRealizador.ReadOnly = True
+        Me.uxColumnIdTipoPropietarioRealizador.Visible = False
+        '
+        'uxColumnIdPropietarioRealizador
+        '
+        Me.uxColumnIdPropietarioRealizador.DataPropertyName = "IdPropietarioRealizador"
+        Me.uxColumnIdPropietarioRealizador.HeaderText = "IdPropietarioRealizador"
+        Me.uxColumnIdPropietarioRealizador.Name = "uxColumnIdPropietarioRealizador"
+        Me.uxColumnIdPropietarioRealizador.ReadOnly = True
+        Me.uxColumnIdPropietarioRealizador.Visible = False
+        '
+        'uxColumnRealizador
+        '
+        Me.uxColumnRealizador.DataPropertyName = "Realizador"
+        Me.uxColumnRealizador.HeaderText = "Realizador"
+        Me.uxColumnRealizador.Name = "uxColumnRealizador"
+        Me.uxColumnRealizador.ReadOnly = True
+        '
+        'uxColumnDescripcion
+        '
+        Me.uxColumnDescripcion.DataPropertyName = "DatoPropietario"
+        Me.uxColumnDescripcion.HeaderText = "Descripcion"
+        Me.uxColumnDescripcion.Name = "uxColumnDescripcion"
+        Me.uxColumnDescripcion.ReadOnly = True
+        '
+        'uxColumnTipoAcceso
+        '
+        Me.uxColumnTipoAcceso.DataPropertyName = "TipoAcceso"
+        Me.uxColumnTipoAcceso.HeaderText = "Tipo de acceso"
+        Me.uxColumnTipoAcceso.Name = "uxColumnTipoAcceso"
+        Me.uxColumnTipoAcceso.ReadOnly = True
+        '
+        'ContactosPermisosForm
+        '
+        Me.Alto = 300
+        Me.AltoGrid = 528
+        Me.Ancho = 300
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BotonBuscar = Me.uxbtnBuscar
+        Me.ClientSize = New System.Drawing.Size(1016, 734)
+        Me.Controls.Add(Me.uxToolStripContainer)
+        Me.DoubleBuffered = True
+        Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridPrincipal = Me.uxgrd
+        Me.GroupBoxFiltros = Me.uxgbxFiltros
+        Me.InformacionNotificaciones.CampoDescripcionRegistro = Nothing
+        Me.InformacionNotificaciones.CampoIdIdentidad = Nothing
+        Me.InformacionNotificaciones.CampoIdRegistro = Nothing
+        Me.InformacionNotificaciones.CampoIdSociedad = Nothing
+        Me.InformacionObservaciones.NumeroObservaciones = 0
+        Me.KeyPreview = True
+        Me.MinimumSize = New System.Drawing.Size(480, 320)
+        Me.Name = "ContactosPermisosForm"
+        Me.NombreId = "@IdContactoPermiso"
+        Me.NombreIdRegistro = "IdContactoPermiso"
+        Me.Posicion = New System.Drawing.Point(15, 15)
+        Me.ProcDelete = "up_ContactosPermisos_Delete"
+        Me.ProcInsert = "up_ContactosPermisos_Insert"
+        Me.ProcSelect = "up_ContactosPermisos_Select"
+        Me.ProcUpdate = "up_ContactosPermisos_Update"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Tag = "PizarraPersona16"
+        Me.Text = "Permisos del contacto"
+        Me.ToolStripContainer = Me.uxToolStripContainer
+        Me.ToolStripProgressBar = Me.uxToolStripProgressBar
+        Me.ToolStripStatusLabelFiltro = Me.uxToolStripStatusLabelFiltro
+        Me.ToolStripStatusLabelRegistros = Me.uxToolStripStatusLabelRegistros
+        Me.uxToolStripContainer.BottomToolStripPanel.ResumeLayout(False)
+        Me.uxToolStripContainer.BottomToolStripPanel.PerformLayout()
+        Me.uxToolStripContainer.ContentPanel.ResumeLayout(False)
+        Me.uxToolStripContainer.TopToolStripPanel.ResumeLayout(False)
+        Me.uxToolStripContainer.TopToolStripPanel.PerformLayout()
+        Me.uxToolStripContainer.ResumeLayout(False)
+        Me.uxToolStripContainer.PerformLayout()
+        Me.uxStatusStrip.ResumeLayout(False)
+        Me.uxStatusStrip.PerformLayout()
+        CType(Me.uxgrd, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.uxgbxFiltros.ResumeLayout(False)
+        Me.uxToolStripGeneral.ResumeLayout(False)
+        Me.uxToolStripGeneral.PerformLayout()
+        Me.uxToolStripDatos.ResumeLayout(False)
+        Me.uxToolStripDatos.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents uxStatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents uxToolStripStatusLabelFiltro As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents uxToolStripStatusLabelRegistros As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents uxToolStripProgressBar As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents uxgbxFiltros As System.Windows.Forms.GroupBox
+    Friend WithEvents uxToolStripGeneral As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonNuevo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonModificar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonEliminar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents uxToolStripButtonSalir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripDatos As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonFiltrar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonBuscar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonVer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxbtnBuscar As System.Windows.Forms.Button
+    Friend WithEvents uxToolStripContainer As System.Windows.Forms.ToolStripContainer
+    Friend WithEvents uxMenuGrid As Recursos.MenuGrid
+    Friend WithEvents uxgrd As System.Windows.Forms.DataGridView
+
+    Friend WithEvents uxColumnIdContactoPermiso As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnIdTipoPropietarioRealizador As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnIdPropietarioRealizador As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnRealizador As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnDescripcion As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnTipoAcceso As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxfltTipoPropietario_Realizador As Recursos.FiltroCombo
+    Friend WithEvents uxfltPropietario_Realizador As Recursos.FiltroBuscar
+End Class

@@ -1,0 +1,616 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class InformesForm
+    Inherits Recursos.Comun.ControlUX.GalvaraFormBusqueda20
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(InformesForm))
+        Me.uxToolStripContainer = New System.Windows.Forms.ToolStripContainer()
+        Me.uxStatusStrip = New System.Windows.Forms.StatusStrip()
+        Me.uxToolStripStatusLabelFiltro = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.uxToolStripStatusLabelRegistros = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.uxToolStripProgressBar = New System.Windows.Forms.ToolStripProgressBar()
+        Me.uxgrd = New System.Windows.Forms.DataGridView()
+        Me.uxColumnIdInforme = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnNombre = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnDescripcion = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnFechaActualizacion = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxColumnVersion = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.uxMenuGrid = New Recursos.MenuGrid(Me.components)
+        Me.uxgbxFiltros = New System.Windows.Forms.GroupBox()
+        Me.uxfltVersion = New Recursos.FiltroNumeric()
+        Me.uxfltDescripcion = New Recursos.FiltroText()
+        Me.uxfltNombre = New Recursos.FiltroText()
+        Me.uxfltFechaActualizacion = New Recursos.FiltroDateDesdeHasta()
+        Me.uxbtnBuscar = New System.Windows.Forms.Button()
+        Me.uxToolStripGeneral = New System.Windows.Forms.ToolStrip()
+        Me.uxToolStripButtonNuevo = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonVer = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonModificar = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonEliminar = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.uxToolStripButtonSalir = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripOtros = New System.Windows.Forms.ToolStrip()
+        Me.uxToolStripButtonVisualizar = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonVisualizarBeta = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripDatos = New System.Windows.Forms.ToolStrip()
+        Me.uxToolStripButtonFiltrar = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripButtonBuscar = New System.Windows.Forms.ToolStripButton()
+        Me.uxToolStripContainer.BottomToolStripPanel.SuspendLayout()
+        Me.uxToolStripContainer.ContentPanel.SuspendLayout()
+        Me.uxToolStripContainer.TopToolStripPanel.SuspendLayout()
+        Me.uxToolStripContainer.SuspendLayout()
+        Me.uxStatusStrip.SuspendLayout()
+        CType(Me.uxgrd, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.uxgbxFiltros.SuspendLayout()
+        Me.uxToolStripGeneral.SuspendLayout()
+        Me.uxToolStripOtros.SuspendLayout()
+        Me.uxToolStripDatos.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'uxToolStripContainer
+        '
+        Me.uxToolStripContainer.BottomToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.BottomToolStripPanel.Controls.Add(Me.uxStatusStrip)
+        Me.uxToolStripContainer.BottomToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        '
+        'uxToolStripContainer.ContentPanel
+        '
+        Me.uxToolStripContainer.ContentPanel.BackColor = System.Drawing.SystemColors.Control
+        Me.uxToolStripContainer.ContentPanel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.uxToolStripContainer.ContentPanel.Controls.Add(Me.uxgrd)
+        Me.uxToolStripContainer.ContentPanel.Controls.Add(Me.uxgbxFiltros)
+        Me.uxToolStripContainer.ContentPanel.Size = New System.Drawing.Size(1016, 683)
+        Me.uxToolStripContainer.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.uxToolStripContainer.LeftToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.LeftToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripContainer.LeftToolStripPanelVisible = False
+        Me.uxToolStripContainer.Location = New System.Drawing.Point(0, 0)
+        Me.uxToolStripContainer.Name = "uxToolStripContainer"
+        Me.uxToolStripContainer.RightToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.RightToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripContainer.RightToolStripPanelVisible = False
+        Me.uxToolStripContainer.Size = New System.Drawing.Size(1016, 734)
+        Me.uxToolStripContainer.TabIndex = 0
+        Me.uxToolStripContainer.Text = "ToolStripContainer1"
+        '
+        'uxToolStripContainer.TopToolStripPanel
+        '
+        Me.uxToolStripContainer.TopToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.TopToolStripPanel.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripContainer.TopToolStripPanel.Controls.Add(Me.uxToolStripGeneral)
+        Me.uxToolStripContainer.TopToolStripPanel.Controls.Add(Me.uxToolStripOtros)
+        Me.uxToolStripContainer.TopToolStripPanel.Controls.Add(Me.uxToolStripDatos)
+        Me.uxToolStripContainer.TopToolStripPanel.MaximumSize = New System.Drawing.Size(0, 55)
+        Me.uxToolStripContainer.TopToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        '
+        'uxStatusStrip
+        '
+        Me.uxStatusStrip.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxStatusStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripStatusLabelFiltro, Me.uxToolStripStatusLabelRegistros, Me.uxToolStripProgressBar})
+        Me.uxStatusStrip.Location = New System.Drawing.Point(0, 0)
+        Me.uxStatusStrip.Name = "uxStatusStrip"
+        Me.uxStatusStrip.ShowItemToolTips = True
+        Me.uxStatusStrip.Size = New System.Drawing.Size(1016, 24)
+        Me.uxStatusStrip.TabIndex = 0
+        '
+        'uxToolStripStatusLabelFiltro
+        '
+        Me.uxToolStripStatusLabelFiltro.AutoToolTip = True
+        Me.uxToolStripStatusLabelFiltro.BackColor = System.Drawing.SystemColors.Control
+        Me.uxToolStripStatusLabelFiltro.BorderSides = CType((((System.Windows.Forms.ToolStripStatusLabelBorderSides.Left Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Top) _
+                    Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Right) _
+                    Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Bottom), System.Windows.Forms.ToolStripStatusLabelBorderSides)
+        Me.uxToolStripStatusLabelFiltro.BorderStyle = System.Windows.Forms.Border3DStyle.RaisedOuter
+        Me.uxToolStripStatusLabelFiltro.Name = "uxToolStripStatusLabelFiltro"
+        Me.uxToolStripStatusLabelFiltro.Size = New System.Drawing.Size(719, 19)
+        Me.uxToolStripStatusLabelFiltro.Spring = True
+        Me.uxToolStripStatusLabelFiltro.Text = "Sin filtro"
+        Me.uxToolStripStatusLabelFiltro.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        '
+        'uxToolStripStatusLabelRegistros
+        '
+        Me.uxToolStripStatusLabelRegistros.AutoSize = False
+        Me.uxToolStripStatusLabelRegistros.BackColor = System.Drawing.SystemColors.Control
+        Me.uxToolStripStatusLabelRegistros.BorderSides = CType((((System.Windows.Forms.ToolStripStatusLabelBorderSides.Left Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Top) _
+                    Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Right) _
+                    Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Bottom), System.Windows.Forms.ToolStripStatusLabelBorderSides)
+        Me.uxToolStripStatusLabelRegistros.BorderStyle = System.Windows.Forms.Border3DStyle.RaisedOuter
+        Me.uxToolStripStatusLabelRegistros.Name = "uxToolStripStatusLabelRegistros"
+        Me.uxToolStripStatusLabelRegistros.Size = New System.Drawing.Size(180, 19)
+        Me.uxToolStripStatusLabelRegistros.Text = "Mostrando 0 registro(s)"
+        Me.uxToolStripStatusLabelRegistros.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'uxToolStripProgressBar
+        '
+        Me.uxToolStripProgressBar.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.uxToolStripProgressBar.AutoSize = False
+        Me.uxToolStripProgressBar.Name = "uxToolStripProgressBar"
+        Me.uxToolStripProgressBar.Size = New System.Drawing.Size(100, 18)
+        '
+        'uxgrd
+        '
+        Me.uxgrd.AllowUserToAddRows = False
+        Me.uxgrd.AllowUserToDeleteRows = False
+        Me.uxgrd.AllowUserToResizeRows = False
+        Me.uxgrd.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxgrd.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.uxgrd.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(120, Byte), Integer), CType(CType(167, Byte), Integer), CType(CType(184, Byte), Integer))
+        Me.uxgrd.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.uxgrd.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.uxColumnIdInforme, Me.uxColumnNombre, Me.uxColumnDescripcion, Me.uxColumnFechaActualizacion, Me.uxColumnVersion})
+        Me.uxgrd.ContextMenuStrip = Me.uxMenuGrid
+        Me.uxgrd.GridColor = System.Drawing.Color.LightSkyBlue
+        Me.uxgrd.Location = New System.Drawing.Point(3, 131)
+        Me.uxgrd.Name = "uxgrd"
+        Me.uxgrd.ReadOnly = True
+        Me.uxgrd.Size = New System.Drawing.Size(1006, 545)
+        Me.uxgrd.TabIndex = 1
+        '
+        'uxColumnIdInforme
+        '
+        Me.uxColumnIdInforme.DataPropertyName = "IdInforme"
+        Me.uxColumnIdInforme.HeaderText = "IdInforme"
+        Me.uxColumnIdInforme.Name = "uxColumnIdInforme"
+        Me.uxColumnIdInforme.ReadOnly = True
+        Me.uxColumnIdInforme.Visible = False
+        '
+        'uxColumnNombre
+        '
+        Me.uxColumnNombre.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.uxColumnNombre.DataPropertyName = "Nombre"
+        Me.uxColumnNombre.HeaderText = "Nombre"
+        Me.uxColumnNombre.Name = "uxColumnNombre"
+        Me.uxColumnNombre.ReadOnly = True
+        Me.uxColumnNombre.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.uxColumnNombre.Width = 200
+        '
+        'uxColumnDescripcion
+        '
+        Me.uxColumnDescripcion.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.uxColumnDescripcion.DataPropertyName = "Descripcion"
+        Me.uxColumnDescripcion.HeaderText = "Descripción"
+        Me.uxColumnDescripcion.Name = "uxColumnDescripcion"
+        Me.uxColumnDescripcion.ReadOnly = True
+        Me.uxColumnDescripcion.Width = 200
+        '
+        'uxColumnFechaActualizacion
+        '
+        Me.uxColumnFechaActualizacion.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.uxColumnFechaActualizacion.DataPropertyName = "FechaActualizacion"
+        DataGridViewCellStyle1.Format = "d"
+        DataGridViewCellStyle1.NullValue = Nothing
+        Me.uxColumnFechaActualizacion.DefaultCellStyle = DataGridViewCellStyle1
+        Me.uxColumnFechaActualizacion.HeaderText = "F. actualización"
+        Me.uxColumnFechaActualizacion.Name = "uxColumnFechaActualizacion"
+        Me.uxColumnFechaActualizacion.ReadOnly = True
+        Me.uxColumnFechaActualizacion.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.uxColumnFechaActualizacion.Width = 70
+        '
+        'uxColumnVersion
+        '
+        Me.uxColumnVersion.DataPropertyName = "Version"
+        Me.uxColumnVersion.HeaderText = "Versión"
+        Me.uxColumnVersion.Name = "uxColumnVersion"
+        Me.uxColumnVersion.ReadOnly = True
+        '
+        'uxMenuGrid
+        '
+        Me.uxMenuGrid.AllowMerge = False
+        Me.uxMenuGrid.Grid = Me.uxgrd
+        Me.uxMenuGrid.IntegrarMenuAcciones = True
+        Me.uxMenuGrid.Name = "uxMenuGrid"
+        Me.uxMenuGrid.PermitirConfiguracion = False
+        Me.uxMenuGrid.Size = New System.Drawing.Size(61, 4)
+        '
+        'uxgbxFiltros
+        '
+        Me.uxgbxFiltros.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxgbxFiltros.BackColor = System.Drawing.SystemColors.Control
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltVersion)
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltDescripcion)
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltNombre)
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltFechaActualizacion)
+        Me.uxgbxFiltros.Controls.Add(Me.uxbtnBuscar)
+        Me.uxgbxFiltros.Location = New System.Drawing.Point(3, 3)
+        Me.uxgbxFiltros.Name = "uxgbxFiltros"
+        Me.uxgbxFiltros.Size = New System.Drawing.Size(1006, 122)
+        Me.uxgbxFiltros.TabIndex = 0
+        Me.uxgbxFiltros.TabStop = False
+        '
+        'uxfltVersion
+        '
+        Me.uxfltVersion.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltVersion.CheckBox.AutoSize = True
+        Me.uxfltVersion.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltVersion.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltVersion.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltVersion.CheckBox.Size = New System.Drawing.Size(61, 17)
+        Me.uxfltVersion.CheckBox.TabIndex = 0
+        Me.uxfltVersion.CheckBox.Text = "Versión"
+        Me.uxfltVersion.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltVersion.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxfltVersion.DecimalPlaces = 0
+        Me.uxfltVersion.Estilo = Recursos.FiltroBase.EstiloControl.Fecunda
+        Me.uxfltVersion.Increment = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.uxfltVersion.Location = New System.Drawing.Point(435, 40)
+        Me.uxfltVersion.MargenPanelControles = -7
+        Me.uxfltVersion.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltVersion.Maximum = New Decimal(New Integer() {100, 0, 0, 0})
+        Me.uxfltVersion.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.uxfltVersion.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltVersion.Name = "uxfltVersion"
+        Me.uxfltVersion.NombreParametro = "@Version"
+        Me.uxfltVersion.Size = New System.Drawing.Size(174, 24)
+        Me.uxfltVersion.TabIndex = 5
+        Me.uxfltVersion.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.uxfltVersion.ThousandsSeparator = False
+        Me.uxfltVersion.TipoComparacion = Recursos.Comun.ControlUX.CadenaArgs.esLaMismaCadenaDe
+        Me.uxfltVersion.UpDownAlign = System.Windows.Forms.LeftRightAlignment.Right
+        '
+        'uxfltDescripcion
+        '
+        Me.uxfltDescripcion.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltDescripcion.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
+        Me.uxfltDescripcion.CheckBox.AutoSize = True
+        Me.uxfltDescripcion.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltDescripcion.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltDescripcion.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltDescripcion.CheckBox.Size = New System.Drawing.Size(80, 17)
+        Me.uxfltDescripcion.CheckBox.TabIndex = 0
+        Me.uxfltDescripcion.CheckBox.Text = "Descripción"
+        Me.uxfltDescripcion.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltDescripcion.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxfltDescripcion.Estilo = Recursos.FiltroBase.EstiloControl.Fecunda
+        Me.uxfltDescripcion.Location = New System.Drawing.Point(13, 40)
+        Me.uxfltDescripcion.MargenPanelControles = -7
+        Me.uxfltDescripcion.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltDescripcion.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltDescripcion.Name = "uxfltDescripcion"
+        Me.uxfltDescripcion.NombreParametro = "@Descripcion"
+        Me.uxfltDescripcion.Size = New System.Drawing.Size(397, 24)
+        Me.uxfltDescripcion.TabIndex = 1
+        Me.uxfltDescripcion.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.uxfltDescripcion.TipoComparacion = Recursos.Comun.ControlUX.CadenaArgs.Contenga
+        Me.uxfltDescripcion.TipoDatosValidacion = Recursos.TextBoxI.TipoDatos.Texto
+        '
+        'uxfltNombre
+        '
+        Me.uxfltNombre.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltNombre.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
+        Me.uxfltNombre.CheckBox.AutoSize = True
+        Me.uxfltNombre.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltNombre.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltNombre.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltNombre.CheckBox.Size = New System.Drawing.Size(63, 17)
+        Me.uxfltNombre.CheckBox.TabIndex = 0
+        Me.uxfltNombre.CheckBox.Text = "Nombre"
+        Me.uxfltNombre.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltNombre.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxfltNombre.Estilo = Recursos.FiltroBase.EstiloControl.Fecunda
+        Me.uxfltNombre.Location = New System.Drawing.Point(13, 16)
+        Me.uxfltNombre.MargenPanelControles = -7
+        Me.uxfltNombre.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltNombre.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltNombre.Name = "uxfltNombre"
+        Me.uxfltNombre.NombreParametro = "@Nombre"
+        Me.uxfltNombre.Size = New System.Drawing.Size(397, 24)
+        Me.uxfltNombre.TabIndex = 0
+        Me.uxfltNombre.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.uxfltNombre.TipoComparacion = Recursos.Comun.ControlUX.CadenaArgs.Contenga
+        Me.uxfltNombre.TipoDatosValidacion = Recursos.TextBoxI.TipoDatos.Texto
+        '
+        'uxfltFechaActualizacion
+        '
+        Me.uxfltFechaActualizacion.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltFechaActualizacion.CheckBox.AutoSize = True
+        Me.uxfltFechaActualizacion.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltFechaActualizacion.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltFechaActualizacion.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltFechaActualizacion.CheckBox.Size = New System.Drawing.Size(100, 17)
+        Me.uxfltFechaActualizacion.CheckBox.TabIndex = 0
+        Me.uxfltFechaActualizacion.CheckBox.Text = "F. actualización"
+        Me.uxfltFechaActualizacion.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltFechaActualizacion.ColorFocoDesde = System.Drawing.Color.LightCyan
+        Me.uxfltFechaActualizacion.ColorFocoHasta = System.Drawing.Color.LightCyan
+        Me.uxfltFechaActualizacion.DiaInicialDesde = Recursos.DateTimePickerI.TipoDiaInicial.PrimerDiaMes
+        Me.uxfltFechaActualizacion.DiaInicialHasta = Recursos.DateTimePickerI.TipoDiaInicial.PrimerDiaMes
+        Me.uxfltFechaActualizacion.Estilo = Recursos.FiltroBase.EstiloControl.Fecunda
+        Me.uxfltFechaActualizacion.FormatDesde = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.uxfltFechaActualizacion.FormatHasta = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.uxfltFechaActualizacion.Location = New System.Drawing.Point(435, 16)
+        Me.uxfltFechaActualizacion.MargenPanelControles = -7
+        Me.uxfltFechaActualizacion.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltFechaActualizacion.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltFechaActualizacion.Name = "uxfltFechaActualizacion"
+        Me.uxfltFechaActualizacion.NombreParametroDesde = "@FechaActualizacionDesde"
+        Me.uxfltFechaActualizacion.NombreParametroHasta = "@FechaActualizacionHasta"
+        Me.uxfltFechaActualizacion.Size = New System.Drawing.Size(309, 24)
+        Me.uxfltFechaActualizacion.TabIndex = 4
+        '
+        'uxbtnBuscar
+        '
+        Me.uxbtnBuscar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxbtnBuscar.Location = New System.Drawing.Point(939, 61)
+        Me.uxbtnBuscar.Name = "uxbtnBuscar"
+        Me.uxbtnBuscar.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.uxbtnBuscar.Size = New System.Drawing.Size(60, 55)
+        Me.uxbtnBuscar.TabIndex = 7
+        Me.uxbtnBuscar.Tag = "Buscar"
+        Me.uxbtnBuscar.Text = "Buscar"
+        Me.uxbtnBuscar.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.uxbtnBuscar.UseVisualStyleBackColor = True
+        '
+        'uxToolStripGeneral
+        '
+        Me.uxToolStripGeneral.BackgroundImage = CType(resources.GetObject("uxToolStripGeneral.BackgroundImage"), System.Drawing.Image)
+        Me.uxToolStripGeneral.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripGeneral.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxToolStripGeneral.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.uxToolStripGeneral.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripButtonNuevo, Me.uxToolStripButtonVer, Me.uxToolStripButtonModificar, Me.uxToolStripButtonEliminar, Me.uxToolStripSeparator, Me.uxToolStripButtonSalir})
+        Me.uxToolStripGeneral.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
+        Me.uxToolStripGeneral.Location = New System.Drawing.Point(3, 0)
+        Me.uxToolStripGeneral.Name = "uxToolStripGeneral"
+        Me.uxToolStripGeneral.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripGeneral.Size = New System.Drawing.Size(128, 27)
+        Me.uxToolStripGeneral.TabIndex = 0
+        Me.uxToolStripGeneral.Text = "General"
+        '
+        'uxToolStripButtonNuevo
+        '
+        Me.uxToolStripButtonNuevo.AutoSize = False
+        Me.uxToolStripButtonNuevo.AutoToolTip = False
+        Me.uxToolStripButtonNuevo.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonNuevo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonNuevo.Name = "uxToolStripButtonNuevo"
+        Me.uxToolStripButtonNuevo.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonNuevo.Text = "Nuevo16"
+        Me.uxToolStripButtonNuevo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonNuevo.ToolTipText = "Nuevo"
+        '
+        'uxToolStripButtonVer
+        '
+        Me.uxToolStripButtonVer.AutoSize = False
+        Me.uxToolStripButtonVer.AutoToolTip = False
+        Me.uxToolStripButtonVer.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonVer.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.uxToolStripButtonVer.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonVer.Name = "uxToolStripButtonVer"
+        Me.uxToolStripButtonVer.Size = New System.Drawing.Size(23, 24)
+        Me.uxToolStripButtonVer.Text = "Ver16"
+        Me.uxToolStripButtonVer.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonVer.ToolTipText = "Ver"
+        '
+        'uxToolStripButtonModificar
+        '
+        Me.uxToolStripButtonModificar.AutoSize = False
+        Me.uxToolStripButtonModificar.AutoToolTip = False
+        Me.uxToolStripButtonModificar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonModificar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonModificar.Name = "uxToolStripButtonModificar"
+        Me.uxToolStripButtonModificar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonModificar.Text = "Modificar16"
+        Me.uxToolStripButtonModificar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonModificar.ToolTipText = "Modificar"
+        '
+        'uxToolStripButtonEliminar
+        '
+        Me.uxToolStripButtonEliminar.AutoSize = False
+        Me.uxToolStripButtonEliminar.AutoToolTip = False
+        Me.uxToolStripButtonEliminar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonEliminar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonEliminar.Name = "uxToolStripButtonEliminar"
+        Me.uxToolStripButtonEliminar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonEliminar.Text = "CheckNo16"
+        Me.uxToolStripButtonEliminar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonEliminar.ToolTipText = "Eliminar"
+        '
+        'uxToolStripSeparator
+        '
+        Me.uxToolStripSeparator.AutoSize = False
+        Me.uxToolStripSeparator.Name = "uxToolStripSeparator"
+        Me.uxToolStripSeparator.Size = New System.Drawing.Size(6, 24)
+        '
+        'uxToolStripButtonSalir
+        '
+        Me.uxToolStripButtonSalir.AutoSize = False
+        Me.uxToolStripButtonSalir.AutoToolTip = False
+        Me.uxToolStripButtonSalir.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonSalir.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonSalir.Name = "uxToolStripButtonSalir"
+        Me.uxToolStripButtonSalir.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonSalir.Text = "Salir16"
+        Me.uxToolStripButtonSalir.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonSalir.ToolTipText = "Salir"
+        '
+        'uxToolStripOtros
+        '
+        Me.uxToolStripOtros.BackgroundImage = CType(resources.GetObject("uxToolStripOtros.BackgroundImage"), System.Drawing.Image)
+        Me.uxToolStripOtros.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripOtros.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxToolStripOtros.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.uxToolStripOtros.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripButtonVisualizar, Me.uxToolStripButtonVisualizarBeta})
+        Me.uxToolStripOtros.Location = New System.Drawing.Point(483, 0)
+        Me.uxToolStripOtros.Name = "uxToolStripOtros"
+        Me.uxToolStripOtros.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripOtros.Size = New System.Drawing.Size(51, 27)
+        Me.uxToolStripOtros.TabIndex = 2
+        Me.uxToolStripOtros.Text = "Otros"
+        '
+        'uxToolStripButtonVisualizar
+        '
+        Me.uxToolStripButtonVisualizar.AutoSize = False
+        Me.uxToolStripButtonVisualizar.AutoToolTip = False
+        Me.uxToolStripButtonVisualizar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonVisualizar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonVisualizar.Name = "uxToolStripButtonVisualizar"
+        Me.uxToolStripButtonVisualizar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonVisualizar.Text = "Presupuesto16"
+        Me.uxToolStripButtonVisualizar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonVisualizar.ToolTipText = "Visualizar"
+        '
+        'uxToolStripButtonVisualizarBeta
+        '
+        Me.uxToolStripButtonVisualizarBeta.AutoSize = False
+        Me.uxToolStripButtonVisualizarBeta.AutoToolTip = False
+        Me.uxToolStripButtonVisualizarBeta.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonVisualizarBeta.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonVisualizarBeta.Name = "uxToolStripButtonVisualizarBeta"
+        Me.uxToolStripButtonVisualizarBeta.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonVisualizarBeta.Text = "Presupuesto16"
+        Me.uxToolStripButtonVisualizarBeta.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonVisualizarBeta.ToolTipText = "Visualizar beta"
+        '
+        'uxToolStripDatos
+        '
+        Me.uxToolStripDatos.BackgroundImage = CType(resources.GetObject("uxToolStripDatos.BackgroundImage"), System.Drawing.Image)
+        Me.uxToolStripDatos.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripDatos.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxToolStripDatos.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.uxToolStripDatos.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripButtonFiltrar, Me.uxToolStripButtonBuscar})
+        Me.uxToolStripDatos.Location = New System.Drawing.Point(534, 0)
+        Me.uxToolStripDatos.Name = "uxToolStripDatos"
+        Me.uxToolStripDatos.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripDatos.Size = New System.Drawing.Size(51, 27)
+        Me.uxToolStripDatos.TabIndex = 1
+        Me.uxToolStripDatos.Text = "Datos"
+        '
+        'uxToolStripButtonFiltrar
+        '
+        Me.uxToolStripButtonFiltrar.AutoSize = False
+        Me.uxToolStripButtonFiltrar.AutoToolTip = False
+        Me.uxToolStripButtonFiltrar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonFiltrar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonFiltrar.Name = "uxToolStripButtonFiltrar"
+        Me.uxToolStripButtonFiltrar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonFiltrar.Text = "CheckSi16"
+        Me.uxToolStripButtonFiltrar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonFiltrar.ToolTipText = "Mostrar/Ocultar Filtros"
+        '
+        'uxToolStripButtonBuscar
+        '
+        Me.uxToolStripButtonBuscar.AutoSize = False
+        Me.uxToolStripButtonBuscar.AutoToolTip = False
+        Me.uxToolStripButtonBuscar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonBuscar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonBuscar.Name = "uxToolStripButtonBuscar"
+        Me.uxToolStripButtonBuscar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonBuscar.Text = "Buscar16"
+        Me.uxToolStripButtonBuscar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonBuscar.ToolTipText = "Buscar"
+        '
+        'InformesForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BotonBuscar = Me.uxbtnBuscar
+        Me.ClientSize = New System.Drawing.Size(1016, 734)
+        Me.Controls.Add(Me.uxToolStripContainer)
+        Me.DoubleBuffered = True
+        Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridPrincipal = Me.uxgrd
+        Me.GroupBoxFiltros = Me.uxgbxFiltros
+        Me.InformacionArchivos.NombreMostrarModuloArchivos = Nothing
+        Me.InformacionArchivos.NombreValorModuloArchivos = Nothing
+        Me.InformacionAvisos.CampoCadenaParaAñadirATitulo = Nothing
+        Me.InformacionAvisos.CampoEmail = Nothing
+        Me.InformacionAvisos.CampoSms = Nothing
+        Me.InformacionAvisos.NombreOrigenEnvio = Nothing
+        Me.InformacionCriterios.CadenaValoresFiltro = Nothing
+        Me.InformacionCriterios.CampoID = Nothing
+        Me.InformacionInformes.CampoEmail = Nothing
+        Me.InformacionInformes.CampoIdentificador = Nothing
+        Me.InformacionInformes.FiltroComboSociedad = Nothing
+        Me.InformacionPunteos.CadenaValoresFiltro = Nothing
+        Me.InformacionPunteos.CampoID = Nothing
+        Me.KeyPreview = True
+        Me.MinimumSize = New System.Drawing.Size(480, 320)
+        Me.Name = "InformesForm"
+        Me.NombreId = "@IdInforme"
+        Me.NombreIdRegistro = "IdInforme"
+        Me.ProcDelete = "up_in_Informes_Delete"
+        Me.ProcInsert = "up_in_Informes_Insert"
+        Me.ProcSelect = "up_in_Informes_Select_SinBinarios"
+        Me.ProcUpdate = "up_in_Informes_Update"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Tag = "Hoja16"
+        Me.Text = "Informes"
+        Me.ToolStripContainer = Me.uxToolStripContainer
+        Me.ToolStripProgressBar = Me.uxToolStripProgressBar
+        Me.ToolStripStatusLabelFiltro = Me.uxToolStripStatusLabelFiltro
+        Me.ToolStripStatusLabelRegistros = Me.uxToolStripStatusLabelRegistros
+        Me.uxToolStripContainer.BottomToolStripPanel.ResumeLayout(False)
+        Me.uxToolStripContainer.BottomToolStripPanel.PerformLayout()
+        Me.uxToolStripContainer.ContentPanel.ResumeLayout(False)
+        Me.uxToolStripContainer.TopToolStripPanel.ResumeLayout(False)
+        Me.uxToolStripContainer.TopToolStripPanel.PerformLayout()
+        Me.uxToolStripContainer.ResumeLayout(False)
+        Me.uxToolStripContainer.PerformLayout()
+        Me.uxStatusStrip.ResumeLayout(False)
+        Me.uxStatusStrip.PerformLayout()
+        CType(Me.uxgrd, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.uxgbxFiltros.ResumeLayout(False)
+        Me.uxToolStripGeneral.ResumeLayout(False)
+        Me.uxToolStripGeneral.PerformLayout()
+        Me.uxToolStripOtros.ResumeLayout(False)
+        Me.uxToolStripOtros.PerformLayout()
+        Me.uxToolStripDatos.ResumeLayout(False)
+        Me.uxToolStripDatos.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents uxStatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents uxToolStripStatusLabelFiltro As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents uxToolStripStatusLabelRegistros As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents uxToolStripProgressBar As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents uxfltNombre As Recursos.FiltroText
+    Friend WithEvents uxfltFechaActualizacion As Recursos.FiltroDateDesdeHasta
+    Friend WithEvents uxgbxFiltros As System.Windows.Forms.GroupBox
+    Friend WithEvents uxToolStripGeneral As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonNuevo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonModificar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonEliminar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents uxToolStripButtonSalir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripDatos As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonFiltrar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonBuscar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonVer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxbtnBuscar As System.Windows.Forms.Button
+    Friend WithEvents uxToolStripContainer As System.Windows.Forms.ToolStripContainer
+    Friend WithEvents uxMenuGrid As Recursos.MenuGrid
+    Friend WithEvents uxgrd As System.Windows.Forms.DataGridView
+    Friend WithEvents uxfltVersion As Recursos.FiltroNumeric
+    Friend WithEvents uxfltDescripcion As Recursos.FiltroText
+    Friend WithEvents uxToolStripOtros As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonVisualizar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonVisualizarBeta As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxColumnIdInforme As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnNombre As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnDescripcion As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnFechaActualizacion As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnVersion As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

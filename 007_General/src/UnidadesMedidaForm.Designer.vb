@@ -1,0 +1,606 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class UnidadesMedidaForm
+    Inherits Recursos.Comun.ControlUX.GalvaraFormBusqueda20
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(UnidadesMedidaForm))
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Me.uxToolStripContainer = New System.Windows.Forms.ToolStripContainer
+        Me.uxStatusStrip = New System.Windows.Forms.StatusStrip
+        Me.uxToolStripStatusLabelFiltro = New System.Windows.Forms.ToolStripStatusLabel
+        Me.uxToolStripStatusLabelRegistros = New System.Windows.Forms.ToolStripStatusLabel
+        Me.uxToolStripProgressBar = New System.Windows.Forms.ToolStripProgressBar
+        Me.uxgrd = New System.Windows.Forms.DataGridView
+        Me.uxMenuGrid = New Recursos.MenuGrid(Me.components)
+        Me.uxgbxFiltros = New System.Windows.Forms.GroupBox
+        Me.uxfltTipo = New Recursos.FiltroCombo
+        Me.uxfltNombre = New Recursos.FiltroText
+        Me.uxbtnBuscar = New System.Windows.Forms.Button
+        Me.uxToolStripOtros = New System.Windows.Forms.ToolStrip
+        Me.uxToolStripPorDefecto = New System.Windows.Forms.ToolStripButton
+        Me.uxToolStripGeneral = New System.Windows.Forms.ToolStrip
+        Me.uxToolStripButtonNuevo = New System.Windows.Forms.ToolStripButton
+        Me.uxToolStripButtonVer = New System.Windows.Forms.ToolStripButton
+        Me.uxToolStripButtonModificar = New System.Windows.Forms.ToolStripButton
+        Me.uxToolStripButtonEliminar = New System.Windows.Forms.ToolStripButton
+        Me.uxToolStripSeparator = New System.Windows.Forms.ToolStripSeparator
+        Me.uxToolStripButtonSalir = New System.Windows.Forms.ToolStripButton
+        Me.uxToolStripDatos = New System.Windows.Forms.ToolStrip
+        Me.uxToolStripButtonFiltrar = New System.Windows.Forms.ToolStripButton
+        Me.uxToolStripButtonBuscar = New System.Windows.Forms.ToolStripButton
+        Me.uxToolStripConversion = New System.Windows.Forms.ToolStrip
+        Me.uxToolStripButtonConversion = New System.Windows.Forms.ToolStripButton
+        Me.uxColumnIdUnidadMedida = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.uxColumnNombreTipo = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.uxColumnNombre = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.uxColumnSimbolo = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.uxColumnNumeroConversiones = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.uxColumnPorDefectoTexto = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.uxColumnPorDefecto = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.uxToolStripContainer.BottomToolStripPanel.SuspendLayout()
+        Me.uxToolStripContainer.ContentPanel.SuspendLayout()
+        Me.uxToolStripContainer.TopToolStripPanel.SuspendLayout()
+        Me.uxToolStripContainer.SuspendLayout()
+        Me.uxStatusStrip.SuspendLayout()
+        CType(Me.uxgrd, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.uxgbxFiltros.SuspendLayout()
+        Me.uxToolStripOtros.SuspendLayout()
+        Me.uxToolStripGeneral.SuspendLayout()
+        Me.uxToolStripDatos.SuspendLayout()
+        Me.uxToolStripConversion.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'uxToolStripContainer
+        '
+        '
+        'uxToolStripContainer.BottomToolStripPanel
+        '
+        Me.uxToolStripContainer.BottomToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.BottomToolStripPanel.Controls.Add(Me.uxStatusStrip)
+        Me.uxToolStripContainer.BottomToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        '
+        'uxToolStripContainer.ContentPanel
+        '
+        Me.uxToolStripContainer.ContentPanel.BackColor = System.Drawing.SystemColors.Control
+        Me.uxToolStripContainer.ContentPanel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.uxToolStripContainer.ContentPanel.Controls.Add(Me.uxgrd)
+        Me.uxToolStripContainer.ContentPanel.Controls.Add(Me.uxgbxFiltros)
+        Me.uxToolStripContainer.ContentPanel.Size = New System.Drawing.Size(1016, 683)
+        Me.uxToolStripContainer.Dock = System.Windows.Forms.DockStyle.Fill
+        '
+        'uxToolStripContainer.LeftToolStripPanel
+        '
+        Me.uxToolStripContainer.LeftToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.LeftToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripContainer.LeftToolStripPanelVisible = False
+        Me.uxToolStripContainer.Location = New System.Drawing.Point(0, 0)
+        Me.uxToolStripContainer.Name = "uxToolStripContainer"
+        '
+        'uxToolStripContainer.RightToolStripPanel
+        '
+        Me.uxToolStripContainer.RightToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.RightToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripContainer.RightToolStripPanelVisible = False
+        Me.uxToolStripContainer.Size = New System.Drawing.Size(1016, 734)
+        Me.uxToolStripContainer.TabIndex = 0
+        Me.uxToolStripContainer.Text = "ToolStripContainer1"
+        '
+        'uxToolStripContainer.TopToolStripPanel
+        '
+        Me.uxToolStripContainer.TopToolStripPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(146, Byte), Integer), CType(CType(173, Byte), Integer), CType(CType(216, Byte), Integer))
+        Me.uxToolStripContainer.TopToolStripPanel.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripContainer.TopToolStripPanel.Controls.Add(Me.uxToolStripGeneral)
+        Me.uxToolStripContainer.TopToolStripPanel.Controls.Add(Me.uxToolStripDatos)
+        Me.uxToolStripContainer.TopToolStripPanel.Controls.Add(Me.uxToolStripOtros)
+        Me.uxToolStripContainer.TopToolStripPanel.Controls.Add(Me.uxToolStripConversion)
+        Me.uxToolStripContainer.TopToolStripPanel.MaximumSize = New System.Drawing.Size(0, 55)
+        Me.uxToolStripContainer.TopToolStripPanel.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        '
+        'uxStatusStrip
+        '
+        Me.uxStatusStrip.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxStatusStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripStatusLabelFiltro, Me.uxToolStripStatusLabelRegistros, Me.uxToolStripProgressBar})
+        Me.uxStatusStrip.Location = New System.Drawing.Point(0, 0)
+        Me.uxStatusStrip.Name = "uxStatusStrip"
+        Me.uxStatusStrip.ShowItemToolTips = True
+        Me.uxStatusStrip.Size = New System.Drawing.Size(1016, 24)
+        Me.uxStatusStrip.TabIndex = 0
+        '
+        'uxToolStripStatusLabelFiltro
+        '
+        Me.uxToolStripStatusLabelFiltro.AutoToolTip = True
+        Me.uxToolStripStatusLabelFiltro.BackColor = System.Drawing.SystemColors.Control
+        Me.uxToolStripStatusLabelFiltro.BorderSides = CType((((System.Windows.Forms.ToolStripStatusLabelBorderSides.Left Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Top) _
+                        Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Right) _
+                        Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Bottom), System.Windows.Forms.ToolStripStatusLabelBorderSides)
+        Me.uxToolStripStatusLabelFiltro.BorderStyle = System.Windows.Forms.Border3DStyle.RaisedOuter
+        Me.uxToolStripStatusLabelFiltro.Name = "uxToolStripStatusLabelFiltro"
+        Me.uxToolStripStatusLabelFiltro.Size = New System.Drawing.Size(719, 19)
+        Me.uxToolStripStatusLabelFiltro.Spring = True
+        Me.uxToolStripStatusLabelFiltro.Text = "Sin filtro"
+        Me.uxToolStripStatusLabelFiltro.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        '
+        'uxToolStripStatusLabelRegistros
+        '
+        Me.uxToolStripStatusLabelRegistros.AutoSize = False
+        Me.uxToolStripStatusLabelRegistros.BackColor = System.Drawing.SystemColors.Control
+        Me.uxToolStripStatusLabelRegistros.BorderSides = CType((((System.Windows.Forms.ToolStripStatusLabelBorderSides.Left Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Top) _
+                        Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Right) _
+                        Or System.Windows.Forms.ToolStripStatusLabelBorderSides.Bottom), System.Windows.Forms.ToolStripStatusLabelBorderSides)
+        Me.uxToolStripStatusLabelRegistros.BorderStyle = System.Windows.Forms.Border3DStyle.RaisedOuter
+        Me.uxToolStripStatusLabelRegistros.Name = "uxToolStripStatusLabelRegistros"
+        Me.uxToolStripStatusLabelRegistros.Size = New System.Drawing.Size(180, 19)
+        Me.uxToolStripStatusLabelRegistros.Text = "Mostrando 0 registro(s)"
+        Me.uxToolStripStatusLabelRegistros.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'uxToolStripProgressBar
+        '
+        Me.uxToolStripProgressBar.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.uxToolStripProgressBar.AutoSize = False
+        Me.uxToolStripProgressBar.Name = "uxToolStripProgressBar"
+        Me.uxToolStripProgressBar.Size = New System.Drawing.Size(100, 18)
+        '
+        'uxgrd
+        '
+        Me.uxgrd.AllowUserToAddRows = False
+        Me.uxgrd.AllowUserToDeleteRows = False
+        Me.uxgrd.AllowUserToResizeRows = False
+        Me.uxgrd.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxgrd.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(120, Byte), Integer), CType(CType(167, Byte), Integer), CType(CType(184, Byte), Integer))
+        Me.uxgrd.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.uxgrd.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.uxColumnIdUnidadMedida, Me.uxColumnNombreTipo, Me.uxColumnNombre, Me.uxColumnSimbolo, Me.uxColumnNumeroConversiones, Me.uxColumnPorDefectoTexto, Me.uxColumnPorDefecto})
+        Me.uxgrd.ContextMenuStrip = Me.uxMenuGrid
+        Me.uxgrd.GridColor = System.Drawing.Color.LightSkyBlue
+        Me.uxgrd.Location = New System.Drawing.Point(3, 81)
+        Me.uxgrd.Name = "uxgrd"
+        Me.uxgrd.ReadOnly = True
+        Me.uxgrd.Size = New System.Drawing.Size(1006, 595)
+        Me.uxgrd.TabIndex = 1
+        Me.uxgrd.Tag = "Hoja16"
+        '
+        'uxMenuGrid
+        '
+        Me.uxMenuGrid.AllowMerge = False
+        Me.uxMenuGrid.Grid = Me.uxgrd
+        Me.uxMenuGrid.IntegrarMenuAcciones = True
+        Me.uxMenuGrid.Name = "uxMenuGrid"
+        Me.uxMenuGrid.Size = New System.Drawing.Size(61, 4)
+        '
+        'uxgbxFiltros
+        '
+        Me.uxgbxFiltros.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxgbxFiltros.BackColor = System.Drawing.SystemColors.Control
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltTipo)
+        Me.uxgbxFiltros.Controls.Add(Me.uxfltNombre)
+        Me.uxgbxFiltros.Controls.Add(Me.uxbtnBuscar)
+        Me.uxgbxFiltros.Location = New System.Drawing.Point(3, 3)
+        Me.uxgbxFiltros.Name = "uxgbxFiltros"
+        Me.uxgbxFiltros.Size = New System.Drawing.Size(1006, 72)
+        Me.uxgbxFiltros.TabIndex = 0
+        Me.uxgbxFiltros.TabStop = False
+        '
+        'uxfltTipo
+        '
+        Me.uxfltTipo.AutoCargarDatos = True
+        Me.uxfltTipo.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltTipo.CheckBox.AutoSize = True
+        Me.uxfltTipo.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltTipo.CheckBox.Location = New System.Drawing.Point(3, 3)
+        Me.uxfltTipo.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltTipo.CheckBox.Size = New System.Drawing.Size(118, 17)
+        Me.uxfltTipo.CheckBox.TabIndex = 0
+        Me.uxfltTipo.CheckBox.Text = "Tipo unidad medida"
+        Me.uxfltTipo.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltTipo.ColorFoco = System.Drawing.SystemColors.Window
+        Me.uxfltTipo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
+        Me.uxfltTipo.Estilo = Recursos.FiltroBase.EstiloControl.Normal
+        Me.uxfltTipo.Location = New System.Drawing.Point(496, 17)
+        Me.uxfltTipo.MargenPanelControles = 10
+        Me.uxfltTipo.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltTipo.MiembroMostrar = "Nombre"
+        Me.uxfltTipo.MiembroValor = "IdTipo"
+        Me.uxfltTipo.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltTipo.Name = "uxfltTipo"
+        Me.uxfltTipo.NombreParametro = "@IdTipo"
+        Me.uxfltTipo.ParametrosSelect.Add(New System.Data.SqlClient.SqlParameter("@IdTipoDefinicion", System.Data.SqlDbType.Int, 1, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "", System.Data.DataRowVersion.Current, "1"))
+        Me.uxfltTipo.ProcSelect = "up_Tipos_Select"
+        Me.uxfltTipo.Size = New System.Drawing.Size(420, 25)
+        Me.uxfltTipo.TabIndex = 11
+        '
+        'uxfltNombre
+        '
+        Me.uxfltNombre.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltNombre.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
+        Me.uxfltNombre.CheckBox.AutoSize = True
+        Me.uxfltNombre.CheckBox.BackColor = System.Drawing.Color.Transparent
+        Me.uxfltNombre.CheckBox.Location = New System.Drawing.Point(0, 3)
+        Me.uxfltNombre.CheckBox.Name = "uxchkFiltro"
+        Me.uxfltNombre.CheckBox.Size = New System.Drawing.Size(63, 17)
+        Me.uxfltNombre.CheckBox.TabIndex = 0
+        Me.uxfltNombre.CheckBox.Text = "Nombre"
+        Me.uxfltNombre.CheckBox.UseVisualStyleBackColor = False
+        Me.uxfltNombre.ColorFoco = System.Drawing.Color.LightCyan
+        Me.uxfltNombre.Estilo = Recursos.FiltroBase.EstiloControl.Normal
+        Me.uxfltNombre.Location = New System.Drawing.Point(7, 17)
+        Me.uxfltNombre.MargenPanelControles = -40
+        Me.uxfltNombre.Margin = New System.Windows.Forms.Padding(0)
+        Me.uxfltNombre.MinimumSize = New System.Drawing.Size(0, 24)
+        Me.uxfltNombre.Name = "uxfltNombre"
+        Me.uxfltNombre.NombreParametro = "@Nombre"
+        Me.uxfltNombre.Size = New System.Drawing.Size(443, 24)
+        Me.uxfltNombre.TabIndex = 0
+        Me.uxfltNombre.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.uxfltNombre.TipoComparacion = Recursos.Comun.ControlUX.CadenaArgs.Like
+        Me.uxfltNombre.TipoDatosValidacion = Recursos.TextBoxI.TipoDatos.ConPuntos
+        '
+        'uxbtnBuscar
+        '
+        Me.uxbtnBuscar.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.uxbtnBuscar.Location = New System.Drawing.Point(939, 11)
+        Me.uxbtnBuscar.Name = "uxbtnBuscar"
+        Me.uxbtnBuscar.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.uxbtnBuscar.Size = New System.Drawing.Size(60, 55)
+        Me.uxbtnBuscar.TabIndex = 3
+        Me.uxbtnBuscar.Tag = "Buscar"
+        Me.uxbtnBuscar.Text = "Buscar"
+        Me.uxbtnBuscar.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.uxbtnBuscar.UseVisualStyleBackColor = True
+        '
+        'uxToolStripOtros
+        '
+        Me.uxToolStripOtros.BackgroundImage = CType(resources.GetObject("uxToolStripOtros.BackgroundImage"), System.Drawing.Image)
+        Me.uxToolStripOtros.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripOtros.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxToolStripOtros.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.uxToolStripOtros.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripPorDefecto})
+        Me.uxToolStripOtros.Location = New System.Drawing.Point(495, 0)
+        Me.uxToolStripOtros.Name = "uxToolStripOtros"
+        Me.uxToolStripOtros.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripOtros.Size = New System.Drawing.Size(26, 25)
+        Me.uxToolStripOtros.TabIndex = 8
+        Me.uxToolStripOtros.Text = "Otros"
+        '
+        'uxToolStripPorDefecto
+        '
+        Me.uxToolStripPorDefecto.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripPorDefecto.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripPorDefecto.Name = "uxToolStripPorDefecto"
+        Me.uxToolStripPorDefecto.Size = New System.Drawing.Size(23, 22)
+        Me.uxToolStripPorDefecto.Text = "CheckSiRojo16"
+        Me.uxToolStripPorDefecto.ToolTipText = "Poner por defecto"
+        '
+        'uxToolStripGeneral
+        '
+        Me.uxToolStripGeneral.BackgroundImage = CType(resources.GetObject("uxToolStripGeneral.BackgroundImage"), System.Drawing.Image)
+        Me.uxToolStripGeneral.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripGeneral.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxToolStripGeneral.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.uxToolStripGeneral.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripButtonNuevo, Me.uxToolStripButtonVer, Me.uxToolStripButtonModificar, Me.uxToolStripButtonEliminar, Me.uxToolStripSeparator, Me.uxToolStripButtonSalir})
+        Me.uxToolStripGeneral.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
+        Me.uxToolStripGeneral.Location = New System.Drawing.Point(3, 0)
+        Me.uxToolStripGeneral.Name = "uxToolStripGeneral"
+        Me.uxToolStripGeneral.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripGeneral.Size = New System.Drawing.Size(128, 27)
+        Me.uxToolStripGeneral.TabIndex = 0
+        Me.uxToolStripGeneral.Text = "General"
+        '
+        'uxToolStripButtonNuevo
+        '
+        Me.uxToolStripButtonNuevo.AutoSize = False
+        Me.uxToolStripButtonNuevo.AutoToolTip = False
+        Me.uxToolStripButtonNuevo.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonNuevo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonNuevo.Name = "uxToolStripButtonNuevo"
+        Me.uxToolStripButtonNuevo.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonNuevo.Text = "Nuevo16"
+        Me.uxToolStripButtonNuevo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonNuevo.ToolTipText = "Nuevo"
+        '
+        'uxToolStripButtonVer
+        '
+        Me.uxToolStripButtonVer.AutoSize = False
+        Me.uxToolStripButtonVer.AutoToolTip = False
+        Me.uxToolStripButtonVer.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonVer.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.uxToolStripButtonVer.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonVer.Name = "uxToolStripButtonVer"
+        Me.uxToolStripButtonVer.Size = New System.Drawing.Size(23, 24)
+        Me.uxToolStripButtonVer.Text = "Ver16"
+        Me.uxToolStripButtonVer.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonVer.ToolTipText = "Ver"
+        '
+        'uxToolStripButtonModificar
+        '
+        Me.uxToolStripButtonModificar.AutoSize = False
+        Me.uxToolStripButtonModificar.AutoToolTip = False
+        Me.uxToolStripButtonModificar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonModificar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonModificar.Name = "uxToolStripButtonModificar"
+        Me.uxToolStripButtonModificar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonModificar.Text = "Modificar16"
+        Me.uxToolStripButtonModificar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonModificar.ToolTipText = "Modificar"
+        '
+        'uxToolStripButtonEliminar
+        '
+        Me.uxToolStripButtonEliminar.AutoSize = False
+        Me.uxToolStripButtonEliminar.AutoToolTip = False
+        Me.uxToolStripButtonEliminar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonEliminar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonEliminar.Name = "uxToolStripButtonEliminar"
+        Me.uxToolStripButtonEliminar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonEliminar.Text = "CheckNo16"
+        Me.uxToolStripButtonEliminar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonEliminar.ToolTipText = "Eliminar"
+        '
+        'uxToolStripSeparator
+        '
+        Me.uxToolStripSeparator.AutoSize = False
+        Me.uxToolStripSeparator.Name = "uxToolStripSeparator"
+        Me.uxToolStripSeparator.Size = New System.Drawing.Size(6, 24)
+        '
+        'uxToolStripButtonSalir
+        '
+        Me.uxToolStripButtonSalir.AutoSize = False
+        Me.uxToolStripButtonSalir.AutoToolTip = False
+        Me.uxToolStripButtonSalir.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonSalir.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonSalir.Name = "uxToolStripButtonSalir"
+        Me.uxToolStripButtonSalir.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonSalir.Text = "Salir16"
+        Me.uxToolStripButtonSalir.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonSalir.ToolTipText = "Salir"
+        '
+        'uxToolStripDatos
+        '
+        Me.uxToolStripDatos.BackgroundImage = CType(resources.GetObject("uxToolStripDatos.BackgroundImage"), System.Drawing.Image)
+        Me.uxToolStripDatos.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripDatos.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxToolStripDatos.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.uxToolStripDatos.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripButtonFiltrar, Me.uxToolStripButtonBuscar})
+        Me.uxToolStripDatos.Location = New System.Drawing.Point(131, 0)
+        Me.uxToolStripDatos.Name = "uxToolStripDatos"
+        Me.uxToolStripDatos.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripDatos.Size = New System.Drawing.Size(51, 27)
+        Me.uxToolStripDatos.TabIndex = 1
+        Me.uxToolStripDatos.Text = "Datos"
+        '
+        'uxToolStripButtonFiltrar
+        '
+        Me.uxToolStripButtonFiltrar.AutoSize = False
+        Me.uxToolStripButtonFiltrar.AutoToolTip = False
+        Me.uxToolStripButtonFiltrar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonFiltrar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonFiltrar.Name = "uxToolStripButtonFiltrar"
+        Me.uxToolStripButtonFiltrar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonFiltrar.Text = "CheckSi16"
+        Me.uxToolStripButtonFiltrar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonFiltrar.ToolTipText = "Mostrar/Ocultar Filtros"
+        '
+        'uxToolStripButtonBuscar
+        '
+        Me.uxToolStripButtonBuscar.AutoSize = False
+        Me.uxToolStripButtonBuscar.AutoToolTip = False
+        Me.uxToolStripButtonBuscar.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonBuscar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonBuscar.Name = "uxToolStripButtonBuscar"
+        Me.uxToolStripButtonBuscar.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonBuscar.Text = "Buscar16"
+        Me.uxToolStripButtonBuscar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonBuscar.ToolTipText = "Buscar"
+        '
+        'uxToolStripConversion
+        '
+        Me.uxToolStripConversion.BackgroundImage = CType(resources.GetObject("uxToolStripConversion.BackgroundImage"), System.Drawing.Image)
+        Me.uxToolStripConversion.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.uxToolStripConversion.Dock = System.Windows.Forms.DockStyle.None
+        Me.uxToolStripConversion.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.uxToolStripConversion.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.uxToolStripButtonConversion})
+        Me.uxToolStripConversion.Location = New System.Drawing.Point(521, 0)
+        Me.uxToolStripConversion.Name = "uxToolStripConversion"
+        Me.uxToolStripConversion.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
+        Me.uxToolStripConversion.Size = New System.Drawing.Size(27, 27)
+        Me.uxToolStripConversion.TabIndex = 3
+        Me.uxToolStripConversion.Text = "Conversión"
+        '
+        'uxToolStripButtonConversion
+        '
+        Me.uxToolStripButtonConversion.AutoSize = False
+        Me.uxToolStripButtonConversion.AutoToolTip = False
+        Me.uxToolStripButtonConversion.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.uxToolStripButtonConversion.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.uxToolStripButtonConversion.Name = "uxToolStripButtonConversion"
+        Me.uxToolStripButtonConversion.Size = New System.Drawing.Size(24, 24)
+        Me.uxToolStripButtonConversion.Text = "Seguir16"
+        Me.uxToolStripButtonConversion.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.uxToolStripButtonConversion.ToolTipText = "Conversiones"
+        '
+        'uxColumnIdUnidadMedida
+        '
+        Me.uxColumnIdUnidadMedida.DataPropertyName = "IdUnidadMedida"
+        Me.uxColumnIdUnidadMedida.HeaderText = "IdUnidadMedida"
+        Me.uxColumnIdUnidadMedida.Name = "uxColumnIdUnidadMedida"
+        Me.uxColumnIdUnidadMedida.ReadOnly = True
+        Me.uxColumnIdUnidadMedida.Visible = False
+        '
+        'uxColumnNombreTipo
+        '
+        Me.uxColumnNombreTipo.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.uxColumnNombreTipo.DataPropertyName = "NombreTipo"
+        DataGridViewCellStyle1.Format = "d"
+        DataGridViewCellStyle1.NullValue = Nothing
+        Me.uxColumnNombreTipo.DefaultCellStyle = DataGridViewCellStyle1
+        Me.uxColumnNombreTipo.HeaderText = "Tipo unidad medida"
+        Me.uxColumnNombreTipo.Name = "uxColumnNombreTipo"
+        Me.uxColumnNombreTipo.ReadOnly = True
+        Me.uxColumnNombreTipo.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.uxColumnNombreTipo.Width = 341
+        '
+        'uxColumnNombre
+        '
+        Me.uxColumnNombre.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.uxColumnNombre.DataPropertyName = "Nombre"
+        Me.uxColumnNombre.HeaderText = "Nombre"
+        Me.uxColumnNombre.Name = "uxColumnNombre"
+        Me.uxColumnNombre.ReadOnly = True
+        Me.uxColumnNombre.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.uxColumnNombre.Width = 341
+        '
+        'uxColumnSimbolo
+        '
+        Me.uxColumnSimbolo.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
+        Me.uxColumnSimbolo.DataPropertyName = "Simbolo"
+        Me.uxColumnSimbolo.HeaderText = "Símbolo"
+        Me.uxColumnSimbolo.Name = "uxColumnSimbolo"
+        Me.uxColumnSimbolo.ReadOnly = True
+        Me.uxColumnSimbolo.Width = 281
+        '
+        'uxColumnNumeroConversiones
+        '
+        Me.uxColumnNumeroConversiones.DataPropertyName = "NumeroConversiones"
+        Me.uxColumnNumeroConversiones.HeaderText = "NumeroConversiones"
+        Me.uxColumnNumeroConversiones.Name = "uxColumnNumeroConversiones"
+        Me.uxColumnNumeroConversiones.ReadOnly = True
+        Me.uxColumnNumeroConversiones.Visible = False
+        '
+        'uxColumnPorDefectoTexto
+        '
+        Me.uxColumnPorDefectoTexto.DataPropertyName = "PorDefectoTexto"
+        Me.uxColumnPorDefectoTexto.HeaderText = "Por defecto aplicación"
+        Me.uxColumnPorDefectoTexto.Name = "uxColumnPorDefectoTexto"
+        Me.uxColumnPorDefectoTexto.ReadOnly = True
+        '
+        'uxColumnPorDefecto
+        '
+        Me.uxColumnPorDefecto.DataPropertyName = "PorDefecto"
+        Me.uxColumnPorDefecto.HeaderText = "PorDefecto"
+        Me.uxColumnPorDefecto.Name = "uxColumnPorDefecto"
+        Me.uxColumnPorDefecto.ReadOnly = True
+        Me.uxColumnPorDefecto.Visible = False
+        '
+        'UnidadesMedidaForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BotonBuscar = Me.uxbtnBuscar
+        Me.ClientSize = New System.Drawing.Size(1016, 734)
+        Me.Controls.Add(Me.uxToolStripContainer)
+        Me.DoubleBuffered = True
+        Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GridPrincipal = Me.uxgrd
+        Me.GroupBoxFiltros = Me.uxgbxFiltros
+        Me.InformacionArchivos.AltoGrids = 0
+        Me.InformacionArchivos.Delegado = Nothing
+        Me.InformacionArchivos.ListaPropiedadesArchivoForm = Nothing
+        Me.InformacionArchivos.NombreMostrarModuloArchivos = Nothing
+        Me.InformacionArchivos.NombreValorModuloArchivos = Nothing
+        Me.InformacionArchivos.ProcSelectArbolConsulta = Nothing
+        Me.InformacionAvisos.CampoCadenaParaAñadirATitulo = Nothing
+        Me.InformacionAvisos.CampoEmail = Nothing
+        Me.InformacionAvisos.CampoIdPropietario = Nothing
+        Me.InformacionAvisos.CampoSms = Nothing
+        Me.InformacionAvisos.NombreOrigenEnvio = Nothing
+        Me.InformacionCriterios.CadenaValoresFiltro = Nothing
+        Me.InformacionCriterios.CampoID = Nothing
+        Me.InformacionDetalles.GridDetalles = Nothing
+        Me.InformacionDetalles.ProcecimientoSelect = Nothing
+        Me.InformacionInformes.CampoEmail = Nothing
+        Me.InformacionInformes.CampoIdentificador = Nothing
+        Me.InformacionInformes.FiltroComboSociedad = Nothing
+        Me.InformacionPunteos.CadenaValoresFiltro = Nothing
+        Me.InformacionPunteos.CampoID = Nothing
+        Me.KeyPreview = True
+        Me.MinimumSize = New System.Drawing.Size(480, 320)
+        Me.Name = "UnidadesMedidaForm"
+        Me.NombreId = "@IdUnidadMedida"
+        Me.NombreIdRegistro = "IdUnidadMedida"
+        Me.ProcDelete = "up_UnidadesMedida_Delete"
+        Me.ProcInsert = "up_UnidadesMedida_Insert"
+        Me.ProcSelect = "up_UnidadesMedida_Select"
+        Me.ProcUpdate = "up_UnidadesMedida_Update"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Tag = "Regla16"
+        Me.Text = "Unidades de medida"
+        Me.ToolStripContainer = Me.uxToolStripContainer
+        Me.ToolStripProgressBar = Me.uxToolStripProgressBar
+        Me.ToolStripStatusLabelFiltro = Me.uxToolStripStatusLabelFiltro
+        Me.ToolStripStatusLabelRegistros = Me.uxToolStripStatusLabelRegistros
+        Me.uxToolStripContainer.BottomToolStripPanel.ResumeLayout(False)
+        Me.uxToolStripContainer.BottomToolStripPanel.PerformLayout()
+        Me.uxToolStripContainer.ContentPanel.ResumeLayout(False)
+        Me.uxToolStripContainer.TopToolStripPanel.ResumeLayout(False)
+        Me.uxToolStripContainer.TopToolStripPanel.PerformLayout()
+        Me.uxToolStripContainer.ResumeLayout(False)
+        Me.uxToolStripContainer.PerformLayout()
+        Me.uxStatusStrip.ResumeLayout(False)
+        Me.uxStatusStrip.PerformLayout()
+        CType(Me.uxgrd, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.uxgbxFiltros.ResumeLayout(False)
+        Me.uxToolStripOtros.ResumeLayout(False)
+        Me.uxToolStripOtros.PerformLayout()
+        Me.uxToolStripGeneral.ResumeLayout(False)
+        Me.uxToolStripGeneral.PerformLayout()
+        Me.uxToolStripDatos.ResumeLayout(False)
+        Me.uxToolStripDatos.PerformLayout()
+        Me.uxToolStripConversion.ResumeLayout(False)
+        Me.uxToolStripConversion.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents uxStatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents uxToolStripStatusLabelFiltro As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents uxToolStripStatusLabelRegistros As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents uxToolStripProgressBar As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents uxToolStripGeneral As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonNuevo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonModificar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonEliminar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents uxToolStripButtonSalir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripDatos As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonFiltrar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonBuscar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripButtonVer As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxToolStripContainer As System.Windows.Forms.ToolStripContainer
+    Friend WithEvents uxMenuGrid As Recursos.MenuGrid
+    Friend WithEvents uxToolStripConversion As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripButtonConversion As System.Windows.Forms.ToolStripButton
+    Protected WithEvents uxfltNombre As Recursos.FiltroText
+    Protected WithEvents uxgbxFiltros As System.Windows.Forms.GroupBox
+    Protected WithEvents uxbtnBuscar As System.Windows.Forms.Button
+    Protected WithEvents uxgrd As System.Windows.Forms.DataGridView
+    Protected WithEvents uxfltTipo As Recursos.FiltroCombo
+    Friend WithEvents uxToolStripOtros As System.Windows.Forms.ToolStrip
+    Friend WithEvents uxToolStripPorDefecto As System.Windows.Forms.ToolStripButton
+    Friend WithEvents uxColumnIdUnidadMedida As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnNombreTipo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnNombre As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnSimbolo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnNumeroConversiones As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnPorDefectoTexto As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents uxColumnPorDefecto As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
