@@ -36,7 +36,7 @@ Module LoaderActualizacion
             strParams.Append("""/r " & My.Application.Info.DirectoryPath & """ ")
             strParams.Append("""/n Contratos de Formación"" ")
             ' The call does not wait, so the launcher ends as soon as the updater starts.
-            Shell(CogerRutaArchivosPrograma() + "\Galvara Ingeniería Avanzada S.L\Actualizador\Actualizacion.exe" + " " + strParams.ToString(), vbNormalFocus, False, -1)
+            Shell("""" + IO.Path.Combine(CogerRutaArchivosPrograma(), "Galvara Ingeniería Avanzada S.L", "Actualizador", "Actualizacion.exe") + """" + " " + strParams.ToString(), vbNormalFocus, False, -1)
             End
         Catch ex As Exception
             MsgBox("Atención, ha ocurrido un error: " + ex.Source + " -> " + ex.Message, MsgBoxStyle.Exclamation, "Atención")

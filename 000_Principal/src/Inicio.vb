@@ -1,0 +1,30 @@
+Imports System.Configuration
+Imports Recursos
+
+''' <summary>The program's start.</summary>
+Public Module Inicio
+
+    <STAThread()>
+    Public Sub Main()
+        Application.EnableVisualStyles()
+        Application.SetCompatibleTextRenderingDefault(False)
+        Inicializa()
+        Application.Run(New PrincipalForm)
+    End Sub
+
+    ''' <summary>Sets the framework's globals from App.config.</summary>
+    Public Sub Inicializa()
+        Dim cadena As ConnectionStringSettings = ConfigurationManager.ConnectionStrings("Conexion")
+        GLOBAL_Ruta = My.Application.Info.DirectoryPath
+        GLOBAL_Conexion.CadenaConexion = If(cadena Is Nothing, String.Empty, cadena.ConnectionString)
+        GLOBAL_IdIdentidad = CInt(Valor("IdIdentidad", "0"))
+        GLOBAL_IdUsuario = CInt(Valor("IdUsuario", "0"))
+        GLOBAL_IdTipoUsuario = CInt(Valor("IdTipoUsuario", "0"))
+        GLOBAL_UsuarioNombre = Valor("UsuarioNombre", String.Empty)
+        GLOBAL_IdAplicacion = CInt(Valor("IdAplicacion", "0"))
+    End Sub
+
+    Private Function Valor(ByVal clave As String, ByVal porDefecto As String) As String
+        Return If(ConfigurationManager.AppSettings(clave), porDefecto)
+    End Function
+End Module

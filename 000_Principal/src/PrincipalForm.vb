@@ -1,0 +1,38 @@
+Imports Recursos
+
+''' <summary>The program's MDI main window: one menu per part, each item opening one of its screens.</summary>
+Public Class PrincipalForm
+    Inherits Form
+
+    Private ReadOnly uxMenu As New MenuStrip With {.Name = "uxMenu"}
+
+    Public Sub New()
+        Text = "Aplicación"
+        IsMdiContainer = True
+        WindowState = FormWindowState.Maximized
+        MainMenuStrip = uxMenu
+        Controls.Add(uxMenu)
+        GLOBAL_FormularioPrincipalInstancia = Me
+
+        Dim general As ToolStripMenuItem = Menu("General")
+        Opcion(Of General.PaisesForm)(general, "Países")
+        Opcion(Of General.ComunidadesForm)(general, "Comunidades autónomas")
+    End Sub
+
+    Private Function Menu(ByVal texto As String) As ToolStripMenuItem
+        Dim item As New ToolStripMenuItem(texto) With {.Name = "uxMenu" & texto}
+        uxMenu.Items.Add(item)
+        Return item
+    End Function
+
+    ''' <summary>An item that opens a new screen as an MDI child; it is named after the screen's class.</summary>
+    Private Sub Opcion(Of T As {Form, New})(ByVal menu As ToolStripMenuItem, ByVal texto As String)
+        Dim item As New ToolStripMenuItem(texto) With {.Name = GetType(T).Name}
+        AddHandler item.Click, Sub()
+                                   Dim formulario As New T
+                                   formulario.MdiParent = Me
+                                   formulario.Show()
+                               End Sub
+        menu.DropDownItems.Add(item)
+    End Sub
+End Class

@@ -1,0 +1,32 @@
+Imports System.Data.SqlClient
+
+Namespace Comun
+    Public Module Conexion
+        ''' <summary>Seconds a command may run before it is cancelled.</summary>
+        Public TiempoEspera As Integer = 30
+
+        ''' <summary>The connection of the program, read from the start's App.config.</summary>
+        Public Class ConexionSQL
+            Public Property CadenaConexion As String = String.Empty
+
+            Public ReadOnly Property Servidor As String
+                Get
+                    Return If(CadenaConexion = String.Empty, String.Empty, New SqlConnectionStringBuilder(CadenaConexion).DataSource)
+                End Get
+            End Property
+
+            Public ReadOnly Property BaseDatos As String
+                Get
+                    Return If(CadenaConexion = String.Empty, String.Empty, New SqlConnectionStringBuilder(CadenaConexion).InitialCatalog)
+                End Get
+            End Property
+
+            ''' <summary>A new, open connection to SQL Server.</summary>
+            Public Function CogeConexion() As SqlConnection
+                Dim cn As New SqlConnection(CadenaConexion)
+                cn.Open()
+                Return cn
+            End Function
+        End Class
+    End Module
+End Namespace

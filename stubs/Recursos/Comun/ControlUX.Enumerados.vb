@@ -1,0 +1,262 @@
+' Enumerations of the framework's screens, with the values that the screens name.
+Namespace Comun
+    Partial Public Module ControlUX
+        ' Each screen names the actions in its own words: the names of one action share its value.
+        Public Enum TipoAccionEstandarFormulario
+            Nuevo
+            Insertar = Nuevo
+            Ver
+            Modificacion
+            Eliminar
+            Eliminacion = Eliminar
+            Eliminación = Eliminar
+            Borrado = Eliminar
+        End Enum
+
+        ' How an edit screen was opened; the names of one way share its value.
+        Public Enum TipoAperturaFormularioModificacion
+            Defecto
+            Normal = Defecto
+            Apertura = Defecto
+            Alta
+            Add = Alta
+            Anadiendo = Alta
+            Añadir = Alta
+            Creacion = Alta
+            Inserccion = Alta
+            Nuevo = Alta
+            NuevoFormulario = Alta
+            Modificacion
+            ModificacionNueva = Modificacion
+            Modificando = Modificacion
+            Modificar = Modificacion
+            ModificarRegistroEnlazado = Modificacion
+            ModiFormulario
+            ListadoPrincipal
+        End Enum
+
+        Public Enum TipoColor
+            Alternar
+            [Default]
+            Fondo
+            FondoGrid
+            TextoFondo
+            TextoLetra
+        End Enum
+
+        Public Enum CadenaArgs
+            BUSCAR_MENOR_QUE
+            BuscarporCualquierParte
+            COMPARACION_CONTIENE
+            COMPARACION_EXACTA
+            CadenaCompleta
+            CadenaCompletaCI
+            ComenzarPor
+            Comienza
+            ComienzaPor
+            ComienzeConTexto
+            Como
+            CompStartWith
+            Comparacion
+            Contenga
+            Contiene
+            ContieneCadena
+            ContieneStr
+            Contiene_Como
+            Cualquiera
+            Cultura
+            Empiece
+            Empieza
+            Entre_2_Cadenas
+            Equal
+            Igual
+            IgualA
+            IgualQue
+            Indistinto
+            IniciaCon
+            Inicio
+            [LIKE]
+            Mayor
+            MayorOIgual
+            Nada
+            Normal
+            NumeroAño
+            PorComienzo
+            Similar
+            StartsWith
+            TipoComparacionCadena
+            Todo
+            esLaMismaCadenaDe
+        End Enum
+
+        Public Enum ComprobarSeguridadFormulario
+            Sf
+        End Enum
+
+        Public Enum EstiloPersonalizadoAplicacion
+            ColorFondoButton
+            ColorFondoTopToolStripPanel
+        End Enum
+
+        Public Enum ExpansionFilas
+            Agrupar
+            Colapsar
+            Expandir
+            Grupo_Contraido
+            Grupo_Expandido
+        End Enum
+
+        Public Enum FormaSeleccion
+            Todos
+        End Enum
+
+        Public Enum MetodoFormato
+            Ajustarcabeceras
+            Automatico
+            ColorFila
+            Columnas
+            Completo
+            Concatenar
+            DefinirLocale
+            FormatoRapido
+            Manual
+            NumericoConSeparador
+            colorearTipoDato
+        End Enum
+
+        Public Enum ModoSeleccionLista
+            Ascendente
+            Asignar
+            [Auto]
+            AutoSeleccion
+            Automatica
+            BASICA
+            Borracho
+            CLAVE
+            Cadena
+            Coincidencias
+            Combo
+            ComboBox
+            Combo_FlechaAbajo
+            Contiene
+            ControldeTexto
+            CualquierTecla
+            DataTable
+            Delimitada
+            Desactivada
+            Descripcion
+            Diccionario
+            Enlace
+            Escribe
+            Fila
+            Horizontal
+            Id
+            IdMenosUno
+            Identificador
+            InteractuaConBD
+            ItemData
+            Libre
+            Lista
+            Manual
+            Miembro
+            MiembroValor
+            MostrarValor
+            NONE
+            Nada
+            Ninguna
+            Ninguno
+            NoAsignarAutomaticamente
+            NoBloquear
+            NoDefinido
+            NoMultiple
+            NombreDescripcion
+            Normal
+            PorTexto
+            PorValor
+            Por_Id
+            PrimerElemento
+            Rapida
+            Seleccion
+            SeleccionFijo
+            Seleccionada
+            Seleccionar
+            SelectedValue
+            Siempre
+            Simple
+            SinSeleccion
+            SoloLectura
+            SoloLista
+            [String]
+            TODOS
+            Teclado
+            Teclado_y_raton
+            Texto
+            TextoExacto
+            TextoSelecionadoElementoActual
+            TextoSelecionadoValorAnterior
+            TodosLosRegistros
+            UnicaSeleccion
+            Unico
+            Uno
+            ValorMiembroValor
+            poValueSelectedValue
+            todaslasfilas
+        End Enum
+
+        Public Enum ResultadoValidacionGrid
+            Incorrecto
+            Invalido
+            OK
+            ValidacionReal
+            ValidacionSugerencia
+        End Enum
+
+        Public Enum TipoAccesoDatosFormulario
+            Acceso_a_datos_sin_DataSet
+            AccessProgress
+            Completo
+            Consulta
+            DatosEnlazados
+            Directo
+            Escritura
+            Estandar
+            GalvaraAccesoDatos
+            Grupos
+            Independiente
+            LINQ
+            LaPropiaIntefaz
+            ListaYDetalle
+            Multitabla
+            NINGUNO
+            NoAternaPermisos
+            Personalizado
+            PriorizadoControles
+            SinAcceso
+            SinDatos
+            SinDefinicion
+            SinTransacciones
+            SoloEdicion
+            SoloUnRegistro
+            StoredProcedure
+            TablaÚnica
+            TableAdapter
+            TipoConSPGeneralesConSQLGalvara
+            TipoConSPPersonalizadosConSQLGalvara
+            TipoModIn
+            Todos
+            TodosControlesEnlazadosSinTabla
+            sp
+        End Enum
+
+        Public Enum TipoActualizacionGrid
+            DeleteRegistroExterno
+            Eliminación
+            NoActualizar
+            Normal
+        End Enum
+
+        Public Enum TipoPosicionInsercionRegistros
+            Frente
+        End Enum
+    End Module
+End Namespace

@@ -1,0 +1,212 @@
+Imports System.Data.SqlClient
+Imports Recursos.Comun.Datos
+
+Namespace Comun
+    Partial Public Module ControlUX
+        ''' <summary>Base of the edit screens: loads the record Id through ProcSelect into the controls whose
+        ''' NombreCampo names a column, and saves the controls' NombreParametro values through ProcInsert
+        ''' or ProcUpdate.</summary>
+        Public Class GalvaraFormModi20
+            Inherits GalvaraForm
+
+            Public Event FinGuardado As EventHandler
+            Public Event LoadTerminado As EventHandler
+
+            Public myPictureBoxOpciones As New PictureBox
+            Public myDataTable As DataTable
+            Private WithEvents myBotonGuardar As Button
+            Private WithEvents myBotonSalir As Button
+
+            Public Property Id As Integer
+            Public Property NombreId As String
+            Public Property NombreIdRegistro As String
+            Public Property ProcSelect As String
+            Public Property ProcInsert As String
+            Public Property ProcUpdate As String
+            Public Property ProcDelete As String
+            Public Property InformacionInformes As New InformacionModulo
+            Public Property UsarNuevaBarra As Boolean
+            Public Property TipoApertura As TipoAperturaFormularioModificacion
+            Public Property TipoAccesoDatos As TipoAccesoDatosFormulario
+            Public Property AutoGuardar As Boolean
+            Public Property AutoCubrir As Boolean
+            Public Property PreguntarAlGuardar As Boolean
+            Public Property PreguntaGuardar As String
+            Public Property ModoDuplicar As Boolean
+            Public Property ModoVer As Boolean
+            Public Property IdPropietario As Integer
+            Public Property IdTipoPropietario As Integer
+            Public Property CerrarFormularioAlGuardar As Boolean = True
+            Public Property ActivarSeguimientoDeCambios As Boolean
+            Public Property ErrorProvider As ErrorProvider
+
+            Public Property BotonGuardar As Button
+                Get
+                    Return myBotonGuardar
+                End Get
+                Set(ByVal value As Button)
+                    myBotonGuardar = value
+                End Set
+            End Property
+
+            Public Property BotonSalir As Button
+                Get
+                    Return myBotonSalir
+                End Get
+                Set(ByVal value As Button)
+                    myBotonSalir = value
+                End Set
+            End Property
+
+            Public ReadOnly Property DataTable As DataTable
+                Get
+                    Return myDataTable
+                End Get
+            End Property
+
+#Region " Puntos de extensión de las pantallas "
+            Public Overridable Sub PreInicializacion()
+            End Sub
+
+            Public Overridable Sub CargarControles()
+            End Sub
+
+            Public Overridable Function CargarDatos() As DataTable
+                Return Nothing
+            End Function
+
+            Public Overridable Sub PostInicializacion()
+            End Sub
+
+            Public Overridable Function ValidarDatos() As Boolean
+                Return True
+            End Function
+
+            Public Overridable Sub GuardarDatos(ByRef enlaces As GestorEnlaces)
+            End Sub
+
+            Public Overridable Sub GuardarOtrosDatos()
+            End Sub
+
+            Public Overridable Sub CogeParametrosBusqueda(ByRef parametros As GestorParametros)
+            End Sub
+#End Region
+
+            ''' <summary>The framework's controls of the screen, at any depth.</summary>
+            Protected Iterator Function ControlesEnlazados(ByVal contenedor As Control) As IEnumerable(Of LabelBase)
+                For Each c As Control In contenedor.Controls
+                    If TypeOf c Is LabelBase Then
+                        Yield CType(c, LabelBase)
+                    Else
+                        For Each hijo As LabelBase In ControlesEnlazados(c)
+                            Yield hijo
+                        Next
+                    End If
+                Next
+            End Function
+
+            Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+                MyBase.OnLoad(e)
+                If DesignMode Then Return
+                Try
+                    If UsarNuevaBarra Then CreaBarra()
+                    PreInicializacion()
+                    For Each control As LabelBase In ControlesEnlazados(Me)
+                        If TypeOf control Is LabelCombo Then CType(control, LabelCombo).Cargar()
+                    Next
+                    CargarControles()
+                    CargaRegistro()
+                    If ModoVer Then
+                        For Each control As LabelBase In ControlesEnlazados(Me)
+                            control.Enabled = False
+                        Next
+                        If BotonGuardar IsNot Nothing Then BotonGuardar.Enabled = False
+                    End If
+                    PostInicializacion()
+                    RaiseEvent LoadTerminado(Me, EventArgs.Empty)
+                Catch ex As Exception
+                    ControlErrores.Log(ex, Me)
+                End Try
+            End Sub
+
+            ''' <summary>Reads the record Id (the screen's own CargarDatos, else ProcSelect) into the controls.</summary>
+            Private Sub CargaRegistro()
+                myDataTable = CargarDatos()
+                If (myDataTable Is Nothing OrElse myDataTable.Columns.Count = 0) AndAlso Id <> 0 AndAlso Not String.IsNullOrEmpty(ProcSelect) Then
+                    myDataTable = Datos.Select(ProcSelect, NombreId, Id)
+                End If
+                If myDataTable Is Nothing OrElse myDataTable.Rows.Count = 0 Then Return
+                Dim fila As DataRow = myDataTable.Rows(0)
+                For Each control As LabelBase In ControlesEnlazados(Me)
+                    If Not String.IsNullOrEmpty(control.NombreCampo) AndAlso myDataTable.Columns.Contains(control.NombreCampo) Then
+                        Dim buscar As LabelBuscar = TryCast(control, LabelBuscar)
+                        If buscar IsNot Nothing AndAlso Not String.IsNullOrEmpty(buscar.NombreCampoMostrar) AndAlso myDataTable.Columns.Contains(buscar.NombreCampoMostrar) Then
+                            PonerValor(fila(control.NombreCampo), fila(buscar.NombreCampoMostrar), control)
+                        Else
+                            PonerValor(fila(control.NombreCampo), control)
+                        End If
+                    End If
+                Next
+            End Sub
+
+            ''' <summary>The save bar: Guardar and Salir, as the screen's own buttons.</summary>
+            Private Sub CreaBarra()
+                Dim barra As New ToolStrip With {.Name = "uxToolStripBarra", .Dock = DockStyle.Top}
+                If BotonGuardar IsNot Nothing Then barra.Items.Add(New ToolStripButton("Guardar", Nothing, Sub() GuardarDatosInterno()) With {.Name = "uxToolStripButtonGuardar"})
+                barra.Items.Add(New ToolStripButton("Salir", Nothing, Sub() Close()) With {.Name = "uxToolStripButtonSalir"})
+                Controls.Add(barra)
+            End Sub
+
+            Private Sub myBotonGuardar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles myBotonGuardar.Click
+                GuardarDatosInterno()
+            End Sub
+
+            Private Sub myBotonSalir_Click(ByVal sender As Object, ByVal e As EventArgs) Handles myBotonSalir.Click
+                Close()
+            End Sub
+
+            ''' <summary>Validates, saves through ProcInsert or ProcUpdate, and raises FinGuardado.</summary>
+            Public Overridable Sub GuardarDatosInterno()
+                Try
+                    If Not ValidarDatos() Then Return
+                    If PreguntarAlGuardar AndAlso Not GLOBAL_SinMensajes AndAlso
+                       MessageBox.Show(If(PreguntaGuardar, "¿Desea guardar los cambios?"), Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Return
+                    Dim enlaces As New GestorEnlaces
+                    For Each control As LabelBase In ControlesEnlazados(Me)
+                        If Not String.IsNullOrEmpty(control.NombreParametro) Then
+                            enlaces.Add(control.NombreCampo, control.NombreParametro).Valor = ValorDe(control)
+                        End If
+                    Next
+                    GuardarDatos(enlaces)
+                    Dim parametros As GestorParametros = enlaces.CogeParametros(Nothing)
+                    If Id = 0 OrElse ModoDuplicar Then
+                        If Not String.IsNullOrEmpty(ProcInsert) Then
+                            Dim salida As SqlParameter = If(String.IsNullOrEmpty(NombreId), Nothing, parametros.Add(NombreId, 0, ParameterDirection.Output))
+                            Datos.Execute(ProcInsert, parametros)
+                            If salida IsNot Nothing AndAlso Not IsDBNull(salida.Value) Then Id = CInt(salida.Value)
+                        End If
+                    ElseIf Not String.IsNullOrEmpty(ProcUpdate) Then
+                        If Not String.IsNullOrEmpty(NombreId) Then parametros.Add(NombreId, Id)
+                        Datos.Execute(ProcUpdate, parametros)
+                    End If
+                    GuardarOtrosDatos()
+                    OnFinGuardado()
+                    If CerrarFormularioAlGuardar Then Close()
+                Catch ex As Exception
+                    ControlErrores.Log(ex, Me)
+                End Try
+            End Sub
+
+            ''' <summary>The value of a control to send: empty text or no choice is NULL.</summary>
+            Private Shared Function ValorDe(ByVal control As LabelBase) As Object
+                Dim valor As Object = CObj(control).Valor
+                If valor Is Nothing OrElse (TypeOf valor Is String AndAlso CStr(valor) = String.Empty) Then Return DBNull.Value
+                Return valor
+            End Function
+
+            Public Sub OnFinGuardado()
+                RaiseEvent FinGuardado(Me, EventArgs.Empty)
+            End Sub
+        End Class
+    End Module
+End Namespace

@@ -1,0 +1,53 @@
+Imports System.Runtime.CompilerServices
+
+Namespace Comun
+    ''' <summary>Helpers of the screens: values into controls, grids, tool bars.</summary>
+    Partial Public Module ControlUX
+
+        ''' <summary>Puts a value (DBNull or Nothing for none) into a control.</summary>
+        Public Sub PonerValor(ByVal valor As Object, ByVal control As Object)
+            If IsDBNull(valor) Then valor = Nothing
+            If TypeOf control Is LabelText OrElse TypeOf control Is FiltroText Then
+                control.Valor = If(valor Is Nothing, String.Empty, Convert.ToString(valor))
+            ElseIf TypeOf control Is LabelBase OrElse TypeOf control Is FiltroBase OrElse TypeOf control Is ComboBoxI Then
+                control.Valor = valor
+            ElseIf TypeOf control Is CheckBox Then
+                CType(control, CheckBox).Checked = valor IsNot Nothing AndAlso Convert.ToBoolean(valor)
+            ElseIf TypeOf control Is DateTimePicker Then
+                If valor IsNot Nothing Then CType(control, DateTimePicker).Value = CDate(valor)
+            ElseIf TypeOf control Is Control Then
+                CType(control, Control).Text = If(valor Is Nothing, String.Empty, Convert.ToString(valor))
+            End If
+        End Sub
+
+        ''' <summary>Puts a record's id and its text into a finder control.</summary>
+        Public Sub PonerValor(ByVal valor As Object, ByVal texto As Object, ByVal control As Object)
+            PonerValor(valor, control)
+            If TypeOf control Is LabelBuscar OrElse TypeOf control Is FiltroBuscar Then control.TextBox.Text = If(IsDBNull(texto) OrElse texto Is Nothing, String.Empty, Convert.ToString(texto))
+        End Sub
+
+        ''' <summary>The data row of the grid's current row, or Nothing.</summary>
+        <Extension()>
+        Public Function CogeRegistroActual(ByVal grid As DataGridView) As DataRow
+            If grid Is Nothing OrElse grid.CurrentRow Is Nothing Then Return Nothing
+            Dim vista As DataRowView = TryCast(grid.CurrentRow.DataBoundItem, DataRowView)
+            Return If(vista Is Nothing, Nothing, vista.Row)
+        End Function
+
+        ''' <summary>Shows a table in a grid, through the grid's own columns when it has them.</summary>
+        Public Sub CargaGrid(ByVal tabla As DataTable, ByVal grid As DataGridView, Optional ByVal formatear As Boolean = True, Optional ByVal metodo As MetodoFormato = MetodoFormato.Automatico)
+            grid.AutoGenerateColumns = grid.Columns.Count = 0
+            If tabla IsNot Nothing Then
+                For Each columna As DataGridViewColumn In grid.Columns
+                    If Not String.IsNullOrEmpty(columna.DataPropertyName) AndAlso Not tabla.Columns.Contains(columna.DataPropertyName) Then tabla.Columns.Add(columna.DataPropertyName)
+                Next
+            End If
+            grid.DataSource = tabla
+        End Sub
+
+        ''' <summary>Takes a button off a tool bar.</summary>
+        Public Sub EliminaBotonBarra(ByVal barra As ToolStrip, ByVal boton As ToolStripItem)
+            barra.Items.Remove(boton)
+        End Sub
+    End Module
+End Namespace

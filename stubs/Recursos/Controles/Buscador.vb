@@ -1,0 +1,40 @@
+''' <summary>Text box and button of the finders (LabelBuscar, FiltroBuscar): the button raises
+''' ClickBoton, then opens the linked list screen (ControlEnlazado) to pick a record.</summary>
+Public Class Buscador
+    Inherits UserControl
+
+    Public Event ClickBoton As EventHandler
+    Public Event AsignacionCompletada As EventHandler
+
+    Public ReadOnly TextBox As New TextBoxI
+    Private ReadOnly myBoton As New Button With {.Text = "...", .Width = 24, .Dock = DockStyle.Right, .Name = "uxbtnBuscador"}
+    Public Property Valor As Object
+    Public Property ControlEnlazado As Object
+
+    Public Sub New()
+        Height = 21
+        TextBox.Dock = DockStyle.Fill
+        Controls.Add(TextBox)
+        Controls.Add(myBoton)
+        AddHandler myBoton.Click, AddressOf Boton_Click
+    End Sub
+
+    Public Sub Boton_Click(ByVal sender As Object, ByVal e As EventArgs)
+        RaiseEvent ClickBoton(Parent, e)
+        Dim selector As Comun.ControlUX.IRegistroSeleccionable = TryCast(ControlEnlazado, Comun.ControlUX.IRegistroSeleccionable)
+        If selector Is Nothing Then Return
+        selector.ModoSeleccion = True
+        AddHandler selector.AsignacionCompletada, Sub()
+                                                       Valor = selector.IdRegistroSeleccionado
+                                                       TextBox.Text = selector.NombreRegistroSeleccionado
+                                                       RaiseEvent AsignacionCompletada(Parent, EventArgs.Empty)
+                                                   End Sub
+        Dim formulario As Form = CType(ControlEnlazado, Form)
+        If GLOBAL_FormularioPrincipalInstancia IsNot Nothing AndAlso GLOBAL_FormularioPrincipalInstancia.IsMdiContainer Then
+            formulario.MdiParent = GLOBAL_FormularioPrincipalInstancia
+            formulario.Show()
+        Else
+            formulario.Show(FindForm())
+        End If
+    End Sub
+End Class

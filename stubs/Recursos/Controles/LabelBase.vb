@@ -1,0 +1,197 @@
+''' <summary>Base of the edit controls: a caption over an input control, bound to a column
+''' (NombreCampo) and to a procedure parameter (NombreParametro).</summary>
+Public Class LabelBase
+    Inherits UserControl
+
+    Public Enum EstiloControl
+        ALaIzquierdaPuro
+        Alto
+        BaseDeDatos
+        Borde
+        Busqueda
+        BusquedaFiltrado
+        CajaTexto
+        CargadoAutomaticamente
+        Combo
+        ComboBox
+        ComboListaRO
+        Completo
+        Consulta
+        ControlAutomaticoVertical
+        ControlFormulario
+        ControlGrid
+        ControlSinEstilo
+        CuadroTexto
+        Dato
+        Decimales
+        Defecto
+        Dependiente
+        Desplegable
+        Detalle
+        Edicion
+        Estandar
+        EstandarSinAyuda
+        EstiloBusqueda
+        EstiloCondensado
+        EstiloExtendido
+        EstiloVertical
+        Estándar
+        Etiqueta
+        Etiqueta_Arriba
+        Etiqueta_Izquierda
+        Filtrado
+        FondoBlanco
+        Formulario
+        FormularioBusqueda
+        General
+        Generico
+        GrupoDatos
+        Habitual
+        Horizontal
+        Independiente
+        Interno
+        Izquierda
+        LabelCombo
+        LabelDefecto
+        LabelObligatorio
+        LabelPequeño
+        LabelText
+        LabelTextBox
+        LabelVertical
+        Leer
+        Llave
+        Mantenimiento
+        MasterDetail
+        Memo
+        Minimo
+        Modificación
+        Monolinea_Width
+        MultiLinea
+        Multi_linea
+        NORMAL
+        Ninguno
+        Norma
+        Numero
+        Obligatorio
+        Original
+        OriginalConEtiqueta
+        Picker
+        PorDefecto
+        QuitarPuntosSuspensivos
+        Resizable
+        Sencillo
+        Si
+        SinFondo
+        SoloControlEditable
+        SoloLectura
+        SoloTexto
+        Tabla
+        TextBox
+        Texto
+        TextoCadena
+        TextoLista
+        TextoMultilinea
+        Uno
+        UsarEstinoHeredado
+        V20
+        V48
+        Valor
+        Vertical
+        def
+        labelnumeric
+        pequeño
+        [text]
+        tipoControlLabel
+        xTextBoxI
+    End Enum
+
+    Public Enum EstiloControlEtiqueta
+        AltoAutomatico
+        Arriba
+        ArribaIzquierda
+        [Auto]
+        Automatica
+        Automático
+        Centrada
+        Clasica
+        ControlEtiqueta
+        Defecto
+        Dentro
+        DosPuntos
+        EnLayOut
+        Estandar
+        EstiloTradicional
+        Estándar
+        Etiqueta
+        EtiquetaDelante
+        Filtrado
+        General
+        Generico
+        Habitual
+        Horizontal
+        IZQUIERDA
+        Interno
+        Label
+        LabelTextbox
+        LabelUsandoTamanio
+        Largo
+        Lateral
+        Left
+        Mayuscula
+        Mediano
+        NO
+        NORMAL
+        Ninguno
+        Nota
+        OcultarSegunCheck
+        Original
+        OriginalConEtiqueta
+        PegadoSuperiorIzquierda
+        PorDefecto
+        PorEvento
+        Separado
+        SeparadoPorLaDerecha
+        Si
+        SinEtiqueta
+        SobreControl
+        Std
+        Superior
+        Top
+        Transparente
+        UsarEstinoHeredado
+        V20
+        VariasLineas
+        def
+        noUsado
+        normalEx
+        ropaToolStripMenuItem
+        tipoEtiquetaFrase
+    End Enum
+
+    Private ReadOnly myLabel As New Label With {.AutoSize = True, .Location = New Point(0, 3), .Name = "uxlblEtiqueta"}
+
+    Public Sub New()
+        Controls.Add(myLabel)
+    End Sub
+
+    ''' <summary>Places the input control under the caption, across the whole width.</summary>
+    Protected Sub AñadeControl(ByVal control As Control)
+        control.Location = New Point(0, 18)
+        control.Width = Width
+        control.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
+        Controls.Add(control)
+    End Sub
+
+    Public ReadOnly Property Label As Label
+        Get
+            Return myLabel
+        End Get
+    End Property
+
+    Public Property Estilo As EstiloControl
+    Public Property EstiloEtiqueta As EstiloControlEtiqueta
+    Public Property ColorFoco As Color
+    Public Property MargenPanelControles As Integer
+    Public Property NombreCampo As String
+    Public Property NombreParametro As String
+End Class

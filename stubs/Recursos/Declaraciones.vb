@@ -1,0 +1,18 @@
+' Replacement of the framework's global declarations: the values that the program's start sets
+' and that every screen reads.
+Public Module Declaraciones
+    Public GLOBAL_Ruta As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
+    Public GLOBAL_Conexion As New Comun.Conexion.ConexionSQL
+    Public GLOBAL_ResourceManager As New Comun.GestorRecursosImagenes
+    Public GLOBAL_FormularioPrincipalInstancia As Form
+    Public GLOBAL_IdIdentidad As Integer
+    Public GLOBAL_IdUsuario As Integer
+    Public GLOBAL_IdTipoUsuario As Integer
+    Public GLOBAL_UsuarioNombre As String = String.Empty
+    Public GLOBAL_IdAplicacion As Integer
+    Public GLOBAL_IdAplicacionDistribucion As Integer
+    Public GLOBAL_IdTipoPropietarioAvisos As Integer
+    Public GLOBAL_TiempoDiseno As Boolean
+    ''' <summary>True while tests run: errors are logged but no modal box waits for the user.</summary>
+    Public GLOBAL_SinMensajes As Boolean
+End Module

@@ -1,0 +1,68 @@
+Imports NUnit.Framework
+Imports Recursos
+
+''' <summary>Runs screens as the program does: the main window on a stand-in data file of the
+''' test's own, with no message box waiting for the user.</summary>
+Public MustInherit Class Pantallas
+    Protected Principal As Principal.PrincipalForm
+    Private myArchivo As String
+
+    <SetUp>
+    Public Sub Inicia()
+        myArchivo = IO.Path.Combine(IO.Path.GetTempPath(), "BaseDatos_" & Guid.NewGuid().ToString("N") & ".xml")
+        Global.Principal.Inicio.Inicializa()
+        Comun.BaseDatosSustituta.RutaArchivo = myArchivo
+        GLOBAL_SinMensajes = True
+        Principal = New Principal.PrincipalForm
+        Principal.Show()
+    End Sub
+
+    <TearDown>
+    Public Sub Termina()
+        Principal.Close()
+        Principal.Dispose()
+        IO.File.Delete(myArchivo)
+    End Sub
+
+    ''' <summary>Clicks the main window's menu item of a screen and returns the screen.</summary>
+    Protected Function AbreDesdeMenu(Of T As Form)() As T
+        Dim item = Principal.MainMenuStrip.Items.Cast(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripItem)()).First(Function(i) i.Name = GetType(T).Name)
+        item.PerformClick()
+        Return Hijo(Of T)()
+    End Function
+
+    ''' <summary>The last opened MDI child of a type.</summary>
+    Protected Function Hijo(Of T As Form)() As T
+        Application.DoEvents()
+        Return Principal.MdiChildren.OfType(Of T)().Last()
+    End Function
+
+    Protected Shared Function Control(Of T As Control)(ByVal formulario As Form, ByVal nombre As String) As T
+        Return CType(formulario.Controls.Find(nombre, True).Single(), T)
+    End Function
+
+    ''' <summary>Clicks a tool bar button of a screen.</summary>
+    Protected Shared Sub Pulsa(ByVal formulario As Form, ByVal nombre As String)
+        Dim boton = Todos(formulario).OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = nombre)
+        boton.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Iterator Function Todos(ByVal padre As Control) As IEnumerable(Of Control)
+        For Each c As Control In padre.Controls
+            Yield c
+            For Each descendiente In Todos(c)
+                Yield descendiente
+            Next
+        Next
+    End Function
+
+    Protected Shared Function Filas(ByVal formulario As Form, ByVal grid As String) As List(Of DataRow)
+        Return Control(Of DataGridView)(formulario, grid).Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, DataRowView).Row).ToList()
+    End Function
+
+    Protected Shared Sub SeleccionaFila(ByVal formulario As Form, ByVal grid As String, ByVal indice As Integer)
+        Dim g = Control(Of DataGridView)(formulario, grid)
+        g.CurrentCell = g.Rows(indice).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+    End Sub
+End Class
