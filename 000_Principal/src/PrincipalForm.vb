@@ -14,9 +14,45 @@ Public Class PrincipalForm
         Controls.Add(uxMenu)
         GLOBAL_FormularioPrincipalInstancia = Me
 
+        MenuFacturacion()
+        MenuTeldaVan()
+        MenuGestionWeb()
+        MenuAvisos()
+        MenuGeneral()
+        MenuMateriales()
+        MenuTutorizacionAlumnos()
+    End Sub
+
+    ' Each part's screens that nothing else opens.
+    Private Sub MenuFacturacion()
+    End Sub
+
+    Private Sub MenuTeldaVan()
+    End Sub
+
+    Private Sub MenuGestionWeb()
+    End Sub
+
+    Private Sub MenuAvisos()
+    End Sub
+
+    Private Sub MenuGeneral()
         Dim general As ToolStripMenuItem = Menu("General")
+        ' Maestros
         Opcion(Of General.PaisesForm)(general, "Países")
         Opcion(Of General.ComunidadesForm)(general, "Comunidades autónomas")
+        ' Sociedades
+        ' Contactos, incidencias, campañas
+        ' Documentos
+        ' Informes
+        ' Contabilidad y tesorería
+        ' Elearning, administración
+    End Sub
+
+    Private Sub MenuMateriales()
+    End Sub
+
+    Private Sub MenuTutorizacionAlumnos()
     End Sub
 
     Private Function Menu(ByVal texto As String) As ToolStripMenuItem
