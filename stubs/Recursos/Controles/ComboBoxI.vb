@@ -1,5 +1,5 @@
 ''' <summary>The framework's combo box: it loads its items from a procedure (ProcSelect), or
-''' with Sí / No when CargarConSiNo is set.</summary>
+''' from its own rows (CustomTable) when UsarCustomTable is set, or with Sí / No when CargarConSiNo is set.</summary>
 Public Class ComboBoxI
     Inherits ComboBox
 
@@ -7,6 +7,31 @@ Public Class ComboBoxI
     Public Property MiembroMostrar As String
     Public Property MiembroValor As String
     Public Property CargarConSiNo As Boolean
+    Public Property UsarCustomTable As Boolean
+    Public Property ColorFoco As Color
+    Public ReadOnly Property CustomTable As New CustomTableI
+    Public ReadOnly Property ParametrosSelect As New ColeccionParametros
+
+    ''' <summary>Raised before the items are read from ProcSelect, so that the screen can set ParametrosSelect.</summary>
+    Public Event DatosNecesitados As EventHandler
+
+    ''' <summary>An item of the combo's own list.</summary>
+    Public Class CustomTableRow
+        Public Property Nombre As String
+        Public Property Valor As Object
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(ByVal nombre As String, ByVal valor As Object)
+            Me.Nombre = nombre
+            Me.Valor = valor
+        End Sub
+    End Class
+
+    Public Class CustomTableI
+        Inherits List(Of CustomTableRow)
+    End Class
 
     ''' <summary>Fills the items; an empty first item lets the value be left unset.</summary>
     Public Sub Cargar()
@@ -18,8 +43,18 @@ Public Class ComboBoxI
             tabla.Rows.Add(1, "Sí")
             tabla.Rows.Add(0, "No")
             MiembroValor = "Valor" : MiembroMostrar = "Texto"
+        ElseIf UsarCustomTable Then
+            tabla = New DataTable
+            tabla.Columns.Add("Valor", GetType(Object))
+            tabla.Columns.Add("Nombre", GetType(String))
+            For Each fila As CustomTableRow In CustomTable
+                tabla.Rows.Add(fila.Valor, fila.Nombre)
+            Next
+            If String.IsNullOrEmpty(MiembroValor) Then MiembroValor = If(String.IsNullOrEmpty(ValueMember), "Valor", ValueMember)
+            If String.IsNullOrEmpty(MiembroMostrar) Then MiembroMostrar = If(String.IsNullOrEmpty(DisplayMember), "Nombre", DisplayMember)
         ElseIf Not String.IsNullOrEmpty(ProcSelect) Then
-            tabla = Comun.Datos.Select(ProcSelect)
+            RaiseEvent DatosNecesitados(Me, EventArgs.Empty)
+            tabla = Comun.Datos.Select(ProcSelect, ParametrosSelect.Parametros.Clonar())
             For Each columna As String In {MiembroValor, MiembroMostrar}
                 If Not String.IsNullOrEmpty(columna) AndAlso Not tabla.Columns.Contains(columna) Then tabla.Columns.Add(columna)
             Next
@@ -33,6 +68,22 @@ Public Class ComboBoxI
         DisplayMember = MiembroMostrar
         DataSource = tabla
         SelectedIndex = -1
+    End Sub
+
+    ''' <summary>A combo of its own list fills itself when it is shown.</summary>
+    Protected Overrides Sub OnCreateControl()
+        MyBase.OnCreateControl()
+        If DataSource Is Nothing AndAlso (UsarCustomTable OrElse CargarConSiNo) Then Cargar()
+    End Sub
+
+    Protected Overrides Sub OnEnter(ByVal e As EventArgs)
+        MyBase.OnEnter(e)
+        If Not ColorFoco.IsEmpty Then BackColor = ColorFoco
+    End Sub
+
+    Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+        MyBase.OnLeave(e)
+        If Not ColorFoco.IsEmpty Then BackColor = SystemColors.Window
     End Sub
 
     Public Property Valor As Object

@@ -174,12 +174,15 @@ Public Class LabelBase
         Controls.Add(myLabel)
     End Sub
 
-    ''' <summary>Places the input control under the caption, across the whole width.</summary>
+    ''' <summary>Places the input control under the caption, across the whole width; it takes the
+    ''' colour ColorFoco while it has the focus.</summary>
     Protected Sub AñadeControl(ByVal control As Control)
         control.Location = New Point(0, 18)
         control.Width = Width
         control.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
         Controls.Add(control)
+        AddHandler control.Enter, Sub() If Not ColorFoco.IsEmpty Then control.BackColor = ColorFoco
+        AddHandler control.Leave, Sub() If Not ColorFoco.IsEmpty Then control.BackColor = SystemColors.Window
     End Sub
 
     Public ReadOnly Property Label As Label
@@ -188,10 +191,48 @@ Public Class LabelBase
         End Get
     End Property
 
+    ''' <summary>The caption, as the controls derived in the screens' projects name it.</summary>
+    Protected ReadOnly Property uxlblEtiqueta As Label
+        Get
+            Return myLabel
+        End Get
+    End Property
+
+    Public Property Texto As String
+        Get
+            Return myLabel.Text
+        End Get
+        Set(ByVal value As String)
+            myLabel.Text = value
+        End Set
+    End Property
+
+    ''' <summary>Puts into the control the value of its column (NombreCampo) of a record.</summary>
+    Public Overridable Sub PonerValor(ByVal fila As DataRow)
+        If fila IsNot Nothing AndAlso Not String.IsNullOrEmpty(NombreCampo) AndAlso fila.Table.Columns.Contains(NombreCampo) Then Comun.ControlUX.PonerValor(fila(NombreCampo), Me)
+    End Sub
+
+    Public Sub BorrarValor()
+        Comun.ControlUX.PonerValor(Nothing, Me)
+    End Sub
+
     Public Property Estilo As EstiloControl
     Public Property EstiloEtiqueta As EstiloControlEtiqueta
     Public Property ColorFoco As Color
     Public Property MargenPanelControles As Integer
     Public Property NombreCampo As String
     Public Property NombreParametro As String
+    Public Property AutoCargarDatos As Boolean
+    Public Property AutoCubrir As Boolean
+    Public Property AutoGuardar As Boolean
+    Public Property RealizarSeguimientoDeCambios As Boolean
+    Public Property MantenerDatosParaSiguienteRegistro As Boolean
+    Public Property IgnorarBorrarValor As Boolean
+    Public Property IgnorarMantenerDatos As Boolean
+
+    ''' <summary>A value as a nullable integer: Nothing for no value.</summary>
+    Protected Shared Function EnteroNullable(ByVal valor As Object) As Integer?
+        If valor Is Nothing OrElse IsDBNull(valor) OrElse Convert.ToString(valor) = String.Empty Then Return Nothing
+        Return CInt(valor)
+    End Function
 End Class

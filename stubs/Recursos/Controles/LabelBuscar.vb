@@ -78,7 +78,6 @@ Partial Public Class LabelBuscar
     Public Property NombreParametroFiltrado As String
     Public Property DataTable As DataTable
     Public Property AnchoListBox As Integer
-    Public Property AutoCargarDatos As Boolean
     Public Property Buscador As Boolean
     Public Property CargadoDatos As TipoCargadoDatos
     Public Property EscrituraLibre As Boolean

@@ -6,6 +6,10 @@ Public Class LabelCombo
 
     Public Sub New()
         AñadeControl(myComboBox)
+        AddHandler myComboBox.SelectedValueChanged, Sub(s, e) RaiseEvent SelectedValueChanged(Me, e)
+        AddHandler myComboBox.SelectedIndexChanged, Sub(s, e) RaiseEvent SelectedIndexChanged(Me, e)
+        AddHandler myComboBox.LostFocus, Sub(s, e) RaiseEvent LostFocusComboBox(Me, e)
+        AddHandler myComboBox.DatosNecesitados, Sub(s, e) RaiseEvent DatosNecesitados(Me, e)
     End Sub
 
     Public ReadOnly Property ComboBox As ComboBoxI
@@ -74,4 +78,54 @@ Public Class LabelCombo
 
     Public Property FormularioLink As Object
     Public Property ModoSeleccionLista As Comun.ControlUX.ModoSeleccionLista
+
+    Public Event SelectedValueChanged As EventHandler
+    Public Event SelectedIndexChanged As EventHandler
+    Public Event LostFocusComboBox As EventHandler
+    ''' <summary>Raised before the items are read from ProcSelect, so that the screen can set ParametrosSelect.</summary>
+    Public Event DatosNecesitados As EventHandler
+
+    Public ReadOnly Property ParametrosSelect As ColeccionParametros
+        Get
+            Return myComboBox.ParametrosSelect
+        End Get
+    End Property
+
+    Public ReadOnly Property CustomTable As ComboBoxI.CustomTableI
+        Get
+            Return myComboBox.CustomTable
+        End Get
+    End Property
+
+    Public Property UsarCustomTable As Boolean
+        Get
+            Return myComboBox.UsarCustomTable
+        End Get
+        Set(ByVal value As Boolean)
+            myComboBox.UsarCustomTable = value
+        End Set
+    End Property
+
+    Public ReadOnly Property ValorNullableOfInteger As Integer?
+        Get
+            Return EnteroNullable(Valor)
+        End Get
+    End Property
+
+    Public Sub CargaDatos()
+        Cargar()
+    End Sub
+
+    Public Sub CargaDatosAhora()
+        Cargar()
+    End Sub
+
+    ''' <summary>Prepares the control made in code: it loads its items when AutoCargarDatos is set.</summary>
+    Public Sub Inicializacion()
+        If AutoCargarDatos Then Cargar()
+    End Sub
+
+    Public Property AnadirElementoSinAsignar As Boolean
+    Public Property SeleccionarSiempre As Boolean
+    Public Property UsarComboEscribe As Boolean
 End Class

@@ -6,6 +6,9 @@ Public Class LabelText
 
     Public Sub New()
         AñadeControl(myTextBox)
+        AddHandler myTextBox.TextChanged, Sub(s, e) RaiseEvent TextChangedTextBox(Me, e)
+        AddHandler myTextBox.LostFocus, Sub(s, e) RaiseEvent LostFocusTextBox(Me, e)
+        AddHandler myTextBox.Enter, Sub() If SeleccionarTodoEnFoco Then myTextBox.SelectAll()
     End Sub
 
     Public ReadOnly Property TextBox As TextBoxI
@@ -61,4 +64,64 @@ Public Class LabelText
     End Property
 
     Public Property Formato As String
+
+    Public Event TextChangedTextBox As EventHandler
+    Public Event LostFocusTextBox As EventHandler
+
+    Public Property Bloqueado As Boolean
+        Get
+            Return myTextBox.ReadOnly
+        End Get
+        Set(ByVal value As Boolean)
+            myTextBox.ReadOnly = value
+        End Set
+    End Property
+
+    Public Property MaxLength As Integer
+        Get
+            Return myTextBox.MaxLength
+        End Get
+        Set(ByVal value As Integer)
+            myTextBox.MaxLength = value
+        End Set
+    End Property
+
+    Public Property AcceptsReturn As Boolean
+        Get
+            Return myTextBox.AcceptsReturn
+        End Get
+        Set(ByVal value As Boolean)
+            myTextBox.AcceptsReturn = value
+        End Set
+    End Property
+
+    Public Property ForzarCero As Boolean
+        Get
+            Return myTextBox.ForzarCero
+        End Get
+        Set(ByVal value As Boolean)
+            myTextBox.ForzarCero = value
+        End Set
+    End Property
+
+    Public Property Decimales As Integer
+        Get
+            Return myTextBox.Decimales
+        End Get
+        Set(ByVal value As Integer)
+            myTextBox.Decimales = value
+        End Set
+    End Property
+
+    Public Property ValorMinimo As Decimal
+        Get
+            Return myTextBox.ValorMinimo
+        End Get
+        Set(ByVal value As Decimal)
+            myTextBox.ValorMinimo = value
+        End Set
+    End Property
+
+    Public Property SeleccionarTodoEnFoco As Boolean
+    Public Property UtilizarCorrectorOrtografico As Boolean
 End Class
