@@ -11,6 +11,17 @@ Public Class Buscador
     Public Property Valor As Object
     Public Property ControlEnlazado As Object
 
+    Private myBotonVisible As Boolean = True
+    Public Property BotonVisible As Boolean
+        Get
+            Return myBotonVisible
+        End Get
+        Set(ByVal value As Boolean)
+            myBotonVisible = value
+            myBoton.Visible = value
+        End Set
+    End Property
+
     Public Sub New()
         Height = 21
         TextBox.Dock = DockStyle.Fill

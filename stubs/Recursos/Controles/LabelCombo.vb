@@ -112,6 +112,12 @@ Public Class LabelCombo
         End Get
     End Property
 
+    ''' <summary>With AutoCargarDatos the items are loaded when the control is first shown, if nothing loaded them.</summary>
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+        MyBase.OnLoad(e)
+        If AutoCargarDatos AndAlso myComboBox.DataSource Is Nothing Then Cargar()
+    End Sub
+
     Public Sub CargaDatos()
         Cargar()
     End Sub
