@@ -1,18 +1,23 @@
 Imports System.Data.SqlClient
 
-''' <summary>The parameters that a control sends to its ProcSelect: added in the designer as
-''' SqlParameter objects, read by position, or by name through Parametros.</summary>
+''' <summary>The parameters a control sends to its ProcSelect: the designers add SqlParameters,
+''' the code reads them by position or name, or works on them as a GestorParametros.</summary>
 Public Class ColeccionParametros
     Public ReadOnly Property Parametros As New Comun.Datos.GestorParametros
 
-    Public Function Add(ByVal parametro As SqlParameter) As SqlParameter
+    Public Sub Add(ByVal parametro As SqlParameter)
         Parametros(parametro.ParameterName) = parametro
-        Return parametro
-    End Function
+    End Sub
 
     Default Public ReadOnly Property Item(ByVal indice As Integer) As SqlParameter
         Get
             Return Parametros.Values.ElementAt(indice)
+        End Get
+    End Property
+
+    Default Public ReadOnly Property Item(ByVal nombre As String) As SqlParameter
+        Get
+            Return Parametros(nombre)
         End Get
     End Property
 
