@@ -9,6 +9,7 @@ Public Class ComboBoxI
     Public Property CargarConSiNo As Boolean
     Public Property UsarCustomTable As Boolean
     Public Property ColorFoco As Color
+    Public Property IgnorarBorrarValor As Boolean
     Public ReadOnly Property CustomTable As New CustomTableI
     Public ReadOnly Property ParametrosSelect As New ColeccionParametros
 

@@ -24,6 +24,7 @@ Public Class LabelBase
         CuadroTexto
         Dato
         Decimales
+        [Default]
         Defecto
         Dependiente
         Desplegable
@@ -116,6 +117,7 @@ Public Class LabelBase
         Clasica
         ControlEtiqueta
         Defecto
+        [Default]
         Dentro
         DosPuntos
         EnLayOut
