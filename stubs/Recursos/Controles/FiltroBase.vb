@@ -70,38 +70,90 @@ Public Class FiltroBase
         lowerUpper
     End Enum
 
-    Private ReadOnly myCheckBox As New CheckBox With {.AutoSize = True, .Location = New Point(0, 3), .Name = "uxchkFiltro"}
+    Public Event CheckedChanged As EventHandler
+
+    ''' <summary>The check box; a subclass's designer reaches it by this name.</summary>
+    Protected Friend WithEvents uxchkFiltro As New CheckBox With {.AutoSize = True, .Location = New Point(0, 3), .Name = "uxchkFiltro"}
+    Private myControl As Control
+    Private myCargando As Boolean
 
     Public Sub New()
-        Controls.Add(myCheckBox)
+        Controls.Add(uxchkFiltro)
     End Sub
 
     ''' <summary>Places the value control beside the check box; a change of value switches the filter on.</summary>
     Protected Sub AñadeControl(ByVal control As Control)
+        myControl = control
         control.Location = New Point(100, 0)
         control.Width = Math.Max(Width - 100, 60)
         control.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
         Controls.Add(control)
-        AddHandler control.TextChanged, Sub() myCheckBox.Checked = control.Text <> String.Empty
+        AddHandler control.TextChanged, Sub() If Not myCargando Then uxchkFiltro.Checked = control.Text <> String.Empty
+    End Sub
+
+    ''' <summary>Runs a load of the value control's items without touching the check box.</summary>
+    Protected Sub SinMarcar(ByVal accion As Action)
+        myCargando = True
+        Try
+            accion()
+        Finally
+            myCargando = False
+        End Try
+    End Sub
+
+    Private Sub uxchkFiltro_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles uxchkFiltro.CheckedChanged
+        RaiseEvent CheckedChanged(Me, e)
     End Sub
 
     Public ReadOnly Property CheckBox As CheckBox
         Get
-            Return myCheckBox
+            Return uxchkFiltro
         End Get
     End Property
 
     Public Property Checked As Boolean
         Get
-            Return myCheckBox.Checked
+            Return uxchkFiltro.Checked
         End Get
         Set(ByVal value As Boolean)
-            myCheckBox.Checked = value
+            uxchkFiltro.Checked = value
         End Set
     End Property
+
+    ''' <summary>The filter's caption.</summary>
+    Public Property Texto As String
+        Get
+            Return uxchkFiltro.Text
+        End Get
+        Set(ByVal value As String)
+            uxchkFiltro.Text = value
+        End Set
+    End Property
+
+    ''' <summary>The value as the user reads it.</summary>
+    Protected Overridable ReadOnly Property TextoValor As String
+        Get
+            Return If(myControl Is Nothing, String.Empty, myControl.Text)
+        End Get
+    End Property
+
+    ''' <summary>The filter as the status bar shows it.</summary>
+    Public ReadOnly Property CadenaFiltrado As String
+        Get
+            Return If(GenerarCadenaFiltrado, Texto & ": " & TextoValor, String.Empty)
+        End Get
+    End Property
+
+    ''' <summary>Adds the filter's parameters when it is on, unless the screen builds them itself
+    ''' (GenerarParametros False).</summary>
+    Public Overridable Sub CogeParametros(ByVal parametros As Comun.Datos.GestorParametros)
+        If Checked AndAlso GenerarParametros AndAlso Not String.IsNullOrEmpty(NombreParametro) Then parametros.Add(NombreParametro, CObj(Me).Valor)
+    End Sub
 
     Public Property Estilo As EstiloControl
     Public Property ColorFoco As Color
     Public Property MargenPanelControles As Integer
     Public Property NombreParametro As String
+    Public Property GenerarParametros As Boolean = True
+    Public Property GenerarCadenaFiltrado As Boolean = True
 End Class

@@ -4,14 +4,69 @@ Partial Public Class FiltroBuscar
     Inherits FiltroBase
 
     Public Event ClickBoton As EventHandler
-    Public Event AsignacionCompletada As EventHandler
+    Public Event AsignacionCompletada(ByVal sender As Object, ByVal e As AsignacionCompletadaEventArgs)
+    ''' <summary>Raised before the records load, so that the screen can set ParametrosSelect.</summary>
+    Public Event DatosNecesitados As EventHandler
     Private ReadOnly myBuscador As New Buscador
 
     Public Sub New()
         AñadeControl(myBuscador)
-        AddHandler myBuscador.ClickBoton, Sub(s, e) RaiseEvent ClickBoton(Me, e)
-        AddHandler myBuscador.AsignacionCompletada, Sub(s, e) RaiseEvent AsignacionCompletada(Me, e)
+        AddHandler myBuscador.ClickBoton, AddressOf myBuscador_ClickBoton
+        AddHandler myBuscador.AsignacionCompletada, Sub(s, e) RaiseEvent AsignacionCompletada(Me, New AsignacionCompletadaEventArgs)
     End Sub
+
+    ''' <summary>The button: the screen may link a list screen (ControlEnlazado) to pick from; with
+    ''' none, the records of ProcSelect whose text holds what was typed are offered.</summary>
+    Private Sub myBuscador_ClickBoton(ByVal sender As Object, ByVal e As EventArgs)
+        RaiseEvent ClickBoton(Me, e)
+        If ControlEnlazado IsNot Nothing OrElse String.IsNullOrEmpty(ProcSelect) Then Return
+        Dim texto As String = TextBox.Text.Trim()
+        If texto.Length < Caracteres Then Return
+        CargaDatos()
+        Dim filas As List(Of DataRow) = DataTable.Rows.Cast(Of DataRow)().Where(Function(r) Not DataTable.Columns.Contains(MiembroMostrar) OrElse Convert.ToString(r(MiembroMostrar)).IndexOf(texto, StringComparison.CurrentCultureIgnoreCase) >= 0).ToList()
+        If filas.Count = 1 Then
+            Asigna(filas(0))
+        ElseIf filas.Count > 1 Then
+            Dim menu As New ContextMenuStrip
+            For Each fila As DataRow In filas.Take(50)
+                Dim registro As DataRow = fila
+                menu.Items.Add(Convert.ToString(fila(MiembroMostrar)), Nothing, Sub() Asigna(registro))
+            Next
+            menu.Show(TextBox, New Point(0, TextBox.Height))
+        End If
+    End Sub
+
+    Private Sub Asigna(ByVal fila As DataRow)
+        myBuscador.Valor = If(DataTable.Columns.Contains(MiembroValor), fila(MiembroValor), Nothing)
+        TextBox.Text = If(DataTable.Columns.Contains(MiembroMostrar), Convert.ToString(fila(MiembroMostrar)), String.Empty)
+        RaiseEvent AsignacionCompletada(Me, New AsignacionCompletadaEventArgs)
+    End Sub
+
+    ''' <summary>Loads DataTable from ProcSelect with ParametrosSelect and, in NombreParametroFiltrado,
+    ''' the text typed.</summary>
+    Public Sub CargaDatos()
+        RaiseEvent DatosNecesitados(Me, EventArgs.Empty)
+        If String.IsNullOrEmpty(ProcSelect) Then Return
+        Dim parametros As Comun.Datos.GestorParametros = ParametrosSelect.Parametros.Clonar()
+        If Not String.IsNullOrEmpty(NombreParametroFiltrado) AndAlso TextBox.Text.Trim() <> String.Empty Then parametros.Add(NombreParametroFiltrado, TextBox.Text.Trim())
+        DataTable = Comun.Datos.Select(ProcSelect, parametros)
+    End Sub
+
+    Public Property TextoTextBox As String
+        Get
+            Return TextBox.Text
+        End Get
+        Set(ByVal value As String)
+            TextBox.Text = value
+        End Set
+    End Property
+
+    ''' <summary>The id as a whole number; 0 when none is chosen.</summary>
+    Public ReadOnly Property ValorNullableOfInteger As Integer
+        Get
+            Return If(Comun.Datos.IsNullOrNothingOrEmpty(Valor), 0, CInt(Valor))
+        End Get
+    End Property
 
     Public ReadOnly Property TextBox As TextBoxI
         Get
@@ -84,4 +139,11 @@ Partial Public Class FiltroBuscar
     Public Property EscrituraLibre As Boolean
     Public Property IgnorarAcentos As Boolean
     Public Property LanzarClickBotonF4 As Boolean
+    Public Property Caracteres As Integer
+    Public ReadOnly Property ParametrosSelect As New ColeccionParametros
+
+    ''' <summary>A record was picked.</summary>
+    Public Class AsignacionCompletadaEventArgs
+        Inherits EventArgs
+    End Class
 End Class

@@ -1,11 +1,19 @@
-''' <summary>Combo box filter of a list screen.</summary>
+''' <summary>Combo box filter of a list screen: its items come from ProcSelect with
+''' ParametrosSelect, or Sí / No with CargarConSiNo.</summary>
 Public Class FiltroCombo
     Inherits FiltroBase
+
+    Public Event SelectedValueChanged As EventHandler
+    Public Event SelectedIndexChanged As EventHandler
+    ''' <summary>Raised before the items load, so that the screen can set ParametrosSelect.</summary>
+    Public Event DatosNecesitados As EventHandler
 
     Private ReadOnly myComboBox As New ComboBoxI
 
     Public Sub New()
         AñadeControl(myComboBox)
+        AddHandler myComboBox.SelectedValueChanged, Sub(s, e) RaiseEvent SelectedValueChanged(Me, e)
+        AddHandler myComboBox.SelectedIndexChanged, Sub(s, e) RaiseEvent SelectedIndexChanged(Me, e)
     End Sub
 
     Public ReadOnly Property ComboBox As ComboBoxI
@@ -19,12 +27,56 @@ Public Class FiltroCombo
             Return myComboBox.Valor
         End Get
         Set(ByVal value As Object)
+            If myComboBox.DataSource Is Nothing Then CargaDatos()
             myComboBox.Valor = value
         End Set
     End Property
 
+    ''' <summary>The value as a whole number; 0 when none is chosen.</summary>
+    Public ReadOnly Property ValorNullableOfInteger As Integer
+        Get
+            Return If(Comun.Datos.IsNullOrNothingOrEmpty(Valor), 0, CInt(Valor))
+        End Get
+    End Property
+
     Public Sub Cargar()
-        myComboBox.Cargar()
+        CargaDatos()
+    End Sub
+
+    Public Sub CargaDatosAhora()
+        CargaDatos()
+    End Sub
+
+    ''' <summary>Loads the items (the value chosen stays when it is still there); a first empty item
+    ''' leaves the filter unset, unless SeleccionarSiempre picks the first one.</summary>
+    Public Sub CargaDatos()
+        RaiseEvent DatosNecesitados(Me, EventArgs.Empty)
+        Dim tabla As DataTable
+        If CargarConSiNo Then
+            tabla = New DataTable
+            tabla.Columns.Add("Valor", GetType(Integer))
+            tabla.Columns.Add("Texto", GetType(String))
+            tabla.Rows.Add(1, "Sí")
+            tabla.Rows.Add(0, "No")
+            MiembroValor = "Valor" : MiembroMostrar = "Texto"
+        ElseIf Not String.IsNullOrEmpty(ProcSelect) Then
+            tabla = Comun.Datos.Select(ProcSelect, ParametrosSelect.Parametros.Clonar())
+            For Each columna As String In {MiembroValor, MiembroMostrar}
+                If Not String.IsNullOrEmpty(columna) AndAlso Not tabla.Columns.Contains(columna) Then tabla.Columns.Add(columna)
+            Next
+        Else
+            Return
+        End If
+        If Not SeleccionarSiempre OrElse AnadirElementoSinAsignar Then tabla.Rows.InsertAt(tabla.NewRow(), 0)
+        Dim anterior As Object = If(myComboBox.DataSource Is Nothing, Nothing, myComboBox.SelectedValue)
+        SinMarcar(Sub()
+                      myComboBox.DataSource = Nothing
+                      myComboBox.ValueMember = MiembroValor
+                      myComboBox.DisplayMember = MiembroMostrar
+                      myComboBox.DataSource = tabla
+                      myComboBox.SelectedIndex = If(SeleccionarSiempre AndAlso tabla.Rows.Count > 0, 0, -1)
+                      If anterior IsNot Nothing AndAlso Not IsDBNull(anterior) Then myComboBox.Valor = anterior
+                  End Sub)
     End Sub
 
     Public Property ProcSelect As String
@@ -72,5 +124,10 @@ Public Class FiltroCombo
         End Set
     End Property
 
+    Public ReadOnly Property ParametrosSelect As New ColeccionParametros
     Public Property ModoSeleccionLista As Comun.ControlUX.ModoSeleccionLista
+    Public Property AutoCargarDatos As Boolean
+    Public Property UsarComboEscribe As Boolean
+    Public Property SeleccionarSiempre As Boolean
+    Public Property AnadirElementoSinAsignar As Boolean
 End Class

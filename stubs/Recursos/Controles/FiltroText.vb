@@ -6,6 +6,7 @@ Public Class FiltroText
 
     Public Sub New()
         AñadeControl(myTextBox)
+        AddHandler myTextBox.Enter, Sub() If SeleccionarTodoEnFoco Then myTextBox.SelectAll()
     End Sub
 
     Public ReadOnly Property TextBox As TextBoxI
@@ -16,10 +17,28 @@ Public Class FiltroText
 
     Public Property Valor As String
         Get
-            Return myTextBox.Text
+            Return If(ForzarCero AndAlso myTextBox.Text = String.Empty, "0", myTextBox.Text)
         End Get
         Set(ByVal value As String)
             myTextBox.Text = value
+        End Set
+    End Property
+
+    Public Property Bloqueado As Boolean
+        Get
+            Return myTextBox.ReadOnly
+        End Get
+        Set(ByVal value As Boolean)
+            myTextBox.ReadOnly = value
+        End Set
+    End Property
+
+    Public Property MaxLength As Integer
+        Get
+            Return myTextBox.MaxLength
+        End Get
+        Set(ByVal value As Integer)
+            myTextBox.MaxLength = value
         End Set
     End Property
 
@@ -51,4 +70,7 @@ Public Class FiltroText
     End Property
 
     Public Property TipoComparacion As Comun.ControlUX.CadenaArgs
+    Public Property SeleccionarTodoEnFoco As Boolean
+    ''' <summary>An empty value is sent as 0.</summary>
+    Public Property ForzarCero As Boolean
 End Class

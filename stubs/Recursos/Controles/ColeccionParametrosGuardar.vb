@@ -1,0 +1,26 @@
+''' <summary>The parameters a grid or an assignment panel saves its rows with.</summary>
+Public Class ColeccionParametrosGuardar
+    Inherits List(Of Comun.Datos.ParametroGuardar)
+
+    ''' <summary>The parameter of that name.</summary>
+    Public ReadOnly Property Parametros(ByVal nombre As String) As Comun.Datos.ParametroGuardar
+        Get
+            Return Find(Function(p) String.Equals(p.NombreParametro, nombre, StringComparison.OrdinalIgnoreCase))
+        End Get
+    End Property
+
+    ''' <summary>The values to save a row with.</summary>
+    Public Function CogeParametros(ByVal fila As DataRow) As Comun.Datos.GestorParametros
+        Dim parametros As New Comun.Datos.GestorParametros
+        For Each p As Comun.Datos.ParametroGuardar In Me
+            Dim valor As Object = p.ValorPorDefecto
+            If fila IsNot Nothing AndAlso Not String.IsNullOrEmpty(p.NombreColumna) AndAlso fila.Table.Columns.Contains(p.NombreColumna) Then
+                valor = fila(p.NombreColumna, If(fila.RowState = DataRowState.Deleted, DataRowVersion.Original, DataRowVersion.Current))
+            ElseIf TypeOf valor Is String AndAlso CStr(valor) = String.Empty AndAlso Not {SqlDbType.VarChar, SqlDbType.NVarChar, SqlDbType.Char, SqlDbType.NChar, SqlDbType.Text, SqlDbType.NText}.Contains(p.TipoDato) Then
+                valor = DBNull.Value
+            End If
+            parametros.Add(p.NombreParametro, valor, p.TipoDato)
+        Next
+        Return parametros
+    End Function
+End Class
