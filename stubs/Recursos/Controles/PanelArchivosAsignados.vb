@@ -1,0 +1,50 @@
+Imports System.Reflection
+
+''' <summary>Small bar shown beside a list's row: its button opens the files screen of the
+''' owners (CadenaIdsPropietarios, of type IdTipoPropietario), from General.dll in the program's
+''' folder.</summary>
+Public Class PanelArchivosAsignados
+    Inherits UserControl
+
+    Private ReadOnly myBoton As New ToolStripButton("Ver archivos") With {.Name = "uxToolStripButtonVerArchivos"}
+
+    Public Sub New()
+        Dim barra As New ToolStrip With {.Dock = DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden}
+        barra.Items.Add(myBoton)
+        Controls.Add(barra)
+        Size = New Size(110, 27)
+        AddHandler myBoton.Click, AddressOf uxToolStripButtonVerArchivos_Click
+    End Sub
+
+    ''' <summary>Opens (or brings back) the files screen on the owners.</summary>
+    Public Sub uxToolStripButtonVerArchivos_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Try
+            If ArchivosForm Is Nothing OrElse ArchivosForm.IsDisposed Then
+                Dim general As Assembly = Assembly.LoadFrom(IO.Path.Combine(GLOBAL_Ruta, "General.dll"))
+                ArchivosForm = CType(general.CreateInstance("General.ArchivosForm"), Form)
+                Dim formulario As Object = ArchivosForm
+                formulario.IdTipoPropietario = IdTipoPropietario
+                formulario.CadenaIdsPropietario = CadenaIdsPropietarios
+                formulario.CadenaNombresPropietario = CadenaNombresPropietarios
+                formulario.CargarDatosAlIniciar = True
+                If GLOBAL_FormularioPrincipalInstancia IsNot Nothing AndAlso GLOBAL_FormularioPrincipalInstancia.IsMdiContainer Then ArchivosForm.MdiParent = GLOBAL_FormularioPrincipalInstancia
+            End If
+            ArchivosForm.Show()
+            ArchivosForm.BringToFront()
+            Visible = False
+        Catch ex As Exception
+            Comun.ControlErrores.Log(ex, FormularioBusqueda)
+        End Try
+    End Sub
+
+    Public Property ArchivosForm As Form
+    Public Property CadenaIdsPropietarios As String
+    Public Property CadenaNombresPropietarios As String
+    Public Property IdTipoPropietario As Integer
+    Public Property VerArbolConsulta As Boolean
+    Public Property ProcSelectArbolConsulta As String
+    Public Property Delegado As Object
+    Public Property ListaPropiedadesArchivosForm As Object
+    Public Property AltoGrids As Integer
+    Public Property FormularioBusqueda As Form
+End Class
