@@ -7,12 +7,15 @@ Partial Public Class FiltroBuscar
     Public Event AsignacionCompletada(ByVal sender As Object, ByVal e As AsignacionCompletadaEventArgs)
     ''' <summary>Raised before the records load, so that the screen can set ParametrosSelect.</summary>
     Public Event DatosNecesitados As EventHandler
+    ''' <summary>Raised when a record is picked whose id differs from the one before.</summary>
+    Public Event IdSeleccionadoCambiado As EventHandler
+    Private myIdAnterior As Object
     Private ReadOnly myBuscador As New Buscador
 
     Public Sub New()
         AñadeControl(myBuscador)
         AddHandler myBuscador.ClickBoton, AddressOf myBuscador_ClickBoton
-        AddHandler myBuscador.AsignacionCompletada, Sub(s, e) RaiseEvent AsignacionCompletada(Me, New AsignacionCompletadaEventArgs)
+        AddHandler myBuscador.AsignacionCompletada, Sub(s, e) Completada()
     End Sub
 
     ''' <summary>The button: the screen may link a list screen (ControlEnlazado) to pick from; with
@@ -39,7 +42,15 @@ Partial Public Class FiltroBuscar
     Private Sub Asigna(ByVal fila As DataRow)
         myBuscador.Valor = If(DataTable.Columns.Contains(MiembroValor), fila(MiembroValor), Nothing)
         TextBox.Text = If(DataTable.Columns.Contains(MiembroMostrar), Convert.ToString(fila(MiembroMostrar)), String.Empty)
+        Completada()
+    End Sub
+
+    Private Sub Completada()
         RaiseEvent AsignacionCompletada(Me, New AsignacionCompletadaEventArgs)
+        If Not Object.Equals(myIdAnterior, Valor) Then
+            myIdAnterior = Valor
+            RaiseEvent IdSeleccionadoCambiado(Me, EventArgs.Empty)
+        End If
     End Sub
 
     ''' <summary>Loads DataTable from ProcSelect with ParametrosSelect and, in NombreParametroFiltrado,
