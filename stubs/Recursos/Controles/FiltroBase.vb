@@ -81,14 +81,20 @@ Public Class FiltroBase
         Controls.Add(uxchkFiltro)
     End Sub
 
-    ''' <summary>Places the value control beside the check box; a change of value switches the filter on.</summary>
-    Protected Sub AñadeControl(ByVal control As Control)
+    ''' <summary>Places the value control beside the check box; a change of its text switches the
+    ''' filter on (off when emptied), unless the control says itself when its value is set.</summary>
+    Protected Sub AñadeControl(ByVal control As Control, Optional ByVal marcarAlCambiarTexto As Boolean = True)
         myControl = control
         control.Location = New Point(100, 0)
         control.Width = Math.Max(Width - 100, 60)
         control.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
         Controls.Add(control)
-        AddHandler control.TextChanged, Sub() If Not myCargando Then uxchkFiltro.Checked = control.Text <> String.Empty
+        If marcarAlCambiarTexto Then AddHandler control.TextChanged, Sub() MarcaSegunValor()
+    End Sub
+
+    ''' <summary>Switches the filter on when the value control shows a value, off when it shows none.</summary>
+    Protected Sub MarcaSegunValor()
+        If Not myCargando Then uxchkFiltro.Checked = myControl.Text <> String.Empty
     End Sub
 
     ''' <summary>Runs a load of the value control's items without touching the check box.</summary>

@@ -1,5 +1,6 @@
 ''' <summary>Combo box filter of a list screen: its items come from ProcSelect with
-''' ParametrosSelect, or Sí / No with CargarConSiNo.</summary>
+''' ParametrosSelect, from CustomTable, or Sí / No with CargarConSiNo (see ComboBoxI). Loading
+''' leaves the check box as it is; a value chosen by the user or set through Valor switches it.</summary>
 Public Class FiltroCombo
     Inherits FiltroBase
 
@@ -11,9 +12,11 @@ Public Class FiltroCombo
     Private ReadOnly myComboBox As New ComboBoxI
 
     Public Sub New()
-        AñadeControl(myComboBox)
+        AñadeControl(myComboBox, False)
         AddHandler myComboBox.SelectedValueChanged, Sub(s, e) RaiseEvent SelectedValueChanged(Me, e)
         AddHandler myComboBox.SelectedIndexChanged, Sub(s, e) RaiseEvent SelectedIndexChanged(Me, e)
+        AddHandler myComboBox.DatosNecesitados, Sub(s, e) RaiseEvent DatosNecesitados(Me, e)
+        AddHandler myComboBox.SelectionChangeCommitted, Sub() MarcaSegunValor()
     End Sub
 
     Public ReadOnly Property ComboBox As ComboBoxI
@@ -29,6 +32,7 @@ Public Class FiltroCombo
         Set(ByVal value As Object)
             If myComboBox.DataSource Is Nothing Then CargaDatos()
             myComboBox.Valor = value
+            MarcaSegunValor()
         End Set
     End Property
 
@@ -47,34 +51,19 @@ Public Class FiltroCombo
         CargaDatos()
     End Sub
 
-    ''' <summary>Loads the items (the value chosen stays when it is still there); a first empty item
-    ''' leaves the filter unset, unless SeleccionarSiempre picks the first one.</summary>
+    ''' <summary>Loads the items, keeping the value chosen when it is still there; with
+    ''' SeleccionarSiempre the empty first item goes (unless AnadirElementoSinAsignar) and the
+    ''' first record is chosen.</summary>
     Public Sub CargaDatos()
-        RaiseEvent DatosNecesitados(Me, EventArgs.Empty)
-        Dim tabla As DataTable
-        If CargarConSiNo Then
-            tabla = New DataTable
-            tabla.Columns.Add("Valor", GetType(Integer))
-            tabla.Columns.Add("Texto", GetType(String))
-            tabla.Rows.Add(1, "Sí")
-            tabla.Rows.Add(0, "No")
-            MiembroValor = "Valor" : MiembroMostrar = "Texto"
-        ElseIf Not String.IsNullOrEmpty(ProcSelect) Then
-            tabla = Comun.Datos.Select(ProcSelect, ParametrosSelect.Parametros.Clonar())
-            For Each columna As String In {MiembroValor, MiembroMostrar}
-                If Not String.IsNullOrEmpty(columna) AndAlso Not tabla.Columns.Contains(columna) Then tabla.Columns.Add(columna)
-            Next
-        Else
-            Return
-        End If
-        If Not SeleccionarSiempre OrElse AnadirElementoSinAsignar Then tabla.Rows.InsertAt(tabla.NewRow(), 0)
         Dim anterior As Object = If(myComboBox.DataSource Is Nothing, Nothing, myComboBox.SelectedValue)
         SinMarcar(Sub()
-                      myComboBox.DataSource = Nothing
-                      myComboBox.ValueMember = MiembroValor
-                      myComboBox.DisplayMember = MiembroMostrar
-                      myComboBox.DataSource = tabla
-                      myComboBox.SelectedIndex = If(SeleccionarSiempre AndAlso tabla.Rows.Count > 0, 0, -1)
+                      myComboBox.Cargar()
+                      Dim tabla As DataTable = TryCast(myComboBox.DataSource, DataTable)
+                      If tabla Is Nothing Then Return
+                      If SeleccionarSiempre Then
+                          If Not AnadirElementoSinAsignar AndAlso tabla.Rows.Count > 0 Then tabla.Rows.RemoveAt(0)
+                          If tabla.Rows.Count > 0 Then myComboBox.SelectedIndex = 0
+                      End If
                       If anterior IsNot Nothing AndAlso Not IsDBNull(anterior) Then myComboBox.Valor = anterior
                   End Sub)
     End Sub
@@ -115,6 +104,27 @@ Public Class FiltroCombo
         End Set
     End Property
 
+    Public Property UsarCustomTable As Boolean
+        Get
+            Return myComboBox.UsarCustomTable
+        End Get
+        Set(ByVal value As Boolean)
+            myComboBox.UsarCustomTable = value
+        End Set
+    End Property
+
+    Public ReadOnly Property CustomTable As ComboBoxI.CustomTableI
+        Get
+            Return myComboBox.CustomTable
+        End Get
+    End Property
+
+    Public ReadOnly Property ParametrosSelect As ColeccionParametros
+        Get
+            Return myComboBox.ParametrosSelect
+        End Get
+    End Property
+
     Public Property DropDownStyle As ComboBoxStyle
         Get
             Return myComboBox.DropDownStyle
@@ -124,7 +134,6 @@ Public Class FiltroCombo
         End Set
     End Property
 
-    Public ReadOnly Property ParametrosSelect As New ColeccionParametros
     Public Property ModoSeleccionLista As Comun.ControlUX.ModoSeleccionLista
     Public Property AutoCargarDatos As Boolean
     Public Property UsarComboEscribe As Boolean
