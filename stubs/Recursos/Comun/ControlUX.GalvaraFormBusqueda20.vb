@@ -7,30 +7,14 @@ Namespace Comun
         ''' search again when it is saved; Eliminar runs ProcDelete. In ModoSeleccion it picks a record
         ''' for another screen's finder.</summary>
         Public Class GalvaraFormBusqueda20
-            Inherits GalvaraForm
-            Implements IRegistroSeleccionable
+            Inherits GalvaraFormBusqueda
 
-            Public Event AsignacionCompletada As IRegistroSeleccionable.AsignacionCompletadaEventHandler Implements IRegistroSeleccionable.AsignacionCompletada
-
-            Public myDataTable As DataTable
             Public myModiForm As GalvaraFormModi20
-            Private myIdRegistroSeleccionado As Object
-            Private myNombreRegistroSeleccionado As String
-            Private WithEvents myGrid As DataGridView
             Private WithEvents myBotonBuscar As Button
 
-            Public Property NombreId As String
-            Public Property NombreIdRegistro As String
-            Public Property ProcSelect As String
-            Public Property ProcInsert As String
-            Public Property ProcUpdate As String
-            Public Property ProcDelete As String
-            Public Property GroupBoxFiltros As GroupBox
-            Public Property ToolStripContainer As ToolStripContainer
             Public Property ToolStripProgressBar As ToolStripProgressBar
             Public Property ToolStripStatusLabelFiltro As ToolStripStatusLabel
             Public Property ToolStripStatusLabelRegistros As ToolStripStatusLabel
-            Public Property GridModoSeleccion As DataGridView
             Public Property Alto As Integer
             Public Property Ancho As Integer
             Public Property AltoGrid As Integer
@@ -38,29 +22,8 @@ Namespace Comun
             Public Property DarFormatoAlGrid As Boolean = True
             Public Property ComprobarSeguridad As ComprobarSeguridadFormulario
             Public Property TipoAccesoDatos As TipoAccesoDatosFormulario
-            Public Property NombreMostrarModoSeleccion As String
-            Public Property NombreValorModoSeleccion As String
             Public Property AbrirFormulariosModificacionConDobleClick As Boolean = True
             Public Property EliminarRegistrosConTeclaDelete As Boolean = True
-            Public Property ModoSeleccion As Boolean Implements IRegistroSeleccionable.ModoSeleccion
-            Public Property InformacionArchivos As New InformacionModulo
-            Public Property InformacionAvisos As New InformacionModulo
-            Public Property InformacionInformes As New InformacionModulo
-            Public Property InformacionNotificaciones As New InformacionModulo
-            Public Property InformacionPunteos As New InformacionModulo
-            Public Property InformacionCriterios As New InformacionModulo
-            Public Property InformacionDetalles As New InformacionModulo
-            Public Property InformacionObservaciones As New InformacionModulo
-            Public Property InformacionCamposEspecificos As New InformacionModulo
-
-            Public Property GridPrincipal As DataGridView
-                Get
-                    Return myGrid
-                End Get
-                Set(ByVal value As DataGridView)
-                    myGrid = value
-                End Set
-            End Property
 
             Public Property BotonBuscar As Button
                 Get
@@ -71,24 +34,6 @@ Namespace Comun
                 End Set
             End Property
 
-            Public ReadOnly Property myDataGridView As DataGridView
-                Get
-                    Return myGrid
-                End Get
-            End Property
-
-            Public ReadOnly Property IdRegistroSeleccionado As Object Implements IRegistroSeleccionable.IdRegistroSeleccionado
-                Get
-                    Return myIdRegistroSeleccionado
-                End Get
-            End Property
-
-            Public ReadOnly Property NombreRegistroSeleccionado As String Implements IRegistroSeleccionable.NombreRegistroSeleccionado
-                Get
-                    Return myNombreRegistroSeleccionado
-                End Get
-            End Property
-
 #Region " Puntos de extensión de las pantallas "
             ''' <summary>Gives each tool bar button whose Tag is an EventHandler its click.</summary>
             Public Overridable Sub EstablecerManejadoresAcciones()
@@ -96,6 +41,11 @@ Namespace Comun
 
             Public Overridable Function CogeFormularioAccion(ByVal tipoAccion As TipoAccionEstandarFormulario) As GalvaraFormModi20
                 Return Nothing
+            End Function
+
+            ''' <summary>The edit screen of an action, as the screen's CogeFormularioAccion gives it.</summary>
+            Protected Overridable Function FormularioAccion(ByVal tipoAccion As TipoAccionEstandarFormulario) As GalvaraFormModi20
+                Return CogeFormularioAccion(tipoAccion)
             End Function
 
             Public Overridable Sub PreInicializacion()
@@ -198,11 +148,11 @@ Namespace Comun
                 Next
             End Sub
 
-            Public Overridable Sub ActualizaGrid(ByRef id As Integer)
+            Public Overrides Sub ActualizaGrid(ByRef id As Integer)
                 Busqueda(id)
             End Sub
 
-            Public Overridable Sub ActualizaContador()
+            Public Overrides Sub ActualizaContador()
                 If ToolStripStatusLabelRegistros IsNot Nothing Then ToolStripStatusLabelRegistros.Text = String.Format("Mostrando {0} registro(s)", If(GridPrincipal Is Nothing, 0, GridPrincipal.Rows.Count))
             End Sub
 
@@ -217,7 +167,7 @@ Namespace Comun
                 Try
                     Dim id As Integer = If(tipoAccion = TipoAccionEstandarFormulario.Nuevo, 0, IdActual())
                     If tipoAccion <> TipoAccionEstandarFormulario.Nuevo AndAlso id = 0 Then Return
-                    myModiForm = CogeFormularioAccion(tipoAccion)
+                    myModiForm = FormularioAccion(tipoAccion)
                     If myModiForm Is Nothing Then Return
                     myModiForm.Id = id
                     myModiForm.TipoApertura = If(id = 0, TipoAperturaFormularioModificacion.Alta, TipoAperturaFormularioModificacion.Modificacion)
@@ -276,26 +226,9 @@ Namespace Comun
                 Busqueda()
             End Sub
 
-            ''' <summary>A double click picks the record in ModoSeleccion, else opens it.</summary>
-            Private Sub myGrid_CellDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles myGrid.CellDoubleClick
-                If e.RowIndex < 0 Then Return
-                If ModoSeleccion Then
-                    SeleccionaRegistroActual()
-                ElseIf AbrirFormulariosModificacionConDobleClick Then
-                    Modificar(sender, e)
-                End If
-            End Sub
-
-            ''' <summary>Hands the current record to the finder that opened this screen.</summary>
-            Public Sub SeleccionaRegistroActual()
-                Dim fila As DataRow = CogeRegistroActual(GridPrincipal)
-                If fila Is Nothing Then Return
-                Dim columnaValor As String = If(String.IsNullOrEmpty(NombreValorModoSeleccion), NombreIdRegistro, NombreValorModoSeleccion)
-                Dim columnaNombre As String = If(String.IsNullOrEmpty(NombreMostrarModoSeleccion), "Nombre", NombreMostrarModoSeleccion)
-                myIdRegistroSeleccionado = If(fila.Table.Columns.Contains(columnaValor), fila(columnaValor), Nothing)
-                myNombreRegistroSeleccionado = If(fila.Table.Columns.Contains(columnaNombre), Convert.ToString(fila(columnaNombre)), String.Empty)
-                RaiseEvent AsignacionCompletada(Me, EventArgs.Empty)
-                If Modal Then DialogResult = DialogResult.OK Else Close()
+            ''' <summary>A double click opens the record.</summary>
+            Protected Overrides Sub AbreConDobleClick(ByVal sender As Object, ByVal e As EventArgs)
+                If AbrirFormulariosModificacionConDobleClick Then Modificar(sender, e)
             End Sub
         End Class
     End Module

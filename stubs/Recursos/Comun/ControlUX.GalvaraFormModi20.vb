@@ -7,23 +7,13 @@ Namespace Comun
         ''' NombreCampo names a column, and saves the controls' NombreParametro values through ProcInsert
         ''' or ProcUpdate.</summary>
         Public Class GalvaraFormModi20
-            Inherits GalvaraForm
+            Inherits GalvaraFormModi
 
-            Public Event FinGuardado As EventHandler
             Public Event LoadTerminado As EventHandler
 
             Public myPictureBoxOpciones As New PictureBox
             Public myDataTable As DataTable
             Private WithEvents myBotonGuardar As Button
-            Private WithEvents myBotonSalir As Button
-
-            Public Property Id As Integer
-            Public Property NombreId As String
-            Public Property NombreIdRegistro As String
-            Public Property ProcSelect As String
-            Public Property ProcInsert As String
-            Public Property ProcUpdate As String
-            Public Property ProcDelete As String
             Public Property InformacionInformes As New InformacionModulo
             Public Property UsarNuevaBarra As Boolean
             Public Property TipoApertura As TipoAperturaFormularioModificacion
@@ -33,7 +23,6 @@ Namespace Comun
             Public Property PreguntarAlGuardar As Boolean
             Public Property PreguntaGuardar As String
             Public Property ModoDuplicar As Boolean
-            Public Property ModoVer As Boolean
             Public Property IdPropietario As Integer
             Public Property IdTipoPropietario As Integer
             Public Property CerrarFormularioAlGuardar As Boolean = True
@@ -46,15 +35,6 @@ Namespace Comun
                 End Get
                 Set(ByVal value As Button)
                     myBotonGuardar = value
-                End Set
-            End Property
-
-            Public Property BotonSalir As Button
-                Get
-                    Return myBotonSalir
-                End Get
-                Set(ByVal value As Button)
-                    myBotonSalir = value
                 End Set
             End Property
 
@@ -161,10 +141,6 @@ Namespace Comun
                 GuardarDatosInterno()
             End Sub
 
-            Private Sub myBotonSalir_Click(ByVal sender As Object, ByVal e As EventArgs) Handles myBotonSalir.Click
-                Close()
-            End Sub
-
             ''' <summary>Validates, saves through ProcInsert or ProcUpdate, and raises FinGuardado.</summary>
             Public Overridable Sub GuardarDatosInterno()
                 Try
@@ -203,10 +179,6 @@ Namespace Comun
                 If valor Is Nothing OrElse (TypeOf valor Is String AndAlso CStr(valor) = String.Empty) Then Return DBNull.Value
                 Return valor
             End Function
-
-            Public Sub OnFinGuardado()
-                RaiseEvent FinGuardado(Me, EventArgs.Empty)
-            End Sub
         End Class
     End Module
 End Namespace

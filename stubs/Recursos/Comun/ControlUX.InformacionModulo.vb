@@ -59,8 +59,13 @@ Namespace Comun
         Public Interface IRegistroSeleccionable
             Delegate Sub AsignacionCompletadaEventHandler(ByVal sender As Object, ByVal e As EventArgs)
             Property ModoSeleccion As Boolean
-            ReadOnly Property IdRegistroSeleccionado As Object
+            ReadOnly Property IdRegistroSeleccionado As Integer
+            ''' <summary>The picked value as it is, for records whose key is not a number.</summary>
+            ReadOnly Property IdRegistroSeleccionadoObject As Object
             ReadOnly Property NombreRegistroSeleccionado As String
+            Property MdiParent As Form
+            Sub Show()
+            Function ShowDialog() As DialogResult
             Event AsignacionCompletada As AsignacionCompletadaEventHandler
         End Interface
     End Module
