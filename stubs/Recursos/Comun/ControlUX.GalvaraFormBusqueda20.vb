@@ -23,7 +23,46 @@ Namespace Comun
             Public Property ComprobarSeguridad As ComprobarSeguridadFormulario
             Public Property TipoAccesoDatos As TipoAccesoDatosFormulario
             Public Property AbrirFormulariosModificacionConDobleClick As Boolean = True
+            Public Property AbrirFormulariosModificacionComoModales As Boolean
+            Public Property RealizarEfectoAtenuacion As Boolean
+            Public Property ComprobarBloqueoRegistros As Boolean
+            Public Property CampoFechaBloqueo As String
+            Public Property CampoIdSociedadBloqueo As String
+            Public Property TipoPosicionInsercion As TipoPosicionInsercionRegistros
+            Public Property TamañoArchivosForm As Integer
+            Public Property IdTipoDocumento As Integer
+            Public Property UsoBloqueoDocumento As Boolean
+            Public iTipoActualizacionGrid As TipoActualizacionGrid
+            ''' <summary>True once Eliminar has deleted the record.</summary>
+            Public bResultadoEliminacion As Boolean
+            Public myDataTableGeneradorEnvios As DataTable
+            Public myImpresionInformes2Form As Form
             Public Property EliminarRegistrosConTeclaDelete As Boolean = True
+
+            Public ReadOnly Property iTipoAccesoDatos As TipoAccesoDatosFormulario
+                Get
+                    Return TipoAccesoDatos
+                End Get
+            End Property
+
+            Public ReadOnly Property myGroupBoxFiltros As GroupBox
+                Get
+                    Return GroupBoxFiltros
+                End Get
+            End Property
+
+            Public ReadOnly Property myToolStripContainer As ToolStripContainer
+                Get
+                    Return ToolStripContainer
+                End Get
+            End Property
+
+            ''' <summary>True when the screen is shown inside another control rather than as a window.</summary>
+            Public ReadOnly Property AcopladoAControl As Boolean
+                Get
+                    Return Not TopLevel AndAlso Parent IsNot Nothing AndAlso Not TypeOf Parent Is MdiClient
+                End Get
+            End Property
 
             Public Property BotonBuscar As Button
                 Get
@@ -64,6 +103,18 @@ Namespace Comun
             Public Overridable Sub DespuesCargarDatos()
             End Sub
 
+            ''' <summary>After a search run on the screen's own thread (a direct access) has ended.</summary>
+            Public Overridable Sub DespuesCargarDatosAccesoDirecto()
+                DespuesCargarDatos()
+            End Sub
+
+            ''' <summary>The data of the reports: the rows the screen shows.</summary>
+            Public Overridable Function CargarDataSetInformes() As DataSet
+                Dim datosInformes As New DataSet
+                If myDataTable IsNot Nothing Then datosInformes.Tables.Add(myDataTable.Copy())
+                Return datosInformes
+            End Function
+
             Public Overridable Function ComprobacionEliminar() As Boolean
                 Return True
             End Function
@@ -81,6 +132,7 @@ Namespace Comun
                         If TypeOf filtro Is FiltroCombo Then CType(filtro, FiltroCombo).Cargar()
                     Next
                     EstablecerManejadoresAcciones()
+                    AñadeBotonesModulos()
                     For Each barra As ToolStrip In Barras(Me)
                         For Each boton As ToolStripItem In barra.Items
                             If TypeOf boton.Tag Is EventHandler Then AddHandler boton.Click, Sub(s, a) CType(CType(s, ToolStripItem).Tag, EventHandler).Invoke(s, a)
@@ -112,6 +164,83 @@ Namespace Comun
                     Next
                 Next
             End Function
+
+            ''' <summary>The files and reports buttons of the modules the screen has active.</summary>
+            Private Sub AñadeBotonesModulos()
+                Dim barra As ToolStrip = Barras(Me).FirstOrDefault(Function(b) Not TypeOf b Is MenuStrip AndAlso Not TypeOf b Is StatusStrip)
+                If barra Is Nothing Then Return
+                If InformacionArchivos.ModuloArchivosActivo Then
+                    barra.Items.Add(New ToolStripButton("Archivos", Nothing, Sub(s, a)
+                                                                              Dim accion As [Delegate] = TryCast(InformacionArchivos.Delegado, [Delegate])
+                                                                              If accion IsNot Nothing Then accion.DynamicInvoke(s, a) Else myBotonPanelArchivos_Click(s, a)
+                                                                          End Sub) With {.Name = "uxToolStripButtonArchivos"})
+                End If
+                If InformacionInformes.ModuloInformesActivo Then
+                    barra.Items.Add(New ToolStripButton("Informes", Nothing, AddressOf myBotonInformes_Click) With {.Name = "uxToolStripButtonInformes"})
+                End If
+            End Sub
+
+            ''' <summary>A screen of General.dll, made by its name (the framework loads it at run time).</summary>
+            Private Shared Function FormularioDeGeneral(ByVal nombre As String) As Object
+                Dim general As Reflection.Assembly = AppDomain.CurrentDomain.GetAssemblies().FirstOrDefault(Function(a) a.GetName().Name = "General")
+                If general Is Nothing Then general = Reflection.Assembly.LoadFrom(IO.Path.Combine(GLOBAL_Ruta, "General.dll"))
+                Return Activator.CreateInstance(general.GetType("General." & nombre, True))
+            End Function
+
+            ''' <summary>Opens the files of the current record (or of the owners the screen has put in
+            ''' InformacionArchivos.ListaPropiedadesArchivoForm).</summary>
+            Public Overridable Sub myBotonPanelArchivos_Click(ByVal sender As Object, ByVal e As EventArgs)
+                Try
+                    Dim lista As IEnumerable = TryCast(InformacionArchivos.ListaPropiedadesArchivoForm, IEnumerable)
+                    Dim propiedades As Object = If(lista Is Nothing, Nothing, lista.Cast(Of Object)().FirstOrDefault())
+                    Dim fila As DataRow = CogeRegistroActual(GridPrincipal)
+                    If propiedades Is Nothing AndAlso fila Is Nothing Then
+                        If Not GLOBAL_SinMensajes Then MessageBox.Show("Seleccione un registro.", Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        Return
+                    End If
+                    Dim archivos As Object = FormularioDeGeneral("ArchivosForm")
+                    If propiedades IsNot Nothing Then
+                        archivos.IdTipoPropietario = propiedades.IdTipoPropietario
+                        archivos.CadenaIdsPropietario = propiedades.CadenaIdsPropietario
+                        archivos.CadenaNombresPropietario = propiedades.CadenaNombresPropietario
+                    Else
+                        Dim columnaId As String = If(String.IsNullOrEmpty(InformacionArchivos.NombreValorModuloArchivos), NombreIdRegistro, InformacionArchivos.NombreValorModuloArchivos)
+                        Dim columnaNombre As String = InformacionArchivos.NombreMostrarModuloArchivos
+                        archivos.IdTipoPropietario = InformacionArchivos.IdTipoPropietario
+                        archivos.IdPropietario = CInt(fila(columnaId))
+                        archivos.NombrePropietario = If(Not String.IsNullOrEmpty(columnaNombre) AndAlso fila.Table.Columns.Contains(columnaNombre), Convert.ToString(fila(columnaNombre)), String.Empty)
+                    End If
+                    archivos.IdCampoEspecificoTipoPropietarioArchivosTipos = InformacionArchivos.IdCampoEspecificoTipoPropietarioArchivosTipos
+                    archivos.CargarDatosAlIniciar = True
+                    archivos.MdiParent = GLOBAL_FormularioPrincipalInstancia
+                    archivos.Show()
+                Catch ex As Exception
+                    ControlErrores.Log(ex, Me)
+                End Try
+            End Sub
+
+            ''' <summary>Opens the reports screen on the rows the screen shows.</summary>
+            Public Overridable Sub myBotonInformes_Click(ByVal sender As Object, ByVal e As EventArgs)
+                Try
+                    Dim impresion As Object = FormularioDeGeneral("ImpresionInformes")
+                    impresion.IdOrigenImpresion = InformacionInformes.IdOrigenImpresion
+                    impresion.DataTableElementosOrigen = myDataTable
+                    impresion.CampoValorId = NombreIdRegistro
+                    impresion.ConcatenarCampoValorId = InformacionInformes.ConcatenarCampoValorId
+                    If InformacionInformes.FiltroComboSociedad IsNot Nothing Then impresion.IdSociedad = InformacionInformes.FiltroComboSociedad.Valor
+                    impresion.IdTipoPropietario = InformacionArchivos.IdTipoPropietario
+                    impresion.CampoValorEmail = InformacionInformes.CampoEmail
+                    impresion.CampoIdentificador = InformacionInformes.CampoIdentificador
+                    Dim informes As Object = FormularioDeGeneral("InformesImpresion2Form")
+                    informes.MostrarOpcionesInformesPersonalizados = InformacionInformes.MostrarOpcionesInformesPersonalizados
+                    informes.DataGridView = GridPrincipal
+                    informes.ImpresionInformes = impresion
+                    informes.MdiParent = GLOBAL_FormularioPrincipalInstancia
+                    informes.Show()
+                Catch ex As Exception
+                    ControlErrores.Log(ex, Me)
+                End Try
+            End Sub
 
             ''' <summary>Searches with the checked filters and shows the rows.</summary>
             Public Overridable Sub Busqueda()
@@ -172,8 +301,16 @@ Namespace Comun
                     myModiForm.Id = id
                     myModiForm.TipoApertura = If(id = 0, TipoAperturaFormularioModificacion.Alta, TipoAperturaFormularioModificacion.Modificacion)
                     myModiForm.ModoVer = tipoAccion = TipoAccionEstandarFormulario.Ver
-                    AddHandler myModiForm.FinGuardado, Sub(s, a) Busqueda(CType(s, GalvaraFormModi20).Id)
-                    If MdiParent IsNot Nothing AndAlso Not Modal Then
+                    If tipoAccion = TipoAccionEstandarFormulario.Nuevo Then
+                        AddHandler myModiForm.FinGuardado, AddressOf ModiForm_FinGuardado_Nuevo
+                    Else
+                        AddHandler myModiForm.FinGuardado, AddressOf ModiForm_FinGuardado_Modi
+                        ColeccionIds.Add(id)
+                    End If
+                    AddHandler myModiForm.FormClosed, AddressOf ModiForm_FormClosed
+                    If AbrirFormulariosModificacionComoModales AndAlso Not GLOBAL_SinMensajes Then
+                        myModiForm.ShowDialog(Me)
+                    ElseIf MdiParent IsNot Nothing AndAlso Not Modal Then
                         myModiForm.MdiParent = MdiParent
                         myModiForm.Show()
                     Else
@@ -199,10 +336,12 @@ Namespace Comun
             ''' <summary>Deletes the current record once ComprobacionEliminar and the user agree.</summary>
             Public Overridable Sub Eliminar(ByVal sender As Object, ByVal e As EventArgs)
                 Try
+                    bResultadoEliminacion = False
                     Dim id As Integer = IdActual()
                     If id = 0 OrElse Not ComprobacionEliminar() Then Return
                     If Not GLOBAL_SinMensajes AndAlso MessageBox.Show("¿Desea eliminar el registro seleccionado?", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Return
                     If Not String.IsNullOrEmpty(ProcDelete) Then Datos.Execute(ProcDelete, NombreId, id)
+                    bResultadoEliminacion = True
                     EliminarPersonalizado(id)
                     Busqueda()
                 Catch ex As Exception

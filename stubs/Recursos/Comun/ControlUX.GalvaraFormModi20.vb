@@ -14,6 +14,11 @@ Namespace Comun
             Public myPictureBoxOpciones As New PictureBox
             Public myDataTable As DataTable
             Private WithEvents myBotonGuardar As Button
+            ''' <summary>The values of the controls as loaded, to tell whether the user changed any.</summary>
+            Private myValoresCargados As New Dictionary(Of LabelBase, Object)
+            ''' <summary>The result of the last ValidarDatos.</summary>
+            Public bResultadoValidacion As Boolean
+
             Public Property InformacionInformes As New InformacionModulo
             Public Property UsarNuevaBarra As Boolean
             Public Property TipoApertura As TipoAperturaFormularioModificacion
@@ -28,6 +33,31 @@ Namespace Comun
             Public Property CerrarFormularioAlGuardar As Boolean = True
             Public Property ActivarSeguimientoDeCambios As Boolean
             Public Property ErrorProvider As ErrorProvider
+            Public Property ErrorProviderSugerencias As ErrorProvider
+            Public Property CIF_Propietario As String
+            Public Property BorrarDatosDespuesDeGuardar As Boolean
+            Public Property SeguimientoCambiosGrids As Boolean
+            Public Property OcultarOpciones As Boolean
+            Public Property MostrarImportarDatos As Boolean
+            Public Property ComprobarBloqueoRegistros As Boolean
+            Public Property LabelComboIdSociedadBloqueo As LabelCombo
+            Public Property LabelDateFechaBloqueo As LabelBase
+
+            Public Property iTipoAperturaFormularioModificacion As TipoAperturaFormularioModificacion
+                Get
+                    Return TipoApertura
+                End Get
+                Set(ByVal value As TipoAperturaFormularioModificacion)
+                    TipoApertura = value
+                End Set
+            End Property
+
+            ''' <summary>True when the user has changed a control since the record was loaded.</summary>
+            Public ReadOnly Property bModificacionDetectada As Boolean
+                Get
+                    Return myValoresCargados.Any(Function(v) Not Equals(ValorDe(v.Key), v.Value))
+                End Get
+            End Property
 
             Public Property BotonGuardar As Button
                 Get
@@ -103,6 +133,7 @@ Namespace Comun
                         If BotonGuardar IsNot Nothing Then BotonGuardar.Enabled = False
                     End If
                     PostInicializacion()
+                    GuardaValoresCargados()
                     RaiseEvent LoadTerminado(Me, EventArgs.Empty)
                 Catch ex As Exception
                     ControlErrores.Log(ex, Me)
@@ -144,7 +175,8 @@ Namespace Comun
             ''' <summary>Validates, saves through ProcInsert or ProcUpdate, and raises FinGuardado.</summary>
             Public Overridable Sub GuardarDatosInterno()
                 Try
-                    If Not ValidarDatos() Then Return
+                    bResultadoValidacion = ValidarDatos()
+                    If Not bResultadoValidacion Then Return
                     If PreguntarAlGuardar AndAlso Not GLOBAL_SinMensajes AndAlso
                        MessageBox.Show(If(PreguntaGuardar, "¿Desea guardar los cambios?"), Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Return
                     Dim enlaces As New GestorEnlaces
@@ -166,11 +198,35 @@ Namespace Comun
                         Datos.Execute(ProcUpdate, parametros)
                     End If
                     GuardarOtrosDatos()
-                    OnFinGuardado()
-                    If CerrarFormularioAlGuardar Then Close()
+                    FinalizarGuardado()
+                    If CerrarFormularioAlGuardar Then
+                        Close()
+                    ElseIf BorrarDatosDespuesDeGuardar Then
+                        BorrarDatos()
+                    Else
+                        GuardaValoresCargados()
+                    End If
                 Catch ex As Exception
                     ControlErrores.Log(ex, Me)
                 End Try
+            End Sub
+
+            ''' <summary>A record is saved: the screens waiting on this one are told.</summary>
+            Public Sub FinalizarGuardado()
+                OnFinGuardado()
+            End Sub
+
+            ''' <summary>Empties the controls for a new record.</summary>
+            Public Overridable Sub BorrarDatos()
+                Id = 0
+                For Each control As LabelBase In ControlesEnlazados(Me)
+                    PonerValor(Nothing, control)
+                Next
+                GuardaValoresCargados()
+            End Sub
+
+            Private Sub GuardaValoresCargados()
+                myValoresCargados = ControlesEnlazados(Me).ToDictionary(Function(c) c, Function(c) ValorDe(c))
             End Sub
 
             ''' <summary>The value of a control to send: empty text or no choice is NULL.</summary>
