@@ -133,6 +133,7 @@ Namespace Comun
                     Next
                     EstablecerManejadoresAcciones()
                     AñadeBotonesModulos()
+                    If GridPrincipal IsNot Nothing Then AddHandler GridPrincipal.KeyDown, AddressOf Grid_KeyDown
                     For Each barra As ToolStrip In Barras(Me)
                         For Each boton As ToolStripItem In barra.Items
                             If TypeOf boton.Tag Is EventHandler Then AddHandler boton.Click, Sub(s, a) CType(CType(s, ToolStripItem).Tag, EventHandler).Invoke(s, a)
@@ -256,7 +257,7 @@ Namespace Comun
                     CogeInformacionFiltros(parametros, cadenaFiltrado)
                     Dim cargados As Object = CargarDatos(Nothing)
                     myDataTable = If(TryCast(cargados, DataTable), If(String.IsNullOrEmpty(ProcSelect), New DataTable, Datos.Select(ProcSelect, parametros)))
-                    If GridPrincipal IsNot Nothing Then CargaGrid(myDataTable, GridPrincipal)
+                    If GridPrincipal IsNot Nothing Then CargaGrid(myDataTable, GridPrincipal, DarFormatoAlGrid)
                     If ToolStripStatusLabelFiltro IsNot Nothing Then ToolStripStatusLabelFiltro.Text = If(cadenaFiltrado = String.Empty, "Sin filtro", cadenaFiltrado)
                     ActualizaContador()
                     DespuesCargarDatos()
@@ -363,6 +364,14 @@ Namespace Comun
 
             Private Sub myBotonBuscar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles myBotonBuscar.Click
                 Busqueda()
+            End Sub
+
+            ''' <summary>The Delete key deletes the current record, when the screen allows it.</summary>
+            Private Sub Grid_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+                If e.KeyCode = Keys.Delete AndAlso EliminarRegistrosConTeclaDelete AndAlso Not ModoSeleccion Then
+                    e.Handled = True
+                    Eliminar(sender, e)
+                End If
             End Sub
 
             ''' <summary>A double click opens the record.</summary>
