@@ -1,11 +1,22 @@
-''' <summary>Combo box filter of a list screen.</summary>
+''' <summary>Combo box filter of a list screen: its items come from ProcSelect with
+''' ParametrosSelect, from CustomTable, or Sí / No with CargarConSiNo (see ComboBoxI). Loading
+''' leaves the check box as it is; a value chosen by the user or set through Valor switches it.</summary>
 Public Class FiltroCombo
     Inherits FiltroBase
+
+    Public Event SelectedValueChanged As EventHandler
+    Public Event SelectedIndexChanged As EventHandler
+    ''' <summary>Raised before the items load, so that the screen can set ParametrosSelect.</summary>
+    Public Event DatosNecesitados As EventHandler
 
     Private ReadOnly myComboBox As New ComboBoxI
 
     Public Sub New()
-        AñadeControl(myComboBox)
+        AñadeControl(myComboBox, False)
+        AddHandler myComboBox.SelectedValueChanged, Sub(s, e) RaiseEvent SelectedValueChanged(Me, e)
+        AddHandler myComboBox.SelectedIndexChanged, Sub(s, e) RaiseEvent SelectedIndexChanged(Me, e)
+        AddHandler myComboBox.DatosNecesitados, Sub(s, e) RaiseEvent DatosNecesitados(Me, e)
+        AddHandler myComboBox.SelectionChangeCommitted, Sub() MarcaSegunValor()
     End Sub
 
     Public ReadOnly Property ComboBox As ComboBoxI
@@ -19,12 +30,42 @@ Public Class FiltroCombo
             Return myComboBox.Valor
         End Get
         Set(ByVal value As Object)
+            If myComboBox.DataSource Is Nothing Then CargaDatos()
             myComboBox.Valor = value
+            MarcaSegunValor()
         End Set
     End Property
 
+    ''' <summary>The value as a whole number; 0 when none is chosen.</summary>
+    Public ReadOnly Property ValorNullableOfInteger As Integer
+        Get
+            Return If(Comun.Datos.IsNullOrNothingOrEmpty(Valor), 0, CInt(Valor))
+        End Get
+    End Property
+
     Public Sub Cargar()
-        myComboBox.Cargar()
+        CargaDatos()
+    End Sub
+
+    Public Sub CargaDatosAhora()
+        CargaDatos()
+    End Sub
+
+    ''' <summary>Loads the items, keeping the value chosen when it is still there; with
+    ''' SeleccionarSiempre the empty first item goes (unless AnadirElementoSinAsignar) and the
+    ''' first record is chosen.</summary>
+    Public Sub CargaDatos()
+        Dim anterior As Object = If(myComboBox.DataSource Is Nothing, Nothing, myComboBox.SelectedValue)
+        SinMarcar(Sub()
+                      myComboBox.Cargar()
+                      Dim tabla As DataTable = TryCast(myComboBox.DataSource, DataTable)
+                      If tabla Is Nothing Then Return
+                      If SeleccionarSiempre Then
+                          If Not AnadirElementoSinAsignar AndAlso tabla.Rows.Count > 0 Then tabla.Rows.RemoveAt(0)
+                          If tabla.Rows.Count > 0 Then myComboBox.SelectedIndex = 0
+                      End If
+                      If anterior IsNot Nothing AndAlso Not IsDBNull(anterior) Then myComboBox.Valor = anterior
+                  End Sub)
     End Sub
 
     Public Property ProcSelect As String
@@ -63,6 +104,27 @@ Public Class FiltroCombo
         End Set
     End Property
 
+    Public Property UsarCustomTable As Boolean
+        Get
+            Return myComboBox.UsarCustomTable
+        End Get
+        Set(ByVal value As Boolean)
+            myComboBox.UsarCustomTable = value
+        End Set
+    End Property
+
+    Public ReadOnly Property CustomTable As ComboBoxI.CustomTableI
+        Get
+            Return myComboBox.CustomTable
+        End Get
+    End Property
+
+    Public ReadOnly Property ParametrosSelect As ColeccionParametros
+        Get
+            Return myComboBox.ParametrosSelect
+        End Get
+    End Property
+
     Public Property DropDownStyle As ComboBoxStyle
         Get
             Return myComboBox.DropDownStyle
@@ -73,4 +135,8 @@ Public Class FiltroCombo
     End Property
 
     Public Property ModoSeleccionLista As Comun.ControlUX.ModoSeleccionLista
+    Public Property AutoCargarDatos As Boolean
+    Public Property UsarComboEscribe As Boolean
+    Public Property SeleccionarSiempre As Boolean
+    Public Property AnadirElementoSinAsignar As Boolean
 End Class
