@@ -13,6 +13,21 @@ Public Module Declaraciones
     Public GLOBAL_IdAplicacionDistribucion As Integer
     Public GLOBAL_IdTipoPropietarioAvisos As Integer
     Public GLOBAL_TiempoDiseno As Boolean
+    Public GLOBAL_IdTipoPropietarioRegistroAvisos As Integer
+    Public GLOBAL_GeneradorEnviosActivo As Boolean
+    Public GLOBAL_VentanaControlErroresPersonalizada As Boolean
+    Public GLOBAL_OdbcTemporalAplicacion As String = String.Empty
+    ' Where and how the files module keeps documents.
+    Public GLOBAL_ArchivosTipoAlmacenamientoActual As ModuloArchivos.TipoModoGuardado = ModuloArchivos.TipoModoGuardado.BaseDatos
+    Public GLOBAL_ArchivosDireccionDestino As String = String.Empty
+    Public GLOBAL_ArchivosServidorFtp As String = String.Empty
+    Public GLOBAL_ArchivosUsuarioFtp As String = String.Empty
+    Public GLOBAL_ArchivosContrasenaFtp As String = String.Empty
+    Public GLOBAL_ArchivosDireccionWeb As String = String.Empty
+    Public GLOBAL_ArchivosPaginaWebSubir As String = String.Empty
+    Public GLOBAL_ArchivosConfiguracionExtensiones As DataTable
+    Public GLOBAL_UsoBloqueoDocumentos As Boolean
+    Public GLOBAL_UsoActividadDocumentos As Boolean
     ''' <summary>True while tests run: errors are logged but no modal box waits for the user.</summary>
     Public GLOBAL_SinMensajes As Boolean
 End Module

@@ -15,11 +15,31 @@ Namespace Comun
                 End Get
             End Property
 
-            Public ReadOnly Property BaseDatos As String
+            Public Property BaseDatos As String
                 Get
                     Return If(CadenaConexion = String.Empty, String.Empty, New SqlConnectionStringBuilder(CadenaConexion).InitialCatalog)
                 End Get
+                Set(ByVal value As String)
+                    Dim cadena As New SqlConnectionStringBuilder(CadenaConexion)
+                    cadena.InitialCatalog = value
+                    CadenaConexion = cadena.ConnectionString
+                End Set
             End Property
+
+            Public Property Usuario As String = String.Empty
+            Public Property Contrasena As String = String.Empty
+
+            ''' <summary>Points the connection at a server, with the user and password when given.</summary>
+            Public Sub Configurar(ByVal servidor As String)
+                Dim cadena As New SqlConnectionStringBuilder(CadenaConexion)
+                cadena.DataSource = servidor
+                cadena.IntegratedSecurity = String.IsNullOrEmpty(Usuario)
+                If Not cadena.IntegratedSecurity Then
+                    cadena.UserID = Usuario
+                    cadena.Password = Contrasena
+                End If
+                CadenaConexion = cadena.ConnectionString
+            End Sub
 
             ''' <summary>A new, open connection to SQL Server.</summary>
             Public Function CogeConexion() As SqlConnection

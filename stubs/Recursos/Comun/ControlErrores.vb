@@ -14,6 +14,8 @@ Namespace Comun
         End Sub
 
         Public Sub LogModulo(ByVal ex As Exception, Optional ByVal origen As Object = Nothing, Optional ByVal mostrar As Boolean = True, Optional ByVal contexto As String = "")
+            ' LogModulo(ex, False): the second argument is then whether to tell the user.
+            If TypeOf origen Is Boolean Then mostrar = CBool(origen) : origen = Nothing
             Log(ex, origen, mostrar, contexto)
         End Sub
     End Module

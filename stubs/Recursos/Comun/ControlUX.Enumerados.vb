@@ -35,13 +35,14 @@ Namespace Comun
             ListadoPrincipal
         End Enum
 
+        ' Which colour of a row is painted: its text, or its background (CType(1, TipoColor) is the background).
         Public Enum TipoColor
-            Alternar
-            [Default]
-            Fondo
-            FondoGrid
-            TextoFondo
             TextoLetra
+            [Default] = TextoLetra
+            Fondo
+            FondoGrid = Fondo
+            TextoFondo = Fondo
+            Alternar
         End Enum
 
         Public Enum CadenaArgs
@@ -99,15 +100,24 @@ Namespace Comun
         End Enum
 
         Public Enum ExpansionFilas
-            Agrupar
-            Colapsar
             Expandir
-            Grupo_Contraido
-            Grupo_Expandido
+            Grupo_Expandido = Expandir
+            Agrupar
+            Colapsar = Agrupar
+            Grupo_Contraido = Agrupar
         End Enum
 
+        ' Which rows of a grid a list is made of: the selected ones, or all.
         Public Enum FormaSeleccion
+            Seleccionados
             Todos
+        End Enum
+
+        Public Enum VersionFormulario
+            None
+            Normal
+            SDI_LISTADO
+            V2
         End Enum
 
         Public Enum MetodoFormato
@@ -203,11 +213,12 @@ Namespace Comun
             todaslasfilas
         End Enum
 
+        ' A failed check has three names; a value that only fails the suggested pattern is a suggestion.
         Public Enum ResultadoValidacionGrid
-            Incorrecto
-            Invalido
             OK
             ValidacionReal
+            Incorrecto = ValidacionReal
+            Invalido = ValidacionReal
             ValidacionSugerencia
         End Enum
 

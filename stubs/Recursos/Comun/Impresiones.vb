@@ -1,0 +1,53 @@
+Namespace Comun
+    ''' <summary>Reports and PDF files.</summary>
+    Partial Public Module Impresiones
+
+        ''' <summary>Exports a report file to PDF through the report engine (a host reached by its
+        ''' automation name) and returns the PDF's path, or an empty string when it fails.</summary>
+        Public Function ExportarReportAPDF(ByVal rutaInforme As String, ByVal filtro As String, Optional ByVal parametros As IDictionary = Nothing, Optional ByVal origenDatos As DataSet = Nothing, Optional ByVal usuario As String = "", Optional ByVal contrasena As String = "") As String
+            Try
+                Dim destino As String = IO.Path.Combine(WindowsAPI.CogerCarpetaTemporalGalvara(), IO.Path.GetFileNameWithoutExtension(WindowsAPI.RutaLocal(rutaInforme)) & Datos.GenerarTimeStamp() & ".pdf")
+                Dim motor As Object = CreateObject("CrystalRuntime.Application")
+                Dim informe As Object = motor.OpenReport(rutaInforme)
+                If Not String.IsNullOrEmpty(filtro) Then informe.RecordSelectionFormula = filtro
+                If origenDatos IsNot Nothing Then informe.Database.SetDataSource(origenDatos)
+                If parametros IsNot Nothing Then
+                    For Each clave As Object In parametros.Keys
+                        informe.ParameterFields.GetItemByName(CStr(clave)).AddCurrentValue(parametros(clave))
+                    Next
+                End If
+                informe.ExportOptions.DestinationType = 1
+                informe.ExportOptions.FormatType = 31
+                informe.ExportOptions.DiskFileName = destino
+                informe.Export(False)
+                Return destino
+            Catch ex As Exception
+                ControlErrores.LogModulo(ex, Nothing, False, "[ExportarReportAPDF]")
+                Return String.Empty
+            End Try
+        End Function
+
+        ''' <summary>Joins the PDF files, in order, into one (at rutaDestino, or a temporary file) through
+        ''' the served iTextSharp library, and opens it when asked. Returns its path.</summary>
+        Public Function CombinarArchivosPdf(ByVal archivos As IEnumerable, ByVal abrir As Boolean, ByVal rutaDestino As String, ByVal formulario As Object) As String
+            If String.IsNullOrEmpty(rutaDestino) Then rutaDestino = IO.Path.Combine(WindowsAPI.CogerCarpetaTemporalGalvara(), Datos.GenerarTimeStamp() & ".pdf")
+            rutaDestino = WindowsAPI.RutaLocal(rutaDestino)
+            Dim itext As Reflection.Assembly = Reflection.Assembly.Load("iTextSharp.LGPLv2.Core")
+            Using salida As New IO.FileStream(rutaDestino, IO.FileMode.Create)
+                Dim documento As Object = Activator.CreateInstance(itext.GetType("iTextSharp.text.Document", True))
+                Dim copia As Object = Activator.CreateInstance(itext.GetType("iTextSharp.text.pdf.PdfCopy", True), documento, salida)
+                documento.Open()
+                For Each archivo As Object In archivos
+                    Dim lector As Object = Activator.CreateInstance(itext.GetType("iTextSharp.text.pdf.PdfReader", True), WindowsAPI.RutaLocal(CStr(archivo)))
+                    For pagina As Integer = 1 To CInt(lector.NumberOfPages)
+                        copia.AddPage(copia.GetImportedPage(lector, pagina))
+                    Next
+                    lector.Close()
+                Next
+                documento.Close()
+            End Using
+            If abrir Then Process.Start(New ProcessStartInfo(rutaDestino) With {.UseShellExecute = True})
+            Return rutaDestino
+        End Function
+    End Module
+End Namespace
