@@ -15,6 +15,10 @@ Namespace Comun
                 CType(control, CheckBox).Checked = valor IsNot Nothing AndAlso Convert.ToBoolean(valor)
             ElseIf TypeOf control Is DateTimePicker Then
                 If valor IsNot Nothing Then CType(control, DateTimePicker).Value = CDate(valor)
+            ElseIf TypeOf control Is ListControl AndAlso CType(control, ListControl).ValueMember <> String.Empty Then
+                If valor Is Nothing Then CType(control, ListControl).SelectedIndex = -1 Else CType(control, ListControl).SelectedValue = valor
+            ElseIf TypeOf control Is NumericUpDown Then
+                If valor IsNot Nothing Then CType(control, NumericUpDown).Value = Convert.ToDecimal(valor)
             ElseIf TypeOf control Is Control Then
                 CType(control, Control).Text = If(valor Is Nothing, String.Empty, Convert.ToString(valor))
             End If
@@ -24,6 +28,20 @@ Namespace Comun
         Public Sub PonerValor(ByVal valor As Object, ByVal texto As Object, ByVal control As Object)
             PonerValor(valor, control)
             If TypeOf control Is LabelBuscar OrElse TypeOf control Is FiltroBuscar Then control.TextBox.Text = If(IsDBNull(texto) OrElse texto Is Nothing, String.Empty, Convert.ToString(texto))
+        End Sub
+
+        ''' <summary>Puts a value into a list control, selecting the item of that value.</summary>
+        Public Sub PonerValor(ByVal valor As Object, ByVal control As Object, ByVal modo As ModoSeleccionLista)
+            PonerValor(valor, control)
+        End Sub
+
+        ''' <summary>Selects the items of a list whose values are in the separated list given.</summary>
+        Public Sub PonerValor(ByVal valores As Object, ByVal lista As ListBox, ByVal separador As String)
+            Dim seleccion As List(Of String) = Datos.CogeTextoSinNulos(valores).Split({separador}, StringSplitOptions.RemoveEmptyEntries).Select(Function(v) v.Trim()).ToList()
+            lista.ClearSelected()
+            For i As Integer = 0 To lista.Items.Count - 1
+                If seleccion.Contains(Convert.ToString(ValorElemento(lista, lista.Items(i)))) Then lista.SetSelected(i, True)
+            Next
         End Sub
 
         ''' <summary>The data row of the grid's current row, or Nothing.</summary>
