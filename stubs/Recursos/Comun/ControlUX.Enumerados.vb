@@ -94,10 +94,11 @@ Namespace Comun
             Sf
         End Enum
 
-        Public Enum EstiloPersonalizadoAplicacion
-            ColorFondoButton
-            ColorFondoTopToolStripPanel
-        End Enum
+        ''' <summary>The colours of the application's style.</summary>
+        Public Class EstiloPersonalizadoAplicacion
+            Public Shared Property ColorFondoButton As Color = SystemColors.Control
+            Public Shared Property ColorFondoTopToolStripPanel As Color = SystemColors.Control
+        End Class
 
         Public Enum ExpansionFilas
             Expandir
@@ -111,6 +112,11 @@ Namespace Comun
         Public Enum FormaSeleccion
             Seleccionados
             Todos
+        End Enum
+
+        ' The side of a list screen where its files panel is docked.
+        Public Enum AnclarArchivosForm
+            Left
         End Enum
 
         Public Enum VersionFormulario

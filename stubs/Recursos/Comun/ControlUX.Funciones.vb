@@ -33,6 +33,12 @@ Namespace Comun
             Return If(porDato Is Nothing, Nothing, fila.Cells(porDato.Index).Value)
         End Function
 
+        ''' <summary>The data row of the item selected in a combo filled from a table.</summary>
+        Public Function CogeRegistroActual(ByVal combo As ComboBox) As DataRow
+            Dim vista As DataRowView = TryCast(combo.SelectedItem, DataRowView)
+            Return If(vista Is Nothing, Nothing, vista.Row)
+        End Function
+
         ''' <summary>The data row behind a grid row.</summary>
         Public Function CogeRegistro(ByVal fila As DataGridViewRow) As DataRow
             Return FilaDe(fila)
@@ -52,6 +58,12 @@ Namespace Comun
                 resultado.ImportRow(fila)
             Next
             Return resultado
+        End Function
+
+        ''' <summary>The data rows whose check box column is ticked.</summary>
+        Public Function CogeListaRegistrosMarcados(ByVal grid As DataGridView, ByVal columna As String) As List(Of DataRow)
+            Dim marcada = Function(v As Object) Not Datos.IsNullOrNothing(v) AndAlso {"true", "1", "-1", "sí", "si"}.Contains(Convert.ToString(v).Trim().ToLowerInvariant())
+            Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(f) Not f.IsNewRow AndAlso marcada(f.Cells(columna).Value)).Select(Function(f) FilaDe(f)).Where(Function(r) r IsNot Nothing).ToList()
         End Function
 
         ''' <summary>Sets a column of the selected rows.</summary>
@@ -110,6 +122,13 @@ Namespace Comun
             ElseIf grid.CurrentRow IsNot Nothing AndAlso Not grid.CurrentRow.IsNewRow AndAlso grid.DataSource Is Nothing Then
                 grid.Rows.Remove(grid.CurrentRow)
             End If
+        End Sub
+
+        ''' <summary>Removes the selected records of the grid from its table.</summary>
+        Public Sub EliminaListaRegistrosSeleccionados(ByVal grid As DataGridView)
+            For Each fila As DataRow In CogeListaRegistrosSeleccionados(grid)
+                fila.Delete()
+            Next
         End Sub
 
         ''' <summary>Makes current the row whose column holds the value.</summary>
@@ -279,14 +298,15 @@ Namespace Comun
 
         ''' <summary>Fills a combo from a procedure: then, optionally, whether to add an unassigned first item
         ''' and whether to leave no item selected, and the parameters (a GestorParametros or name/value pairs).</summary>
-        Public Sub CargaCombo(ByVal combo As Object, ByVal procedimiento As String, ByVal miembroMostrar As String, ByVal miembroValor As String, ByVal ParamArray resto() As Object)
+        Public Function CargaCombo(ByVal combo As Object, ByVal procedimiento As String, ByVal miembroMostrar As String, ByVal miembroValor As String, ByVal ParamArray resto() As Object) As DataTable
             Dim opciones As List(Of Boolean) = resto.TakeWhile(Function(o) TypeOf o Is Boolean).Select(Function(o) CBool(o)).ToList()
             Dim parametros() As Object = resto.Skip(opciones.Count).ToArray()
             Dim tabla As DataTable = Datos.Select(procedimiento, parametros)
             CargaCombo(combo, tabla, miembroMostrar, miembroValor)
             If opciones.Count > 0 AndAlso opciones(0) Then AñadeElementoSinAsignar(combo)
             If opciones.Count > 1 AndAlso opciones(1) Then ComboDe(combo).SelectedIndex = -1
-        End Sub
+            Return tabla
+        End Function
 
         ''' <summary>Puts a first item with no value ("Sin asignar", or the text given) in a combo filled from a table.</summary>
         Public Sub AñadeElementoSinAsignar(ByVal combo As Object, Optional ByVal texto As String = "Sin asignar")
@@ -344,8 +364,13 @@ Namespace Comun
             If barra.Items.Cast(Of ToolStripItem)().All(Function(e) Not e.Available OrElse TypeOf e Is ToolStripSeparator) Then barra.Visible = False
         End Sub
 
-        ''' <summary>Shows a form inside a control, filling it.</summary>
+        ''' <summary>Shows a form inside a group box (called on the group box).</summary>
         <Extension()>
+        Public Sub AcoplarFormularioAControl(ByVal contenedor As GroupBox, ByVal formulario As Form)
+            AcoplarFormularioAControl(CType(contenedor, Control), formulario)
+        End Sub
+
+        ''' <summary>Shows a form inside a control, filling it.</summary>
         Public Sub AcoplarFormularioAControl(ByVal contenedor As Control, ByVal formulario As Form, Optional ByVal mostrar As Boolean = True, Optional ByVal conBorde As Boolean = False)
             formulario.TopLevel = False
             If Not conBorde Then formulario.FormBorderStyle = FormBorderStyle.None
@@ -362,8 +387,13 @@ Namespace Comun
             If TypeOf boton Is ToolStripButton Then CType(boton, ToolStripButton).Checked = filtros.Visible
         End Sub
 
-        ''' <summary>Makes a control flash its background a number of times to draw attention to it.</summary>
+        ''' <summary>Makes a button flash (called on the button).</summary>
         <Extension()>
+        Public Sub LlamaAtencion(ByVal boton As Button, ByVal intervalo As Integer, ByVal pasos As Integer, ByVal color As Color, ByVal veces As Integer)
+            LlamaAtencion(CType(boton, Control), intervalo, pasos, color, veces)
+        End Sub
+
+        ''' <summary>Makes a control flash its background a number of times to draw attention to it.</summary>
         Public Sub LlamaAtencion(ByVal control As Control, ByVal intervalo As Integer, ByVal pasos As Integer, ByVal color As Color, ByVal veces As Integer)
             Dim original As Color = control.BackColor
             Dim cambios As Integer = 0

@@ -17,8 +17,9 @@ Namespace Comun
             Return IsNullOrNothing(valor)
         End Function
 
-        ''' <summary>The first row whose column holds the value, or Nothing.</summary>
-        Public Function CompruebaValorRegistro(ByVal tabla As DataTable, ByVal columna As String, ByVal valor As Object) As DataRow
+        ''' <summary>The first row whose column holds the value, or Nothing (typed Object: callers keep it
+        ''' in a DataRow or only test it against Nothing).</summary>
+        Public Function CompruebaValorRegistro(ByVal tabla As DataTable, ByVal columna As String, ByVal valor As Object) As Object
             If tabla Is Nothing OrElse Not tabla.Columns.Contains(columna) Then Return Nothing
             Return FilasVivas(tabla).FirstOrDefault(Function(r) MismoValor(r(columna), valor))
         End Function
@@ -41,6 +42,11 @@ Namespace Comun
         Public Function CogeCadenaValores(ByVal tabla As DataTable, ByVal columna As String, ByVal separador As Char) As String
             If tabla Is Nothing OrElse Not tabla.Columns.Contains(columna) Then Return String.Empty
             Return String.Join(separador, FilasVivas(tabla).Where(Function(r) Not IsDBNull(r(columna))).Select(Function(r) Convert.ToString(r(columna))))
+        End Function
+
+        ''' <summary>The values of a column of some rows, joined by the separator.</summary>
+        Public Function CogeCadenaValores(ByVal filas As IEnumerable(Of DataRow), ByVal columna As String, ByVal separador As Char) As String
+            Return String.Join(separador, filas.Where(Function(r) Not IsDBNull(r(columna))).Select(Function(r) Convert.ToString(r(columna))))
         End Function
 
         ''' <summary>The values of a list, joined by the separator.</summary>

@@ -27,6 +27,57 @@ Namespace Comun
             End Try
         End Function
 
+        ''' <summary>Prints a report file through the report engine (a host reached by its automation name).</summary>
+        Public Sub ImprimirReport(ByVal rutaInforme As String, ByVal filtro As String, ByVal impresora As String, ByVal copias As Integer, ByVal intercalar As Boolean)
+            ImprimirReport(rutaInforme, filtro, Nothing, Nothing, impresora, copias, intercalar)
+        End Sub
+
+        Public Sub ImprimirReport(ByVal rutaInforme As String, ByVal filtro As String, ByVal parametros As IDictionary, ByVal origenDatos As DataSet, ByVal impresora As String, ByVal copias As Integer, ByVal intercalar As Boolean)
+            Dim motor As Object = CreateObject("CrystalRuntime.Application")
+            Dim informe As Object = motor.OpenReport(rutaInforme)
+            If Not String.IsNullOrEmpty(filtro) Then informe.RecordSelectionFormula = filtro
+            If origenDatos IsNot Nothing Then informe.Database.SetDataSource(origenDatos)
+            If parametros IsNot Nothing Then
+                For Each clave As Object In parametros.Keys
+                    informe.ParameterFields.GetItemByName(CStr(clave)).AddCurrentValue(parametros(clave))
+                Next
+            End If
+            If Not String.IsNullOrEmpty(impresora) Then informe.SelectPrinter(String.Empty, impresora, String.Empty)
+            informe.PrintOut(False, copias, intercalar)
+        End Sub
+
+        ''' <summary>Prints a Word document on the printer given, through Word's automation object.</summary>
+        Public Sub ImprimirWord(ByVal ruta As String, ByVal impresora As String, ByVal copias As Integer, ByVal intercalar As Boolean)
+            Dim word As Object = CreateObject("Word.Application")
+            Try
+                If Not String.IsNullOrEmpty(impresora) Then word.ActivePrinter = impresora
+                Dim documento As Object = word.Documents.Open(ruta)
+                documento.PrintOut(Background:=False, Copies:=copias, Collate:=intercalar)
+                documento.Close(False)
+            Finally
+                word.Quit()
+            End Try
+        End Sub
+
+        ''' <summary>Prints the text of a file on the printer given (the default one when empty).</summary>
+        Public Sub ImprimirTextoPlano(ByVal ruta As String, ByVal impresora As String, ByVal copias As Integer, ByVal intercalar As Boolean)
+            Dim lineas As New Queue(Of String)(IO.File.ReadAllLines(WindowsAPI.RutaLocal(ruta)))
+            Using documento As New Drawing.Printing.PrintDocument, letra As New Font("Courier New", 10)
+                If Not String.IsNullOrEmpty(impresora) Then documento.PrinterSettings.PrinterName = impresora
+                documento.PrinterSettings.Copies = CShort(Math.Max(1, copias))
+                documento.PrinterSettings.Collate = intercalar
+                AddHandler documento.PrintPage, Sub(sender As Object, e As Drawing.Printing.PrintPageEventArgs)
+                                                    Dim y As Single = e.MarginBounds.Top
+                                                    Do While lineas.Count > 0 AndAlso y + letra.GetHeight(e.Graphics) <= e.MarginBounds.Bottom
+                                                        e.Graphics.DrawString(lineas.Dequeue(), letra, Brushes.Black, e.MarginBounds.Left, y)
+                                                        y += letra.GetHeight(e.Graphics)
+                                                    Loop
+                                                    e.HasMorePages = lineas.Count > 0
+                                                End Sub
+                documento.Print()
+            End Using
+        End Sub
+
         ''' <summary>Joins the PDF files, in order, into one (at rutaDestino, or a temporary file) through
         ''' the served iTextSharp library, and opens it when asked. Returns its path.</summary>
         Public Function CombinarArchivosPdf(ByVal archivos As IEnumerable, ByVal abrir As Boolean, ByVal rutaDestino As String, ByVal formulario As Object) As String
