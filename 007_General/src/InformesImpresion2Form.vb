@@ -676,7 +676,7 @@ Public Class InformesImpresion2Form
         ' With no preset and e-mail grouping on, report grouping is forced on and locked, and "en
         ' blanco" becomes available but unchecked. In every other case "en blanco" is disabled and
         ' cleared, and report grouping is released.
-        If uxfndPlantilla.Valor = 0 AndAlso myImpresionInformes.AgruparEmail Then
+        If CInt(uxfndPlantilla.Valor) = 0 AndAlso myImpresionInformes.AgruparEmail Then
             uxchkAgruparEnBlanco.Enabled = True
             uxchkAgruparEnBlanco.Checked = False
             uxchkAgruparInformes.Enabled = False
@@ -1011,7 +1011,7 @@ Public Class InformesImpresion2Form
     ''' and e-mail grouped, not blank, not sending without preview.
     ''' </summary>
     Private Sub ActualizarConfiguracionEnvios()
-        If uxfndPlantilla.Valor > 0 Then
+        If CInt(uxfndPlantilla.Valor) > 0 Then
             uxchkAgruparInformes.Enabled = False
             uxchkAgruparEmail.Enabled = False
             uxchkAgruparEnBlanco.Enabled = False
@@ -1071,7 +1071,7 @@ Public Class InformesImpresion2Form
 
         End If
         ' 0 means that no preset is in use.
-        myImpresionInformes.IdConfiguracionEnvios = uxfndPlantilla.Valor
+        myImpresionInformes.IdConfiguracionEnvios = CInt(uxfndPlantilla.Valor)
     End Sub
 
 #End Region

@@ -521,7 +521,7 @@ Public Class InformesImpresionForm
             ActualizaValorRegistrosSeleccionados(uxgrdInformes, "PredeterminadoTexto", "Sí")
             ActualizaValorRegistrosSeleccionados(uxgrdInformes, "Predeterminado", "1")
 
-            uxgrdInformes.Sort(uxColumnPredeterminadoTexto, ComponentModel.ListSortDirection.Descending)
+            uxgrdInformes.Sort(uxColumnPredeterminadoTexto, System.ComponentModel.ListSortDirection.Descending)
 
         Catch ex As Exception
             Log(ex, Me)
@@ -550,7 +550,7 @@ Public Class InformesImpresionForm
             ActualizaValorRegistrosSeleccionados(uxgrdInformes, "PredeterminadoTexto", "No")
             ActualizaValorRegistrosSeleccionados(uxgrdInformes, "Predeterminado", "0")
 
-            uxgrdInformes.Sort(uxColumnPredeterminadoTexto, ComponentModel.ListSortDirection.Descending)
+            uxgrdInformes.Sort(uxColumnPredeterminadoTexto, System.ComponentModel.ListSortDirection.Descending)
 
         Catch ex As Exception
             Log(ex, Me)

@@ -7,6 +7,12 @@ Namespace Comun
             Private ReadOnly myToolTip As New ToolTip
             Public ReadOnly Property ToolTipColeccion As New List(Of ToolTipRow)
 
+            ''' <summary>Runs a procedure and returns its rows: the screens call Datos.Select by its bare
+            ''' name, which inside a form would otherwise be the control's Select.</summary>
+            Public Overloads Function [Select](ByVal procedimiento As String, ByVal ParamArray valores() As Object) As DataTable
+                Return Datos.Select(procedimiento, valores)
+            End Function
+
             Protected Overrides Sub OnLoad(ByVal e As EventArgs)
                 For Each fila As ToolTipRow In ToolTipColeccion
                     If fila.Control IsNot Nothing Then myToolTip.SetToolTip(fila.Control, fila.Texto)

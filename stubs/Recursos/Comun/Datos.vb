@@ -121,6 +121,11 @@ Namespace Comun
             Return IsNullOrNothing(valor) OrElse (TypeOf valor Is String AndAlso CStr(valor) = String.Empty)
         End Function
 
+        ''' <summary>True when the row has no such column or its value there is null or empty.</summary>
+        Public Function IsNullOrNothingOrEmpty(ByVal fila As DataRow, ByVal columna As String) As Boolean
+            Return fila Is Nothing OrElse Not fila.Table.Columns.Contains(columna) OrElse IsNullOrNothingOrEmpty(fila(columna))
+        End Function
+
         Public Function IsNullOrNothingOrEmpty(ByVal valor As Object, ByVal porDefecto As Object) As Object
             Return If(IsNullOrNothingOrEmpty(valor), porDefecto, valor)
         End Function

@@ -12,19 +12,31 @@ Namespace Comun.Office
             End Sub
         End Class
 
+        ''' <summary>The addresses to send to, separated by ";".</summary>
+        Public Property Para As String = String.Empty
         Public Property Asunto As String = String.Empty
         Public Property Mensaje As String = String.Empty
         Public Property ArchivosAdjuntos As New ColeccionAdjuntos
 
         Public Sub MostrarMail()
+            CreaCorreo().Display()
+        End Sub
+
+        ''' <summary>Sends the e-mail without showing it.</summary>
+        Public Sub EnviarMail()
+            CreaCorreo().Send()
+        End Sub
+
+        Private Function CreaCorreo() As Object
             Dim outlook As Object = CreateObject("Outlook.Application")
             Dim correo As Object = outlook.CreateItem(0)
+            correo.To = Para
             correo.Subject = Asunto
             correo.Body = Mensaje
             For Each adjunto As KeyValuePair(Of String, String) In ArchivosAdjuntos
                 correo.Attachments.Add(adjunto.Key, 1, Type.Missing, adjunto.Value)
             Next
-            correo.Display()
-        End Sub
+            Return correo
+        End Function
     End Class
 End Namespace
