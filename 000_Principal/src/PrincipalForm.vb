@@ -45,6 +45,9 @@ Public Class PrincipalForm
         ' Contactos, incidencias, campañas
         ' Documentos
         ' Informes
+        Opcion(Of General.InformesForm)(general, "Informes")
+        Opcion(Of General.InformesFiltrosForm)(general, "Filtros de los orígenes de impresión")
+        Opcion(Of General.InformesFiltrosValoresForm)(general, "Valores de los filtros de los informes")
         ' Contabilidad y tesorería
         ' Elearning, administración
     End Sub

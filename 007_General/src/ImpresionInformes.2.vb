@@ -86,8 +86,10 @@ Partial Public Class ImpresionInformes
                 IO.File.Copy(sRuta, sArchivo, True)
 
                 If CInt(Datos.IsNullOrNothing(myDataRowInforme("FuncionExterna"), 0)) = 1 Then
-                    sArchivo = EjecutarFuncionExterna(myDataRowInforme, myListRegistros, sArchivo, bGuardarEnDisco, Not (bImprimir OrElse bPDF OrElse bEmail OrElse bGuardarEnDisco OrElse bGuardarEnBBDD))
-                    If String.IsNullOrEmpty(sArchivo) OrElse Not IO.File.Exists(sArchivo) Then Continue For
+                    ' With no action the function shows its document itself.
+                    Dim bMostrar As Boolean = Not (bImprimir OrElse bPDF OrElse bEmail OrElse bGuardarEnDisco OrElse bGuardarEnBBDD)
+                    sArchivo = EjecutarFuncionExterna(myDataRowInforme, myListRegistros, sArchivo, bMostrar)
+                    If bMostrar OrElse String.IsNullOrEmpty(sArchivo) OrElse Not IO.File.Exists(sArchivo) Then Continue For
                 Else
                     Select Case myFileInfo.Extension.ToLower()
                         Case ".doc", ".docx"
@@ -242,10 +244,9 @@ Partial Public Class ImpresionInformes
     ''' Funcion) on the document and the values of its parameters (up_in_Parametros_Select) taken
     ''' from the first record. Returns the path of the document it wrote.
     ''' </summary>
-    Private Function EjecutarFuncionExterna(ByVal dataRowInforme As DataRow, ByVal listaRegistros As List(Of DataRow), ByVal ruta As String, ByVal guardar As Boolean, ByVal mostrar As Boolean) As String
+    Private Function EjecutarFuncionExterna(ByVal dataRowInforme As DataRow, ByVal listaRegistros As List(Of DataRow), ByVal ruta As String, ByVal mostrar As Boolean) As String
         Dim myGestorDocumentos As New Comun.Impresiones.GestorDocumentos
         myGestorDocumentos.Ruta = ruta
-        myGestorDocumentos.Guardar = guardar
         myGestorDocumentos.Mostrar = mostrar
         Dim myParametros As New List(Of Object) From {myGestorDocumentos}
         For Each myDataRowParametro As DataRow In Datos.Select("up_in_Parametros_Select", "@IdInforme", dataRowInforme("IdInforme")).Rows

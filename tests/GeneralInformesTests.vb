@@ -1,0 +1,102 @@
+Imports NUnit.Framework
+Imports Recursos
+Imports Recursos.Comun
+Imports General
+
+' G64-G71, G100, G101: reports, printing and external functions, on the stand-in database.
+<TestFixture>
+Public Class GeneralInformesTests
+    Inherits Pantallas
+
+    ''' <summary>Runs an action and gives the texts of the message boxes it showed, closing each.</summary>
+    Private Shared Function Mensajes(ByVal accion As Action) As List(Of String)
+        Dim textos As New List(Of String)
+        Using reloj As New Timer With {.Interval = 100}
+            AddHandler reloj.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                           textos.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
+                                           f.Close()
+                                       Next
+                                   End Sub
+            reloj.Start()
+            accion()
+            Application.DoEvents()
+        End Using
+        Return textos
+    End Function
+
+    ''' <summary>Adds a report to the catalogue through its own procedure.</summary>
+    Private Shared Function Informe(ByVal nombre As String, ByVal descripcion As String, ByVal contenido As String, ParamArray otros() As Object) As Integer
+        Dim gestor As New Datos.GestorParametros
+        gestor.Add("@IdInforme", 0, ParameterDirection.InputOutput)
+        gestor.Add("@Nombre", nombre)
+        gestor.Add("@Descripcion", descripcion)
+        gestor.Add("@Informe", Text.Encoding.UTF8.GetBytes(contenido))
+        gestor.Add("@Version", 1)
+        gestor.Add("@Predeterminado", 1)
+        gestor.Add("@Personalizado", 0)
+        gestor.Add("@PermitePaginacion", 1)
+        gestor.Add("@Comprimido", 0)
+        gestor.Add("@FuncionExterna", 0)
+        gestor.Add("@TipoImpresion", "Individual")
+        For i As Integer = 0 To otros.Length - 2 Step 2
+            gestor.Add(CStr(otros(i)), otros(i + 1))
+        Next
+        Return CInt(Datos.Execute("up_in_Informes_Insert", gestor))
+    End Function
+
+    ''' <summary>The print screen as its callers open it, on records of an origin.</summary>
+    Private Function AbreImpresion(ByVal registros As DataTable, ByVal campoId As String) As InformesImpresion2Form
+        Datos.Execute("up_Configuracion_Insert", "@IdConfiguracion", 0, "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
+        Dim formulario As New InformesImpresion2Form
+        formulario.ImpresionInformes = New ImpresionInformes
+        formulario.ImpresionInformes.IdOrigenImpresion = 50
+        formulario.ImpresionInformes.DataTableElementosOrigen = registros
+        formulario.ImpresionInformes.CampoValorId = campoId
+        formulario.ImpresionInformes.CampoIdentificador = campoId
+        formulario.NoComprobarActualizaciones = True
+        formulario.MostrarOpcionesInformesPersonalizados = True
+        formulario.MdiParent = Principal
+        formulario.Show()
+        Application.DoEvents()
+        Return formulario
+    End Function
+
+    <Test>
+    Public Sub CatalogoDeInformes()
+        Informe("Clientes.xml", "Listado de clientes", "<clientes/>", "@InformeBeta", Text.Encoding.UTF8.GetBytes("<beta/>"))
+        Informe("Facturas.xml", "Listado de facturas", "<facturas/>")
+        Dim lista = AbreDesdeMenu(Of InformesForm)()
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EquivalentTo({"Clientes.xml", "Facturas.xml"}))
+
+        Control(Of FiltroText)(lista, "uxfltNombre").Valor = "facturas.xml"
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Descripcion")), [Is].EqualTo({"Listado de facturas"}))
+
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonVer")
+        Assert.That(Control(Of LabelText)(Hijo(Of InformesModiForm)(), "uxtxtNombre").Valor, [Is].EqualTo("Facturas.xml"))
+
+        Pulsa(lista, "uxToolStripButtonVisualizar")
+        Assert.That(IO.File.ReadAllText(Hijo(Of VisualizadorForm)().Ruta), [Is].EqualTo("<facturas/>"))
+        Assert.That(Mensajes(Sub() Pulsa(lista, "uxToolStripButtonVisualizarBeta")), [Is].EqualTo({"Este registro no tiene un informe beta asociado."}))
+    End Sub
+
+    <Test>
+    Public Sub VisualizarInformePorRegistro()
+        Informe("Ficha.xml", "Ficha del cliente", "<ficha/>")
+        Dim registros As New DataTable
+        registros.Columns.Add("IdEntidad", GetType(Integer))
+        registros.Rows.Add(12)
+        registros.Rows.Add(15)
+        Dim impresion = AbreImpresion(registros, "IdEntidad")
+        Assert.That(Filas(impresion, "uxgrdInformes").Select(Function(r) r("Imprimir")), [Is].EqualTo({"Sí"}))
+
+        Control(Of Button)(impresion, "uxbtnVisualizar").PerformClick()
+        Dim visores = Principal.MdiChildren.OfType(Of VisualizadorForm)().Select(Function(v) IO.Path.GetFileName(v.Ruta))
+        Assert.That(visores, [Is].EquivalentTo({"Ficha - 12.xml", "Ficha - 15.xml"}))
+        SeleccionaFila(impresion, "uxgrdInformes", 0)
+        Assert.That(Mensajes(Sub() Control(Of Button)(impresion, "uxbtnModificarInformePersonalizado").PerformClick()), [Is].EqualTo({"Por favor seleccione un registro de informe personalizado."}))
+    End Sub
+End Class
