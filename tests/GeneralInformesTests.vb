@@ -99,4 +99,30 @@ Public Class GeneralInformesTests
         SeleccionaFila(impresion, "uxgrdInformes", 0)
         Assert.That(Mensajes(Sub() Control(Of Button)(impresion, "uxbtnModificarInformePersonalizado").PerformClick()), [Is].EqualTo({"Por favor seleccione un registro de informe personalizado."}))
     End Sub
+    ''' <summary>A supplier's invoice in Facturae, with one line.</summary>
+    Private Const FacturaElectronica As String =
+        "<Facturae><Parties>" &
+        "<SellerParty><TaxIdentification><PersonTypeCode>J</PersonTypeCode><TaxIdentificationNumber>ESB11111111</TaxIdentificationNumber></TaxIdentification>" &
+        "<LegalEntity><CorporateName>Proveedor SL</CorporateName><TradeName>Proveedor</TradeName><AddressInSpain><Address>Calle 1</Address><PostCode>28001</PostCode><Town>Madrid</Town><Province>Madrid</Province><CountryCode>ESP</CountryCode></AddressInSpain></LegalEntity></SellerParty>" &
+        "<BuyerParty><TaxIdentification><PersonTypeCode>J</PersonTypeCode><TaxIdentificationNumber>ESB22222222</TaxIdentificationNumber></TaxIdentification>" &
+        "<LegalEntity><CorporateName>Cliente SA</CorporateName><TradeName>Cliente</TradeName><AddressInSpain><Address>Calle 2</Address><PostCode>41001</PostCode><Town>Sevilla</Town><Province>Sevilla</Province><CountryCode>ESP</CountryCode></AddressInSpain></LegalEntity></BuyerParty>" &
+        "</Parties><Invoices><Invoice><InvoiceHeader><InvoiceNumber>F-7</InvoiceNumber></InvoiceHeader><InvoiceIssueData><IssueDate>2026-01-15</IssueDate></InvoiceIssueData>" &
+        "<InvoiceTotals><TotalGrossAmount>100.00</TotalGrossAmount><TotalTaxOutputs>21.00</TotalTaxOutputs><TotalTaxesWithheld>0.00</TotalTaxesWithheld><TotalOutstandingAmount>121.00</TotalOutstandingAmount></InvoiceTotals>" &
+        "<Items><InvoiceLine><ItemDescription>Curso</ItemDescription><Quantity>1.00</Quantity><UnitPriceWithoutTax>100.000000</UnitPriceWithoutTax><TotalCost>100.000000</TotalCost>" &
+        "<TaxesOutputs><Tax><TaxRate>21.00</TaxRate></Tax></TaxesOutputs><TaxesWithheld><Tax><TaxRate>0.00</TaxRate></Tax></TaxesWithheld></InvoiceLine></Items></Invoice></Invoices></Facturae>"
+
+    ' G100 through G101: a report whose external function imports a Facturae invoice as a supplier's.
+    <Test>
+    Public Sub FuncionExternaImportaFacturae()
+        Informe("Factura.xml", "Importar Facturae", FacturaElectronica, "@FuncionExterna", 1, "@Ensamblado", "General.dll", "@Clase", "FuncionesExternas", "@Funcion", "ImportarFacturae")
+        Dim registros As New DataTable
+        registros.Columns.Add("IdEntidad", GetType(Integer))
+        registros.Rows.Add(3)
+        Control(Of Button)(AbreImpresion(registros, "IdEntidad"), "uxbtnVisualizar").PerformClick()
+
+        Dim factura As DataRow = Datos.SelectRegistro("up_FacturasProveedores_Select", "@NumeroFacturaCompleto", "F-7")
+        Assert.That({factura("DocumentoSociedad"), factura("RazonSocialSociedad"), factura("DocumentoCliente"), factura("PaisClienteISO2")}, [Is].EqualTo({"B11111111", "Proveedor SL", "B22222222", "ES"}))
+        Dim linea As DataRow = Datos.SelectRegistro("up_FacturasProveedoresLineas_Select", "@IdFacturaProveedor", factura("IdFacturaProveedor"))
+        Assert.That({linea("Concepto"), linea("PorcentajeIVAYRecargo")}, [Is].EqualTo({"Curso", "21.00"}))
+    End Sub
 End Class
