@@ -46,14 +46,15 @@ Public Class GeneralInformesTests
     End Function
 
     ''' <summary>The print screen as its callers open it, on records of an origin.</summary>
-    Private Function AbreImpresion(ByVal registros As DataTable, ByVal campoId As String) As InformesImpresion2Form
-        Datos.Execute("up_Configuracion_Insert", "@IdConfiguracion", 0, "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
+    Private Function AbreImpresion(ByVal registros As DataTable, ByVal campoId As String, Optional ByVal idTipoPropietario As Integer = 0) As InformesImpresion2Form
+        Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Dim formulario As New InformesImpresion2Form
         formulario.ImpresionInformes = New ImpresionInformes
-        formulario.ImpresionInformes.IdOrigenImpresion = 50
+        formulario.ImpresionInformes.IdOrigenImpresion = 1
         formulario.ImpresionInformes.DataTableElementosOrigen = registros
         formulario.ImpresionInformes.CampoValorId = campoId
         formulario.ImpresionInformes.CampoIdentificador = campoId
+        formulario.ImpresionInformes.IdTipoPropietario = idTipoPropietario
         formulario.NoComprobarActualizaciones = True
         formulario.MostrarOpcionesInformesPersonalizados = True
         formulario.MdiParent = Principal
@@ -124,5 +125,36 @@ Public Class GeneralInformesTests
         Assert.That({factura("DocumentoSociedad"), factura("RazonSocialSociedad"), factura("DocumentoCliente"), factura("PaisClienteISO2")}, [Is].EqualTo({"B11111111", "Proveedor SL", "B22222222", "ES"}))
         Dim linea As DataRow = Datos.SelectRegistro("up_FacturasProveedoresLineas_Select", "@IdFacturaProveedor", factura("IdFacturaProveedor"))
         Assert.That({linea("Concepto"), linea("PorcentajeIVAYRecargo")}, [Is].EqualTo({"Curso", "21.00"}))
+    End Sub
+    ' G67: the print screen picks a send configuration that its list screen adds.
+    <Test>
+    Public Sub ConfiguracionDeEnvios()
+        Datos.Execute("up_in_OrigenesImpresion_Insert", "@IdOrigenImpresion", 1, "@Nombre", "Clientes")
+        Datos.Execute("up_Configuracion_Insert", "@Nombre", "InformesFuncionalidadPrueba", "@Valor", 1)
+        Datos.Execute("up_ArchivosTipos_Insert", "@IdArchivoTipo", 3, "@IdTipoPropietario", 5, "@Nombre", "Facturas enviadas")
+        Dim registros As New DataTable
+        registros.Columns.Add("IdEntidad", GetType(Integer))
+        registros.Rows.Add(4)
+        Dim impresion = AbreImpresion(registros, "IdEntidad", 5)
+        Control(Of CheckBox)(impresion, "uxchkPlantilla").Checked = True
+        CType(Control(Of LabelBuscar)(impresion, "uxfndPlantilla").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+        Dim lista = Hijo(Of InformesConfiguracionEnviosForm)()
+
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of InformesConfiguracionEnviosModiForm)()
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
+        Assert.That(errores.GetError(Control(Of LabelText)(modi, "uxtxtNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Facturas a clientes"
+        Control(Of LabelText)(modi, "uxtxtAsunto").Valor = "Su factura"
+        Control(Of CheckBox)(modi, "uxchkAsignarAlRegistro").Checked = True
+        Control(Of LabelCombo)(modi, "uxcmbAsignarAlRegistroTipo").Valor = 3
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Asunto")), [Is].EqualTo({"Su factura"}))
+
+        SeleccionaFila(lista, "uxgrd", 0)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Control(Of DataGridView)(lista, "uxgrd"), {New DataGridViewCellEventArgs(0, 0)})
+        Assert.That(impresion.ImpresionInformes.IdConfiguracionEnvios, [Is].EqualTo(1))
+        Assert.That(impresion.ImpresionInformes.IdArchivoTipo, [Is].EqualTo(3))
     End Sub
 End Class
