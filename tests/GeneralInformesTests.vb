@@ -157,4 +157,54 @@ Public Class GeneralInformesTests
         Assert.That(impresion.ImpresionInformes.IdConfiguracionEnvios, [Is].EqualTo(1))
         Assert.That(impresion.ImpresionInformes.IdArchivoTipo, [Is].EqualTo(3))
     End Sub
+    ''' <summary>Two print origins, each with a filter on a master table of its own.</summary>
+    Private Shared Sub OrigenesConFiltros()
+        Datos.Execute("up_in_OrigenesImpresion_Insert", "@IdOrigenImpresion", 1, "@Nombre", "Clientes")
+        Datos.Execute("up_in_OrigenesImpresion_Insert", "@IdOrigenImpresion", 2, "@Nombre", "Proveedores")
+        Datos.Execute("up_in_OrigenesImpresion_Filtros_Insert", "@IdOrigenImpresionFiltro", 1, "@IdOrigenImpresion", 1, "@Nombre", "País", "@ProcedimientoSelect", "up_Paises_Select", "@RegistroId", "IdPais", "@RegistroNombre", "Nombre", "@ParametroCadenaIds", "@IdPais", "@Formulario", "", "@ParametroFiltrado", "")
+        Datos.Execute("up_in_OrigenesImpresion_Filtros_Insert", "@IdOrigenImpresionFiltro", 2, "@IdOrigenImpresion", 2, "@Nombre", "Comunidad", "@ProcedimientoSelect", "up_Comunidades_Select", "@RegistroId", "IdComunidad", "@RegistroNombre", "Nombre", "@ParametroCadenaIds", "@IdComunidad", "@Formulario", "", "@ParametroFiltrado", "")
+    End Sub
+
+    ' G65: the filters of each print origin.
+    <Test>
+    Public Sub FiltrosPorOrigen()
+        OrigenesConFiltros()
+        Dim lista = AbreDesdeMenu(Of InformesFiltrosForm)()
+        Control(Of FiltroCombo)(lista, "uxfltOrigenImpresion").Valor = 2
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Comunidad"}))
+    End Sub
+
+    ' G66: values of a filter for a report, chosen among the filter's own records.
+    <Test>
+    Public Sub ValoresDeFiltros()
+        OrigenesConFiltros()
+        Datos.Execute("up_Paises_Insert", "@IdPais", 7, "@Nombre", "Francia")
+        Datos.Execute("up_in_Informes_OrigenesImpresion_Insert", "@IdInformeOrigenImpresion", 4, "@IdOrigenImpresion", 1, "@IdInforme", 9, "@Informe", "Ficha del cliente")
+        ' A value saved before, of another report.
+        Dim valor As New Datos.GestorParametros
+        valor.Add("@IdInformeOrigenImpresionFiltro", 0, ParameterDirection.InputOutput)
+        valor.Add("@IdInformeOrigenImpresion", 5)
+        valor.Add("@IdOrigenImpresionFiltro", 2)
+        valor.Add("@ValorId", 3)
+        valor.Add("@ValorNombre", "Andalucía")
+        Datos.Execute("up_in_Informes_OrigenesImpresion_Filtros_Insert", valor)
+        Dim lista = AbreDesdeMenu(Of InformesFiltrosValoresForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of InformesFiltrosModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbOrigenImpresion").Valor = 1
+        Control(Of LabelCombo)(modi, "uxcmbInforme").Valor = 4
+        Control(Of LabelCombo)(modi, "uxcmbFiltro").Valor = 1
+        Control(Of Button)(modi, "uxbtnAñadir").PerformClick()
+        Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
+        Assert.That(errores.GetError(Control(Of LabelCombo)(modi, "uxcmbValores")), [Is].EqualTo("Por favor, selecciona un valor para el filtro."))
+
+        Control(Of LabelCombo)(modi, "uxcmbValores").Valor = 7
+        Control(Of Button)(modi, "uxbtnAñadir").PerformClick()
+        Pulsa(modi, "uxToolStripButtonGuardar")
+        ' The list joins values with reports and origins in its procedure (the host's own logic).
+        Dim guardados = Datos.Select("up_in_Informes_OrigenesImpresion_Filtros_Select", "@IdInformeOrigenImpresion", 4).Rows.Cast(Of DataRow)()
+        Assert.That(guardados.Select(Function(r) r("ValorNombre")), [Is].EqualTo({"Francia"}))
+        Assert.That(guardados.Single()("IdOrigenImpresionFiltro"), [Is].EqualTo(1))
+    End Sub
 End Class

@@ -265,13 +265,13 @@ Public Class InformesFiltrosModiForm
         Try
             Dim bEsValida As Boolean = True
             ' Each check sets or clears its own error mark, so all problems show at once.
-            If (uxcmbFiltro.ValorNullableOfInteger > 0) = False Then
+            If (uxcmbFiltro.ValorNullableOfInteger.GetValueOrDefault() > 0) = False Then
                 uxErrorProvider.SetError(uxcmbFiltro, "Por favor, selecciona un filtro.")
                 bEsValida = False
             Else
                 uxErrorProvider.SetError(uxcmbFiltro, String.Empty)
             End If
-            If (uxcmbInforme.ValorNullableOfInteger > 0) = False Then
+            If (uxcmbInforme.ValorNullableOfInteger.GetValueOrDefault() > 0) = False Then
                 uxErrorProvider.SetError(uxcmbInforme, "Por favor, selecciona un informe.")
                 bEsValida = False
             Else
@@ -279,13 +279,13 @@ Public Class InformesFiltrosModiForm
             End If
             ' Only the visible value control is validated. The hidden one may hold a value from an
             ' earlier filter.
-            If uxfndValores.Visible AndAlso (uxfndValores.ValorNullableOfInteger > 0) = False Then
+            If uxfndValores.Visible AndAlso (uxfndValores.ValorNullableOfInteger.GetValueOrDefault() > 0) = False Then
                 uxErrorProvider.SetError(uxfndValores, "Por favor, selecciona un valor para el filtro.")
                 bEsValida = False
             Else
                 uxErrorProvider.SetError(uxfndValores, String.Empty)
             End If
-            If uxcmbValores.Visible AndAlso (uxcmbValores.ValorNullableOfInteger > 0) = False Then
+            If uxcmbValores.Visible AndAlso (uxcmbValores.ValorNullableOfInteger.GetValueOrDefault() > 0) = False Then
                 uxErrorProvider.SetError(uxcmbValores, "Por favor, selecciona un valor para el filtro.")
                 Return False
             Else
