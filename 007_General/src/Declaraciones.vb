@@ -16,6 +16,98 @@ Public Module Declaraciones
 
 	Public Global_DataTableCentrosTrabajoAsignados As DataTable
 
+	''' <summary>
+	''' The framework's globals, reached here as Declaraciones.GLOBAL_…: each one reads and sets Recursos.Declaraciones.
+	''' </summary>
+	Public Property GLOBAL_Ruta As String
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_Ruta
+		End Get
+		Set(value As String)
+			Global.Recursos.Declaraciones.GLOBAL_Ruta = value
+		End Set
+	End Property
+	Public Property GLOBAL_Conexion As Conexion.ConexionSQL
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_Conexion
+		End Get
+		Set(value As Conexion.ConexionSQL)
+			Global.Recursos.Declaraciones.GLOBAL_Conexion = value
+		End Set
+	End Property
+	Public Property GLOBAL_ResourceManager As GestorRecursosImagenes
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_ResourceManager
+		End Get
+		Set(value As GestorRecursosImagenes)
+			Global.Recursos.Declaraciones.GLOBAL_ResourceManager = value
+		End Set
+	End Property
+	Public Property GLOBAL_FormularioPrincipalInstancia As Form
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
+		End Get
+		Set(value As Form)
+			Global.Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia = value
+		End Set
+	End Property
+	Public Property GLOBAL_IdIdentidad As Integer
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_IdIdentidad
+		End Get
+		Set(value As Integer)
+			Global.Recursos.Declaraciones.GLOBAL_IdIdentidad = value
+		End Set
+	End Property
+	Public Property GLOBAL_IdUsuario As Integer
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_IdUsuario
+		End Get
+		Set(value As Integer)
+			Global.Recursos.Declaraciones.GLOBAL_IdUsuario = value
+		End Set
+	End Property
+	Public Property GLOBAL_IdTipoUsuario As Integer
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_IdTipoUsuario
+		End Get
+		Set(value As Integer)
+			Global.Recursos.Declaraciones.GLOBAL_IdTipoUsuario = value
+		End Set
+	End Property
+	Public Property GLOBAL_UsuarioNombre As String
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_UsuarioNombre
+		End Get
+		Set(value As String)
+			Global.Recursos.Declaraciones.GLOBAL_UsuarioNombre = value
+		End Set
+	End Property
+	Public Property GLOBAL_IdAplicacion As Integer
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_IdAplicacion
+		End Get
+		Set(value As Integer)
+			Global.Recursos.Declaraciones.GLOBAL_IdAplicacion = value
+		End Set
+	End Property
+	Public Property GLOBAL_IdAplicacionDistribucion As Integer
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_IdAplicacionDistribucion
+		End Get
+		Set(value As Integer)
+			Global.Recursos.Declaraciones.GLOBAL_IdAplicacionDistribucion = value
+		End Set
+	End Property
+	Public Property GLOBAL_TiempoDiseno As Boolean
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_TiempoDiseno
+		End Get
+		Set(value As Boolean)
+			Global.Recursos.Declaraciones.GLOBAL_TiempoDiseno = value
+		End Set
+	End Property
+
 	Public Const ClaveContraseñaInformesPersonalizados As String = "YOUR_KEY_HERE"
 	Public Const IVContraseñaInformesPersonalizados As String = "YOUR_IV_HERE"
 
