@@ -41,6 +41,8 @@ Public Class PrincipalForm
         ' Maestros
         Opcion(Of General.PaisesForm)(general, "Países")
         Opcion(Of General.ComunidadesForm)(general, "Comunidades autónomas")
+        Opcion(Of General.SectoresModiForm)(general, "Sectores")
+        Opcion(Of General.CnaeAñosModiForm)(general, "Años de CNAE")
         ' Sociedades
         ' Contactos, incidencias, campañas
         ' Documentos
