@@ -71,7 +71,7 @@ Public Class MonedasForm
                 ' Adds TLS 1.2 to the enabled protocols without dropping the existing ones; .NET
                 ' 4.5 does not enable it by default, and the HTTPS download fails without it.
                 System.Net.ServicePointManager.SecurityProtocol = System.Net.ServicePointManager.SecurityProtocol Or System.Net.SecurityProtocolType.Tls12
-                My.Computer.Network.DownloadFile("https://www.ecb.europa.eu/stats/eurofxref/eurofxref-daily.xml", System.IO.Path.GetTempPath & "Conversiones.xml")
+                My.Computer.Network.DownloadFile(My.MySettings.Default.UrlConversionesMonedas, System.IO.Path.GetTempPath & "Conversiones.xml")
 
                 documentoXml = New Xml.XmlTextReader(System.IO.Path.GetTempPath & "Conversiones.xml")
                 ' External entities and DTDs in the downloaded file are not resolved.
@@ -109,10 +109,8 @@ Public Class MonedasForm
                             Dim conversion As Decimal
 
                             codigo = documentoXml.GetAttribute("currency")
-                            ' The feed uses a dot as the decimal separator; swapping it for a
-                            ' comma relies on a comma-decimal culture for the implicit Decimal
-                            ' conversion, for example "1.0823" becoming 1,0823.
-                            conversion = Replace(documentoXml.GetAttribute("rate"), ".", ",")
+                            ' The feed uses a dot as the decimal separator, whatever the culture.
+                            conversion = Xml.XmlConvert.ToDecimal(documentoXml.GetAttribute("rate"))
 
                             parametros.Add("@IdMonedaHistoricoConversion", 0, Data.ParameterDirection.InputOutput)
                             parametros.Add("@Codigo", codigo)

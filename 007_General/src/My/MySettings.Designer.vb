@@ -32,6 +32,14 @@ Namespace My
                 Return CType(Me("General_Self_SelfUsersMgmt"), String)
             End Get
         End Property
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.ecb.europa.eu/stats/eurofxref/eurofxref-daily.xml")> _
+        Public ReadOnly Property UrlConversionesMonedas() As String
+            Get
+                Return CType(Me("UrlConversionesMonedas"), String)
+            End Get
+        End Property
     End Class
 
 End Namespace
