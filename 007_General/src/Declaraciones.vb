@@ -108,6 +108,87 @@ Public Module Declaraciones
 		End Set
 	End Property
 
+	Public Property GLOBAL_ArchivosTipoAlmacenamientoActual As Global.Recursos.ModuloArchivos.TipoModoGuardado
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_ArchivosTipoAlmacenamientoActual
+		End Get
+		Set(value As Global.Recursos.ModuloArchivos.TipoModoGuardado)
+			Global.Recursos.Declaraciones.GLOBAL_ArchivosTipoAlmacenamientoActual = value
+		End Set
+	End Property
+	Public Property GLOBAL_ArchivosDireccionDestino As String
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_ArchivosDireccionDestino
+		End Get
+		Set(value As String)
+			Global.Recursos.Declaraciones.GLOBAL_ArchivosDireccionDestino = value
+		End Set
+	End Property
+	Public Property GLOBAL_ArchivosServidorFtp As String
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_ArchivosServidorFtp
+		End Get
+		Set(value As String)
+			Global.Recursos.Declaraciones.GLOBAL_ArchivosServidorFtp = value
+		End Set
+	End Property
+	Public Property GLOBAL_ArchivosUsuarioFtp As String
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_ArchivosUsuarioFtp
+		End Get
+		Set(value As String)
+			Global.Recursos.Declaraciones.GLOBAL_ArchivosUsuarioFtp = value
+		End Set
+	End Property
+	Public Property GLOBAL_ArchivosContrasenaFtp As String
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_ArchivosContrasenaFtp
+		End Get
+		Set(value As String)
+			Global.Recursos.Declaraciones.GLOBAL_ArchivosContrasenaFtp = value
+		End Set
+	End Property
+	Public Property GLOBAL_ArchivosDireccionWeb As String
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_ArchivosDireccionWeb
+		End Get
+		Set(value As String)
+			Global.Recursos.Declaraciones.GLOBAL_ArchivosDireccionWeb = value
+		End Set
+	End Property
+	Public Property GLOBAL_UsoBloqueoDocumentos As Boolean
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_UsoBloqueoDocumentos
+		End Get
+		Set(value As Boolean)
+			Global.Recursos.Declaraciones.GLOBAL_UsoBloqueoDocumentos = value
+		End Set
+	End Property
+	Public Property GLOBAL_UsoActividadDocumentos As Boolean
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_UsoActividadDocumentos
+		End Get
+		Set(value As Boolean)
+			Global.Recursos.Declaraciones.GLOBAL_UsoActividadDocumentos = value
+		End Set
+	End Property
+	Public Property GLOBAL_VentanaControlErroresPersonalizada As Boolean
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_VentanaControlErroresPersonalizada
+		End Get
+		Set(value As Boolean)
+			Global.Recursos.Declaraciones.GLOBAL_VentanaControlErroresPersonalizada = value
+		End Set
+	End Property
+	Public Property GLOBAL_OdbcTemporalAplicacion As String
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_OdbcTemporalAplicacion
+		End Get
+		Set(value As String)
+			Global.Recursos.Declaraciones.GLOBAL_OdbcTemporalAplicacion = value
+		End Set
+	End Property
+
 	Public Const ClaveContraseñaInformesPersonalizados As String = "YOUR_KEY_HERE"
 	Public Const IVContraseñaInformesPersonalizados As String = "YOUR_IV_HERE"
 
