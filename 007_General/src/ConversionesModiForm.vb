@@ -2,7 +2,7 @@ Imports Recursos.Comun.ControlUX
 Imports Recursos.Comun
 
 Public Class ConversionesModiForm
-    Inherits GalvaraFormModi20
+    Inherits IntecoFormModi20
 
 
     Public Overrides Function CargarDatos() As DataTable

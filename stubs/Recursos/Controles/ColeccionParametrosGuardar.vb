@@ -2,8 +2,15 @@
 Public Class ColeccionParametrosGuardar
     Inherits List(Of Comun.Datos.ParametroGuardar)
 
+    ''' <summary>The parameters, read by name as Parametros(nombre) or Parametros.Item(nombre).</summary>
+    Public ReadOnly Property Parametros As ColeccionParametrosGuardar
+        Get
+            Return Me
+        End Get
+    End Property
+
     ''' <summary>The parameter of that name.</summary>
-    Public ReadOnly Property Parametros(ByVal nombre As String) As Comun.Datos.ParametroGuardar
+    Default Public Overloads ReadOnly Property Item(ByVal nombre As String) As Comun.Datos.ParametroGuardar
         Get
             Return Find(Function(p) String.Equals(p.NombreParametro, nombre, StringComparison.OrdinalIgnoreCase))
         End Get
