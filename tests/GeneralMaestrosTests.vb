@@ -8,6 +8,8 @@ Imports General
 Public Class GeneralMaestrosTests
     Inherits Pantallas
 
+    Private Const Guardar As String = "uxToolStripButtonGuardar"
+
     Private Shared Function Texto(ByVal formulario As Form, ByVal nombre As String) As LabelText
         Return Control(Of LabelText)(formulario, nombre)
     End Function
@@ -22,28 +24,114 @@ Public Class GeneralMaestrosTests
         Return Comun.Datos.Select(procedimiento).Rows.Cast(Of DataRow)().Select(Function(r) r(campo))
     End Function
 
-    <Test>
-    Public Sub Sectores()
-        Dim modi = AbreDesdeMenu(Of SectoresModiForm)()
-        Texto(modi, "uxtxtCodigo").Valor = "S1"
-        Texto(modi, "uxtxtNombre").Valor = "Metal"
-        Pulsa(modi, "uxToolStripButtonGuardar")
+    ''' <summary>A record added through the procedure, as another screen would; returns its id.</summary>
+    Private Shared Function Inserta(ByVal procedimiento As String, ByVal clave As String, ByVal ParamArray valores() As Object) As Integer
+        Dim parametros As New Comun.Datos.GestorParametros
+        For i As Integer = 0 To valores.Length - 2 Step 2
+            parametros.Add(CStr(valores(i)), valores(i + 1))
+        Next
+        Dim salida = parametros.Add(clave, 0, ParameterDirection.Output)
+        Comun.Datos.Execute(procedimiento, parametros)
+        Return CInt(salida.Value)
+    End Function
 
-        modi = AbreDesdeMenu(Of SectoresModiForm)()
-        Texto(modi, "uxtxtCodigo").Valor = "S1"
-        Texto(modi, "uxtxtNombre").Valor = "Madera"
-        Pulsa(modi, "uxToolStripButtonGuardar")
-        Assert.That(Aviso(modi, "uxtxtCodigo"), [Is].EqualTo("El código introducido ya existe."))
-        Assert.That(Columna("up_Sectores_Select", "Nombre"), [Is].EqualTo({"Metal"}))
+    Private Shared Sub Busca(ByVal lista As Form)
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+    End Sub
+
+    ''' <summary>Adds two records through the list screen's Nuevo, finds one with the name filter,
+    ''' renames it and deletes the other.</summary>
+    Private Sub AñadeFiltraModificaElimina(Of TModi As Form)(ByVal lista As Form, ByVal campo As String, Optional ByVal rellena As Action(Of Form) = Nothing)
+        For Each nombre In {"Primero", "Segundo"}
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim modi = Hijo(Of TModi)()
+            Texto(modi, "uxtxtNombre").Valor = nombre
+            If rellena IsNot Nothing Then rellena(modi)
+            Pulsa(modi, Guardar)
+        Next
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EquivalentTo({"Primero", "Segundo"}))
+
+        Control(Of FiltroText)(lista, "uxfltNombre").Valor = "segundo"
+        Busca(lista)
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EqualTo({"Segundo"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Dim edita = Hijo(Of TModi)()
+        Assert.That(Texto(edita, "uxtxtNombre").Valor, [Is].EqualTo("Segundo"))
+        Texto(edita, "uxtxtNombre").Valor = "Tercero"
+        Pulsa(edita, Guardar)
+
+        Control(Of FiltroText)(lista, "uxfltNombre").Valor = String.Empty
+        Busca(lista)
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EquivalentTo({"Primero", "Tercero"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EqualTo({"Tercero"}))
     End Sub
 
     <Test>
-    Public Sub CnaeAños()
-        Dim modi = AbreDesdeMenu(Of CnaeAñosModiForm)()
-        Pulsa(modi, "uxToolStripButtonGuardar")
+    Public Sub Provincias()
+        Dim idPais = Inserta("up_Paises_Insert", "@IdPais", "@Nombre", "España")
+        Dim lista = AbreDesdeMenu(Of ProvinciasForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ProvinciasModiForm)()
+        Texto(modi, "uxtxtNombre").Valor = "Sin país"
+        Pulsa(modi, Guardar)
+        Assert.That(Aviso(modi, "uxfndPais"), [Is].EqualTo("Por favor, introduzca un país."))
+        modi.Close()
+        AñadeFiltraModificaElimina(Of ProvinciasModiForm)(lista, "Nombre", Sub(f) Control(Of LabelBuscar)(f, "uxfndPais").Valor = idPais)
+        Assert.That(Columna("up_Provincias_Select", "IdPais"), [Is].EqualTo({idPais}))
+    End Sub
+    <Test>
+    Public Sub Localidades()
+        Dim idPais = Inserta("up_Paises_Insert", "@IdPais", "@Nombre", "España")
+        Dim idProvincia = Inserta("up_Provincias_Insert", "@IdProvincia", "@Nombre", "Sevilla", "@IdPais", idPais)
+        Dim lista = AbreDesdeMenu(Of LocalidadesForm)()
+        AñadeFiltraModificaElimina(Of LocalidadesModiForm)(lista, "Nombre",
+            Sub(f)
+                Control(Of LabelBuscar)(f, "uxfndPais").Valor = idPais
+                Control(Of LabelBuscar)(f, "uxfndProvincia").Valor = idProvincia
+            End Sub)
+        Assert.That(Columna("up_Localidades_Select", "IdProvincia"), [Is].EqualTo({idProvincia}))
+    End Sub
+
+    <Test>
+    Public Sub TiposMateriales()
+        Dim lista = AbreDesdeMenu(Of TiposMaterialesForm)()
+        AñadeFiltraModificaElimina(Of TiposMaterialesModiForm)(lista, "NombreTipo")
+    End Sub
+
+    <Test>
+    Public Sub Titulaciones()
+        Dim modi = AbreDesdeMenu(Of TitulacionesModiForm)()
+        Pulsa(modi, Guardar)
         Assert.That(Aviso(modi, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
-        Texto(modi, "uxtxtNombre").Valor = "CNAE 2009"
-        Pulsa(modi, "uxToolStripButtonGuardar")
-        Assert.That(Columna("up_CnaeAños_Select", "Nombre"), [Is].EqualTo({"CNAE 2009"}))
+        Texto(modi, "uxtxtNombre").Valor = "Ingeniería"
+        Pulsa(modi, Guardar)
+        Assert.That(Columna("up_Titulaciones_Select", "Nombre"), [Is].EqualTo({"Ingeniería"}))
+    End Sub
+
+    <Test>
+    Public Sub CnaeGruposYCodigos()
+        Dim idAño = Inserta("up_CnaeAños_Insert", "@IdCnaeAño", "@Nombre", "CNAE 2009")
+        Dim grupos = AbreDesdeMenu(Of CnaeGruposModiForm)()
+        Control(Of LabelCombo)(grupos, "uxcmbAñoCnae").Valor = idAño
+        Texto(grupos, "uxtxtCodigo").Valor = "C"
+        Texto(grupos, "uxtxtNombre").Valor = "Industria"
+        Pulsa(grupos, Guardar)
+        grupos = AbreDesdeMenu(Of CnaeGruposModiForm)()
+        Texto(grupos, "uxtxtCodigo").Valor = "C"
+        Texto(grupos, "uxtxtNombre").Valor = "Otra"
+        Pulsa(grupos, Guardar)
+        Assert.That(Aviso(grupos, "uxtxtCodigo"), [Is].EqualTo("Existe un código igual en la base de datos."))
+        Dim idGrupo = CInt(Comun.Datos.SelectRegistro("up_CnaeGrupos_Select")("IdCnaeGrupo"))
+
+        Dim lista = AbreDesdeMenu(Of CnaeForm)()
+        AñadeFiltraModificaElimina(Of CnaeModiForm)(lista, "Nombre",
+            Sub(f)
+                Control(Of LabelCombo)(f, "uxcmbAñoCnae").Valor = idAño
+                Control(Of LabelCombo)(f, "uxcmbGrupoCnae").Valor = idGrupo
+            End Sub)
+        Assert.That(Columna("up_Cnae_Select", "IdCnaeGrupo"), [Is].EqualTo({idGrupo}))
     End Sub
 End Class

@@ -41,8 +41,22 @@ Public Class PrincipalForm
         ' Maestros
         Opcion(Of General.PaisesForm)(general, "Países")
         Opcion(Of General.ComunidadesForm)(general, "Comunidades autónomas")
+        Opcion(Of General.ProvinciasForm)(general, "Provincias")
+        Opcion(Of General.LocalidadesForm)(general, "Localidades")
+        Opcion(Of General.CodigosPostalesForm)(general, "Códigos postales")
+        Opcion(Of General.FestividadesForm)(general, "Festividades")
+        Opcion(Of General.ZonasModiForm)(general, "Zonas")
         Opcion(Of General.SectoresModiForm)(general, "Sectores")
+        Opcion(Of General.TitulacionesModiForm)(general, "Titulaciones")
+        Opcion(Of General.TiposEstudiosTitulacionesModiForm)(general, "Titulaciones de los tipos de estudios")
+        Opcion(Of General.TiposMaterialesForm)(general, "Tipos de materiales")
+        Opcion(Of General.CnaeForm)(general, "CNAE")
+        Opcion(Of General.CnaeGruposModiForm)(general, "Grupos de CNAE")
         Opcion(Of General.CnaeAñosModiForm)(general, "Años de CNAE")
+        Opcion(Of General.MonedasForm)(general, "Monedas")
+        Opcion(Of General.UnidadesMedidaForm)(general, "Unidades de medida")
+        Opcion(Of General.TiposDefinicionesForm)(general, "Definiciones de tipos")
+        Opcion(Of General.TiposForm)(general, "Tipos")
         ' Sociedades
         ' Contactos, incidencias, campañas
         ' Documentos
