@@ -134,4 +134,30 @@ Public Class GeneralMaestrosTests
             End Sub)
         Assert.That(Columna("up_Cnae_Select", "IdCnaeGrupo"), [Is].EqualTo({idGrupo}))
     End Sub
+    <Test>
+    Public Sub Zonas()
+        Dim idTipo = Inserta("up_Tipos_Insert", "@IdTipo", "@Nombre", "Comerciales", "@IdTipoDefinicion", 6)
+        Dim modi = AbreDesdeMenu(Of ZonasModiForm)()
+        Pulsa(modi, Guardar)
+        Assert.That(Aviso(modi, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Texto(modi, "uxtxtNombre").Valor = "Sur"
+        Control(Of LabelCombo)(modi, "uxcmbTipoZona").Valor = idTipo
+        Pulsa(modi, Guardar)
+        Assert.That(Comun.Datos.Select("up_Zonas_Select", "@IdTipo", idTipo).Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EqualTo({"Sur"}))
+    End Sub
+
+    <Test>
+    Public Sub TiposEstudiosTitulaciones()
+        Dim idEstudio = Inserta("up_Tipos_Insert", "@IdTipo", "@Nombre", "Grado", "@IdTipoDefinicion", 5)
+        Dim idTitulacion = Inserta("up_Titulaciones_Insert", "@IdTitulacion", "@Nombre", "Ingeniería")
+        Dim modi = AbreDesdeMenu(Of TiposEstudiosTitulacionesModiForm)()
+        Pulsa(modi, Guardar)
+        Assert.That(Aviso(modi, "uxcmbTipoEstudio"), [Is].EqualTo("Por favor, introduzca un estudio."))
+        Control(Of LabelCombo)(modi, "uxcmbTipoEstudio").Valor = idEstudio
+        SeleccionaFila(modi, "uxgrdDisponibles", 0)
+        Control(Of Button)(modi, "uxbtnAsignar").PerformClick()
+        Pulsa(modi, Guardar)
+        Dim asignadas = Comun.Datos.Select("up_TiposEstudios_Titulaciones_Select", "@IdTipoEstudios", idEstudio)
+        Assert.That(asignadas.Rows.Cast(Of DataRow)().Select(Function(r) r("IdTitulacion")), [Is].EqualTo({idTitulacion}))
+    End Sub
 End Class

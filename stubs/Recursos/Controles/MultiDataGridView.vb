@@ -47,6 +47,10 @@ Public Class MultiDataGridView
             datos = Comun.Datos.Select(ProcSelect, ParametrosSelect.Parametros.Clonar())
         End If
         If Not String.IsNullOrEmpty(CampoOrdenacion) AndAlso datos.Columns.Contains(CampoOrdenacion) Then datos.DefaultView.Sort = CampoOrdenacion
+        ' Columns made by designers as plain DataGridViewColumn show their values as text.
+        For Each columna As DataGridViewColumn In Columns
+            If columna.CellTemplate Is Nothing Then columna.CellTemplate = New DataGridViewTextBoxCell
+        Next
         DataSource = datos
     End Sub
 
