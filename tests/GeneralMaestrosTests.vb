@@ -160,4 +160,60 @@ Public Class GeneralMaestrosTests
         Dim asignadas = Comun.Datos.Select("up_TiposEstudios_Titulaciones_Select", "@IdTipoEstudios", idEstudio)
         Assert.That(asignadas.Rows.Cast(Of DataRow)().Select(Function(r) r("IdTitulacion")), [Is].EqualTo({idTitulacion}))
     End Sub
+    <Test>
+    Public Sub CodigosPostales()
+        Inserta("up_Localidades_Insert", "@IdLocalidad", "@Nombre", "Dos Hermanas")
+        Dim lista = AbreDesdeMenu(Of CodigosPostalesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of CodigosPostalesModiForm)()
+        Texto(modi, "uxtxtCodigo").Valor = "41700"
+        Pulsa(modi, Guardar)
+        Assert.That(Aviso(modi, "uxfndLocalidad"), [Is].EqualTo("Por favor, seleccione una localidad válida."))
+
+        ' The finder's button opens the localities' list to pick one.
+        Dim localidad = Control(Of LabelBuscar)(modi, "uxfndLocalidad")
+        CType(localidad.Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+        Dim localidades = Hijo(Of LocalidadesForm)()
+        Busca(localidades)
+        SeleccionaFila(localidades, "uxgrd", 0)
+        localidades.SeleccionaRegistroActual()
+        Assert.That(localidad.TextBox.Text, [Is].EqualTo("Dos Hermanas"))
+        Pulsa(modi, Guardar)
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Codigo")), [Is].EqualTo({"41700"}))
+
+        Control(Of FiltroText)(lista, "uxfltCodigo").Valor = "41000"
+        Busca(lista)
+        Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
+        Control(Of FiltroText)(lista, "uxfltCodigo").Valor = String.Empty
+        Busca(lista)
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub Festividades()
+        Comun.Datos.Execute("up_TiposCerrados_Insert", "@IdTipo", 102, "@Nombre", "País", "@IdTipoDefinicion", 17)
+        Dim idPais = Inserta("up_Paises_Insert", "@IdPais", "@Nombre", "España")
+        Dim lista = AbreDesdeMenu(Of FestividadesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of FestividadesModiForm)()
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(modi, "uxtxtDescripcion"), [Is].EqualTo("Por favor, introduzca un nombre."))
+
+        Texto(modi, "uxtxtDescripcion").Valor = "Año nuevo"
+        Control(Of LabelDate)(modi, "uxpckFecha").Valor = New Date(2025, 1, 1)
+        Control(Of LabelCombo)(modi, "uxcmbTipo").Valor = 102
+        Control(Of LabelBuscar)(modi, "uxfndLugar").Valor = idPais
+        Control(Of Button)(modi, "uxbtnSociedadNuevo").PerformClick()
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+
+        Dim festividad = Filas(lista, "uxgrd").Single()
+        Assert.That(festividad("Descripcion"), [Is].EqualTo("Año nuevo"))
+        Dim lugares = Comun.Datos.Select("up_Festividades_Lugares_Select", "@IdFestividad", festividad("IdFestividad"))
+        Assert.That(lugares.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("IdPais"))), [Is].EqualTo({idPais}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
+    End Sub
 End Class

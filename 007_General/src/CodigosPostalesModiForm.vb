@@ -34,7 +34,7 @@ Public Class CodigosPostalesModiForm
                 uxErrorProvider.SetError(uxtxtCodigo, String.Empty)
             End If
 
-            If Not (uxfndLocalidad.ValorNullableOfInteger > 0) Then
+            If Not (uxfndLocalidad.ValorNullableOfInteger.GetValueOrDefault() > 0) Then
                 uxErrorProvider.SetError(uxfndLocalidad, "Por favor, seleccione una localidad válida.")
                 ok = False
             Else

@@ -30,7 +30,18 @@ Namespace Comun
             Public Property ProcDelete As String
             Public Property GroupBoxFiltros As GroupBox
             Public Property ToolStripContainer As ToolStripContainer
+            Private myGridModoSeleccion As DataGridView
+
+            ''' <summary>The grid records are picked from; also the main grid of a screen that names no other.</summary>
             Public Property GridModoSeleccion As DataGridView
+                Get
+                    Return myGridModoSeleccion
+                End Get
+                Set(ByVal value As DataGridView)
+                    myGridModoSeleccion = value
+                    If myGrid Is Nothing Then myGrid = value
+                End Set
+            End Property
             Public Property NombreMostrarModoSeleccion As String
             Public Property NombreValorModoSeleccion As String
             Public Property ModoSeleccion As Boolean Implements IRegistroSeleccionable.ModoSeleccion
