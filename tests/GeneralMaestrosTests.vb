@@ -35,6 +35,23 @@ Public Class GeneralMaestrosTests
         Return CInt(salida.Value)
     End Function
 
+    ''' <summary>Runs an action while answering, as the user would, each modal box or screen it opens
+    ''' (Yes to a question); returns what mira reads of each, by default its title.</summary>
+    Private Shared Function Responde(ByVal accion As Action, Optional ByVal mira As Func(Of Form, Object) = Nothing) As List(Of Object)
+        Dim vistos As New List(Of Object)
+        Using reloj As New Timer With {.Interval = 50}
+            AddHandler reloj.Tick, Sub()
+                                       For Each modal In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                           vistos.Add(If(mira Is Nothing, modal.Text, mira(modal)))
+                                           modal.DialogResult = DialogResult.Yes
+                                       Next
+                                   End Sub
+            reloj.Start()
+            accion()
+        End Using
+        Return vistos
+    End Function
+
     Private Shared Sub Busca(ByVal lista As Form)
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
     End Sub
@@ -215,5 +232,43 @@ Public Class GeneralMaestrosTests
         SeleccionaFila(lista, "uxgrd", 0)
         Pulsa(lista, "uxToolStripButtonEliminar")
         Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
+    End Sub
+    ''' <summary>The day's rates, served as the central bank publishes them by a stand-in on this machine.</summary>
+    <Test>
+    Public Sub MonedasYConversionesDelDia()
+        Dim lista = AbreDesdeMenu(Of MonedasForm)()
+        AñadeFiltraModificaElimina(Of MonedasModiForm)(lista, "Nombre", Sub(f) Texto(f, "uxtxtNombreCorto").Valor = "USD")
+
+        Dim libre As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        libre.Start()
+        Dim puerto = CType(libre.LocalEndpoint, Net.IPEndPoint).Port
+        libre.Stop()
+        Using servidor As New Net.HttpListener
+            servidor.Prefixes.Add("http://127.0.0.1:" & puerto & "/")
+            servidor.Start()
+            Dim sirve = Task.Run(Sub()
+                                     Dim xml = Text.Encoding.UTF8.GetBytes("<?xml version=""1.0"" encoding=""UTF-8""?><gesmes:Envelope xmlns:gesmes=""http://www.gesmes.org/xml/2002-08-01"" xmlns=""http://www.ecb.int/vocabulary/2002-08-01/eurofxref""><Cube><Cube time=""2025-05-09""><Cube currency=""USD"" rate=""1.1214""/><Cube currency=""JPY"" rate=""163.25""/></Cube></Cube></gesmes:Envelope>")
+                                     While servidor.IsListening
+                                         Dim contexto = servidor.GetContext()
+                                         contexto.Response.OutputStream.Write(xml, 0, xml.Length)
+                                         contexto.Response.Close()
+                                     End While
+                                 End Sub)
+            Dim ajustes = CType(GetType(MonedasForm).Assembly.GetType("General.My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
+            ajustes("UrlConversionesMonedas") = "http://127.0.0.1:" & puerto & "/eurofxref-daily.xml"
+
+            Assert.That(Responde(Sub() Pulsa(lista, "uxToolStripButtonDescargarUltimasConversiones")), [Is].EqualTo({"Actualización de conversiones", "Actualización correcta"}))
+            Dim cambios = Comun.Datos.Select("up_MonedasHistoricoConversiones_Select").Rows.Cast(Of DataRow)()
+            Assert.That(cambios.Select(Function(r) r("Codigo") & " " & CDec(r("Conversion"))), [Is].EqualTo({"USD 1.1214", "JPY 163.25"}))
+            Assert.That(cambios.Select(Function(r) CDate(r("FechaConversion"))).Distinct(), [Is].EqualTo({New Date(2025, 5, 9)}))
+
+            ' The same day's rates are not stored twice.
+            Assert.That(Responde(Sub() Pulsa(lista, "uxToolStripButtonDescargarUltimasConversiones")), [Is].EqualTo({"Actualización de conversiones", "Actualizar"}))
+            Assert.That(Comun.Datos.Select("up_MonedasHistoricoConversiones_Select").Rows.Count, [Is].EqualTo(2))
+
+            SeleccionaFila(lista, "uxgrd", 0)
+            Assert.That(Responde(Sub() Pulsa(lista, "uxToolStripButtonHistoricoConversiones"), Function(f) Filas(f, "uxgrd").Count), [Is].EqualTo({2}))
+            servidor.Stop()
+        End Using
     End Sub
 End Class
