@@ -271,4 +271,37 @@ Public Class GeneralMaestrosTests
             servidor.Stop()
         End Using
     End Sub
+    <Test>
+    Public Sub UnidadesMedidaYConversiones()
+        Dim idTipo = Inserta("up_Tipos_Insert", "@IdTipo", "@Nombre", "Longitud", "@IdTipoDefinicion", 1)
+        Dim lista = AbreDesdeMenu(Of UnidadesMedidaForm)()
+        Dim modi As UnidadesMedidaModiForm = Nothing
+        For Each unidad In {"Kilómetro km", "Metro m", "Metro m"}
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            modi = Hijo(Of UnidadesMedidaModiForm)()
+            Texto(modi, "uxtxtNombre").Valor = unidad.Split(" "c)(0)
+            Texto(modi, "uxtxtSimbolo").Valor = unidad.Split(" "c)(1)
+            Control(Of LabelCombo)(modi, "uxcmbTipo").Valor = idTipo
+            Pulsa(modi, Guardar)
+        Next
+        Assert.That(Aviso(modi, "uxtxtNombre"), [Is].EqualTo("Esta unidad se repite. Por favor, cambie el nombre."))
+        modi.Close()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Kilómetro", "Metro"}))
+
+        ' The kilometre's conversions, from its list.
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonConversion")
+        Dim conversiones = Hijo(Of ConversionesForm)()
+        Pulsa(conversiones, "uxToolStripButtonNuevo")
+        Dim conversion = Hijo(Of ConversionesModiForm)()
+        Control(Of LabelCombo)(conversion, "uxcmbUnidadInicial").Valor = 1
+        Control(Of LabelCombo)(conversion, "uxcmbUnidadFinal").Valor = 1
+        Texto(conversion, "uxtxtFactorConversion").Valor = "1000"
+        Pulsa(conversion, Guardar)
+        Assert.That(Aviso(conversion, "uxcmbUnidadFinal"), [Is].EqualTo("Por favor, introduzca una unidad de conversion final distinta a la inicial."))
+        Assert.That(CDbl(Texto(conversion, "uxtxtFactorConversionInverso").Valor), [Is].EqualTo(0.001))
+        Control(Of LabelCombo)(conversion, "uxcmbUnidadFinal").Valor = 2
+        Pulsa(conversion, Guardar)
+        Assert.That(Filas(conversiones, "uxgrd").Select(Function(r) CInt(r("IdUnidadMedidaFinal")) & " " & CDec(r("FactorConversion"))), [Is].EqualTo({"2 1000"}))
+    End Sub
 End Class
