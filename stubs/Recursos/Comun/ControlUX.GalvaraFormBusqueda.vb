@@ -21,6 +21,8 @@ Namespace Comun
             Private myNombreRegistroSeleccionado As String
             Private myRegistrosSeleccionados As DataTable
             Private WithEvents myGrid As DataGridView
+            ''' <summary>Runs ProcSelect on a background thread and fills the grid (the older screens' search).</summary>
+            Public WithEvents myThreadConsulta As Threads.ThreadConsulta
 
             Public Property NombreId As String
             Public Property NombreIdRegistro As String
@@ -158,6 +160,11 @@ Namespace Comun
                 End Set
             End Property
 
+            Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+                If myThreadConsulta Is Nothing Then myThreadConsulta = New Threads.ThreadConsulta(Me, ProcSelect, myDataTable) With {.DataGridView = GridPrincipal, .FormatearColumnas = True}
+                MyBase.OnLoad(e)
+            End Sub
+
             ''' <summary>Every control of a container, at any depth.</summary>
             Protected Iterator Function Descendientes(ByVal contenedor As Control) As IEnumerable(Of Control)
                 For Each c As Control In contenedor.Controls
@@ -282,7 +289,12 @@ Namespace Comun
 
             ''' <summary>A search run by the screen's thread has ended: the grid shows its rows.</summary>
             Public Overridable Sub ThreadConsulta_FinBusqueda(ByVal sender As Object, ByVal e As EventArgs)
+                myDataTable = myThreadConsulta.DataTable
                 ActualizaContador()
+            End Sub
+
+            Private Sub myThreadConsulta_FinBusqueda(ByVal sender As Object, ByVal e As EventArgs) Handles myThreadConsulta.FinBusqueda
+                ThreadConsulta_FinBusqueda(sender, e)
             End Sub
 
             Public Overridable Sub ModiForm_FinGuardado_Nuevo(ByVal sender As Object, ByVal e As EventArgs)

@@ -30,6 +30,7 @@ Namespace Comun
             Public Property CampoIdSociedadBloqueo As String
             Public Property TipoPosicionInsercion As TipoPosicionInsercionRegistros
             Public Property TamañoArchivosForm As Integer
+            Public Property AnclarArchivosForm As AnclarArchivosForm
             Public Property IdTipoDocumento As Integer
             Public Property UsoBloqueoDocumento As Boolean
             Public iTipoActualizacionGrid As TipoActualizacionGrid
@@ -103,9 +104,8 @@ Namespace Comun
             Public Overridable Sub DespuesCargarDatos()
             End Sub
 
-            ''' <summary>After a search run on the screen's own thread (a direct access) has ended.</summary>
+            ''' <summary>After a search, for the screens that read the rows from myThreadConsulta.</summary>
             Public Overridable Sub DespuesCargarDatosAccesoDirecto()
-                DespuesCargarDatos()
             End Sub
 
             ''' <summary>The data of the reports: the rows the screen shows.</summary>
@@ -172,8 +172,7 @@ Namespace Comun
                 If barra Is Nothing Then Return
                 If InformacionArchivos.ModuloArchivosActivo Then
                     barra.Items.Add(New ToolStripButton("Archivos", Nothing, Sub(s, a)
-                                                                              Dim accion As [Delegate] = TryCast(InformacionArchivos.Delegado, [Delegate])
-                                                                              If accion IsNot Nothing Then accion.DynamicInvoke(s, a) Else myBotonPanelArchivos_Click(s, a)
+                                                                              If InformacionArchivos.Delegado IsNot Nothing Then InformacionArchivos.Delegado.Invoke(s, a) Else myBotonPanelArchivos_Click(s, a)
                                                                           End Sub) With {.Name = "uxToolStripButtonArchivos"})
                 End If
                 If InformacionInformes.ModuloInformesActivo Then
@@ -259,8 +258,10 @@ Namespace Comun
                     myDataTable = If(TryCast(cargados, DataTable), If(String.IsNullOrEmpty(ProcSelect), New DataTable, Datos.Select(ProcSelect, parametros)))
                     If GridPrincipal IsNot Nothing Then CargaGrid(myDataTable, GridPrincipal, DarFormatoAlGrid)
                     If ToolStripStatusLabelFiltro IsNot Nothing Then ToolStripStatusLabelFiltro.Text = If(cadenaFiltrado = String.Empty, "Sin filtro", cadenaFiltrado)
+                    If myThreadConsulta IsNot Nothing Then myThreadConsulta.DataTable = myDataTable
                     ActualizaContador()
                     DespuesCargarDatos()
+                    DespuesCargarDatosAccesoDirecto()
                 Catch ex As Exception
                     ControlErrores.Log(ex, Me)
                 End Try

@@ -5,7 +5,8 @@ Namespace Comun
         Public Class InformacionModulo
             Public Property NombreMostrarModuloArchivos As String
             Public Property NombreValorModuloArchivos As String
-            Public Property Delegado As Object
+            ''' <summary>What the files button does, when the screen gives its own action.</summary>
+            Public Property Delegado As ModuloArchivos.GestorArchivos2.AccionDelegate
             Public Property ListaPropiedadesArchivoForm As Object
             Public Property AltoGrids As Integer
             Public Property IdTipoPropietario As Integer
