@@ -49,6 +49,62 @@ Public Class Datos
 
         'Modalidad (Presencial, a Distancia, etc)
         TipoModalidad = 30
+
+        'Nombres con los que llaman los formularios de Facturacion, TeldaVan, Materiales y TutorizacionAlumnos
+        Sexos = Sexo
+        TipoSexo = Sexo
+        TipoDocumentoIdentificacion = DocumentoIdentificacion
+        TiposDocumentoIdentificacion = DocumentoIdentificacion
+        TiposDocumentoIdentificacionPersonas = DocumentoIdentificacion
+        Tipo_Tipo_Documento_Identificacion = DocumentoIdentificacion
+        TiposPersonal = TipoPersonal
+        TipoDelegacionInemCF = TipoDelegacionInem
+        Documentos = TipoDocumento
+        TiposMateriales = TipoMaterial
+        TipoContratoFormacion = TipoContrato
+        TipoModalidadDocencia = ModalidadDocente
+        Envio = Envios
+        Mes = Meses
+        Mensual = Meses
+        MesesDelAño = Meses
+        CF_Meses = Meses
+        MesesCompletoYVacio = Meses
+        TrimestresDelAño = Trimestres
+        TiposTrimestres = Trimestres
+        Cuatrimestral = Trimestres
+        CF_Cuatrimestres = Trimestres
+        CuatrimestresCompletoYVacio = Trimestres
+        _TipoEntidadContactoComercial = TipoContactoComercial
+        'Definiciones de entidades: la lista de tipos de entidad que carga cada una
+        Cliente = TipoCliente
+        EmpresasCliente = TipoCliente
+        TipoEntidadCliente = TipoCliente
+        Clientes_Basic_Pyme = TipoCliente
+        Proveedor = TipoProveedor
+        EmpresasProveedoras = TipoProveedor
+        TipoEntidadProveedor = TipoProveedor
+        Proveedores_Basic_Pyme = TipoProveedor
+        Asesoria = TipoProveedor
+        Asesorias = TipoProveedor
+        EmpresaColaboradora = TipoProveedor
+        FacturacionTarifasEmpresasColaboradoras = TipoProveedor
+        PrescriptorFormacion = TipoProveedor
+        EntidadesImpac = TipoProveedor
+        CentroFormacion = TipoCentroFormacion
+        CentrosFormacion = TipoCentroFormacion
+        Formacion = TipoCentroFormacion
+        TipoEntidadCentroEstudio = TipoCentroFormacion
+        Año = 31
+        Empresa = 32
+        Persona = 33
+        EntidadOrigen = 34
+        BIC = 35
+        'Tipo de propietario de los datos de contacto de una entidad (TipoPropietario.Entidades)
+        Entidades = 18
+        'Tipos de personal (TipoPersonal)
+        _PersonalComercial = 27
+        _PersonalConsultor = 201
+        _PersonalCoordinador = 202
     End Enum
 #End Region
 
@@ -59,6 +115,10 @@ Public Class Datos
         CIF = 12
         Pasaporte = 13
         NIE = 17
+        NIF = DNI
+        Cedula = 203
+        NombramientoDeTutor = 204
+        NumeroSeguridadSocial = 205
     End Enum
 
 #End Region
@@ -71,6 +131,22 @@ Public Class Datos
         ProveedorTransportista = 42
         ClienteEmpresa = 74
         CentroFormacion = 80
+        Cliente = ClienteEmpresa
+        EntidadCliente = ClienteEmpresa
+        Proveedor = ProveedorEmpresa
+        EmpresaColaboradora = ProveedorEmpresa
+        EmpresasColaboradoras = ProveedorEmpresa
+        Empresas_Colaboradoras = ProveedorEmpresa
+        Asesoria = ProveedorAsesoria
+        Asesorias = ProveedorAsesoria
+        Prescriptor = 206
+        Alumno = 207
+        Comercial = 208
+        ContactoComercialConsultoria = 209
+        EntidadOrigen = 210
+        SociedadParticipada = 211
+        AICO = 212
+        RecluscoSocialLibertas = 213
     End Enum
 
 #End Region
@@ -99,6 +175,7 @@ Public Class Datos
         ConveniosColectivos = 21
         OcupacionesProfesionales = 37
         DocumentacionInformacionGeneral = 86 '2008-04-03: Revisado, para cumplir especificaciones re-modeladas.
+        Entidad = Entidades
     End Enum
 #End Region
 
@@ -110,6 +187,7 @@ Public Class Datos
         InstitutoSocialMarina = 31
         CentroNacionalFormacionOcupacional = 32
         CentroFormacionOcupacional = 33
+        Oficina = OficinaEmpleo
     End Enum
 
 #End Region
@@ -121,6 +199,8 @@ Public Class Datos
         CertificadoProfesionalidad = 38
         Legislacion = 84
         CentroFormacion = 85
+        OcupacionProfesionalPF = ProgramaFormativo
+        OcupacionProfesionalCP = CertificadoProfesionalidad
     End Enum
 #End Region
 
@@ -135,6 +215,7 @@ Public Class Datos
         Nuevo = 60
         Prorroga1 = 61
         Prorroga2 = 72
+        ContratoInicialBonificable = Nuevo
 
     End Enum
 
@@ -146,6 +227,8 @@ Public Class Datos
         AplicacionEscritorio = 81
         PaginaWeb = 82
         ServicioWeb = 83
+        ModificarEventos = 214
+        SolicitudBaja = 215
     End Enum
 
 #End Region
@@ -155,6 +238,8 @@ Public Class Datos
     Public Enum TipoPeriodicidad
         Mensual = 54
         Trimestral = 57
+        Asesoria = 216
+        Transporte = 217
     End Enum
 
 
@@ -169,6 +254,8 @@ Public Class Datos
         Docente = 26
         Comercial = 27 '2008-01-31
         DirectorCF = 28 '2008-07-24
+        Tipo_Personal_Tutor = Tutor
+        Tipo_Personal_Profesor = Docente
     End Enum
 
 #End Region
@@ -203,6 +290,15 @@ Public Class Datos
         Octubre = 102
         Noviembre = 103
         Diciembre = 104
+    End Enum
+
+#End Region
+
+#Region " Orígenes de impresión "
+
+    Public Enum OrigenImpresion
+        InformeXMLClientes = 50
+        InformeXMLProveedores = 51
     End Enum
 
 #End Region
@@ -1089,7 +1185,7 @@ Public Class Datos
 
             ' CStr of a DBNull IdOcupacionProfesional throws, so the contract must have an
             ' occupation set.
-            Dim valor As String = CompruebaValorRegistro(dt, "IdOcupacionProfesional", CStr(drContratoFormacion.Item("IdOcupacionProfesional")))
+            Dim valor As DataRow = CompruebaValorRegistro(dt, "IdOcupacionProfesional", CStr(drContratoFormacion.Item("IdOcupacionProfesional")))
 
             If valor Is Nothing Then
                 'No existe la id de la ocupación profesional, con lo cual la extraemos y la importamos
