@@ -7,30 +7,14 @@ Namespace Comun
         ''' search again when it is saved; Eliminar runs ProcDelete. In ModoSeleccion it picks a record
         ''' for another screen's finder.</summary>
         Public Class GalvaraFormBusqueda20
-            Inherits GalvaraForm
-            Implements IRegistroSeleccionable
+            Inherits GalvaraFormBusqueda
 
-            Public Event AsignacionCompletada As IRegistroSeleccionable.AsignacionCompletadaEventHandler Implements IRegistroSeleccionable.AsignacionCompletada
-
-            Public myDataTable As DataTable
             Public myModiForm As GalvaraFormModi20
-            Private myIdRegistroSeleccionado As Object
-            Private myNombreRegistroSeleccionado As String
-            Private WithEvents myGrid As DataGridView
             Private WithEvents myBotonBuscar As Button
 
-            Public Property NombreId As String
-            Public Property NombreIdRegistro As String
-            Public Property ProcSelect As String
-            Public Property ProcInsert As String
-            Public Property ProcUpdate As String
-            Public Property ProcDelete As String
-            Public Property GroupBoxFiltros As GroupBox
-            Public Property ToolStripContainer As ToolStripContainer
             Public Property ToolStripProgressBar As ToolStripProgressBar
             Public Property ToolStripStatusLabelFiltro As ToolStripStatusLabel
             Public Property ToolStripStatusLabelRegistros As ToolStripStatusLabel
-            Public Property GridModoSeleccion As DataGridView
             Public Property Alto As Integer
             Public Property Ancho As Integer
             Public Property AltoGrid As Integer
@@ -38,28 +22,46 @@ Namespace Comun
             Public Property DarFormatoAlGrid As Boolean = True
             Public Property ComprobarSeguridad As ComprobarSeguridadFormulario
             Public Property TipoAccesoDatos As TipoAccesoDatosFormulario
-            Public Property NombreMostrarModoSeleccion As String
-            Public Property NombreValorModoSeleccion As String
             Public Property AbrirFormulariosModificacionConDobleClick As Boolean = True
+            Public Property AbrirFormulariosModificacionComoModales As Boolean
+            Public Property RealizarEfectoAtenuacion As Boolean
+            Public Property ComprobarBloqueoRegistros As Boolean
+            Public Property CampoFechaBloqueo As String
+            Public Property CampoIdSociedadBloqueo As String
+            Public Property TipoPosicionInsercion As TipoPosicionInsercionRegistros
+            Public Property TamañoArchivosForm As Integer
+            Public Property IdTipoDocumento As Integer
+            Public Property UsoBloqueoDocumento As Boolean
+            Public iTipoActualizacionGrid As TipoActualizacionGrid
+            ''' <summary>True once Eliminar has deleted the record.</summary>
+            Public bResultadoEliminacion As Boolean
+            Public myDataTableGeneradorEnvios As DataTable
+            Public myImpresionInformes2Form As Form
             Public Property EliminarRegistrosConTeclaDelete As Boolean = True
-            Public Property ModoSeleccion As Boolean Implements IRegistroSeleccionable.ModoSeleccion
-            Public Property InformacionArchivos As New InformacionModulo
-            Public Property InformacionAvisos As New InformacionModulo
-            Public Property InformacionInformes As New InformacionModulo
-            Public Property InformacionNotificaciones As New InformacionModulo
-            Public Property InformacionPunteos As New InformacionModulo
-            Public Property InformacionCriterios As New InformacionModulo
-            Public Property InformacionDetalles As New InformacionModulo
-            Public Property InformacionObservaciones As New InformacionModulo
-            Public Property InformacionCamposEspecificos As New InformacionModulo
 
-            Public Property GridPrincipal As DataGridView
+            Public ReadOnly Property iTipoAccesoDatos As TipoAccesoDatosFormulario
                 Get
-                    Return myGrid
+                    Return TipoAccesoDatos
                 End Get
-                Set(ByVal value As DataGridView)
-                    myGrid = value
-                End Set
+            End Property
+
+            Public ReadOnly Property myGroupBoxFiltros As GroupBox
+                Get
+                    Return GroupBoxFiltros
+                End Get
+            End Property
+
+            Public ReadOnly Property myToolStripContainer As ToolStripContainer
+                Get
+                    Return ToolStripContainer
+                End Get
+            End Property
+
+            ''' <summary>True when the screen is shown inside another control rather than as a window.</summary>
+            Public ReadOnly Property AcopladoAControl As Boolean
+                Get
+                    Return Not TopLevel AndAlso Parent IsNot Nothing AndAlso Not TypeOf Parent Is MdiClient
+                End Get
             End Property
 
             Public Property BotonBuscar As Button
@@ -71,24 +73,6 @@ Namespace Comun
                 End Set
             End Property
 
-            Public ReadOnly Property myDataGridView As DataGridView
-                Get
-                    Return myGrid
-                End Get
-            End Property
-
-            Public ReadOnly Property IdRegistroSeleccionado As Object Implements IRegistroSeleccionable.IdRegistroSeleccionado
-                Get
-                    Return myIdRegistroSeleccionado
-                End Get
-            End Property
-
-            Public ReadOnly Property NombreRegistroSeleccionado As String Implements IRegistroSeleccionable.NombreRegistroSeleccionado
-                Get
-                    Return myNombreRegistroSeleccionado
-                End Get
-            End Property
-
 #Region " Puntos de extensión de las pantallas "
             ''' <summary>Gives each tool bar button whose Tag is an EventHandler its click.</summary>
             Public Overridable Sub EstablecerManejadoresAcciones()
@@ -96,6 +80,11 @@ Namespace Comun
 
             Public Overridable Function CogeFormularioAccion(ByVal tipoAccion As TipoAccionEstandarFormulario) As GalvaraFormModi20
                 Return Nothing
+            End Function
+
+            ''' <summary>The edit screen of an action, as the screen's CogeFormularioAccion gives it.</summary>
+            Protected Overridable Function FormularioAccion(ByVal tipoAccion As TipoAccionEstandarFormulario) As GalvaraFormModi20
+                Return CogeFormularioAccion(tipoAccion)
             End Function
 
             Public Overridable Sub PreInicializacion()
@@ -114,6 +103,18 @@ Namespace Comun
             Public Overridable Sub DespuesCargarDatos()
             End Sub
 
+            ''' <summary>After a search run on the screen's own thread (a direct access) has ended.</summary>
+            Public Overridable Sub DespuesCargarDatosAccesoDirecto()
+                DespuesCargarDatos()
+            End Sub
+
+            ''' <summary>The data of the reports: the rows the screen shows.</summary>
+            Public Overridable Function CargarDataSetInformes() As DataSet
+                Dim datosInformes As New DataSet
+                If myDataTable IsNot Nothing Then datosInformes.Tables.Add(myDataTable.Copy())
+                Return datosInformes
+            End Function
+
             Public Overridable Function ComprobacionEliminar() As Boolean
                 Return True
             End Function
@@ -131,6 +132,8 @@ Namespace Comun
                         If TypeOf filtro Is FiltroCombo Then CType(filtro, FiltroCombo).Cargar()
                     Next
                     EstablecerManejadoresAcciones()
+                    AñadeBotonesModulos()
+                    If GridPrincipal IsNot Nothing Then AddHandler GridPrincipal.KeyDown, AddressOf Grid_KeyDown
                     For Each barra As ToolStrip In Barras(Me)
                         For Each boton As ToolStripItem In barra.Items
                             If TypeOf boton.Tag Is EventHandler Then AddHandler boton.Click, Sub(s, a) CType(CType(s, ToolStripItem).Tag, EventHandler).Invoke(s, a)
@@ -163,6 +166,83 @@ Namespace Comun
                 Next
             End Function
 
+            ''' <summary>The files and reports buttons of the modules the screen has active.</summary>
+            Private Sub AñadeBotonesModulos()
+                Dim barra As ToolStrip = Barras(Me).FirstOrDefault(Function(b) Not TypeOf b Is MenuStrip AndAlso Not TypeOf b Is StatusStrip)
+                If barra Is Nothing Then Return
+                If InformacionArchivos.ModuloArchivosActivo Then
+                    barra.Items.Add(New ToolStripButton("Archivos", Nothing, Sub(s, a)
+                                                                              Dim accion As [Delegate] = TryCast(InformacionArchivos.Delegado, [Delegate])
+                                                                              If accion IsNot Nothing Then accion.DynamicInvoke(s, a) Else myBotonPanelArchivos_Click(s, a)
+                                                                          End Sub) With {.Name = "uxToolStripButtonArchivos"})
+                End If
+                If InformacionInformes.ModuloInformesActivo Then
+                    barra.Items.Add(New ToolStripButton("Informes", Nothing, AddressOf myBotonInformes_Click) With {.Name = "uxToolStripButtonInformes"})
+                End If
+            End Sub
+
+            ''' <summary>A screen of General.dll, made by its name (the framework loads it at run time).</summary>
+            Private Shared Function FormularioDeGeneral(ByVal nombre As String) As Object
+                Dim general As Reflection.Assembly = AppDomain.CurrentDomain.GetAssemblies().FirstOrDefault(Function(a) a.GetName().Name = "General")
+                If general Is Nothing Then general = Reflection.Assembly.LoadFrom(IO.Path.Combine(GLOBAL_Ruta, "General.dll"))
+                Return Activator.CreateInstance(general.GetType("General." & nombre, True))
+            End Function
+
+            ''' <summary>Opens the files of the current record (or of the owners the screen has put in
+            ''' InformacionArchivos.ListaPropiedadesArchivoForm).</summary>
+            Public Overridable Sub myBotonPanelArchivos_Click(ByVal sender As Object, ByVal e As EventArgs)
+                Try
+                    Dim lista As IEnumerable = TryCast(InformacionArchivos.ListaPropiedadesArchivoForm, IEnumerable)
+                    Dim propiedades As Object = If(lista Is Nothing, Nothing, lista.Cast(Of Object)().FirstOrDefault())
+                    Dim fila As DataRow = CogeRegistroActual(GridPrincipal)
+                    If propiedades Is Nothing AndAlso fila Is Nothing Then
+                        If Not GLOBAL_SinMensajes Then MessageBox.Show("Seleccione un registro.", Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        Return
+                    End If
+                    Dim archivos As Object = FormularioDeGeneral("ArchivosForm")
+                    If propiedades IsNot Nothing Then
+                        archivos.IdTipoPropietario = propiedades.IdTipoPropietario
+                        archivos.CadenaIdsPropietario = propiedades.CadenaIdsPropietario
+                        archivos.CadenaNombresPropietario = propiedades.CadenaNombresPropietario
+                    Else
+                        Dim columnaId As String = If(String.IsNullOrEmpty(InformacionArchivos.NombreValorModuloArchivos), NombreIdRegistro, InformacionArchivos.NombreValorModuloArchivos)
+                        Dim columnaNombre As String = InformacionArchivos.NombreMostrarModuloArchivos
+                        archivos.IdTipoPropietario = InformacionArchivos.IdTipoPropietario
+                        archivos.IdPropietario = CInt(fila(columnaId))
+                        archivos.NombrePropietario = If(Not String.IsNullOrEmpty(columnaNombre) AndAlso fila.Table.Columns.Contains(columnaNombre), Convert.ToString(fila(columnaNombre)), String.Empty)
+                    End If
+                    archivos.IdCampoEspecificoTipoPropietarioArchivosTipos = InformacionArchivos.IdCampoEspecificoTipoPropietarioArchivosTipos
+                    archivos.CargarDatosAlIniciar = True
+                    archivos.MdiParent = GLOBAL_FormularioPrincipalInstancia
+                    archivos.Show()
+                Catch ex As Exception
+                    ControlErrores.Log(ex, Me)
+                End Try
+            End Sub
+
+            ''' <summary>Opens the reports screen on the rows the screen shows.</summary>
+            Public Overridable Sub myBotonInformes_Click(ByVal sender As Object, ByVal e As EventArgs)
+                Try
+                    Dim impresion As Object = FormularioDeGeneral("ImpresionInformes")
+                    impresion.IdOrigenImpresion = InformacionInformes.IdOrigenImpresion
+                    impresion.DataTableElementosOrigen = myDataTable
+                    impresion.CampoValorId = NombreIdRegistro
+                    impresion.ConcatenarCampoValorId = InformacionInformes.ConcatenarCampoValorId
+                    If InformacionInformes.FiltroComboSociedad IsNot Nothing Then impresion.IdSociedad = InformacionInformes.FiltroComboSociedad.Valor
+                    impresion.IdTipoPropietario = InformacionArchivos.IdTipoPropietario
+                    impresion.CampoValorEmail = InformacionInformes.CampoEmail
+                    impresion.CampoIdentificador = InformacionInformes.CampoIdentificador
+                    Dim informes As Object = FormularioDeGeneral("InformesImpresion2Form")
+                    informes.MostrarOpcionesInformesPersonalizados = InformacionInformes.MostrarOpcionesInformesPersonalizados
+                    informes.DataGridView = GridPrincipal
+                    informes.ImpresionInformes = impresion
+                    informes.MdiParent = GLOBAL_FormularioPrincipalInstancia
+                    informes.Show()
+                Catch ex As Exception
+                    ControlErrores.Log(ex, Me)
+                End Try
+            End Sub
+
             ''' <summary>Searches with the checked filters and shows the rows.</summary>
             Public Overridable Sub Busqueda()
                 Try
@@ -177,7 +257,7 @@ Namespace Comun
                     CogeInformacionFiltros(parametros, cadenaFiltrado)
                     Dim cargados As Object = CargarDatos(Nothing)
                     myDataTable = If(TryCast(cargados, DataTable), If(String.IsNullOrEmpty(ProcSelect), New DataTable, Datos.Select(ProcSelect, parametros)))
-                    If GridPrincipal IsNot Nothing Then CargaGrid(myDataTable, GridPrincipal)
+                    If GridPrincipal IsNot Nothing Then CargaGrid(myDataTable, GridPrincipal, DarFormatoAlGrid)
                     If ToolStripStatusLabelFiltro IsNot Nothing Then ToolStripStatusLabelFiltro.Text = If(cadenaFiltrado = String.Empty, "Sin filtro", cadenaFiltrado)
                     ActualizaContador()
                     DespuesCargarDatos()
@@ -198,11 +278,11 @@ Namespace Comun
                 Next
             End Sub
 
-            Public Overridable Sub ActualizaGrid(ByRef id As Integer)
+            Public Overrides Sub ActualizaGrid(ByRef id As Integer)
                 Busqueda(id)
             End Sub
 
-            Public Overridable Sub ActualizaContador()
+            Public Overrides Sub ActualizaContador()
                 If ToolStripStatusLabelRegistros IsNot Nothing Then ToolStripStatusLabelRegistros.Text = String.Format("Mostrando {0} registro(s)", If(GridPrincipal Is Nothing, 0, GridPrincipal.Rows.Count))
             End Sub
 
@@ -217,13 +297,21 @@ Namespace Comun
                 Try
                     Dim id As Integer = If(tipoAccion = TipoAccionEstandarFormulario.Nuevo, 0, IdActual())
                     If tipoAccion <> TipoAccionEstandarFormulario.Nuevo AndAlso id = 0 Then Return
-                    myModiForm = CogeFormularioAccion(tipoAccion)
+                    myModiForm = FormularioAccion(tipoAccion)
                     If myModiForm Is Nothing Then Return
                     myModiForm.Id = id
                     myModiForm.TipoApertura = If(id = 0, TipoAperturaFormularioModificacion.Alta, TipoAperturaFormularioModificacion.Modificacion)
                     myModiForm.ModoVer = tipoAccion = TipoAccionEstandarFormulario.Ver
-                    AddHandler myModiForm.FinGuardado, Sub(s, a) Busqueda(CType(s, GalvaraFormModi20).Id)
-                    If MdiParent IsNot Nothing AndAlso Not Modal Then
+                    If tipoAccion = TipoAccionEstandarFormulario.Nuevo Then
+                        AddHandler myModiForm.FinGuardado, AddressOf ModiForm_FinGuardado_Nuevo
+                    Else
+                        AddHandler myModiForm.FinGuardado, AddressOf ModiForm_FinGuardado_Modi
+                        ColeccionIds.Add(id)
+                    End If
+                    AddHandler myModiForm.FormClosed, AddressOf ModiForm_FormClosed
+                    If AbrirFormulariosModificacionComoModales AndAlso Not GLOBAL_SinMensajes Then
+                        myModiForm.ShowDialog(Me)
+                    ElseIf MdiParent IsNot Nothing AndAlso Not Modal Then
                         myModiForm.MdiParent = MdiParent
                         myModiForm.Show()
                     Else
@@ -249,10 +337,12 @@ Namespace Comun
             ''' <summary>Deletes the current record once ComprobacionEliminar and the user agree.</summary>
             Public Overridable Sub Eliminar(ByVal sender As Object, ByVal e As EventArgs)
                 Try
+                    bResultadoEliminacion = False
                     Dim id As Integer = IdActual()
                     If id = 0 OrElse Not ComprobacionEliminar() Then Return
                     If Not GLOBAL_SinMensajes AndAlso MessageBox.Show("¿Desea eliminar el registro seleccionado?", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Return
                     If Not String.IsNullOrEmpty(ProcDelete) Then Datos.Execute(ProcDelete, NombreId, id)
+                    bResultadoEliminacion = True
                     EliminarPersonalizado(id)
                     Busqueda()
                 Catch ex As Exception
@@ -276,26 +366,17 @@ Namespace Comun
                 Busqueda()
             End Sub
 
-            ''' <summary>A double click picks the record in ModoSeleccion, else opens it.</summary>
-            Private Sub myGrid_CellDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles myGrid.CellDoubleClick
-                If e.RowIndex < 0 Then Return
-                If ModoSeleccion Then
-                    SeleccionaRegistroActual()
-                ElseIf AbrirFormulariosModificacionConDobleClick Then
-                    Modificar(sender, e)
+            ''' <summary>The Delete key deletes the current record, when the screen allows it.</summary>
+            Private Sub Grid_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+                If e.KeyCode = Keys.Delete AndAlso EliminarRegistrosConTeclaDelete AndAlso Not ModoSeleccion Then
+                    e.Handled = True
+                    Eliminar(sender, e)
                 End If
             End Sub
 
-            ''' <summary>Hands the current record to the finder that opened this screen.</summary>
-            Public Sub SeleccionaRegistroActual()
-                Dim fila As DataRow = CogeRegistroActual(GridPrincipal)
-                If fila Is Nothing Then Return
-                Dim columnaValor As String = If(String.IsNullOrEmpty(NombreValorModoSeleccion), NombreIdRegistro, NombreValorModoSeleccion)
-                Dim columnaNombre As String = If(String.IsNullOrEmpty(NombreMostrarModoSeleccion), "Nombre", NombreMostrarModoSeleccion)
-                myIdRegistroSeleccionado = If(fila.Table.Columns.Contains(columnaValor), fila(columnaValor), Nothing)
-                myNombreRegistroSeleccionado = If(fila.Table.Columns.Contains(columnaNombre), Convert.ToString(fila(columnaNombre)), String.Empty)
-                RaiseEvent AsignacionCompletada(Me, EventArgs.Empty)
-                If Modal Then DialogResult = DialogResult.OK Else Close()
+            ''' <summary>A double click opens the record.</summary>
+            Protected Overrides Sub AbreConDobleClick(ByVal sender As Object, ByVal e As EventArgs)
+                If AbrirFormulariosModificacionConDobleClick Then Modificar(sender, e)
             End Sub
         End Class
     End Module
