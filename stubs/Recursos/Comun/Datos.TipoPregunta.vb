@@ -1,6 +1,6 @@
 Namespace Comun
     Partial Public Module Datos
-        ''' <summary>Answer to a yes/no filter; No_se_aplica leaves the filter out.</summary>
+        ''' <summary>The answer to a yes/no filter, or that the filter does not apply.</summary>
         Public Enum TipoPregunta
             No_se_aplica = -1
         End Enum
