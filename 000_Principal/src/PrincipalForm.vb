@@ -53,6 +53,8 @@ Public Class PrincipalForm
     End Sub
 
     Private Sub MenuTutorizacionAlumnos()
+        Dim tutorizacion As ToolStripMenuItem = Menu("Tutorización de alumnos")
+        Opcion(Of TutorizacionAlumnos.EvaluacionesAlumnosModiForm)(tutorizacion, "Evaluaciones de alumnos")
     End Sub
 
     Private Function Menu(ByVal texto As String) As ToolStripMenuItem
