@@ -135,6 +135,7 @@ Namespace Comun
             For Each c As DataColumn In tabla.Columns
                 If tabla.Rows.Cast(Of DataRow)().All(Function(r) IsDBNull(r(c.ColumnName))) Then resultado.Columns.Remove(c.ColumnName)
             Next
+            resultado.AcceptChanges()
             Return resultado
         End Function
     End Class

@@ -87,6 +87,21 @@ Public Class ComboBoxI
         If Not ColorFoco.IsEmpty Then BackColor = SystemColors.Window
     End Sub
 
+    ''' <summary>Selects the item whose value is the one given, also when it comes as text ("1" for 1)
+    ''' as a typed list finds it; a combo of its own list fills itself first.</summary>
+    Public Shadows Property SelectedValue As Object
+        Get
+            Return MyBase.SelectedValue
+        End Get
+        Set(ByVal value As Object)
+            If DataSource Is Nothing OrElse TypeOf DataSource Is DataTable Then
+                Valor = value
+            Else
+                MyBase.SelectedValue = value
+            End If
+        End Set
+    End Property
+
     Public Property Valor As Object
         Get
             Return If(SelectedValue, DBNull.Value)
