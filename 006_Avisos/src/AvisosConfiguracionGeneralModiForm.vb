@@ -200,7 +200,7 @@ Public Class AvisosConfiguracionGeneralModiForm
         Try
             ' The linked form is restricted to the e-mail channel, the same channel this finder
             ' filters on through @IdTipoEnvio.
-            frm.IdTipoEnvio = Avisos.ComunAvisos.DatosAvisos.MetodosEnvio.Email
+            frm.IdTipoEnvio = Avisos.ComunAvisos.DatosAvisos.TiposEnvio.Email
             uxfndIdRemitenteEmail.ControlEnlazado = frm
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
@@ -210,7 +210,7 @@ Public Class AvisosConfiguracionGeneralModiForm
     Private Sub uxfndIdRemitenteFax_ClickBoton(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxfndIdRemitenteFax.ClickBoton
         Dim frm As New AvisosRemitentesForm
         Try
-            frm.IdTipoEnvio = Avisos.ComunAvisos.DatosAvisos.MetodosEnvio.Fax
+            frm.IdTipoEnvio = Avisos.ComunAvisos.DatosAvisos.TiposEnvio.Fax
             uxfndIdRemitenteFax.ControlEnlazado = frm
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
@@ -220,7 +220,7 @@ Public Class AvisosConfiguracionGeneralModiForm
     Private Sub uxfndIdRemitenteSMS_ClickBoton(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxfndIdRemitenteSMS.ClickBoton
         Dim frm As New AvisosRemitentesForm
         Try
-            frm.IdTipoEnvio = Avisos.ComunAvisos.DatosAvisos.MetodosEnvio.SMS
+            frm.IdTipoEnvio = Avisos.ComunAvisos.DatosAvisos.TiposEnvio.SMS
             uxfndIdRemitenteSMS.ControlEnlazado = frm
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
@@ -250,7 +250,7 @@ Public Class AvisosConfiguracionGeneralModiForm
     Private Sub uxfndIdProveedorServicioEmail_ClickBoton(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxfndIdProveedorServicioEmail.ClickBoton
         Dim frm As New AvisosProveedoresServiciosForm
         Try
-            frm.IdTipoEnvio = Avisos.ComunAvisos.DatosAvisos.MetodosEnvio.Email
+            frm.IdTipoEnvio = Avisos.ComunAvisos.DatosAvisos.TiposEnvio.Email
             uxfndIdProveedorServicioEmail.ControlEnlazado = frm
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
@@ -260,7 +260,7 @@ Public Class AvisosConfiguracionGeneralModiForm
     Private Sub uxfndIdProveedorServicioFax_ClickBoton(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxfndIdProveedorServicioFax.ClickBoton
         Dim frm As New AvisosProveedoresServiciosForm
         Try
-            frm.IdTipoEnvio = Avisos.ComunAvisos.DatosAvisos.MetodosEnvio.Fax
+            frm.IdTipoEnvio = Avisos.ComunAvisos.DatosAvisos.TiposEnvio.Fax
             uxfndIdProveedorServicioFax.ControlEnlazado = frm
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
@@ -270,7 +270,7 @@ Public Class AvisosConfiguracionGeneralModiForm
     Private Sub uxfndIdProveedorServicioSMS_ClickBoton(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxfndIdProveedorServicioSMS.ClickBoton
         Dim frm As New AvisosProveedoresServiciosForm
         Try
-            frm.IdTipoEnvio = Avisos.ComunAvisos.DatosAvisos.MetodosEnvio.SMS
+            frm.IdTipoEnvio = Avisos.ComunAvisos.DatosAvisos.TiposEnvio.SMS
             uxfndIdProveedorServicioSMS.ControlEnlazado = frm
         Catch ex As Exception
             ControlErrores.Log(ex, Me)

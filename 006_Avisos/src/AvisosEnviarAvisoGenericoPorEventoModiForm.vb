@@ -175,9 +175,9 @@ Public Class AvisosEnviarAvisoGenericoPorEventoModiForm
                 ' template, sender, preview, copies, subject and attachments; the notification
                 ' type keeps the formatted text but drops copies, subject and attachments.
                 Select Case iIdTipoAvisoPorEvento
-                    Case ComunAvisos.TiposAvisoPorEvento.LiquidacionImportada, ComunAvisos.TiposAvisoPorEvento.LiquidacionNoImportada
+                    Case DatosAvisos.TiposAvisoPorEvento.LiquidacionImportada, DatosAvisos.TiposAvisoPorEvento.LiquidacionNoImportada
                         'ok
-                    Case ComunAvisos.TiposAvisoPorEvento.EnvioSmsCartera
+                    Case DatosAvisos.TiposAvisoPorEvento.EnvioSmsCartera
                         uxlblNumeroCaracteres.Visible = True
                         uxtxtTextoSinFormato.Visible = True
                         uxtxtTextoConFormato.Visible = False
@@ -190,7 +190,7 @@ Public Class AvisosEnviarAvisoGenericoPorEventoModiForm
                         uxtxtListaCCO.Enabled = False
                         uxtxtAsunto.Enabled = False
                         uxbtnAdjuntarArchivos.Enabled = False
-                    Case ComunAvisos.TiposAvisoPorEvento.NotificacionImportada
+                    Case DatosAvisos.TiposAvisoPorEvento.NotificacionImportada
                         uxSplitContainerInterior.Panel2Collapsed = True
                         uxSplitContainerInterior.IsSplitterFixed = True
                         uxtxtListaCC.Enabled = False
@@ -248,7 +248,7 @@ Public Class AvisosEnviarAvisoGenericoPorEventoModiForm
             ' The liquidation and notification types load the text into the formatted editor; any
             ' other type loads it into the plain box.
             Select Case iIdTipoAvisoPorEvento
-                Case ComunAvisos.TiposAvisoPorEvento.LiquidacionImportada, ComunAvisos.TiposAvisoPorEvento.NotificacionImportada, ComunAvisos.TiposAvisoPorEvento.LiquidacionNoImportada
+                Case DatosAvisos.TiposAvisoPorEvento.LiquidacionImportada, DatosAvisos.TiposAvisoPorEvento.NotificacionImportada, DatosAvisos.TiposAvisoPorEvento.LiquidacionNoImportada
                     uxtxtTextoConFormato.Valor = IsNull(EnvioAvisosPorEvento.ParametrosProcedimientoSql("@Texto").Value, String.Empty)
                 Case Else
                     PonerValor(EnvioAvisosPorEvento.ParametrosProcedimientoSql("@Texto").Value, uxtxtTextoSinFormato)
@@ -271,10 +271,10 @@ Public Class AvisosEnviarAvisoGenericoPorEventoModiForm
             Else
                 If Not myDataConfiguracion Is Nothing Then
                     Select Case iIdTipoAvisoPorEvento
-                        Case ComunAvisos.TiposAvisoPorEvento.LiquidacionImportada, ComunAvisos.TiposAvisoPorEvento.LiquidacionNoImportada
+                        Case DatosAvisos.TiposAvisoPorEvento.LiquidacionImportada, DatosAvisos.TiposAvisoPorEvento.LiquidacionNoImportada
                             uxfndIdFondoPersonalizado.TextoTextBox = IsNull(myDataConfiguracion.Item("NombreFondoEmail"), String.Empty)
                             uxfndIdFondoPersonalizado.Valor = IsNull(myDataConfiguracion.Item("IdFondoEmail"), 0)
-                        Case ComunAvisos.TiposAvisoPorEvento.NotificacionImportada
+                        Case DatosAvisos.TiposAvisoPorEvento.NotificacionImportada
                             uxfndIdFondoPersonalizado.TextoTextBox = IsNull(myDataConfiguracion.Item("NombreFondoFax"), String.Empty)
                             uxfndIdFondoPersonalizado.Valor = IsNull(myDataConfiguracion.Item("IdFondoFax"), 0)
                     End Select
@@ -287,15 +287,15 @@ Public Class AvisosEnviarAvisoGenericoPorEventoModiForm
             Else
                 If Not myDataConfiguracion Is Nothing Then
                     Select Case iIdTipoAvisoPorEvento
-                        Case ComunAvisos.TiposAvisoPorEvento.LiquidacionImportada, ComunAvisos.TiposAvisoPorEvento.LiquidacionNoImportada
+                        Case DatosAvisos.TiposAvisoPorEvento.LiquidacionImportada, DatosAvisos.TiposAvisoPorEvento.LiquidacionNoImportada
                             uxfndIdRemitentePersonalizado.TextoTextBox = IsNull(myDataConfiguracion.Item("CuentaRemitenteEmail"), String.Empty)
                             uxfndIdRemitentePersonalizado.Valor = IsNull(myDataConfiguracion.Item("IdRemitenteEmail"), 0)
 
-                        Case ComunAvisos.TiposAvisoPorEvento.NotificacionImportada
+                        Case DatosAvisos.TiposAvisoPorEvento.NotificacionImportada
                             uxfndIdRemitentePersonalizado.TextoTextBox = IsNull(myDataConfiguracion.Item("CuentaRemitenteFax"), String.Empty)
                             uxfndIdRemitentePersonalizado.Valor = IsNull(myDataConfiguracion.Item("IdRemitenteFax"), 0)
 
-                        Case ComunAvisos.TiposAvisoPorEvento.EnvioSmsCartera
+                        Case DatosAvisos.TiposAvisoPorEvento.EnvioSmsCartera
                             uxfndIdRemitentePersonalizado.TextoTextBox = IsNull(myDataConfiguracion.Item("CuentaRemitenteSMS"), String.Empty)
                             uxfndIdRemitentePersonalizado.Valor = IsNull(myDataConfiguracion.Item("IdRemitenteSMS"), 0)
                     End Select
@@ -372,14 +372,14 @@ Public Class AvisosEnviarAvisoGenericoPorEventoModiForm
             Select Case CInt(IsNull(myDataTable.Rows(0).Item("IdTipoEnvio"), 0))
                 ' Patterns are chosen by the delivery type of the notice row. The main fax or SMS
                 ' recipient must be a single number, while copies accept several separated by ";".
-                Case Avisos.ComunAvisos.TiposEnvio.Email 'Email
+                Case DatosAvisos.TiposEnvio.Email 'Email
                     sExpresionRegularDestinatario = "^(?<Email>[\w._%-]+@(?:[\w_-]+\.)+[\w_%-]{2,7})(\s*;\s*(?<Email>[\w._%-]+@(?:[\w_-]+\.)+[\w_%-]{2,7}))*$"
                     sExpresionRegularDestinatarioNCopia = "^(?<Email>[\w._%-]+@(?:[\w_-]+\.)+[\w_%-]{2,7})(\s*;\s*(?<Email>[\w._%-]+@(?:[\w_-]+\.)+[\w_%-]{2,7}))*$"
-                Case Avisos.ComunAvisos.TiposEnvio.Fax
+                Case DatosAvisos.TiposEnvio.Fax
                     ' Example that passes: "912345678". Eight or nine digits only.
                     sExpresionRegularDestinatario = "^\d{8,9}$"
                     sExpresionRegularDestinatarioNCopia = "^(?<Telefono>\d{8,9})(\s*;\s*(?<Telefono>\d{8,9}))*$"
-                Case Avisos.ComunAvisos.TiposEnvio.SMS
+                Case DatosAvisos.TiposEnvio.SMS
                     ' Nine digits starting with 6 or 7, e.g. "612345678".
                     sExpresionRegularDestinatario = "^[6-7]\d{8}$"
                     sExpresionRegularDestinatarioNCopia = "^(?<Telefono>[6-7]\d{8})(\s*;\s*(?<Telefono>[6-7]\d{8}))*$"
@@ -456,17 +456,17 @@ Public Class AvisosEnviarAvisoGenericoPorEventoModiForm
                     sAsuntoDefinitivo = uxtxtAsunto.Valor
 
                     Select Case iIdTipoAvisoPorEvento
-                        Case ComunAvisos.TiposAvisoPorEvento.LiquidacionImportada, ComunAvisos.TiposAvisoPorEvento.LiquidacionNoImportada
+                        Case DatosAvisos.TiposAvisoPorEvento.LiquidacionImportada, DatosAvisos.TiposAvisoPorEvento.LiquidacionNoImportada
                             ' Line breaks become <br/> and tabs a 20px span, for the formatted
                             ' types.
                             sTextoDefinitivo = uxtxtTextoConFormato.ValorHtml.Replace(vbCrLf, "<br/>")
                             sTextoDefinitivo = sTextoDefinitivo.Replace(vbTab, "<span style=""width:20px;""></span>")
                             sExpresionRegularDestino = "^(?<Email>[\w._%-]+@(?:[\w_-]+\.)+[\w_%-]{2,7})(\s*;\s*(?<Email>[\w._%-]+@(?:[\w_-]+\.)+[\w_%-]{2,7}))*$"
-                        Case ComunAvisos.TiposAvisoPorEvento.NotificacionImportada
+                        Case DatosAvisos.TiposAvisoPorEvento.NotificacionImportada
                             sTextoDefinitivo = uxtxtTextoConFormato.ValorHtml.Replace(vbCrLf, "<br/>")
                             sTextoDefinitivo = sTextoDefinitivo.Replace(vbTab, "<span style=""width:20px;""></span>")
                             sExpresionRegularDestino = "^(?<Telefono>\d{8,9})(\s*;\s*(?<Telefono>\d{8,9}))*$"
-                        Case ComunAvisos.TiposAvisoPorEvento.EnvioSmsCartera
+                        Case DatosAvisos.TiposAvisoPorEvento.EnvioSmsCartera
                             sTextoDefinitivo = uxtxtTextoSinFormato.Valor
                             sExpresionRegularDestino = "^(?<Telefono>[6-7]\d{8})(\s*;\s*(?<Telefono>[6-7]\d{8}))*$"
                         Case Else
@@ -587,11 +587,11 @@ Public Class AvisosEnviarAvisoGenericoPorEventoModiForm
             ' type are filtered out before the test.
             If Not uxtxtDestinatarios.Enabled Then
                 Select Case iIdTipoAvisoPorEvento
-                    Case ComunAvisos.TiposAvisoPorEvento.LiquidacionImportada, ComunAvisos.TiposAvisoPorEvento.LiquidacionNoImportada
+                    Case DatosAvisos.TiposAvisoPorEvento.LiquidacionImportada, DatosAvisos.TiposAvisoPorEvento.LiquidacionNoImportada
                         sExpresionRegularDestino = "^(?<Email>[\w._%-]+@(?:[\w_-]+\.)+[\w_%-]{2,7})(\s*;\s*(?<Email>[\w._%-]+@(?:[\w_-]+\.)+[\w_%-]{2,7}))*$"
-                    Case ComunAvisos.TiposAvisoPorEvento.NotificacionImportada
+                    Case DatosAvisos.TiposAvisoPorEvento.NotificacionImportada
                         sExpresionRegularDestino = "^(?<Telefono>\d{8,9})(\s*;\s*(?<Telefono>\d{8,9}))*$"
-                    Case ComunAvisos.TiposAvisoPorEvento.EnvioSmsCartera
+                    Case DatosAvisos.TiposAvisoPorEvento.EnvioSmsCartera
                         sExpresionRegularDestino = "^(?<Telefono>[6-7]\d{8})(\s*;\s*(?<Telefono>[6-7]\d{8}))*$"
                     Case Else
                         sExpresionRegularDestino = "^.{1,}$"

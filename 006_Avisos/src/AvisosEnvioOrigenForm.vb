@@ -536,7 +536,7 @@ Public Class AvisosEnvioOrigenForm
 
             ' With a debugger attached, the read-only check is skipped and the notice opens
             ' editable. A null IdTipoAccesoAviso makes CInt throw, and the error is only logged.
-            If Not Diagnostics.Debugger.IsAttached AndAlso CInt(myDataRow(Me.uxColumnIdTipoAccesoAviso.DataPropertyName)) = Avisos.TipoAccesoAviso.SoloLectura Then
+            If Not Diagnostics.Debugger.IsAttached AndAlso CInt(myDataRow(Me.uxColumnIdTipoAccesoAviso.DataPropertyName)) = Avisos.ComunAvisos.DatosAvisos.TiposAccesoAviso.Bloqueado Then
                 MsgBox("El aviso seleccionado es de sólo lectura. Se abrirá el formulario en modo ""Ver"".", MsgBoxStyle.Information, "Atención")
                 myAvisosModiForm.ModoVer = True
             End If
@@ -980,20 +980,20 @@ Public Class AvisosEnvioOrigenForm
                 'Tipo de envío
                 Select Case CInt(_GridRow.Cells(Me.uxColumnIdTipoEnvio.Name).Value)
 
-                    Case Avisos.ComunAvisos.TipoEnvio.EnvioEmail
+                    Case Avisos.ComunAvisos.DatosAvisos.TipoEnvio.Email
                         _GridRow.Cells(Me.uxColumnIcono.Name).Value = Me.uxlblAvisoPorMailImagen.Image
 
-                    Case Avisos.ComunAvisos.TipoEnvio.EnvioSMS
+                    Case Avisos.ComunAvisos.DatosAvisos.TipoEnvio.SMS
                         _GridRow.Cells(Me.uxColumnIcono.Name).Value = Me.uxlblAvisoPorSmsImagen.Image
 
-                    Case Avisos.ComunAvisos.TipoEnvio.EnvioFax
+                    Case Avisos.ComunAvisos.DatosAvisos.TipoEnvio.Fax
                         _GridRow.Cells(Me.uxColumnIcono.Name).Value = CType(Declaraciones.GLOBAL_ResourceManager.GetObject("Fax16"), System.Drawing.Image)
 
 
-                    Case Avisos.ComunAvisos.TipoEnvio.BandejaDeSalida
+                    Case Avisos.ComunAvisos.DatosAvisos.TipoEnvio.BandejaDeSalida
                         _GridRow.Cells(Me.uxColumnIcono.Name).Value = CType(Declaraciones.GLOBAL_ResourceManager.GetObject("PortapapelesModificar16"), System.Drawing.Image)
 
-                    Case Avisos.ComunAvisos.TipoEnvio.HistoricoDeEnvios
+                    Case Avisos.ComunAvisos.DatosAvisos.TipoEnvio.HistoricoDeEnvios
                         _GridRow.Cells(Me.uxColumnIcono.Name).Value = CType(Declaraciones.GLOBAL_ResourceManager.GetObject("AtencionVerde16"), System.Drawing.Image)
 
                 End Select

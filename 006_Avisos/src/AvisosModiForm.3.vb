@@ -8,7 +8,7 @@ Imports Recursos.Comun.ControlErrores
 Imports Avisos.ComunAvisos
 
 Partial Public Class AvisosModiForm
-    Inherits IntecoFormModi20
+    Inherits GalvaraFormModi20
 
     'Metodos de Inicializacion
     Public Overrides Sub PreInicializacion()

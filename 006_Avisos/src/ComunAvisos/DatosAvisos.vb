@@ -253,6 +253,36 @@ Namespace ComunAvisos
       VerificacionModelo347 = 61
 
       EmailGenericoPorEventoInformes = 62
+
+      LiquidacionImportada = 63
+      LiquidacionNoImportada = 64
+      NotificacionImportada = 65
+      EnvioSmsCartera = 66
+    End Enum
+
+
+    ' Los tipos de envío tal como los nombran las pantallas
+    Public Enum TipoEnvio
+      Email = TiposEnvio.Email
+      Fax = TiposEnvio.Fax
+      SMS = TiposEnvio.SMS
+      Gestor = TiposEnvio.Tareas
+      PopUp = TiposEnvio.Alertas
+      PopUpConTemporizador = TiposEnvio.Alertas
+      BandejaDeSalida = 9
+      HistoricoDeEnvios = 10
+    End Enum
+
+
+    Public Enum TipoEjecucion
+      Manual = TiposEjecucion.Periodica
+      Automática = TiposEjecucion.PorEvento
+    End Enum
+
+
+    Public Enum RequierePatametros
+      NO = 0
+      SI = 1
     End Enum
 
 #End Region
