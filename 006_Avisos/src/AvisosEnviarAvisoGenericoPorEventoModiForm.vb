@@ -925,4 +925,42 @@ Public Class AvisosEnviarAvisoGenericoPorEventoModiForm
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Hilo del envío: una llamada al envío del aviso por cada registro preparado, marcando su progreso.
+    ''' </summary>
+    Private Sub HiloEnvio(ByVal parametro As Object)
+        EnviarRegistros(CType(parametro, DataTable), False)
+    End Sub
+
+    Private Sub HiloPruebaEnvio(ByVal parametro As Object)
+        EnviarRegistros(CType(parametro, DataTable), True)
+    End Sub
+
+    Private Sub EnviarRegistros(ByVal registros As DataTable, ByVal prueba As Boolean)
+        Try
+            bEnviando = True
+            ' El usuario ya ha confirmado el envío en este formulario.
+            EnvioAvisosPorEvento.PedirConfirmacion = False
+            For Each dRow As DataRow In registros.Rows
+                Dim idPropietario As Object = dRow.Item("IdPropietario")
+                Progreso(Sub() myAvisosProgresoEnvioForm.EstadoEnvioEnProceso(idPropietario))
+                EnvioAvisosPorEvento.ParametrosProcedimientoSql("@Destinatario").Value = If(uxtxtDestinatarios.Enabled, uxtxtDestinatarios.Valor, dRow.Item("Destinatario"))
+                EnvioAvisosPorEvento.ParametrosProcedimientoSql("@Asunto").Value = dRow.Item("Asunto")
+                EnvioAvisosPorEvento.ParametrosProcedimientoSql("@Texto").Value = dRow.Item("Texto")
+                EnvioAvisosPorEvento.ParametrosProcedimientoSql("@IdPropietario_1").Value = idPropietario
+                If prueba Then EnvioAvisosPorEvento.PruebaEnvio() Else EnvioAvisosPorEvento.Procesar()
+                Progreso(Sub() myAvisosProgresoEnvioForm.EstadoEnvioRealizado(idPropietario))
+            Next
+        Catch ex As Exception
+            Log(ex, Me)
+        Finally
+            bEnviando = False
+            Progreso(Sub() myAvisosProgresoEnvioForm.HabilitarBotonSalir())
+        End Try
+    End Sub
+
+    Private Sub Progreso(ByVal accion As Action)
+        If myAvisosProgresoEnvioForm IsNot Nothing AndAlso Not myAvisosProgresoEnvioForm.IsDisposed Then myAvisosProgresoEnvioForm.Invoke(accion)
+    End Sub
+
 End Class

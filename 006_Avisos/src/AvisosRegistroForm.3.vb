@@ -235,6 +235,13 @@ Partial Public Class AvisosRegistroForm
 
     End Sub
 
+    ''' <summary>
+    ''' La lista de errores flota sobre la rejilla sólo mientras tiene el foco.
+    ''' </summary>
+    Private Sub uxgrdRegistroAvisosErrores_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+        uxgrdRegistroAvisosErrores.Visible = False
+    End Sub
+
     Private Sub uxgrd_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxgrd.SelectionChanged
         Try
 

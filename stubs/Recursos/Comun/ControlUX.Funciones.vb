@@ -432,6 +432,27 @@ Namespace Comun
             Next
         End Sub
 
+        ''' <summary>Shows a grid's legend only while the grid has rows.</summary>
+        Public Sub VisibilidadLeyenda(ByVal leyenda As Control, ByVal grid As DataGridView)
+            leyenda.Visible = grid.Rows.Count > 0
+        End Sub
+
+        ''' <summary>Makes General's list of types (TiposForm, loaded from General.dll) for one definition of types,
+        ''' over the procedures given, to pick a type with a finder.</summary>
+        Public Sub InstanciarTiposFormSinReferencia(ByRef formulario As Object, ByRef tipo As Type, ByVal soloLectura As Boolean, ByVal idTipoDefinicion As Integer,
+                                                    ByVal procDelete As String, ByVal procInsert As String, ByVal procSelect As String, ByVal procUpdate As String,
+                                                    ByVal titulo As String, ByVal icono As Object)
+            InstanciarObjetoSinReferencia(formulario, tipo, GLOBAL_Ruta & "\General.dll", "TiposForm")
+            formulario.IdTipoDefinicion = idTipoDefinicion
+            formulario.SoloLectura = soloLectura
+            formulario.ProcDelete = procDelete
+            formulario.ProcInsert = procInsert
+            formulario.ProcSelect = procSelect
+            formulario.ProcUpdate = procUpdate
+            formulario.Text = titulo
+            formulario.Tag = icono
+        End Sub
+
         Public Sub SuspendDrawing(ByVal control As Control)
             control.SuspendLayout()
         End Sub

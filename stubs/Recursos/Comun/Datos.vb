@@ -125,6 +125,11 @@ Namespace Comun
             Return If(IsNullOrNothingOrEmpty(valor), porDefecto, valor)
         End Function
 
+        ''' <summary>True when valor lies between minimo and maximo, both included.</summary>
+        Public Function Between(ByVal valor As Object, ByVal minimo As Object, ByVal maximo As Object) As Boolean
+            Return valor >= minimo AndAlso valor <= maximo
+        End Function
+
         Public Function CogeTextoSinNulos(ByVal valor As Object) As String
             Return If(valor Is Nothing OrElse IsDBNull(valor), String.Empty, valor.ToString())
         End Function
