@@ -34,6 +34,12 @@ Public Class PrincipalForm
     End Sub
 
     Private Sub MenuAvisos()
+        Dim avisos As ToolStripMenuItem = Menu("Avisos")
+        Opcion(Of Avisos.AvisosForm)(avisos, "Avisos")
+        Opcion(Of Avisos.AvisosConfiguracionGeneralModiForm)(avisos, "Configuración general")
+        Opcion(Of Avisos.AvisosCuentasFTPForm)(avisos, "Cuentas FTP")
+        Opcion(Of Avisos.AvisosOrigenesEnvioForm)(avisos, "Orígenes de envío")
+        Opcion(Of Avisos.AvisosPlantillasDestinatariosForm)(avisos, "Plantillas de destinatarios")
     End Sub
 
     Private Sub MenuGeneral()
