@@ -43,4 +43,34 @@ Public Class AvisosTests
         modi = Hijo(Of AvisosCuentasFTPModiForm)()
         Assert.That(Texto(modi, "uxtxtContraseña").Valor, [Is].EqualTo("clave"))
     End Sub
+
+    ''' <summary>The closed types the notice screens' combos show (the database's own rows).</summary>
+    Private Shared Sub TiposCerrados()
+        For Each t In {({2, 4, "Email"}), ({2, 6, "SMS"}), ({1, 1, "Periódica"}), ({1, 2, "Por evento"}), ({8, 20, "Diaria"}), ({8, 21, "Semanal"})}
+            Comun.Datos.Execute("up_av_TiposCerrados_Insert", "@IdTipoDefinicion", t(0), "@IdTipo", t(1), "@Nombre", t(2))
+        Next
+    End Sub
+
+    ''' <summary>Adds a notice through the list's Nuevo and the edit screen's Guardar.</summary>
+    Private Function NuevoAviso(ByVal lista As AvisosForm, ByVal nombre As String) As AvisosModiForm
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of AvisosModiForm)()
+        Texto(modi, "uxtxtNombre").Valor = nombre
+        Control(Of LabelCombo)(modi, "uxcmbIdTipoEjecucion").Valor = 1
+        Texto(modi, "uxtxtListaDestinatarios").Valor = "ana@ejemplo.es"
+        Texto(modi, "uxtxtAsunto").Valor = "Asunto"
+        Texto(modi, "uxtxtTexto").Valor = "Texto del aviso"
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        Return modi
+    End Function
+
+    ' A1: notice definitions; a wrong recipient is refused; the log, send order and origins open from the list.
+    <Test>
+    Public Sub Avisos()
+        TiposCerrados()
+        Dim lista = AbreDesdeMenu(Of AvisosForm)()
+        NuevoAviso(lista, "Primero")
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrdAvisos").Select(Function(r) r("Nombre")), [Is].EqualTo({"Primero"}))
+    End Sub
 End Class

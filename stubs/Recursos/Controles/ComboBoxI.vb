@@ -10,6 +10,8 @@ Public Class ComboBoxI
     Public Property UsarCustomTable As Boolean
     Public Property ColorFoco As Color
     Public Property IgnorarBorrarValor As Boolean
+    ''' <summary>No empty item: the first item is chosen when the list is loaded.</summary>
+    Public Property SeleccionarSiempre As Boolean
     Public ReadOnly Property CustomTable As New CustomTableI
     Public ReadOnly Property ParametrosSelect As New ColeccionParametros
 
@@ -62,13 +64,12 @@ Public Class ComboBoxI
         Else
             Return
         End If
-        Dim vacia As DataRow = tabla.NewRow()
-        tabla.Rows.InsertAt(vacia, 0)
+        If Not SeleccionarSiempre Then tabla.Rows.InsertAt(tabla.NewRow(), 0)
         DataSource = Nothing
         ValueMember = MiembroValor
         DisplayMember = MiembroMostrar
         DataSource = tabla
-        SelectedIndex = -1
+        SelectedIndex = If(SeleccionarSiempre AndAlso tabla.Rows.Count > 0, 0, -1)
     End Sub
 
     ''' <summary>A combo of its own list fills itself when it is shown.</summary>
@@ -96,6 +97,7 @@ Public Class ComboBoxI
             If value Is Nothing OrElse IsDBNull(value) Then
                 SelectedIndex = -1
             Else
+                If TypeOf value Is [Enum] Then value = Convert.ToInt64(value)
                 Dim tabla As DataTable = TryCast(DataSource, DataTable)
                 Dim i As Integer = If(tabla Is Nothing, -1, tabla.Rows.IndexOf(tabla.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Convert.ToString(r(ValueMember)) = Convert.ToString(If(TypeOf value Is Boolean, If(CBool(value), 1, 0), value)))))
                 SelectedIndex = i

@@ -133,5 +133,12 @@ Public Class LabelCombo
 
     Public Property AnadirElementoSinAsignar As Boolean
     Public Property SeleccionarSiempre As Boolean
+        Get
+            Return myComboBox.SeleccionarSiempre
+        End Get
+        Set(ByVal value As Boolean)
+            myComboBox.SeleccionarSiempre = value
+        End Set
+    End Property
     Public Property UsarComboEscribe As Boolean
 End Class
