@@ -194,11 +194,11 @@ Public Class GeneralInformesTests
         Dim modi = Hijo(Of InformesFiltrosModiForm)()
         Control(Of LabelCombo)(modi, "uxcmbOrigenImpresion").Valor = 1
         Control(Of LabelCombo)(modi, "uxcmbInforme").Valor = 4
-        Control(Of LabelCombo)(modi, "uxcmbFiltro").Valor = 1
         Control(Of Button)(modi, "uxbtnAñadir").PerformClick()
         Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
-        Assert.That(errores.GetError(Control(Of LabelCombo)(modi, "uxcmbValores")), [Is].EqualTo("Por favor, selecciona un valor para el filtro."))
+        Assert.That(errores.GetError(Control(Of LabelCombo)(modi, "uxcmbFiltro")), [Is].EqualTo("Por favor, selecciona un filtro."))
 
+        Control(Of LabelCombo)(modi, "uxcmbFiltro").Valor = 1
         Control(Of LabelCombo)(modi, "uxcmbValores").Valor = 7
         Control(Of Button)(modi, "uxbtnAñadir").PerformClick()
         Pulsa(modi, "uxToolStripButtonGuardar")
