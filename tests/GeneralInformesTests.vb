@@ -207,4 +207,48 @@ Public Class GeneralInformesTests
         Assert.That(guardados.Select(Function(r) r("ValorNombre")), [Is].EqualTo({"Francia"}))
         Assert.That(guardados.Single()("IdOrigenImpresionFiltro"), [Is].EqualTo(1))
     End Sub
+
+    ''' <summary>Starts the stand-in of the report service on this machine over a catalogue of the
+    ''' test's own, and points the program's setting at it; Detener stops it.</summary>
+    Private Shared Function ServidorInformes(ByVal catalogo As DataSet) As Object
+        Dim libre As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        libre.Start()
+        Dim direccion As String = "http://127.0.0.1:" & CType(libre.LocalEndpoint, Net.IPEndPoint).Port & "/ReportsSrv.asmx/"
+        libre.Stop()
+        Dim archivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "Catalogo_" & Guid.NewGuid().ToString("N") & ".xml")
+        catalogo.WriteXml(archivo, XmlWriteMode.WriteSchema)
+        Dim ajustes = GetType(InformesForm).Assembly.GetType("General.My.MySettings").GetProperty("Default").GetValue(Nothing)
+        CType(ajustes, Configuration.ApplicationSettingsBase)("General_com_intecoingenieria_intecoinformes_GalvaraInformesSrv") = direccion
+        Dim servidor = Reflection.Assembly.LoadFrom(IO.Path.Combine(Recursos.Declaraciones.GLOBAL_Ruta, "GalvaraInformesSrv.exe")).GetType("GalvaraInformes.Servidor")
+        Return Activator.CreateInstance(servidor, direccion, archivo)
+    End Function
+
+    ' G68: the e-mail recipient queries of a print origin, brought up to date from the report service.
+    <Test>
+    Public Sub ConsultasDeEmail()
+        Datos.Execute("up_in_OrigenesImpresionConsultasEmail_Insert", "@IdOrigenImpresionConsultaEmail", 1, "@IdOrigenImpresion", 1, "@Nombre", "Email de la empresa", "@Consulta", "SELECT Email FROM Empresas", "@Version", 1, "@Seleccionado", 1, "@VersionTexto", "1", "@SeleccionadoTexto", "Sí")
+        Dim catalogo As New DataSet
+        Dim consultas = catalogo.Tables.Add("ConsultasEmail")
+        For Each c In {"IdOrigenImpresionConsultaEmail", "IdOrigenImpresion", "Version"}
+            consultas.Columns.Add(c, GetType(Integer))
+        Next
+        consultas.Columns.Add("Nombre")
+        consultas.Columns.Add("Consulta")
+        consultas.Rows.Add(1, 1, 1, "Email de la empresa", "SELECT Email FROM Empresas")
+        consultas.Rows.Add(2, 1, 3, "Email del contacto", "SELECT Email FROM Contactos")
+        consultas.Rows.Add(3, 2, 1, "Email del proveedor", "SELECT Email FROM Proveedores")
+        Dim servidor = ServidorInformes(catalogo)
+        Try
+            Dim formulario As New InformesConsultasEmailModiForm With {.IdOrigenImpresion = 1, .MdiParent = Principal}
+            formulario.Show()
+            Application.DoEvents()
+            Assert.That(Filas(formulario, "uxgrdInformes").Select(Function(r) CStr(r("NombreDisponible")) & ":" & CStr(r("ActualizarTexto"))), [Is].EqualTo({"Email de la empresa:No", "Email del contacto:Sí"}))
+
+            Assert.That(Mensajes(Sub() Control(Of Button)(formulario, "uxbtnActualizar").PerformClick()), [Is].EqualTo({"Datos actualizados."}))
+            Assert.That(Datos.Select("up_in_OrigenesImpresionConsultasEmail_Select", "@IdOrigenImpresion", 1).Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EquivalentTo({"Email de la empresa", "Email del contacto"}))
+            Assert.That(Filas(formulario, "uxgrdInformes").Select(Function(r) r("ActualizarTexto")), [Is].EqualTo({"No", "No"}))
+        Finally
+            servidor.Detener()
+        End Try
+    End Sub
 End Class
