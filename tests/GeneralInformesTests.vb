@@ -251,4 +251,32 @@ Public Class GeneralInformesTests
             servidor.Detener()
         End Try
     End Sub
+    ' G69: a report's own type, among the types of its print origin.
+    <Test>
+    Public Sub TipoPropioDelInforme()
+        Datos.Execute("up_in_OrigenesImpresion_Insert", "@IdOrigenImpresion", 1, "@Nombre", "Clientes")
+        Datos.Execute("up_InformesPropiosTipos_Insert", "@IdTipoInformePropio", 1, "@IdOrigenImpresion", 1, "@Nombre", "Facturas")
+        Datos.Execute("up_InformesPropiosTipos_Insert", "@IdTipoInformePropio", 2, "@IdOrigenImpresion", 1, "@Nombre", "Albaranes")
+        Datos.Execute("up_InformesPropiosTipos_Insert", "@IdTipoInformePropio", 3, "@IdOrigenImpresion", 2, "@Nombre", "Pedidos")
+        Dim tipo As New Datos.GestorParametros
+        tipo.Add("@IdInforme", 0, ParameterDirection.InputOutput)
+        tipo.Add("@IdOrigenImpresion", 1)
+        tipo.Add("@IdTipoInformePropio", 1)
+        Dim idInforme = CInt(Datos.Execute("up_In_Informes_OrigenesImpresion_TiposPropios_Insert", tipo))
+
+        Dim modi As New InformesTiposModiForm With {.Id = idInforme, .IdOrigenImpresion = 1, .MdiParent = Principal}
+        modi.Show()
+        Application.DoEvents()
+        Dim combo = Control(Of LabelCombo)(modi, "uxcmbTipoInforme")
+        Assert.That(combo.ComboBox.Items.Cast(Of DataRowView)().Select(Function(r) r("Nombre")), [Is].EquivalentTo({"Facturas", "Albaranes"}))
+        Assert.That(combo.Valor, [Is].EqualTo(1))
+        combo.ComboBox.SelectedIndex = -1
+        Pulsa(modi, "uxToolStripButtonGuardar")
+        Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
+        Assert.That(errores.GetError(combo), [Is].EqualTo("Por favor, introduzca un tipo de informe."))
+
+        combo.Valor = 2
+        Pulsa(modi, "uxToolStripButtonGuardar")
+        Assert.That(Datos.SelectRegistro("up_In_Informes_OrigenesImpresion_TiposPropios_Select", "@IdInforme", idInforme)("IdTipoInformePropio"), [Is].EqualTo(2))
+    End Sub
 End Class

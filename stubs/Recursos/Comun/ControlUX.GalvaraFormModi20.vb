@@ -163,7 +163,7 @@ Namespace Comun
             ''' <summary>The save bar: Guardar and Salir, as the screen's own buttons.</summary>
             Private Sub CreaBarra()
                 Dim barra As New ToolStrip With {.Name = "uxToolStripBarra", .Dock = DockStyle.Top}
-                If BotonGuardar IsNot Nothing Then barra.Items.Add(New ToolStripButton("Guardar", Nothing, Sub() GuardarDatosInterno()) With {.Name = "uxToolStripButtonGuardar"})
+                If BotonGuardar IsNot Nothing OrElse Not String.IsNullOrEmpty(ProcInsert & ProcUpdate) Then barra.Items.Add(New ToolStripButton("Guardar", Nothing, Sub() GuardarDatosInterno()) With {.Name = "uxToolStripButtonGuardar"})
                 barra.Items.Add(New ToolStripButton("Salir", Nothing, Sub() Close()) With {.Name = "uxToolStripButtonSalir"})
                 Controls.Add(barra)
             End Sub
