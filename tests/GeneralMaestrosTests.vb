@@ -304,4 +304,36 @@ Public Class GeneralMaestrosTests
         Pulsa(conversion, Guardar)
         Assert.That(Filas(conversiones, "uxgrd").Select(Function(r) CInt(r("IdUnidadMedidaFinal")) & " " & CDec(r("FactorConversion"))), [Is].EqualTo({"2 1000"}))
     End Sub
+    <Test>
+    Public Sub TiposDefinicionesYTipos()
+        Dim idDefinicion = Inserta("up_TiposDefiniciones_Insert", "@IdTipoDefinicion", "@Nombre", "Sectores de actividad")
+        Inserta("up_Tipos_Insert", "@IdTipo", "@Nombre", "Fijo", "@Bloqueado", 1, "@IdTipoDefinicion", idDefinicion)
+        Inserta("up_Tipos_Insert", "@IdTipo", "@Nombre", "Libre", "@Bloqueado", 0, "@IdTipoDefinicion", idDefinicion)
+        Dim definiciones = AbreDesdeMenu(Of TiposDefinicionesForm)()
+        Assert.That(Responde(Sub() Pulsa(definiciones, "uxToolStripButtonVerTipos")), [Is].EqualTo({"Atención"}))
+        Busca(definiciones)
+        SeleccionaFila(definiciones, "uxgrd", 0)
+        Pulsa(definiciones, "uxToolStripButtonVerTipos")
+        Dim deLaDefinicion = Hijo(Of TiposForm)()
+        Assert.That(deLaDefinicion.Text, [Is].EqualTo("Tipos (Sectores de actividad)"))
+        Assert.That(Control(Of ToolStrip)(deLaDefinicion, "uxToolStripGeneral").Items.ContainsKey("uxToolStripButtonNuevo"), [Is].False)
+
+        Dim lista = AbreDesdeMenu(Of TiposForm)()
+        Busca(lista)
+        SeleccionaFila(lista, "uxgrd", 0)
+        Assert.That(Responde(Sub() Pulsa(lista, "uxToolStripButtonModificar")), [Is].EqualTo({"Atención"}))
+        SeleccionaFila(lista, "uxgrd", 1)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Dim modi = Hijo(Of TiposModiForm)()
+        Texto(modi, "uxtxtNombre").Valor = "Cambiado"
+        Pulsa(modi, Guardar)
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        modi = Hijo(Of TiposModiForm)()
+        Texto(modi, "uxtxtNombre").Valor = "Nuevo"
+        Pulsa(modi, Guardar)
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Fijo", "Cambiado", "Nuevo"}))
+        Control(Of FiltroText)(lista, "uxfltNombre").Valor = "nuevo"
+        Busca(lista)
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Nuevo"}))
+    End Sub
 End Class

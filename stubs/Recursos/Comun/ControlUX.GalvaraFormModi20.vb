@@ -149,7 +149,7 @@ Namespace Comun
                 If myDataTable Is Nothing OrElse myDataTable.Rows.Count = 0 Then Return
                 Dim fila As DataRow = myDataTable.Rows(0)
                 For Each control As LabelBase In ControlesEnlazados(Me)
-                    If Not String.IsNullOrEmpty(control.NombreCampo) AndAlso myDataTable.Columns.Contains(control.NombreCampo) Then
+                    If control.AutoCubrir AndAlso Not String.IsNullOrEmpty(control.NombreCampo) AndAlso myDataTable.Columns.Contains(control.NombreCampo) Then
                         Dim buscar As LabelBuscar = TryCast(control, LabelBuscar)
                         If buscar IsNot Nothing AndAlso Not String.IsNullOrEmpty(buscar.NombreCampoMostrar) AndAlso myDataTable.Columns.Contains(buscar.NombreCampoMostrar) Then
                             PonerValor(fila(control.NombreCampo), fila(buscar.NombreCampoMostrar), control)
@@ -181,7 +181,7 @@ Namespace Comun
                        MessageBox.Show(If(PreguntaGuardar, "¿Desea guardar los cambios?"), Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Return
                     Dim enlaces As New GestorEnlaces
                     For Each control As LabelBase In ControlesEnlazados(Me)
-                        If Not String.IsNullOrEmpty(control.NombreParametro) Then
+                        If control.AutoGuardar AndAlso Not String.IsNullOrEmpty(control.NombreParametro) Then
                             enlaces.Add(control.NombreCampo, control.NombreParametro).Valor = ValorDe(control)
                         End If
                     Next

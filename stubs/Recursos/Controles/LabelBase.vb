@@ -225,8 +225,10 @@ Public Class LabelBase
     Public Property NombreCampo As String
     Public Property NombreParametro As String
     Public Property AutoCargarDatos As Boolean
-    Public Property AutoCubrir As Boolean
-    Public Property AutoGuardar As Boolean
+    ''' <summary>Whether the screen fills the control from its record (designers only ever turn it off).</summary>
+    Public Property AutoCubrir As Boolean = True
+    ''' <summary>Whether the screen saves the control's value (designers only ever turn it off).</summary>
+    Public Property AutoGuardar As Boolean = True
     Public Property RealizarSeguimientoDeCambios As Boolean
     Public Property MantenerDatosParaSiguienteRegistro As Boolean
     Public Property IgnorarBorrarValor As Boolean
