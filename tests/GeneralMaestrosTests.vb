@@ -336,4 +336,26 @@ Public Class GeneralMaestrosTests
         Busca(lista)
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Nuevo"}))
     End Sub
+    ''' <summary>Nothing in the program opens the tree editor: it is made as its caller would, for one definition.</summary>
+    <Test>
+    Public Sub TiposJerarquicos()
+        Dim idDefinicion = Inserta("up_TiposDefiniciones_Insert", "@IdTipoDefinicion", "@Nombre", "Estudios", "@Descripcion", "", "@IdIdentidad", 0, "@EsTipo", 0)
+        Dim idGrado = Inserta("up_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", idDefinicion, "@Nombre", "Grado", "@Descripcion", "", "@IdIdentidad", 0, "@EsTipo", 1, "@IdTipoPadre", -1, "@Bloqueado", 0, "@PermiteSubtipo", 1)
+        Dim arbol As New TiposModiJerarquicoForm With {.IdTipoDefinicion = idDefinicion, .MdiParent = Principal}
+        arbol.Show()
+        Application.DoEvents()
+        Dim tipos = Control(Of TreeView)(arbol, "uxTreeViewTipos")
+        Assert.That(tipos.Nodes(0).Text & "/" & tipos.Nodes(0).Nodes(0).Text, [Is].EqualTo("Estudios/Grado"))
+
+        tipos.SelectedNode = tipos.Nodes(0).Nodes(0)
+        Control(Of TextBox)(arbol, "uxtxtNombre").Text = String.Empty
+        Assert.That(Responde(Sub() Control(Of Button)(arbol, "uxbtnAgregar").PerformClick()), [Is].EqualTo({"Información"}))
+        Assert.That(tipos.Nodes(0).Nodes(0).Nodes, [Is].Empty)
+        Control(Of TextBox)(arbol, "uxtxtNombre").Text = "Máster"
+        Control(Of Button)(arbol, "uxbtnAgregar").PerformClick()
+        Assert.That(tipos.Nodes(0).Nodes(0).Nodes(0).Text, [Is].EqualTo("Máster"))
+        Dim master = Comun.Datos.SelectRegistro("up_Tipos_Select", "@Nombre", "Máster")
+        Assert.That(CInt(master("IdTipoPadre")), [Is].EqualTo(idGrado))
+        Assert.That(tipos.Nodes(0).Nodes(0).Nodes(0).Name, [Is].EqualTo(CStr(master("IdTipo"))))
+    End Sub
 End Class

@@ -114,7 +114,7 @@ Public Class TiposModiJerarquicoForm
         Private Overloads Sub Asignar(ByVal dataRow As DataRow, ByVal parametros As Recursos.Comun.Datos.GestorParametros)
             Try
                 If Not dataRow Is Nothing Then
-                    Me.iIdIdentidad = CInt(dataRow.Item("IdIdentidad"))
+                    Me.iIdIdentidad = CInt(Recursos.Comun.Datos.IsNullOrNothing(dataRow.Item("IdIdentidad"), 0))
                     Me.iIdTipoDefinicion = CInt(dataRow.Item("IdTipoDefinicion"))
                     Me.sNombre = CStr(dataRow.Item("Nombre"))
                     Me.sDescripcion = CStr(dataRow.Item("Descripcion"))
@@ -127,7 +127,7 @@ Public Class TiposModiJerarquicoForm
                     End If
                 End If
                 If Not parametros Is Nothing Then
-                    Me.iIdIdentidad = CInt(parametros("@IdIdentidad").Value)
+                    Me.iIdIdentidad = CInt(Recursos.Comun.Datos.IsNullOrNothing(parametros("@IdIdentidad").Value, 0))
                     Me.iIdTipoDefinicion = CInt(parametros("@IdTipoDefinicion").Value)
                     Me.sNombre = CStr(parametros("@Nombre").Value)
                     Me.sDescripcion = CStr(parametros("@Descripcion").Value)
