@@ -20,11 +20,6 @@ Namespace Comun
                 MyBase.OnLoad(e)
             End Sub
 
-            ''' <summary>Runs a procedure as Datos.Select does (a form's own Select of Control takes no procedure).</summary>
-            Public Overloads Function [Select](ByVal procedimiento As String, ByVal ParamArray valores() As Object) As DataTable
-                Return Datos.Select(procedimiento, valores)
-            End Function
-
             ''' <summary>The value, or porDefecto when it is Nothing or DBNull.</summary>
             Public Shared Function IsNothing(ByVal valor As Object, ByVal porDefecto As Object) As Object
                 Return Datos.IsNullOrNothing(valor, porDefecto)
