@@ -119,6 +119,30 @@ Public Class GeneralMaestrosTests
     End Sub
 
     <Test>
+    Public Sub Sectores()
+        Dim modi = AbreDesdeMenu(Of SectoresModiForm)()
+        Texto(modi, "uxtxtCodigo").Valor = "S1"
+        Texto(modi, "uxtxtNombre").Valor = "Metal"
+        Pulsa(modi, Guardar)
+        modi = AbreDesdeMenu(Of SectoresModiForm)()
+        Texto(modi, "uxtxtCodigo").Valor = "S1"
+        Texto(modi, "uxtxtNombre").Valor = "Madera"
+        Pulsa(modi, Guardar)
+        Assert.That(Aviso(modi, "uxtxtCodigo"), [Is].EqualTo("El código introducido ya existe."))
+        Assert.That(Columna("up_Sectores_Select", "Nombre"), [Is].EqualTo({"Metal"}))
+    End Sub
+
+    <Test>
+    Public Sub CnaeAños()
+        Dim modi = AbreDesdeMenu(Of CnaeAñosModiForm)()
+        Pulsa(modi, Guardar)
+        Assert.That(Aviso(modi, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Texto(modi, "uxtxtNombre").Valor = "CNAE 2009"
+        Pulsa(modi, Guardar)
+        Assert.That(Columna("up_CnaeAños_Select", "Nombre"), [Is].EqualTo({"CNAE 2009"}))
+    End Sub
+
+    <Test>
     Public Sub Titulaciones()
         Dim modi = AbreDesdeMenu(Of TitulacionesModiForm)()
         Pulsa(modi, Guardar)
