@@ -103,9 +103,10 @@ Public Class ComboBoxI
         End Set
     End Property
 
+    ''' <summary>The chosen value; Nothing when none is chosen (the screens read it with CInt, so none is 0).</summary>
     Public Property Valor As Object
         Get
-            Return If(SelectedValue, DBNull.Value)
+            Return If(SelectedValue Is Nothing OrElse IsDBNull(SelectedValue), Nothing, SelectedValue)
         End Get
         Set(ByVal value As Object)
             If DataSource Is Nothing Then Cargar()
