@@ -11,6 +11,67 @@ Public Class TutorizacionAlumnosTests
         Return CType(formulario.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(formulario), ErrorProvider)
     End Function
 
+    ''' <summary>The evaluation of one exam as its procedure gives it: the contract, the exam and the calls made.</summary>
+    Private Shared Sub Evaluacion(ByVal examen As Integer, ByVal contrato As Integer, ByVal alumno As String, ByVal llamada As Object)
+        Comun.Datos.Execute("up_cf_EvaluacionAlumnos_Insert", "@IdExamenContratoFormacion", examen, "@IdContratoFormacion", contrato,
+            "@FechaCelebracionContrato", #3/2/2026#, "@TipoContratoFormacion", "Nuevo", "@FechaInicioContrato", #3/2/2026#, "@FechaFinContrato", #3/1/2027#,
+            "@Empresa", "Hostal Sil", "@Alumno", alumno, "@TelefonoAlumno", "600000000", "@OcupacionProfesional", "Camarero", "@Semestre", 1,
+            "@Modulo", "Sala", "@Horas", 40, "@FechaInicioModulo", #3/2/2026#, "@FechaFinModulo", #6/2/2026#, "@Examen", "Sala 1", "@NotaExamenDesc", "Apto",
+            "@FechaRecepcionExamen", "10/06/2026", "@FechaLimiteComunicacionNota", "20/06/2026", "@FechaComunicacionNota", llamada,
+            "@FechaEvaluacionTeorica", "05/06/2026", "@NecesidadReevaluacion", False, "@DiasLlamadaRecordatorioEvaluacion", 3,
+            "@DiasLlamadaReevaluacionEvaluacion", 3, "@FechaPrimLlamadaRecordatorioEstimada", "01/06/2026", "@FechaSegLlamadaRecordatorioEstimada", "04/06/2026",
+            "@FechaPrimLlamadaRecordatorio", llamada, "@ObservacionesPrimLlamadaRecordatorio", "", "@ImposibleContactarPrimLlamadaRecordatorio", False,
+            "@FechaSegLlamadaRecordatorio", llamada, "@ObservacionesSegLlamadaRecordatorio", "", "@ImposibleContactarSegLlamadaRecordatorio", False,
+            "@FechaPrimLlamadaReevaluacion", llamada, "@ObservacionesPrimLlamadaReevaluacion", "", "@ImposibleContactarPrimLlamadaReevaluacion", False,
+            "@FechaSegLlamadaReevaluacion", llamada, "@ObservacionesSegLlamadaReevaluacion", "", "@ImposibleContactarSegLlamadaReevaluacion", False)
+    End Sub
+
+    <Test>
+    Public Sub SeguimientoDeEvaluacionYNuevaConsulta()
+        Dim tutora = Inserta("up_cf_Personal_Insert", "@IdPersonal", "@NombreCompleto", "Rosa Díaz")
+        Inserta("up_cf_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", 4, "@Nombre", "DNI")
+        Dim contrato = Inserta("up_cf_ContratosFormacion_Insert", "@IdContratoFormacion", "@TutorizacionAlumnosCF", "Hostal Sil - Camarero")
+        Inserta("up_cf_TutorizacionAlumnos_Insert", "@IdTutorizacionAlumnos", "@IdContratoFormacion", contrato, "@IdAlumno", 7, "@IdTipoDocumentoIdentificacion", 1,
+            "@DocumentoIdentificacion", "33333333P", "@Alumno", "Luis Gómez", "@TelefonoFijoAlumno", "982000000", "@TelefonoMovilAlumno", "600000000",
+            "@IdPersonalTutor", tutora, "@FechaConsulta", #4/1/2026#, "@Consulta", "¿Fecha del examen?", "@RespuestaConsulta", "En junio",
+            "@TraspasadoDocente", True, "@IdPersonalDocente", tutora, "@FechaRespuestaDocente", #4/2/2026#, "@FechaRespuestaTraspasadaAlumno", #4/3/2026#,
+            "@NecesidadLLamadaDocente", False, "@ReConsulta", "", "@RespuestaReConsulta", "", "@FechaFinLlamadaDocente", #4/3/2026#, "@IdIdentidad", 1)
+        Dim examen = Inserta("up_cf_ExamenesContratosFormacion_Insert", "@IdExamenContratoFormacion", "@IdContratoFormacion", contrato)
+        Evaluacion(examen + 1, contrato, "Eva Vila", #6/1/2026#)
+        Evaluacion(examen, contrato, "Luis Gómez", DBNull.Value)
+
+        ' The evaluations' list is not in the repository: from the menu the screen opens with no record.
+        Dim vacia = AbreDesdeMenu(Of EvaluacionesAlumnosModiForm)()
+        Assert.That(Control(Of TextBox)(vacia, "uxtxtAlumno").Text, [Is].Empty)
+        vacia.Close()
+
+        Dim seguimiento As New EvaluacionesAlumnosModiForm With {.Id = examen, .MdiParent = Principal}
+        seguimiento.Show()
+        Assert.That(Control(Of TextBox)(seguimiento, "uxtxtAlumno").Text, [Is].EqualTo("Luis Gómez"))
+        Assert.That(Control(Of DateTimePicker)(seguimiento, "uxpckFechaSegLlamRecordatorio").Enabled, [Is].False)
+
+        Control(Of Button)(seguimiento, "uxbtnNuevaConsulta").PerformClick()
+        Dim consulta = Hijo(Of TutorizacionModiForm)()
+        Assert.That(Control(Of TextBox)(consulta, "uxTextBoxDocIdentificacion").Text, [Is].EqualTo("33333333P"))
+        Control(Of ComboBox)(consulta, "uxComboBoxTutor").SelectedValue = tutora
+        Acepta(Sub() Control(Of Button)(consulta, "uxButtonGuardar").PerformClick())
+        Assert.That(Errores(consulta).GetError(Control(Of TextBox)(consulta, "uxTextBoxConsulta")), [Is].EqualTo("Por favor, escriba el texto de la consulta."))
+        Control(Of TextBox)(consulta, "uxTextBoxConsulta").Text = "¿Cuándo es la reevaluación?"
+        Acepta(Sub() Control(Of Button)(consulta, "uxButtonGuardar").PerformClick())
+        Assert.That(consulta.IsDisposed)
+        Dim nueva = Comun.Datos.Select("up_cf_TutorizacionAlumnos_Select", "@Consulta", "¿Cuándo es la reevaluación?").Rows.Cast(Of DataRow)().Single()
+        Assert.That({nueva("IdContratoFormacion"), nueva("IdAlumno"), nueva("IdPersonalTutor")}, [Is].EqualTo({contrato, 7, tutora}))
+
+        ' The second reminder call opens once the first is made or the student could not be reached.
+        Control(Of CheckBox)(seguimiento, "uxchkImposibleContactarPrimLlamRecordatorio").Checked = True
+        Assert.That(Control(Of DateTimePicker)(seguimiento, "uxpckFechaSegLlamRecordatorio").Enabled, [Is].True)
+        Control(Of TextBox)(seguimiento, "uxtxtObservacionesPrimLlamRecordatorio").Text = "No contesta"
+        Acepta(Sub() Control(Of Button)(seguimiento, "uxbtnGuardar").PerformClick())
+        Assert.That(seguimiento.IsDisposed)
+        Dim llamadas = Comun.Datos.SelectRegistro("up_cf_ExamenesContratosFormacion_Select", "@IdExamenContratoFormacion", examen)
+        Assert.That({llamadas("ImposibleContactarPrimLlamadaRecordatorio"), llamadas("ObservacionesPrimLlamadaRecordatorio")}, [Is].EqualTo({1, "No contesta"}))
+    End Sub
+
     <Test>
     Public Sub ContactoDeBienvenida()
         Dim lugo = Inserta("up_cf_Provincias_Insert", "@IdProvincia", "@Nombre", "Lugo")
