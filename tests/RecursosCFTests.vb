@@ -14,6 +14,26 @@ Public Class RecursosCFTests
     End Sub
 
     <Test>
+    Public Sub ExportacionGlobeSeDetieneEnElServidor()
+        ' The export's text and file name come from procedures of the database's own (up_cf_DatosExportacionEntidadesGlobe,
+        ' up_cf_ExportacionClientesGlobe), which the stand-in database does not answer: the export stops there, tells
+        ' the user and goes back to the report engine without writing a file or starting the import.
+        Dim carpeta = Path.Combine(Path.GetTempPath(), "Globe_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(carpeta)
+        Try
+            File.Copy(Path.Combine(GLOBAL_Ruta, "ASIMPORT.EXE"), Path.Combine(carpeta, "ASIMPORT.EXE"))
+            Inserta("up_cf_ConfiguracionesExportacion_Insert", "@IdConfiguracionExportacion", "@DirectorioArchivos", carpeta,
+                    "@DirectorioEjecutableImportacion", carpeta, "@BaseDatosEjecutableImportacion", "GLOBE")
+            Dim gestor As New Comun.Impresiones.GestorDocumentos With {.Guardar = True}
+
+            Assert.That(Acepta(Sub() FuncionExterna("ExportacionClientesGlobe", gestor, 5)), [Is].EqualTo(1))
+            Assert.That(Directory.GetFiles(carpeta).Select(Function(f) Path.GetFileName(f)), [Is].EqualTo({"ASIMPORT.EXE"}))
+        Finally
+            Directory.Delete(carpeta, True)
+        End Try
+    End Sub
+
+    <Test>
     Public Sub CertificadoTeoricoEnWord()
         Inserta("up_cf_CertificacionFormacion_Insert", "@IdCertificacionFormacion", "@IdContratoFormacion", 5, "@IdentificadorContrato", "CF-5",
                 "@Alumno", "Ana Pérez", "@DocumentoAlumno", "12345678Z", "@HorasTotalesOcupacion", 37.5, "@FechainicioContrato", "01/02/2026",
