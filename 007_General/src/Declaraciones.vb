@@ -16,6 +16,179 @@ Public Module Declaraciones
 
 	Public Global_DataTableCentrosTrabajoAsignados As DataTable
 
+	''' <summary>
+	''' The framework's globals, reached here as Declaraciones.GLOBAL_…: each one reads and sets Recursos.Declaraciones.
+	''' </summary>
+	Public Property GLOBAL_Ruta As String
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_Ruta
+		End Get
+		Set(value As String)
+			Global.Recursos.Declaraciones.GLOBAL_Ruta = value
+		End Set
+	End Property
+	Public Property GLOBAL_Conexion As Conexion.ConexionSQL
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_Conexion
+		End Get
+		Set(value As Conexion.ConexionSQL)
+			Global.Recursos.Declaraciones.GLOBAL_Conexion = value
+		End Set
+	End Property
+	Public Property GLOBAL_ResourceManager As GestorRecursosImagenes
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_ResourceManager
+		End Get
+		Set(value As GestorRecursosImagenes)
+			Global.Recursos.Declaraciones.GLOBAL_ResourceManager = value
+		End Set
+	End Property
+	Public Property GLOBAL_FormularioPrincipalInstancia As Form
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
+		End Get
+		Set(value As Form)
+			Global.Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia = value
+		End Set
+	End Property
+	Public Property GLOBAL_IdIdentidad As Integer
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_IdIdentidad
+		End Get
+		Set(value As Integer)
+			Global.Recursos.Declaraciones.GLOBAL_IdIdentidad = value
+		End Set
+	End Property
+	Public Property GLOBAL_IdUsuario As Integer
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_IdUsuario
+		End Get
+		Set(value As Integer)
+			Global.Recursos.Declaraciones.GLOBAL_IdUsuario = value
+		End Set
+	End Property
+	Public Property GLOBAL_IdTipoUsuario As Integer
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_IdTipoUsuario
+		End Get
+		Set(value As Integer)
+			Global.Recursos.Declaraciones.GLOBAL_IdTipoUsuario = value
+		End Set
+	End Property
+	Public Property GLOBAL_UsuarioNombre As String
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_UsuarioNombre
+		End Get
+		Set(value As String)
+			Global.Recursos.Declaraciones.GLOBAL_UsuarioNombre = value
+		End Set
+	End Property
+	Public Property GLOBAL_IdAplicacion As Integer
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_IdAplicacion
+		End Get
+		Set(value As Integer)
+			Global.Recursos.Declaraciones.GLOBAL_IdAplicacion = value
+		End Set
+	End Property
+	Public Property GLOBAL_IdAplicacionDistribucion As Integer
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_IdAplicacionDistribucion
+		End Get
+		Set(value As Integer)
+			Global.Recursos.Declaraciones.GLOBAL_IdAplicacionDistribucion = value
+		End Set
+	End Property
+	Public Property GLOBAL_TiempoDiseno As Boolean
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_TiempoDiseno
+		End Get
+		Set(value As Boolean)
+			Global.Recursos.Declaraciones.GLOBAL_TiempoDiseno = value
+		End Set
+	End Property
+
+	Public Property GLOBAL_ArchivosTipoAlmacenamientoActual As Global.Recursos.ModuloArchivos.TipoModoGuardado
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_ArchivosTipoAlmacenamientoActual
+		End Get
+		Set(value As Global.Recursos.ModuloArchivos.TipoModoGuardado)
+			Global.Recursos.Declaraciones.GLOBAL_ArchivosTipoAlmacenamientoActual = value
+		End Set
+	End Property
+	Public Property GLOBAL_ArchivosDireccionDestino As String
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_ArchivosDireccionDestino
+		End Get
+		Set(value As String)
+			Global.Recursos.Declaraciones.GLOBAL_ArchivosDireccionDestino = value
+		End Set
+	End Property
+	Public Property GLOBAL_ArchivosServidorFtp As String
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_ArchivosServidorFtp
+		End Get
+		Set(value As String)
+			Global.Recursos.Declaraciones.GLOBAL_ArchivosServidorFtp = value
+		End Set
+	End Property
+	Public Property GLOBAL_ArchivosUsuarioFtp As String
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_ArchivosUsuarioFtp
+		End Get
+		Set(value As String)
+			Global.Recursos.Declaraciones.GLOBAL_ArchivosUsuarioFtp = value
+		End Set
+	End Property
+	Public Property GLOBAL_ArchivosContrasenaFtp As String
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_ArchivosContrasenaFtp
+		End Get
+		Set(value As String)
+			Global.Recursos.Declaraciones.GLOBAL_ArchivosContrasenaFtp = value
+		End Set
+	End Property
+	Public Property GLOBAL_ArchivosDireccionWeb As String
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_ArchivosDireccionWeb
+		End Get
+		Set(value As String)
+			Global.Recursos.Declaraciones.GLOBAL_ArchivosDireccionWeb = value
+		End Set
+	End Property
+	Public Property GLOBAL_UsoBloqueoDocumentos As Boolean
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_UsoBloqueoDocumentos
+		End Get
+		Set(value As Boolean)
+			Global.Recursos.Declaraciones.GLOBAL_UsoBloqueoDocumentos = value
+		End Set
+	End Property
+	Public Property GLOBAL_UsoActividadDocumentos As Boolean
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_UsoActividadDocumentos
+		End Get
+		Set(value As Boolean)
+			Global.Recursos.Declaraciones.GLOBAL_UsoActividadDocumentos = value
+		End Set
+	End Property
+	Public Property GLOBAL_VentanaControlErroresPersonalizada As Boolean
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_VentanaControlErroresPersonalizada
+		End Get
+		Set(value As Boolean)
+			Global.Recursos.Declaraciones.GLOBAL_VentanaControlErroresPersonalizada = value
+		End Set
+	End Property
+	Public Property GLOBAL_OdbcTemporalAplicacion As String
+		Get
+			Return Global.Recursos.Declaraciones.GLOBAL_OdbcTemporalAplicacion
+		End Get
+		Set(value As String)
+			Global.Recursos.Declaraciones.GLOBAL_OdbcTemporalAplicacion = value
+		End Set
+	End Property
+
 	Public Const ClaveContraseñaInformesPersonalizados As String = "YOUR_KEY_HERE"
 	Public Const IVContraseñaInformesPersonalizados As String = "YOUR_IV_HERE"
 
