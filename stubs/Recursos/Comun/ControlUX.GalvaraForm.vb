@@ -19,6 +19,15 @@ Namespace Comun
                 Next
                 MyBase.OnLoad(e)
             End Sub
+
+            ''' <summary>The value, or porDefecto when it is Nothing or DBNull.</summary>
+            Public Shared Function IsNothing(ByVal valor As Object, ByVal porDefecto As Object) As Object
+                Return Datos.IsNullOrNothing(valor, porDefecto)
+            End Function
+
+            Public Shared Function IsNothing(ByVal valor As Object) As Boolean
+                Return valor Is Nothing
+            End Function
         End Class
     End Module
 End Namespace
