@@ -58,6 +58,20 @@ Namespace Comun
                 End Get
             End Property
 
+            Protected ReadOnly Property bComprobarBloqueoRegistros As Boolean
+                Get
+                    Return ComprobarBloqueoRegistros
+                End Get
+            End Property
+
+            ''' <summary>True when the current record is locked (its company's lock reaches its date).</summary>
+            Public Function ComprobarBloqueo(ByVal tipoAccion As TipoAccionEstandarFormulario) As Boolean
+                Dim fila As DataRow = CogeRegistroActual(GridPrincipal)
+                If tipoAccion = TipoAccionEstandarFormulario.Nuevo OrElse fila Is Nothing Then Return False
+                If Not fila.Table.Columns.Contains(If(CampoIdSociedadBloqueo, "")) OrElse Not fila.Table.Columns.Contains(If(CampoFechaBloqueo, "")) Then Return False
+                Return RegistroBloqueado(fila(CampoIdSociedadBloqueo), fila(CampoFechaBloqueo))
+            End Function
+
             ''' <summary>True when the screen is shown inside another control rather than as a window.</summary>
             Public ReadOnly Property AcopladoAControl As Boolean
                 Get
@@ -187,33 +201,48 @@ Namespace Comun
                 Return Activator.CreateInstance(general.GetType("General." & nombre, True))
             End Function
 
-            ''' <summary>Opens the files of the current record (or of the owners the screen has put in
-            ''' InformacionArchivos.ListaPropiedadesArchivoForm).</summary>
+            ''' <summary>The bar that opens the files of the selected records.</summary>
+            Public ReadOnly Property PanelArchivosAsignados As New PanelArchivosAsignados
+
+            ''' <summary>Opens the files of the selected records (or of the owners the screen has put in
+            ''' InformacionArchivos.ListaPropiedadesArchivoForm); with UsarPanel, shows the bar that opens them.</summary>
             Public Overridable Sub myBotonPanelArchivos_Click(ByVal sender As Object, ByVal e As EventArgs)
                 Try
                     Dim lista As IEnumerable = TryCast(InformacionArchivos.ListaPropiedadesArchivoForm, IEnumerable)
                     Dim propiedades As Object = If(lista Is Nothing, Nothing, lista.Cast(Of Object)().FirstOrDefault())
-                    Dim fila As DataRow = CogeRegistroActual(GridPrincipal)
-                    If propiedades Is Nothing AndAlso fila Is Nothing Then
-                        If Not GLOBAL_SinMensajes Then MessageBox.Show("Seleccione un registro.", Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
-                        Return
-                    End If
-                    Dim archivos As Object = FormularioDeGeneral("ArchivosForm")
-                    If propiedades IsNot Nothing Then
-                        archivos.IdTipoPropietario = propiedades.IdTipoPropietario
-                        archivos.CadenaIdsPropietario = propiedades.CadenaIdsPropietario
-                        archivos.CadenaNombresPropietario = propiedades.CadenaNombresPropietario
-                    Else
-                        Dim columnaId As String = If(String.IsNullOrEmpty(InformacionArchivos.NombreValorModuloArchivos), NombreIdRegistro, InformacionArchivos.NombreValorModuloArchivos)
-                        Dim columnaNombre As String = InformacionArchivos.NombreMostrarModuloArchivos
-                        archivos.IdTipoPropietario = InformacionArchivos.IdTipoPropietario
-                        archivos.IdPropietario = CInt(fila(columnaId))
-                        archivos.NombrePropietario = If(Not String.IsNullOrEmpty(columnaNombre) AndAlso fila.Table.Columns.Contains(columnaNombre), Convert.ToString(fila(columnaNombre)), String.Empty)
-                    End If
-                    archivos.IdCampoEspecificoTipoPropietarioArchivosTipos = InformacionArchivos.IdCampoEspecificoTipoPropietarioArchivosTipos
-                    archivos.CargarDatosAlIniciar = True
-                    archivos.MdiParent = GLOBAL_FormularioPrincipalInstancia
-                    archivos.Show()
+                    With PanelArchivosAsignados
+                        .FormularioBusqueda = Me
+                        .ListaPropiedadesArchivosForm = InformacionArchivos.ListaPropiedadesArchivoForm
+                        .VerArbolConsulta = InformacionArchivos.VerArbolConsulta
+                        .ProcSelectArbolConsulta = InformacionArchivos.ProcSelectArbolConsulta
+                        .AltoGrids = InformacionArchivos.AltoGrids
+                        If .ArchivosForm IsNot Nothing AndAlso Not .ArchivosForm.Visible Then .ArchivosForm = Nothing
+                        If propiedades IsNot Nothing Then
+                            .IdTipoPropietario = propiedades.IdTipoPropietario
+                            .CadenaIdsPropietarios = propiedades.CadenaIdsPropietario
+                            .CadenaNombresPropietarios = propiedades.CadenaNombresPropietario
+                        Else
+                            Dim filas As List(Of DataRow) = If(GridPrincipal Is Nothing, New List(Of DataRow), GridPrincipal.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) TryCast(r.DataBoundItem, DataRowView)).Where(Function(v) v IsNot Nothing).Select(Function(v) v.Row).ToList())
+                            If filas.Count = 0 AndAlso CogeRegistroActual(GridPrincipal) IsNot Nothing Then filas.Add(CogeRegistroActual(GridPrincipal))
+                            If filas.Count = 0 Then
+                                If Not GLOBAL_SinMensajes Then MessageBox.Show("Seleccione un registro.", Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                                Return
+                            End If
+                            Dim columnaId As String = If(String.IsNullOrEmpty(InformacionArchivos.NombreValorModuloArchivos), NombreIdRegistro, InformacionArchivos.NombreValorModuloArchivos)
+                            Dim columnaNombre As String = InformacionArchivos.NombreMostrarModuloArchivos
+                            .IdTipoPropietario = InformacionArchivos.IdTipoPropietario
+                            .CadenaIdsPropietarios = String.Join(",", filas.Select(Function(f) Convert.ToString(f(columnaId))))
+                            .CadenaNombresPropietarios = String.Join(",", filas.Select(Function(f) If(Not String.IsNullOrEmpty(columnaNombre) AndAlso f.Table.Columns.Contains(columnaNombre), Convert.ToString(f(columnaNombre)), String.Empty)))
+                        End If
+                        If InformacionArchivos.UsarPanel Then
+                            If Not Controls.Contains(PanelArchivosAsignados) Then Controls.Add(PanelArchivosAsignados)
+                            .Location = PointToClient(Cursor.Position)
+                            .Visible = True
+                            .BringToFront()
+                        Else
+                            .uxToolStripButtonVerArchivos_Click(sender, e)
+                        End If
+                    End With
                 Catch ex As Exception
                     ControlErrores.Log(ex, Me)
                 End Try

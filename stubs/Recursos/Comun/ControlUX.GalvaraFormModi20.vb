@@ -15,7 +15,7 @@ Namespace Comun
             Public myDataTable As DataTable
             Private WithEvents myBotonGuardar As Button
             ''' <summary>The values of the controls as loaded, to tell whether the user changed any.</summary>
-            Private myValoresCargados As New Dictionary(Of LabelBase, Object)
+            Private myValoresCargados As New Dictionary(Of Control, Object)
             ''' <summary>The result of the last ValidarDatos.</summary>
             Public bResultadoValidacion As Boolean
 
@@ -55,7 +55,7 @@ Namespace Comun
             ''' <summary>True when the user has changed a control since the record was loaded.</summary>
             Public ReadOnly Property bModificacionDetectada As Boolean
                 Get
-                    Return myValoresCargados.Any(Function(v) Not Equals(ValorDe(v.Key), v.Value))
+                    Return myValoresCargados.Any(Function(v) Not Equals(EstadoDe(v.Key), v.Value))
                 End Get
             End Property
 
@@ -177,6 +177,8 @@ Namespace Comun
                 Try
                     bResultadoValidacion = ValidarDatos()
                     If Not bResultadoValidacion Then Return
+                    If ComprobarBloqueoRegistros AndAlso LabelComboIdSociedadBloqueo IsNot Nothing AndAlso LabelDateFechaBloqueo IsNot Nothing AndAlso
+                       RegistroBloqueado(CObj(LabelComboIdSociedadBloqueo).Valor, CObj(LabelDateFechaBloqueo).Valor) Then Return
                     If PreguntarAlGuardar AndAlso Not GLOBAL_SinMensajes AndAlso
                        MessageBox.Show(If(PreguntaGuardar, "¿Desea guardar los cambios?"), Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Return
                     Dim enlaces As New GestorEnlaces
@@ -225,8 +227,45 @@ Namespace Comun
                 GuardaValoresCargados()
             End Sub
 
+            ''' <summary>Takes the values of the screen's controls as the unchanged ones.</summary>
+            Public Sub InicializarEstadoControles()
+                GuardaValoresCargados()
+            End Sub
+
+            ''' <summary>Adds the values of the input controls of a container to the unchanged ones.</summary>
+            Public Sub GuardarEstadoControlesRecursivo(ByVal contenedor As Control)
+                For Each c As Control In ControlesDeEntrada(contenedor)
+                    myValoresCargados(c) = EstadoDe(c)
+                Next
+            End Sub
+
+            ''' <summary>Forgets the input controls of a container (before they are removed).</summary>
+            Public Sub QuitarEstadoControlesRecursivo(ByVal contenedor As Control)
+                For Each c As Control In ControlesDeEntrada(contenedor)
+                    myValoresCargados.Remove(c)
+                Next
+            End Sub
+
+            Private Iterator Function ControlesDeEntrada(ByVal contenedor As Control) As IEnumerable(Of Control)
+                For Each c As Control In contenedor.Controls
+                    If TypeOf c Is LabelBase OrElse TypeOf c Is TextBoxBase OrElse TypeOf c Is CheckBox OrElse TypeOf c Is ListControl OrElse TypeOf c Is DateTimePicker Then
+                        Yield c
+                    Else
+                        For Each hijo As Control In ControlesDeEntrada(c)
+                            Yield hijo
+                        Next
+                    End If
+                Next
+            End Function
+
+            Private Shared Function EstadoDe(ByVal c As Control) As Object
+                If TypeOf c Is LabelBase Then Return ValorDe(CType(c, LabelBase))
+                If TypeOf c Is CheckBox Then Return CType(c, CheckBox).Checked
+                Return c.Text
+            End Function
+
             Private Sub GuardaValoresCargados()
-                myValoresCargados = ControlesEnlazados(Me).ToDictionary(Function(c) c, Function(c) ValorDe(c))
+                myValoresCargados = ControlesEnlazados(Me).ToDictionary(Function(c) CType(c, Control), Function(c) ValorDe(c))
             End Sub
 
             ''' <summary>The value of a control to send: empty text or no choice is NULL.</summary>
