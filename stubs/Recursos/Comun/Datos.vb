@@ -121,8 +121,18 @@ Namespace Comun
             Return IsNullOrNothing(valor) OrElse (TypeOf valor Is String AndAlso CStr(valor) = String.Empty)
         End Function
 
+        ''' <summary>True when the row has no such column or its value there is null or empty.</summary>
+        Public Function IsNullOrNothingOrEmpty(ByVal fila As DataRow, ByVal columna As String) As Boolean
+            Return fila Is Nothing OrElse Not fila.Table.Columns.Contains(columna) OrElse IsNullOrNothingOrEmpty(fila(columna))
+        End Function
+
         Public Function IsNullOrNothingOrEmpty(ByVal valor As Object, ByVal porDefecto As Object) As Object
             Return If(IsNullOrNothingOrEmpty(valor), porDefecto, valor)
+        End Function
+
+        ''' <summary>True when valor lies between minimo and maximo, both included.</summary>
+        Public Function Between(ByVal valor As Object, ByVal minimo As Object, ByVal maximo As Object) As Boolean
+            Return valor >= minimo AndAlso valor <= maximo
         End Function
 
         Public Function CogeTextoSinNulos(ByVal valor As Object) As String
