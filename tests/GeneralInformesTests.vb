@@ -279,4 +279,29 @@ Public Class GeneralInformesTests
         Pulsa(modi, "uxToolStripButtonGuardar")
         Assert.That(Datos.SelectRegistro("up_In_Informes_OrigenesImpresion_TiposPropios_Select", "@IdInforme", idInforme)("IdTipoInformePropio"), [Is].EqualTo(2))
     End Sub
+    ' G70 with the version 2 engine (InformesImpresion3Form, Recursos.ImpresionInformes2): a Word letter
+    ' filled by its external function for each record.
+    <Test>
+    Public Sub CartaDeCadaRegistroConElMotorDeVersion2()
+        Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
+        Informe("Carta.doc", "Carta de la ficha", "Ficha de xNombreAlumnox xPrimerApellidoAlumnox", "@FuncionExterna", 1, "@Ensamblado", "General.dll", "@Clase", "FuncionesExternas", "@Funcion", "CartaEnvioFichaAlumno")
+        Dim envio As New Datos.GestorParametros
+        envio.Add("@IdEnvioManuales", 0, ParameterDirection.InputOutput)
+        For Each campo In {"NifAlumno", "NombreAlumno", "PrimerApellidoAlumno", "SegundoApellidoAlumno", "TelefonoFijoAlumno", "TelefonoMovilAlumno", "EmailAlumno"}
+            envio.Add("@" & campo, If(campo = "NombreAlumno", "Ana", If(campo = "PrimerApellidoAlumno", "Pérez", "-")))
+        Next
+        Dim id = CInt(Datos.Execute("up_cf_EnviosManuales_Insert", envio))
+        Dim registros As New DataTable
+        registros.Columns.Add("IdEnvioManuales", GetType(Integer))
+        registros.Rows.Add(id)
+
+        Dim motor As New ImpresionInformes2.ImpresionInformes2 With {.IdOrigenImpresion = 190, .DataTableElementosOrigen = registros, .CampoId = "IdEnvioManuales", .CampoIdentificador = "IdEnvioManuales"}
+        Dim formulario As New InformesImpresion3Form With {.ImpresionInformes = motor, .MdiParent = Principal}
+        formulario.Show()
+        Application.DoEvents()
+        Control(Of Button)(formulario, "uxbtnVisualizar").PerformClick()
+        Dim visor = Hijo(Of VisualizadorForm)()
+        Assert.That(IO.Path.GetFileName(visor.Ruta), [Is].EqualTo("Carta - " & id & ".doc"))
+        Assert.That(IO.File.ReadAllText(visor.Ruta), [Is].EqualTo("Ficha de Ana Pérez"))
+    End Sub
 End Class

@@ -551,7 +551,7 @@ Public Class FuncionesExternas
             ' finalizers, so wrappers for Word objects no longer referenced can release them.
             GC.Collect()
             GC.WaitForPendingFinalizers()
-            If Not gestorWord Is Nothing Then
+            If Not gestorWord Is Nothing AndAlso Runtime.InteropServices.Marshal.IsComObject(gestorWord) Then
                 Runtime.InteropServices.Marshal.FinalReleaseComObject(gestorWord)
                 gestorWord = Nothing
             End If
@@ -1091,11 +1091,11 @@ Public Class FuncionesExternas
             GC.WaitForPendingFinalizers()
             ' The document and the application are released separately, document first, after Quit
             ' has already run.
-            If Worddoc IsNot Nothing Then
+            If Worddoc IsNot Nothing AndAlso Runtime.InteropServices.Marshal.IsComObject(Worddoc) Then
                 Runtime.InteropServices.Marshal.FinalReleaseComObject(Worddoc)
                 Worddoc = Nothing
             End If
-            If VarWord IsNot Nothing Then
+            If VarWord IsNot Nothing AndAlso Runtime.InteropServices.Marshal.IsComObject(VarWord) Then
                 Runtime.InteropServices.Marshal.FinalReleaseComObject(VarWord)
                 VarWord = Nothing
             End If
@@ -1159,11 +1159,11 @@ Public Class FuncionesExternas
         Finally
             GC.Collect()
             GC.WaitForPendingFinalizers()
-            If Worddoc IsNot Nothing Then
+            If Worddoc IsNot Nothing AndAlso Runtime.InteropServices.Marshal.IsComObject(Worddoc) Then
                 Runtime.InteropServices.Marshal.FinalReleaseComObject(Worddoc)
                 Worddoc = Nothing
             End If
-            If VarWord IsNot Nothing Then
+            If VarWord IsNot Nothing AndAlso Runtime.InteropServices.Marshal.IsComObject(VarWord) Then
                 Runtime.InteropServices.Marshal.FinalReleaseComObject(VarWord)
                 VarWord = Nothing
             End If

@@ -232,6 +232,10 @@ Public Class InformesImpresion3Form
             End If
 
             Call ControlUX.CargaGrid(myImpresionInformes.DataTableElementosOrigen, uxgrdElementosOrigen)
+            ' The grid adds the table's other columns, as the notes below expect of the binding.
+            uxgrdElementosOrigen.AutoGenerateColumns = True
+            uxgrdElementosOrigen.DataSource = Nothing
+            uxgrdElementosOrigen.DataSource = myImpresionInformes.DataTableElementosOrigen
 
             ' With no caller grid, the CampoId column created by binding is hidden. CampoId must
             ' name a column here, because the Columns indexer returns Nothing for an unknown name

@@ -7,7 +7,16 @@ Public Class Aplicacion
     Public Property Visible As Boolean
     Public ReadOnly Property Documents As New Documentos
 
-    Public Sub Quit()
+    ''' <summary>The selection: the whole of the last document opened.</summary>
+    Public ReadOnly Property Selection As Rango
+        Get
+            Return Documents.Last().Content
+        End Get
+    End Property
+
+    ''' <summary>Closes the documents, saving them first when asked.</summary>
+    Public Sub Quit(Optional ByVal SaveChanges As Object = Nothing)
+        If SaveChanges IsNot Nothing AndAlso CBool(SaveChanges) Then Documents.ForEach(Sub(d) d.Save())
         Documents.Clear()
     End Sub
 End Class
@@ -47,6 +56,9 @@ Public Class Rango
         Text = texto
         Find = New Buscador(Me)
     End Sub
+
+    Public Sub [GoTo](Optional ByVal What As Object = Nothing, Optional ByVal Count As Object = Nothing)
+    End Sub
 End Class
 
 Public Class Buscador
@@ -54,13 +66,20 @@ Public Class Buscador
     Private Const wdReplaceAll As Integer = 2
     Private ReadOnly myRango As Rango
 
+    ''' <summary>What Execute looks for and puts instead when it is not given them.</summary>
+    Public Property Text As String
+    Public ReadOnly Property Replacement As New Reemplazo
+    Public Property Forward As Boolean
+    Public Property Wrap As Integer
+
     Public Sub New(ByVal rango As Rango)
         myRango = rango
     End Sub
 
     ''' <summary>True when the text is found; Replace 1 replaces the first, 2 every occurrence.</summary>
     Public Function Execute(Optional ByVal FindText As Object = Nothing, Optional ByVal ReplaceWith As Object = Nothing, Optional ByVal Replace As Object = Nothing) As Boolean
-        Dim buscado As String = CStr(FindText)
+        Dim buscado As String = CStr(If(FindText, Text))
+        ReplaceWith = If(ReplaceWith, Replacement.Text)
         Dim posicion As Integer = myRango.Text.IndexOf(buscado, StringComparison.Ordinal)
         If String.IsNullOrEmpty(buscado) OrElse posicion < 0 Then Return False
         Select Case CInt(If(Replace, 0))
@@ -69,4 +88,8 @@ Public Class Buscador
         End Select
         Return True
     End Function
+End Class
+
+Public Class Reemplazo
+    Public Property Text As String
 End Class

@@ -22,8 +22,8 @@ Namespace ImpresionInformes2
         Enviar
     End Enum
     Public Enum TipoEnvio
-        Outlook
-        Avisos
+        ConOutlook
+        SinOutlook
         Net
     End Enum
 

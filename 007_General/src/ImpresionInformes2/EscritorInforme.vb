@@ -101,7 +101,7 @@ Public MustInherit Class EscritorInforme
         Dim parametros() As Object
         Dim bCompilado As Boolean
 
-        Dim argumentosFuncionExterna As New ArgumentosFuncionExterna(informe.ListaRegistros, String.Empty, EscribeEnMemoria)
+        Dim argumentosFuncionExterna As New ArgumentosFuncionExterna(informe.ListaRegistros, informe.FileInfo.FullName, EscribeEnMemoria)
 
         If informe.ListaRegistros.Count > 1 Then MsgBox("No se puede generar un informe paginado mediante una función externa.", MsgBoxStyle.Information, "Información") : Exit Sub
 
@@ -114,7 +114,7 @@ Public MustInherit Class EscritorInforme
         End If
 
         Recursos.Comun.WindowsAPI.CogerObjetosParaInvocacion(ensamblado, objeto, tipo, CStr(informe.InformeBase.DataRow("Clase")), Nothing)
-        argumentosFuncionExterna = New ArgumentosFuncionExterna(informe.ListaRegistros, String.Empty, EscribeEnMemoria)
+        argumentosFuncionExterna = New ArgumentosFuncionExterna(informe.ListaRegistros, informe.FileInfo.FullName, EscribeEnMemoria)
         parametros = CogerParametros(informe, argumentosFuncionExterna)
 
         tipo.InvokeMember(CStr(informe.InformeBase.DataRow("Funcion")), Reflection.BindingFlags.InvokeMethod Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static, Nothing, ensamblado, parametros)

@@ -6,14 +6,14 @@ Namespace ImpresionInformes2
 ''' nos claismos mucho y para priorizar la incorporación en producción
 ''' </summary>
 ''' <remarks></remarks>
-Public Class ImpresionInformes2
+Partial Public Class ImpresionInformes2
 
 
 #Region " Atributos "
 
     Private myPropiedadesVisualizar As New PropiedadesVisualizar()
     Private myPropiedadesImprimir As New PropiedadesImprimir()
-    Private myPropiedadesGuardar As New PropiedadesGuardar()
+    Private myPropiedadesGuardar As New ConfiguracionGuardar()
     Private myPropiedadesEnviar As New PropiedadesEnviar()
     Private myPropiedadesModuloArchivos As New PropiedadesModuloArchivos()
 
@@ -42,7 +42,7 @@ Public Class ImpresionInformes2
     ''' en lugar de no descargar, no genere el informe en C:\Users\Usuario\AppData\Local\Temp
     ''' </remarks>
     Public Property OmitirDescarga As Boolean = False
-    Public Property CampoValorId As String = String.Empty
+    Public Property CampoId As String = String.Empty
 
     ''' <summary>
     ''' Si se establece el valor el valor del registro para ese campo será el identificador del informe
@@ -79,6 +79,10 @@ Public Class ImpresionInformes2
 
     Public Property IdClienteAplicacion As Integer = 0 'ID.Cliente
 
+    Public Property DataGridView As DataGridView
+
+    Public Property IdTipoPropietario As Integer
+
 #Region " TipoGeneracion "
 
     ''' <summary>
@@ -101,7 +105,7 @@ Public Class ImpresionInformes2
         End Get
     End Property
 
-    Public ReadOnly Property ConfiguracionGuardar As PropiedadesGuardar
+    Public ReadOnly Property ConfiguracionGuardar As ConfiguracionGuardar
         Get
             Return myPropiedadesGuardar
         End Get
@@ -225,8 +229,26 @@ Public Class ImpresionInformes2
 
     End Sub
 
+    ''' <summary>
+    ''' Loads the reports of the print origin (the default ones, or the only one, marked to print)
+    ''' and marks every origin record to print.
+    ''' </summary>
     Public Sub Inicializar()
-
+        Dim dataTableConfiguracion As DataTable = Recursos.Comun.Datos.Select("up_Configuracion_Select", "@Nombre", "IdClienteAplicacionDistribucion")
+        If dataTableConfiguracion.Rows.Count > 0 Then IdClienteAplicacion = CInt(dataTableConfiguracion.Rows(0)("Valor"))
+        Dim parametros As New Recursos.Comun.Datos.GestorParametros
+        parametros.Add("@IdOrigenImpresion", IdOrigenImpresion)
+        If IdSociedad > 0 Then parametros.Add("@IdSociedad", IdSociedad)
+        If IdsInformes <> String.Empty Then parametros.Add("@IdsInformes", IdsInformes)
+        If Recursos.Declaraciones.GLOBAL_UsuarioNombre.ToLower() <> "control" Then parametros.Add("@Publicado", 1)
+        DataTableInformes = Recursos.Comun.Datos.Select("up_in_Informes_Select_SinBinarios", parametros)
+        If Not DataTableInformes.Columns.Contains("Imprimir") Then DataTableInformes.Columns.Add("Imprimir")
+        For Each fila As DataRow In DataTableInformes.Rows
+            fila("Imprimir") = If(DataTableInformes.Rows.Count = 1 OrElse (fila.Table.Columns.Contains("Predeterminado") AndAlso CInt(Recursos.Comun.Datos.IsNullOrNothing(fila("Predeterminado"), 0)) = 1), "Sí", "No")
+        Next
+        If Not DataTableElementosOrigen.Columns.Contains("Imprimir") Then DataTableElementosOrigen.Columns.Add("Imprimir")
+        Recursos.Comun.Datos.ActualizaValorRegistro(DataTableElementosOrigen, "Imprimir", "Sí")
+        Inicializado = True
     End Sub
 
     Private Sub ComprobarExistenciaCarpetaInformes()
