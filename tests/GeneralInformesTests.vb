@@ -304,4 +304,48 @@ Public Class GeneralInformesTests
         Assert.That(IO.Path.GetFileName(visor.Ruta), [Is].EqualTo("Carta - " & id & ".doc"))
         Assert.That(IO.File.ReadAllText(visor.Ruta), [Is].EqualTo("Ficha de Ana Pérez"))
     End Sub
+    ''' <summary>Runs an action that opens a modal dialog of type T, and works the dialog with the steps given.</summary>
+    Private Shared Sub EnDialogo(Of T As Form)(ByVal accion As Action, ByVal pasos As Action(Of T))
+        Using reloj As New Timer With {.Interval = 100}
+            AddHandler reloj.Tick, Sub()
+                                       Dim dialogo = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Modal)
+                                       If dialogo Is Nothing Then Return
+                                       reloj.Stop()
+                                       pasos(dialogo)
+                                       dialogo.Close()
+                                   End Sub
+            reloj.Start()
+            accion()
+        End Using
+    End Sub
+
+    ' G70: a report of the user's own, registered in the report service and added to the print screen.
+    <Test>
+    Public Sub InformePersonalizadoRegistradoEnElServicio()
+        Datos.Execute("up_in_OrigenesImpresion_Insert", "@IdOrigenImpresion", 1, "@Nombre", "Clientes")
+        Datos.Execute("up_in_TiposDato_Insert", "@IdTipoDato", 2, "@Nombre", "Entidades", "@CampoValor", "IdEntidad")
+        Dim plantilla = IO.Path.Combine(IO.Path.GetTempPath(), "Propio_" & Guid.NewGuid().ToString("N") & ".xml")
+        IO.File.WriteAllText(plantilla, "<propio/>")
+        Dim servidor = ServidorInformes(New DataSet)
+        Try
+            Dim registros As New DataTable
+            registros.Columns.Add("IdEntidad", GetType(Integer))
+            registros.Rows.Add(8)
+            Dim impresion = AbreImpresion(registros, "IdEntidad")
+            EnDialogo(Of InformesPersonalizadosModiForm)(Sub() Control(Of Button)(impresion, "uxbtnAñadirInformePersonalizado").PerformClick(),
+                                                         Sub(dialogo)
+                                                             Control(Of LabelText)(dialogo, "uxtxtInforme").Valor = plantilla
+                                                             Control(Of LabelText)(dialogo, "uxtxtDescripcion").Valor = "Informe propio"
+                                                             Pulsa(dialogo, "uxToolStripButtonGuardar")
+                                                         End Sub)
+            Dim local = Datos.SelectRegistro("up_in_Informes_Select", "@Nombre", IO.Path.GetFileName(plantilla))
+            Assert.That({local("Descripcion"), Text.Encoding.UTF8.GetString(CType(local("Informe"), Byte()))}, [Is].EqualTo({"Informe propio", "<propio/>"}))
+            Dim catalogo As New DataSet
+            catalogo.ReadXml(New IO.StringReader(New GalvaraInformes.GalvaraInformesSrv().ObtenerInformesSinBinarios(0, 7, 1, 0)))
+            Assert.That(catalogo.Tables("Informes").Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EqualTo({IO.Path.GetFileName(plantilla)}))
+        Finally
+            servidor.Detener()
+            IO.File.Delete(plantilla)
+        End Try
+    End Sub
 End Class
