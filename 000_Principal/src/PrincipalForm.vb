@@ -44,6 +44,11 @@ Public Class PrincipalForm
         ' Sociedades
         ' Contactos, incidencias, campañas
         ' Documentos
+        Opcion(Of General.ArchivosTiposPropietariosConfiguracionForm)(general, "Configuración de archivos por tipo de propietario")
+        Opcion(Of General.ArchivosConfiguracionExtensionesForm)(general, "Extensiones de archivos")
+        Opcion(Of General.ArchivosMovimientosForm)(general, "Movimientos de archivos")
+        Opcion(Of General.ArchivosHotFoldersModiForm)(general, "Carpetas de importación")
+        Opcion(Of General.ProcesarImagenesModiForm)(general, "Procesar imágenes")
         ' Informes
         ' Contabilidad y tesorería
         ' Elearning, administración

@@ -185,15 +185,25 @@ Partial Public Class Archivos2Form
         uxgrdDetalles.Visible = False
     End Sub
 
+    Private Sub LimpiaGridDetallesSiPierdeElFoco(ByVal sender As Object, ByVal e As System.EventArgs)
+        uxgrdDetalles.Visible = False
+        uxgrdDetalles.DataSource = Nothing
+    End Sub
+
+    Private Sub ControlarResolucion()
+        If Screen.PrimaryScreen.Bounds.Height < 721 Then
+            Me.Height = 575
+            If Me.Width > 990 Then Me.Width = 990
+        ElseIf Screen.PrimaryScreen.Bounds.Height < 769 Then
+            Me.Height = 623
+            If Me.Width > 990 Then Me.Width = 990
+        End If
+    End Sub
+
     Private WithEvents myVisualizadorGrandeForm As Recursos.VisualizadorForm
     Private WithEvents myFormularioPadre As System.Windows.Forms.Form
 
 
-    ''' <summary>
-    ''' Read only when AcopladoAControl is set; its Checked state selects copy over link at drop
-    ''' time.
-    ''' </summary>
-    Public Property OptionButtonCrearArchivo As RadioButton
 
     ''' <summary>
     ''' Moves and resizes of both this form and the parent form keep the preview docked.

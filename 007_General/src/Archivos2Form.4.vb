@@ -4,8 +4,6 @@ Imports Recursos.ModuloArchivos
 Partial Public Class Archivos2Form
     Inherits Recursos.Comun.ControlUX.GalvaraFormBusqueda20
 
-    Public Property Archivos As String
-
 #Region "Abrir, Imprimir"
 
     Private Sub AbrirArchivo(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -165,15 +165,15 @@ Partial Public Class Archivos2Form
 
             ' A null ModoTrabajo is treated as a plain file. Shortcuts and work folders are
             ' refused and return 0.
-            Select Case IsNullOrNothing(dr("ModoTrabajo"), ModoTrabajo.Archivo)
-                Case ModoTrabajo.AccesoDirecto
+            Select Case IsNullOrNothing(dr("ModoTrabajo"), TipoModoTrabajo.Archivo)
+                Case TipoModoTrabajo.AccesoDirecto
                     MsgBox("Los accesos directos no se pueden copiar.", MsgBoxStyle.Information, "Copiar archivo")
                     Exit Function
 
-                Case ModoTrabajo.CarpetaTrabajo
+                Case TipoModoTrabajo.CarpetaTrabajo
                     MsgBox("Las carpetas de trabajo no se pueden copiar.", MsgBoxStyle.Information, "Copiar archivo")
                     Exit Function
-                Case ModoTrabajo.Archivo
+                Case TipoModoTrabajo.Archivo
                     Dim nuevaRuta As String = IsNullOrNothing(dr!RutaDestino, "")
 
                     Try

@@ -80,7 +80,7 @@ Partial Public Class Archivos2Form
             Else
                 ' Only the text after the last dot is returned, without the dot. For example,
                 ' "informe.final.pdf" gives "pdf".
-                ExtraerExtension = Right(Path, Len(Path) - InStrRev(Path, ".")) ''Extrae la extension del archivo
+                ExtraerExtension = Strings.Right(Path, Len(Path) - InStrRev(Path, ".")) ''Extrae la extension del archivo
             End If
         Catch ex As Exception
             Log(ex, Me, True, String.Empty)

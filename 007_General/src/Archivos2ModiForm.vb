@@ -5,7 +5,7 @@ Imports Recursos.Comun.ControlUX
 Imports RecursosInteco.Comun
 
 Partial Public Class Archivos2ModiForm
-    Inherits IntecoFormModi20
+    Inherits GalvaraFormModi20
 
 #Region " Windows Form Designer generated code "
 

@@ -5,7 +5,7 @@ Imports Recursos.ModuloArchivos
 
 
 Partial Public Class Archivos2VariosTiposPropietariosForm
-    Inherits Comun.ControlUX.IntecoFormBusqueda20
+    Inherits Comun.ControlUX.GalvaraFormBusqueda20
 
 #Region "Controles"
 

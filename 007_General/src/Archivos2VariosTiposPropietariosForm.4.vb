@@ -8,8 +8,6 @@ Imports Recursos.ModuloArchivos
 Partial Public Class Archivos2VariosTiposPropietariosForm
     Inherits Recursos.Comun.ControlUX.GalvaraFormBusqueda20
 
-    Public Property PropietariosArchivos As List(Of Recursos.ModuloArchivos.Propietario)
-
     Private Sub uxToolStripButtonDescargar_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim oOutlook As New Office.GestorOutlook()
         Dim lReg As List(Of DataRow)
@@ -76,7 +74,7 @@ Partial Public Class Archivos2VariosTiposPropietariosForm
                     Next
                     ' Drops the trailing comma. Two owners (type 2, id 15) and (type 3, id 7) give
                     ' "2/15,3/7," and then "2/15,3/7". A null type or id is sent as 0.
-                    sValorTemporal = Left(sValorTemporal, Len(sValorTemporal) - 1)
+                    sValorTemporal = Strings.Left(sValorTemporal, Len(sValorTemporal) - 1)
                     parametros.Add("@CadenaCompuestaPropietarios", sValorTemporal)
                 End If
             End If

@@ -68,4 +68,11 @@ Partial Public Class Archivos2VariosTiposPropietariosForm
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Prints a file on the default printer through the program the system gives it.
+    ''' </summary>
+    Private Sub ImprimirPDF(ByVal ruta As String)
+        Process.Start(New ProcessStartInfo(ruta) With {.Verb = "print", .UseShellExecute = True, .CreateNoWindow = True})
+    End Sub
+
 End Class

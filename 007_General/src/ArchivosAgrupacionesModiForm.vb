@@ -446,6 +446,28 @@ Public Class ArchivosAgrupacionesModiForm
     ''' UNC and FTPCarpeta files are opened in place and never uploaded from here. Any other mode
     ''' does nothing.
     ''' </summary>
+    Private Sub Imprimir(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            Dim row As DataRow = CogeRegistroActual(If(CType(sender, DataGridView).Name = uxgrd.Name, uxgrd, uxgrdDetalles))
+            If row Is Nothing Then
+                MsgBox("Seleccione un registro.", MsgBoxStyle.Information, "Imprimir")
+                Exit Sub
+            End If
+            If row("IdArchivo") Is DBNull.Value Then Exit Sub
+            If Datos.IsNullOrNothing(row("Documento"), "") = "" Then
+                MsgBox("Este registro no tiene todavía ningún archivo asignado.", MsgBoxStyle.Information, "Imprimir")
+                Exit Sub
+            End If
+            Dim ruta As String = IO.Path.Combine(Recursos.Comun.WindowsAPI.CogerCarpetaTemporalGalvara(), row("IdArchivo") & row("Documento"))
+            If BajarArchivo(row("IdArchivo"), ruta, False, False) Then
+                Dim visualizador As New VisualizadorForm With {.Ruta = ruta, .CargarProceso = False, .Imprimir = True}
+                visualizador.ShowDialog()
+            End If
+        Catch ex As Exception
+            Log(ex, Me)
+        End Try
+    End Sub
+
     Private Sub AbrirArchivo(ByVal sender As Object, ByVal e As System.EventArgs)
 
         Try

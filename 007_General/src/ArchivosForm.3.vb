@@ -422,9 +422,8 @@ Partial Class ArchivosForm
             ' ToString turns a null Nombre into an empty name in the title.
             oformulariomodi.Text = "Asignar registros al archivo: '" & r("Nombre").ToString & "'"
 
-            ' The check reads the Enabled state of the new form's own filter, not this form's. The
-            ' owner type is copied only when that filter starts disabled.
-            If oformulariomodi.uxfltTipoPropietario.Enabled = False Then
+            ' The owner type is copied only when this form's owner type filter is fixed (disabled).
+            If uxfltTipoPropietario.Enabled = False Then
                 oformulariomodi.uxcmbTipoPropietario.Valor = uxfltTipoPropietario.Valor
             End If
             

@@ -74,7 +74,7 @@ Partial Public Class ArchivosForm
             ' A row with no id has not been saved yet, so there is nothing to modify.
             If oDRArchivo(Me.NombreIdRegistro) Is DBNull.Value Then Exit Sub
 
-            oDT = [Select]("up_Archivos_Propietarios_Select_Simple", "@IdArchivo", oDRArchivo("IdArchivo"))
+            oDT = Comun.Datos.[Select]("up_Archivos_Propietarios_Select_Simple", "@IdArchivo", oDRArchivo("IdArchivo"))
 
             ' The warning appears only when the file has more than one owner. No and Cancel both
             ' abort.
@@ -468,5 +468,15 @@ Partial Public Class ArchivosForm
     End Sub
 
 #End Region
+
+    Private Sub ControlarResolucion()
+        If Screen.PrimaryScreen.Bounds.Height < 721 Then
+            Me.Height = 575
+            If Me.Width > 990 Then Me.Width = 990
+        ElseIf Screen.PrimaryScreen.Bounds.Height < 769 Then
+            Me.Height = 623
+            If Me.Width > 990 Then Me.Width = 990
+        End If
+    End Sub
 
 End Class

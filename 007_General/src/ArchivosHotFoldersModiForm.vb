@@ -32,7 +32,7 @@ Public Class ArchivosHotFoldersModiForm
     ''' </summary>
     Public Overrides Sub CargarControles()
 
-        Dim parameters As GestorParametros
+        Dim parameters As New GestorParametros
 
         ' @NombrePadre is sent only when ArbolPadreGalvara is 1. Otherwise only the flag is sent.
         If ArbolPadreGalvara = 1 Then

@@ -31,10 +31,10 @@ Public Class ImportacionesArchivosForm
         Me.uxToolStripButtonModificar.Tag = New EventHandler(AddressOf Modificar)
         Me.uxToolStripButtonEliminar.Tag = New EventHandler(AddressOf Eliminar)
 
-        Me.uxToolStripButtonSalir.Tag = New EventHandler(AddressOf Salir21)
+        Me.uxToolStripButtonSalir.Tag = New EventHandler(AddressOf Salir)
 
-        Me.uxToolStripButtonFiltrar.Tag = New EventHandler(AddressOf Filtrar21)
-        Me.uxToolStripButtonBuscar.Tag = New EventHandler(AddressOf Buscar21)
+        Me.uxToolStripButtonFiltrar.Tag = New EventHandler(AddressOf Filtrar)
+        Me.uxToolStripButtonBuscar.Tag = New EventHandler(AddressOf Buscar)
     End Sub
     Public Overrides Sub PostInicializacion()
         Try

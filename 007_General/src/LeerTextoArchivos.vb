@@ -149,14 +149,14 @@ Public Class LeerTextoArchivos
                     Do While tokens.NextToken
                         token = tokens.TokenType
                         strToken = tokens.StringValue
-                        If token = PRTokeniser.TokType.STRING Then
+                        If token = PRTokeniser.TK_STRING Then
                             sb.Append(tokens.StringValue)
                         Else
                             ' Only the exact kerning value -600 is taken as a word gap. Other
                             ' numbers are dropped.
-                            If token = PRTokeniser.TokType.NUMBER AndAlso strToken = "-600" Then
+                            If token = PRTokeniser.TK_NUMBER AndAlso strToken = "-600" Then
                                 sb.Append(" ")
-                            ElseIf token = PRTokeniser.TokType.OTHER AndAlso strToken = "TJ" Then
+                            ElseIf token = PRTokeniser.TK_OTHER AndAlso strToken = "TJ" Then
                                 ' Each TJ operator ends with a space, so adjacent text arrays do
                                 ' not run together.
                                 sb.Append(" ")

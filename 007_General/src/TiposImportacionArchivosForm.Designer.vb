@@ -207,7 +207,7 @@ Partial Class TiposImportacionArchivosForm
         Me.uxfltNombre.Size = New System.Drawing.Size(425, 24)
         Me.uxfltNombre.TabIndex = 4
         Me.uxfltNombre.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.uxfltNombre.TipoComparacion = Recursos.Comun.ControlUX.CadenaArgs.TipoComparacionCadena.IniciaPor
+        Me.uxfltNombre.TipoComparacion = Recursos.Comun.ControlUX.CadenaArgs.IniciaCon
         Me.uxfltNombre.TipoDatosValidacion = Recursos.TextBoxI.TipoDatos.Todos
         '
         'uxbtnBuscar

@@ -25,7 +25,17 @@ Public Module Declaraciones
     Public GLOBAL_ArchivosContrasenaFtp As String = String.Empty
     Public GLOBAL_ArchivosDireccionWeb As String = String.Empty
     Public GLOBAL_ArchivosPaginaWebSubir As String = String.Empty
-    Public GLOBAL_ArchivosConfiguracionExtensiones As DataTable
+    Private myArchivosConfiguracionExtensiones As DataTable
+    ''' <summary>The files module's rules per extension (size limit, compression), read from the database when first needed.</summary>
+    Public Property GLOBAL_ArchivosConfiguracionExtensiones As DataTable
+        Get
+            If myArchivosConfiguracionExtensiones Is Nothing Then myArchivosConfiguracionExtensiones = Comun.Datos.Select("up_ArchivosConfiguracionExtensiones_Select")
+            Return myArchivosConfiguracionExtensiones
+        End Get
+        Set(ByVal value As DataTable)
+            myArchivosConfiguracionExtensiones = value
+        End Set
+    End Property
     Public GLOBAL_UsoBloqueoDocumentos As Boolean
     Public GLOBAL_UsoActividadDocumentos As Boolean
     ''' <summary>True while tests run: errors are logged but no modal box waits for the user.</summary>

@@ -21,7 +21,7 @@ Namespace Comun
             Public Property Posicion As Point
             Public Property DarFormatoAlGrid As Boolean = True
             Public Property ComprobarSeguridad As ComprobarSeguridadFormulario
-            Public Property TipoAccesoDatos As TipoAccesoDatosFormulario
+            Public Property TipoAccesoDatos As TipoAccesoDatosFormulario = TipoAccesoDatosFormulario.TablaÚnica
             Public Property AbrirFormulariosModificacionConDobleClick As Boolean = True
             Public Property AbrirFormulariosModificacionComoModales As Boolean
             Public Property RealizarEfectoAtenuacion As Boolean
@@ -38,6 +38,14 @@ Namespace Comun
             Public myDataTableGeneradorEnvios As DataTable
             Public myImpresionInformes2Form As Form
             Public Property EliminarRegistrosConTeclaDelete As Boolean = True
+            ''' <summary>The bar of the files of the current record: it brings back the files screen the Archivos button opened.</summary>
+            Public ReadOnly Property PanelArchivosAsignados As New PanelArchivosAsignados
+
+            Public ReadOnly Property bComprobarBloqueoRegistros As Boolean
+                Get
+                    Return ComprobarBloqueoRegistros
+                End Get
+            End Property
 
             Public ReadOnly Property iTipoAccesoDatos As TipoAccesoDatosFormulario
                 Get
@@ -215,6 +223,46 @@ Namespace Comun
                     archivos.CargarDatosAlIniciar = True
                     archivos.MdiParent = GLOBAL_FormularioPrincipalInstancia
                     archivos.Show()
+                    PanelArchivosAsignados.ArchivosForm = CType(archivos, Form)
+                Catch ex As Exception
+                    ControlErrores.Log(ex, Me)
+                End Try
+            End Sub
+
+            ''' <summary>True, after telling the user, when the current record falls in a period its
+            ''' company has locked (up_BloqueosRegistros_Select: FechaFinBloqueo of IdSociedad).</summary>
+            Public Function ComprobarBloqueo(ByVal tipoAccion As TipoAccionEstandarFormulario) As Boolean
+                Dim fila As DataRow = CogeRegistroActual(GridPrincipal)
+                If fila Is Nothing OrElse String.IsNullOrEmpty(CampoFechaBloqueo) OrElse Not fila.Table.Columns.Contains(CampoFechaBloqueo) OrElse IsDBNull(fila(CampoFechaBloqueo)) Then Return False
+                Dim parametros As New GestorParametros
+                If Not String.IsNullOrEmpty(CampoIdSociedadBloqueo) AndAlso fila.Table.Columns.Contains(CampoIdSociedadBloqueo) Then parametros.Add("@IdSociedad", fila(CampoIdSociedadBloqueo))
+                Dim fecha As Date = CDate(fila(CampoFechaBloqueo))
+                For Each bloqueo As DataRow In Datos.Select("up_BloqueosRegistros_Select", parametros).Rows
+                    If bloqueo.Table.Columns.Contains("FechaFinBloqueo") AndAlso Not IsDBNull(bloqueo("FechaFinBloqueo")) AndAlso fecha <= CDate(bloqueo("FechaFinBloqueo")) Then
+                        If Not GLOBAL_SinMensajes Then MessageBox.Show("El registro pertenece a un periodo bloqueado hasta el " & CDate(bloqueo("FechaFinBloqueo")).ToShortDateString() & ".", Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                        Return True
+                    End If
+                Next
+                Return False
+            End Function
+
+            ''' <summary>Sends the notice of the generator's row indice (its IdAviso) with the record's
+            ''' values as parameters, through the notices module (Avisos.dll).</summary>
+            Public Sub GenerarAviso(ByVal generadores As DataTable, ByVal registro As DataRow, ByVal indice As Integer, ByVal formulario As Object)
+                Try
+                    Dim generador As DataRow = generadores.Rows(indice)
+                    If Not generador.Table.Columns.Contains("IdAviso") OrElse IsDBNull(generador("IdAviso")) Then Return
+                    Dim parametros As New GestorParametros
+                    For Each columna As DataColumn In registro.Table.Columns
+                        parametros.Add("@" & columna.ColumnName, registro(columna))
+                    Next
+                    Dim avisos As Reflection.Assembly = Reflection.Assembly.LoadFrom(IO.Path.Combine(GLOBAL_Ruta, "Avisos.dll"))
+                    Dim envio As Object = avisos.CreateInstance("Avisos.ComunAvisos.EnvioAvisosPorEvento")
+                    envio.CadenaIdsAvisos = CStr(generador("IdAviso"))
+                    envio.ParametrosProcedimientoSql = parametros
+                    envio.PedirConfirmacion = False
+                    envio.MostrarMensajeResumen = False
+                    envio.Procesar()
                 Catch ex As Exception
                     ControlErrores.Log(ex, Me)
                 End Try

@@ -2,7 +2,7 @@
 ''' other file (a report, a document of an office program) it shows what it was asked to show — the
 ''' viewers of those hosts are not here. CargarProceso opens the file with its own program instead.</summary>
 Public Class VisualizadorForm
-    Inherits Form
+    Inherits Comun.ControlUX.GalvaraForm
 
     Private Shared ReadOnly ExtensionesImagen As String() = {".bmp", ".gif", ".jpg", ".jpeg", ".png", ".tif", ".tiff", ".ico"}
     Private Shared ReadOnly ExtensionesTexto As String() = {".txt", ".csv", ".xml", ".log", ".htm", ".html", ".sql", ".ini", ".json"}
