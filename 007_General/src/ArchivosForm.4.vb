@@ -74,7 +74,7 @@ Partial Public Class ArchivosForm
             ' A row with no id has not been saved yet, so there is nothing to modify.
             If oDRArchivo(Me.NombreIdRegistro) Is DBNull.Value Then Exit Sub
 
-            oDT = Comun.Datos.[Select]("up_Archivos_Propietarios_Select_Simple", "@IdArchivo", oDRArchivo("IdArchivo"))
+            oDT = [Select]("up_Archivos_Propietarios_Select_Simple", "@IdArchivo", oDRArchivo("IdArchivo"))
 
             ' The warning appears only when the file has more than one owner. No and Cancel both
             ' abort.
