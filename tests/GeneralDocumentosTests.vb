@@ -85,6 +85,23 @@ Public Class GeneralDocumentosTests
         Assert.That(GLOBAL_ArchivosConfiguracionExtensiones.Select("Extension='pdf'"), [Is].Empty)
     End Sub
 
+    ' G56: where the files of an owner type are kept; a folder needs its path.
+    <Test>
+    Public Sub AlmacenamientoPorTipoDePropietario()
+        Comun.Datos.Execute("up_TiposPropietarios_Insert", "@IdTipoPropietario", 9, "@Nombre", "Albaranes")
+        Dim lista = AbreDesdeMenu(Of ArchivosTiposPropietariosConfiguracionForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ArchivosTiposPropietariosConfiguracionModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbTipoPropietario").Valor = 9
+        Control(Of LabelCombo)(modi, "uxcmbAlmacenamientoActual").Valor = 1
+        Guarda(modi)
+        Assert.That(Aviso(modi, Texto(modi, "uxtxtRutaDestino")), [Is].EqualTo("Por favor, introduzca una ruta destino."))
+        Texto(modi, "uxtxtRutaDestino").Valor = "\\servidor\albaranes"
+        Guarda(modi)
+        Dim fila = Comun.Datos.Select("up_ArchivosTiposPropietariosConfiguracion_Select").Rows.Cast(Of DataRow)().Single()
+        Assert.That({fila("IdTipoPropietario"), fila("TipoAlmacenamientoActual"), CStr(fila("RutaDestino")).TrimEnd("\"c)}, [Is].EqualTo({9, 1, "\\servidor\albaranes"}))
+    End Sub
+
     ' G58: a move of files' paths; the destination must exist; once saved its detail opens.
     <Test>
     Public Sub MovimientosDeArchivos()
