@@ -46,31 +46,73 @@ Public Class AvisosTests
 
     ''' <summary>The closed types the notice screens' combos show (the database's own rows).</summary>
     Private Shared Sub TiposCerrados()
-        For Each t In {({2, 4, "Email"}), ({2, 6, "SMS"}), ({1, 1, "Periódica"}), ({1, 2, "Por evento"}), ({8, 20, "Diaria"}), ({8, 21, "Semanal"})}
+        For Each t In {({2, 4, "Email"}), ({2, 6, "SMS"}), ({1, 1, "Periódica"}), ({1, 2, "Por evento"}), ({8, 20, "Diaria"}), ({4, 11, "Visible"})}
             Comun.Datos.Execute("up_av_TiposCerrados_Insert", "@IdTipoDefinicion", t(0), "@IdTipo", t(1), "@Nombre", t(2))
         Next
     End Sub
 
     ''' <summary>Adds a notice through the list's Nuevo and the edit screen's Guardar.</summary>
-    Private Function NuevoAviso(ByVal lista As AvisosForm, ByVal nombre As String) As AvisosModiForm
+    Private Function NuevoAviso(ByVal lista As AvisosForm, ByVal nombre As String, ByVal destinatarios As String) As AvisosModiForm
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of AvisosModiForm)()
         Texto(modi, "uxtxtNombre").Valor = nombre
         Control(Of LabelCombo)(modi, "uxcmbIdTipoEjecucion").Valor = 1
-        Texto(modi, "uxtxtListaDestinatarios").Valor = "ana@ejemplo.es"
+        Texto(modi, "uxtxtListaDestinatarios").Valor = destinatarios
         Texto(modi, "uxtxtAsunto").Valor = "Asunto"
         Texto(modi, "uxtxtTexto").Valor = "Texto del aviso"
-        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        Guarda(modi)
         Return modi
     End Function
 
-    ' A1: notice definitions; a wrong recipient is refused; the log, send order and origins open from the list.
+    Private Shared Sub Guarda(ByVal modi As Form)
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+    End Sub
+
+    ''' <summary>Clicks a finder's button and returns the list screen it opens to pick from.</summary>
+    Private Function Elige(Of T As Form)(ByVal formulario As Form, ByVal buscador As String) As T
+        CType(Control(Of LabelBuscar)(formulario, buscador).Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+        Return Hijo(Of T)()
+    End Function
+
+    ' A1 notice definitions, A2 its log, A5 its send origins: from the list of notices.
     <Test>
     Public Sub Avisos()
         TiposCerrados()
+        Comun.Datos.Execute("up_av_OrigenesEnvio_Insert", "@IdOrigenEnvio", 1, "@Nombre", "Facturas", "@Descripcion", "Facturas emitidas")
+        Comun.Datos.Execute("up_av_RegistroAvisos_Insert", "@IdRegistroAviso", 1, "@IdAviso", 1, "@NombreAviso", "Primero", "@IdTipoEstadoEnvio", 16, "@TieneArchivosAdjuntos", 0, "@IdTipoEnvio", 4)
         Dim lista = AbreDesdeMenu(Of AvisosForm)()
-        NuevoAviso(lista, "Primero")
+        Dim modi = NuevoAviso(lista, "Primero", "no es un correo")
+        Assert.That(ErrorDe(modi, Texto(modi, "uxtxtListaDestinatarios")), Does.StartWith("Uno o más elementos de la lista de destinatarios es incorrecto"))
+        modi.Close()
+        NuevoAviso(lista, "Primero", "ana@ejemplo.es")
+        NuevoAviso(lista, "Segundo", "luis@ejemplo.es")
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
-        Assert.That(Filas(lista, "uxgrdAvisos").Select(Function(r) r("Nombre")), [Is].EqualTo({"Primero"}))
+        Assert.That(Filas(lista, "uxgrdAvisos").Select(Function(r) r("Nombre")), [Is].EquivalentTo({"Primero", "Segundo"}))
+
+        SeleccionaFila(lista, "uxgrdAvisos", 1)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        modi = Hijo(Of AvisosModiForm)()
+        Assert.That(Texto(modi, "uxtxtListaDestinatarios").Valor, [Is].EqualTo("luis@ejemplo.es"))
+        Texto(modi, "uxtxtNombre").Valor = "Tercero"
+        Guarda(modi)
+        Assert.That(Filas(lista, "uxgrdAvisos").Select(Function(r) r("Nombre")), [Is].EquivalentTo({"Primero", "Tercero"}))
+
+        SeleccionaFila(lista, "uxgrdAvisos", 0)
+        Pulsa(lista, "uxToolStripButtonRegistroAvisos")
+        Assert.That(Filas(Hijo(Of AvisosRegistroForm)(), "uxgrd").Select(Function(r) r("NombreAviso")), [Is].EqualTo({"Primero"}))
+
+        Pulsa(lista, "uxToolStripButtonOrigenesEnvioAviso")
+        Dim origenes = Hijo(Of AvisosOrigenesEnvioAvisosForm)()
+        For i = 1 To 2
+            Pulsa(origenes, "uxToolStripButtonNuevo")
+            Dim enlace = Hijo(Of AvisosOrigenesEnvioAvisosModiForm)()
+            Dim picker = Elige(Of AvisosOrigenesEnvioForm)(enlace, "uxfndIdOrigenEnvio")
+            SeleccionaFila(picker, "uxgrd", 0)
+            picker.SeleccionaRegistroActual()
+            Guarda(enlace)
+        Next
+        Dim repetido = Hijo(Of AvisosOrigenesEnvioAvisosModiForm)()
+        Assert.That(ErrorDe(repetido, Control(Of LabelBuscar)(repetido, "uxfndIdOrigenEnvio")), [Is].EqualTo("Ya existe una relación entre el aviso y el origen de envío seleccionados."))
+        Assert.That(Comun.Datos.Select("up_av_AvisosOrigenesEnvio_Select", "@IdAviso", 1, "@IdOrigenEnvio", 1).Rows.Count, [Is].EqualTo(1))
     End Sub
 End Class
