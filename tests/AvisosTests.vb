@@ -74,6 +74,24 @@ Public Class AvisosTests
         Return Hijo(Of T)()
     End Function
 
+    ''' <summary>Adds a record in the list a finder opens.</summary>
+    Private Function Nuevo(Of TLista As Form, TModi As Form)(ByVal formulario As Form, ByVal buscador As String, ByVal datos As String()) As TModi
+        Pulsa(Elige(Of TLista)(formulario, buscador), "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of TModi)()
+        For i = 0 To datos.Length - 1 Step 2
+            Texto(modi, datos(i)).Valor = datos(i + 1)
+        Next
+        Guarda(modi)
+        Return modi
+    End Function
+
+    ''' <summary>Picks the first record of the list a finder opened.</summary>
+    Private Sub EligePrimero(Of TLista As GalvaraFormBusqueda20)()
+        Dim lista = Hijo(Of TLista)()
+        SeleccionaFila(lista, "uxgrd", 0)
+        lista.SeleccionaRegistroActual()
+    End Sub
+
     ' A1 notice definitions, A2 its log, A5 its send origins: from the list of notices.
     <Test>
     Public Sub Avisos()
@@ -114,5 +132,65 @@ Public Class AvisosTests
         Dim repetido = Hijo(Of AvisosOrigenesEnvioAvisosModiForm)()
         Assert.That(ErrorDe(repetido, Control(Of LabelBuscar)(repetido, "uxfndIdOrigenEnvio")), [Is].EqualTo("Ya existe una relación entre el aviso y el origen de envío seleccionados."))
         Assert.That(Comun.Datos.Select("up_av_AvisosOrigenesEnvio_Select", "@IdAviso", 1, "@IdOrigenEnvio", 1).Rows.Count, [Is].EqualTo(1))
+    End Sub
+
+    ' A6 general configuration (one record), with A3 templates and A4 service providers picked from it.
+    <Test>
+    Public Sub ConfiguracionGeneral()
+        TiposCerrados()
+        Dim modi = AbreDesdeMenu(Of AvisosConfiguracionGeneralModiForm)()
+        Dim fondo = Nuevo(Of AvisosFondosForm, AvisosFondosModiForm)(modi, "uxfndIdFondoEmail", {"uxtxtNombre", "Corporativo", "uxtxtPie", "<p>Pie</p>"})
+        Assert.That(ErrorDe(fondo, Texto(fondo, "uxtxtCabecera")), [Is].EqualTo("Por favor, introduzca la cabecera."))
+        Texto(fondo, "uxtxtCabecera").Valor = "<h1>Empresa</h1>"
+        Guarda(fondo)
+        EligePrimero(Of AvisosFondosForm)()
+        Nuevo(Of AvisosProveedoresServiciosForm, AvisosProveedoresServiciosModiForm)(modi, "uxfndIdProveedorServicioEmail", {"uxtxtNombre", "Correo propio"})
+        EligePrimero(Of AvisosProveedoresServiciosForm)()
+        Texto(modi, "uxtxtRutaTemporalArchivosAdjuntosEmail").Valor = "/tmp/adjuntos"
+        Guarda(modi)
+
+        modi = AbreDesdeMenu(Of AvisosConfiguracionGeneralModiForm)()
+        Assert.That(Control(Of LabelBuscar)(modi, "uxfndIdFondoEmail").TextBox.Text, [Is].EqualTo("Corporativo"))
+        Assert.That(Control(Of LabelBuscar)(modi, "uxfndIdProveedorServicioEmail").TextBox.Text, [Is].EqualTo("Correo propio"))
+        Texto(modi, "uxtxtRutaTemporalArchivosAdjuntosEmail").Valor = "/tmp/otra"
+        Guarda(modi)
+        Assert.That(Comun.Datos.Select("up_av_ConfiguracionGeneralAvisos_Select").Rows.Cast(Of DataRow)().Select(Function(r) r("RutaTemporalArchivosAdjuntosEmail")), [Is].EqualTo({"/tmp/otra"}))
+    End Sub
+
+    ' A10 send origins: a repeated name is refused; delete from the list.
+    <Test>
+    Public Sub OrigenesEnvio()
+        Dim lista = AbreDesdeMenu(Of AvisosOrigenesEnvioForm)()
+        For Each nombre In {"Facturas", "Facturas"}
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim nuevo = Hijo(Of AvisosOrigenesEnvioModiForm)()
+            Texto(nuevo, "uxtxtNombre").Valor = nombre
+            Texto(nuevo, "uxtxtDescripcion").Valor = "Facturas emitidas"
+            Guarda(nuevo)
+        Next
+        Dim repetido = Hijo(Of AvisosOrigenesEnvioModiForm)()
+        Assert.That(ErrorDe(repetido, Texto(repetido, "uxtxtNombre")), [Is].EqualTo("Ya existe un origen de envío con este mismo nombre. Los nombres deben ser distintos."))
+        Assert.That(Columna(lista, "Descripcion"), [Is].EqualTo({"Facturas emitidas"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
+    End Sub
+
+    ' A11 recipient templates: a template needs a name; its sending mode is kept.
+    <Test>
+    Public Sub PlantillasDestinatarios()
+        Dim lista = AbreDesdeMenu(Of AvisosPlantillasDestinatariosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of AvisosPlantillasDestinatariosModiForm)()
+        Guarda(modi)
+        Assert.That(ErrorDe(modi, Texto(modi, "uxtxtNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Texto(modi, "uxtxtNombre").Valor = "Dirección"
+        Texto(modi, "uxtxtDireccionesDestinatarios").Valor = "dir@ejemplo.es"
+        Control(Of RadioButton)(modi, "uxoptEnvioEnPila").Checked = True
+        Guarda(modi)
+        Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Dirección"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Assert.That(Control(Of RadioButton)(Hijo(Of AvisosPlantillasDestinatariosModiForm)(), "uxoptEnvioEnPila").Checked, [Is].True)
     End Sub
 End Class
