@@ -21,7 +21,7 @@ Namespace Comun
             Public Property Posicion As Point
             Public Property DarFormatoAlGrid As Boolean = True
             Public Property ComprobarSeguridad As ComprobarSeguridadFormulario
-            Public Property TipoAccesoDatos As TipoAccesoDatosFormulario
+            Public Property TipoAccesoDatos As TipoAccesoDatosFormulario = TipoAccesoDatosFormulario.TablaÚnica
             Public Property AbrirFormulariosModificacionConDobleClick As Boolean = True
             Public Property AbrirFormulariosModificacionComoModales As Boolean
             Public Property RealizarEfectoAtenuacion As Boolean
@@ -243,6 +243,28 @@ Namespace Comun
                             .uxToolStripButtonVerArchivos_Click(sender, e)
                         End If
                     End With
+                Catch ex As Exception
+                    ControlErrores.Log(ex, Me)
+                End Try
+            End Sub
+
+            ''' <summary>Sends the notice of the generator's row indice (its IdAviso) with the record's
+            ''' values as parameters, through the notices module (Avisos.dll).</summary>
+            Public Sub GenerarAviso(ByVal generadores As DataTable, ByVal registro As DataRow, ByVal indice As Integer, ByVal formulario As Object)
+                Try
+                    Dim generador As DataRow = generadores.Rows(indice)
+                    If Not generador.Table.Columns.Contains("IdAviso") OrElse IsDBNull(generador("IdAviso")) Then Return
+                    Dim parametros As New GestorParametros
+                    For Each columna As DataColumn In registro.Table.Columns
+                        parametros.Add("@" & columna.ColumnName, registro(columna))
+                    Next
+                    Dim avisos As Reflection.Assembly = Reflection.Assembly.LoadFrom(IO.Path.Combine(GLOBAL_Ruta, "Avisos.dll"))
+                    Dim envio As Object = avisos.CreateInstance("Avisos.ComunAvisos.EnvioAvisosPorEvento")
+                    envio.CadenaIdsAvisos = CStr(generador("IdAviso"))
+                    envio.ParametrosProcedimientoSql = parametros
+                    envio.PedirConfirmacion = False
+                    envio.MostrarMensajeResumen = False
+                    envio.Procesar()
                 Catch ex As Exception
                     ControlErrores.Log(ex, Me)
                 End Try
