@@ -5,7 +5,7 @@ Imports Recursos
 Imports Recursos.Comun
 
 Partial Public Class CalendariosModiForm
-    Inherits Recursos.Comun.ControlUX.IntecoFormModi20
+    Inherits Recursos.Comun.ControlUX.GalvaraFormModi20
 
 #Region " Propiedades "
 
@@ -288,7 +288,7 @@ Partial Public Class CalendariosModiForm
             uxpnlFormHorario.Visible = bHorario
             uxgbxCalendario.Visible = bHorario
             uxchkVerCalendario.Visible = Not bHorario
-            uxCalendario.Formato = If(bHorario, Calendario.eFormato.Personalizado, Calendario.eFormato.Dia)
+            uxCalendario.Formato = If(bHorario, Calendario.eFormato.Horario, Calendario.eFormato.Dia)
             uxCalendario.MostrarFechas()
         Catch ex As Exception
             ControlErrores.Log(ex, Me)

@@ -49,7 +49,7 @@ Public Class CamposEspecificosModiForm
             Dim odtEspecifico As DataTable = uxgrdCampos.DataSource
             Dim odtTipos As DataTable
 
-            odtTipos = Datos.Select("up_TiposCerrados_Select", "@IdTipoDefinicion", General.ComunGeneral.Datos.TiposCerradosDefinicion.TiposCamposEspecificos)
+            odtTipos = Comun.Datos.Select("up_TiposCerrados_Select", "@IdTipoDefinicion", General.ComunGeneral.Datos.TiposCerradosDefinicion.TiposCamposEspecificos)
             odtTipos.TableName = "TiposCampos"
             odtEspecifico.TableName = "CamposEspecificos"
             oDataSet.Tables.Add(odtTipos)
@@ -74,19 +74,19 @@ Public Class CamposEspecificosModiForm
 
         Try
             odrPropietario = CargarDatosPropietario()
-            If Not odrPropietario Is Nothing AndAlso CStr(Datos.IsNullOrNothing(odrPropietario("Email"), "")).Trim.Length > 0 Then
+            If Not odrPropietario Is Nothing AndAlso CStr(Comun.Datos.IsNullOrNothing(odrPropietario("Email"), "")).Trim.Length > 0 Then
                 sVector = CStr(IdPropietario) & "        "
                 sVector = sVector.Substring(0, 8)
 
                 If GLOBAL_IdAplicacion <> 2 Then
 
                     oEnvioAvisoPorEvento = New EnvioAvisosPorEvento
-                    oEnvioAvisoPorEvento.CadenaIdsTipoAvisoPorEvento = TiposAvisosPorEvento.AvisoActivacionContrasenaCamposEspecificos
+                    oEnvioAvisoPorEvento.CadenaIdsTipoAvisoPorEvento = DatosAvisos.TiposAvisoPorEvento.EnvioContraseñaCamposEspecificos
                     oEnvioAvisoPorEvento.ParametrosProcedimientoSql.Add("@IdCampoEspecificoPropietarioDato", CStr(odrPropietario("IdCampoEspecificoPropietarioDato")))
                     oEnvioAvisoPorEvento.ParametrosProcedimientoSql.Add("@Email", DecryptData(CStr(odrPropietario("Email")), sVector))
                     oEnvioAvisoPorEvento.ParametrosProcedimientoSql.Add("@Contraseña", DecryptData(CStr(odrPropietario("Contraseña")), sVector))
                 Else
-                    Dim odrCuenta As DataRow = Datos.SelectRegistro("up_SeguridadUnificada_Identidad_Correos_Select", "@IdIdentidad", GLOBAL_IdIdentidad, "@Predeterminado", 1)
+                    Dim odrCuenta As DataRow = Comun.Datos.SelectRegistro("up_SeguridadUnificada_Identidad_Correos_Select", "@IdIdentidad", GLOBAL_IdIdentidad, "@Predeterminado", 1)
 
                     If Not odrCuenta Is Nothing Then
                         Dim dt As New DataTable
@@ -172,7 +172,7 @@ Public Class CamposEspecificosModiForm
         Try
             oGestorParametros.Add("@IdPropietario", IdPropietario)
             oGestorParametros.Add("@IdCampoEspecificoTipoPropietario", IdCampoEspecificoTipoPropietario)
-            Return Datos.SelectRegistro("up_CamposEspecificosPropietariosDatos_Select", oGestorParametros)
+            Return Comun.Datos.SelectRegistro("up_CamposEspecificosPropietariosDatos_Select", oGestorParametros)
         Catch ex As Exception
             CargarDatosPropietario = Nothing
             ControlErrores.Log(ex, Me)
@@ -203,7 +203,7 @@ Public Class CamposEspecificosModiForm
             End If
 
             odrPropietario = CargarDatosPropietario()
-            bEsNecesarioMensajePedirContraseña = Not CogeListaRegistrosMarcados(uxgrdCampos, uxColumnEncriptar.Name) Is Nothing AndAlso CInt(Datos.IsNullOrNothing(CogeListaRegistrosMarcados(uxgrdCampos, uxColumnEncriptar.Name).Count, 0)) > 0
+            bEsNecesarioMensajePedirContraseña = Not CogeListaRegistrosMarcados(uxgrdCampos, uxColumnEncriptar.Name) Is Nothing AndAlso CInt(Comun.Datos.IsNullOrNothing(CogeListaRegistrosMarcados(uxgrdCampos, uxColumnEncriptar.Name).Count, 0)) > 0
             If bEsNecesarioMensajePedirContraseña And odrPropietario Is Nothing Then
                 uxErrorProvider.SetError(uxbtnCambiarContraseña, "Por favor, introduzca la contraseña para poder desencriptar los datos.")
                 bResultado = False
@@ -251,7 +251,7 @@ Public Class CamposEspecificosModiForm
 
                     If Not row("IdCampoEspecifico") Is DBNull.Value Then
                         odt = New DataTable
-                        odt = Datos.Select("up_CamposEspecificosDatos_Select", "@IdCampoEspecifico", row("IdCampoEspecifico"))
+                        odt = Comun.Datos.Select("up_CamposEspecificosDatos_Select", "@IdCampoEspecifico", row("IdCampoEspecifico"))
 
                         If Not odt Is Nothing AndAlso odt.Rows.Count > 0 Then
                             MsgBox("No puede eliminar el campo " & CStr(row("Nombre")) & " porque tiene registros relacionados.", MsgBoxStyle.Information, "Eliminar")
@@ -261,7 +261,7 @@ Public Class CamposEspecificosModiForm
 
                             If CInt(row("IdTipoCampoEspecifico")) = TiposCerradosTipoCampo.Arbol Or CInt(row("IdTipoCampoEspecifico")) = TiposCerradosTipoCampo.Multarbol Then
                                 odt = New DataTable
-                                odt = Datos.Select("up_CamposEspecificosValoresPosibles_Select", "@IdCampoEspecifico", row("IdCampoEspecifico"))
+                                odt = Comun.Datos.Select("up_CamposEspecificosValoresPosibles_Select", "@IdCampoEspecifico", row("IdCampoEspecifico"))
 
                                 If Not odt Is Nothing AndAlso odt.Rows.Count > 0 Then
                                     MsgBox("No puede eliminar el campo " & CStr(row("Nombre")) & " porque tiene valores asignados.", MsgBoxStyle.Information, "Eliminar")
@@ -295,7 +295,7 @@ Public Class CamposEspecificosModiForm
                             MsgBox("Debe indicar el tipo de campo para poder continuar.", MsgBoxStyle.Information, "Campos específicos")
                         ElseIf CInt(odr("IdTipoCampoEspecifico")) = TiposCerradosTipoCampo.Arbol OrElse CInt(odr("IdTipoCampoEspecifico")) = TiposCerradosTipoCampo.Multarbol Then
                             bMostrarAdjuntos = (CInt(odr("IdTipoCampoEspecifico")) = TiposCerradosTipoCampo.Multarbol)
-                            If Not odr.RowState = DataRowState.Unchanged Or CInt(Datos.IsNullOrNothing(odr("IdCampoEspecifico"), 0)) = 0 Then
+                            If Not odr.RowState = DataRowState.Unchanged Or CInt(Comun.Datos.IsNullOrNothing(odr("IdCampoEspecifico"), 0)) = 0 Then
                                 bCumpleCondiciones = False
                                 If MsgBox("Debe guardar los cambios realizados para poder asignar los valores. ¿Desea guardar los cambios?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Asignar valores") = MsgBoxResult.Yes Then
                                     CerrarFormularioAlGuardar = False
@@ -336,7 +336,7 @@ Public Class CamposEspecificosModiForm
     Private Sub uxgrdCampos_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles uxgrdCampos.DataBindingComplete
         Try
             For Each ofila As DataGridViewRow In uxgrdCampos.Rows
-                If CInt(Datos.IsNullOrNothing(ofila.Cells(uxColumnTipoCampoEspecifico.Index).Value, 0)) = TiposCerradosTipoCampo.Arbol OrElse CInt(Datos.IsNullOrNothing(ofila.Cells(uxColumnTipoCampoEspecifico.Index).Value, 0)) = TiposCerradosTipoCampo.Multarbol Then
+                If CInt(Comun.Datos.IsNullOrNothing(ofila.Cells(uxColumnTipoCampoEspecifico.Index).Value, 0)) = TiposCerradosTipoCampo.Arbol OrElse CInt(Comun.Datos.IsNullOrNothing(ofila.Cells(uxColumnTipoCampoEspecifico.Index).Value, 0)) = TiposCerradosTipoCampo.Multarbol Then
                     ofila.Cells(uxColumnValores.Index).Value = CType(GLOBAL_ResourceManager.GetObject("LibroOk16"), Bitmap)
                     ofila.Cells(uxColumnValores.Index).ToolTipText = "Asignar valores"
                 Else
@@ -355,7 +355,7 @@ Public Class CamposEspecificosModiForm
                 Select Case e.ColumnIndex
                     Case uxColumnTipoCampoEspecifico.Index
                         ofila = uxgrdCampos.Rows(e.RowIndex)
-                        If CInt(Datos.IsNullOrNothing(ofila.Cells(uxColumnTipoCampoEspecifico.Index).Value, 0)) = TiposCerradosTipoCampo.Arbol OrElse CInt(Datos.IsNullOrNothing(ofila.Cells(uxColumnTipoCampoEspecifico.Index).Value, 0)) = TiposCerradosTipoCampo.Multarbol Then
+                        If CInt(Comun.Datos.IsNullOrNothing(ofila.Cells(uxColumnTipoCampoEspecifico.Index).Value, 0)) = TiposCerradosTipoCampo.Arbol OrElse CInt(Comun.Datos.IsNullOrNothing(ofila.Cells(uxColumnTipoCampoEspecifico.Index).Value, 0)) = TiposCerradosTipoCampo.Multarbol Then
                             ofila.Cells(uxColumnValores.Index).Value = CType(GLOBAL_ResourceManager.GetObject("LibroOk16"), Bitmap)
                             ofila.Cells(uxColumnValores.Index).ToolTipText = "Asignar valores"
                         Else
@@ -378,15 +378,15 @@ Public Class CamposEspecificosModiForm
                 Select Case e.ColumnIndex
                     Case uxColumnTipoCampoEspecifico.Index
                         odt = New DataTable
-                        odt = Datos.Select("up_CamposEspecificosDatos_Select", "@IdCampoEspecifico", dr("IdCampoEspecifico"))
+                        odt = Comun.Datos.Select("up_CamposEspecificosDatos_Select", "@IdCampoEspecifico", dr("IdCampoEspecifico"))
 
                         If Not odt Is Nothing AndAlso odt.Rows.Count > 0 Then
                             e.Cancel = True
                             MsgBox("No puede modificar el tipo de campo porque tiene registros relacionados.", MsgBoxStyle.Information, "Modificar")
                         Else
-                            If CInt(Datos.IsNullOrNothing(dr(uxColumnTipoCampoEspecifico.DataPropertyName), 0)) = TiposCerradosTipoCampo.Arbol OrElse CInt(Datos.IsNullOrNothing(dr(uxColumnTipoCampoEspecifico.DataPropertyName), 0)) = TiposCerradosTipoCampo.Multarbol Then
+                            If CInt(Comun.Datos.IsNullOrNothing(dr(uxColumnTipoCampoEspecifico.DataPropertyName), 0)) = TiposCerradosTipoCampo.Arbol OrElse CInt(Comun.Datos.IsNullOrNothing(dr(uxColumnTipoCampoEspecifico.DataPropertyName), 0)) = TiposCerradosTipoCampo.Multarbol Then
                                 odt = New DataTable
-                                odt = Datos.Select("up_CamposEspecificosValoresPosibles_Select", "@IdCampoEspecifico", dr("IdCampoEspecifico"))
+                                odt = Comun.Datos.Select("up_CamposEspecificosValoresPosibles_Select", "@IdCampoEspecifico", dr("IdCampoEspecifico"))
                                 If odt.Rows.Count > 0 Then
                                     e.Cancel = True
                                     MsgBox("No puede modificar el tipo de campo porque tiene valores asignados.", MsgBoxStyle.Information, "Modificar")
@@ -396,7 +396,7 @@ Public Class CamposEspecificosModiForm
 
                     Case uxColumnEncriptar.Index
                         odt = New DataTable
-                        odt = Datos.Select("up_CamposEspecificosDatos_Select", "@IdCampoEspecifico", dr("IdCampoEspecifico"))
+                        odt = Comun.Datos.Select("up_CamposEspecificosDatos_Select", "@IdCampoEspecifico", dr("IdCampoEspecifico"))
                         If Not odt Is Nothing AndAlso odt.Rows.Count > 0 Then
                             e.Cancel = True
                             MsgBox("No puede modificar el valor de 'Encriptar' porque tiene registros relacionados.", MsgBoxStyle.Information, "Modificar")

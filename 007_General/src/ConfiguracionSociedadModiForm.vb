@@ -46,7 +46,7 @@ Public Class ConfiguracionSociedadModiForm
             ' -1 in either global means the settings were never chosen. If both combos are still
             ' 0, the exit button is disabled and the grid is not loaded.
             If GLOBAL_IdSociedad = -1 Or GLOBAL_IdAlmacen = -1 Then
-                If CInt(Datos.IsNullOrNothing(uxcmbSociedad.Valor, 0)) = 0 AndAlso CInt(Datos.IsNullOrNothing(uxcmbAlmacen.Valor, 0)) = 0 Then
+                If CInt(Comun.Datos.IsNullOrNothing(uxcmbSociedad.Valor, 0)) = 0 AndAlso CInt(Comun.Datos.IsNullOrNothing(uxcmbAlmacen.Valor, 0)) = 0 Then
                     Me.uxbtnSalir.Enabled = False
                     Exit Sub
                 End If
@@ -71,7 +71,7 @@ Public Class ConfiguracionSociedadModiForm
                     myDataTableSociedades = Global_DataTableCentrosTrabajoAsignados.Copy()
                 End If
                 If myDataTableSociedades Is Nothing Then
-                    myDataTableSociedades = Datos.Select("up_Sociedades_Select")
+                    myDataTableSociedades = Comun.Datos.Select("up_Sociedades_Select")
                     ' These columns back the grid's IdCentroTrabajo and CentroTrabajo columns,
                     ' which bind by DataPropertyName.
                     myDataTableSociedades.Columns.Add("IdCentroTrabajo", GetType(Integer))
@@ -90,7 +90,7 @@ Public Class ConfiguracionSociedadModiForm
     Public Overrides Function ValidarDatos() As Boolean
         Try
             Dim retorno As Boolean = True
-            If CInt(Datos.IsNullOrNothing(uxcmbSociedad.Valor, 0)) <= 0 Then
+            If CInt(Comun.Datos.IsNullOrNothing(uxcmbSociedad.Valor, 0)) <= 0 Then
                 uxErrorProvider.SetError(uxcmbSociedad, "Por favor, selecciona una sociedad.")
                 retorno = False
             Else
@@ -115,7 +115,7 @@ Public Class ConfiguracionSociedadModiForm
             myDataSet.Clear()
             myDataSet.Tables.Clear()
             GLOBAL_IdSociedad = CInt(uxcmbSociedad.Valor)
-            GLOBAL_IdAlmacen = CInt(Datos.IsNullOrNothing(uxcmbAlmacen.Valor, 0))
+            GLOBAL_IdAlmacen = CInt(Comun.Datos.IsNullOrNothing(uxcmbAlmacen.Valor, 0))
             ' The session global now refers to the same table the form edits, not a copy.
             Global_DataTableCentrosTrabajoAsignados = myDataTableSociedades
             myDataSet.Tables.Add("IdSociedad")
@@ -135,7 +135,7 @@ Public Class ConfiguracionSociedadModiForm
             myDataSet.Tables("IdAlmacen").Rows.Add(rowIdAlmacen)
             ' When a combo is 0 or unassigned, its table is left out of the file and its global
             ' keeps its previous value.
-            If CInt(Datos.IsNullOrNothing(uxcmbCentroTrabajo.Valor, 0)) > 0 Then
+            If CInt(Comun.Datos.IsNullOrNothing(uxcmbCentroTrabajo.Valor, 0)) > 0 Then
                 GLOBAL_IdCentroTrabajo = CInt(uxcmbCentroTrabajo.Valor)
                 myDataSet.Tables.Add("IdCentroTrabajo")
                 myDataSet.Tables("IdCentroTrabajo").Columns.Add("Valor", GetType(Integer))
@@ -143,7 +143,7 @@ Public Class ConfiguracionSociedadModiForm
                 rowIdCentroTrabajo("Valor") = GLOBAL_IdCentroTrabajo
                 myDataSet.Tables("IdCentroTrabajo").Rows.Add(rowIdCentroTrabajo)
             End If
-            If CInt(Datos.IsNullOrNothing(uxcmbCaja.Valor, 0)) > 0 Then
+            If CInt(Comun.Datos.IsNullOrNothing(uxcmbCaja.Valor, 0)) > 0 Then
                 GLOBAL_IdCaja = CInt(uxcmbCaja.Valor)
                 myDataSet.Tables.Add("IdCaja")
                 myDataSet.Tables("IdCaja").Columns.Add("Valor", GetType(Integer))
@@ -151,7 +151,7 @@ Public Class ConfiguracionSociedadModiForm
                 rowIdCaja("Valor") = GLOBAL_IdCaja
                 myDataSet.Tables("IdCaja").Rows.Add(rowIdCaja)
             End If
-            If CInt(Datos.IsNullOrNothing(uxcmbAlmacenDestino.Valor, 0)) > 0 Then
+            If CInt(Comun.Datos.IsNullOrNothing(uxcmbAlmacenDestino.Valor, 0)) > 0 Then
                 GLOBAL_IdAlmacenDestino = CInt(uxcmbAlmacenDestino.Valor)
                 myDataSet.Tables.Add("IdAlmacenDestino")
                 myDataSet.Tables("IdAlmacenDestino").Columns.Add("Valor", GetType(Integer))
@@ -188,7 +188,7 @@ Public Class ConfiguracionSociedadModiForm
             ' Closing is refused only when both combos are 0, so choosing either the company or
             ' the warehouse allows it to close.
             If GLOBAL_IdSociedad = -1 Or GLOBAL_IdAlmacen = -1 Then
-                If CInt(Datos.IsNullOrNothing(uxcmbSociedad.Valor, 0)) = 0 AndAlso CInt(Datos.IsNullOrNothing(uxcmbAlmacen.Valor, 0)) = 0 Then
+                If CInt(Comun.Datos.IsNullOrNothing(uxcmbSociedad.Valor, 0)) = 0 AndAlso CInt(Comun.Datos.IsNullOrNothing(uxcmbAlmacen.Valor, 0)) = 0 Then
                     MsgBox("Debe seleccionar una sociedad y un almacén por defecto")
                     e.Cancel = True
                 End If
@@ -208,16 +208,16 @@ Public Class ConfiguracionSociedadModiForm
 
             'Cargamos centro trabajo
             If myDataTableCentro Is Nothing Then
-                Dim gp As New Datos.GestorParametros
-                gp.Add("@IdTipoPropietario", Datos.TipoPropietario.Sociedad)
+                Dim gp As New Comun.Datos.GestorParametros
+                gp.Add("@IdTipoPropietario", ComunGeneral.Datos.TipoPropietario.Sociedad)
                 gp.Add("@Tabla", "dbo.Sociedades")
                 gp.Add("@CampoValor", "IdSociedad")
                 gp.Add("@CampoMostrar", "NombreComercial")
-                myDataTableCentro = Datos.Select("up_CentrosTrabajo_Select", gp)
+                myDataTableCentro = Comun.Datos.Select("up_CentrosTrabajo_Select", gp)
             End If
             ' The filtered rows are copied, so the "Sin asignar" row is added to the copy and
             ' never to the kept table.
-            myDataTableCentro.DefaultView.RowFilter = "IdPropietario = " & CInt(Datos.IsNullOrNothing(uxcmbSociedad.Valor, 0))
+            myDataTableCentro.DefaultView.RowFilter = "IdPropietario = " & CInt(Comun.Datos.IsNullOrNothing(uxcmbSociedad.Valor, 0))
             Dim dtCentros As DataTable = myDataTableCentro.DefaultView.ToTable.Copy
             Dim RowSinAsignar As DataRow = dtCentros.NewRow
             ' The column names come from the combo's own bindings, so this row matches the columns
@@ -234,7 +234,7 @@ Public Class ConfiguracionSociedadModiForm
             'Cargamos Caja
             uxcmbCaja.ParametrosSelect.Parametros.Clear()
             ' An unassigned work centre is sent as 0.
-            uxcmbCaja.ParametrosSelect.Parametros.Add("@IdCentroTrabajo", Datos.IsNullOrNothing(uxcmbCentroTrabajo.Valor, 0))
+            uxcmbCaja.ParametrosSelect.Parametros.Add("@IdCentroTrabajo", Comun.Datos.IsNullOrNothing(uxcmbCentroTrabajo.Valor, 0))
             uxcmbCaja.ParametrosSelect.Parametros.Add("@IdSociedad", uxcmbSociedad.Valor)
             uxcmbCaja.CargaDatosAhora()
 
@@ -253,7 +253,7 @@ Public Class ConfiguracionSociedadModiForm
         Try
             'Cargamos Caja
             uxcmbCaja.ParametrosSelect.Parametros.Clear()
-            uxcmbCaja.ParametrosSelect.Parametros.Add("@IdCentroTrabajo", Datos.IsNullOrNothing(uxcmbCentroTrabajo.Valor, 0))
+            uxcmbCaja.ParametrosSelect.Parametros.Add("@IdCentroTrabajo", Comun.Datos.IsNullOrNothing(uxcmbCentroTrabajo.Valor, 0))
             uxcmbCaja.ParametrosSelect.Parametros.Add("@IdSociedad", uxcmbSociedad.Valor)
             uxcmbCaja.CargaDatosAhora()
         Catch ex As Exception
@@ -277,15 +277,15 @@ Public Class ConfiguracionSociedadModiForm
                     uxcmbCentroTrabajoSociedad.Location = New Point(ptoActual.X + uxgrd.Location.X, ptoActual.Y + uxgrd.Location.Y)
                     uxcmbCentroTrabajoSociedad.Size = uxgrd.Rows(e.RowIndex).Cells(e.ColumnIndex).Size
                     If myDataTableCentro Is Nothing Then
-                        Dim gp As New Datos.GestorParametros
-                        gp.Add("@IdTipoPropietario", Datos.TipoPropietario.Sociedad)
+                        Dim gp As New Comun.Datos.GestorParametros
+                        gp.Add("@IdTipoPropietario", ComunGeneral.Datos.TipoPropietario.Sociedad)
                         gp.Add("@Tabla", "dbo.Sociedades")
                         gp.Add("@CampoValor", "IdSociedad")
                         gp.Add("@CampoMostrar", "NombreComercial")
-                        myDataTableCentro = Datos.Select("up_CentrosTrabajo_Select", gp)
+                        myDataTableCentro = Comun.Datos.Select("up_CentrosTrabajo_Select", gp)
                     End If
                     ' Centres are limited to those owned by the company in the clicked row.
-                    myDataTableCentro.DefaultView.RowFilter = "IdPropietario = " & CInt(Datos.IsNullOrNothing(uxgrd.Rows(e.RowIndex).Cells(uxColumnIdSociedad.Index).Value, 0))
+                    myDataTableCentro.DefaultView.RowFilter = "IdPropietario = " & CInt(Comun.Datos.IsNullOrNothing(uxgrd.Rows(e.RowIndex).Cells(uxColumnIdSociedad.Index).Value, 0))
                     Dim dtCentros As DataTable = myDataTableCentro.DefaultView.ToTable.Copy
                     Dim RowSinAsignar As DataRow = dtCentros.NewRow
                     ' These names must match the display and value members passed to CargaCombo
@@ -310,7 +310,7 @@ Public Class ConfiguracionSociedadModiForm
             Dim filaActual As DataRow = ControlUX.CogeRegistroActual(Me.uxgrd)
             ' The row is changed directly. The grid's ReadOnly setting blocks only typing in
             ' cells, so this still updates the bound table.
-            If CInt(Datos.IsNullOrNothing(uxcmbCentroTrabajoSociedad.Valor, 0)) <> 0 Then
+            If CInt(Comun.Datos.IsNullOrNothing(uxcmbCentroTrabajoSociedad.Valor, 0)) <> 0 Then
                 filaActual("IdCentroTrabajo") = uxcmbCentroTrabajoSociedad.Valor
                 filaActual("CentroTrabajo") = uxcmbCentroTrabajoSociedad.ComboBox.Text
             Else

@@ -88,6 +88,7 @@ Namespace Comun
             TipoComparacionCadena
             Todo
             esLaMismaCadenaDe
+            [Nothing]
         End Enum
 
         Public Enum ComprobarSeguridadFormulario
@@ -229,6 +230,8 @@ Namespace Comun
         End Enum
 
         Public Enum TipoAccesoDatosFormulario
+            ' Screens that set none work through their stored procedures.
+            StoredProcedure
             Acceso_a_datos_sin_DataSet
             AccessProgress
             Completo
@@ -254,7 +257,6 @@ Namespace Comun
             SinTransacciones
             SoloEdicion
             SoloUnRegistro
-            StoredProcedure
             TablaÚnica
             TableAdapter
             TipoConSPGeneralesConSQLGalvara

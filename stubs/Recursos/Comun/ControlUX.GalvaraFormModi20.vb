@@ -124,8 +124,8 @@ Namespace Comun
                     For Each control As LabelBase In ControlesEnlazados(Me)
                         If TypeOf control Is LabelCombo Then CType(control, LabelCombo).Cargar()
                     Next
-                    CargarControles()
                     CargaRegistro()
+                    CargarControles()
                     If ModoVer Then
                         For Each control As LabelBase In ControlesEnlazados(Me)
                             control.Enabled = False

@@ -71,6 +71,7 @@ Public Class TextBoxI
         Varchar
         Varios
         tdAlfanumerico
+        [Nothing]
     End Enum
 
     Public Property TipoDatosValidacion As TipoDatos
