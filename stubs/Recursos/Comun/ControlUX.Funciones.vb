@@ -291,6 +291,10 @@ Namespace Comun
         ''' <summary>Fills a combo with a table.</summary>
         Public Sub CargaCombo(ByVal combo As Object, ByVal tabla As DataTable, Optional ByVal miembroMostrar As String = Nothing, Optional ByVal miembroValor As String = Nothing)
             Dim lista As ComboBox = ComboDe(combo)
+            ' Without members given, a framework combo shows and gives its own.
+            Dim propio As ComboBoxI = TryCast(lista, ComboBoxI)
+            If propio IsNot Nothing AndAlso miembroMostrar Is Nothing AndAlso Not String.IsNullOrEmpty(propio.MiembroMostrar) Then miembroMostrar = propio.MiembroMostrar
+            If propio IsNot Nothing AndAlso miembroValor Is Nothing AndAlso Not String.IsNullOrEmpty(propio.MiembroValor) Then miembroValor = propio.MiembroValor
             If miembroMostrar IsNot Nothing Then lista.DisplayMember = miembroMostrar
             If miembroValor IsNot Nothing Then lista.ValueMember = miembroValor
             lista.DataSource = tabla

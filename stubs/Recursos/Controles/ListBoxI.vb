@@ -19,6 +19,14 @@ Public Class ListBoxI
     ''' <summary>Raised before the items are read from ProcSelect, so that the screen can set ParametrosSelect.</summary>
     Public Event DatosNecesitados As EventHandler
 
+    ''' <summary>A list shown without selection takes its items too: Mono would select the first one.</summary>
+    Protected Overrides Sub OnDataSourceChanged(ByVal e As EventArgs)
+        Try
+            MyBase.OnDataSourceChanged(e)
+        Catch ex As ArgumentException When SelectionMode = SelectionMode.None
+        End Try
+    End Sub
+
     Public Sub Cargar()
         Dim tabla As DataTable
         If UsarCustomTable Then
