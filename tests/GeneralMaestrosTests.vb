@@ -119,6 +119,30 @@ Public Class GeneralMaestrosTests
     End Sub
 
     <Test>
+    Public Sub Sectores()
+        Dim modi = AbreDesdeMenu(Of SectoresModiForm)()
+        Texto(modi, "uxtxtCodigo").Valor = "S1"
+        Texto(modi, "uxtxtNombre").Valor = "Metal"
+        Pulsa(modi, Guardar)
+        modi = AbreDesdeMenu(Of SectoresModiForm)()
+        Texto(modi, "uxtxtCodigo").Valor = "S1"
+        Texto(modi, "uxtxtNombre").Valor = "Madera"
+        Pulsa(modi, Guardar)
+        Assert.That(Aviso(modi, "uxtxtCodigo"), [Is].EqualTo("El código introducido ya existe."))
+        Assert.That(Columna("up_Sectores_Select", "Nombre"), [Is].EqualTo({"Metal"}))
+    End Sub
+
+    <Test>
+    Public Sub CnaeAños()
+        Dim modi = AbreDesdeMenu(Of CnaeAñosModiForm)()
+        Pulsa(modi, Guardar)
+        Assert.That(Aviso(modi, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Texto(modi, "uxtxtNombre").Valor = "CNAE 2009"
+        Pulsa(modi, Guardar)
+        Assert.That(Columna("up_CnaeAños_Select", "Nombre"), [Is].EqualTo({"CNAE 2009"}))
+    End Sub
+
+    <Test>
     Public Sub Titulaciones()
         Dim modi = AbreDesdeMenu(Of TitulacionesModiForm)()
         Pulsa(modi, Guardar)
@@ -303,5 +327,59 @@ Public Class GeneralMaestrosTests
         Control(Of LabelCombo)(conversion, "uxcmbUnidadFinal").Valor = 2
         Pulsa(conversion, Guardar)
         Assert.That(Filas(conversiones, "uxgrd").Select(Function(r) CInt(r("IdUnidadMedidaFinal")) & " " & CDec(r("FactorConversion"))), [Is].EqualTo({"2 1000"}))
+    End Sub
+    <Test>
+    Public Sub TiposDefinicionesYTipos()
+        Dim idDefinicion = Inserta("up_TiposDefiniciones_Insert", "@IdTipoDefinicion", "@Nombre", "Sectores de actividad")
+        Inserta("up_Tipos_Insert", "@IdTipo", "@Nombre", "Fijo", "@Bloqueado", 1, "@IdTipoDefinicion", idDefinicion)
+        Inserta("up_Tipos_Insert", "@IdTipo", "@Nombre", "Libre", "@Bloqueado", 0, "@IdTipoDefinicion", idDefinicion)
+        Dim definiciones = AbreDesdeMenu(Of TiposDefinicionesForm)()
+        Assert.That(Responde(Sub() Pulsa(definiciones, "uxToolStripButtonVerTipos")), [Is].EqualTo({"Atención"}))
+        Busca(definiciones)
+        SeleccionaFila(definiciones, "uxgrd", 0)
+        Pulsa(definiciones, "uxToolStripButtonVerTipos")
+        Dim deLaDefinicion = Hijo(Of TiposForm)()
+        Assert.That(deLaDefinicion.Text, [Is].EqualTo("Tipos (Sectores de actividad)"))
+        Assert.That(Control(Of ToolStrip)(deLaDefinicion, "uxToolStripGeneral").Items.ContainsKey("uxToolStripButtonNuevo"), [Is].False)
+
+        Dim lista = AbreDesdeMenu(Of TiposForm)()
+        Busca(lista)
+        SeleccionaFila(lista, "uxgrd", 0)
+        Assert.That(Responde(Sub() Pulsa(lista, "uxToolStripButtonModificar")), [Is].EqualTo({"Atención"}))
+        SeleccionaFila(lista, "uxgrd", 1)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Dim modi = Hijo(Of TiposModiForm)()
+        Texto(modi, "uxtxtNombre").Valor = "Cambiado"
+        Pulsa(modi, Guardar)
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        modi = Hijo(Of TiposModiForm)()
+        Texto(modi, "uxtxtNombre").Valor = "Nuevo"
+        Pulsa(modi, Guardar)
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Fijo", "Cambiado", "Nuevo"}))
+        Control(Of FiltroText)(lista, "uxfltNombre").Valor = "nuevo"
+        Busca(lista)
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Nuevo"}))
+    End Sub
+    ''' <summary>Nothing in the program opens the tree editor: it is made as its caller would, for one definition.</summary>
+    <Test>
+    Public Sub TiposJerarquicos()
+        Dim idDefinicion = Inserta("up_TiposDefiniciones_Insert", "@IdTipoDefinicion", "@Nombre", "Estudios", "@Descripcion", "", "@IdIdentidad", 0, "@EsTipo", 0)
+        Dim idGrado = Inserta("up_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", idDefinicion, "@Nombre", "Grado", "@Descripcion", "", "@IdIdentidad", 0, "@EsTipo", 1, "@IdTipoPadre", -1, "@Bloqueado", 0, "@PermiteSubtipo", 1)
+        Dim arbol As New TiposModiJerarquicoForm With {.IdTipoDefinicion = idDefinicion, .MdiParent = Principal}
+        arbol.Show()
+        Application.DoEvents()
+        Dim tipos = Control(Of TreeView)(arbol, "uxTreeViewTipos")
+        Assert.That(tipos.Nodes(0).Text & "/" & tipos.Nodes(0).Nodes(0).Text, [Is].EqualTo("Estudios/Grado"))
+
+        tipos.SelectedNode = tipos.Nodes(0).Nodes(0)
+        Control(Of TextBox)(arbol, "uxtxtNombre").Text = String.Empty
+        Assert.That(Responde(Sub() Control(Of Button)(arbol, "uxbtnAgregar").PerformClick()), [Is].EqualTo({"Información"}))
+        Assert.That(tipos.Nodes(0).Nodes(0).Nodes, [Is].Empty)
+        Control(Of TextBox)(arbol, "uxtxtNombre").Text = "Máster"
+        Control(Of Button)(arbol, "uxbtnAgregar").PerformClick()
+        Assert.That(tipos.Nodes(0).Nodes(0).Nodes(0).Text, [Is].EqualTo("Máster"))
+        Dim master = Comun.Datos.SelectRegistro("up_Tipos_Select", "@Nombre", "Máster")
+        Assert.That(CInt(master("IdTipoPadre")), [Is].EqualTo(idGrado))
+        Assert.That(tipos.Nodes(0).Nodes(0).Nodes(0).Name, [Is].EqualTo(CStr(master("IdTipo"))))
     End Sub
 End Class
