@@ -5,7 +5,7 @@ Imports Recursos.Comun.Datos
 Imports General.ComunGeneral.Otros
 
 Partial Public Class ArchivosModiForm
-    Inherits Recursos.Comun.ControlUX.IntecoFormModi20
+    Inherits Recursos.Comun.ControlUX.GalvaraFormModi20
 
 #Region "Constructores"
 

@@ -11,10 +11,6 @@ Partial Public Class ContabilidadAsientosModiForm
 
 #Region "Propiedades publicas"
 
-    Public Property IdSociedad As Integer
-    Public Property IdEjercicio As Integer
-
-    Public Property Descripcion As String
 
 #End Region
 

@@ -1,5 +1,5 @@
 Partial Class ContabilidadAsientosModiForm
-    Inherits Recursos.Comun.ControlUX.IntecoFormModi20
+    Inherits Recursos.Comun.ControlUX.GalvaraFormModi20
 
     'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
     'Se puede modificar usando el Diseñador de Windows Forms.  

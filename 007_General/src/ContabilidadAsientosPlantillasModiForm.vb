@@ -252,7 +252,7 @@ Public Class ContabilidadAsientosPlantillasModiForm
     Public Overrides Sub GuardarDatosInterno()
         Try
             If bLineaModificada Then
-                If MsgBox("Ha modificado la línea y no ha guardado los datos. ¿Desea continuar y perder dichos cambios?", vbQuestion + vbYesNo, "Confirmación") = MsgBoxResult.Yes Then
+                If MsgBox("Ha modificado la línea y no ha guardado los datos. ¿Desea continuar y perder dichos cambios?", vbQuestion Or vbYesNo, "Confirmación") = MsgBoxResult.Yes Then
                     bGuardando = True
                     MyBase.GuardarDatosInterno()
                     bGuardando = False
@@ -424,7 +424,7 @@ Public Class ContabilidadAsientosPlantillasModiForm
                 Exit Sub
             End If
 
-            If MsgBox("¿Confirma la eliminación de la línea seleccionada?", vbCritical + vbYesNo + vbQuestion, "Confirmación") = vbYes Then
+            If MsgBox("¿Confirma la eliminación de la línea seleccionada?", vbCritical Or vbYesNo Or vbQuestion, "Confirmación") = vbYes Then
                 EliminarRegistro(uxgrd)
                 Me.RestablecerDatosLinea()
                 ActualizarNumeroOrden()

@@ -379,6 +379,11 @@ Namespace Comun
             If mostrar Then formulario.Show()
         End Sub
 
+        ''' <summary>Takes a form out of the control it was shown in.</summary>
+        Public Sub DesacoplarFormularioDeControl(ByVal contenedor As Control, ByVal formulario As Form)
+            contenedor.Controls.Remove(formulario)
+        End Sub
+
         ''' <summary>Places the grid below the filters when they show, or in their place when not.</summary>
         Public Sub VisibilidadFiltros(ByVal filtros As Control, ByVal grid As Control, ByVal boton As Object)
             Dim fondo As Integer = grid.Bottom

@@ -323,7 +323,7 @@ Namespace Comun
                 Return CInt(fila(NombreIdRegistro))
             End Function
 
-            Private Sub AbreFormulario(ByVal tipoAccion As TipoAccionEstandarFormulario)
+            Private Sub AbreFormulario(ByVal tipoAccion As TipoAccionEstandarFormulario, Optional ByVal duplicar As Boolean = False)
                 Try
                     Dim id As Integer = If(tipoAccion = TipoAccionEstandarFormulario.Nuevo, 0, IdActual())
                     If tipoAccion <> TipoAccionEstandarFormulario.Nuevo AndAlso id = 0 Then Return
@@ -332,6 +332,7 @@ Namespace Comun
                     myModiForm.Id = id
                     myModiForm.TipoApertura = If(id = 0, TipoAperturaFormularioModificacion.Alta, TipoAperturaFormularioModificacion.Modificacion)
                     myModiForm.ModoVer = tipoAccion = TipoAccionEstandarFormulario.Ver
+                    myModiForm.ModoDuplicar = duplicar
                     If tipoAccion = TipoAccionEstandarFormulario.Nuevo Then
                         AddHandler myModiForm.FinGuardado, AddressOf ModiForm_FinGuardado_Nuevo
                     Else
@@ -362,6 +363,11 @@ Namespace Comun
 
             Public Overridable Sub Modificar(ByVal sender As Object, ByVal e As EventArgs)
                 AbreFormulario(TipoAccionEstandarFormulario.Modificacion)
+            End Sub
+
+            ''' <summary>Opens the current record in its edit screen to be saved as a new one.</summary>
+            Public Overridable Sub Duplicar(ByVal sender As Object, ByVal e As EventArgs)
+                AbreFormulario(TipoAccionEstandarFormulario.Modificacion, True)
             End Sub
 
             ''' <summary>Deletes the current record once ComprobacionEliminar and the user agree.</summary>
