@@ -1,0 +1,74 @@
+Imports NUnit.Framework
+Imports Recursos
+Imports General
+
+' G72-G88: General's accounting and treasury, from the main window's menu, on the stand-in database.
+<TestFixture>
+Public Class GeneralContabilidadTests
+    Inherits Pantallas
+
+    Private myCultura As Globalization.CultureInfo
+
+    ''' <summary>The screens write dates as day/month/year text: they run in Spanish, as the program's users do.</summary>
+    <SetUp>
+    Public Sub EnEspañol()
+        myCultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.GetCultureInfo("es-ES")
+    End Sub
+
+    <TearDown>
+    Public Sub CulturaAnterior()
+        Threading.Thread.CurrentThread.CurrentCulture = myCultura
+    End Sub
+
+    Private Shared Function Aviso(ByVal formulario As Form, ByVal nombre As String) As String
+        Dim errores = CType(formulario.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(formulario), ErrorProvider)
+        Return errores.GetError(Control(Of Control)(formulario, nombre))
+    End Function
+
+    Private Shared Function Registros(ByVal procedimiento As String, ByVal ParamArray filtro() As Object) As List(Of DataRow)
+        Return Comun.Datos.Select(procedimiento, filtro).Rows.Cast(Of DataRow)().ToList()
+    End Function
+
+    <Test>
+    Public Sub Ejercicios()
+        Dim sociedad = Inserta("up_Sociedades_Insert", "@IdSociedad", "@NombreComercial", "Galvara")
+        Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
+        Dim lista = AbreDesdeMenu(Of ContabilidadEjerciciosForm)()
+        For Each nombre In {"Ejercicio", "Repetido"}
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim modi = Hijo(Of ContabilidadEjerciciosModiForm)()
+            Control(Of LabelComboSociedad)(modi, "uxcmbSociedad").Valor = sociedad
+            Control(Of LabelText)(modi, "uxtxtNombre").Valor = nombre
+            Control(Of LabelCombo)(modi, "uxcmbPlanGeneral").Valor = 1
+            Control(Of LabelCombo)(modi, "uxcmbGenerarAsientosAutomaticamente").Valor = 0
+            Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+            If nombre = "Repetido" Then Assert.That(Aviso(modi, "uxnudAño"), [Is].EqualTo("Ya existe un ejercicio para la sociedad y el año seleccionado."))
+        Next
+        Dim ejercicio = Registros("up_cb_Ejercicios_Select").Single()
+        Assert.That(ejercicio("Nombre"), [Is].EqualTo("Ejercicio"))
+
+        ' The close and its undoing: the year's state comes as text from the database's own select.
+        Comun.Datos.Execute("up_cb_Ejercicios_Update", "@IdEjercicio", ejercicio("IdEjercicio"), "@CerradoTexto", "No")
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonCierre")
+        Dim cierre = Hijo(Of ContabilidadEjerciciosCierreForm)()
+        Control(Of LabelText)(cierre, "uxtxtNombreApertura").Valor = "Siguiente"
+        Control(Of Button)(cierre, "uxbtnCrear").PerformClick()
+        Assert.That(Registros("up_cb_Ejercicios_Select", "@Nombre", "Siguiente").Single()("Año"), [Is].EqualTo(CStr(Now.Year + 1)))
+        ' The closing entries are the database's own (up_cb_Ejercicios_CierreContable): without them there is nothing to save.
+        Assert.That(Control(Of Button)(cierre, "uxbtnGuardar").Enabled, [Is].False)
+        cierre.Close()
+
+        Comun.Datos.Execute("up_cb_Ejercicios_Update", "@IdEjercicio", ejercicio("IdEjercicio"), "@CerradoTexto", "Sí")
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonDeshacerCierre")
+        Dim deshacer = Hijo(Of ContabilidadEjerciciosCierreDeshacerForm)()
+        Assert.That(Control(Of LabelText)(deshacer, "uxtxtNombreApertura").Valor, [Is].EqualTo("Siguiente"))
+        Assert.That(Acepta(Sub() Control(Of Button)(deshacer, "uxbtnGuardar").PerformClick()), [Is].EqualTo(1))
+        Assert.That(deshacer.IsDisposed, [Is].True)
+        
+    End Sub
+End Class
