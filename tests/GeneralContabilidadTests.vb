@@ -71,4 +71,43 @@ Public Class GeneralContabilidadTests
         Assert.That(deshacer.IsDisposed, [Is].True)
         
     End Sub
+
+    ''' <summary>A company and its fiscal year of the given year, with eight-digit accounts; gives back the year's id.</summary>
+    Private Shared Function Ejercicio(ByVal año As Integer, Optional ByVal sociedad As Integer = 1) As Integer
+        If Registros("up_Sociedades_Select", "@IdSociedad", sociedad).Count = 0 Then Inserta("up_Sociedades_Insert", "@IdSociedad", "@NombreComercial", "Sociedad " & sociedad)
+        Return Inserta("up_cb_Ejercicios_Insert", "@IdEjercicio", "@IdSociedad", sociedad, "@Nombre", "Ejercicio " & año, "@Año", año, "@Cerrado", 0,
+                       "@NumeroDigitosPlanContable", 8, "@IdPlanGeneral", 1, "@FechaInicio", New Date(año, 1, 1), "@FechaFin", New Date(año, 12, 31))
+    End Function
+
+    <Test>
+    Public Sub CuentasContablesYSuCopia()
+        Dim origen = Ejercicio(2025)
+        Dim destino = Ejercicio(2026)
+        Dim lista = AbreDesdeMenu(Of ContabilidadCuentasContablesForm)()
+        Control(Of FiltroComboSociedad)(lista, "uxfltSociedad").Valor = 1
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ContabilidadCuentasContablesModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbEjercicio").Valor = origen
+        Control(Of LabelText)(modi, "uxtxtCodigoCuenta").Valor = "4300001"
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Clientes"
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(modi, "uxtxtCodigoCuenta"), [Is].EqualTo("El código debe tener 8 dígitos."))
+        Control(Of LabelText)(modi, "uxtxtCodigoCuenta").Valor = "43000001"
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("CodigoCuenta")), [Is].EqualTo({"43000001"}))
+
+        Control(Of FiltroCombo)(lista, "uxfltEjercicio").Checked = True
+        Control(Of FiltroCombo)(lista, "uxfltEjercicio").Valor = origen
+        Pulsa(lista, "uxToolStripButtonCopiarCuentasContables")
+        Dim copia = Hijo(Of ContabilidadCuentasContablesCopiarForm)()
+        Control(Of LabelComboSociedad)(copia, "uxcmbSociedadDestino").Valor = 1
+        Control(Of LabelCombo)(copia, "uxcmbEjercicioDestino").Valor = origen
+        Control(Of Button)(copia, "uxbtnCopiar").PerformClick()
+        Assert.That(Aviso(copia, "uxcmbEjercicioDestino"), [Is].EqualTo("El ejercicio de origen debe ser diferente al ejercicio de destino."))
+        Control(Of LabelCombo)(copia, "uxcmbEjercicioDestino").Valor = destino
+        ' The copy itself is the database's own (up_cb_Ejercicios_CopiarCuentasContables).
+        Assert.That(Acepta(Sub() Control(Of Button)(copia, "uxbtnCopiar").PerformClick()), [Is].EqualTo(1))
+        Assert.That(copia.IsDisposed, [Is].True)
+    End Sub
 End Class

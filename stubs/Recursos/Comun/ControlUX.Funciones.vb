@@ -36,6 +36,8 @@ Namespace Comun
         ''' <summary>The data row of the item selected in a combo filled from a table.</summary>
         Public Function CogeRegistroActual(ByVal combo As ComboBox) As DataRow
             Dim vista As DataRowView = TryCast(combo.SelectedItem, DataRowView)
+            ' The blank first row of a combo is no choice.
+            If vista IsNot Nothing AndAlso vista.Row.Table.Columns.Contains(combo.ValueMember) AndAlso IsDBNull(vista.Row(combo.ValueMember)) Then Return Nothing
             Return If(vista Is Nothing, Nothing, vista.Row)
         End Function
 
