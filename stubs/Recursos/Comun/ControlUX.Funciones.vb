@@ -36,6 +36,8 @@ Namespace Comun
         ''' <summary>The data row of the item selected in a combo filled from a table.</summary>
         Public Function CogeRegistroActual(ByVal combo As ComboBox) As DataRow
             Dim vista As DataRowView = TryCast(combo.SelectedItem, DataRowView)
+            ' The blank first row of a combo is no choice.
+            If vista IsNot Nothing AndAlso vista.Row.Table.Columns.Contains(combo.ValueMember) AndAlso IsDBNull(vista.Row(combo.ValueMember)) Then Return Nothing
             Return If(vista Is Nothing, Nothing, vista.Row)
         End Function
 
@@ -381,6 +383,11 @@ Namespace Comun
             formulario.Dock = DockStyle.Fill
             contenedor.Controls.Add(formulario)
             If mostrar Then formulario.Show()
+        End Sub
+
+        ''' <summary>Takes a form out of the control it was shown in.</summary>
+        Public Sub DesacoplarFormularioDeControl(ByVal contenedor As Control, ByVal formulario As Form)
+            contenedor.Controls.Remove(formulario)
         End Sub
 
         ''' <summary>Places the grid below the filters when they show, or in their place when not.</summary>
