@@ -88,6 +88,18 @@ Public Class PrincipalForm
         Opcion(Of General.CuentasTesoreriaForm)(general, "Cuentas de tesorería")
         Opcion(Of General.CuentasTesoreriaSaldosForm)(general, "Saldos de tesorería")
         ' Elearning, administración
+        Opcion(Of General.PlataformasElearningInstanciasForm)(general, "Instancias de plataformas e-learning")
+        Opcion(Of General.PlataformasElearningInstanciasUsuariosForm)(general, "Usuarios de instancias de plataformas e-learning")
+        Opcion(Of General.PlataformasElearningInstanciasUsuariosModiForm)(general, "Usuario de instancia de plataforma e-learning")
+        Opcion(Of General.BloqueosRegistrosForm)(general, "Bloqueo de documentos")
+        Opcion(Of General.ConsultasSQLModiForm)(general, "Consultas SQL")
+        Opcion(Of General.ConsultasSQLVisorForm)(general, "Visor de consultas SQL")
+        Opcion(Of General.ControlCopiasSeguridadForm)(general, "Control de copias de seguridad")
+        Opcion(Of General.HistoricosForm)(general, "Históricos")
+        Opcion(Of General.HistoricosModificacionesTablasForm)(general, "Tablas con histórico de modificaciones")
+        Opcion(Of General.RegistroDeCambiosForm)(general, "Registro de cambios")
+        Opcion(Of General.ManualesAplicacionForm)(general, "Manuales de la aplicación")
+        Opcion(Of General.ConveniosForm)(general, "Convenios")
     End Sub
 
     Private Sub MenuMateriales()

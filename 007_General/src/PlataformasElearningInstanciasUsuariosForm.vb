@@ -83,6 +83,8 @@ Public Class PlataformasElearningInstanciasUsuariosForm
         Dim drTiposAnexo As DataRow
 
         drTiposAnexo = Recursos.Comun.ControlUX.CogeRegistroActual(Me.uxcmbTipo.ComboBox)
+        ' The combo's blank row is no owner type: the list keeps its procedure.
+        If drTiposAnexo Is Nothing Then Exit Sub
 
         ' Picking an owner type swaps the list query for the procedure named in that type's row,
         ' so the grid's source follows the selection.
