@@ -10,9 +10,9 @@ Public Class ControlCopiasSeguridadForm
 
     Public Overrides Sub PreInicializacion()
 
-        'Clave y vector de inicialización del cifrado: valores a configurar
-        Dim key As Byte() = New Byte(23) {}
-        Dim iv As Byte() = New Byte(7) {}
+        'Clave y vector de inicialización del cifrado: los de ControlCopiasSeguridadModiForm, que cifra los datos de conexión
+        Dim key As Byte() = {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 16, 17, 18, 19, 20, 21, 22, 23, 24}
+        Dim iv As Byte() = {1, 2, 3, 4, 5, 6, 7, 8}
         Try
             myDES = New Recursos.Comun.Datos.TripleDESGenerator(key, iv)
         Catch ex As Exception

@@ -242,8 +242,8 @@ Public Class PlataformasElearningInstanciasAccionesModiForm
     Private Sub uxcmbAsistido_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxcmbAsistido.SelectedValueChanged
 
         ' Both panels share one position, and exactly one is shown for "1" or "0".
-        uxpnlAsistido.Visible = uxcmbAsistido.Valor.ToString.Equals("1")
-        uxpnlManual.Visible = uxcmbAsistido.Valor.ToString.Equals("0")
+        uxpnlAsistido.Visible = Convert.ToString(uxcmbAsistido.Valor).Equals("1")
+        uxpnlManual.Visible = Convert.ToString(uxcmbAsistido.Valor).Equals("0")
 
     End Sub
 

@@ -192,8 +192,8 @@ Public Class PlataformasElearningInstanciasCursosModiForm
     End Sub
 
     Private Sub uxcmbAsistido_SelectedValueChanged(sender As Object, e As System.EventArgs) Handles uxcmbAsistido.SelectedValueChanged
-        uxpnlAsistido.Visible = uxcmbAsistido.Valor.ToString.Equals("1")
-        uxpnlManual.Visible = uxcmbAsistido.Valor.ToString.Equals("0")
+        uxpnlAsistido.Visible = Convert.ToString(uxcmbAsistido.Valor).Equals("1")
+        uxpnlManual.Visible = Convert.ToString(uxcmbAsistido.Valor).Equals("0")
     End Sub
 
 End Class

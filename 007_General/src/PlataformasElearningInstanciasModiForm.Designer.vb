@@ -534,7 +534,7 @@ Partial Class PlataformasElearningInstanciasModiForm
         Me.uxfndPlataformaElearning.NombreCampoMostrar = "NombrePlataformaElearning"
         Me.uxfndPlataformaElearning.NombreParametro = "IdPlataformaElearning"
         Me.uxfndPlataformaElearning.NombreParametroFiltrado = Nothing
-        Me.uxfndPlataformaElearning.ProcSelect = "up_pe_PlataformasElearning_Select]"
+        Me.uxfndPlataformaElearning.ProcSelect = "up_pe_PlataformasElearning_Select"
         Me.uxfndPlataformaElearning.Size = New System.Drawing.Size(588, 24)
         Me.uxfndPlataformaElearning.TabIndex = 0
         Me.uxfndPlataformaElearning.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
