@@ -193,4 +193,62 @@ Public Class AvisosTests
         Pulsa(lista, "uxToolStripButtonModificar")
         Assert.That(Control(Of RadioButton)(Hijo(Of AvisosPlantillasDestinatariosModiForm)(), "uxoptEnvioEnPila").Checked, [Is].True)
     End Sub
+
+    ''' <summary>A screen of another part's records: a grid of customers with every row selected.</summary>
+    Private Function Clientes() As DataGridView
+        Dim tabla As New DataTable
+        tabla.Columns.Add("IdCliente", GetType(Integer)) : tabla.Columns.Add("Nombre") : tabla.Columns.Add("Movil")
+        tabla.Rows.Add(1, "Ana", "612345678") : tabla.Rows.Add(2, "Luis", "sin móvil")
+        Dim grid As New DataGridView With {.Dock = DockStyle.Fill, .DataSource = tabla}
+        Dim pantalla As New Form With {.MdiParent = Principal}
+        pantalla.Controls.Add(grid)
+        pantalla.Show()
+        grid.SelectAll()
+        Return grid
+    End Function
+
+    ' A8 a generic event notice for the records of a grid: each record with a valid mobile is sent, with progress.
+    <Test>
+    Public Sub AvisoGenericoPorEvento()
+        Dim sms As Integer = DatosAvisos.TiposAvisoPorEvento.EnvioSmsCartera
+        Comun.Datos.Execute("up_av_Avisos_Insert", "@IdAviso", 1, "@IdTipoAvisoPorEvento", sms, "@IdTipoEnvio", 6, "@TipoEnvio", "SMS")
+        Dim envio As New EnvioAvisosPorEvento With {.CadenaIdsTipoAvisoPorEvento = CStr(sms)}
+        Dim formulario As New AvisosEnviarAvisoGenericoPorEventoModiForm With {.EnvioAvisosPorEvento = envio, .DataGridView = Clientes(), .CampoDestinatarios = "Movil", .CampoIdPropietario = "IdCliente", .MdiParent = Principal}
+        formulario.Show()
+        Texto(formulario, "uxtxtTextoSinFormato").Valor = "Hola <#Nombre#>, su recibo está pendiente."
+        Assert.That(formulario.Enviar(), [Is].True)
+        Dim progreso = Hijo(Of AvisosProgresoEnvioForm)()
+        Dim limite = Now.AddSeconds(20)
+        While progreso.DataTableDestinatarios.Rows(0)("EstadoEnvioAvisoPorEvento").ToString() <> "Enviado" AndAlso Now < limite
+            Application.DoEvents()
+        End While
+        Assert.That(progreso.DataTableDestinatarios.Rows.Cast(Of DataRow)().Select(Function(r) r("EstadoEnvioAvisoPorEvento").ToString()), [Is].EqualTo({"Enviado", ""}))
+        Assert.That(envio.ParametrosProcedimientoSql("@Texto").Value, [Is].EqualTo("Hola Ana, su recibo está pendiente."))
+    End Sub
+
+    ' A12 a manual run of saved notices reaches the database's sending procedure and ends.
+    <Test>
+    Public Sub EnvioManual()
+        Comun.Datos.Execute("up_av_Avisos_Insert", "@IdAviso", 7, "@Nombre", "Semanal")
+        Dim envio As New EnvioAvisosEjecucionManual With {.CadenaIdsAvisos = "7", .PedirConfirmacion = False, .MostrarMensajeResumen = False}
+        Dim terminado As Boolean
+        AddHandler envio.FinProcesado, Sub() terminado = True
+        envio.Procesar()
+        Assert.That(terminado, [Is].True)
+        Assert.That(envio.CadenaIdsRegistroAvisoGenerados, [Is].Empty)
+    End Sub
+
+    ' A7 notices of a send origin for another screen's records: both lists load and a notice can be left out.
+    <Test>
+    Public Sub EnvioPorOrigen()
+        Comun.Datos.Execute("up_av_Avisos_Insert", "@IdAviso", 1, "@Nombre", "Factura emitida", "@IdTipoEnvio", 4, "@Predeterminado", 1)
+        Dim grid = Clientes()
+        Dim origen As New EnvioAvisosOrigen With {.NombreOrigenEnvio = "Facturas", .DataTableElementosOrigen = CType(grid.DataSource, DataTable), .CampoValorId = "IdCliente"}
+        Dim formulario As New AvisosEnvioOrigenForm With {.EnvioAvisosOrigen = origen, .DataGridViewOrigenes = grid, .MdiParent = Principal}
+        formulario.Show()
+        Assert.That(Control(Of DataGridView)(formulario, "uxgrdElementosOrigen").Rows.Count, [Is].EqualTo(2))
+        Assert.That(origen.DataTableAvisos.Rows.Cast(Of DataRow)().Select(Function(r) r("Enviar")), [Is].EqualTo({"Sí"}))
+        Control(Of Button)(formulario, "uxbtnAvisosTodosNo").PerformClick()
+        Assert.That(origen.DataTableAvisos.Rows(0)("Enviar"), [Is].EqualTo("No"))
+    End Sub
 End Class

@@ -12,7 +12,7 @@ Public Class EnvioAvisosPorEvento
 
     Private _CadenaIdsAvisos As String
     Private _CadenaIdsTipoAvisoPorEvento As String
-    Private _ParametrosProcedimientoSql As Recursos.Comun.Datos.GestorParametros
+    Private _ParametrosProcedimientoSql As New Recursos.Comun.Datos.GestorParametros
     ''' <summary>
     ''' Date and time are separate nullable values, each passed on its own, so either can be given
     ''' without the other.
