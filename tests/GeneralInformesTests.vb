@@ -348,4 +348,20 @@ Public Class GeneralInformesTests
             IO.File.Delete(plantilla)
         End Try
     End Sub
+    ' G63: barcode labels of records, printed through the basic print screen.
+    <Test>
+    Public Sub EtiquetasDeCodigoDeBarras()
+        Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
+        Informe("Etiquetas.rpt", "Etiquetas de cajas", "informe")
+        Dim etiquetas As New ImprimirCodigoBarras With {.IdTipoPropietario = 5, .CadenaIdsPropietarios = "11,12", .CadenaDescripcion = "Caja A#Caja B", .CampoValorId = "CodigoBarrasPropio", .MdiParent = Principal}
+        etiquetas.Show()
+        Control(Of LabelNumeric)(etiquetas, "uxnudCantidad").Valor = 2
+        Control(Of Button)(etiquetas, "uxbtnImprimir").PerformClick()
+
+        Dim basico = Hijo(Of InformesImpresionBasicoForm)()
+        Assert.That(Filas(basico, "uxgrdInformes").Select(Function(r) r("Descripcion")), [Is].EqualTo({"Etiquetas de cajas"}))
+        Dim motor = basico.myInformesImpresion2Form.ImpresionInformes
+        Assert.That(motor.DataTableElementosOrigen.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("CodigoDescripcion")) & "x" & CStr(r("CantidadEtiquetas"))), [Is].EqualTo({"Caja Ax2", "Caja Bx2"}))
+        Assert.That(motor.DataSet.Tables("DataTableEtiquetas").Rows.Count, [Is].EqualTo(4))
+    End Sub
 End Class
