@@ -364,4 +364,23 @@ Public Class GeneralInformesTests
         Assert.That(motor.DataTableElementosOrigen.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("CodigoDescripcion")) & "x" & CStr(r("CantidadEtiquetas"))), [Is].EqualTo({"Caja Ax2", "Caja Bx2"}))
         Assert.That(motor.DataSet.Tables("DataTableEtiquetas").Rows.Count, [Is].EqualTo(4))
     End Sub
+    ' G70: the reports of each record sent by e-mail through Outlook's stand-in, one e-mail an address.
+    <Test>
+    Public Sub EnvioPorEmailDeCadaRegistro()
+        Informe("Ficha.xml", "Ficha del cliente", "<ficha/>")
+        Dim correo = IO.Path.Combine(Recursos.Declaraciones.GLOBAL_Ruta, "Correo")
+        If IO.Directory.Exists(correo) Then IO.Directory.Delete(correo, True)
+        Dim registros As New DataTable
+        registros.Columns.Add("IdEntidad", GetType(Integer))
+        registros.Columns.Add("Email")
+        registros.Rows.Add(12, "ana@example.com")
+        registros.Rows.Add(15, "luis@example.com")
+        Dim impresion = AbreImpresion(registros, "IdEntidad")
+        impresion.ImpresionInformes.CampoValorEmail = "Email"
+        Control(Of CheckBox)(impresion, "uxchkEnviarSinVisualizar").Checked = True
+        Control(Of Button)(impresion, "uxbtnEnviarEmail").PerformClick()
+
+        Dim enviados = IO.Directory.GetFiles(correo).Select(Function(f) String.Join("|", IO.File.ReadAllLines(f).Take(4)))
+        Assert.That(enviados, [Is].EquivalentTo({"Enviado|Para: ana@example.com|Asunto: Ficha del cliente|Adjunto: Ficha - 12.xml", "Enviado|Para: luis@example.com|Asunto: Ficha del cliente|Adjunto: Ficha - 15.xml"}))
+    End Sub
 End Class
