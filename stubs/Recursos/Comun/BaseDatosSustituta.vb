@@ -84,9 +84,13 @@ Namespace Comun
 
         Private Shared Sub Inserta(ByVal tabla As DataTable, ByVal parametros As Datos.GestorParametros)
             Dim salida As SqlParameter = parametros.Values.FirstOrDefault(Function(p) p.Direction <> ParameterDirection.Input)
-            If salida IsNot Nothing AndAlso ClaveDe(tabla) Is Nothing Then tabla.ExtendedProperties("Clave") = NombreColumna(salida)
+            If ClaveDe(tabla) Is Nothing Then
+                ' The key: the output parameter, else (a key given by the caller) the first Id parameter.
+                Dim clave As SqlParameter = If(salida, parametros.Values.FirstOrDefault(Function(p) NombreColumna(p).StartsWith("Id")))
+                If clave IsNot Nothing Then tabla.ExtendedProperties("Clave") = NombreColumna(clave)
+            End If
             Dim fila As DataRow = tabla.NewRow()
-            AsignaValores(fila, parametros, ClaveDe(tabla))
+            AsignaValores(fila, parametros, Nothing)
             If salida IsNot Nothing Then
                 Dim clave As DataColumn = Columna(tabla, NombreColumna(salida))
                 Dim siguiente As Integer = 1 + tabla.Rows.Cast(Of DataRow)().Select(Function(r) If(IsDBNull(r(clave)), 0, Convert.ToInt32(r(clave)))).DefaultIfEmpty(0).Max()
