@@ -64,13 +64,29 @@ Public Class PrincipalForm
         Opcion(Of General.TiposDefinicionesForm)(general, "Definiciones de tipos")
         Opcion(Of General.TiposForm)(general, "Tipos")
         ' Sociedades
+        Opcion(Of General.ConfiguracionSociedadModiForm)(general, "Sociedad, almacén y centro de trabajo del usuario")
+        Opcion(Of General.AulasForm)(general, "Aulas")
         ' Contactos, incidencias, campañas
         ' Documentos
+        Opcion(Of General.ArchivosTiposPropietariosConfiguracionForm)(general, "Configuración de archivos por tipo de propietario")
+        Opcion(Of General.ArchivosConfiguracionExtensionesForm)(general, "Extensiones de archivos")
+        Opcion(Of General.ArchivosMovimientosForm)(general, "Movimientos de archivos")
+        Opcion(Of General.ArchivosHotFoldersModiForm)(general, "Carpetas de importación")
+        Opcion(Of General.ProcesarImagenesModiForm)(general, "Procesar imágenes")
         ' Informes
         Opcion(Of General.InformesForm)(general, "Informes")
         Opcion(Of General.InformesFiltrosForm)(general, "Filtros de los orígenes de impresión")
         Opcion(Of General.InformesFiltrosValoresForm)(general, "Valores de los filtros de los informes")
         ' Contabilidad y tesorería
+        Opcion(Of General.ContabilidadEjerciciosForm)(general, "Ejercicios contables")
+        Opcion(Of General.ContabilidadCuentasContablesForm)(general, "Cuentas contables")
+        Opcion(Of General.ContabilidadAsientosForm)(general, "Libro diario")
+        Opcion(Of General.ContabilidadAsientosConceptosForm)(general, "Conceptos de asientos")
+        Opcion(Of General.ContabilidadBalancesForm)(general, "Balances")
+        Opcion(Of General.ContabilidadAnaliticaEjerciciosForm)(general, "Ejercicios de contabilidad analítica")
+        Opcion(Of General.ContabilidadAnaliticaAsientosForm)(general, "Asientos de contabilidad analítica")
+        Opcion(Of General.CuentasTesoreriaForm)(general, "Cuentas de tesorería")
+        Opcion(Of General.CuentasTesoreriaSaldosForm)(general, "Saldos de tesorería")
         ' Elearning, administración
     End Sub
 
