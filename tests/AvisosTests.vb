@@ -226,7 +226,7 @@ Public Class AvisosTests
         Assert.That(envio.ParametrosProcedimientoSql("@Texto").Value, [Is].EqualTo("Hola Ana, su recibo está pendiente."))
     End Sub
 
-    ' A12 a manual run of saved notices reaches the database's sending procedure and ends.
+    ' A12 a manual run of saved notices, and a resend of a log record, reach the database's sending procedure and end.
     <Test>
     Public Sub EnvioManual()
         Comun.Datos.Execute("up_av_Avisos_Insert", "@IdAviso", 7, "@Nombre", "Semanal")
@@ -236,6 +236,15 @@ Public Class AvisosTests
         envio.Procesar()
         Assert.That(terminado, [Is].True)
         Assert.That(envio.CadenaIdsRegistroAvisoGenerados, [Is].Empty)
+
+        Dim reenvio As New EnvioRegistroAviso With {.PedirConfirmacion = False, .MostrarMensajeResumen = False}
+        Dim reenviado As Boolean
+        AddHandler reenvio.FinProcesado, Sub() reenviado = True
+        reenvio.Procesar()
+        Assert.That(reenviado, [Is].False, "a resend needs the log record")
+        reenvio.IdRegistroAviso = 3
+        reenvio.Procesar()
+        Assert.That(reenviado, [Is].True)
     End Sub
 
     ' A7 notices of a send origin for another screen's records: both lists load and a notice can be left out.
