@@ -25,6 +25,18 @@ Public Class PrincipalForm
 
     ' Each part's screens that nothing else opens.
     Private Sub MenuFacturacion()
+        Dim facturacion As ToolStripMenuItem = Menu("Facturación")
+        Opcion(Of Facturacion.FacturacionForm)(facturacion, "Facturación")
+        Opcion(Of Facturacion.FacturacionNuevoForm)(facturacion, "Facturación (nueva)")
+        Opcion(Of Facturacion.FacturacionNuevoAsesoriasForm)(facturacion, "Facturación a asesorías")
+        Opcion(Of Facturacion.FacturacionNuevoClientesForm)(facturacion, "Facturación a clientes")
+        Opcion(Of Facturacion.FacturacionNuevoEmpresasColaboradorasForm)(facturacion, "Facturación a empresas colaboradoras")
+        Opcion(Of Facturacion.FacturacionTarifasClientesModiForm)(facturacion, "Tarifas de clientes")
+        Opcion(Of Facturacion.FacturacionTarifasNuevoModiForm)(facturacion, "Tipos de tarifas de proveedores")
+        Opcion(Of Facturacion.FacturacionHorasMesFinModiForm)(facturacion, "Horas del mes final")
+        Opcion(Of Facturacion.FacturacionAuditoriaGlobeClientesForm)(facturacion, "Auditoría de Globe")
+        Opcion(Of Facturacion.FacturacionClientesResumenMensualForm)(facturacion, "Resumen mensual de facturación")
+        Opcion(Of Facturacion.PanelDeControlForm)(facturacion, "Cuadro de mando")
     End Sub
 
     Private Sub MenuTeldaVan()

@@ -162,7 +162,7 @@ Partial Public Class FacturacionForm
             myInformesImpresion2FormFacturas.ImpresionInformes.CampoValorId = "IdFacturacionBPyme"
             myInformesImpresion2FormFacturas.ImpresionInformes.CampoIdentificador = "IdFacturacionBPyme"
             myInformesImpresion2FormFacturas.DataGridView = uxgrdFacturacionReal
-            myInformesImpresion2FormFacturas.MdiParent = GLOBAL_FormularioPrincipalInstancia
+            myInformesImpresion2FormFacturas.MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
             ' The window is not modal, so this method returns at once and the export runs from
             ' that window.
             myInformesImpresion2FormFacturas.Show()

@@ -118,7 +118,7 @@ Partial Public Class FacturacionForm : Inherits Recursos.Comun.ControlUX.Galvara
                 myInformesImpresion2FormClientes.ImpresionInformes.CampoIdentificador = "IdEntidad"
                 myInformesImpresion2FormClientes.DataGridView = myDataGridEntidadesGlobe
                 ' Shown as a non-modal MDI child, so the Exit Sub below runs straight away.
-                myInformesImpresion2FormClientes.MdiParent = GLOBAL_FormularioPrincipalInstancia
+                myInformesImpresion2FormClientes.MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
                 myInformesImpresion2FormClientes.Show()
                 Exit Sub
             End If

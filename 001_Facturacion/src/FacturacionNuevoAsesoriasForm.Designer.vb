@@ -61,4 +61,11 @@ Partial Class FacturacionNuevoAsesoriasForm
     Friend WithEvents uxColumnNombreEntidad As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents uxColumnAsesoria As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents uxColumnAlumno As System.Windows.Forms.DataGridViewTextBoxColumn
+
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        DiseñoFacturacion.Construye(Me)
+        ' The amount of an invoice made is edited in its grid.
+        Me.uxgrdFacturacionReal.ReadOnly = False
+    End Sub
 End Class

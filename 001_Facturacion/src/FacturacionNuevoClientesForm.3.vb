@@ -451,6 +451,10 @@ Partial Public Class FacturacionNuevoClientesForm
         End Try
     End Sub
 
+    Private Sub VolverBuscar(ByVal sender As Object, ByVal e As EventArgs)
+        Busqueda()
+    End Sub
+
     Private Sub uxbtnBorrarFecha_Click(sender As Object, e As EventArgs) Handles uxbtnBorrarFecha.Click
         Try
             ' Nothing is read or changed unless the password dialog validates.

@@ -62,4 +62,11 @@ Partial Class FacturacionNuevoClientesForm
     Friend WithEvents uxColumnNivelAgrupado As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents uxColumnIdProveedorBasicPymeCliente As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents uxColumnIdProveedorBasicPymeAsesoria As System.Windows.Forms.DataGridViewTextBoxColumn
+
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        DiseñoFacturacion.Construye(Me)
+        ' The amount of an invoice made is edited in its grid.
+        Me.uxgrdFacturacionReal.ReadOnly = False
+    End Sub
 End Class

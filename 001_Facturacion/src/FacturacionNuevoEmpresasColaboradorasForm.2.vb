@@ -12,7 +12,6 @@ Imports RecursosCF.ComunCF.Datos
 Imports RecursosCF.ComunCF.Cadenas
 Imports General
 Imports System.Xml
-Imports System.Math
 Imports Recursos.Comun.Comun
 Imports Facturacion.FacturacionClientesOBaseDatos
 Imports Recursos.Comun.Cadenas.Extensiones

@@ -457,12 +457,12 @@ Partial Public Class FacturacionNuevoEmpresasColaboradorasForm
             ' level is read through the bound column's DataPropertyName.
             If e.ColumnIndex = Me.uxColumnVerTarifas.Index AndAlso CType(Recursos.Comun.Datos.IsNull(drActual(Me.uxColumnNivelAgrupado.DataPropertyName), 0), Integer) = 0 Then
                 Dim mI As New ContratosFormacionPeriodosFacturacionModiForm
-                AddHandler mI.FinGuardado, AddressOf Me.g
+                AddHandler mI.FinGuardado, AddressOf Me.ActualizaGrid
                 mI.IdContratoFormacion = CInt(drActual.Item(Me.uxColumnIdContratoFormacion.DataPropertyName))
                 mI.MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
                 ' The tariffs form is non-modal and has the main MDI form as its parent. Setting
-                ' mI to Nothing afterwards does not close it, and FinGuardado calls g when it
-                ' saves.
+                ' mI to Nothing afterwards does not close it, and FinGuardado calls ActualizaGrid
+                ' when it saves.
                 mI.Show()
                 mI = Nothing
             End If

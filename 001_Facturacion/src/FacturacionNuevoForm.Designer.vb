@@ -65,4 +65,9 @@ Partial Class FacturacionNuevoForm
     Friend WithEvents uxColumnEsoAlumno As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents uxColumnImporte As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents uxColumnNivelAgrupado As System.Windows.Forms.DataGridViewTextBoxColumn
+
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        DiseñoFacturacion.Construye(Me)
+    End Sub
 End Class

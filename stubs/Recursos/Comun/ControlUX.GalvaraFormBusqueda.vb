@@ -292,6 +292,11 @@ Namespace Comun
                 End Try
             End Sub
 
+            ''' <summary>An edit screen opened from this list has saved (its FinGuardado): its record is read again.</summary>
+            Public Sub ActualizaGrid(ByVal sender As Object, ByVal e As EventArgs)
+                ActualizaGrid(CType(sender, GalvaraFormModi).Id)
+            End Sub
+
             Public Overridable Sub ActualizaContador()
                 If myGrid Is Nothing Then Return
                 Dim etiqueta As ToolStripStatusLabel = Descendientes(Me).OfType(Of StatusStrip)().SelectMany(Function(b) b.Items.OfType(Of ToolStripStatusLabel)()).FirstOrDefault(Function(l) l.Name.EndsWith("Registros"))
