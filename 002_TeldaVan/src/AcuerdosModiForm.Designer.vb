@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class AcuerdosModiForm
-    Inherits Recursos.Comun.ControlUX.GalvaraFormModi20
+    Inherits Recursos.Comun.ControlUX.IntecoFormModi20
 
     'Form reemplaza a Dispose para limpiar la lista de componentes.
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -3,7 +3,7 @@ Imports Recursos.Comun.ControlErrores
 Imports Recursos.Tablas
 
 Public Class AcuerdosModiForm
-    Inherits Recursos.Comun.ControlUX.GalvaraFormModi20
+    Inherits Recursos.Comun.ControlUX.IntecoFormModi20
 
     Public Sub New()
 

@@ -161,6 +161,11 @@ Partial Public Class ClientesTelrivelForm
         End Try
     End Sub
 
+    ''' <summary>The client's contracts show over the list until the user leaves them.</summary>
+    Private Sub uxgrdContratos_LostFocus(ByVal sender As Object, ByVal e As EventArgs)
+        uxgrdContratos.Visible = False
+    End Sub
+
 
 #End Region
 

@@ -38,7 +38,7 @@ Partial Public Class ContratosFormacionForm
             myModiForm = New ContratosFormacionModiForm
             AddHandler myModiForm.FormClosed, AddressOf ModiForm_FormClosed
             myModiForm.Id = dr.Item(NombreIdRegistro)
-            myModiForm.MdiParent = GLOBAL_FormularioPrincipalInstancia
+            myModiForm.MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
             ' ModoVer opens the form read-only. No FinGuardado handler is attached, so nothing
             ' refreshes the grid from this form.
             myModiForm.ModoVer = True
@@ -70,7 +70,7 @@ Partial Public Class ContratosFormacionForm
             AddHandler myModiForm.FinGuardado, AddressOf ModiForm_FinGuardado_Modi
             AddHandler myModiForm.FormClosed, AddressOf ModiForm_FormClosed
             myModiForm.Id = dr.Item(NombreIdRegistro)
-            myModiForm.MdiParent = GLOBAL_FormularioPrincipalInstancia
+            myModiForm.MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
             ColeccionIds.Add(myModiForm.Id)
             myModiForm.Show()
         Catch ex As Exception
@@ -189,7 +189,7 @@ Partial Public Class ContratosFormacionForm
             If MsgBox("¿Seguro que desea prorrogar el contrato seleccionado?", MsgBoxStyle.YesNo, "Atención") = MsgBoxResult.Yes Then
                 Me.Cursor = Cursors.WaitCursor
                 globalParam.Add("@IdContratoFormacion", dr.Item("IdContratoFormacion"), ParameterDirection.InputOutput)
-                globalParam.Add("@IdIdentidad", GLOBAL_IdIdentidad)
+                globalParam.Add("@IdIdentidad", Recursos.Declaraciones.GLOBAL_IdIdentidad)
                 globalParam.Add("@IdTipoOrigenInsert", TipoOrigen.Manual)
 
                 Execute("up_cf_ContratosFormacion_Insert_Prorroga", globalParam)
@@ -243,7 +243,7 @@ Partial Public Class ContratosFormacionForm
             AddHandler myBajaModiForm.FinGuardado, AddressOf ModiForm_FinGuardado_Modi
             AddHandler myBajaModiForm.FormClosed, AddressOf ModiForm_FormClosed
             myBajaModiForm.Id = dr.Item(NombreIdRegistro)
-            myBajaModiForm.MdiParent = GLOBAL_FormularioPrincipalInstancia
+            myBajaModiForm.MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
             ColeccionIds.Add(myBajaModiForm.Id)
             myBajaModiForm.Show()
         Catch ex As Exception
@@ -270,7 +270,7 @@ Partial Public Class ContratosFormacionForm
             AddHandler myDocumentosModiForm.FinGuardado, AddressOf ModiForm_FinGuardado_Modi
             AddHandler myDocumentosModiForm.FormClosed, AddressOf ModiForm_FormClosed
             myDocumentosModiForm.Id = dr.Item(NombreIdRegistro)
-            myDocumentosModiForm.MdiParent = GLOBAL_FormularioPrincipalInstancia
+            myDocumentosModiForm.MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
             ColeccionIds.Add(myDocumentosModiForm.Id)
             myDocumentosModiForm.Show()
         Catch ex As Exception
@@ -297,7 +297,7 @@ Partial Public Class ContratosFormacionForm
             AddHandler myEventosModiForm.FinGuardado, AddressOf ModiForm_FinGuardado_Modi
             AddHandler myEventosModiForm.FormClosed, AddressOf ModiForm_FormClosed
             myEventosModiForm.Id = dr.Item(NombreIdRegistro)
-            myEventosModiForm.MdiParent = GLOBAL_FormularioPrincipalInstancia
+            myEventosModiForm.MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
             ColeccionIds.Add(myEventosModiForm.Id)
             myEventosModiForm.Show()
         Catch ex As Exception
@@ -325,7 +325,7 @@ Partial Public Class ContratosFormacionForm
             AddHandler myComunicacionAlumnosTrimestreModiForm.FinGuardado, AddressOf myComunicacionAlumnosTrimestreModiForm_FinGuardado
             AddHandler myComunicacionAlumnosTrimestreModiForm.FormClosed, AddressOf ModiForm_FormClosed
             myComunicacionAlumnosTrimestreModiForm.CadenaIdsContratosFormacion = CreaListaEnteros(uxgrdContratos, "IdContratoFormacion", ",")
-            myComunicacionAlumnosTrimestreModiForm.MdiParent = GLOBAL_FormularioPrincipalInstancia
+            myComunicacionAlumnosTrimestreModiForm.MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
 
             Dim drLista As List(Of DataRow) = CogeListaRegistrosSeleccionados(uxgrdContratos)
             For Each drModificado As DataRow In drLista
@@ -369,7 +369,7 @@ Partial Public Class ContratosFormacionForm
             ' Acts on all selected rows, joined with commas, although only the current row was
             ' checked above.
             myComunicacionBajaModiForm.CadenaIdsContratosFormacion = CreaListaEnteros(uxgrdContratos, "IdContratoFormacion", ",")
-            myComunicacionBajaModiForm.MdiParent = GLOBAL_FormularioPrincipalInstancia
+            myComunicacionBajaModiForm.MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
 
             Dim drLista As List(Of DataRow) = CogeListaRegistrosSeleccionados(uxgrdContratos)
             For Each drModificado As DataRow In drLista
@@ -409,11 +409,11 @@ Partial Public Class ContratosFormacionForm
                 Else
                     Dim myForm As New ReportExternoPlantillaForm
                     With myForm
-                        .Ruta = GLOBAL_Ruta & "\Listados\rptComunicacionSeguimientoBajaFinContrato.rpt"
+                        .Ruta = Recursos.Declaraciones.GLOBAL_Ruta & "\Listados\rptComunicacionSeguimientoBajaFinContrato.rpt"
                         ' Record selection by the selected ids, for example
                         ' {vw_cf_ContratosFormacion.IdContratoFormacion} IN [3,7,9].
                         .Filtro = "{vw_cf_ContratosFormacion.IdContratoFormacion} IN [" & sListaRegs & "]"
-                        .MdiParent = GLOBAL_FormularioPrincipalInstancia
+                        .MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
                         .Show()
                     End With
                 End If
@@ -444,12 +444,12 @@ Partial Public Class ContratosFormacionForm
                 Else
                     Dim myForm As New ReportExternoPlantillaForm
                     With myForm
-                        .Ruta = GLOBAL_Ruta & "\Listados\rptComunicacionSeguimientoAlumnosEnTrimestre.rpt"
+                        .Ruta = Recursos.Declaraciones.GLOBAL_Ruta & "\Listados\rptComunicacionSeguimientoAlumnosEnTrimestre.rpt"
                         .Filtro = "{vw_cf_ContratosFormacion_Trimestral.IdContratoFormacion} IN [" & sListaRegs & "]" & _
                             " AND {vw_cf_ContratosFormacion_Trimestral.Trimestre} = " & (iTrimestre - 104) & _
                             " AND {vw_cf_ContratosFormacion_Trimestral.Ano} = " & iAño
 
-                        .MdiParent = GLOBAL_FormularioPrincipalInstancia
+                        .MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
                         .Show()
                     End With
                 End If
@@ -480,7 +480,7 @@ Partial Public Class ContratosFormacionForm
                 ' The contract id is taken from NombreIdRegistro. This form's id is not added to
                 ' ColeccionIds and gets no FinGuardado or FormClosed handler.
                 .IdContratoFormacion = dr.Item(NombreIdRegistro)
-                .MdiParent = GLOBAL_FormularioPrincipalInstancia
+                .MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
                 .Show()
             End With
         Catch ex As Exception
@@ -508,7 +508,7 @@ Partial Public Class ContratosFormacionForm
             If MsgBox("Atención. Se van a cargar los exámenes para el contrato seleccionado. ¿Desea continuar?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "Confirmación") = MsgBoxResult.Yes Then
                 globalParam.Add("@IdExamenContratoFormacion", 0)
                 globalParam.Add("@IdContratoFormacion", dr.Item(NombreIdRegistro))
-                globalParam.Add("@IdIdentidad", GLOBAL_IdIdentidad)
+                globalParam.Add("@IdIdentidad", Recursos.Declaraciones.GLOBAL_IdIdentidad)
                 ' The grid is not reloaded after the exams are loaded, and only a confirmed load
                 ' reaches the database.
                 Execute("up_cf_ExamenesContratosFormacion_Insert", globalParam)

@@ -30,7 +30,7 @@ Partial Public Class ContratosFormacionForm
             End If
             With frm
                 .IdMatrizArchivo = uxfltMatrizArchivos.Valor
-                .MdiParent = GLOBAL_FormularioPrincipalInstancia
+                .MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
                 .Show()
             End With
         Catch ex As Exception
@@ -90,7 +90,7 @@ Partial Public Class ContratosFormacionForm
                 .Add("@IdPropietario", drCurrent(NombreIdRegistro))
                 .Add("@DesactivarAviso", 0)
                 .Add("@IdMatrizArchivo", uxfltMatrizArchivos.Valor)
-                .Add("@IdIdentidad", GLOBAL_IdIdentidad)
+                .Add("@IdIdentidad", Recursos.Declaraciones.GLOBAL_IdIdentidad)
             End With
             Execute("up_MatrizArchivosIntegrantes_Insert", gp)
 
@@ -113,7 +113,7 @@ Partial Public Class ContratosFormacionForm
 
             With frm
                 .IdMatrizArchivo = uxfltMatrizArchivos.Valor
-                .MdiParent = GLOBAL_FormularioPrincipalInstancia
+                .MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
                 .Show()
             End With
         Catch ex As Exception
@@ -149,7 +149,7 @@ Partial Public Class ContratosFormacionForm
                 ' the matrix.
                 .CadenaIdsPropietariosIntegrantes = strId
                 .IdMatrizArchivo = uxfltMatrizArchivos.Valor
-                .MdiParent = GLOBAL_FormularioPrincipalInstancia
+                .MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
                 .Show()
             End With
         Catch ex As Exception
@@ -185,16 +185,16 @@ Partial Public Class ContratosFormacionForm
                 Exit Sub
             End If
 
-            ' The Materiales forms are created by name from Materiales.dll in GLOBAL_Ruta, without
+            ' The Materiales forms are created by name from Materiales.dll in Recursos.Declaraciones.GLOBAL_Ruta, without
             ' a compile-time reference. The property names below are plain strings, so renaming
             ' one in that assembly only fails at run time, where the error is logged and no form
             ' opens.
-            InstanciarObjetoSinReferencia(frm, tipo, GLOBAL_Ruta & "\Materiales.dll", "OrdenEnvioMaterialesModiForm")
+            InstanciarObjetoSinReferencia(frm, tipo, Recursos.Declaraciones.GLOBAL_Ruta & "\Materiales.dll", "OrdenEnvioMaterialesModiForm")
             tipo.GetProperty("IdContratoFormacion").SetValue(frm, drCurrent("IdContratoFormacion"), Nothing)
             ' CStr throws on a DBNull denomination, so a contract without one opens no form.
             tipo.GetProperty("CodigoContratoFormacion").SetValue(frm, CStr(drCurrent("DenominacionContratoFormacion")), Nothing)
             ' MdiParent is set before Show so the form opens inside the main window.
-            tipo.GetProperty("MdiParent").SetValue(frm, GLOBAL_FormularioPrincipalInstancia, Nothing)
+            tipo.GetProperty("MdiParent").SetValue(frm, Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia, Nothing)
             CType(frm, Form).Show()
 
         Catch ex As Exception
@@ -215,10 +215,10 @@ Partial Public Class ContratosFormacionForm
                 Exit Sub
             End If
 
-            InstanciarObjetoSinReferencia(frm, tipo, GLOBAL_Ruta & "\Materiales.dll", "OrdenEnvioMaterialesForm")
+            InstanciarObjetoSinReferencia(frm, tipo, Recursos.Declaraciones.GLOBAL_Ruta & "\Materiales.dll", "OrdenEnvioMaterialesForm")
             tipo.GetProperty("IdContratoFormacion").SetValue(frm, drCurrent("IdContratoFormacion"), Nothing)
             tipo.GetProperty("CodigoContratoFormacion").SetValue(frm, CStr(drCurrent("DenominacionContratoFormacion")), Nothing)
-            tipo.GetProperty("MdiParent").SetValue(frm, GLOBAL_FormularioPrincipalInstancia, Nothing)
+            tipo.GetProperty("MdiParent").SetValue(frm, Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia, Nothing)
             CType(frm, Form).Show()
 
         Catch ex As Exception
@@ -239,10 +239,10 @@ Partial Public Class ContratosFormacionForm
                 Exit Sub
             End If
 
-            InstanciarObjetoSinReferencia(frm, tipo, GLOBAL_Ruta & "\Materiales.dll", "EnviosManualesForm")
+            InstanciarObjetoSinReferencia(frm, tipo, Recursos.Declaraciones.GLOBAL_Ruta & "\Materiales.dll", "EnviosManualesForm")
             tipo.GetProperty("IdContratoFormacion").SetValue(frm, drCurrent("IdContratoFormacion"), Nothing)
             tipo.GetProperty("CodigoContratoFormacion").SetValue(frm, CStr(drCurrent("DenominacionContratoFormacion")), Nothing)
-            tipo.GetProperty("MdiParent").SetValue(frm, GLOBAL_FormularioPrincipalInstancia, Nothing)
+            tipo.GetProperty("MdiParent").SetValue(frm, Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia, Nothing)
             CType(frm, Form).Show()
 
         Catch ex As Exception

@@ -69,7 +69,7 @@ Partial Public Class ContratosFormacionForm
                 ' A null contract id becomes 0.
                 interrupcionescontrato.IdContrato = IsNullOrNothing(dr("IdContratoFormacion"), 0)
                 ' The form opens non-modal as an MDI child of the main form.
-                interrupcionescontrato.MdiParent = GLOBAL_FormularioPrincipalInstancia
+                interrupcionescontrato.MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
 
                 interrupcionescontrato.Show()
 
@@ -93,7 +93,7 @@ Partial Public Class ContratosFormacionForm
         Try
 
             Dim Modulo_Contactos As ModuloContactos = New ModuloContactos(Me, 25, 1, 0)
-            dr = Datos.SelectRegistro("up_cf_Personal_Select", "@IdPersonal", GLOBAL_IdUsuario)
+            dr = Datos.SelectRegistro("up_cf_Personal_Select", "@IdPersonal", Recursos.Declaraciones.GLOBAL_IdUsuario)
 
             ' The owner is set only when the staff row exists and its id is not null; otherwise
             ' the module keeps its own value.

@@ -1,5 +1,5 @@
 Imports System.Windows.Forms
-Imports Recursos = Recursos.Comun.Datos
+Imports DatosRecursos = Recursos.Comun.Datos
 Imports Recursos.Comun
 Imports System.Text.RegularExpressions
 
@@ -20,7 +20,7 @@ Partial Public Class ContratosFormacionModiForm
     ''' </summary>
     Private Function Validacion() As Boolean
         Dim bValidacion As Boolean
-        Dim iTipoDocumento As Recursos.RegExp.TipoDocumentoIdentificacion
+        Dim iTipoDocumento As DatosRecursos.RegExp.TipoDocumentoIdentificacion
 
         Try
             'Inicializamos la variable.
@@ -52,7 +52,7 @@ Partial Public Class ContratosFormacionModiForm
                 End If
 
                 ' A null Valor is treated as 0, and 0 means no advisory firm has been chosen.
-                If CInt(Recursos.IsNullOrNothing(uxfndAsesoria.Valor, 0)) = 0 Then
+                If CInt(DatosRecursos.IsNullOrNothing(uxfndAsesoria.Valor, 0)) = 0 Then
                     .SetError(uxfndAsesoria, "Debe escoger una asesoría")
                     bValidacion = False
                 Else
@@ -60,7 +60,7 @@ Partial Public Class ContratosFormacionModiForm
                 End If
 
                 ' A null Valor counts as 0, the same as no occupation chosen.
-                If CInt(Recursos.IsNullOrNothing(uxfndOcupacionProfesional.Valor, 0)) = 0 Then
+                If CInt(DatosRecursos.IsNullOrNothing(uxfndOcupacionProfesional.Valor, 0)) = 0 Then
                     .SetError(uxfndOcupacionProfesional, "Debe escoger una ocupación profesional")
                     bValidacion = False
                 Else
@@ -81,14 +81,14 @@ Partial Public Class ContratosFormacionModiForm
                         ' document is validated with whatever type the variable already holds.
                         Select Case CInt(uxcmbTipoDocumentoIdentificacionEntidadCliente.SelectedValue)
                             Case 12 ' CIF
-                                iTipoDocumento = Recursos.RegExp.TipoDocumentoIdentificacion.Cif
+                                iTipoDocumento = DatosRecursos.RegExp.TipoDocumentoIdentificacion.Cif
                             Case 11 ' NIF
-                                iTipoDocumento = Recursos.RegExp.TipoDocumentoIdentificacion.Nif
+                                iTipoDocumento = DatosRecursos.RegExp.TipoDocumentoIdentificacion.Nif
                             Case 17 ' NIE
-                                iTipoDocumento = Recursos.RegExp.TipoDocumentoIdentificacion.Nie
+                                iTipoDocumento = DatosRecursos.RegExp.TipoDocumentoIdentificacion.Nie
                         End Select
 
-                        If Not Recursos.RegExp.ValidarDocumentoIdentificacion(uxtxtDocumentoIdentificacionEntidadCliente.Text, iTipoDocumento) Then
+                        If Not DatosRecursos.RegExp.ValidarDocumentoIdentificacion(uxtxtDocumentoIdentificacionEntidadCliente.Text, iTipoDocumento) Then
                             ' The message uses the combo's display text, so it names the document
                             ' type the user picked.
                             .SetError(uxtxtDocumentoIdentificacionEntidadCliente, "El " & uxcmbTipoDocumentoIdentificacionEntidadCliente.Text & " no es válido.")
@@ -107,7 +107,7 @@ Partial Public Class ContratosFormacionModiForm
 
                 End If
                 ' Resets the shared document-type variable to Nif once the client check is done.
-                iTipoDocumento = Recursos.RegExp.TipoDocumentoIdentificacion.Nif
+                iTipoDocumento = DatosRecursos.RegExp.TipoDocumentoIdentificacion.Nif
 
                 If uxtxtRazonSocialEntidadCliente.Text = String.Empty Then
                     .SetError(uxtxtRazonSocialEntidadCliente, "Debe introducir la razón social")
@@ -173,7 +173,7 @@ Partial Public Class ContratosFormacionModiForm
                     If uxcmbIdProvinciaEntidadCliente.SelectedValue IsNot Nothing Then
                         ' The province lookup receives the procedure name, its parameter name and
                         ' the column to read as arguments.
-                        If Not Recursos.RegExp.ValidarCodigoPostalPorProvincia(uxtxtCPEntidadCliente.Text, CInt(uxcmbIdProvinciaEntidadCliente.SelectedValue), "up_cf_Provincias_Select", "@IdProvincia", "Codigo") Then
+                        If Not DatosRecursos.RegExp.ValidarCodigoPostalPorProvincia(uxtxtCPEntidadCliente.Text, CInt(uxcmbIdProvinciaEntidadCliente.SelectedValue), "up_cf_Provincias_Select", "@IdProvincia", "Codigo") Then
                             uxErrorProviderSugerencias.SetError(uxtxtCPEntidadCliente, "El código postal no es válido o no concuerda con la provincia")
                             uxErrorProviderSugerencias.Tag = 1
                         Else
@@ -199,8 +199,8 @@ Partial Public Class ContratosFormacionModiForm
                     .SetError(uxtxtDocumentoIdentificacionRepresEntidadCliente, String.Empty)
                     ' An empty representative document is blocking. A document that fails the
                     ' ParteActuante check is only a warning.
-                    iTipoDocumento = Recursos.RegExp.TipoDocumentoIdentificacion.ParteActuante
-                    If Not Recursos.RegExp.ValidarDocumentoIdentificacion(uxtxtDocumentoIdentificacionRepresEntidadCliente.Text, iTipoDocumento) Then
+                    iTipoDocumento = DatosRecursos.RegExp.TipoDocumentoIdentificacion.ParteActuante
+                    If Not DatosRecursos.RegExp.ValidarDocumentoIdentificacion(uxtxtDocumentoIdentificacionRepresEntidadCliente.Text, iTipoDocumento) Then
                         uxErrorProviderSugerencias.SetError(uxtxtDocumentoIdentificacionRepresEntidadCliente, "El documento de identificación no es válido como NIF, NIE o DNI.")
                         uxErrorProviderSugerencias.Tag = 1
                     Else
@@ -313,14 +313,14 @@ Partial Public Class ContratosFormacionModiForm
 
                         Select Case CInt(uxcmbTipoDocumentoIdentificacionAlumno.SelectedValue)
                             Case 12 ' CIF
-                                iTipoDocumento = Recursos.RegExp.TipoDocumentoIdentificacion.Cif
+                                iTipoDocumento = DatosRecursos.RegExp.TipoDocumentoIdentificacion.Cif
                             Case 11 ' NIF
-                                iTipoDocumento = Recursos.RegExp.TipoDocumentoIdentificacion.Nif
+                                iTipoDocumento = DatosRecursos.RegExp.TipoDocumentoIdentificacion.Nif
                             Case 17 ' NIE
-                                iTipoDocumento = Recursos.RegExp.TipoDocumentoIdentificacion.Nie
+                                iTipoDocumento = DatosRecursos.RegExp.TipoDocumentoIdentificacion.Nie
                         End Select
 
-                        If Not Recursos.RegExp.ValidarDocumentoIdentificacion(uxtxtDocumentoIdentificacionAlumno.Text, iTipoDocumento) Then
+                        If Not DatosRecursos.RegExp.ValidarDocumentoIdentificacion(uxtxtDocumentoIdentificacionAlumno.Text, iTipoDocumento) Then
                             .SetError(uxtxtDocumentoIdentificacionAlumno, "El " & uxcmbTipoDocumentoIdentificacionAlumno.Text & " no es válido.")
                             bValidacion = False
                         Else
@@ -335,7 +335,7 @@ Partial Public Class ContratosFormacionModiForm
                         End If
                     End If
                 End If
-                iTipoDocumento = Recursos.RegExp.TipoDocumentoIdentificacion.Nif
+                iTipoDocumento = DatosRecursos.RegExp.TipoDocumentoIdentificacion.Nif
 
                 If uxtxtNombreAlumno.Text.Trim = String.Empty Then
                     .SetError(uxtxtNombreAlumno, "Debe introducir el nombre")
@@ -374,7 +374,7 @@ Partial Public Class ContratosFormacionModiForm
                     .SetError(uxtxtNussAlumno, String.Empty)
                     ' An empty number is blocking. A wrong check digit, validated with the
                     ' TrabajadorAutonomo owner type, is only a warning.
-                    If Not Recursos.RegExp.ValidarNUSSConDC(uxtxtNussAlumno.Text, Recursos.RegExp.PropietarioNUSS.TrabajadorAutonomo) Then
+                    If Not DatosRecursos.RegExp.ValidarNUSSConDC(uxtxtNussAlumno.Text, DatosRecursos.RegExp.PropietarioNUSS.TrabajadorAutonomo) Then
                         uxErrorProviderSugerencias.SetError(uxtxtNussAlumno, "El dígito de control del número de la seguridad social no es correcto")
                         uxErrorProviderSugerencias.Tag = 1
                     Else
@@ -435,7 +435,7 @@ Partial Public Class ContratosFormacionModiForm
                     ' The province match is skipped when no province is chosen, since the missing
                     ' province is already reported as blocking.
                     If uxcmbIdProvinciaAlumno.SelectedValue IsNot Nothing Then
-                        If Not Recursos.RegExp.ValidarCodigoPostalPorProvincia(uxtxtCPAlumno.Text, CInt(uxcmbIdProvinciaAlumno.SelectedValue), "up_cf_Provincias_Select", "@IdProvincia", "Codigo") Then
+                        If Not DatosRecursos.RegExp.ValidarCodigoPostalPorProvincia(uxtxtCPAlumno.Text, CInt(uxcmbIdProvinciaAlumno.SelectedValue), "up_cf_Provincias_Select", "@IdProvincia", "Codigo") Then
                             uxErrorProviderSugerencias.SetError(uxtxtCPAlumno, "El código postal no es válido o no concuerda con la provincia")
                             uxErrorProviderSugerencias.Tag = 1
                         Else
@@ -511,7 +511,7 @@ Partial Public Class ContratosFormacionModiForm
 
                     ' The tutor's document is checked even when the field is empty. Failing the
                     ' check is only a warning.
-                    If Not Recursos.RegExp.ValidarDocumentoIdentificacion(uxtxtDocumentoIdentificacionTutorLegalAlumno.Text, Recursos.RegExp.TipoDocumentoIdentificacion.ParteActuante) Then
+                    If Not DatosRecursos.RegExp.ValidarDocumentoIdentificacion(uxtxtDocumentoIdentificacionTutorLegalAlumno.Text, DatosRecursos.RegExp.TipoDocumentoIdentificacion.ParteActuante) Then
                         uxErrorProviderSugerencias.SetError(uxtxtDocumentoIdentificacionTutorLegalAlumno, "El documento de identificación no es válido como NIF, NIE o DNI")
                         uxErrorProviderSugerencias.Tag = 1
                     Else
@@ -605,7 +605,7 @@ Partial Public Class ContratosFormacionModiForm
                         If uxcmbIdProvinciaCentroFormacion.SelectedValue IsNot Nothing Then
                             ' The centre's postal code is matched to its province only when both
                             ' are filled in. A mismatch is a warning.
-                            If Not Recursos.RegExp.ValidarCodigoPostalPorProvincia(uxtxtCPCentroFormacion.Text, CInt(uxcmbIdProvinciaCentroFormacion.SelectedValue), "up_cf_Provincias_Select", "@IdProvincia", "Codigo") Then
+                            If Not DatosRecursos.RegExp.ValidarCodigoPostalPorProvincia(uxtxtCPCentroFormacion.Text, CInt(uxcmbIdProvinciaCentroFormacion.SelectedValue), "up_cf_Provincias_Select", "@IdProvincia", "Codigo") Then
                                 uxErrorProviderSugerencias.SetError(uxtxtCPCentroFormacion, "El código postal no es válido o no concuerda con la provincia")
                                 uxErrorProviderSugerencias.Tag = 1
                             Else
@@ -632,7 +632,7 @@ Partial Public Class ContratosFormacionModiForm
                 ' AndAlso puts the database query last. It runs only for a record that already has
                 ' an Id and is marked as cancelled. Any period with Facturado_Cliente = 1 blocks
                 ' the cancellation.
-                If Id > 0 AndAlso uxchkAnulado.Checked AndAlso Recursos.Select("up_cf_ContratosFormacionFacturacion_Select", "@IdContratoFormacion", Id, "@Facturado_Cliente", 1).Rows.Count > 0 Then
+                If Id > 0 AndAlso uxchkAnulado.Checked AndAlso DatosRecursos.Select("up_cf_ContratosFormacionFacturacion_Select", "@IdContratoFormacion", Id, "@Facturado_Cliente", 1).Rows.Count > 0 Then
                     .SetError(uxchkAnulado, "No se puede anular al tener períodos facturados.")
                     bValidacion = False
                 Else
@@ -650,7 +650,7 @@ Partial Public Class ContratosFormacionModiForm
                     ' values match. A final centre of 5 passes only when the combo's Valor is also
                     ' 5.
                     If myDataTableCFCambiosContrato.DefaultView.ToTable IsNot Nothing AndAlso myDataTableCFCambiosContrato.DefaultView.ToTable.Rows.Count > 0 AndAlso _
-                        CInt(Recursos.IsNullOrNothing(myDataTableCFCambiosContrato.DefaultView.ToTable.Rows(0)("IdEntidadCentroFormacionFinal"), 0)) <> CInt(Recursos.IsNullOrNothing(uxcmbCentroFormacion.Valor, 0)) Then
+                        CInt(DatosRecursos.IsNullOrNothing(myDataTableCFCambiosContrato.DefaultView.ToTable.Rows(0)("IdEntidadCentroFormacionFinal"), 0)) <> CInt(DatosRecursos.IsNullOrNothing(uxcmbCentroFormacion.Valor, 0)) Then
                         .SetError(uxcmbCentroFormacion, "El centro formación no coincide con el centro de formación final en los cambios del contrato.")
                         bValidacion = False
                     End If

@@ -3,13 +3,6 @@ Imports Recursos.Comun.ControlUX
 Partial Public Class EntidadesForm
    Inherits Recursos.Comun.ControlUX.GalvaraFormBusqueda
 
-   Public Property Tipo As RecursosCF.ComunCF.Datos.TipoEntidad
-   ''' <summary>
-   ''' Read in Load to decide which toolbar buttons and filters stay, so it must be set before the
-   ''' form loads.
-   ''' </summary>
-   Public Property TipoDefinicion As RecursosCF.ComunCF.Datos.TipoDefinicion
-
    Private Sub PlantillaForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
       Try
          myThreadConsulta = New Recursos.Comun.Threads.ThreadConsulta(Me, ProcSelect, myDataTable)

@@ -20,39 +20,6 @@ Imports Facturacion.FacturacionData
 Partial Public Class EntidadesModiForm
     Inherits Recursos.Comun.ControlUX.GalvaraFormModi
 
-#Region "Declaraciones"
-
-    ''' <summary>
-    ''' Consultant of the loaded record, 0 when it has none; passed to the consultant list query.
-    ''' </summary>
-    Private Property IdConsultorModi As Integer
-
-#End Region
-
-#Region "Propiedades"
-
-    Public Property Tipo() As TipoEntidad
-        Get
-            Return _Tipo
-        End Get
-        Set(ByVal value As TipoEntidad)
-            _Tipo = value
-        End Set
-    End Property
-
-
-    Public Property TipoDefinicion() As TipoDefinicion
-        Get
-            Return _TipoDefinicion
-        End Get
-        Set(ByVal Value As TipoDefinicion)
-            _TipoDefinicion = Value
-        End Set
-    End Property
-
-
-#End Region
-
 #Region "Load"
 
     ''' <summary>

@@ -1,5 +1,5 @@
 Partial Class OcupacionesProfesionalesModiForm
-    Inherits Recursos.Comun.ControlUX.IntecoFormModi
+    Inherits Recursos.Comun.ControlUX.GalvaraFormModi
 
     'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
     'Se puede modificar usando el Diseñador de Windows Forms.  
