@@ -28,6 +28,12 @@ Public Class PrincipalForm
     End Sub
 
     Private Sub MenuTeldaVan()
+        Dim teldaVan As ToolStripMenuItem = Menu("TeldaVan")
+        Opcion(Of TeldaVan.AlumnosModiForm)(teldaVan, "Alumnos")
+        Opcion(Of TeldaVan.DatosContactoTelrivelModiForm)(teldaVan, "Datos de contacto de la empresa")
+        Opcion(Of TeldaVan.DelegacionesInemModiForm)(teldaVan, "Delegaciones del INEM")
+        Opcion(Of TeldaVan.DocumentosModiForm)(teldaVan, "Plantillas de documentos")
+        Opcion(Of TeldaVan.PersonalModiForm)(teldaVan, "Personal")
     End Sub
 
     Private Sub MenuGestionWeb()

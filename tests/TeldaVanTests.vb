@@ -1,0 +1,114 @@
+Imports NUnit.Framework
+Imports Recursos
+Imports TeldaVan
+
+' TeldaVan: training contracts, entities, occupations and their masters, from the main window's menu.
+<TestFixture>
+Public Class TeldaVanTests
+    Inherits Pantallas
+
+    Private Shared Function Errores(ByVal formulario As Form) As ErrorProvider
+        Return CType(formulario.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(formulario), ErrorProvider)
+    End Function
+
+    Private Shared Function Texto(ByVal formulario As Form, ByVal nombre As String) As TextBox
+        Return Control(Of TextBox)(formulario, nombre)
+    End Function
+
+    ' T7: a student with its identity document; the same document again is refused.
+    <Test>
+    Public Sub Alumnos()
+        Inserta("up_cf_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", 4, "@Nombre", "DNI")
+        Inserta("up_cf_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", 5, "@Nombre", "Mujer")
+        Inserta("up_cf_Alumnos_Insert", "@IdAlumno", "@Nombre", "Luis", "@IdTipoDocumentoIdentificacion", 1, "@DocumentoIdentificacion", "33333333P")
+        For Each nombre In {"Ana", "Eva"}
+            Dim alumno = AbreDesdeMenu(Of AlumnosModiForm)()
+            Texto(alumno, "uxtxtNombre").Text = nombre
+            Texto(alumno, "uxtxtPrimerApellido").Text = "Pérez"
+            Texto(alumno, "uxtxtDocumentoIdentificacion").Text = "12345678Z"
+            Texto(alumno, "uxtxtNuss").Text = "281234567840"
+            Acepta(Sub() Control(Of Button)(alumno, "uxbtnGuardar").PerformClick())
+            If nombre = "Eva" Then
+                Assert.That(Errores(alumno).GetError(Texto(alumno, "uxtxtDocumentoIdentificacion")), [Is].EqualTo("Ya existe un registro con este mismo DNI"))
+                Assert.That(alumno.IsDisposed, [Is].False)
+            Else
+                Assert.That(alumno.IsDisposed)
+            End If
+        Next
+        Dim fila = Comun.Datos.Select("up_cf_Alumnos_Select", "@Nombre", "Ana").Rows.Cast(Of DataRow)().Single()
+        Assert.That({fila("Nombre"), fila("DocumentoIdentificacion"), fila("IdTipoSexo")}, [Is].EqualTo({"Ana", "12345678Z", 2}))
+    End Sub
+
+    ' T10: an INEM delegation of a province.
+    <Test>
+    Public Sub DelegacionesInem()
+        Dim lugo = Inserta("up_cf_Provincias_Insert", "@IdProvincia", "@Nombre", "Lugo")
+        Inserta("up_cf_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", 9, "@Nombre", "Oficina de empleo")
+        Inserta("up_cf_DelegacionesInem_Insert", "@IdDelegacionInem", "@Nombre", "Oficina de Ourense", "@IdTipoDelegacionInem", 1, "@IdProvincia", lugo + 1,
+                "@Direccion", "Rúa do Paseo 1", "@Poblacion", "Ourense", "@CodigoPostal", "32003", "@Telefono", "988000000", "@Fax", "988000001")
+        Dim delegacion = AbreDesdeMenu(Of DelegacionesInemModiForm)()
+        Acepta(Sub() Control(Of Button)(delegacion, "uxButtonGuardar").PerformClick())
+        Assert.That(Errores(delegacion).GetError(Texto(delegacion, "uxTextBoxNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Texto(delegacion, "uxTextBoxNombre").Text = "Oficina de Lugo"
+        Control(Of ComboBox)(delegacion, "uxComboBoxProvincia").SelectedValue = lugo
+        Acepta(Sub() Control(Of Button)(delegacion, "uxButtonGuardar").PerformClick())
+        Assert.That(delegacion.IsDisposed)
+        Dim fila = Comun.Datos.Select("up_cf_DelegacionesInem_Select", "@IdProvincia", lugo).Rows.Cast(Of DataRow)().Single()
+        Assert.That({fila("Nombre"), fila("IdProvincia"), fila("IdTipoDelegacionInem")}, [Is].EqualTo({"Oficina de Lugo", lugo, 1}))
+    End Sub
+    ' T9: the company's contact data; each of its fields is required.
+    <Test>
+    Public Sub DatosContacto()
+        Dim datos = AbreDesdeMenu(Of DatosContactoTelrivelModiForm)()
+        Acepta(Sub() Control(Of Button)(datos, "uxButtonGuardar").PerformClick())
+        Assert.That(Errores(datos).GetError(Texto(datos, "uxTextBoxContacto")), [Is].EqualTo("Por favor, introduzca la persona decontacto."))
+        For Each campo In {"Contacto", "Telefono", "Fax", "Email", "Direccion"}
+            Texto(datos, "uxTextBox" & campo).Text = campo & " de prueba"
+        Next
+        Acepta(Sub() Control(Of Button)(datos, "uxButtonGuardar").PerformClick())
+        Dim fila = Comun.Datos.Select("up_cf_DatosContacto_Select_Telrivel").Rows.Cast(Of DataRow)().Single()
+        Assert.That({fila("PersonaContacto"), fila("Email"), fila("IdPropietario"), fila("IdTipoPropietario")}, [Is].EqualTo({"Contacto de prueba", "Email de prueba", 8, 18}))
+    End Sub
+
+    ' T11: a document template in a folder, with its types.
+    <Test>
+    Public Sub Documentos()
+        Dim carpeta = Inserta("up_cf_Directorios_Insert", "@IdDirectorio", "@Direccion", "Plantillas")
+        Inserta("up_cf_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", 11, "@Nombre", "Programa formativo")
+        Inserta("up_cf_Documentos_Insert", "@IdDocumento", "@Nombre", "Contrato", "@Descripcion", "", "@NombreArchivo", "contrato", "@ExtensionArchivo", "doc", "@IdDirectorio", carpeta)
+        Dim documento = AbreDesdeMenu(Of DocumentosModiForm)()
+        Acepta(Sub() Control(Of Button)(documento, "uxButtonGuardar").PerformClick())
+        Assert.That(Errores(documento).GetError(Texto(documento, "uxTextBoxNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Texto(documento, "uxTextBoxNombre").Text = "Programa"
+        Texto(documento, "uxTextBoxNombreArchivo").Text = "programa"
+        Texto(documento, "uxTextBoxExtensionArchivo").Text = "pdf"
+        Acepta(Sub() Control(Of Button)(documento, "uxButtonGuardar").PerformClick())
+        Assert.That(documento.IsDisposed)
+        Dim fila = Comun.Datos.Select("up_cf_Documentos_Select", "@Nombre", "Programa").Rows.Cast(Of DataRow)().Single()
+        Assert.That({fila("NombreArchivo"), fila("IdDirectorio"), fila("IdsTipoDocumento")}, [Is].EqualTo({"programa", carpeta, "1"}))
+    End Sub
+
+    ' T13: a question of an exam with its four answers, only one of them right.
+    <Test>
+    Public Sub Preguntas()
+        Dim anterior = Inserta("up_cf_ExamenesPreguntas_Insert", "@IdExamenPregunta", "@Pregunta", "¿Qué es un NUSS?", "@IdExamen", 4)
+        Inserta("up_cf_ExamenesRespuestas_Insert", "@IdExamenRespuesta", "@IdExamenPregunta", anterior, "@Respuesta", "Un número", "@Correcta", 1)
+        ' The exam's screen gives the question its exam.
+        Dim pregunta As New PreguntasModiForm With {.IdExamen = 4, .MdiParent = Principal}
+        pregunta.Show()
+        Texto(pregunta, "uxTextBoxPregunta").Text = "¿Cuánto dura el contrato?"
+        For Each letra In {"A", "B", "C", "D"}
+            Texto(pregunta, "uxTextBoxRespuesta" & letra).Text = "Respuesta " & letra
+        Next
+        Control(Of CheckBox)(pregunta, "uxCheckBoxCorrectaA").Checked = True
+        Control(Of CheckBox)(pregunta, "uxCheckBoxCorrectaC").Checked = True
+        Acepta(Sub() Control(Of Button)(pregunta, "uxButtonGuardar").PerformClick())
+        Assert.That(Errores(pregunta).GetError(Control(Of Label)(pregunta, "uxLabelCorrecta")), [Is].EqualTo("No puede haber más de una respuesta correcta."))
+        Control(Of CheckBox)(pregunta, "uxCheckBoxCorrectaA").Checked = False
+        Acepta(Sub() Control(Of Button)(pregunta, "uxButtonGuardar").PerformClick())
+        Assert.That(pregunta.IsDisposed)
+        Dim nueva = Comun.Datos.SelectRegistro("up_cf_ExamenesPreguntas_Select", "@IdExamen", 4, "@Pregunta", "¿Cuánto dura el contrato?")
+        Dim respuestas = Comun.Datos.Select("up_cf_ExamenesRespuestas_Select", "@IdExamenPregunta", nueva("IdExamenPregunta")).Rows.Cast(Of DataRow)()
+        Assert.That(respuestas.Select(Function(r) r("Respuesta") & "=" & r("Correcta")), [Is].EqualTo({"Respuesta A=0", "Respuesta B=0", "Respuesta C=1", "Respuesta D=0"}))
+    End Sub
+End Class
