@@ -299,6 +299,10 @@ Namespace Comun
             If propio IsNot Nothing AndAlso miembroValor Is Nothing AndAlso Not String.IsNullOrEmpty(propio.MiembroValor) Then miembroValor = propio.MiembroValor
             If miembroMostrar IsNot Nothing Then lista.DisplayMember = miembroMostrar
             If miembroValor IsNot Nothing Then lista.ValueMember = miembroValor
+            ' A procedure's result has the columns its callers name, even with no rows.
+            For Each miembro As String In {miembroMostrar, miembroValor}
+                If tabla IsNot Nothing AndAlso Not String.IsNullOrEmpty(miembro) AndAlso Not tabla.Columns.Contains(miembro) Then tabla.Columns.Add(miembro)
+            Next
             lista.DataSource = tabla
         End Sub
 
