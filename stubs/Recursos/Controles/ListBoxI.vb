@@ -54,6 +54,12 @@ Public Class ListBoxI
         ClearSelected()
     End Sub
 
+    ''' <summary>A list of its own rows fills itself when it is shown.</summary>
+    Protected Overrides Sub OnCreateControl()
+        MyBase.OnCreateControl()
+        If DataSource Is Nothing AndAlso UsarCustomTable Then Cargar()
+    End Sub
+
     ''' <summary>The values of the selected items, separated by commas; setting it selects them.</summary>
     Public Property Valor As String
         Get
