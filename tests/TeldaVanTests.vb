@@ -111,4 +111,35 @@ Public Class TeldaVanTests
         Dim respuestas = Comun.Datos.Select("up_cf_ExamenesRespuestas_Select", "@IdExamenPregunta", nueva("IdExamenPregunta")).Rows.Cast(Of DataRow)()
         Assert.That(respuestas.Select(Function(r) r("Respuesta") & "=" & r("Correcta")), [Is].EqualTo({"Respuesta A=0", "Respuesta B=0", "Respuesta C=1", "Respuesta D=0"}))
     End Sub
+    ' T4: the collective agreements' list, as the contract's finder opens it: add, filter, edit and delete.
+    <Test>
+    Public Sub Convenios()
+        Dim lista As New ConveniosForm With {.MdiParent = Principal}
+        lista.Show()
+        For Each convenio In {"Hostelería", "Comercio"}
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim modi = Hijo(Of ConveniosModiForm)()
+            Control(Of LabelText)(modi, "uxtxtCodigo").Valor = convenio.Substring(0, 3).ToUpper()
+            If convenio = "Comercio" Then
+                Acepta(Sub() Control(Of Button)(modi, "uxbtnGuardar").PerformClick())
+                Assert.That(Errores(modi).GetError(Control(Of LabelText)(modi, "uxtxtNombre")), [Is].EqualTo("Por favor, introduzca una denominación para el convenio."))
+            End If
+            Control(Of LabelText)(modi, "uxtxtNombre").Valor = convenio
+            Acepta(Sub() Control(Of Button)(modi, "uxbtnGuardar").PerformClick())
+        Next
+        Control(Of FiltroText)(lista, "uxfltCodigo").Valor = "com"
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Denominacion")), [Is].EqualTo({"Comercio"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Dim cambio = Hijo(Of ConveniosModiForm)()
+        Control(Of LabelText)(cambio, "uxtxtNombre").Valor = "Comercio textil"
+        Acepta(Sub() Control(Of Button)(cambio, "uxbtnGuardar").PerformClick())
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Denominacion")), [Is].EqualTo({"Comercio textil"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Control(Of FiltroText)(lista, "uxfltCodigo").Valor = String.Empty
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Denominacion")), [Is].EqualTo({"Hostelería"}))
+    End Sub
 End Class
