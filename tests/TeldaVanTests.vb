@@ -142,4 +142,33 @@ Public Class TeldaVanTests
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Denominacion")), [Is].EqualTo({"Hostelería"}))
     End Sub
+    ' T12: a member of staff made from the partner company's staff, with its types.
+    <Test>
+    Public Sub Personal()
+        Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 11, "@IdTipoDefinicion", 4, "@Nombre", "NIF")
+        Inserta("up_cf_Provincias_Insert", "@IdProvincia", "@Nombre", "Lugo")
+        Dim españa = Inserta("up_cf_Paises_Insert", "@IdPais", "@Nombre", "España")
+        Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "PaisPorDefecto", "@Valor", CStr(españa))
+        Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 25, "@IdTipoDefinicion", 8, "@Nombre", "Tutor")
+        Comun.Datos.Execute("up_fx_PersonalActivo_Insert", "@IdPersonal", 70, "@Nombre", "Marta Ríos")
+        ' The partner's record, as its staff procedure gives it, beside a member of staff already saved.
+        Comun.Datos.Execute("up_fx_Personal_Insert", "@IdPersonal", 70, "@NombreCompleto", "Marta", "@FechaNacimiento", #5/4/1990#, "@Documento", "12345678Z", "@Nuss", "",
+            "@Telefono", "982000000", "@Email", "marta@example.com", "@Direccion", "Rúa Nova 2", "@CodigoPostal", "", "@Poblacion", "Lugo", "@Observaciones", "",
+            "@Consultor", 0, "@IdDepartamentopersonal", 3)
+        Comun.Datos.Execute("up_cf_Personal_Insert", "@IdPersonal", 1, "@Nombre", "Luis", "@PrimerApellido", "Gómez", "@SegundoApellido", "", "@FechaNacimiento", #1/1/1980#,
+            "@IdTipoDocumentoIdentificacion", 11, "@DocumentoIdentificacion", "33333333P", "@Nuss", "", "@TelefonoFijo", "", "@TelefonoMovil", "", "@TelefonoTrabajo", "",
+            "@Direccion", "", "@CodigoPostal", "", "@Poblacion", "", "@IdProvincia", 1, "@IdPais", 1, "@Obsoleto", 0, "@Observaciones", "", "@IdPersonalTelrivel", 71)
+        ' The partner's only member of staff is chosen and copied.
+        Dim personal = AbreDesdeMenu(Of PersonalModiForm)()
+        Assert.That(Texto(personal, "uxtxtDocumentoIdentificacion").Text, [Is].EqualTo("12345678Z"))
+        Acepta(Sub() Control(Of Button)(personal, "uxbtnGuardar").PerformClick())
+        Assert.That(Errores(personal).GetError(Texto(personal, "uxtxtPrimerApellido")), [Is].EqualTo("Por favor, introduzca el primer apellido"))
+        Texto(personal, "uxtxtPrimerApellido").Text = "Ríos"
+        Control(Of ListBox)(personal, "uxlstTiposPersonal").SetSelected(0, True)
+        Acepta(Sub() Control(Of Button)(personal, "uxbtnGuardar").PerformClick())
+        Assert.That(personal.IsDisposed)
+        Dim fila = Comun.Datos.SelectRegistro("up_cf_Personal_Select", "@IdPersonalTelrivel", 70)
+        Assert.That({fila("Nombre"), fila("PrimerApellido"), fila("Email")}, [Is].EqualTo({"Marta", "Ríos", "marta@example.com"}))
+        Assert.That(Comun.Datos.SelectRegistro("up_cf_Personal_Tipos_Select", "@IdPersonal", fila("IdPersonal"))("IdsTipoPersonal"), [Is].EqualTo("25"))
+    End Sub
 End Class
