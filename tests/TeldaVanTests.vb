@@ -171,4 +171,40 @@ Public Class TeldaVanTests
         Assert.That({fila("Nombre"), fila("PrimerApellido"), fila("Email")}, [Is].EqualTo({"Marta", "Ríos", "marta@example.com"}))
         Assert.That(Comun.Datos.SelectRegistro("up_cf_Personal_Tipos_Select", "@IdPersonal", fila("IdPersonal"))("IdsTipoPersonal"), [Is].EqualTo("25"))
     End Sub
+    ' T8: an advisory firm's commercial contacts, as the entities' list opens them: add, edit and delete.
+    <Test>
+    Public Sub ContactosComerciales()
+        Dim asesoria = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Asesoría Miño", "@IdTipoEntidad", 208)
+        Dim otra = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Asesoría Sil", "@IdTipoEntidad", 208)
+        Dim comercial = Inserta("up_cf_Personal_Insert", "@IdPersonal", "@NombreCompleto", "Rosa Díaz")
+        Dim visita = Inserta("up_cf_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", 26, "@Nombre", "Visita")
+        Inserta("up_cf_Entidades_ContactosComerciales_Insert", "@IdEntidadContactoComercial", "@IdPersonal", comercial, "@Fecha", #3/2/2026#, "@IdAsesoria", otra,
+                "@IdTipoEntidadContactoComercial", visita, "@Observaciones", "Primera visita", "@Recontacto", 0, "@FechaRecontacto", DBNull.Value, "@ObservacionesRecontacto", "")
+        Dim lista As New ContactoComercialAsesoriaForm With {.LlamadoDesdeEntidades = True, .IdAsesoria = asesoria, .MdiParent = Principal}
+        lista.Show()
+        Assert.That(Filas(lista, "uxgrdContactos"), [Is].Empty)
+
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim contacto = Hijo(Of ContactoComercialAsesoriaModiForm)()
+        Assert.That({Control(Of ComboBox)(contacto, "uxcmbAsesoria").SelectedValue, Control(Of ComboBox)(contacto, "uxcmbAsesoria").Enabled}, [Is].EqualTo({asesoria, False}))
+        Control(Of ComboBox)(contacto, "uxcmbPersona").SelectedIndex = -1
+        Acepta(Sub() Control(Of Button)(contacto, "uxbtnGuardar").PerformClick())
+        Assert.That(Errores(contacto).GetError(Control(Of ComboBox)(contacto, "uxcmbPersona")), [Is].EqualTo("Por favor, introduzca la persona que realiza el contacto."))
+        Control(Of ComboBox)(contacto, "uxcmbPersona").SelectedValue = comercial
+        Texto(contacto, "uxtxtObservaciones").Text = "Llamada"
+        Acepta(Sub() Control(Of Button)(contacto, "uxbtnGuardar").PerformClick())
+        Assert.That(Filas(lista, "uxgrdContactos").Select(Function(r) r("Observaciones")), [Is].EqualTo({"Llamada"}))
+
+        SeleccionaFila(lista, "uxgrdContactos", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Dim cambio = Hijo(Of ContactoComercialAsesoriaModiForm)()
+        Texto(cambio, "uxtxtObservaciones").Text = "Llamada y visita"
+        Acepta(Sub() Control(Of Button)(cambio, "uxbtnGuardar").PerformClick())
+        Assert.That(Filas(lista, "uxgrdContactos").Select(Function(r) r("Observaciones")), [Is].EqualTo({"Llamada y visita"}))
+
+        SeleccionaFila(lista, "uxgrdContactos", 0)
+        Acepta(Sub() Pulsa(lista, "uxToolStripButtonEliminar"))
+        Assert.That(Filas(lista, "uxgrdContactos"), [Is].Empty)
+        Assert.That(Comun.Datos.Select("up_cf_Entidades_ContactosComerciales_Select").Rows.Count, [Is].EqualTo(1))
+    End Sub
 End Class

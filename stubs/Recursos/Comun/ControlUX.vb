@@ -54,7 +54,8 @@ Namespace Comun
 
         ''' <summary>Shows a table in a grid, through the grid's own columns when it has them.</summary>
         Public Sub CargaGrid(ByVal tabla As DataTable, ByVal grid As DataGridView, Optional ByVal formatear As Boolean = True, Optional ByVal metodo As MetodoFormato = MetodoFormato.Automatico)
-            grid.AutoGenerateColumns = grid.Columns.Count = 0
+            ' Columns made from an earlier table are made again from the new one.
+            grid.AutoGenerateColumns = grid.Columns.Count = 0 OrElse (grid.AutoGenerateColumns AndAlso grid.DataSource IsNot Nothing)
             If tabla IsNot Nothing Then
                 For Each columna As DataGridViewColumn In grid.Columns
                     If Not String.IsNullOrEmpty(columna.DataPropertyName) AndAlso Not tabla.Columns.Contains(columna.DataPropertyName) Then tabla.Columns.Add(columna.DataPropertyName)
