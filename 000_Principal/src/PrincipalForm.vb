@@ -103,6 +103,9 @@ Public Class PrincipalForm
     End Sub
 
     Private Sub MenuMateriales()
+        Dim materiales As ToolStripMenuItem = Menu("Materiales")
+        Opcion(Of Materiales.MaterialesModiForm)(materiales, "Materiales didácticos")
+        Opcion(Of Materiales.TiposMaterialesModiForm)(materiales, "Tipos de materiales")
     End Sub
 
     Private Sub MenuTutorizacionAlumnos()
