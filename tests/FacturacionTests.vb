@@ -1,0 +1,208 @@
+Imports NUnit.Framework
+Imports Recursos
+Imports Recursos.Comun
+Imports Facturacion
+
+' F1-F12: invoicing and tariffs, on the stand-in database.
+<TestFixture>
+Public Class FacturacionTests
+    Inherits Pantallas
+
+    ''' <summary>Runs an action answering as the user would: each message box with its first button
+    ''' (its text is given back), each password dialog with the next password given, cancelled when
+    ''' none is left.</summary>
+    Private Shared Function Responde(ByVal accion As Action, ByVal ParamArray contraseñas() As String) As List(Of String)
+        Dim textos As New List(Of String)
+        Dim siguiente As Integer = 0
+        Using reloj As New Timer With {.Interval = 50}
+            AddHandler reloj.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                           If f.GetType().Name = "MessageBoxForm" Then
+                                               textos.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
+                                               f.Controls.OfType(Of Button)().First().PerformClick()
+                                           ElseIf TypeOf f Is RecursosCF.ComprobarContraseñaForm Then
+                                               If siguiente = contraseñas.Length Then Control(Of Button)(f, "uxbtnCancelar").PerformClick() : Continue For
+                                               Control(Of TextBox)(f, "uxtxtContraseña").Text = contraseñas(siguiente)
+                                               siguiente += 1
+                                               Control(Of Button)(f, "uxbtnAceptar").PerformClick()
+                                           End If
+                                       Next
+                                   End Sub
+            reloj.Start()
+            accion()
+            Application.DoEvents()
+        End Using
+        Return textos
+    End Function
+
+    ''' <summary>Lets the screen's background searches end.</summary>
+    Private Shared Sub Espera(ByVal condicion As Func(Of Boolean))
+        Dim limite As Date = Now.AddSeconds(10)
+        Do Until condicion() OrElse Now > limite
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>The definitions and settings invoicing reads: months, the training centre, the export
+    ''' configuration with its password, and a client.</summary>
+    Private Function Prepara() As Integer
+        Dim meses = {"Enero", "Febrero", "Marzo", "Abril", "Mayo", "Junio", "Julio", "Agosto", "Septiembre", "Octubre", "Noviembre", "Diciembre"}
+        For i As Integer = 0 To 11
+            Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 93 + i, "@IdTipoDefinicion", 24, "@Nombre", meses(i))
+        Next
+        Dim centro = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Centro Norte", "@RazonSocial", "Centro Norte S.L.", "@Representante", "Luis Gil")
+        Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "IdEntidadCentroFormacion", "@Valor", centro)
+        Inserta("up_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 1)
+        Inserta("up_cf_ConfiguracionesExportacion_Insert", "@IdConfiguracionExportacion", "@Contraseña", "clave", "@DirectorioArchivos", IO.Path.GetTempPath(),
+                "@DirectorioEjecutableImportacion", IO.Path.GetTempPath(), "@BaseDatosEjecutableImportacion", "GLOBE")
+        ' The report service, which the export reaches, is looked for on this machine.
+        Dim ajustes = GetType(General.InformesForm).Assembly.GetType("General.My.MySettings").GetProperty("Default").GetValue(Nothing)
+        CType(ajustes, Configuration.ApplicationSettingsBase)("General_com_intecoingenieria_intecoinformes_GalvaraInformesSrv") = "http://127.0.0.1:9/ReportsSrv.asmx"
+        Return Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Hostal Sol", "@EntidadExisteEnGlobe", 0)
+    End Function
+
+    ''' <summary>A row of the contracts to invoice, as the database's procedure gives them.</summary>
+    Private Shared Sub Contrato(ByVal cliente As Integer, ByVal periodo As Integer, ByVal nivel As Integer, ByVal id As Integer)
+        Datos.Execute("up_cf_Facturacion_Insert", "@IdEntidad", cliente, "@NombreEntidad", "Hostal Sol", "@NivelAgrupado", nivel, "@IdTipoEntidad", 74,
+                      "@IdTipoPeriodoFormacion", periodo, "@AnoFormacion", 2026, "@Importe", 450, "@IdContratoFormacion", id, "@Contrato", "CF-" & id,
+                      "@NombreAlumno", "Ana", "@NombreApellidosAlumno", "Ana Pérez", "@DiasPeriodo", 20, "@HorasPeriodo", 40, "@Tarifa", 11.25,
+                      "@Mes", "marzo", "@OcupacionProfesional", "Camarera", "@EsoAlumno", 1, "@VersionContrato", 2, "@Fechas", "01/03/2026 - 31/03/2026",
+                      "@NombrePeriodo", "Marzo", "@ExisteRegistroFactura", 0)
+    End Sub
+
+    <Test>
+    Public Sub FacturaUnPeriodoYLoDeshace()
+        Dim cliente = Prepara()
+        Contrato(cliente, 95, 2, 0)
+        Contrato(cliente, 95, 0, 7)
+        Contrato(cliente, 97, 0, 8)
+        ' An invoice of February, already exported to Globe.
+        Inserta("up_cf_FacturacionBPyme_Insert", "@IdFacturacionBPyme", "@IdEntidad", cliente, "@IdTipoEntidad", 74, "@IdTipoPeriodoFormacion", 94,
+                "@AnoFormacion", 2026, "@FechaGeneracionXML", "10/03/2026")
+
+        Dim pantalla = AbreDesdeMenu(Of FacturacionNuevoClientesForm)()
+        pantalla.IdTipoEntidad = 74
+        Control(Of NumericUpDown)(pantalla, "uxNumericUpDownAño").Value = 2026
+        Control(Of ComboBox)(pantalla, "uxcmbPeriodo").SelectedValue = 95
+        Control(Of Button)(pantalla, "uxbtnBuscar").PerformClick()
+        Espera(Function() Filas(pantalla, "uxgrdContratosAFacturar").Count = 2)
+        Assert.That(Filas(pantalla, "uxgrdContratosAFacturar").Select(Function(r) CInt(r("IdContratoFormacion"))), [Is].EqualTo({0, 7}))
+
+        ' Invoicing March: one invoice a contract, dated on the first of the next month; then the Globe export of the invoices made.
+        Assert.That(Responde(Sub() Control(Of Button)(pantalla, "uxbtnFacturar").PerformClick()), [Is].EqualTo({"Se han realizado los cálculos para generar las facturas, a continuación puede realizar la exportación."}))
+        Espera(Function() Principal.MdiChildren.OfType(Of General.InformesImpresion2Form)().Any())
+        Dim factura = Datos.SelectRegistro("up_cf_FacturacionBPyme_Select", "@IdTipoPeriodoFormacion", 95)
+        Assert.That(factura("FechaFactura"), [Is].EqualTo("01/4/2026"))
+        Assert.That(factura("Descripcion"), [Is].EqualTo("Formación correspondiente al mes de marzo de 2026 del contrato CF-7, alumno: Ana"))
+        Dim linea = Datos.SelectRegistro("up_cf_FacturacionBPymeLineas_Select", "@IdFacturacionBPyme", factura("IdFacturacionBPyme"))
+        Assert.That(linea("Horas"), [Is].EqualTo(40))
+        StringAssert.Contains("Centro: Centro Norte S.L.", CStr(linea("Descripcion")))
+        Assert.That(Hijo(Of General.InformesImpresion2Form)().ImpresionInformes.IdOrigenImpresion, [Is].EqualTo(53))
+        Assert.That(Filas(pantalla, "uxgrdFacturacionReal").Count, [Is].EqualTo(1))
+
+        ' Undoing it asks for the export password: a wrong one undoes nothing.
+        Assert.That(Responde(Sub() Control(Of Button)(pantalla, "uxbtnDesfacturar").PerformClick(), "mala"), [Is].Empty)
+        Assert.That(Datos.Select("up_cf_FacturacionBPyme_Select", "@IdTipoPeriodoFormacion", 95).Rows.Count, [Is].EqualTo(1))
+        Assert.That(Responde(Sub() Control(Of Button)(pantalla, "uxbtnDesfacturar").PerformClick(), "clave"), [Is].EqualTo({"Facturas eliminadas."}))
+        Assert.That(Datos.Select("up_cf_FacturacionBPyme_Select", "@IdTipoPeriodoFormacion", 95).Rows.Count, [Is].EqualTo(0))
+        Espera(Function() Filas(pantalla, "uxgrdFacturacionReal").Count = 0)
+    End Sub
+
+    ''' <summary>An entity's tariffs, opened as TeldaVan's entities screen opens them: a renewal tariff of
+    ''' the year is added and listed; a second one of the same type and dates is refused.</summary>
+    Private Sub TarifasDeEntidad(Of TLista As Form, TModi As Form)(ByVal lista As TLista, ByVal porcentaje As Decimal)
+        Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 125, "@IdTipoDefinicion", 27, "@Nombre", "Renovación")
+        lista.MdiParent = Principal
+        lista.Show()
+        For i As Integer = 1 To 2
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim modi = Hijo(Of TModi)()
+            Control(Of LabelCombo)(modi, "uxcmbTipoTarifa").Valor = 125
+            Control(Of LabelNumeric)(modi, "uxnudPorcentaje").Valor = porcentaje
+            Pulsa(modi, "uxToolStripButtonGuardar")
+            If i = 2 Then
+                Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
+                Assert.That(errores.GetError(Control(Of LabelDate)(modi, "uxpckFechaFin")), [Is].EqualTo("Error. Ya existe una tarifa de ese tipo en el período de fechas indicado."))
+            End If
+        Next
+        Assert.That(Filas(lista, "uxgrd").Count, [Is].EqualTo(1))
+    End Sub
+
+    <Test>
+    Public Sub TarifasDeAsesorias()
+        Dim asesoria = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Asesoría Vega")
+        TarifasDeEntidad(Of FacturacionTarifasAsesoriasForm, FacturacionTarifasAsesoriasModiForm)(New FacturacionTarifasAsesoriasForm With {.IdEntidadAsesoria = asesoria}, 8)
+        Dim tarifa = Datos.SelectRegistro("up_cf_FacturacionTarifasAsesorias_Select")
+        Assert.That({tarifa("IdEntidadAsesoria"), tarifa("Porcentaje"), tarifa("esTarifaGeneral")}, [Is].EqualTo({asesoria, 8, 0}))
+    End Sub
+
+    <Test>
+    Public Sub TarifasDeEmpresasColaboradoras()
+        Dim empresa = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Talleres Ría")
+        TarifasDeEntidad(Of FacturacionTarifasEmpresasColaboradorasForm, FacturacionTarifasEmpresasColaboradorasModiForm)(New FacturacionTarifasEmpresasColaboradorasForm With {.IdEntidadProveedor = empresa}, 5)
+        Dim tarifa = Datos.SelectRegistro("up_cf_FacturacionTarifasProveedores_Select")
+        Assert.That({tarifa("IdEntidadProveedor"), tarifa("PorcentajeTarifa")}, [Is].EqualTo({empresa, 5}))
+    End Sub
+
+    Private Shared Function Aviso(ByVal formulario As Form, ByVal control As Control) As String
+        Return CType(formulario.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(formulario), ErrorProvider).GetError(control)
+    End Function
+
+    ' F4: a supplier's tariffs, opened as TeldaVan's entities screen opens them for a carrier.
+    <Test>
+    Public Sub TarifasDeProveedores()
+        Dim transportista = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Transportes Miño")
+        Inserta("up_cf_FacturacionTarifasProveedores_Insert", "@IdFacturacionTarifaProveedor", "@IdEntidadProveedor", transportista,
+                "@FechaInicio", New Date(2026, 1, 1), "@FechaFin", New Date(2026, 12, 31), "@ImporteTarifa", 30)
+        Inserta("up_cf_FacturacionTarifasProveedores_Insert", "@IdFacturacionTarifaProveedor", "@IdEntidadProveedor", transportista + 1, "@PorcentajeTarifa", 15)
+        Dim modi As New FacturacionTarifasProveedoresModiForm With {.Id = transportista, .IdTipoEntidad = 42, .MdiParent = Principal}
+        modi.Show()
+        Dim grid = Control(Of MultiDataGridView)(modi, "uxgrdTarifas")
+        Espera(Function() grid.Rows.Count = 1)
+        Assert.That(modi.Text, [Is].EqualTo("Tarifas de transportista"))
+
+        ' A tariff with both an amount and a percentage is refused.
+        Dim tarifa = CType(grid.Rows(0).DataBoundItem, DataRowView).Row
+        tarifa("PorcentajeTarifa") = 10
+        Responde(Sub() Control(Of Button)(modi, "uxbtnGuardar").PerformClick())
+        StringAssert.StartsWith("- Existe incorrección en las tarifas.", Aviso(modi, Control(Of Button)(modi, "uxbtnGuardar")))
+        tarifa("ImporteTarifa") = DBNull.Value
+        Assert.That(Responde(Sub() Control(Of Button)(modi, "uxbtnGuardar").PerformClick()), [Is].EqualTo({"¿Confirma que desea guardar los datos?"}))
+        Assert.That(Datos.SelectRegistro("up_cf_FacturacionTarifasProveedores_Select", "@IdEntidadProveedor", transportista)("PorcentajeTarifa"), [Is].EqualTo(10))
+        Assert.That(modi.IsDisposed, [Is].True)
+    End Sub
+
+    ' F5: the clients' tariffs, from the main window.
+    <Test>
+    Public Sub TarifasDeClientes()
+        Dim modi = AbreDesdeMenu(Of FacturacionTarifasClientesModiForm)()
+        Assert.That(Responde(Sub() Control(Of Button)(modi, "uxbtnGuardar").PerformClick()), [Is].EqualTo({"¿Confirma que desea guardar los datos?", "Por favor, introduzca por lo menos 1 registro."}))
+        modi.Close()
+        Dim id = Inserta("up_cf_FacturacionTarifasClientes_Insert", "@IdFacturacionTarifaCliente", "@FechaInicio", New Date(2026, 1, 1), "@FechaFin", New Date(2026, 12, 31),
+                         "@Precio", 450, "@PrecioEso", 500, "@PrecioEsoVersion2", 520)
+        modi = AbreDesdeMenu(Of FacturacionTarifasClientesModiForm)()
+        CType(Control(Of DataGridView)(modi, "uxgrdTarifas").Rows(0).DataBoundItem, DataRowView).Row("Precio") = 470
+        Assert.That(Responde(Sub() Control(Of Button)(modi, "uxbtnGuardar").PerformClick()), [Is].EqualTo({"¿Confirma que desea guardar los datos?"}))
+        Assert.That(Datos.SelectRegistro("up_cf_FacturacionTarifasClientes_Select", "@IdFacturacionTarifaCliente", id)("Precio"), [Is].EqualTo(470))
+    End Sub
+
+    ' F6: a type of supplier tariff, its general percentage and a percentage for each supplier.
+    <Test>
+    Public Sub TiposDeTarifasDeProveedores()
+        Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 130, "@IdTipoDefinicion", 28, "@Nombre", "Asesoría")
+        Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 131, "@IdTipoDefinicion", 28, "@Nombre", "Entidad colaboradora")
+        Dim empresa = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Talleres Ría")
+        Dim modi = AbreDesdeMenu(Of FacturacionTarifasNuevoModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbTipoEntidad").Valor = 131
+        Dim entidad = Control(Of LabelBuscar)(modi, "uxfndEntidad")
+        Comun.ControlUX.PonerValor(empresa, "Talleres Ría", entidad)
+        Control(Of LabelNumeric)(modi, "uxnudPorcentaje").Valor = 12
+        Control(Of Button)(modi, "uxbtnAñadir").PerformClick()
+        Control(Of Button)(modi, "uxbtnAñadir").PerformClick()
+        Assert.That(Aviso(modi, entidad), [Is].EqualTo("Atención, el registro ya existe."))
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        Dim linea = Datos.SelectRegistro("up_cf_TarifasFacturacionProveedores_Select")
+        Assert.That({linea("IdTipoTarifaFacturacion"), linea("IdEntidad"), linea("Porcentaje")}.Select(Function(v) CInt(v)), [Is].EqualTo({131, empresa, 12}))
+    End Sub
+End Class
