@@ -205,4 +205,108 @@ Public Class FacturacionTests
         Dim linea = Datos.SelectRegistro("up_cf_TarifasFacturacionProveedores_Select")
         Assert.That({linea("IdTipoTarifaFacturacion"), linea("IdEntidad"), linea("Porcentaje")}.Select(Function(v) CInt(v)), [Is].EqualTo({131, empresa, 12}))
     End Sub
+
+    ' F7: the billing periods of a contract, from the tariff mark of its row in the clients' invoicing.
+    <Test>
+    Public Sub PeriodosDeFacturacionDeUnContrato()
+        Dim cliente = Prepara()
+        Contrato(cliente, 95, 0, 7)
+        Datos.Execute("up_cf_ContratosFormacion_Insert", "@IdContratoFormacion", 7, "@Descripcion", "CF-7 Ana Pérez")
+        Dim periodo As Integer = 0
+        For Each facturado In {1, 0}
+            periodo = Inserta("up_cf_ContratosFormacionFacturacion_Insert", "@IdContratoFormacionFacturacion", "@IdContratoFormacion", 7, "@Horas", 40, "@Horas_manual", 40,
+                              "@Tarifa", 11.25, "@Facturado_Cliente", facturado, "@Facturado_Asesoria", 0, "@Facturado_EmpresaColaboradora", 0, "@Facturado_Prescriptor", 0, "@Facturado_Consultor", 0)
+        Next
+        Dim pantalla = AbreDesdeMenu(Of FacturacionNuevoClientesForm)()
+        pantalla.IdTipoEntidad = 74
+        Control(Of NumericUpDown)(pantalla, "uxNumericUpDownAño").Value = 2026
+        Control(Of ComboBox)(pantalla, "uxcmbPeriodo").SelectedValue = 95
+        Control(Of Button)(pantalla, "uxbtnBuscar").PerformClick()
+        Dim contratos = Control(Of DataGridView)(pantalla, "uxgrdContratosAFacturar")
+        Espera(Function() contratos.Rows.Count = 1)
+        contratos.CurrentCell = contratos.Rows(0).Cells("uxColumnVerTarifas")
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(contratos, {New DataGridViewCellEventArgs(contratos.CurrentCell.ColumnIndex, 0)})
+
+        Dim periodos = Hijo(Of ContratosFormacionPeriodosFacturacionModiForm)()
+        Dim grid = Control(Of DataGridView)(periodos, "uxgrd")
+        Assert.That(grid.Rows.Count, [Is].EqualTo(2))
+        ' A period already invoiced is not edited.
+        grid.CurrentCell = grid.Rows(0).Cells("uxColumnTarifa")
+        Assert.That(Responde(Sub() grid.BeginEdit(False)), [Is].EqualTo({"Atención. No se puede modificar un período facturado."}))
+        CType(grid.Rows(1).DataBoundItem, DataRowView).Row("Horas_manual") = 35
+        Pulsa(periodos, "uxToolStripButtonGuardar")
+        Assert.That(Datos.SelectRegistro("up_cf_ContratosFormacionFacturacion_Select", "@IdContratoFormacionFacturacion", periodo)("Horas_manual"), [Is].EqualTo(35))
+    End Sub
+
+    ' F8: the export configuration of a training centre, opened as TeldaVan's entities screen opens it.
+    <Test>
+    Public Sub ConfiguracionDeExportacion()
+        Dim id = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Centro Norte")
+        Dim modi As New ConfiguracionesExportacionModiForm With {.MdiParent = Principal}
+        modi.Show()
+        ' The centre's configuration: each field holds its own name.
+        Dim configuracion As New Datos.GestorParametros From {{"@IdEntidadCentroFormacion", New SqlClient.SqlParameter("@IdEntidadCentroFormacion", id)}}
+        For Each texto In modi.GetType().GetProperties(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Where(Function(p) p.PropertyType Is GetType(LabelText)).Select(Function(p) CType(p.GetValue(modi), LabelText))
+            configuracion.Add("@" & texto.NombreCampo, texto.NombreCampo)
+        Next
+        Datos.Execute("up_cf_ConfiguracionesExportacion_Insert", configuracion)
+        Dim centro = Control(Of LabelCombo)(modi, "uxcmbEntidadCentroFormacion")
+        centro.Valor = Nothing
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(modi, centro), [Is].EqualTo("Atención. Debe de seleccionar un centro de formación."))
+        centro.Valor = id
+        Assert.That(Control(Of LabelText)(modi, "uxtxtBaseDatosEjecutableImportacion").Valor, [Is].EqualTo("BaseDatosEjecutableImportacion"))
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        Assert.That(modi.IsDisposed, [Is].True)
+    End Sub
+
+    ' F9: the hours of the last month of the contracts, from the main window.
+    <Test>
+    Public Sub HorasDelMesDeFin()
+        Dim dia = Inserta("up_cf_FacturacionHorasMesFin_Insert", "@IdFacturacionHorasMesFin", "@Dia", 15, "@Horas", 60, "@HorasVersion2", 50, "@HorasVersion3Nuevos", 40, "@HorasVersion3Prorrogas", 30)
+        Dim modi = AbreDesdeMenu(Of FacturacionHorasMesFinModiForm)()
+        CType(Control(Of DataGridView)(modi, "uxgrdTarifas").Rows(0).DataBoundItem, DataRowView).Row("Horas") = 64
+        Assert.That(Responde(Sub() Control(Of Button)(modi, "uxbtnGuardar").PerformClick()), [Is].EqualTo({"¿Confirma que desea guardar los datos?"}))
+        Assert.That(Datos.SelectRegistro("up_cf_FacturacionHorasMesFin_Select", "@IdFacturacionHorasMesFin", dia)("Horas"), [Is].EqualTo(64))
+    End Sub
+
+    ''' <summary>Opens a read-only list from the main window and searches; its rows are the procedure's own.</summary>
+    Private Function Consulta(Of T As Form)() As T
+        Dim lista = AbreDesdeMenu(Of T)()
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Espera(Function() Control(Of DataGridView)(lista, "uxgrd").Rows.Count > 0)
+        Return lista
+    End Function
+
+    ' F10: the audit of Globe against the clients: months in columns, the totals row marked where they differ.
+    <Test>
+    Public Sub AuditoriaDeGlobe()
+        For Each fila In {"Facturas de clientes", "Facturas en Globe", "Diferencia", "Porcentaje"}
+            Datos.Execute("up_cf_Facturacion_Insert", "@Concepto", fila, "@Enero", If(fila = "Porcentaje", 0, 3), "@Febrero", If(fila = "Facturas en Globe", 2, 0), "@Facturable", 1)
+        Next
+        Datos.Execute("up_cf_Facturacion_Insert", "@Concepto", "No facturable", "@Facturable", 0)
+        Dim lista = Consulta(Of FacturacionAuditoriaGlobeClientesForm)()
+        Dim grid = Control(Of DataGridView)(lista, "uxgrd")
+        Assert.That(grid.Rows.Count, [Is].EqualTo(4))
+        Assert.That(grid.Rows(2).Cells("Enero").Style.ForeColor, [Is].EqualTo(Color.Red))
+        Assert.That(grid.Rows(2).Cells("Febrero").Style.ForeColor, [Is].Not.EqualTo(Color.Red))
+    End Sub
+
+    ' F11: the monthly invoicing summary.
+    <Test>
+    Public Sub ResumenMensual()
+        Datos.Execute("up_cf_FacturacionClientesResumenMenual_Insert", "@Cliente", "Hostal Sol", "@Marzo", 450)
+        Dim lista = Consulta(Of FacturacionClientesResumenMensualForm)()
+        Assert.That(Filas(lista, "uxgrd").Single()("Marzo"), [Is].EqualTo(450))
+    End Sub
+
+    ' F12: the consultant's dashboard, the years' columns marked.
+    <Test>
+    Public Sub CuadroDeMando()
+        Datos.Execute("up_cf_PanelControlConsultor_Insert", "@Descripción", "Contratos", "@Año 2026", 12, "@Total general", 40)
+        Dim lista = Consulta(Of PanelDeControlForm)()
+        Dim grid = Control(Of DataGridView)(lista, "uxgrd")
+        Assert.That(grid.Columns("Año 2026").DefaultCellStyle.BackColor, [Is].EqualTo(Color.Aquamarine))
+        Assert.That(grid.Columns("Total general").DefaultCellStyle.BackColor, [Is].EqualTo(Color.LightGreen))
+    End Sub
 End Class
