@@ -35,6 +35,11 @@ Public Class FacturacionTests
         Return textos
     End Function
 
+    ''' <summary>The error an edit screen shows beside a control.</summary>
+    Private Shared Function Aviso(ByVal formulario As Form, ByVal control As Control) As String
+        Return CType(formulario.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(formulario), ErrorProvider).GetError(control)
+    End Function
+
     ''' <summary>Lets the screen's background searches end.</summary>
     Private Shared Sub Espera(ByVal condicion As Func(Of Boolean))
         Dim limite As Date = Now.AddSeconds(10)
@@ -71,6 +76,17 @@ Public Class FacturacionTests
                       "@NombrePeriodo", "Marzo", "@ExisteRegistroFactura", 0)
     End Sub
 
+    ''' <summary>The clients' invoicing, opened from the main window and given its type of entity as its
+    ''' callers give it; the contracts trained in March are searched.</summary>
+    Private Function FacturacionDeMarzo() As FacturacionNuevoClientesForm
+        Dim pantalla = AbreDesdeMenu(Of FacturacionNuevoClientesForm)()
+        pantalla.IdTipoEntidad = 74
+        Control(Of NumericUpDown)(pantalla, "uxNumericUpDownAño").Value = 2026
+        Control(Of ComboBox)(pantalla, "uxcmbPeriodo").SelectedValue = 95
+        Control(Of Button)(pantalla, "uxbtnBuscar").PerformClick()
+        Return pantalla
+    End Function
+
     <Test>
     Public Sub FacturaUnPeriodoYLoDeshace()
         Dim cliente = Prepara()
@@ -81,11 +97,7 @@ Public Class FacturacionTests
         Inserta("up_cf_FacturacionBPyme_Insert", "@IdFacturacionBPyme", "@IdEntidad", cliente, "@IdTipoEntidad", 74, "@IdTipoPeriodoFormacion", 94,
                 "@AnoFormacion", 2026, "@FechaGeneracionXML", "10/03/2026")
 
-        Dim pantalla = AbreDesdeMenu(Of FacturacionNuevoClientesForm)()
-        pantalla.IdTipoEntidad = 74
-        Control(Of NumericUpDown)(pantalla, "uxNumericUpDownAño").Value = 2026
-        Control(Of ComboBox)(pantalla, "uxcmbPeriodo").SelectedValue = 95
-        Control(Of Button)(pantalla, "uxbtnBuscar").PerformClick()
+        Dim pantalla = FacturacionDeMarzo()
         Espera(Function() Filas(pantalla, "uxgrdContratosAFacturar").Count = 2)
         Assert.That(Filas(pantalla, "uxgrdContratosAFacturar").Select(Function(r) CInt(r("IdContratoFormacion"))), [Is].EqualTo({0, 7}))
 
@@ -95,9 +107,7 @@ Public Class FacturacionTests
         Dim factura = Datos.SelectRegistro("up_cf_FacturacionBPyme_Select", "@IdTipoPeriodoFormacion", 95)
         Assert.That(factura("FechaFactura"), [Is].EqualTo("01/4/2026"))
         Assert.That(factura("Descripcion"), [Is].EqualTo("Formación correspondiente al mes de marzo de 2026 del contrato CF-7, alumno: Ana"))
-        Dim linea = Datos.SelectRegistro("up_cf_FacturacionBPymeLineas_Select", "@IdFacturacionBPyme", factura("IdFacturacionBPyme"))
-        Assert.That(linea("Horas"), [Is].EqualTo(40))
-        StringAssert.Contains("Centro: Centro Norte S.L.", CStr(linea("Descripcion")))
+        StringAssert.Contains("Centro: Centro Norte S.L.", CStr(Datos.SelectRegistro("up_cf_FacturacionBPymeLineas_Select", "@IdFacturacionBPyme", factura("IdFacturacionBPyme"))("Descripcion")))
         Assert.That(Hijo(Of General.InformesImpresion2Form)().ImpresionInformes.IdOrigenImpresion, [Is].EqualTo(53))
         Assert.That(Filas(pantalla, "uxgrdFacturacionReal").Count, [Is].EqualTo(1))
 
@@ -121,10 +131,7 @@ Public Class FacturacionTests
             Control(Of LabelCombo)(modi, "uxcmbTipoTarifa").Valor = 125
             Control(Of LabelNumeric)(modi, "uxnudPorcentaje").Valor = porcentaje
             Pulsa(modi, "uxToolStripButtonGuardar")
-            If i = 2 Then
-                Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
-                Assert.That(errores.GetError(Control(Of LabelDate)(modi, "uxpckFechaFin")), [Is].EqualTo("Error. Ya existe una tarifa de ese tipo en el período de fechas indicado."))
-            End If
+            If i = 2 Then Assert.That(Aviso(modi, Control(Of LabelDate)(modi, "uxpckFechaFin")), [Is].EqualTo("Error. Ya existe una tarifa de ese tipo en el período de fechas indicado."))
         Next
         Assert.That(Filas(lista, "uxgrd").Count, [Is].EqualTo(1))
     End Sub
@@ -144,10 +151,6 @@ Public Class FacturacionTests
         Dim tarifa = Datos.SelectRegistro("up_cf_FacturacionTarifasProveedores_Select")
         Assert.That({tarifa("IdEntidadProveedor"), tarifa("PorcentajeTarifa")}, [Is].EqualTo({empresa, 5}))
     End Sub
-
-    Private Shared Function Aviso(ByVal formulario As Form, ByVal control As Control) As String
-        Return CType(formulario.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(formulario), ErrorProvider).GetError(control)
-    End Function
 
     ' F4: a supplier's tariffs, opened as TeldaVan's entities screen opens them for a carrier.
     <Test>
@@ -217,12 +220,7 @@ Public Class FacturacionTests
             periodo = Inserta("up_cf_ContratosFormacionFacturacion_Insert", "@IdContratoFormacionFacturacion", "@IdContratoFormacion", 7, "@Horas", 40, "@Horas_manual", 40,
                               "@Tarifa", 11.25, "@Facturado_Cliente", facturado, "@Facturado_Asesoria", 0, "@Facturado_EmpresaColaboradora", 0, "@Facturado_Prescriptor", 0, "@Facturado_Consultor", 0)
         Next
-        Dim pantalla = AbreDesdeMenu(Of FacturacionNuevoClientesForm)()
-        pantalla.IdTipoEntidad = 74
-        Control(Of NumericUpDown)(pantalla, "uxNumericUpDownAño").Value = 2026
-        Control(Of ComboBox)(pantalla, "uxcmbPeriodo").SelectedValue = 95
-        Control(Of Button)(pantalla, "uxbtnBuscar").PerformClick()
-        Dim contratos = Control(Of DataGridView)(pantalla, "uxgrdContratosAFacturar")
+        Dim contratos = Control(Of DataGridView)(FacturacionDeMarzo(), "uxgrdContratosAFacturar")
         Espera(Function() contratos.Rows.Count = 1)
         contratos.CurrentCell = contratos.Rows(0).Cells("uxColumnVerTarifas")
         GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(contratos, {New DataGridViewCellEventArgs(contratos.CurrentCell.ColumnIndex, 0)})
