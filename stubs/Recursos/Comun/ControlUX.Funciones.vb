@@ -36,6 +36,8 @@ Namespace Comun
         ''' <summary>The data row of the item selected in a combo filled from a table.</summary>
         Public Function CogeRegistroActual(ByVal combo As ComboBox) As DataRow
             Dim vista As DataRowView = TryCast(combo.SelectedItem, DataRowView)
+            ' The blank first row of a combo is no choice.
+            If vista IsNot Nothing AndAlso vista.Row.Table.Columns.Contains(combo.ValueMember) AndAlso IsDBNull(vista.Row(combo.ValueMember)) Then Return Nothing
             Return If(vista Is Nothing, Nothing, vista.Row)
         End Function
 
@@ -291,6 +293,10 @@ Namespace Comun
         ''' <summary>Fills a combo with a table.</summary>
         Public Sub CargaCombo(ByVal combo As Object, ByVal tabla As DataTable, Optional ByVal miembroMostrar As String = Nothing, Optional ByVal miembroValor As String = Nothing)
             Dim lista As ComboBox = ComboDe(combo)
+            ' Without members given, a framework combo shows and gives its own.
+            Dim propio As ComboBoxI = TryCast(lista, ComboBoxI)
+            If propio IsNot Nothing AndAlso miembroMostrar Is Nothing AndAlso Not String.IsNullOrEmpty(propio.MiembroMostrar) Then miembroMostrar = propio.MiembroMostrar
+            If propio IsNot Nothing AndAlso miembroValor Is Nothing AndAlso Not String.IsNullOrEmpty(propio.MiembroValor) Then miembroValor = propio.MiembroValor
             If miembroMostrar IsNot Nothing Then lista.DisplayMember = miembroMostrar
             If miembroValor IsNot Nothing Then lista.ValueMember = miembroValor
             lista.DataSource = tabla
@@ -377,6 +383,11 @@ Namespace Comun
             formulario.Dock = DockStyle.Fill
             contenedor.Controls.Add(formulario)
             If mostrar Then formulario.Show()
+        End Sub
+
+        ''' <summary>Takes a form out of the control it was shown in.</summary>
+        Public Sub DesacoplarFormularioDeControl(ByVal contenedor As Control, ByVal formulario As Form)
+            contenedor.Controls.Remove(formulario)
         End Sub
 
         ''' <summary>Places the grid below the filters when they show, or in their place when not.</summary>
