@@ -590,4 +590,93 @@ Partial Public Class ContactosForm
 
 #End Region
 
+#Region "Agrupados y propietarios"
+
+    Private Sub InicioBusquedaAsincrono(ByVal sender As Object, ByVal e As EventArgs)
+        RaiseEvent InicioBusqueda(Me, e)
+    End Sub
+
+    ''' <summary>After a search: the rows take their level's colour and visibility, and the totals count them.</summary>
+    Private Sub FinBusquedaAsincrono(ByVal sender As Object, ByVal e As EventArgs)
+        PintarGrid()
+        OcultarLineas(Nothing, Nothing)
+        CuentaContactos(myDataTable, uxtxtPlanificados, uxtxtRealizados, uxtxtTotal)
+        RaiseEvent FinBusqueda(Me, e)
+    End Sub
+
+    Private Sub OcultarLineas(ByVal sender As Object, ByVal e As EventArgs)
+        Try
+            MuestraNiveles(uxgrd, uxColumnNivel, uxchkDetalle.Checked, uxchkFecha.Checked, uxchkPersona.Checked)
+        Catch ex As Exception
+            Recursos.Comun.ControlErrores.Log(ex, Me, True, "[OcultarLineas]")
+        End Try
+    End Sub
+
+    Private Sub PintarGrid()
+        Try
+            PintaNiveles(uxgrd, uxColumnNivel, uxlblColorDetalle.BackColor, uxlblColorFecha.BackColor, uxlblColorPersona.BackColor)
+        Catch ex As Exception
+            Recursos.Comun.ControlErrores.Log(ex, Me, True, "[PintarGrid]")
+        End Try
+    End Sub
+
+    ''' <summary>The sub-associated owner filter shows for an associated type that has one; Nothing keeps the type set before.</summary>
+    Private Sub EstablecerPropietarioSubasociado(ByVal idTipoPropietarioSubasociado As Object)
+        If idTipoPropietarioSubasociado IsNot Nothing Then
+            sFormulario_Subasociado = ConfiguraFiltroPropietario(uxfltPropietario_Subasociado, idTipoPropietarioSubasociado, IdPropietario_Subasociado)
+        End If
+        uxfltPropietario_Subasociado.Visible = uxfltPropietario_Subasociado.ProcSelect <> String.Empty
+        uxfltPropietario_Subasociado.Enabled = uxfltTipoPropietario_Asociado.Checked AndAlso uxfltPropietario_Subasociado.Visible
+    End Sub
+
+    Private Sub PropietarioAsociado_DatosNecesitados(ByVal sender As Object, ByVal e As EventArgs)
+        uxfltPropietario_Asociado.CargaDatos()
+    End Sub
+
+    Private Sub PropietarioSubAsociado_DatosNecesitados(ByVal sender As Object, ByVal e As EventArgs)
+        uxfltPropietario_Subasociado.CargaDatos()
+    End Sub
+
+    Private Sub PropietarioRealizador_DatosNecesitados(ByVal sender As Object, ByVal e As EventArgs)
+        uxfltPropietario_Realizador.CargaDatos()
+    End Sub
+
+    Private Sub uxfltTipoPropietario_Realizador_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles uxfltTipoPropietario_Realizador.CheckedChanged
+        uxfltPropietario_Realizador.Enabled = uxfltTipoPropietario_Realizador.Checked
+    End Sub
+
+    Private Sub uxfltTipoPropietario_Realizador_SelectedValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles uxfltTipoPropietario_Realizador.SelectedValueChanged
+        Try
+            sFormulario_Realizador = ConfiguraFiltroPropietario(uxfltPropietario_Realizador, uxfltTipoPropietario_Realizador.Valor, IdPropietario_Realizador)
+        Catch ex As Exception
+            Recursos.Comun.ControlErrores.Log(ex, Me, True, "[uxfltTipoPropietario_Realizador_SelectedValueChanged]")
+        End Try
+    End Sub
+
+    Private Sub uxfltPropietario_Asociado_ClickBoton(ByVal sender As Object, ByVal e As EventArgs) Handles uxfltPropietario_Asociado.ClickBoton
+        Try
+            SeleccionaPropietario(sFormulario_Asociado, uxfltPropietario_Asociado)
+        Catch ex As Exception
+            Recursos.Comun.ControlErrores.Log(ex, Me, True, "[uxfltPropietario_Asociado_ClickBoton]")
+        End Try
+    End Sub
+
+    Private Sub uxfltPropietario_Realizador_ClickBoton(ByVal sender As Object, ByVal e As EventArgs) Handles uxfltPropietario_Realizador.ClickBoton
+        Try
+            SeleccionaPropietario(sFormulario_Realizador, uxfltPropietario_Realizador)
+        Catch ex As Exception
+            Recursos.Comun.ControlErrores.Log(ex, Me, True, "[uxfltPropietario_Realizador_ClickBoton]")
+        End Try
+    End Sub
+
+    Private Sub uxfltPropietario_Subasociado_ClickBoton(ByVal sender As Object, ByVal e As EventArgs) Handles uxfltPropietario_Subasociado.ClickBoton
+        Try
+            SeleccionaPropietario(sFormulario_Subasociado, uxfltPropietario_Subasociado)
+        Catch ex As Exception
+            Recursos.Comun.ControlErrores.Log(ex, Me, True, "[uxfltPropietario_Subasociado_ClickBoton]")
+        End Try
+    End Sub
+
+#End Region
+
 End Class

@@ -2,7 +2,7 @@ Imports Recursos
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ContactosModiForm
-    Inherits Recursos.Comun.ControlUX.GalvaraFormModi20
+    Inherits Recursos.Comun.ControlUX.IntecoFormModi20
 
     'Form reemplaza a Dispose para limpiar la lista de componentes.
     <System.Diagnostics.DebuggerNonUserCode()> _

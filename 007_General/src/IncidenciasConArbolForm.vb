@@ -870,4 +870,11 @@ Public Class IncidenciasConArbolForm
 
     End Sub
 
+    ''' <summary>The levels of the grid's rows: an incident, a date group, a person group.</summary>
+    Private Enum TipoNivelIncidencia
+        Detalle
+        Fecha
+        Persona
+    End Enum
+
 End Class

@@ -821,7 +821,7 @@ Public Class IncidenciasForm
                             dgrRow.Visible = uxchkPersona.Checked
                     End Select
                 Next
-                uxgrd.BindingContext(uxgrd.DataSource).SuspendBinding()
+                uxgrd.BindingContext(uxgrd.DataSource).ResumeBinding()
 
             End If
 

@@ -158,6 +158,7 @@ Namespace Comun
             ControldeTexto
             CualquierTecla
             DataTable
+            [Default]
             Delimitada
             Desactivada
             Descripcion
@@ -270,6 +271,21 @@ Namespace Comun
             Eliminación
             NoActualizar
             Normal
+        End Enum
+
+        ' The kind of change made to a list screen's grid, under the two names the screens give it.
+        Public Enum Actualizaciones
+            NoDefinido = -1
+            Nuevo
+            Modificar
+            Eliminar
+        End Enum
+
+        Public Enum TipoActualizacionGridEnum
+            ActualizaciónDesconocida = -1
+            Alta
+            Modificación
+            Borrado
         End Enum
 
         Public Enum TipoPosicionInsercionRegistros

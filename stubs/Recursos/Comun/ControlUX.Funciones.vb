@@ -251,6 +251,12 @@ Namespace Comun
         End Sub
 
         ''' <summary>Sizes the columns of a grid to their content, and sets how they sort.</summary>
+        ''' <summary>A column whose text wraps over several lines, the rows growing to show it.</summary>
+        Public Sub EstablecerColumnaLineaMultiple(ByVal grid As DataGridView, ByVal columna As DataGridViewColumn)
+            columna.DefaultCellStyle.WrapMode = DataGridViewTriState.True
+            grid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
+        End Sub
+
         Public Sub FormatoRapidoGrid(ByVal grid As DataGridView, ByVal modoTamano As DataGridViewAutoSizeColumnsMode, Optional ByVal ordenacion As DataGridViewColumnSortMode = DataGridViewColumnSortMode.Automatic)
             For Each columna As DataGridViewColumn In grid.Columns
                 columna.SortMode = ordenacion

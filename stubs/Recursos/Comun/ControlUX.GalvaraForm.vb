@@ -13,6 +13,11 @@ Namespace Comun
                 Next
                 MyBase.OnLoad(e)
             End Sub
+
+            ''' <summary>Datos.Select for the screens that call it bare, where Control.Select would be found first.</summary>
+            Protected Overloads Function [Select](ByVal procedimiento As String, ByVal ParamArray valores() As Object) As DataTable
+                Return Datos.Select(procedimiento, valores)
+            End Function
         End Class
     End Module
 End Namespace

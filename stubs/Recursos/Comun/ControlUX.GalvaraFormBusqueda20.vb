@@ -10,6 +10,8 @@ Namespace Comun
             Inherits GalvaraFormBusqueda
 
             Public myModiForm As GalvaraFormModi20
+            ''' <summary>The query of the screen's searches; its InicioBusqueda and FinBusqueda tell a search starts and ends.</summary>
+            Public myThreadConsulta As Threads.ThreadConsulta
             Private WithEvents myBotonBuscar As Button
 
             Public Property ToolStripProgressBar As ToolStripProgressBar
@@ -38,6 +40,19 @@ Namespace Comun
             Public myDataTableGeneradorEnvios As DataTable
             Public myImpresionInformes2Form As Form
             Public Property EliminarRegistrosConTeclaDelete As Boolean = True
+
+            Public Sub New()
+                myThreadConsulta = New Threads.ThreadConsulta(Me, Nothing, Nothing)
+                AddHandler myThreadConsulta.FinBusqueda, Sub(s, e) myDataTable = myThreadConsulta.DataTable
+                AddHandler myThreadConsulta.FinBusqueda, AddressOf ThreadConsulta_FinBusqueda
+            End Sub
+
+            ''' <summary>Whether deleting checks the record locks (ComprobarBloqueoRegistros).</summary>
+            Public ReadOnly Property bComprobarBloqueoRegistros As Boolean
+                Get
+                    Return ComprobarBloqueoRegistros
+                End Get
+            End Property
 
             Public ReadOnly Property iTipoAccesoDatos As TipoAccesoDatosFormulario
                 Get
@@ -72,6 +87,30 @@ Namespace Comun
                     myBotonBuscar = value
                 End Set
             End Property
+
+            ''' <summary>True (and the user is told) when the current record falls in its company's locked period
+            ''' (up_BloqueosRegistros_Select: FechaFinBloqueo of the company in CampoIdSociedadBloqueo).</summary>
+            Public Function ComprobarBloqueo(ByVal tipoAccion As TipoAccionEstandarFormulario) As Boolean
+                Dim fila As DataRow = CogeRegistroActual(GridPrincipal)
+                If fila Is Nothing OrElse String.IsNullOrEmpty(CampoFechaBloqueo) OrElse Not fila.Table.Columns.Contains(CampoFechaBloqueo) OrElse IsDBNull(fila(CampoFechaBloqueo)) Then Return False
+                Dim parametros As New GestorParametros
+                If Not String.IsNullOrEmpty(CampoIdSociedadBloqueo) AndAlso fila.Table.Columns.Contains(CampoIdSociedadBloqueo) Then parametros.Add("@IdSociedad", fila(CampoIdSociedadBloqueo))
+                Dim bloqueo As DataRow = Datos.SelectRegistro("up_BloqueosRegistros_Select", parametros)
+                If bloqueo Is Nothing OrElse Not bloqueo.Table.Columns.Contains("FechaFinBloqueo") OrElse IsDBNull(bloqueo("FechaFinBloqueo")) Then Return False
+                If CDate(fila(CampoFechaBloqueo)) > CDate(bloqueo("FechaFinBloqueo")) Then Return False
+                If Not GLOBAL_SinMensajes Then MessageBox.Show("El registro está bloqueado hasta el " & CDate(bloqueo("FechaFinBloqueo")).ToShortDateString() & ".", Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Return True
+            End Function
+
+            ''' <summary>Hands the notice of one sending definition (row indice of definiciones) about a record
+            ''' to the server, which builds and sends it.</summary>
+            Public Sub GenerarAviso(ByVal definiciones As DataTable, ByVal registro As DataRow, ByVal indice As Integer, ByVal datosExtra As Object)
+                Dim definicion As DataRow = definiciones.Rows(indice)
+                Dim parametros As New GestorParametros
+                If definiciones.Columns.Contains("IdGeneradorEnvio") Then parametros.Add("@IdGeneradorEnvio", definicion("IdGeneradorEnvio"))
+                If registro.Table.Columns.Contains(NombreIdRegistro) Then parametros.Add("@IdRegistro", registro(NombreIdRegistro))
+                Datos.Execute("up_GeneradorEnvios_GenerarAviso", parametros)
+            End Sub
 
 #Region " Puntos de extensión de las pantallas "
             ''' <summary>Gives each tool bar button whose Tag is an EventHandler its click.</summary>
@@ -256,8 +295,17 @@ Namespace Comun
                     Next
                     CogeInformacionFiltros(parametros, cadenaFiltrado)
                     Dim cargados As Object = CargarDatos(Nothing)
-                    myDataTable = If(TryCast(cargados, DataTable), If(String.IsNullOrEmpty(ProcSelect), New DataTable, Datos.Select(ProcSelect, parametros)))
-                    If GridPrincipal IsNot Nothing Then CargaGrid(myDataTable, GridPrincipal, DarFormatoAlGrid)
+                    If TypeOf cargados Is DataTable OrElse String.IsNullOrEmpty(ProcSelect) Then
+                        myDataTable = If(TryCast(cargados, DataTable), New DataTable)
+                        If GridPrincipal IsNot Nothing Then CargaGrid(myDataTable, GridPrincipal, DarFormatoAlGrid)
+                    Else
+                        ' The query runs through the screen's ThreadConsulta, on this thread.
+                        myThreadConsulta.NombreProcedimiento = ProcSelect
+                        myThreadConsulta.GestorParametros = parametros
+                        myThreadConsulta.DataGridView = GridPrincipal
+                        myThreadConsulta.FormatearColumnas = DarFormatoAlGrid
+                        myThreadConsulta.EjecutaSincrono()
+                    End If
                     If ToolStripStatusLabelFiltro IsNot Nothing Then ToolStripStatusLabelFiltro.Text = If(cadenaFiltrado = String.Empty, "Sin filtro", cadenaFiltrado)
                     ActualizaContador()
                     DespuesCargarDatos()

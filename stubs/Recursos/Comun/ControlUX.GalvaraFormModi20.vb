@@ -229,6 +229,25 @@ Namespace Comun
                 myValoresCargados = ControlesEnlazados(Me).ToDictionary(Function(c) c, Function(c) ValorDe(c))
             End Sub
 
+            ''' <summary>Stops tracking the changes of the controls inside a container (before the screen replaces them).</summary>
+            Public Sub QuitarEstadoControlesRecursivo(ByVal contenedor As Control)
+                For Each control As LabelBase In ControlesEnlazados(contenedor)
+                    myValoresCargados.Remove(control)
+                Next
+            End Sub
+
+            ''' <summary>Takes the controls' present values as the loaded ones.</summary>
+            Public Sub InicializarEstadoControles()
+                GuardaValoresCargados()
+            End Sub
+
+            ''' <summary>Tracks the changes of the controls inside a container from their present values.</summary>
+            Public Sub GuardarEstadoControlesRecursivo(ByVal contenedor As Control)
+                For Each control As LabelBase In ControlesEnlazados(contenedor)
+                    myValoresCargados(control) = ValorDe(control)
+                Next
+            End Sub
+
             ''' <summary>The value of a control to send: empty text or no choice is NULL.</summary>
             Private Shared Function ValorDe(ByVal control As LabelBase) As Object
                 Dim valor As Object = CObj(control).Valor

@@ -25,7 +25,7 @@ Namespace Comun
             Public Property CadenaValoresFiltro As String
             Public Property CampoID As String
             Public Property ModuloActivo As Boolean
-            Public Property MarcadorActivo As Boolean
+            Public Property MarcadorActivo As KeyValuePair(Of Integer, String)
             Public Property ProcecimientoSelect As String
             Public Property GridDetalles As Object
             Public Property Cargado As Boolean

@@ -19,7 +19,7 @@ Namespace Comun
 
         ''' <summary>The first row whose column holds the value, or Nothing (typed Object: callers keep it
         ''' in a DataRow or only test it against Nothing).</summary>
-        Public Function CompruebaValorRegistro(ByVal tabla As DataTable, ByVal columna As String, ByVal valor As Object) As Object
+        Public Function CompruebaValorRegistro(ByVal tabla As DataTable, ByVal columna As String, ByVal valor As Object) As DataRow
             If tabla Is Nothing OrElse Not tabla.Columns.Contains(columna) Then Return Nothing
             Return FilasVivas(tabla).FirstOrDefault(Function(r) MismoValor(r(columna), valor))
         End Function

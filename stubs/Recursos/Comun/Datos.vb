@@ -8,6 +8,7 @@ Namespace Comun
         ''' <summary>Parameters of a procedure call, by name.</summary>
         Public Class GestorParametros
             Inherits Dictionary(Of String, SqlParameter)
+            Implements IDisposable
 
             Public Sub New()
                 MyBase.New(StringComparer.OrdinalIgnoreCase)
@@ -45,6 +46,11 @@ Namespace Comun
                 Next
                 Return copia
             End Function
+
+            ''' <summary>A screen that holds its parameters in a Using block lets them go at its end.</summary>
+            Public Sub Dispose() Implements IDisposable.Dispose
+                Clear()
+            End Sub
 
             Public Overrides Function ToString() As String
                 Return String.Join(", ", Values.Select(Function(p) p.ParameterName & "=" & Convert.ToString(p.Value)))

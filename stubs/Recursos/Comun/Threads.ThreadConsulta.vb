@@ -59,6 +59,21 @@ Namespace Comun.Threads
             hilo.Start()
         End Sub
 
+        ''' <summary>Runs the query on the caller's thread, raising InicioBusqueda and FinBusqueda as Ejecuta does.</summary>
+        Public Sub EjecutaSincrono()
+            If myEstado = EstadoThread.Consultando Then Return
+            myEstado = EstadoThread.Consultando
+            RaiseEvent InicioBusqueda(Me, EventArgs.Empty)
+            Dim resultado As DataTable = Nothing
+            Dim fallo As Exception = Nothing
+            Try
+                resultado = Datos.Select(NombreProcedimiento, If(GestorParametros, New Datos.GestorParametros))
+            Catch ex As Exception
+                fallo = ex
+            End Try
+            Termina(resultado, fallo)
+        End Sub
+
         Private Sub Consulta(ByVal parametros As Datos.GestorParametros)
             Dim resultado As DataTable = Nothing
             Dim fallo As Exception = Nothing

@@ -5,7 +5,7 @@ Partial Public Class FiltroBuscar
 
     Public Event ClickBoton As EventHandler
     Public Event AsignacionCompletada(ByVal sender As Object, ByVal e As AsignacionCompletadaEventArgs)
-    ''' <summary>Raised before the records load, so that the screen can set ParametrosSelect.</summary>
+    ''' <summary>Raised when the finder needs its records, so that the screen loads them (CargaDatos).</summary>
     Public Event DatosNecesitados As EventHandler
     ''' <summary>Raised when a record is picked whose id differs from the one before.</summary>
     Public Event IdSeleccionadoCambiado As EventHandler
@@ -25,7 +25,9 @@ Partial Public Class FiltroBuscar
         If ControlEnlazado IsNot Nothing OrElse String.IsNullOrEmpty(ProcSelect) Then Return
         Dim texto As String = TextBox.Text.Trim()
         If texto.Length < Caracteres Then Return
-        CargaDatos()
+        Dim cargados As DataTable = DataTable
+        RaiseEvent DatosNecesitados(Me, EventArgs.Empty)
+        If DataTable Is cargados Then CargaDatos()
         Dim filas As List(Of DataRow) = DataTable.Rows.Cast(Of DataRow)().Where(Function(r) Not DataTable.Columns.Contains(MiembroMostrar) OrElse Convert.ToString(r(MiembroMostrar)).IndexOf(texto, StringComparison.CurrentCultureIgnoreCase) >= 0).ToList()
         If filas.Count = 1 Then
             Asigna(filas(0))
@@ -56,7 +58,6 @@ Partial Public Class FiltroBuscar
     ''' <summary>Loads DataTable from ProcSelect with ParametrosSelect and, in NombreParametroFiltrado,
     ''' the text typed.</summary>
     Public Sub CargaDatos()
-        RaiseEvent DatosNecesitados(Me, EventArgs.Empty)
         If String.IsNullOrEmpty(ProcSelect) Then Return
         Dim parametros As Comun.Datos.GestorParametros = ParametrosSelect.Parametros.Clonar()
         If Not String.IsNullOrEmpty(NombreParametroFiltrado) AndAlso TextBox.Text.Trim() <> String.Empty Then parametros.Add(NombreParametroFiltrado, TextBox.Text.Trim())
