@@ -10,8 +10,6 @@ Namespace Comun
             Inherits GalvaraFormBusqueda
 
             Public myModiForm As GalvaraFormModi20
-            ''' <summary>The query of the screen's searches; its InicioBusqueda and FinBusqueda tell a search starts and ends.</summary>
-            Public myThreadConsulta As Threads.ThreadConsulta
             Private WithEvents myBotonBuscar As Button
 
             Public Property ToolStripProgressBar As ToolStripProgressBar
@@ -32,6 +30,7 @@ Namespace Comun
             Public Property CampoIdSociedadBloqueo As String
             Public Property TipoPosicionInsercion As TipoPosicionInsercionRegistros
             Public Property TamañoArchivosForm As Integer
+            Public Property AnclarArchivosForm As AnclarArchivosForm
             Public Property IdTipoDocumento As Integer
             Public Property UsoBloqueoDocumento As Boolean
             Public iTipoActualizacionGrid As TipoActualizacionGrid
@@ -40,12 +39,6 @@ Namespace Comun
             Public myDataTableGeneradorEnvios As DataTable
             Public myImpresionInformes2Form As Form
             Public Property EliminarRegistrosConTeclaDelete As Boolean = True
-
-            Public Sub New()
-                myThreadConsulta = New Threads.ThreadConsulta(Me, Nothing, Nothing)
-                AddHandler myThreadConsulta.FinBusqueda, Sub(s, e) myDataTable = myThreadConsulta.DataTable
-                AddHandler myThreadConsulta.FinBusqueda, AddressOf ThreadConsulta_FinBusqueda
-            End Sub
 
             ''' <summary>Whether deleting checks the record locks (ComprobarBloqueoRegistros).</summary>
             Public ReadOnly Property bComprobarBloqueoRegistros As Boolean
@@ -142,9 +135,8 @@ Namespace Comun
             Public Overridable Sub DespuesCargarDatos()
             End Sub
 
-            ''' <summary>After a search run on the screen's own thread (a direct access) has ended.</summary>
+            ''' <summary>After a search, for the screens that read the rows from myThreadConsulta.</summary>
             Public Overridable Sub DespuesCargarDatosAccesoDirecto()
-                DespuesCargarDatos()
             End Sub
 
             ''' <summary>The data of the reports: the rows the screen shows.</summary>
@@ -211,8 +203,7 @@ Namespace Comun
                 If barra Is Nothing Then Return
                 If InformacionArchivos.ModuloArchivosActivo Then
                     barra.Items.Add(New ToolStripButton("Archivos", Nothing, Sub(s, a)
-                                                                              Dim accion As [Delegate] = TryCast(InformacionArchivos.Delegado, [Delegate])
-                                                                              If accion IsNot Nothing Then accion.DynamicInvoke(s, a) Else myBotonPanelArchivos_Click(s, a)
+                                                                              If InformacionArchivos.Delegado IsNot Nothing Then InformacionArchivos.Delegado.Invoke(s, a) Else myBotonPanelArchivos_Click(s, a)
                                                                           End Sub) With {.Name = "uxToolStripButtonArchivos"})
                 End If
                 If InformacionInformes.ModuloInformesActivo Then
@@ -295,11 +286,11 @@ Namespace Comun
                     Next
                     CogeInformacionFiltros(parametros, cadenaFiltrado)
                     Dim cargados As Object = CargarDatos(Nothing)
-                    If TypeOf cargados Is DataTable OrElse String.IsNullOrEmpty(ProcSelect) Then
-                        myDataTable = If(TryCast(cargados, DataTable), New DataTable)
+                    If TypeOf cargados Is DataTable OrElse String.IsNullOrEmpty(ProcSelect) OrElse myThreadConsulta Is Nothing Then
+                        myDataTable = If(TryCast(cargados, DataTable), If(String.IsNullOrEmpty(ProcSelect), New DataTable, Datos.Select(ProcSelect, parametros)))
                         If GridPrincipal IsNot Nothing Then CargaGrid(myDataTable, GridPrincipal, DarFormatoAlGrid)
                     Else
-                        ' The query runs through the screen's ThreadConsulta, on this thread.
+                        ' The query runs through the screen's ThreadConsulta, on this thread, which tells the screen it starts and ends.
                         myThreadConsulta.NombreProcedimiento = ProcSelect
                         myThreadConsulta.GestorParametros = parametros
                         myThreadConsulta.DataGridView = GridPrincipal
@@ -307,8 +298,10 @@ Namespace Comun
                         myThreadConsulta.EjecutaSincrono()
                     End If
                     If ToolStripStatusLabelFiltro IsNot Nothing Then ToolStripStatusLabelFiltro.Text = If(cadenaFiltrado = String.Empty, "Sin filtro", cadenaFiltrado)
+                    If myThreadConsulta IsNot Nothing Then myThreadConsulta.DataTable = myDataTable
                     ActualizaContador()
                     DespuesCargarDatos()
+                    DespuesCargarDatosAccesoDirecto()
                 Catch ex As Exception
                     ControlErrores.Log(ex, Me)
                 End Try

@@ -1,0 +1,307 @@
+Imports System.Reflection
+Imports NUnit.Framework
+Imports Recursos
+Imports General
+
+' G3-G19: General's master data, from the main window's menu, on the stand-in database.
+<TestFixture>
+Public Class GeneralMaestrosTests
+    Inherits Pantallas
+
+    Private Const Guardar As String = "uxToolStripButtonGuardar"
+
+    Private Shared Function Texto(ByVal formulario As Form, ByVal nombre As String) As LabelText
+        Return Control(Of LabelText)(formulario, nombre)
+    End Function
+
+    ''' <summary>The message the screen's own check put beside a control.</summary>
+    Private Shared Function Aviso(ByVal formulario As Form, ByVal nombre As String) As String
+        Dim errores = CType(formulario.GetType().GetProperty("uxErrorProvider", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(formulario), ErrorProvider)
+        Return errores.GetError(Control(Of Control)(formulario, nombre))
+    End Function
+
+    Private Shared Function Columna(ByVal procedimiento As String, ByVal campo As String) As IEnumerable(Of Object)
+        Return Comun.Datos.Select(procedimiento).Rows.Cast(Of DataRow)().Select(Function(r) r(campo))
+    End Function
+
+    ''' <summary>A record added through the procedure, as another screen would; returns its id.</summary>
+    Private Shared Function Inserta(ByVal procedimiento As String, ByVal clave As String, ByVal ParamArray valores() As Object) As Integer
+        Dim parametros As New Comun.Datos.GestorParametros
+        For i As Integer = 0 To valores.Length - 2 Step 2
+            parametros.Add(CStr(valores(i)), valores(i + 1))
+        Next
+        Dim salida = parametros.Add(clave, 0, ParameterDirection.Output)
+        Comun.Datos.Execute(procedimiento, parametros)
+        Return CInt(salida.Value)
+    End Function
+
+    ''' <summary>Runs an action while answering, as the user would, each modal box or screen it opens
+    ''' (Yes to a question); returns what mira reads of each, by default its title.</summary>
+    Private Shared Function Responde(ByVal accion As Action, Optional ByVal mira As Func(Of Form, Object) = Nothing) As List(Of Object)
+        Dim vistos As New List(Of Object)
+        Using reloj As New Timer With {.Interval = 50}
+            AddHandler reloj.Tick, Sub()
+                                       For Each modal In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                           vistos.Add(If(mira Is Nothing, modal.Text, mira(modal)))
+                                           modal.DialogResult = DialogResult.Yes
+                                       Next
+                                   End Sub
+            reloj.Start()
+            accion()
+        End Using
+        Return vistos
+    End Function
+
+    Private Shared Sub Busca(ByVal lista As Form)
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+    End Sub
+
+    ''' <summary>Adds two records through the list screen's Nuevo, finds one with the name filter,
+    ''' renames it and deletes the other.</summary>
+    Private Sub AñadeFiltraModificaElimina(Of TModi As Form)(ByVal lista As Form, ByVal campo As String, Optional ByVal rellena As Action(Of Form) = Nothing)
+        For Each nombre In {"Primero", "Segundo"}
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim modi = Hijo(Of TModi)()
+            Texto(modi, "uxtxtNombre").Valor = nombre
+            If rellena IsNot Nothing Then rellena(modi)
+            Pulsa(modi, Guardar)
+        Next
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EquivalentTo({"Primero", "Segundo"}))
+
+        Control(Of FiltroText)(lista, "uxfltNombre").Valor = "segundo"
+        Busca(lista)
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EqualTo({"Segundo"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Dim edita = Hijo(Of TModi)()
+        Assert.That(Texto(edita, "uxtxtNombre").Valor, [Is].EqualTo("Segundo"))
+        Texto(edita, "uxtxtNombre").Valor = "Tercero"
+        Pulsa(edita, Guardar)
+
+        Control(Of FiltroText)(lista, "uxfltNombre").Valor = String.Empty
+        Busca(lista)
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EquivalentTo({"Primero", "Tercero"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EqualTo({"Tercero"}))
+    End Sub
+
+    <Test>
+    Public Sub Provincias()
+        Dim idPais = Inserta("up_Paises_Insert", "@IdPais", "@Nombre", "España")
+        Dim lista = AbreDesdeMenu(Of ProvinciasForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ProvinciasModiForm)()
+        Texto(modi, "uxtxtNombre").Valor = "Sin país"
+        Pulsa(modi, Guardar)
+        Assert.That(Aviso(modi, "uxfndPais"), [Is].EqualTo("Por favor, introduzca un país."))
+        modi.Close()
+        AñadeFiltraModificaElimina(Of ProvinciasModiForm)(lista, "Nombre", Sub(f) Control(Of LabelBuscar)(f, "uxfndPais").Valor = idPais)
+        Assert.That(Columna("up_Provincias_Select", "IdPais"), [Is].EqualTo({idPais}))
+    End Sub
+    <Test>
+    Public Sub Localidades()
+        Dim idPais = Inserta("up_Paises_Insert", "@IdPais", "@Nombre", "España")
+        Dim idProvincia = Inserta("up_Provincias_Insert", "@IdProvincia", "@Nombre", "Sevilla", "@IdPais", idPais)
+        Dim lista = AbreDesdeMenu(Of LocalidadesForm)()
+        AñadeFiltraModificaElimina(Of LocalidadesModiForm)(lista, "Nombre",
+            Sub(f)
+                Control(Of LabelBuscar)(f, "uxfndPais").Valor = idPais
+                Control(Of LabelBuscar)(f, "uxfndProvincia").Valor = idProvincia
+            End Sub)
+        Assert.That(Columna("up_Localidades_Select", "IdProvincia"), [Is].EqualTo({idProvincia}))
+    End Sub
+
+    <Test>
+    Public Sub TiposMateriales()
+        Dim lista = AbreDesdeMenu(Of TiposMaterialesForm)()
+        AñadeFiltraModificaElimina(Of TiposMaterialesModiForm)(lista, "NombreTipo")
+    End Sub
+
+    <Test>
+    Public Sub Titulaciones()
+        Dim modi = AbreDesdeMenu(Of TitulacionesModiForm)()
+        Pulsa(modi, Guardar)
+        Assert.That(Aviso(modi, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Texto(modi, "uxtxtNombre").Valor = "Ingeniería"
+        Pulsa(modi, Guardar)
+        Assert.That(Columna("up_Titulaciones_Select", "Nombre"), [Is].EqualTo({"Ingeniería"}))
+    End Sub
+
+    <Test>
+    Public Sub CnaeGruposYCodigos()
+        Dim idAño = Inserta("up_CnaeAños_Insert", "@IdCnaeAño", "@Nombre", "CNAE 2009")
+        Dim grupos = AbreDesdeMenu(Of CnaeGruposModiForm)()
+        Control(Of LabelCombo)(grupos, "uxcmbAñoCnae").Valor = idAño
+        Texto(grupos, "uxtxtCodigo").Valor = "C"
+        Texto(grupos, "uxtxtNombre").Valor = "Industria"
+        Pulsa(grupos, Guardar)
+        grupos = AbreDesdeMenu(Of CnaeGruposModiForm)()
+        Texto(grupos, "uxtxtCodigo").Valor = "C"
+        Texto(grupos, "uxtxtNombre").Valor = "Otra"
+        Pulsa(grupos, Guardar)
+        Assert.That(Aviso(grupos, "uxtxtCodigo"), [Is].EqualTo("Existe un código igual en la base de datos."))
+        Dim idGrupo = CInt(Comun.Datos.SelectRegistro("up_CnaeGrupos_Select")("IdCnaeGrupo"))
+
+        Dim lista = AbreDesdeMenu(Of CnaeForm)()
+        AñadeFiltraModificaElimina(Of CnaeModiForm)(lista, "Nombre",
+            Sub(f)
+                Control(Of LabelCombo)(f, "uxcmbAñoCnae").Valor = idAño
+                Control(Of LabelCombo)(f, "uxcmbGrupoCnae").Valor = idGrupo
+            End Sub)
+        Assert.That(Columna("up_Cnae_Select", "IdCnaeGrupo"), [Is].EqualTo({idGrupo}))
+    End Sub
+    <Test>
+    Public Sub Zonas()
+        Dim idTipo = Inserta("up_Tipos_Insert", "@IdTipo", "@Nombre", "Comerciales", "@IdTipoDefinicion", 6)
+        Dim modi = AbreDesdeMenu(Of ZonasModiForm)()
+        Pulsa(modi, Guardar)
+        Assert.That(Aviso(modi, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Texto(modi, "uxtxtNombre").Valor = "Sur"
+        Control(Of LabelCombo)(modi, "uxcmbTipoZona").Valor = idTipo
+        Pulsa(modi, Guardar)
+        Assert.That(Comun.Datos.Select("up_Zonas_Select", "@IdTipo", idTipo).Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EqualTo({"Sur"}))
+    End Sub
+
+    <Test>
+    Public Sub TiposEstudiosTitulaciones()
+        Dim idEstudio = Inserta("up_Tipos_Insert", "@IdTipo", "@Nombre", "Grado", "@IdTipoDefinicion", 5)
+        Dim idTitulacion = Inserta("up_Titulaciones_Insert", "@IdTitulacion", "@Nombre", "Ingeniería")
+        Dim modi = AbreDesdeMenu(Of TiposEstudiosTitulacionesModiForm)()
+        Pulsa(modi, Guardar)
+        Assert.That(Aviso(modi, "uxcmbTipoEstudio"), [Is].EqualTo("Por favor, introduzca un estudio."))
+        Control(Of LabelCombo)(modi, "uxcmbTipoEstudio").Valor = idEstudio
+        SeleccionaFila(modi, "uxgrdDisponibles", 0)
+        Control(Of Button)(modi, "uxbtnAsignar").PerformClick()
+        Pulsa(modi, Guardar)
+        Dim asignadas = Comun.Datos.Select("up_TiposEstudios_Titulaciones_Select", "@IdTipoEstudios", idEstudio)
+        Assert.That(asignadas.Rows.Cast(Of DataRow)().Select(Function(r) r("IdTitulacion")), [Is].EqualTo({idTitulacion}))
+    End Sub
+    <Test>
+    Public Sub CodigosPostales()
+        Inserta("up_Localidades_Insert", "@IdLocalidad", "@Nombre", "Dos Hermanas")
+        Dim lista = AbreDesdeMenu(Of CodigosPostalesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of CodigosPostalesModiForm)()
+        Texto(modi, "uxtxtCodigo").Valor = "41700"
+        Pulsa(modi, Guardar)
+        Assert.That(Aviso(modi, "uxfndLocalidad"), [Is].EqualTo("Por favor, seleccione una localidad válida."))
+
+        ' The finder's button opens the localities' list to pick one.
+        Dim localidad = Control(Of LabelBuscar)(modi, "uxfndLocalidad")
+        CType(localidad.Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+        Dim localidades = Hijo(Of LocalidadesForm)()
+        Busca(localidades)
+        SeleccionaFila(localidades, "uxgrd", 0)
+        localidades.SeleccionaRegistroActual()
+        Assert.That(localidad.TextBox.Text, [Is].EqualTo("Dos Hermanas"))
+        Pulsa(modi, Guardar)
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Codigo")), [Is].EqualTo({"41700"}))
+
+        Control(Of FiltroText)(lista, "uxfltCodigo").Valor = "41000"
+        Busca(lista)
+        Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
+        Control(Of FiltroText)(lista, "uxfltCodigo").Valor = String.Empty
+        Busca(lista)
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub Festividades()
+        Comun.Datos.Execute("up_TiposCerrados_Insert", "@IdTipo", 102, "@Nombre", "País", "@IdTipoDefinicion", 17)
+        Dim idPais = Inserta("up_Paises_Insert", "@IdPais", "@Nombre", "España")
+        Dim lista = AbreDesdeMenu(Of FestividadesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of FestividadesModiForm)()
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(modi, "uxtxtDescripcion"), [Is].EqualTo("Por favor, introduzca un nombre."))
+
+        Texto(modi, "uxtxtDescripcion").Valor = "Año nuevo"
+        Control(Of LabelDate)(modi, "uxpckFecha").Valor = New Date(2025, 1, 1)
+        Control(Of LabelCombo)(modi, "uxcmbTipo").Valor = 102
+        Control(Of LabelBuscar)(modi, "uxfndLugar").Valor = idPais
+        Control(Of Button)(modi, "uxbtnSociedadNuevo").PerformClick()
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+
+        Dim festividad = Filas(lista, "uxgrd").Single()
+        Assert.That(festividad("Descripcion"), [Is].EqualTo("Año nuevo"))
+        Dim lugares = Comun.Datos.Select("up_Festividades_Lugares_Select", "@IdFestividad", festividad("IdFestividad"))
+        Assert.That(lugares.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("IdPais"))), [Is].EqualTo({idPais}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
+    End Sub
+    ''' <summary>The day's rates, served as the central bank publishes them by a stand-in on this machine.</summary>
+    <Test>
+    Public Sub MonedasYConversionesDelDia()
+        Dim lista = AbreDesdeMenu(Of MonedasForm)()
+        AñadeFiltraModificaElimina(Of MonedasModiForm)(lista, "Nombre", Sub(f) Texto(f, "uxtxtNombreCorto").Valor = "USD")
+
+        Dim libre As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        libre.Start()
+        Dim puerto = CType(libre.LocalEndpoint, Net.IPEndPoint).Port
+        libre.Stop()
+        Using servidor As New Net.HttpListener
+            servidor.Prefixes.Add("http://127.0.0.1:" & puerto & "/")
+            servidor.Start()
+            Dim sirve = Task.Run(Sub()
+                                     Dim xml = Text.Encoding.UTF8.GetBytes("<?xml version=""1.0"" encoding=""UTF-8""?><gesmes:Envelope xmlns:gesmes=""http://www.gesmes.org/xml/2002-08-01"" xmlns=""http://www.ecb.int/vocabulary/2002-08-01/eurofxref""><Cube><Cube time=""2025-05-09""><Cube currency=""USD"" rate=""1.1214""/><Cube currency=""JPY"" rate=""163.25""/></Cube></Cube></gesmes:Envelope>")
+                                     While servidor.IsListening
+                                         Dim contexto = servidor.GetContext()
+                                         contexto.Response.OutputStream.Write(xml, 0, xml.Length)
+                                         contexto.Response.Close()
+                                     End While
+                                 End Sub)
+            Dim ajustes = CType(GetType(MonedasForm).Assembly.GetType("General.My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
+            ajustes("UrlConversionesMonedas") = "http://127.0.0.1:" & puerto & "/eurofxref-daily.xml"
+
+            Assert.That(Responde(Sub() Pulsa(lista, "uxToolStripButtonDescargarUltimasConversiones")), [Is].EqualTo({"Actualización de conversiones", "Actualización correcta"}))
+            Dim cambios = Comun.Datos.Select("up_MonedasHistoricoConversiones_Select").Rows.Cast(Of DataRow)()
+            Assert.That(cambios.Select(Function(r) r("Codigo") & " " & CDec(r("Conversion"))), [Is].EqualTo({"USD 1.1214", "JPY 163.25"}))
+            Assert.That(cambios.Select(Function(r) CDate(r("FechaConversion"))).Distinct(), [Is].EqualTo({New Date(2025, 5, 9)}))
+
+            ' The same day's rates are not stored twice.
+            Assert.That(Responde(Sub() Pulsa(lista, "uxToolStripButtonDescargarUltimasConversiones")), [Is].EqualTo({"Actualización de conversiones", "Actualizar"}))
+            Assert.That(Comun.Datos.Select("up_MonedasHistoricoConversiones_Select").Rows.Count, [Is].EqualTo(2))
+
+            SeleccionaFila(lista, "uxgrd", 0)
+            Assert.That(Responde(Sub() Pulsa(lista, "uxToolStripButtonHistoricoConversiones"), Function(f) Filas(f, "uxgrd").Count), [Is].EqualTo({2}))
+            servidor.Stop()
+        End Using
+    End Sub
+    <Test>
+    Public Sub UnidadesMedidaYConversiones()
+        Dim idTipo = Inserta("up_Tipos_Insert", "@IdTipo", "@Nombre", "Longitud", "@IdTipoDefinicion", 1)
+        Dim lista = AbreDesdeMenu(Of UnidadesMedidaForm)()
+        Dim modi As UnidadesMedidaModiForm = Nothing
+        For Each unidad In {"Kilómetro km", "Metro m", "Metro m"}
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            modi = Hijo(Of UnidadesMedidaModiForm)()
+            Texto(modi, "uxtxtNombre").Valor = unidad.Split(" "c)(0)
+            Texto(modi, "uxtxtSimbolo").Valor = unidad.Split(" "c)(1)
+            Control(Of LabelCombo)(modi, "uxcmbTipo").Valor = idTipo
+            Pulsa(modi, Guardar)
+        Next
+        Assert.That(Aviso(modi, "uxtxtNombre"), [Is].EqualTo("Esta unidad se repite. Por favor, cambie el nombre."))
+        modi.Close()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Kilómetro", "Metro"}))
+
+        ' The kilometre's conversions, from its list.
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonConversion")
+        Dim conversiones = Hijo(Of ConversionesForm)()
+        Pulsa(conversiones, "uxToolStripButtonNuevo")
+        Dim conversion = Hijo(Of ConversionesModiForm)()
+        Control(Of LabelCombo)(conversion, "uxcmbUnidadInicial").Valor = 1
+        Control(Of LabelCombo)(conversion, "uxcmbUnidadFinal").Valor = 1
+        Texto(conversion, "uxtxtFactorConversion").Valor = "1000"
+        Pulsa(conversion, Guardar)
+        Assert.That(Aviso(conversion, "uxcmbUnidadFinal"), [Is].EqualTo("Por favor, introduzca una unidad de conversion final distinta a la inicial."))
+        Assert.That(CDbl(Texto(conversion, "uxtxtFactorConversionInverso").Valor), [Is].EqualTo(0.001))
+        Control(Of LabelCombo)(conversion, "uxcmbUnidadFinal").Valor = 2
+        Pulsa(conversion, Guardar)
+        Assert.That(Filas(conversiones, "uxgrd").Select(Function(r) CInt(r("IdUnidadMedidaFinal")) & " " & CDec(r("FactorConversion"))), [Is].EqualTo({"2 1000"}))
+    End Sub
+End Class
