@@ -65,6 +65,20 @@ Public Class PrincipalForm
         Opcion(Of General.TiposForm)(general, "Tipos")
         ' Sociedades
         ' Contactos, incidencias, campañas
+        Opcion(Of General.ContactosConArbolForm)(general, "Contactos")
+        Opcion(Of General.ContactosPermisosForm)(general, "Permisos de contactos")
+        Opcion(Of General.ContactosPlantillasModiForm)(general, "Plantillas de horarios de contactos")
+        Opcion(Of General.ContactosTipificacionLlamadasModiForm)(general, "Tipificación de llamadas")
+        Opcion(Of General.IncidenciasForm)(general, "Incidencias")
+        Opcion(Of General.IncidenciasConArbolForm)(general, "Incidencias en árbol")
+        Opcion(Of General.IncidenciasClasificacionesForm)(general, "Clasificaciones de incidencias")
+        Opcion(Of General.IncidenciasTipificacionModiForm)(general, "Tipificación de incidencias")
+        Opcion(Of General.MarcadoresForm)(general, "Marcadores")
+        Opcion(Of General.SegmentacionForm)(general, "Segmentación")
+        Opcion(Of General.SegmentacionPorCampoForm)(general, "Segmentación por campo")
+        Opcion(Of General.AlertasForm)(general, "Alertas")
+        Opcion(Of General.CurriculumsForm)(general, "Currículums")
+        Opcion(Of General.CheckListsForm)(general, "Checklists")
         ' Documentos
         ' Informes
         Opcion(Of General.InformesForm)(general, "Informes")
