@@ -88,16 +88,6 @@ Namespace Comun
                 End Set
             End Property
 
-            ''' <summary>Hands the notice of one sending definition (row indice of definiciones) about a record
-            ''' to the server, which builds and sends it.</summary>
-            Public Sub GenerarAviso(ByVal definiciones As DataTable, ByVal registro As DataRow, ByVal indice As Integer, ByVal datosExtra As Object)
-                Dim definicion As DataRow = definiciones.Rows(indice)
-                Dim parametros As New GestorParametros
-                If definiciones.Columns.Contains("IdGeneradorEnvio") Then parametros.Add("@IdGeneradorEnvio", definicion("IdGeneradorEnvio"))
-                If registro.Table.Columns.Contains(NombreIdRegistro) Then parametros.Add("@IdRegistro", registro(NombreIdRegistro))
-                Datos.Execute("up_GeneradorEnvios_GenerarAviso", parametros)
-            End Sub
-
 #Region " Puntos de extensión de las pantallas "
             ''' <summary>Gives each tool bar button whose Tag is an EventHandler its click.</summary>
             Public Overridable Sub EstablecerManejadoresAcciones()
