@@ -32,6 +32,16 @@ Public Class GeneralContactosTests
         Return Filas(lista, "uxgrd").Select(Function(r) r(nombre)).ToArray()
     End Function
 
+    ''' <summary>A control of a screen that is not on it (a menu item of its context menu).</summary>
+    Private Shared Function Campo(Of T)(ByVal formulario As Form, ByVal nombre As String) As T
+        Return CType(formulario.GetType().GetProperty(nombre, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(formulario), T)
+    End Function
+
+    ''' <summary>The user ends editing a tree node's label with the text.</summary>
+    Private Shared Sub Etiqueta(ByVal arbol As TreeView, ByVal nodo As TreeNode, ByVal texto As String)
+        GetType(TreeView).GetMethod("OnAfterLabelEdit", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(arbol, {New NodeLabelEditEventArgs(nodo, texto)})
+    End Sub
+
     ''' <summary>Opens the grid's first record in its edit screen.</summary>
     Private Function Modifica(Of TModi As Form)(ByVal lista As Form) As TModi
         SeleccionaFila(lista, "uxgrd", 0)
@@ -114,5 +124,61 @@ Public Class GeneralContactosTests
                                                                           Control(Of LabelCombo)(modi, "uxcmbTipoIntegrante").Valor = 3
                                                                           Control(Of LabelCombo)(modi, "uxcmbTipoCampo").Valor = 5
                                                                       End Sub)
+    End Sub
+    ''' <summary>A typification tree: a node without a name is dropped; a category and its subcategory are saved, read
+    ''' back, and the subcategory opens its owner types' screen.</summary>
+    Private Sub Tipificacion(Of TModi As Form, TAsociados As Form)()
+        Dim modi = AbreDesdeMenu(Of TModi)()
+        Dim arbol = Control(Of TreeView)(modi, "uxTree")
+        Campo(Of ToolStripMenuItem)(modi, "uxToolStripMenuItemNuevo").PerformClick()
+        Etiqueta(arbol, arbol.Nodes(0), "")
+        Assert.That(arbol.Nodes, [Is].Empty)
+        Campo(Of ToolStripMenuItem)(modi, "uxToolStripMenuItemNuevo").PerformClick()
+        Etiqueta(arbol, arbol.Nodes(0), "Comercial")
+        arbol.SelectedNode = arbol.Nodes(0)
+        Campo(Of ToolStripMenuItem)(modi, "uxToolStripMenuItemNuevoHijo").PerformClick()
+        Etiqueta(arbol, arbol.Nodes(0).Nodes(0), "Venta")
+        Guarda(modi)
+
+        modi = AbreDesdeMenu(Of TModi)()
+        arbol = Control(Of TreeView)(modi, "uxTree")
+        Assert.That(arbol.Nodes(0).Text, [Is].EqualTo("Comercial"))
+        Assert.That(arbol.Nodes(0).Nodes(0).Text, [Is].EqualTo("Venta"))
+        arbol.SelectedNode = arbol.Nodes(0).Nodes(0)
+        Campo(Of ToolStripMenuItem)(modi, "uxToolStripMenuItemAsignarAsociados").PerformClick()
+        Assert.That(CObj(Hijo(Of TAsociados)()).Id, [Is].GreaterThan(0))
+    End Sub
+
+    <Test>
+    Public Sub TipificacionDeLlamadas()
+        Tipificacion(Of ContactosTipificacionLlamadasModiForm, ContactosTipificacionLlamadasTiposPropietariosModiForm)()
+    End Sub
+
+    <Test>
+    Public Sub TipificacionDeIncidencias()
+        Tipificacion(Of IncidenciasTipificacionModiForm, IncidenciasTipificacionTiposPropietariosModiForm)()
+    End Sub
+
+    <Test>
+    Public Sub PermisosDeContactos()
+        TipoPaises("up_ContactosTiposPropietarios_Insert", 4)
+        Registra("up_Paises_Insert", "@IdPais", 9, "@Nombre", "Francia")
+        Dim lista = AbreDesdeMenu(Of ContactosPermisosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ContactosPermisosModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbTipoPropietario_Realizador").Valor = 4
+        Guarda(modi)
+        Assert.That(ErrorDe(modi, "uxfndPropietario_Realizador"), [Is].EqualTo("Debe seleccionar el propietario realizador."))
+        Control(Of LabelBuscar)(modi, "uxfndPropietario_Realizador").Valor = 9
+        Control(Of RadioButtonI)(modi, "uxoptGeneral").Checked = True
+        Control(Of LabelCombo)(modi, "uxcmbAccesoContacto").Valor = 1
+        Guarda(modi)
+
+        Control(Of FiltroCombo)(lista, "uxfltTipoPropietario_Realizador").Checked = True
+        Control(Of FiltroCombo)(lista, "uxfltTipoPropietario_Realizador").Valor = 4
+        Control(Of FiltroBuscar)(lista, "uxfltPropietario_Realizador").Valor = 9
+        Assert.That(Columna(lista, "IdPropietarioRealizador"), [Is].EqualTo({9}))
+        modi = Modifica(Of ContactosPermisosModiForm)(lista)
+        Assert.That(Control(Of LabelBuscar)(modi, "uxfndPropietario_Realizador").Valor, [Is].EqualTo(9))
     End Sub
 End Class
