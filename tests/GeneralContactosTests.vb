@@ -17,13 +17,18 @@ Public Class GeneralContactosTests
                                               "@ProcedimientoSelect", "up_Paises_Select", "@Formulario", "General.PaisesForm"}.Concat(mas).ToArray())
     End Sub
 
+    ''' <summary>The edit screen's save button, or its tool bar's when the screen uses the new bar.</summary>
     Private Shared Sub Guarda(ByVal modi As Form)
-        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        If modi.Controls.Find("uxToolStripBarra", False).Any() Then
+            Pulsa(modi, "uxToolStripButtonGuardar")
+        Else
+            Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        End If
         Application.DoEvents()
     End Sub
 
     Private Shared Function ErrorDe(ByVal modi As Form, ByVal nombre As String) As String
-        Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
+        Dim errores = Campo(Of ErrorProvider)(modi, "uxErrorProvider")
         Return errores.GetError(modi.Controls.Find(nombre, True).Single())
     End Function
 
@@ -180,5 +185,84 @@ Public Class GeneralContactosTests
         Assert.That(Columna(lista, "IdPropietarioRealizador"), [Is].EqualTo({9}))
         modi = Modifica(Of ContactosPermisosModiForm)(lista)
         Assert.That(Control(Of LabelBuscar)(modi, "uxfndPropietario_Realizador").Valor, [Is].EqualTo(9))
+    End Sub
+    <Test>
+    Public Sub PlantillasDeHorarios()
+        Dim modi = AbreDesdeMenu(Of ContactosPlantillasModiForm)()
+        Guarda(modi)
+        Assert.That(ErrorDe(modi, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Mañanas"
+        Dim dias = Control(Of DataGridView)(modi, "uxgrdFechas")
+        dias.Rows(1).Cells(1).Value = #9:00:00 AM#
+        dias.Rows(2).Cells(1).Value = #1:00:00 PM#
+        Guarda(modi)
+        Dim plantilla = Comun.Datos.SelectRegistro("up_ContactosPlantillas_Select")
+        Assert.That(plantilla("Nombre"), [Is].EqualTo("Mañanas"))
+        Dim horarios = Comun.Datos.Select("up_ContactosPlantillasHorarios_Select", "@IdContactoPlantilla", plantilla("IdContactoPlantilla"))
+        Assert.That(horarios.Rows.Count, [Is].EqualTo(7))
+        Assert.That(CDate(horarios.Select("Dia = 1")(0)("InicioMañana")).Hour, [Is].EqualTo(9))
+    End Sub
+
+    <Test>
+    Public Sub Curriculums()
+        ' A CV the host already holds, with every column its procedure gives.
+        Registra("up_Curriculums_Insert", "@IdCurriculum", 1, "@Nombre", "Luis", "@PrimerApellido", "Pena", "@SegundoApellido", "Rey", "@FechaNacimiento", #1/2/1980#, "@IdTipoSexo", 1, "@Nuss", "1",
+                 "@IdTipoDocumento", 1, "@Documento", "00000000T", "@Direccion", "Rúa", "@Poblacion", "Lugo", "@CodigoPostal", "27001", "@IdPais", 1, "@IdProvincia", 1)
+        Dim lista = AbreDesdeMenu(Of CurriculumsForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of CurriculumsModiForm)()
+        Dim datos = Control(Of PanelDatosPersonales)(modi, "uxPanelDatosPersonales")
+        Guarda(modi)
+        Assert.That(Campo(Of ErrorProvider)(modi, "uxErrorProvider").GetError(datos.TextBoxNombre), [Is].EqualTo("Por favor, introduzca un nombre."))
+        datos.TextBoxNombre.Text = "Ana"
+        datos.TextBoxPrimerApellido.Text = "Souto"
+        Control(Of PanelDocumento)(modi, "uxPanelDocumento").TextBoxDocumento.Text = "12345678Z"
+        Guarda(modi)
+        Assert.That(Columna(lista, "Nombre"), [Is].EquivalentTo({"Luis", "Ana"}))
+        SeleccionaFila(lista, "uxgrd", Filas(lista, "uxgrd").FindIndex(Function(r) CStr(r("Nombre")) = "Ana"))
+        Pulsa(lista, "uxToolStripButtonModificar")
+        modi = Hijo(Of CurriculumsModiForm)()
+        Control(Of PanelDatosPersonales)(modi, "uxPanelDatosPersonales").TextBoxNombre.Text = "Eva"
+        Guarda(modi)
+        Assert.That(Columna(lista, "Nombre"), [Is].EquivalentTo({"Luis", "Eva"}))
+        SeleccionaFila(lista, "uxgrd", Filas(lista, "uxgrd").FindIndex(Function(r) CStr(r("Nombre")) = "Eva"))
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Luis"}))
+    End Sub
+
+    <Test>
+    Public Sub Incidencias()
+        TipoPaises("up_nc_IncidenciasTiposPropietarios_Insert", 6)
+        Registra("up_Paises_Insert", "@IdPais", 9, "@Nombre", "Francia")
+        Dim lista = AbreDesdeMenu(Of IncidenciasForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of IncidenciasModiForm)()
+        modi.uxcmbTipoPropietario_Asociado.Valor = 6
+        modi.uxfndPropietario_Asociado.Valor = 9
+        Guarda(modi)
+        Assert.That(ErrorDe(modi, "uxfndPropietario_Realizador"), [Is].EqualTo("Por favor, seleccione el registro que crea la incidencia."))
+        Control(Of LabelCombo)(modi, "uxcmbTipoPropietario_Realizador").Valor = 6
+        Control(Of LabelBuscar)(modi, "uxfndPropietario_Realizador").Valor = 9
+        Guarda(modi)
+
+        Control(Of FiltroCombo)(lista, "uxfltTipoPropietario_Asociado").Checked = True
+        Control(Of FiltroCombo)(lista, "uxfltTipoPropietario_Asociado").Valor = 6
+        Assert.That(Columna(lista, "IdIncidencia").Length, [Is].EqualTo(1))
+        Assert.That(Comun.Datos.Select("up_nc_Incidencias_Propietarios_Select", "@IdPropietario", 9).Rows.Count, [Is].EqualTo(2))
+    End Sub
+
+    <Test>
+    Public Sub AsignacionDeCheckLists()
+        Registra("up_MCL_CheckLists_Insert", "@IdCheckList", 3, "@Nombre", "Apertura", "@Fecha", Today)
+        Registra("up_MCL_CheckLists_Propietarios_Insert", "@IdCheckListPropietario", 1, "@IdTipoPropietario", 6, "@IdPropietario", 8, "@IdCheckList", 3, "@Nombre", "Apertura",
+                 "@Estado", "Cubierto", "@FechaAsignacion", Today, "@Fecha", Today)
+        Dim asignacion As New CheckListAsignacionModiForm With {.IdTipoPropietario = 6, .IdPropietario = 9, .MdiParent = Principal}
+        asignacion.Show()
+        Control(Of Button)(asignacion, "uxbtnAñadir").PerformClick()
+        Assert.That(ErrorDe(asignacion, "uxfndCheckList"), [Is].EqualTo("Por favor, introduzca un checklist."))
+        Control(Of LabelBuscar)(asignacion, "uxfndCheckList").Valor = 3
+        Control(Of Button)(asignacion, "uxbtnAñadir").PerformClick()
+        Assert.That(Comun.Datos.Select("up_MCL_CheckLists_Propietarios_Select", "@IdPropietario", 9).Rows.Count, [Is].EqualTo(1))
+        Assert.That(Filas(asignacion, "uxgrdAsignados").Select(Function(r) r("Nombre")), [Is].EqualTo({"Apertura"}))
     End Sub
 End Class

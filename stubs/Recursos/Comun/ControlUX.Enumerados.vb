@@ -13,12 +13,13 @@ Namespace Comun
             Borrado = Eliminar
         End Enum
 
-        ' How an edit screen was opened; the names of one way share its value.
+        ' How an edit screen was opened; the names of one way share its value. Opened by default is opened
+        ' for a new record (the screens save a new record's links when TipoApertura is Normal, that is 0).
         Public Enum TipoAperturaFormularioModificacion
             Defecto
             Normal = Defecto
             Apertura = Defecto
-            Alta
+            Alta = Defecto
             Add = Alta
             Anadiendo = Alta
             Añadir = Alta

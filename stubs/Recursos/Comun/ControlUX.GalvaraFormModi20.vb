@@ -23,7 +23,8 @@ Namespace Comun
             Public Property UsarNuevaBarra As Boolean
             Public Property TipoApertura As TipoAperturaFormularioModificacion
             Public Property TipoAccesoDatos As TipoAccesoDatosFormulario
-            Public Property AutoGuardar As Boolean
+            ''' <summary>Whether the screen saves the records it links to its own (the designers turn it off).</summary>
+            Public Property AutoGuardar As Boolean = True
             Public Property AutoCubrir As Boolean
             Public Property PreguntarAlGuardar As Boolean
             Public Property PreguntaGuardar As String
