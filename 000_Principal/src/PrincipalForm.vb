@@ -25,9 +25,27 @@ Public Class PrincipalForm
 
     ' Each part's screens that nothing else opens.
     Private Sub MenuFacturacion()
+        Dim facturacion As ToolStripMenuItem = Menu("Facturación")
+        Opcion(Of Facturacion.FacturacionForm)(facturacion, "Facturación")
+        Opcion(Of Facturacion.FacturacionNuevoForm)(facturacion, "Facturación (nueva)")
+        Opcion(Of Facturacion.FacturacionNuevoAsesoriasForm)(facturacion, "Facturación a asesorías")
+        Opcion(Of Facturacion.FacturacionNuevoClientesForm)(facturacion, "Facturación a clientes")
+        Opcion(Of Facturacion.FacturacionNuevoEmpresasColaboradorasForm)(facturacion, "Facturación a empresas colaboradoras")
+        Opcion(Of Facturacion.FacturacionTarifasClientesModiForm)(facturacion, "Tarifas de clientes")
+        Opcion(Of Facturacion.FacturacionTarifasNuevoModiForm)(facturacion, "Tipos de tarifas de proveedores")
+        Opcion(Of Facturacion.FacturacionHorasMesFinModiForm)(facturacion, "Horas del mes final")
+        Opcion(Of Facturacion.FacturacionAuditoriaGlobeClientesForm)(facturacion, "Auditoría de Globe")
+        Opcion(Of Facturacion.FacturacionClientesResumenMensualForm)(facturacion, "Resumen mensual de facturación")
+        Opcion(Of Facturacion.PanelDeControlForm)(facturacion, "Cuadro de mando")
     End Sub
 
     Private Sub MenuTeldaVan()
+        Dim teldaVan As ToolStripMenuItem = Menu("TeldaVan")
+        Opcion(Of TeldaVan.AlumnosModiForm)(teldaVan, "Alumnos")
+        Opcion(Of TeldaVan.DatosContactoTelrivelModiForm)(teldaVan, "Datos de contacto de la empresa")
+        Opcion(Of TeldaVan.DelegacionesInemModiForm)(teldaVan, "Delegaciones del INEM")
+        Opcion(Of TeldaVan.DocumentosModiForm)(teldaVan, "Plantillas de documentos")
+        Opcion(Of TeldaVan.PersonalModiForm)(teldaVan, "Personal")
     End Sub
 
     Private Sub MenuGestionWeb()
@@ -64,6 +82,8 @@ Public Class PrincipalForm
         Opcion(Of General.TiposDefinicionesForm)(general, "Definiciones de tipos")
         Opcion(Of General.TiposForm)(general, "Tipos")
         ' Sociedades
+        Opcion(Of General.ConfiguracionSociedadModiForm)(general, "Sociedad, almacén y centro de trabajo del usuario")
+        Opcion(Of General.AulasForm)(general, "Aulas")
         ' Contactos, incidencias, campañas
         Opcion(Of General.ContactosConArbolForm)(general, "Contactos")
         Opcion(Of General.ContactosPermisosForm)(general, "Permisos de contactos")
@@ -80,15 +100,44 @@ Public Class PrincipalForm
         Opcion(Of General.CurriculumsForm)(general, "Currículums")
         Opcion(Of General.CheckListsForm)(general, "Checklists")
         ' Documentos
+        Opcion(Of General.ArchivosTiposPropietariosConfiguracionForm)(general, "Configuración de archivos por tipo de propietario")
+        Opcion(Of General.ArchivosConfiguracionExtensionesForm)(general, "Extensiones de archivos")
+        Opcion(Of General.ArchivosMovimientosForm)(general, "Movimientos de archivos")
+        Opcion(Of General.ArchivosHotFoldersModiForm)(general, "Carpetas de importación")
+        Opcion(Of General.ProcesarImagenesModiForm)(general, "Procesar imágenes")
         ' Informes
         Opcion(Of General.InformesForm)(general, "Informes")
         Opcion(Of General.InformesFiltrosForm)(general, "Filtros de los orígenes de impresión")
         Opcion(Of General.InformesFiltrosValoresForm)(general, "Valores de los filtros de los informes")
         ' Contabilidad y tesorería
+        Opcion(Of General.ContabilidadEjerciciosForm)(general, "Ejercicios contables")
+        Opcion(Of General.ContabilidadCuentasContablesForm)(general, "Cuentas contables")
+        Opcion(Of General.ContabilidadAsientosForm)(general, "Libro diario")
+        Opcion(Of General.ContabilidadAsientosConceptosForm)(general, "Conceptos de asientos")
+        Opcion(Of General.ContabilidadBalancesForm)(general, "Balances")
+        Opcion(Of General.ContabilidadAnaliticaEjerciciosForm)(general, "Ejercicios de contabilidad analítica")
+        Opcion(Of General.ContabilidadAnaliticaAsientosForm)(general, "Asientos de contabilidad analítica")
+        Opcion(Of General.CuentasTesoreriaForm)(general, "Cuentas de tesorería")
+        Opcion(Of General.CuentasTesoreriaSaldosForm)(general, "Saldos de tesorería")
         ' Elearning, administración
+        Opcion(Of General.PlataformasElearningInstanciasForm)(general, "Instancias de plataformas e-learning")
+        Opcion(Of General.PlataformasElearningInstanciasUsuariosForm)(general, "Usuarios de instancias de plataformas e-learning")
+        Opcion(Of General.PlataformasElearningInstanciasUsuariosModiForm)(general, "Usuario de instancia de plataforma e-learning")
+        Opcion(Of General.BloqueosRegistrosForm)(general, "Bloqueo de documentos")
+        Opcion(Of General.ConsultasSQLModiForm)(general, "Consultas SQL")
+        Opcion(Of General.ConsultasSQLVisorForm)(general, "Visor de consultas SQL")
+        Opcion(Of General.ControlCopiasSeguridadForm)(general, "Control de copias de seguridad")
+        Opcion(Of General.HistoricosForm)(general, "Históricos")
+        Opcion(Of General.HistoricosModificacionesTablasForm)(general, "Tablas con histórico de modificaciones")
+        Opcion(Of General.RegistroDeCambiosForm)(general, "Registro de cambios")
+        Opcion(Of General.ManualesAplicacionForm)(general, "Manuales de la aplicación")
+        Opcion(Of General.ConveniosForm)(general, "Convenios")
     End Sub
 
     Private Sub MenuMateriales()
+        Dim materiales As ToolStripMenuItem = Menu("Materiales")
+        Opcion(Of Materiales.MaterialesModiForm)(materiales, "Materiales didácticos")
+        Opcion(Of Materiales.TiposMaterialesModiForm)(materiales, "Tipos de materiales")
     End Sub
 
     Private Sub MenuTutorizacionAlumnos()

@@ -469,4 +469,14 @@ Partial Public Class ArchivosForm
 
 #End Region
 
+    Private Sub ControlarResolucion()
+        If Screen.PrimaryScreen.Bounds.Height < 721 Then
+            Me.Height = 575
+            If Me.Width > 990 Then Me.Width = 990
+        ElseIf Screen.PrimaryScreen.Bounds.Height < 769 Then
+            Me.Height = 623
+            If Me.Width > 990 Then Me.Width = 990
+        End If
+    End Sub
+
 End Class

@@ -21,7 +21,7 @@ Namespace Comun
             Public Property Posicion As Point
             Public Property DarFormatoAlGrid As Boolean = True
             Public Property ComprobarSeguridad As ComprobarSeguridadFormulario
-            Public Property TipoAccesoDatos As TipoAccesoDatosFormulario
+            Public Property TipoAccesoDatos As TipoAccesoDatosFormulario = TipoAccesoDatosFormulario.TablaÚnica
             Public Property AbrirFormulariosModificacionConDobleClick As Boolean = True
             Public Property AbrirFormulariosModificacionComoModales As Boolean
             Public Property RealizarEfectoAtenuacion As Boolean
@@ -87,16 +87,6 @@ Namespace Comun
                     myBotonBuscar = value
                 End Set
             End Property
-
-            ''' <summary>Hands the notice of one sending definition (row indice of definiciones) about a record
-            ''' to the server, which builds and sends it.</summary>
-            Public Sub GenerarAviso(ByVal definiciones As DataTable, ByVal registro As DataRow, ByVal indice As Integer, ByVal datosExtra As Object)
-                Dim definicion As DataRow = definiciones.Rows(indice)
-                Dim parametros As New GestorParametros
-                If definiciones.Columns.Contains("IdGeneradorEnvio") Then parametros.Add("@IdGeneradorEnvio", definicion("IdGeneradorEnvio"))
-                If registro.Table.Columns.Contains(NombreIdRegistro) Then parametros.Add("@IdRegistro", registro(NombreIdRegistro))
-                Datos.Execute("up_GeneradorEnvios_GenerarAviso", parametros)
-            End Sub
 
 #Region " Puntos de extensión de las pantallas "
             ''' <summary>Gives each tool bar button whose Tag is an EventHandler its click.</summary>
@@ -258,6 +248,28 @@ Namespace Comun
                 End Try
             End Sub
 
+            ''' <summary>Sends the notice of the generator's row indice (its IdAviso) with the record's
+            ''' values as parameters, through the notices module (Avisos.dll).</summary>
+            Public Sub GenerarAviso(ByVal generadores As DataTable, ByVal registro As DataRow, ByVal indice As Integer, ByVal formulario As Object)
+                Try
+                    Dim generador As DataRow = generadores.Rows(indice)
+                    If Not generador.Table.Columns.Contains("IdAviso") OrElse IsDBNull(generador("IdAviso")) Then Return
+                    Dim parametros As New GestorParametros
+                    For Each columna As DataColumn In registro.Table.Columns
+                        parametros.Add("@" & columna.ColumnName, registro(columna))
+                    Next
+                    Dim avisos As Reflection.Assembly = Reflection.Assembly.LoadFrom(IO.Path.Combine(GLOBAL_Ruta, "Avisos.dll"))
+                    Dim envio As Object = avisos.CreateInstance("Avisos.ComunAvisos.EnvioAvisosPorEvento")
+                    envio.CadenaIdsAvisos = CStr(generador("IdAviso"))
+                    envio.ParametrosProcedimientoSql = parametros
+                    envio.PedirConfirmacion = False
+                    envio.MostrarMensajeResumen = False
+                    envio.Procesar()
+                Catch ex As Exception
+                    ControlErrores.Log(ex, Me)
+                End Try
+            End Sub
+
             ''' <summary>Opens the reports screen on the rows the screen shows.</summary>
             Public Overridable Sub myBotonInformes_Click(ByVal sender As Object, ByVal e As EventArgs)
                 Try
@@ -342,7 +354,7 @@ Namespace Comun
                 Return CInt(fila(NombreIdRegistro))
             End Function
 
-            Private Sub AbreFormulario(ByVal tipoAccion As TipoAccionEstandarFormulario)
+            Private Sub AbreFormulario(ByVal tipoAccion As TipoAccionEstandarFormulario, Optional ByVal duplicar As Boolean = False)
                 Try
                     Dim id As Integer = If(tipoAccion = TipoAccionEstandarFormulario.Nuevo, 0, IdActual())
                     If tipoAccion <> TipoAccionEstandarFormulario.Nuevo AndAlso id = 0 Then Return
@@ -351,6 +363,7 @@ Namespace Comun
                     myModiForm.Id = id
                     myModiForm.TipoApertura = If(id = 0, TipoAperturaFormularioModificacion.Alta, TipoAperturaFormularioModificacion.Modificacion)
                     myModiForm.ModoVer = tipoAccion = TipoAccionEstandarFormulario.Ver
+                    myModiForm.ModoDuplicar = duplicar
                     If tipoAccion = TipoAccionEstandarFormulario.Nuevo Then
                         AddHandler myModiForm.FinGuardado, AddressOf ModiForm_FinGuardado_Nuevo
                     Else
@@ -381,6 +394,11 @@ Namespace Comun
 
             Public Overridable Sub Modificar(ByVal sender As Object, ByVal e As EventArgs)
                 AbreFormulario(TipoAccionEstandarFormulario.Modificacion)
+            End Sub
+
+            ''' <summary>Opens the current record in its edit screen to be saved as a new one.</summary>
+            Public Overridable Sub Duplicar(ByVal sender As Object, ByVal e As EventArgs)
+                AbreFormulario(TipoAccionEstandarFormulario.Modificacion, True)
             End Sub
 
             ''' <summary>Deletes the current record once ComprobacionEliminar and the user agree.</summary>

@@ -47,7 +47,7 @@ Namespace Comun
                 Return copia
             End Function
 
-            ''' <summary>A screen that holds its parameters in a Using block lets them go at its end.</summary>
+            ''' <summary>Ends a Using block: the parameters are let go.</summary>
             Public Sub Dispose() Implements IDisposable.Dispose
                 Clear()
             End Sub
