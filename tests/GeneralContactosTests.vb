@@ -265,4 +265,49 @@ Public Class GeneralContactosTests
         Assert.That(Comun.Datos.Select("up_MCL_CheckLists_Propietarios_Select", "@IdPropietario", 9).Rows.Count, [Is].EqualTo(1))
         Assert.That(Filas(asignacion, "uxgrdAsignados").Select(Function(r) r("Nombre")), [Is].EqualTo({"Apertura"}))
     End Sub
+    ''' <summary>While the button runs, the user picks in the countries' list, opened as a dialog, the record named so.</summary>
+    Private Shared Sub EligeEnDialogo(ByVal nombre As String, ByVal boton As Control)
+        Dim reloj As New Timer With {.Interval = 100}
+        AddHandler reloj.Tick, Sub()
+                                   Dim dialogo = Application.OpenForms.OfType(Of PaisesForm)().FirstOrDefault(Function(f) f.Modal)
+                                   If dialogo Is Nothing Then Return
+                                   reloj.Stop()
+                                   Control(Of Button)(dialogo, "uxbtnBuscar").PerformClick()
+                                   Dim fila = Filas(dialogo, "uxgrd").FindIndex(Function(r) CStr(r("Nombre")) = nombre)
+                                   SeleccionaFila(dialogo, "uxgrd", fila)
+                                   GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Control(Of DataGridView)(dialogo, "uxgrd"), {New DataGridViewCellEventArgs(0, fila)})
+                               End Sub
+        reloj.Start()
+        CType(boton.Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+        reloj.Dispose()
+    End Sub
+
+    ''' <summary>The owner filters of the contacts' list screens (opened as ModuloContactos opens them): checking a type
+    ''' enables its finder, choosing it points the finder at the type's records, and each finder's button picks one.</summary>
+    <TestCase(GetType(ContactosForm)), TestCase(GetType(ContactosConArbolForm))>
+    Public Sub PropietariosDeLosContactos(ByVal tipo As Type)
+        TipoPaises("up_ContactosTiposPropietarios_Insert", 4, "@IdTipoPropietarioSubasociado", 4)
+        Registra("up_Paises_Insert", "@IdPais", 9, "@Nombre", "Francia")
+        Registra("up_Paises_Insert", "@IdPais", 10, "@Nombre", "Italia")
+        Dim lista = CType(Activator.CreateInstance(tipo), Form)
+        lista.MdiParent = Principal
+        lista.Show()
+        For Each papel In {"Realizador", "Asociado"}
+            Dim tipoPropietario = Control(Of FiltroCombo)(lista, "uxfltTipoPropietario_" & papel)
+            Dim propietario = Control(Of FiltroBuscar)(lista, "uxfltPropietario_" & papel)
+            tipoPropietario.Checked = True
+            Assert.That(propietario.Enabled, [Is].True)
+            tipoPropietario.Valor = 4
+            Assert.That(propietario.ProcSelect, [Is].EqualTo("up_Paises_Select"))
+            EligeEnDialogo("Italia", propietario)
+            Assert.That(propietario.Valor, [Is].EqualTo(10))
+            tipoPropietario.Checked = False
+            Assert.That(propietario.Enabled, [Is].False)
+            tipoPropietario.Checked = True
+        Next
+        Dim subasociado = Control(Of FiltroBuscar)(lista, "uxfltPropietario_Subasociado")
+        Assert.That(subasociado.Visible AndAlso subasociado.Enabled, [Is].True)
+        EligeEnDialogo("Italia", subasociado)
+        Assert.That(subasociado.Valor, [Is].EqualTo(10))
+    End Sub
 End Class
