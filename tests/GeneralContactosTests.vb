@@ -310,4 +310,51 @@ Public Class GeneralContactosTests
         EligeEnDialogo("Italia", subasociado)
         Assert.That(subasociado.Valor, [Is].EqualTo(10))
     End Sub
+    ''' <summary>G33: a contact added from the contacts' screen, refused first without who makes it; listed, counted and edited.</summary>
+    <Test>
+    Public Sub Contactos()
+        TipoPaises("up_ContactosTiposPropietarios_Insert", 4)
+        Registra("up_Paises_Insert", "@IdPais", 9, "@Nombre", "Francia")
+        Dim lista = AbreDesdeMenu(Of ContactosConArbolForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ContactosModiForm)()
+        modi.uxcmbTipoPropietario_Asociado.Valor = 4
+        modi.uxfndPropietario_Asociado.Valor = 9
+        Guarda(modi)
+        Assert.That(ErrorDe(modi, "uxfndPropietario_Realizador"), [Is].EqualTo("Por favor, seleccione el registro que realiza el contacto."))
+        modi.uxcmbTipoPropietario_Realizador.Valor = 4
+        modi.uxfndPropietario_Realizador.Valor = 9
+        modi.uxtxtObservaciones.Valor = "Llamada de bienvenida"
+        Guarda(modi)
+
+        Assert.That(Columna(lista, "Observaciones"), [Is].EqualTo({"Llamada de bienvenida"}))
+        Assert.That(Control(Of TextBoxI)(lista, "uxtxtTotal").Text, [Is].EqualTo("1"))
+        Assert.That(Comun.Datos.Select("up_Contactos_Propietarios_Select", "@IdPropietario", 9).Rows.Count, [Is].EqualTo(2))
+        ' The host's procedure gives each contact the owners it links (up_Contactos_Propietarios).
+        Registra("up_Contactos_Update", "@IdContacto", Columna(lista, "IdContacto")(0), "@IdTipoPropietarioAsociado", 4, "@IdPropietarioAsociado", 9, "@NombrePropietarioAsociado", "Francia",
+                 "@IdTipoPropietarioRealizador", 4, "@IdPropietarioRealizador", 9, "@NombrePropietarioRealizador", "Francia")
+        modi = Modifica(Of ContactosModiForm)(lista)
+        modi.uxtxtObservaciones.Valor = "Segunda llamada"
+        Guarda(modi)
+        Assert.That(Columna(lista, "Observaciones"), [Is].EqualTo({"Segunda llamada"}))
+    End Sub
+
+    ''' <summary>G34: the classifications, from the contacts' screen without groups.</summary>
+    <Test>
+    Public Sub ClasificacionesDeContactos()
+        Dim contactos = AbreDesdeMenu(Of ContactosSinAgruparForm)()
+        Pulsa(contactos, "uxToolStripButtonContactosClasificacion")
+        Dim lista = Hijo(Of ContactosClasificacionesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ContactosClasificacionesModiForm)()
+        Guarda(modi)
+        Assert.That(ErrorDe(modi, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Interesado"
+        Guarda(modi)
+        Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Interesado"}))
+        modi = Modifica(Of ContactosClasificacionesModiForm)(lista)
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Cliente"
+        Guarda(modi)
+        Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Cliente"}))
+    End Sub
 End Class

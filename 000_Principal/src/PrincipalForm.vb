@@ -86,6 +86,7 @@ Public Class PrincipalForm
         Opcion(Of General.AulasForm)(general, "Aulas")
         ' Contactos, incidencias, campañas
         Opcion(Of General.ContactosConArbolForm)(general, "Contactos")
+        Opcion(Of General.ContactosSinAgruparForm)(general, "Contactos sin agrupar")
         Opcion(Of General.ContactosPermisosForm)(general, "Permisos de contactos")
         Opcion(Of General.ContactosPlantillasModiForm)(general, "Plantillas de horarios de contactos")
         Opcion(Of General.ContactosTipificacionLlamadasModiForm)(general, "Tipificación de llamadas")

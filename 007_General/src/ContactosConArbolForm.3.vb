@@ -532,6 +532,18 @@ Partial Public Class ContactosConArbolForm : Inherits GalvaraFormBusqueda20
     End Sub
 
 
+    ''' <summary>The edit screen of a contact, with the owners this screen was opened for.</summary>
+    Public Overrides Function CogeFormularioAccion(ByVal tipoAccion As TipoAccionEstandarFormulario) As GalvaraFormModi20
+        Dim formulario As New ContactosModiForm
+        formulario.IdTipoPropietario_Asociado = IdTipoPropietario_Asociado
+        formulario.IdPropietario_Asociado = IdPropietario_Asociado
+        formulario.IdTipoPropietario_Realizador = IdTipoPropietario_Realizador
+        formulario.IdPropietario_Realizador = IdPropietario_Realizador
+        formulario.IdCampoEspecificoTipoPropietario_Contactos = IdCampoEspecificoTipoPropietario_Contactos
+        formulario.IdCampoEspecificoTipoPropietario_TipoContacto = IdCampoEspecificoTipoPropietario_TipoContacto
+        Return formulario
+    End Function
+
 #Region " Agrupados y propietarios "
 
     Private Sub InicioConsulta(ByVal sender As Object, ByVal e As EventArgs)

@@ -45,6 +45,8 @@ Namespace Comun
             Dim accion As String = partes(posicion).ToLowerInvariant()
             SyncLock Bloqueo
                 Dim tabla As DataTable = Tablas().Tables(nombreTabla)
+                ' up_Table_Qualifier_Action (up_Contactos_Nuevo_Select): the table is the word before the qualifier.
+                If accion = "select" AndAlso tabla Is Nothing AndAlso posicion >= 3 AndAlso Tablas().Tables.Contains(partes(posicion - 2)) Then tabla = Tablas().Tables(partes(posicion - 2))
                 If accion = "select" Then Return Consulta(tabla, parametros)
                 If tabla Is Nothing Then
                     If accion <> "insert" Then Return New DataTable
