@@ -79,7 +79,7 @@ Public Class GeneralContactosTests
 
     ''' <summary>Adds a record (refused first, with the screen's own message, while its text is empty), finds it,
     ''' renames it, finds it by its filter and deletes it.</summary>
-    Private Sub AñadeModificaElimina(Of TLista As Form, TModi As Form)(ByVal texto As String, ByVal mensaje As String, ByVal campo As String, ByVal filtro As String, Optional ByVal completa As Action(Of TModi) = Nothing)
+    Private Sub AñadeModificaElimina(Of TLista As Form, TModi As Form)(ByVal texto As String, ByVal mensaje As String, ByVal campo As String, ByVal filtro As String, Optional ByVal completa As Action(Of TModi) = Nothing, Optional ByVal elimina As Boolean = True)
         Dim lista = AbreDesdeMenu(Of TLista)()
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of TModi)()
@@ -94,6 +94,7 @@ Public Class GeneralContactosTests
         Guarda(modi)
         If filtro IsNot Nothing Then Control(Of FiltroText)(lista, filtro).Valor = "segundo"
         Assert.That(Columna(lista, campo), [Is].EqualTo({"Segundo"}))
+        If Not elimina Then Return
         Pulsa(lista, "uxToolStripButtonEliminar")
         Assert.That(Columna(lista, campo), [Is].Empty)
     End Sub
@@ -356,5 +357,14 @@ Public Class GeneralContactosTests
         Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Cliente"
         Guarda(modi)
         Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Cliente"}))
+    End Sub
+    ''' <summary>G41: campaigns added, found by name, renamed, and their members' screen opened from the list.</summary>
+    <Test>
+    Public Sub Campañas()
+        AñadeModificaElimina(Of ModuloCampañasForm, ModuloCampañasModiForm)("uxtxtNombre", "Por favor, introduzca un nombre.", "Nombre", "uxfltNombre", Nothing, False)
+        Dim lista = Hijo(Of ModuloCampañasForm)()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonIntegrantes")
+        Assert.That(Hijo(Of ModuloCampañasIntegrantesForm)().IdCampaña, [Is].EqualTo(CInt(Filas(lista, "uxgrd")(0)("IdCampaña"))))
     End Sub
 End Class

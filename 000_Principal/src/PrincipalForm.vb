@@ -94,6 +94,7 @@ Public Class PrincipalForm
         Opcion(Of General.IncidenciasConArbolForm)(general, "Incidencias en árbol")
         Opcion(Of General.IncidenciasClasificacionesForm)(general, "Clasificaciones de incidencias")
         Opcion(Of General.IncidenciasTipificacionModiForm)(general, "Tipificación de incidencias")
+        Opcion(Of General.ModuloCampañasForm)(general, "Campañas")
         Opcion(Of General.MarcadoresForm)(general, "Marcadores")
         Opcion(Of General.SegmentacionForm)(general, "Segmentación")
         Opcion(Of General.SegmentacionPorCampoForm)(general, "Segmentación por campo")
