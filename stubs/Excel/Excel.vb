@@ -1,6 +1,6 @@
 ' Stand-in for Microsoft Excel's automation object "Excel.Application" (a host): it keeps the cells it is
 ' given and, when it is shown, writes the sheet's values (tab-separated rows) as a text file to the folder
-' Excel beside it.
+' Excel beside it; it opens a workbook from such a text file and saves its cells back to it.
 Imports System.Runtime.InteropServices
 
 <ProgId("Excel.Application")>
@@ -24,6 +24,14 @@ Public Class Aplicacion
         End Get
     End Property
 
+    ''' <summary>Opens a workbook: here a text file of tab-separated rows (the format Visible writes).</summary>
+    Public Function Open(ByVal archivo As Object) As Libro
+        Return New Libro(CStr(archivo))
+    End Function
+
+    Public Sub Quit()
+    End Sub
+
     Public Property Visible As Boolean
         Get
             Return False
@@ -39,8 +47,54 @@ Public Class Aplicacion
     End Property
 End Class
 
+''' <summary>A workbook opened from a file: one sheet, saved back to the file as tab-separated rows.</summary>
+Public Class Libro
+    Private ReadOnly myRuta As String
+    Public ReadOnly Property ActiveSheet As New Hoja
+
+    Public Sub New(ByVal ruta As String)
+        myRuta = ruta
+        Dim filas As String() = IO.File.ReadAllLines(ruta)
+        For fila As Integer = 0 To filas.Length - 1
+            Dim valores As String() = filas(fila).Split(ControlChars.Tab)
+            For columna As Integer = 0 To valores.Length - 1
+                If valores(columna) <> String.Empty Then ActiveSheet.Cells(fila + 1, columna + 1).Value = valores(columna)
+            Next
+        Next
+    End Sub
+
+    Public Sub Save()
+        IO.File.WriteAllLines(myRuta, ActiveSheet.Filas())
+    End Sub
+
+    Public Sub Close(Optional ByVal guardarCambios As Object = Nothing)
+    End Sub
+End Class
+
+''' <summary>The count of the rows or columns of a sheet's used range.</summary>
+Public Class Cuenta
+    Public Property Count As Integer
+End Class
+
+Public Class Rango
+    Public Property Rows As New Cuenta
+    Public Property Columns As New Cuenta
+End Class
+
 Public Class Hoja
     Private ReadOnly myCeldas As New Dictionary(Of Tuple(Of Integer, Integer), Celda)
+
+    ''' <summary>Rows 1 to the last used and columns 1 to the last used.</summary>
+    Public ReadOnly Property UsedRange As Rango
+        Get
+            Dim rango As New Rango
+            If myCeldas.Count > 0 Then
+                rango.Rows.Count = myCeldas.Keys.Max(Function(k) k.Item1)
+                rango.Columns.Count = myCeldas.Keys.Max(Function(k) k.Item2)
+            End If
+            Return rango
+        End Get
+    End Property
 
     Public ReadOnly Property Cells(ByVal fila As Integer, ByVal columna As Integer) As Celda
         Get
