@@ -87,6 +87,7 @@ Public Class CurriculumsForm
 
         'Métodos propios del formulario
         uxToolStripButtonAsignarPropietario.Tag = New EventHandler(AddressOf AsignarPropietarioCurriculum)
+        uxToolStripOtros.Items.Add(New ToolStripButton("Exportar currículum") With {.Name = "uxToolStripButtonExportar", .Tag = New EventHandler(AddressOf ExportarCurriculum)})
 
     End Sub
 
