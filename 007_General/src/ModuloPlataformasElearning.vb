@@ -331,6 +331,7 @@ Public Class MoodleManager
         Dim oStreamReader As New StreamReader(dataStream)
         ' The whole body is read as one string. Callers treat an empty string as "no data".
         respuesta = oStreamReader.ReadToEnd()
+        response.Close()
 
         Return respuesta
     End Function
@@ -349,6 +350,7 @@ Public Class MoodleManager
         Dim dataStream As Stream = response.GetResponseStream()
         Dim oStreamReader As New StreamReader(dataStream)
         respuesta = oStreamReader.ReadToEnd()
+        response.Close()
 
         Return respuesta
     End Function

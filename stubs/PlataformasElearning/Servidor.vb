@@ -2,52 +2,88 @@
 ' the SELF SOAP service (Self.SelfUsersMgmt) and Moodle's REST web service, on 127.0.0.1, over a
 ' catalogue (tables Usuarios, Campus, Cursos) kept in an XML file.
 Imports System.Net
+Imports System.Net.Sockets
+Imports System.Text.RegularExpressions
 Imports System.Xml.Linq
 
 Public Class Servidor
     Private Shared ReadOnly Soap As XNamespace = "http://schemas.xmlsoap.org/soap/envelope/"
     Private Shared ReadOnly Mensaje As XNamespace = "http://tempuri.org/SelfUsersMgmt/message/"
     Private Shared ReadOnly Xsi As XNamespace = "http://www.w3.org/2001/XMLSchema-instance"
-    Private ReadOnly myListener As New HttpListener
+    Private ReadOnly myListener As TcpListener
     Private ReadOnly myDatos As New DataSet("Catalogo")
     Private ReadOnly mySesiones As New HashSet(Of String)
 
-    ''' <summary>Serves at the address (for example http://127.0.0.1:8082/) the catalogue of the file:
-    ''' SELF at any path ending in .self, Moodle at any path asked with &amp;wsfunction=.</summary>
+    ''' <summary>Serves at the address (for example http://127.0.0.1:8083/) the catalogue of the file:
+    ''' Moodle where the query asks a wsfunction, SELF elsewhere.</summary>
     Public Sub New(ByVal direccion As String, ByVal archivo As String)
         myDatos.ReadXml(archivo, XmlReadMode.ReadSchema)
-        myListener.Prefixes.Add(If(direccion.EndsWith("/"), direccion, direccion & "/"))
+        Dim uri As New Uri(direccion)
+        myListener = New TcpListener(IPAddress.Parse(uri.Host), uri.Port)
         myListener.Start()
-        myListener.BeginGetContext(AddressOf Atiende, Nothing)
+        myListener.BeginAcceptTcpClient(AddressOf Atiende, Nothing)
     End Sub
 
     Public Shared Sub Main(ByVal args() As String)
-        Dim servidor As New Servidor(If(args.Length > 0, args(0), "http://127.0.0.1:8082/"), If(args.Length > 1, args(1), IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PlataformasElearning.xml")))
+        Dim servidor As New Servidor(If(args.Length > 0, args(0), "http://127.0.0.1:8083/"), If(args.Length > 1, args(1), IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PlataformasElearning.xml")))
         Console.ReadLine()
         servidor.Detener()
     End Sub
 
     Public Sub Detener()
-        myListener.Close()
+        myListener.Stop()
     End Sub
 
+    ''' <summary>One HTTP request: its line, its headers and the body its Content-Length announces
+    ''' (Moodle's calls are POSTs with none).</summary>
     Private Sub Atiende(ByVal resultado As IAsyncResult)
-        Dim contexto As HttpListenerContext
+        Dim cliente As TcpClient
         Try
-            contexto = myListener.EndGetContext(resultado)
-            myListener.BeginGetContext(AddressOf Atiende, Nothing)
-        Catch ex As Exception When TypeOf ex Is ObjectDisposedException OrElse TypeOf ex Is HttpListenerException
+            cliente = myListener.EndAcceptTcpClient(resultado)
+            myListener.BeginAcceptTcpClient(AddressOf Atiende, Nothing)
+        Catch ex As Exception When TypeOf ex Is ObjectDisposedException OrElse TypeOf ex Is SocketException
             Return
         End Try
-        Dim respuesta As XElement
-        Dim funcion As String = contexto.Request.QueryString("wsfunction")
-        SyncLock myDatos
-            respuesta = If(funcion Is Nothing, Self(contexto), Moodle(funcion))
-        End SyncLock
-        contexto.Response.ContentType = "text/xml; charset=utf-8"
-        Using escritor As New IO.StreamWriter(contexto.Response.OutputStream, New Text.UTF8Encoding(False))
-            respuesta.Save(escritor)
+        Using conexion As TcpClient = cliente, flujo As NetworkStream = conexion.GetStream()
+            Dim ruta As String = Linea(flujo).Split(" "c)(1)
+            Dim cabeceras As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+            Dim cabecera As String = Linea(flujo)
+            While cabecera <> String.Empty
+                cabeceras(cabecera.Substring(0, cabecera.IndexOf(":"c))) = cabecera.Substring(cabecera.IndexOf(":"c) + 1).Trim()
+                cabecera = Linea(flujo)
+            End While
+            If cabeceras.ContainsKey("Expect") Then Escribe(flujo, "HTTP/1.1 100 Continue" & vbCrLf & vbCrLf)
+            Dim cuerpo(If(cabeceras.ContainsKey("Content-Length"), CInt(cabeceras("Content-Length")), 0) - 1) As Byte
+            Dim leidos As Integer = 0
+            While leidos < cuerpo.Length
+                leidos += flujo.Read(cuerpo, leidos, cuerpo.Length - leidos)
+            End While
+            Dim funcion As Match = Regex.Match(ruta, "[?&]wsfunction=([^&]*)")
+            Dim sesion As Match = Regex.Match(If(cabeceras.ContainsKey("Cookie"), cabeceras("Cookie"), String.Empty), "SELFSESSION=(\w+)")
+            Dim estado As String = "200 OK"
+            Dim respuesta As XElement
+            SyncLock myDatos
+                respuesta = If(funcion.Success, Moodle(funcion.Groups(1).Value), Self(cuerpo, sesion.Groups(1).Value, cabecera, estado))
+            End SyncLock
+            Dim datos As Byte() = New Text.UTF8Encoding(False).GetBytes(respuesta.ToString(SaveOptions.DisableFormatting))
+            Escribe(flujo, "HTTP/1.1 " & estado & vbCrLf & "Content-Type: text/xml; charset=utf-8" & vbCrLf & "Content-Length: " & datos.Length & vbCrLf & cabecera & "Connection: close" & vbCrLf & vbCrLf)
+            flujo.Write(datos, 0, datos.Length)
         End Using
+    End Sub
+
+    Private Shared Function Linea(ByVal flujo As NetworkStream) As String
+        Dim texto As New Text.StringBuilder
+        Dim b As Integer = flujo.ReadByte()
+        While b >= 0 AndAlso b <> 10
+            If b <> 13 Then texto.Append(ChrW(b))
+            b = flujo.ReadByte()
+        End While
+        Return texto.ToString()
+    End Function
+
+    Private Shared Sub Escribe(ByVal flujo As NetworkStream, ByVal texto As String)
+        Dim datos As Byte() = Text.Encoding.ASCII.GetBytes(texto)
+        flujo.Write(datos, 0, datos.Length)
     End Sub
 
     Private Function Filas(ByVal tabla As String, Optional ByVal columna As String = Nothing, Optional ByVal valor As String = Nothing) As IEnumerable(Of DataRow)
@@ -56,14 +92,13 @@ Public Class Servidor
 
     ''' <summary>A SOAP call of SELF (RPC, encoded): a login opens a session (a cookie) that the other calls need;
     ''' it answers -1 (true) or 0, the 16-bit truth values its callers read.</summary>
-    Private Function Self(ByVal contexto As HttpListenerContext) As XElement
+    Private Function Self(ByVal cuerpo As Byte(), ByVal sesion As String, ByRef cabecera As String, ByRef estado As String) As XElement
         Dim respuesta As XElement
         Try
-            Dim llamada As XElement = XDocument.Load(contexto.Request.InputStream).Descendants(Soap + "Body").Elements().First()
+            Dim llamada As XElement = XDocument.Load(New IO.MemoryStream(cuerpo)).Descendants(Soap + "Body").Elements().First()
             Dim v As Dictionary(Of String, String) = llamada.Elements().ToDictionary(Function(e) e.Name.LocalName, Function(e) e.Value)
             Dim metodo As String = llamada.Name.LocalName
-            Dim sesion As Cookie = contexto.Request.Cookies("SELFSESSION")
-            If metodo <> "SOAPValidateUser" AndAlso (sesion Is Nothing OrElse Not mySesiones.Contains(sesion.Value)) Then Throw New InvalidOperationException("Sesión no iniciada")
+            If metodo <> "SOAPValidateUser" AndAlso Not mySesiones.Contains(sesion) Then Throw New InvalidOperationException("Sesión no iniciada")
             Dim resultado As XElement = Nothing
             Select Case metodo
                 Case "SOAPValidateUser"
@@ -71,11 +106,11 @@ Public Class Servidor
                     If valido Then
                         Dim nueva As String = Guid.NewGuid().ToString("N")
                         mySesiones.Add(nueva)
-                        contexto.Response.SetCookie(New Cookie("SELFSESSION", nueva, "/"))
+                        cabecera = "Set-Cookie: SELFSESSION=" & nueva & "; path=/" & vbCrLf
                     End If
                     resultado = Valor(If(valido, -1, 0), "short")
                 Case "SOAPLogOutUser"
-                    mySesiones.Remove(sesion.Value)
+                    mySesiones.Remove(sesion)
                 Case "SOAPGetAllCampus"
                     resultado = Valor(Lista(Filas("Campus"), "CampusId", "Name"), "string")
                 Case "SOAPGetCampusCourses"
@@ -85,7 +120,7 @@ Public Class Servidor
             End Select
             respuesta = New XElement(Mensaje + (metodo & "Response"), resultado)
         Catch ex As Exception
-            contexto.Response.StatusCode = 500
+            estado = "500 Internal Server Error"
             respuesta = New XElement(Soap + "Fault", New XElement("faultcode", "soap:Server"), New XElement("faultstring", ex.Message))
         End Try
         Return New XElement(Soap + "Envelope", New XAttribute(XNamespace.Xmlns + "soap", Soap), New XAttribute(XNamespace.Xmlns + "xsi", Xsi),
