@@ -40,6 +40,12 @@ Public Class PrincipalForm
     End Sub
 
     Private Sub MenuTeldaVan()
+        Dim teldaVan As ToolStripMenuItem = Menu("TeldaVan")
+        Opcion(Of TeldaVan.AlumnosModiForm)(teldaVan, "Alumnos")
+        Opcion(Of TeldaVan.DatosContactoTelrivelModiForm)(teldaVan, "Datos de contacto de la empresa")
+        Opcion(Of TeldaVan.DelegacionesInemModiForm)(teldaVan, "Delegaciones del INEM")
+        Opcion(Of TeldaVan.DocumentosModiForm)(teldaVan, "Plantillas de documentos")
+        Opcion(Of TeldaVan.PersonalModiForm)(teldaVan, "Personal")
     End Sub
 
     Private Sub MenuGestionWeb()
@@ -115,6 +121,9 @@ Public Class PrincipalForm
     End Sub
 
     Private Sub MenuMateriales()
+        Dim materiales As ToolStripMenuItem = Menu("Materiales")
+        Opcion(Of Materiales.MaterialesModiForm)(materiales, "Materiales didácticos")
+        Opcion(Of Materiales.TiposMaterialesModiForm)(materiales, "Tipos de materiales")
     End Sub
 
     Private Sub MenuTutorizacionAlumnos()
