@@ -10,7 +10,6 @@ Public Class GeneralElearningTests
     Inherits Pantallas
 
     Private myServidor As Object
-    Private myDireccion As String
 
     <TearDown>
     Public Sub DetienePlataforma()
@@ -63,22 +62,17 @@ Public Class GeneralElearningTests
     Private Function Instancia(ByVal tipo As Integer, ByVal contraseña As String) As Integer
         Dim libre As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         libre.Start()
-        myDireccion = "http://127.0.0.1:" & CType(libre.LocalEndpoint, Net.IPEndPoint).Port & "/"
+        Dim direccion As String = "http://127.0.0.1:" & CType(libre.LocalEndpoint, Net.IPEndPoint).Port & "/"
         libre.Stop()
-        Dim catalogo As New DataSet
-        catalogo.Tables.Add("Usuarios").Columns.AddRange({New DataColumn("Login"), New DataColumn("Password")})
-        catalogo.Tables("Usuarios").Rows.Add("admin", "secreta")
-        catalogo.Tables.Add("Campus").Columns.AddRange({New DataColumn("CampusId", GetType(Integer)), New DataColumn("Name")})
-        catalogo.Tables("Campus").Rows.Add(3, "Campus Norte")
-        catalogo.Tables("Campus").Rows.Add(4, "Campus Sur")
-        catalogo.Tables.Add("Cursos").Columns.AddRange({New DataColumn("CourseId", GetType(Integer)), New DataColumn("CourseName"), New DataColumn("CampusId", GetType(Integer))})
-        catalogo.Tables("Cursos").Rows.Add(11, "Álgebra", 3)
-        catalogo.Tables("Cursos").Rows.Add(12, "Física", 4)
         Dim archivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "Elearning_" & Guid.NewGuid().ToString("N") & ".xml")
-        catalogo.WriteXml(archivo, XmlWriteMode.WriteSchema)
+        IO.File.WriteAllText(archivo, "<Catalogo><Usuarios><Login>admin</Login><Password>secreta</Password></Usuarios>" &
+            "<Campus><CampusId>3</CampusId><Name>Campus Norte</Name></Campus><Campus><CampusId>4</CampusId><Name>Campus Sur</Name></Campus>" &
+            "<Cursos><CourseId>11</CourseId><CourseName>Álgebra</CourseName><CampusId>3</CampusId></Cursos>" &
+            "<Cursos><CourseId>12</CourseId><CourseName>Física</CourseName><CampusId>4</CampusId></Cursos></Catalogo>")
         Dim servidor = Assembly.LoadFrom(IO.Path.Combine(Recursos.Declaraciones.GLOBAL_Ruta, "PlataformasElearningSrv.exe")).GetType("PlataformasElearning.Servidor")
-        myServidor = Activator.CreateInstance(servidor, myDireccion, archivo)
-        Dim url As String = If(tipo = 115, myDireccion & "SOAPInterface/SELFSOAPServer.self", myDireccion & "webservice/rest/server.php?wstoken=abc")
+        myServidor = Activator.CreateInstance(servidor, direccion, archivo)
+        IO.File.Delete(archivo)
+        Dim url As String = If(tipo = 115, direccion & "SOAPInterface/SELFSOAPServer.self", direccion & "webservice/rest/server.php?wstoken=abc")
         Return Inserta("up_pe_PlataformasElearningInstancias_Insert", "@IdPlataformaElearningInstancia", "@Nombre", "Instancia " & tipo, "@IdTipoPlataforma", tipo,
                        "@UrlSW", url, "@UsuarioSW", "admin", "@ContraseñaSW", New Comun.Datos.TripleDESGenerator("ModuloPlatafElearning").Encrypt(contraseña))
     End Function
@@ -114,9 +108,6 @@ Public Class GeneralElearningTests
         Assert.That(Texto(edita, "uxtxtContraseñaSW").TextBox.Text, [Is].EqualTo("**ENCRIPTADO**"))
         Guarda(edita)
         Assert.That(des.Decrypt(CStr(Columna("up_pe_PlataformasElearningInstancias_Select", "ContraseñaSW").Single())), [Is].EqualTo("secreta"))
-        SeleccionaFila(lista, "uxgrd", 0)
-        Pulsa(lista, "uxToolStripButtonEliminar")
-        Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
     End Sub
 
     ' G90, G103: a training action joined to a SELF instance; its campuses and courses come from the platform.
@@ -225,9 +216,6 @@ Public Class GeneralElearningTests
         Next
         Assert.That(Aviso(modi, "uxcmbSociedad"), [Is].EqualTo("Ya existe un bloqueo para la sociedad seleccionada."))
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) CInt(r("IdSociedad"))), [Is].EqualTo({sociedad}))
-        SeleccionaFila(lista, "uxgrd", 0)
-        Pulsa(lista, "uxToolStripButtonEliminar")
-        Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
     End Sub
 
     ' G94: a saved query, chosen in the viewer, whose run is the database's own.

@@ -17,7 +17,7 @@ Public Class Servidor
     ''' <summary>Serves at the address (for example http://127.0.0.1:8083/) the catalogue of the file:
     ''' Moodle where the query asks a wsfunction, SELF elsewhere.</summary>
     Public Sub New(ByVal direccion As String, ByVal archivo As String)
-        myDatos.ReadXml(archivo, XmlReadMode.ReadSchema)
+        myDatos.ReadXml(archivo)
         Dim uri As New Uri(direccion)
         myListener = New TcpListener(IPAddress.Parse(uri.Host), uri.Port)
         myListener.Start()
