@@ -110,4 +110,51 @@ Public Class GeneralContabilidadTests
         Assert.That(Acepta(Sub() Control(Of Button)(copia, "uxbtnCopiar").PerformClick()), [Is].EqualTo(1))
         Assert.That(copia.IsDisposed, [Is].True)
     End Sub
+
+    ''' <summary>An account of a year, as the database's select gives it (with its company and year); gives back its id.</summary>
+    Private Shared Function Cuenta(ByVal ejercicio As Integer, ByVal codigo As String, ByVal nombre As String) As Integer
+        Return Inserta("up_cb_CuentasContables_Insert", "@IdCuentaContable", "@IdSociedad", 1, "@IdEjercicio", ejercicio, "@Año", 2025,
+                       "@CodigoCuenta", codigo, "@Nombre", nombre, "@CodigoCuentaNombre", codigo & " " & nombre)
+    End Function
+
+    <Test>
+    Public Sub SaldosDeLasCuentasDeUnEjercicio()
+        Dim año = Ejercicio(2025)
+        Cuenta(año, "43000001", "Clientes")
+        Cuenta(Ejercicio(2026), "57000001", "Caja")
+        Dim ejercicios = AbreDesdeMenu(Of ContabilidadEjerciciosForm)()
+        Control(Of Button)(ejercicios, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(ejercicios, "uxgrd", 0)
+        Pulsa(ejercicios, "uxToolStripButtonCuentasContablesSaldos")
+        Dim saldos = Hijo(Of ContabilidadCuentasContablesSaldosForm)()
+        Assert.That(Filas(saldos, "uxgrd").Select(Function(r) r("CodigoCuenta")), [Is].EqualTo({"43000001"}))
+        ' Ver opens the account's ledger up to the end of the quarter chosen.
+        Control(Of FiltroCombo)(saldos, "uxfltTrimestreHasta").Checked = True
+        Control(Of FiltroCombo)(saldos, "uxfltTrimestreHasta").Valor = 2
+        SeleccionaFila(saldos, "uxgrd", 0)
+        Pulsa(saldos, "uxToolStripButtonVer")
+        Dim mayor = Hijo(Of ContabilidadLibroMayorForm)()
+        Assert.That(Control(Of FiltroBuscar)(mayor, "uxfltCuentaContable").TextoTextBox, [Is].EqualTo("43000001 Clientes"))
+        Assert.That(Control(Of FiltroDate)(mayor, "uxfltFechaHasta").Valor, [Is].EqualTo(New Date(2025, 6, 30)))
+    End Sub
+
+    <Test>
+    Public Sub LibroMayorYSuImpresion()
+        Dim año = Ejercicio(2025)
+        Dim clientes = Cuenta(año, "43000001", "Clientes")
+        For Each importe In {100D, 50D}
+            Inserta("up_cb_AsientosLineas_Insert", "@IdAsientoLinea", "@IdCuentaContable", clientes, "@Debe", importe, "@Haber", 30D, "@Descripcion", "Venta")
+        Next
+        Dim cuentas = AbreDesdeMenu(Of ContabilidadCuentasContablesForm)()
+        Control(Of Button)(cuentas, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(cuentas, "uxgrd", 0)
+        Pulsa(cuentas, "uxToolStripButtonVerLibroMayor")
+        Dim mayor = Hijo(Of ContabilidadLibroMayorForm)()
+        Assert.That(Filas(mayor, "uxgrd").Count, [Is].EqualTo(2))
+        Assert.That({"uxtxtDebe", "uxtxtHaber", "uxtxtSaldo"}.Select(Function(t) Control(Of LabelText)(mayor, t).Valor), [Is].EqualTo({"150,00", "60,00", "90,00"}))
+        ' Printing hands the account to the report screen of General.dll.
+        Comun.Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
+        Assert.That(Acepta(Sub() Pulsa(mayor, "uxToolStripButtonInformes")), [Is].EqualTo(0))
+        Assert.That(Hijo(Of InformesImpresion2Form)().ImpresionInformes.DataTableElementosOrigen.Rows(0)("CodigoCuentaNombre"), [Is].EqualTo("43000001 Clientes"))
+    End Sub
 End Class
