@@ -76,7 +76,8 @@ Public Class GeneralContabilidadTests
     Private Shared Function Ejercicio(ByVal año As Integer, Optional ByVal sociedad As Integer = 1) As Integer
         If Registros("up_Sociedades_Select", "@IdSociedad", sociedad).Count = 0 Then Inserta("up_Sociedades_Insert", "@IdSociedad", "@NombreComercial", "Sociedad " & sociedad)
         Return Inserta("up_cb_Ejercicios_Insert", "@IdEjercicio", "@IdSociedad", sociedad, "@Nombre", "Ejercicio " & año, "@Año", año, "@Cerrado", 0,
-                       "@NumeroDigitosPlanContable", 8, "@IdPlanGeneral", 1, "@FechaInicio", New Date(año, 1, 1), "@FechaFin", New Date(año, 12, 31))
+                       "@NumeroDigitosPlanContable", 8, "@IdPlanGeneral", 1, "@FechaInicio", New Date(año, 1, 1), "@FechaFin", New Date(año, 12, 31),
+                       "@FechaPredeterminadaIntroduccionAsientos", 0, "@CrearAsientosProvisionales", 0, "@ModoVisualizacionLibroDiario", 0)
     End Function
 
     <Test>
@@ -156,5 +157,48 @@ Public Class GeneralContabilidadTests
         Comun.Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Assert.That(Acepta(Sub() Pulsa(mayor, "uxToolStripButtonInformes")), [Is].EqualTo(0))
         Assert.That(Hijo(Of InformesImpresion2Form)().ImpresionInformes.DataTableElementosOrigen.Rows(0)("CodigoCuentaNombre"), [Is].EqualTo("43000001 Clientes"))
+    End Sub
+
+    ''' <summary>Adds a line to the entry being edited.</summary>
+    Private Shared Sub AñadeLinea(ByVal asiento As Form, ByVal cuenta As Integer, ByVal debe As Decimal, ByVal haber As Decimal)
+        Control(Of LabelBuscar)(asiento, "uxfndCuentaContable").Valor = cuenta
+        Control(Of LabelBuscar)(asiento, "uxfndDescripcionLinea").TextoTextBox = "Venta"
+        Control(Of LabelNumeric)(asiento, "uxnudDebe").Valor = debe
+        Control(Of LabelNumeric)(asiento, "uxnudHaber").Valor = haber
+        Control(Of Button)(asiento, "uxbtnAñadir").PerformClick()
+    End Sub
+
+    <Test>
+    Public Sub LibroDiarioYSuTipoDeDiario()
+        Dim año = Ejercicio(Now.Year)
+        Dim clientes = Cuenta(año, "43000001", "Clientes")
+        Dim ventas = Cuenta(año, "70000001", "Ventas")
+        Dim tipo = Inserta("up_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", 14, "@Nombre", "Diario de ventas")
+        Dim diario = AbreDesdeMenu(Of ContabilidadAsientosForm)()
+        Pulsa(diario, "uxToolStripButtonNuevo")
+        Dim asiento = Hijo(Of ContabilidadAsientosModiForm)()
+        Control(Of LabelComboSociedad)(asiento, "uxcmbSociedad").Valor = 1
+        Control(Of LabelCombo)(asiento, "uxcmbEjercicio").Valor = año
+        Control(Of LabelText)(asiento, "uxtxtDescripcion").Valor = "Factura 1"
+        AñadeLinea(asiento, clientes, 121, 121)
+        Assert.That(Aviso(asiento, "uxnudDebe"), [Is].EqualTo("No puede introducir debe y haber en el mismo apunte."))
+        AñadeLinea(asiento, clientes, 121, 0)
+        AñadeLinea(asiento, ventas, 0, 121)
+        Control(Of Button)(asiento, "uxbtnGuardar").PerformClick()
+        Assert.That(Registros("up_cb_Asientos_Select").Single()("Descripcion"), [Is].EqualTo("Factura 1"))
+        Assert.That(Filas(diario, "uxgrd").Select(Function(r) Convert.ToDecimal(r("Haber"))), [Is].EqualTo({0D, 121D}))
+
+        ' The journal type of the selected entries: their numbers come from the database's own select.
+        For Each linea In Registros("up_cb_AsientosLineas_Select")
+            Comun.Datos.Execute("up_cb_AsientosLineas_Update", "@IdAsientoLinea", linea("IdAsientoLinea"), "@NumeroAsiento", 7)
+        Next
+        Control(Of Button)(diario, "uxbtnBuscar").PerformClick()
+        Control(Of DataGridView)(diario, "uxgrd").SelectAll()
+        Pulsa(diario, "uxToolStripButtonModificarTiposDeDiario")
+        Dim tipoDiario = Hijo(Of ContabilidadAsientosModificarTipoDiarioModiForm)()
+        Assert.That(Control(Of LabelText)(tipoDiario, "uxtxtLibroDiarios").Valor, [Is].EqualTo("7"))
+        Control(Of LabelCombo)(tipoDiario, "uxcmbTipoDiario").Valor = tipo
+        Control(Of Button)(tipoDiario, "uxbtnGuardar").PerformClick()
+        Assert.That(tipoDiario.IsDisposed, [Is].True)
     End Sub
 End Class

@@ -17,6 +17,7 @@ Public Class ComboBoxI
 
     ''' <summary>Raised before the items are read from ProcSelect, so that the screen can set ParametrosSelect.</summary>
     Public Event DatosNecesitados As EventHandler
+    Private myPidiendoDatos As Boolean
 
     ''' <summary>An item of the combo's own list.</summary>
     Public Class CustomTableRow
@@ -56,7 +57,15 @@ Public Class ComboBoxI
             If String.IsNullOrEmpty(MiembroValor) Then MiembroValor = If(String.IsNullOrEmpty(ValueMember), "Valor", ValueMember)
             If String.IsNullOrEmpty(MiembroMostrar) Then MiembroMostrar = If(String.IsNullOrEmpty(DisplayMember), "Nombre", DisplayMember)
         ElseIf Not String.IsNullOrEmpty(ProcSelect) Then
-            RaiseEvent DatosNecesitados(Me, EventArgs.Empty)
+            ' A screen that loads the combo from its DatosNecesitados is not asked again.
+            If Not myPidiendoDatos Then
+                myPidiendoDatos = True
+                Try
+                    RaiseEvent DatosNecesitados(Me, EventArgs.Empty)
+                Finally
+                    myPidiendoDatos = False
+                End Try
+            End If
             tabla = Comun.Datos.Select(ProcSelect, ParametrosSelect.Parametros.Clonar())
             For Each columna As String In {MiembroValor, MiembroMostrar}
                 If Not String.IsNullOrEmpty(columna) AndAlso Not tabla.Columns.Contains(columna) Then tabla.Columns.Add(columna)
