@@ -353,7 +353,7 @@ Partial Public Class ContratosFormacionForm
 #Region " Threads "
 
     Public Overrides Sub ThreadConsulta_FinBusqueda(ByVal sender As System.Object, _
-                                                    ByVal e As System.EventArgs)
+                                                    ByVal e As System.EventArgs) Handles myThreadConsulta.FinBusqueda
 
         ' The table must be assigned before painting, since the colours come from the shipment
         ' flag cells of each grid row.

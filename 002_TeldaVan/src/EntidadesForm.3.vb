@@ -222,7 +222,7 @@ Partial Public Class EntidadesForm
       uxToolStripStatusLabelRegistros.Text = "Mostrando " & Me.myDataTable.Rows.Count & " registro(s)"
    End Sub
 
-   Public Overrides Sub ThreadConsulta_FinBusqueda(ByVal sender As Object, ByVal e As System.EventArgs)
+   Public Overrides Sub ThreadConsulta_FinBusqueda(ByVal sender As Object, ByVal e As System.EventArgs) Handles myThreadConsulta.FinBusqueda
       ' Rows are recolored after every finished search, once the new table is in place.
       Me.myDataTable = myThreadConsulta.DataTable
       PintarGrid()
