@@ -88,6 +88,16 @@ Namespace Comun
                 End Set
             End Property
 
+            ''' <summary>Hands the notice of one sending definition (row indice of definiciones) about a record
+            ''' to the server, which builds and sends it.</summary>
+            Public Sub GenerarAviso(ByVal definiciones As DataTable, ByVal registro As DataRow, ByVal indice As Integer, ByVal datosExtra As Object)
+                Dim definicion As DataRow = definiciones.Rows(indice)
+                Dim parametros As New GestorParametros
+                If definiciones.Columns.Contains("IdGeneradorEnvio") Then parametros.Add("@IdGeneradorEnvio", definicion("IdGeneradorEnvio"))
+                If registro.Table.Columns.Contains(NombreIdRegistro) Then parametros.Add("@IdRegistro", registro(NombreIdRegistro))
+                Datos.Execute("up_GeneradorEnvios_GenerarAviso", parametros)
+            End Sub
+
 #Region " Puntos de extensión de las pantallas "
             ''' <summary>Gives each tool bar button whose Tag is an EventHandler its click.</summary>
             Public Overridable Sub EstablecerManejadoresAcciones()
@@ -306,8 +316,17 @@ Namespace Comun
                     Next
                     CogeInformacionFiltros(parametros, cadenaFiltrado)
                     Dim cargados As Object = CargarDatos(Nothing)
-                    myDataTable = If(TryCast(cargados, DataTable), If(String.IsNullOrEmpty(ProcSelect), New DataTable, Datos.Select(ProcSelect, parametros)))
-                    If GridPrincipal IsNot Nothing Then CargaGrid(myDataTable, GridPrincipal, DarFormatoAlGrid)
+                    If TypeOf cargados Is DataTable OrElse String.IsNullOrEmpty(ProcSelect) OrElse myThreadConsulta Is Nothing Then
+                        myDataTable = If(TryCast(cargados, DataTable), If(String.IsNullOrEmpty(ProcSelect), New DataTable, Datos.Select(ProcSelect, parametros)))
+                        If GridPrincipal IsNot Nothing Then CargaGrid(myDataTable, GridPrincipal, DarFormatoAlGrid)
+                    Else
+                        ' The query runs through the screen's ThreadConsulta, on this thread, which tells the screen it starts and ends.
+                        myThreadConsulta.NombreProcedimiento = ProcSelect
+                        myThreadConsulta.GestorParametros = parametros
+                        myThreadConsulta.DataGridView = GridPrincipal
+                        myThreadConsulta.FormatearColumnas = DarFormatoAlGrid
+                        myThreadConsulta.EjecutaSincrono()
+                    End If
                     If ToolStripStatusLabelFiltro IsNot Nothing Then ToolStripStatusLabelFiltro.Text = If(cadenaFiltrado = String.Empty, "Sin filtro", cadenaFiltrado)
                     If myThreadConsulta IsNot Nothing Then myThreadConsulta.DataTable = myDataTable
                     ActualizaContador()
