@@ -49,6 +49,15 @@ Public Class FacturacionTests
         Loop
     End Sub
 
+    Private Shared ReadOnly Ajustes As Configuration.ApplicationSettingsBase = CType(GetType(General.InformesForm).Assembly.GetType("General.My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
+    Private Const ServicioInformes As String = "General_com_intecoingenieria_intecoinformes_GalvaraInformesSrv"
+    Private myServicioInformes As Object
+
+    <TearDown>
+    Public Sub RestauraServicioInformes()
+        If myServicioInformes IsNot Nothing Then Ajustes(ServicioInformes) = myServicioInformes
+    End Sub
+
     ''' <summary>The definitions and settings invoicing reads: months, the training centre, the export
     ''' configuration with its password, and a client.</summary>
     Private Function Prepara() As Integer
@@ -61,9 +70,9 @@ Public Class FacturacionTests
         Inserta("up_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 1)
         Inserta("up_cf_ConfiguracionesExportacion_Insert", "@IdConfiguracionExportacion", "@Contraseña", "clave", "@DirectorioArchivos", IO.Path.GetTempPath(),
                 "@DirectorioEjecutableImportacion", IO.Path.GetTempPath(), "@BaseDatosEjecutableImportacion", "GLOBE")
-        ' The report service, which the export reaches, is looked for on this machine.
-        Dim ajustes = GetType(General.InformesForm).Assembly.GetType("General.My.MySettings").GetProperty("Default").GetValue(Nothing)
-        CType(ajustes, Configuration.ApplicationSettingsBase)("General_com_intecoingenieria_intecoinformes_GalvaraInformesSrv") = "http://127.0.0.1:9/ReportsSrv.asmx"
+        ' The report service, which the export reaches, is looked for on this machine until the test ends.
+        myServicioInformes = Ajustes(ServicioInformes)
+        Ajustes(ServicioInformes) = "http://127.0.0.1:9/ReportsSrv.asmx"
         Return Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Hostal Sol", "@EntidadExisteEnGlobe", 0)
     End Function
 
