@@ -87,9 +87,9 @@ Public Class FacturacionTests
 
     ''' <summary>The clients' invoicing, opened from the main window and given its type of entity as its
     ''' callers give it; the contracts trained in March are searched.</summary>
-    Private Function FacturacionDeMarzo() As FacturacionNuevoClientesForm
-        Dim pantalla = AbreDesdeMenu(Of FacturacionNuevoClientesForm)()
-        pantalla.IdTipoEntidad = 74
+    Private Function FacturacionDeMarzo(Of T As Form)() As T
+        Dim pantalla = AbreDesdeMenu(Of T)()
+        CObj(pantalla).IdTipoEntidad = 74
         Control(Of NumericUpDown)(pantalla, "uxNumericUpDownAño").Value = 2026
         Control(Of ComboBox)(pantalla, "uxcmbPeriodo").SelectedValue = 95
         Control(Of Button)(pantalla, "uxbtnBuscar").PerformClick()
@@ -106,7 +106,7 @@ Public Class FacturacionTests
         Inserta("up_cf_FacturacionBPyme_Insert", "@IdFacturacionBPyme", "@IdEntidad", cliente, "@IdTipoEntidad", 74, "@IdTipoPeriodoFormacion", 94,
                 "@AnoFormacion", 2026, "@FechaGeneracionXML", "10/03/2026")
 
-        Dim pantalla = FacturacionDeMarzo()
+        Dim pantalla = FacturacionDeMarzo(Of FacturacionNuevoClientesForm)()
         Espera(Function() Filas(pantalla, "uxgrdContratosAFacturar").Count = 2)
         Assert.That(Filas(pantalla, "uxgrdContratosAFacturar").Select(Function(r) CInt(r("IdContratoFormacion"))), [Is].EqualTo({0, 7}))
 
@@ -126,6 +126,22 @@ Public Class FacturacionTests
         Assert.That(Responde(Sub() Control(Of Button)(pantalla, "uxbtnDesfacturar").PerformClick(), "clave"), [Is].EqualTo({"Facturas eliminadas."}))
         Assert.That(Datos.Select("up_cf_FacturacionBPyme_Select", "@IdTipoPeriodoFormacion", 95).Rows.Count, [Is].EqualTo(0))
         Espera(Function() Filas(pantalla, "uxgrdFacturacionReal").Count = 0)
+    End Sub
+
+    ' F1 in the generic screen: a period's invoices pushed to BasicPyme, once.
+    <Test>
+    Public Sub PasaUnPeriodoABasicPyme()
+        Dim cliente = Prepara()
+        Contrato(cliente, 95, 2, 0)
+        Contrato(cliente, 95, 0, 7)
+        Dim pantalla = FacturacionDeMarzo(Of FacturacionNuevoForm)()
+        Espera(Function() Filas(pantalla, "uxgrdContratosAFacturar").Count = 2)
+        Dim boton = Control(Of Button)(pantalla, "uxbtnPasarABasicPyme")
+        Assert.That(Responde(Sub() boton.PerformClick()), [Is].EqualTo({"¿Confirma que desea exportar las facturas a BasicPyme?", "Las facturas han sido exportadas al BasicPyme correctamente."}))
+        Dim factura = Datos.SelectRegistro("up_cf_FacturacionBPyme_Select", "@IdTipoPeriodoFormacion", 95)
+        Assert.That({factura("ConceptoFactura"), factura("FechaFactura")}, [Is].EqualTo({"Facturación de la formación correspondiente al mes de marzo de 2026", "01/4/2026"}))
+        Assert.That(Datos.SelectRegistro("up_cf_FacturacionBPymeLineas_Select", "@IdFacturacionBPyme", factura("IdFacturacionBPyme"))("IdContratoFormacion"), [Is].EqualTo(7))
+        Assert.That(Responde(Sub() boton.PerformClick()), [Is].EqualTo({"Las facturas del período seleccionado ya están exportadas al BasicPyme."}))
     End Sub
 
     ''' <summary>An entity's tariffs, opened as TeldaVan's entities screen opens them: a renewal tariff of
@@ -229,7 +245,7 @@ Public Class FacturacionTests
             periodo = Inserta("up_cf_ContratosFormacionFacturacion_Insert", "@IdContratoFormacionFacturacion", "@IdContratoFormacion", 7, "@Horas", 40, "@Horas_manual", 40,
                               "@Tarifa", 11.25, "@Facturado_Cliente", facturado, "@Facturado_Asesoria", 0, "@Facturado_EmpresaColaboradora", 0, "@Facturado_Prescriptor", 0, "@Facturado_Consultor", 0)
         Next
-        Dim contratos = Control(Of DataGridView)(FacturacionDeMarzo(), "uxgrdContratosAFacturar")
+        Dim contratos = Control(Of DataGridView)(FacturacionDeMarzo(Of FacturacionNuevoClientesForm)(), "uxgrdContratosAFacturar")
         Espera(Function() contratos.Rows.Count = 1)
         contratos.CurrentCell = contratos.Rows(0).Cells("uxColumnVerTarifas")
         GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(contratos, {New DataGridViewCellEventArgs(contratos.CurrentCell.ColumnIndex, 0)})
