@@ -40,6 +40,12 @@ Public Class PrincipalForm
     End Sub
 
     Private Sub MenuTeldaVan()
+        Dim teldaVan As ToolStripMenuItem = Menu("TeldaVan")
+        Opcion(Of TeldaVan.AlumnosModiForm)(teldaVan, "Alumnos")
+        Opcion(Of TeldaVan.DatosContactoTelrivelModiForm)(teldaVan, "Datos de contacto de la empresa")
+        Opcion(Of TeldaVan.DelegacionesInemModiForm)(teldaVan, "Delegaciones del INEM")
+        Opcion(Of TeldaVan.DocumentosModiForm)(teldaVan, "Plantillas de documentos")
+        Opcion(Of TeldaVan.PersonalModiForm)(teldaVan, "Personal")
     End Sub
 
     Private Sub MenuGestionWeb()
@@ -79,6 +85,20 @@ Public Class PrincipalForm
         Opcion(Of General.ConfiguracionSociedadModiForm)(general, "Sociedad, almacén y centro de trabajo del usuario")
         Opcion(Of General.AulasForm)(general, "Aulas")
         ' Contactos, incidencias, campañas
+        Opcion(Of General.ContactosConArbolForm)(general, "Contactos")
+        Opcion(Of General.ContactosPermisosForm)(general, "Permisos de contactos")
+        Opcion(Of General.ContactosPlantillasModiForm)(general, "Plantillas de horarios de contactos")
+        Opcion(Of General.ContactosTipificacionLlamadasModiForm)(general, "Tipificación de llamadas")
+        Opcion(Of General.IncidenciasForm)(general, "Incidencias")
+        Opcion(Of General.IncidenciasConArbolForm)(general, "Incidencias en árbol")
+        Opcion(Of General.IncidenciasClasificacionesForm)(general, "Clasificaciones de incidencias")
+        Opcion(Of General.IncidenciasTipificacionModiForm)(general, "Tipificación de incidencias")
+        Opcion(Of General.MarcadoresForm)(general, "Marcadores")
+        Opcion(Of General.SegmentacionForm)(general, "Segmentación")
+        Opcion(Of General.SegmentacionPorCampoForm)(general, "Segmentación por campo")
+        Opcion(Of General.AlertasForm)(general, "Alertas")
+        Opcion(Of General.CurriculumsForm)(general, "Currículums")
+        Opcion(Of General.CheckListsForm)(general, "Checklists")
         ' Documentos
         Opcion(Of General.ArchivosTiposPropietariosConfiguracionForm)(general, "Configuración de archivos por tipo de propietario")
         Opcion(Of General.ArchivosConfiguracionExtensionesForm)(general, "Extensiones de archivos")
@@ -100,9 +120,24 @@ Public Class PrincipalForm
         Opcion(Of General.CuentasTesoreriaForm)(general, "Cuentas de tesorería")
         Opcion(Of General.CuentasTesoreriaSaldosForm)(general, "Saldos de tesorería")
         ' Elearning, administración
+        Opcion(Of General.PlataformasElearningInstanciasForm)(general, "Instancias de plataformas e-learning")
+        Opcion(Of General.PlataformasElearningInstanciasUsuariosForm)(general, "Usuarios de instancias de plataformas e-learning")
+        Opcion(Of General.PlataformasElearningInstanciasUsuariosModiForm)(general, "Usuario de instancia de plataforma e-learning")
+        Opcion(Of General.BloqueosRegistrosForm)(general, "Bloqueo de documentos")
+        Opcion(Of General.ConsultasSQLModiForm)(general, "Consultas SQL")
+        Opcion(Of General.ConsultasSQLVisorForm)(general, "Visor de consultas SQL")
+        Opcion(Of General.ControlCopiasSeguridadForm)(general, "Control de copias de seguridad")
+        Opcion(Of General.HistoricosForm)(general, "Históricos")
+        Opcion(Of General.HistoricosModificacionesTablasForm)(general, "Tablas con histórico de modificaciones")
+        Opcion(Of General.RegistroDeCambiosForm)(general, "Registro de cambios")
+        Opcion(Of General.ManualesAplicacionForm)(general, "Manuales de la aplicación")
+        Opcion(Of General.ConveniosForm)(general, "Convenios")
     End Sub
 
     Private Sub MenuMateriales()
+        Dim materiales As ToolStripMenuItem = Menu("Materiales")
+        Opcion(Of Materiales.MaterialesModiForm)(materiales, "Materiales didácticos")
+        Opcion(Of Materiales.TiposMaterialesModiForm)(materiales, "Tipos de materiales")
     End Sub
 
     Private Sub MenuTutorizacionAlumnos()

@@ -252,6 +252,12 @@ Namespace Comun
             tabla.AcceptChanges()
         End Sub
 
+        ''' <summary>A column whose text wraps over several lines, the rows growing to show it.</summary>
+        Public Sub EstablecerColumnaLineaMultiple(ByVal grid As DataGridView, ByVal columna As DataGridViewColumn)
+            columna.DefaultCellStyle.WrapMode = DataGridViewTriState.True
+            grid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
+        End Sub
+
         ''' <summary>Sizes the columns of a grid to their content, and sets how they sort.</summary>
         Public Sub FormatoRapidoGrid(ByVal grid As DataGridView, ByVal modoTamano As DataGridViewAutoSizeColumnsMode, Optional ByVal ordenacion As DataGridViewColumnSortMode = DataGridViewColumnSortMode.Automatic)
             For Each columna As DataGridViewColumn In grid.Columns
@@ -299,6 +305,10 @@ Namespace Comun
             If propio IsNot Nothing AndAlso miembroValor Is Nothing AndAlso Not String.IsNullOrEmpty(propio.MiembroValor) Then miembroValor = propio.MiembroValor
             If miembroMostrar IsNot Nothing Then lista.DisplayMember = miembroMostrar
             If miembroValor IsNot Nothing Then lista.ValueMember = miembroValor
+            ' A procedure's result has the columns its callers name, even with no rows.
+            For Each miembro As String In {miembroMostrar, miembroValor}
+                If tabla IsNot Nothing AndAlso Not String.IsNullOrEmpty(miembro) AndAlso Not tabla.Columns.Contains(miembro) Then tabla.Columns.Add(miembro)
+            Next
             lista.DataSource = tabla
         End Sub
 
