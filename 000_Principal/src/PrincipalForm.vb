@@ -26,11 +26,15 @@ Public Class PrincipalForm
     ' Each part's screens that nothing else opens.
     Private Sub MenuFacturacion()
         Dim facturacion As ToolStripMenuItem = Menu("Facturación")
-        Opcion(Of Facturacion.FacturacionForm)(facturacion, "Facturación")
-        Opcion(Of Facturacion.FacturacionNuevoForm)(facturacion, "Facturación (nueva)")
-        Opcion(Of Facturacion.FacturacionNuevoAsesoriasForm)(facturacion, "Facturación a asesorías")
-        Opcion(Of Facturacion.FacturacionNuevoClientesForm)(facturacion, "Facturación a clientes")
-        Opcion(Of Facturacion.FacturacionNuevoEmpresasColaboradorasForm)(facturacion, "Facturación a empresas colaboradoras")
+        ' The invoicing screens invoice one type of entity, set as their callers do.
+        For Each tipo As Tuple(Of Integer, String) In {Tuple.Create(CInt(RecursosCF.ComunCF.Datos.TipoEntidad.Cliente), "clientes"), Tuple.Create(CInt(RecursosCF.ComunCF.Datos.TipoEntidad.Asesoria), "asesorías"), Tuple.Create(CInt(RecursosCF.ComunCF.Datos.TipoEntidad.EmpresaColaboradora), "empresas colaboradoras")}
+            Dim id As Integer = tipo.Item1
+            Opcion(Of Facturacion.FacturacionForm)(facturacion, "Facturación a " & tipo.Item2, Sub(f) f.IdTipoEntidad = id)
+            Opcion(Of Facturacion.FacturacionNuevoForm)(facturacion, "Facturación (nueva) a " & tipo.Item2, Sub(f) f.IdTipoEntidad = id)
+        Next
+        Opcion(Of Facturacion.FacturacionNuevoAsesoriasForm)(facturacion, "Facturación a asesorías (por tipo)", Sub(f) f.IdTipoEntidad = RecursosCF.ComunCF.Datos.TipoEntidad.Asesoria)
+        Opcion(Of Facturacion.FacturacionNuevoClientesForm)(facturacion, "Facturación a clientes (por tipo)", Sub(f) f.IdTipoEntidad = RecursosCF.ComunCF.Datos.TipoEntidad.Cliente)
+        Opcion(Of Facturacion.FacturacionNuevoEmpresasColaboradorasForm)(facturacion, "Facturación a empresas colaboradoras (por tipo)", Sub(f) f.IdTipoEntidad = RecursosCF.ComunCF.Datos.TipoEntidad.EmpresaColaboradora)
         Opcion(Of Facturacion.FacturacionTarifasClientesModiForm)(facturacion, "Tarifas de clientes")
         Opcion(Of Facturacion.FacturacionTarifasNuevoModiForm)(facturacion, "Tipos de tarifas de proveedores")
         Opcion(Of Facturacion.FacturacionHorasMesFinModiForm)(facturacion, "Horas del mes final")
@@ -152,10 +156,11 @@ Public Class PrincipalForm
     End Function
 
     ''' <summary>An item that opens a new screen as an MDI child; it is named after the screen's class.</summary>
-    Private Sub Opcion(Of T As {Form, New})(ByVal menu As ToolStripMenuItem, ByVal texto As String)
+    Private Sub Opcion(Of T As {Form, New})(ByVal menu As ToolStripMenuItem, ByVal texto As String, Optional ByVal prepara As Action(Of T) = Nothing)
         Dim item As New ToolStripMenuItem(texto) With {.Name = GetType(T).Name}
         AddHandler item.Click, Sub()
                                    Dim formulario As New T
+                                   If prepara IsNot Nothing Then prepara(formulario)
                                    formulario.MdiParent = Me
                                    formulario.Show()
                                End Sub
