@@ -184,12 +184,19 @@ Namespace Comun
                     If PreguntarAlGuardar AndAlso Not GLOBAL_SinMensajes AndAlso
                        MessageBox.Show(If(PreguntaGuardar, "¿Desea guardar los cambios?"), Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Return
                     Dim enlaces As New GestorEnlaces
+                    Dim leidos As New Dictionary(Of LabelBase, Object)
                     For Each control As LabelBase In ControlesEnlazados(Me)
                         If control.AutoGuardar AndAlso Not String.IsNullOrEmpty(control.NombreParametro) Then
-                            enlaces.Add(control.NombreCampo, control.NombreParametro).Valor = ValorDe(control)
+                            leidos(control) = ValorDe(control)
+                            enlaces.Add(control.NombreCampo, control.NombreParametro).Valor = leidos(control)
                         End If
                     Next
                     GuardarDatos(enlaces)
+                    ' A control that GuardarDatos changed is saved with its new value, unless the link was set there.
+                    For Each leido In leidos
+                        Dim enlace = enlaces.Find(Function(e) String.Equals(e.Parametro, leido.Key.NombreParametro, StringComparison.OrdinalIgnoreCase))
+                        If enlace IsNot Nothing AndAlso Object.Equals(enlace.Valor, leido.Value) Then enlace.Valor = ValorDe(leido.Key)
+                    Next
                     Dim parametros As GestorParametros = enlaces.CogeParametros(Nothing)
                     If Id = 0 OrElse ModoDuplicar Then
                         If Not String.IsNullOrEmpty(ProcInsert) Then
