@@ -265,6 +265,11 @@ Public Class GeneralContactosTests
         Control(Of Button)(asignacion, "uxbtnAñadir").PerformClick()
         Assert.That(Comun.Datos.Select("up_MCL_CheckLists_Propietarios_Select", "@IdPropietario", 9).Rows.Count, [Is].EqualTo(1))
         Assert.That(Filas(asignacion, "uxgrdAsignados").Select(Function(r) r("Nombre")), [Is].EqualTo({"Apertura"}))
+        Dim asignados = Control(Of DataGridView)(asignacion, "uxgrdAsignados")
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(asignados, {New DataGridViewCellEventArgs(asignados.Columns("uxColumnCubrir").Index, 0)})
+        Dim cubrir = Hijo(Of CheckListCubrirModiForm)()
+        Assert.That(cubrir.Id, [Is].EqualTo(3))
+        Assert.That(cubrir.IdPropietario, [Is].EqualTo(9))
     End Sub
     ''' <summary>While the button runs, the user picks in the countries' list, opened as a dialog, the record named so.</summary>
     Private Shared Sub EligeEnDialogo(ByVal nombre As String, ByVal boton As Control)
