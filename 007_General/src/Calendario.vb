@@ -212,7 +212,7 @@ Public Class Calendario
         uxgrd.TopLeftHeaderCell.Style.BackColor = Me.ColorCalendario
         uxgrd.TopLeftHeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
 
-        uxgrd.RowHeadersWidthSizeMode = DataGridViewRowHeadersWidthSizeMode.AutoSizeToAllHeaders
+        uxgrd.AutoResizeRowHeadersWidth(DataGridViewRowHeadersWidthSizeMode.AutoSizeToAllHeaders)
 
         uxgrd.ResumeLayout()
         bFormateando = False

@@ -208,7 +208,7 @@ Public Class ModuloCalendario
             myCalendariosVerCalendarioForm.IdCalendarioTipoUsuario = iIdCalendarioTipoUsuario
             myCalendariosVerCalendarioForm.CadenaIdsPropietarios = myIds
             myCalendariosVerCalendarioForm.MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
-            myCalendariosVerCalendarioForm.Text = "Ver " & LCase(myMenuCalendarioTipo.Text)
+            myCalendariosVerCalendarioForm.Text = myMenuCalendarioTipo.Text
             myCalendariosVerCalendarioForm.Show()
 
         Catch ex As Exception
@@ -280,7 +280,7 @@ Public Class ModuloCalendario
             myCalendariosVerCalendarioForm.IdCalendarioTipoPredefinido = iIdCalendarioTipoPredefinido
             myCalendariosVerCalendarioForm.CadenaIdsPropietarios = myIds
             myCalendariosVerCalendarioForm.MdiParent = Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
-            myCalendariosVerCalendarioForm.Text = "Ver " & LCase(myMenuCalendarioTipo.Text)
+            myCalendariosVerCalendarioForm.Text = myMenuCalendarioTipo.Text
             myCalendariosVerCalendarioForm.Show()
 
         Catch ex As Exception

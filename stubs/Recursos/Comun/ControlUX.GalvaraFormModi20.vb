@@ -146,7 +146,9 @@ Namespace Comun
                 If (myDataTable Is Nothing OrElse myDataTable.Columns.Count = 0) AndAlso Id <> 0 AndAlso Not String.IsNullOrEmpty(ProcSelect) Then
                     myDataTable = Datos.Select(ProcSelect, NombreId, Id)
                 End If
-                If myDataTable Is Nothing OrElse myDataTable.Rows.Count = 0 Then Return
+                ' A new record has an empty table, which the screens' CargarControles read.
+                If myDataTable Is Nothing Then myDataTable = New DataTable
+                If myDataTable.Rows.Count = 0 Then Return
                 Dim fila As DataRow = myDataTable.Rows(0)
                 For Each control As LabelBase In ControlesEnlazados(Me)
                     If control.AutoCubrir AndAlso Not String.IsNullOrEmpty(control.NombreCampo) AndAlso myDataTable.Columns.Contains(control.NombreCampo) Then

@@ -7,7 +7,7 @@ Public Class LabelText
     Public Sub New()
         AñadeControl(myTextBox)
         AddHandler myTextBox.TextChanged, Sub(s, e) RaiseEvent TextChangedTextBox(Me, e)
-        AddHandler myTextBox.LostFocus, Sub(s, e) RaiseEvent LostFocusTextBox(Me, e)
+        AddHandler myTextBox.LostFocus, Sub(s, e) RaiseEvent LostFocusTextBox(s, e)
         AddHandler myTextBox.Enter, Sub() If SeleccionarTodoEnFoco Then myTextBox.SelectAll()
     End Sub
 
