@@ -3,13 +3,6 @@ Imports Recursos.Comun.ControlUX
 Partial Public Class EntidadesForm
    Inherits Recursos.Comun.ControlUX.GalvaraFormBusqueda
 
-   Public Property Tipo As RecursosCF.ComunCF.Datos.TipoEntidad
-   ''' <summary>
-   ''' Read in Load to decide which toolbar buttons and filters stay, so it must be set before the
-   ''' form loads.
-   ''' </summary>
-   Public Property TipoDefinicion As RecursosCF.ComunCF.Datos.TipoDefinicion
-
    Private Sub PlantillaForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
       Try
          myThreadConsulta = New Recursos.Comun.Threads.ThreadConsulta(Me, ProcSelect, myDataTable)
@@ -229,7 +222,7 @@ Partial Public Class EntidadesForm
       uxToolStripStatusLabelRegistros.Text = "Mostrando " & Me.myDataTable.Rows.Count & " registro(s)"
    End Sub
 
-   Public Overrides Sub ThreadConsulta_FinBusqueda(ByVal sender As Object, ByVal e As System.EventArgs)
+   Public Overrides Sub ThreadConsulta_FinBusqueda(ByVal sender As Object, ByVal e As System.EventArgs) Handles myThreadConsulta.FinBusqueda
       ' Rows are recolored after every finished search, once the new table is in place.
       Me.myDataTable = myThreadConsulta.DataTable
       PintarGrid()

@@ -146,7 +146,7 @@ Namespace Comun
                 If (myDataTable Is Nothing OrElse myDataTable.Columns.Count = 0) AndAlso Id <> 0 AndAlso Not String.IsNullOrEmpty(ProcSelect) Then
                     myDataTable = Datos.Select(ProcSelect, NombreId, Id)
                 End If
-                ' A new record has an empty table, which the screens' CargarControles read.
+                ' A new record has no row: the screens read an empty table.
                 If myDataTable Is Nothing Then myDataTable = New DataTable
                 If myDataTable.Rows.Count = 0 Then Return
                 Dim fila As DataRow = myDataTable.Rows(0)
@@ -165,7 +165,7 @@ Namespace Comun
             ''' <summary>The save bar: Guardar and Salir, as the screen's own buttons.</summary>
             Private Sub CreaBarra()
                 Dim barra As New ToolStrip With {.Name = "uxToolStripBarra", .Dock = DockStyle.Top}
-                If BotonGuardar IsNot Nothing Then barra.Items.Add(New ToolStripButton("Guardar", Nothing, Sub() GuardarDatosInterno()) With {.Name = "uxToolStripButtonGuardar"})
+                If BotonGuardar IsNot Nothing OrElse Not String.IsNullOrEmpty(ProcInsert & ProcUpdate) Then barra.Items.Add(New ToolStripButton("Guardar", Nothing, Sub() GuardarDatosInterno()) With {.Name = "uxToolStripButtonGuardar"})
                 barra.Items.Add(New ToolStripButton("Salir", Nothing, Sub() Close()) With {.Name = "uxToolStripButtonSalir"})
                 Controls.Add(barra)
             End Sub
@@ -184,12 +184,19 @@ Namespace Comun
                     If PreguntarAlGuardar AndAlso Not GLOBAL_SinMensajes AndAlso
                        MessageBox.Show(If(PreguntaGuardar, "¿Desea guardar los cambios?"), Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Return
                     Dim enlaces As New GestorEnlaces
+                    Dim leidos As New Dictionary(Of LabelBase, Object)
                     For Each control As LabelBase In ControlesEnlazados(Me)
                         If control.AutoGuardar AndAlso Not String.IsNullOrEmpty(control.NombreParametro) Then
-                            enlaces.Add(control.NombreCampo, control.NombreParametro).Valor = ValorDe(control)
+                            leidos(control) = ValorDe(control)
+                            enlaces.Add(control.NombreCampo, control.NombreParametro).Valor = leidos(control)
                         End If
                     Next
                     GuardarDatos(enlaces)
+                    ' A control that GuardarDatos changed is saved with its new value, unless the link was set there.
+                    For Each leido In leidos
+                        Dim enlace = enlaces.Find(Function(e) String.Equals(e.Parametro, leido.Key.NombreParametro, StringComparison.OrdinalIgnoreCase))
+                        If enlace IsNot Nothing AndAlso Object.Equals(enlace.Valor, leido.Value) Then enlace.Valor = ValorDe(leido.Key)
+                    Next
                     Dim parametros As GestorParametros = enlaces.CogeParametros(Nothing)
                     If Id = 0 OrElse ModoDuplicar Then
                         If Not String.IsNullOrEmpty(ProcInsert) Then
@@ -269,6 +276,7 @@ Namespace Comun
             Private Sub GuardaValoresCargados()
                 myValoresCargados = ControlesEnlazados(Me).ToDictionary(Function(c) CType(c, Control), Function(c) ValorDe(c))
             End Sub
+
 
             ''' <summary>The value of a control to send: empty text or no choice is NULL.</summary>
             Private Shared Function ValorDe(ByVal control As LabelBase) As Object

@@ -1,0 +1,204 @@
+Imports NUnit.Framework
+Imports Recursos
+Imports General
+
+' G72-G88: General's accounting and treasury, from the main window's menu, on the stand-in database.
+<TestFixture>
+Public Class GeneralContabilidadTests
+    Inherits Pantallas
+
+    Private myCultura As Globalization.CultureInfo
+
+    ''' <summary>The screens write dates as day/month/year text: they run in Spanish, as the program's users do.</summary>
+    <SetUp>
+    Public Sub EnEspañol()
+        myCultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.GetCultureInfo("es-ES")
+    End Sub
+
+    <TearDown>
+    Public Sub CulturaAnterior()
+        Threading.Thread.CurrentThread.CurrentCulture = myCultura
+    End Sub
+
+    Private Shared Function Aviso(ByVal formulario As Form, ByVal nombre As String) As String
+        Dim errores = CType(formulario.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(formulario), ErrorProvider)
+        Return errores.GetError(Control(Of Control)(formulario, nombre))
+    End Function
+
+    Private Shared Function Registros(ByVal procedimiento As String, ByVal ParamArray filtro() As Object) As List(Of DataRow)
+        Return Comun.Datos.Select(procedimiento, filtro).Rows.Cast(Of DataRow)().ToList()
+    End Function
+
+    <Test>
+    Public Sub Ejercicios()
+        Dim sociedad = Inserta("up_Sociedades_Insert", "@IdSociedad", "@NombreComercial", "Galvara")
+        Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
+        Dim lista = AbreDesdeMenu(Of ContabilidadEjerciciosForm)()
+        For Each nombre In {"Ejercicio", "Repetido"}
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim modi = Hijo(Of ContabilidadEjerciciosModiForm)()
+            Control(Of LabelComboSociedad)(modi, "uxcmbSociedad").Valor = sociedad
+            Control(Of LabelText)(modi, "uxtxtNombre").Valor = nombre
+            Control(Of LabelCombo)(modi, "uxcmbPlanGeneral").Valor = 1
+            Control(Of LabelCombo)(modi, "uxcmbGenerarAsientosAutomaticamente").Valor = 0
+            Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+            If nombre = "Repetido" Then Assert.That(Aviso(modi, "uxnudAño"), [Is].EqualTo("Ya existe un ejercicio para la sociedad y el año seleccionado."))
+        Next
+        Dim ejercicio = Registros("up_cb_Ejercicios_Select").Single()
+        Assert.That(ejercicio("Nombre"), [Is].EqualTo("Ejercicio"))
+
+        ' The close and its undoing: the year's state comes as text from the database's own select.
+        Comun.Datos.Execute("up_cb_Ejercicios_Update", "@IdEjercicio", ejercicio("IdEjercicio"), "@CerradoTexto", "No")
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonCierre")
+        Dim cierre = Hijo(Of ContabilidadEjerciciosCierreForm)()
+        Control(Of LabelText)(cierre, "uxtxtNombreApertura").Valor = "Siguiente"
+        Control(Of Button)(cierre, "uxbtnCrear").PerformClick()
+        Assert.That(Registros("up_cb_Ejercicios_Select", "@Nombre", "Siguiente").Single()("Año"), [Is].EqualTo(CStr(Now.Year + 1)))
+        ' The closing entries are the database's own (up_cb_Ejercicios_CierreContable): without them there is nothing to save.
+        Assert.That(Control(Of Button)(cierre, "uxbtnGuardar").Enabled, [Is].False)
+        cierre.Close()
+
+        Comun.Datos.Execute("up_cb_Ejercicios_Update", "@IdEjercicio", ejercicio("IdEjercicio"), "@CerradoTexto", "Sí")
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonDeshacerCierre")
+        Dim deshacer = Hijo(Of ContabilidadEjerciciosCierreDeshacerForm)()
+        Assert.That(Control(Of LabelText)(deshacer, "uxtxtNombreApertura").Valor, [Is].EqualTo("Siguiente"))
+        Assert.That(Acepta(Sub() Control(Of Button)(deshacer, "uxbtnGuardar").PerformClick()), [Is].EqualTo(1))
+        Assert.That(deshacer.IsDisposed, [Is].True)
+        
+    End Sub
+
+    ''' <summary>A company and its fiscal year of the given year, with eight-digit accounts; gives back the year's id.</summary>
+    Private Shared Function Ejercicio(ByVal año As Integer, Optional ByVal sociedad As Integer = 1) As Integer
+        If Registros("up_Sociedades_Select", "@IdSociedad", sociedad).Count = 0 Then Inserta("up_Sociedades_Insert", "@IdSociedad", "@NombreComercial", "Sociedad " & sociedad)
+        Return Inserta("up_cb_Ejercicios_Insert", "@IdEjercicio", "@IdSociedad", sociedad, "@Nombre", "Ejercicio " & año, "@Año", año, "@Cerrado", 0,
+                       "@NumeroDigitosPlanContable", 8, "@IdPlanGeneral", 1, "@FechaInicio", New Date(año, 1, 1), "@FechaFin", New Date(año, 12, 31),
+                       "@FechaPredeterminadaIntroduccionAsientos", 0, "@CrearAsientosProvisionales", 0, "@ModoVisualizacionLibroDiario", 0)
+    End Function
+
+    <Test>
+    Public Sub CuentasContablesYSuCopia()
+        Dim origen = Ejercicio(2025)
+        Dim destino = Ejercicio(2026)
+        Dim lista = AbreDesdeMenu(Of ContabilidadCuentasContablesForm)()
+        Control(Of FiltroComboSociedad)(lista, "uxfltSociedad").Valor = 1
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ContabilidadCuentasContablesModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbEjercicio").Valor = origen
+        Control(Of LabelText)(modi, "uxtxtCodigoCuenta").Valor = "4300001"
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Clientes"
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(modi, "uxtxtCodigoCuenta"), [Is].EqualTo("El código debe tener 8 dígitos."))
+        Control(Of LabelText)(modi, "uxtxtCodigoCuenta").Valor = "43000001"
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("CodigoCuenta")), [Is].EqualTo({"43000001"}))
+
+        Control(Of FiltroCombo)(lista, "uxfltEjercicio").Checked = True
+        Control(Of FiltroCombo)(lista, "uxfltEjercicio").Valor = origen
+        Pulsa(lista, "uxToolStripButtonCopiarCuentasContables")
+        Dim copia = Hijo(Of ContabilidadCuentasContablesCopiarForm)()
+        Control(Of LabelComboSociedad)(copia, "uxcmbSociedadDestino").Valor = 1
+        Control(Of LabelCombo)(copia, "uxcmbEjercicioDestino").Valor = origen
+        Control(Of Button)(copia, "uxbtnCopiar").PerformClick()
+        Assert.That(Aviso(copia, "uxcmbEjercicioDestino"), [Is].EqualTo("El ejercicio de origen debe ser diferente al ejercicio de destino."))
+        Control(Of LabelCombo)(copia, "uxcmbEjercicioDestino").Valor = destino
+        ' The copy itself is the database's own (up_cb_Ejercicios_CopiarCuentasContables).
+        Assert.That(Acepta(Sub() Control(Of Button)(copia, "uxbtnCopiar").PerformClick()), [Is].EqualTo(1))
+        Assert.That(copia.IsDisposed, [Is].True)
+    End Sub
+
+    ''' <summary>An account of a year, as the database's select gives it (with its company and year); gives back its id.</summary>
+    Private Shared Function Cuenta(ByVal ejercicio As Integer, ByVal codigo As String, ByVal nombre As String) As Integer
+        Return Inserta("up_cb_CuentasContables_Insert", "@IdCuentaContable", "@IdSociedad", 1, "@IdEjercicio", ejercicio, "@Año", 2025,
+                       "@CodigoCuenta", codigo, "@Nombre", nombre, "@CodigoCuentaNombre", codigo & " " & nombre)
+    End Function
+
+    <Test>
+    Public Sub SaldosDeLasCuentasDeUnEjercicio()
+        Dim año = Ejercicio(2025)
+        Cuenta(año, "43000001", "Clientes")
+        Cuenta(Ejercicio(2026), "57000001", "Caja")
+        Dim ejercicios = AbreDesdeMenu(Of ContabilidadEjerciciosForm)()
+        Control(Of Button)(ejercicios, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(ejercicios, "uxgrd", 0)
+        Pulsa(ejercicios, "uxToolStripButtonCuentasContablesSaldos")
+        Dim saldos = Hijo(Of ContabilidadCuentasContablesSaldosForm)()
+        Assert.That(Filas(saldos, "uxgrd").Select(Function(r) r("CodigoCuenta")), [Is].EqualTo({"43000001"}))
+        ' Ver opens the account's ledger up to the end of the quarter chosen.
+        Control(Of FiltroCombo)(saldos, "uxfltTrimestreHasta").Checked = True
+        Control(Of FiltroCombo)(saldos, "uxfltTrimestreHasta").Valor = 2
+        SeleccionaFila(saldos, "uxgrd", 0)
+        Pulsa(saldos, "uxToolStripButtonVer")
+        Dim mayor = Hijo(Of ContabilidadLibroMayorForm)()
+        Assert.That(Control(Of FiltroBuscar)(mayor, "uxfltCuentaContable").TextoTextBox, [Is].EqualTo("43000001 Clientes"))
+        Assert.That(Control(Of FiltroDate)(mayor, "uxfltFechaHasta").Valor, [Is].EqualTo(New Date(2025, 6, 30)))
+    End Sub
+
+    <Test>
+    Public Sub LibroMayorYSuImpresion()
+        Dim año = Ejercicio(2025)
+        Dim clientes = Cuenta(año, "43000001", "Clientes")
+        For Each importe In {100D, 50D}
+            Inserta("up_cb_AsientosLineas_Insert", "@IdAsientoLinea", "@IdCuentaContable", clientes, "@Debe", importe, "@Haber", 30D, "@Descripcion", "Venta")
+        Next
+        Dim cuentas = AbreDesdeMenu(Of ContabilidadCuentasContablesForm)()
+        Control(Of Button)(cuentas, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(cuentas, "uxgrd", 0)
+        Pulsa(cuentas, "uxToolStripButtonVerLibroMayor")
+        Dim mayor = Hijo(Of ContabilidadLibroMayorForm)()
+        Assert.That(Filas(mayor, "uxgrd").Count, [Is].EqualTo(2))
+        Assert.That({"uxtxtDebe", "uxtxtHaber", "uxtxtSaldo"}.Select(Function(t) Control(Of LabelText)(mayor, t).Valor), [Is].EqualTo({"150,00", "60,00", "90,00"}))
+        ' Printing hands the account to the report screen of General.dll.
+        Comun.Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
+        Assert.That(Acepta(Sub() Pulsa(mayor, "uxToolStripButtonInformes")), [Is].EqualTo(0))
+        Assert.That(Hijo(Of InformesImpresion2Form)().ImpresionInformes.DataTableElementosOrigen.Rows(0)("CodigoCuentaNombre"), [Is].EqualTo("43000001 Clientes"))
+    End Sub
+
+    ''' <summary>Adds a line to the entry being edited.</summary>
+    Private Shared Sub AñadeLinea(ByVal asiento As Form, ByVal cuenta As Integer, ByVal debe As Decimal, ByVal haber As Decimal)
+        Control(Of LabelBuscar)(asiento, "uxfndCuentaContable").Valor = cuenta
+        Control(Of LabelBuscar)(asiento, "uxfndDescripcionLinea").TextoTextBox = "Venta"
+        Control(Of LabelNumeric)(asiento, "uxnudDebe").Valor = debe
+        Control(Of LabelNumeric)(asiento, "uxnudHaber").Valor = haber
+        Control(Of Button)(asiento, "uxbtnAñadir").PerformClick()
+    End Sub
+
+    <Test>
+    Public Sub LibroDiarioYSuTipoDeDiario()
+        Dim año = Ejercicio(Now.Year)
+        Dim clientes = Cuenta(año, "43000001", "Clientes")
+        Dim ventas = Cuenta(año, "70000001", "Ventas")
+        Dim tipo = Inserta("up_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", 14, "@Nombre", "Diario de ventas")
+        Dim diario = AbreDesdeMenu(Of ContabilidadAsientosForm)()
+        Pulsa(diario, "uxToolStripButtonNuevo")
+        Dim asiento = Hijo(Of ContabilidadAsientosModiForm)()
+        Control(Of LabelComboSociedad)(asiento, "uxcmbSociedad").Valor = 1
+        Control(Of LabelCombo)(asiento, "uxcmbEjercicio").Valor = año
+        Control(Of LabelText)(asiento, "uxtxtDescripcion").Valor = "Factura 1"
+        AñadeLinea(asiento, clientes, 121, 121)
+        Assert.That(Aviso(asiento, "uxnudDebe"), [Is].EqualTo("No puede introducir debe y haber en el mismo apunte."))
+        AñadeLinea(asiento, clientes, 121, 0)
+        AñadeLinea(asiento, ventas, 0, 121)
+        Control(Of Button)(asiento, "uxbtnGuardar").PerformClick()
+        Assert.That(Registros("up_cb_Asientos_Select").Single()("Descripcion"), [Is].EqualTo("Factura 1"))
+        Assert.That(Filas(diario, "uxgrd").Select(Function(r) Convert.ToDecimal(r("Haber"))), [Is].EqualTo({0D, 121D}))
+
+        ' The journal type of the selected entries: their numbers come from the database's own select.
+        For Each linea In Registros("up_cb_AsientosLineas_Select")
+            Comun.Datos.Execute("up_cb_AsientosLineas_Update", "@IdAsientoLinea", linea("IdAsientoLinea"), "@NumeroAsiento", 7)
+        Next
+        Control(Of Button)(diario, "uxbtnBuscar").PerformClick()
+        Control(Of DataGridView)(diario, "uxgrd").SelectAll()
+        Pulsa(diario, "uxToolStripButtonModificarTiposDeDiario")
+        Dim tipoDiario = Hijo(Of ContabilidadAsientosModificarTipoDiarioModiForm)()
+        Assert.That(Control(Of LabelText)(tipoDiario, "uxtxtLibroDiarios").Valor, [Is].EqualTo("7"))
+        Control(Of LabelCombo)(tipoDiario, "uxcmbTipoDiario").Valor = tipo
+        Control(Of Button)(tipoDiario, "uxbtnGuardar").PerformClick()
+        Assert.That(tipoDiario.IsDisposed, [Is].True)
+    End Sub
+End Class
