@@ -20,7 +20,6 @@ Public Class ContratosFormacionComunicacionAlumnosTrimestreModiForm
         ClientSize = New Size(368, 166)
         NombreId = "@IdContratoFormacion"
         NombreIdRegistro = "IdContratoFormacion"
-        ProcSelect = "up_cf_ContratosFormacion_Select_ComunicacionAlumnosTrimestre"
         ProcUpdate = "up_cf_ContratosFormacion_Update_ComunicacionAlumnosTrimestre"
         Controls.Add(New Label With {.Text = "Fecha de envío de la comunicación", .AutoSize = True, .Location = New Point(38, 40)})
         Controls.AddRange({uxpckFechaComunicacionTrimestre, uxbtnGuardar, uxbtnSalir})
