@@ -49,6 +49,15 @@ Public Class FacturacionTests
         Loop
     End Sub
 
+    Private Shared ReadOnly Ajustes As Configuration.ApplicationSettingsBase = CType(GetType(General.InformesForm).Assembly.GetType("General.My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
+    Private Const ServicioInformes As String = "General_com_intecoingenieria_intecoinformes_GalvaraInformesSrv"
+    Private myServicioInformes As Object
+
+    <TearDown>
+    Public Sub RestauraServicioInformes()
+        If myServicioInformes IsNot Nothing Then Ajustes(ServicioInformes) = myServicioInformes
+    End Sub
+
     ''' <summary>The definitions and settings invoicing reads: months, the training centre, the export
     ''' configuration with its password, and a client.</summary>
     Private Function Prepara() As Integer
@@ -61,9 +70,9 @@ Public Class FacturacionTests
         Inserta("up_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 1)
         Inserta("up_cf_ConfiguracionesExportacion_Insert", "@IdConfiguracionExportacion", "@Contraseña", "clave", "@DirectorioArchivos", IO.Path.GetTempPath(),
                 "@DirectorioEjecutableImportacion", IO.Path.GetTempPath(), "@BaseDatosEjecutableImportacion", "GLOBE")
-        ' The report service, which the export reaches, is looked for on this machine.
-        Dim ajustes = GetType(General.InformesForm).Assembly.GetType("General.My.MySettings").GetProperty("Default").GetValue(Nothing)
-        CType(ajustes, Configuration.ApplicationSettingsBase)("General_com_intecoingenieria_intecoinformes_GalvaraInformesSrv") = "http://127.0.0.1:9/ReportsSrv.asmx"
+        ' The report service, which the export reaches, is looked for on this machine until the test ends.
+        myServicioInformes = Ajustes(ServicioInformes)
+        Ajustes(ServicioInformes) = "http://127.0.0.1:9/ReportsSrv.asmx"
         Return Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Hostal Sol", "@EntidadExisteEnGlobe", 0)
     End Function
 
@@ -78,9 +87,9 @@ Public Class FacturacionTests
 
     ''' <summary>The clients' invoicing, opened from the main window and given its type of entity as its
     ''' callers give it; the contracts trained in March are searched.</summary>
-    Private Function FacturacionDeMarzo() As FacturacionNuevoClientesForm
-        Dim pantalla = AbreDesdeMenu(Of FacturacionNuevoClientesForm)()
-        pantalla.IdTipoEntidad = 74
+    Private Function FacturacionDeMarzo(Of T As Form)() As T
+        Dim pantalla = AbreDesdeMenu(Of T)()
+        CObj(pantalla).IdTipoEntidad = 74
         Control(Of NumericUpDown)(pantalla, "uxNumericUpDownAño").Value = 2026
         Control(Of ComboBox)(pantalla, "uxcmbPeriodo").SelectedValue = 95
         Control(Of Button)(pantalla, "uxbtnBuscar").PerformClick()
@@ -97,7 +106,7 @@ Public Class FacturacionTests
         Inserta("up_cf_FacturacionBPyme_Insert", "@IdFacturacionBPyme", "@IdEntidad", cliente, "@IdTipoEntidad", 74, "@IdTipoPeriodoFormacion", 94,
                 "@AnoFormacion", 2026, "@FechaGeneracionXML", "10/03/2026")
 
-        Dim pantalla = FacturacionDeMarzo()
+        Dim pantalla = FacturacionDeMarzo(Of FacturacionNuevoClientesForm)()
         Espera(Function() Filas(pantalla, "uxgrdContratosAFacturar").Count = 2)
         Assert.That(Filas(pantalla, "uxgrdContratosAFacturar").Select(Function(r) CInt(r("IdContratoFormacion"))), [Is].EqualTo({0, 7}))
 
@@ -117,6 +126,22 @@ Public Class FacturacionTests
         Assert.That(Responde(Sub() Control(Of Button)(pantalla, "uxbtnDesfacturar").PerformClick(), "clave"), [Is].EqualTo({"Facturas eliminadas."}))
         Assert.That(Datos.Select("up_cf_FacturacionBPyme_Select", "@IdTipoPeriodoFormacion", 95).Rows.Count, [Is].EqualTo(0))
         Espera(Function() Filas(pantalla, "uxgrdFacturacionReal").Count = 0)
+    End Sub
+
+    ' F1 in the generic screen: a period's invoices pushed to BasicPyme, once.
+    <Test>
+    Public Sub PasaUnPeriodoABasicPyme()
+        Dim cliente = Prepara()
+        Contrato(cliente, 95, 2, 0)
+        Contrato(cliente, 95, 0, 7)
+        Dim pantalla = FacturacionDeMarzo(Of FacturacionNuevoForm)()
+        Espera(Function() Filas(pantalla, "uxgrdContratosAFacturar").Count = 2)
+        Dim boton = Control(Of Button)(pantalla, "uxbtnPasarABasicPyme")
+        Assert.That(Responde(Sub() boton.PerformClick()), [Is].EqualTo({"¿Confirma que desea exportar las facturas a BasicPyme?", "Las facturas han sido exportadas al BasicPyme correctamente."}))
+        Dim factura = Datos.SelectRegistro("up_cf_FacturacionBPyme_Select", "@IdTipoPeriodoFormacion", 95)
+        Assert.That({factura("ConceptoFactura"), factura("FechaFactura")}, [Is].EqualTo({"Facturación de la formación correspondiente al mes de marzo de 2026", "01/4/2026"}))
+        Assert.That(Datos.SelectRegistro("up_cf_FacturacionBPymeLineas_Select", "@IdFacturacionBPyme", factura("IdFacturacionBPyme"))("IdContratoFormacion"), [Is].EqualTo(7))
+        Assert.That(Responde(Sub() boton.PerformClick()), [Is].EqualTo({"Las facturas del período seleccionado ya están exportadas al BasicPyme."}))
     End Sub
 
     ''' <summary>An entity's tariffs, opened as TeldaVan's entities screen opens them: a renewal tariff of
@@ -220,7 +245,7 @@ Public Class FacturacionTests
             periodo = Inserta("up_cf_ContratosFormacionFacturacion_Insert", "@IdContratoFormacionFacturacion", "@IdContratoFormacion", 7, "@Horas", 40, "@Horas_manual", 40,
                               "@Tarifa", 11.25, "@Facturado_Cliente", facturado, "@Facturado_Asesoria", 0, "@Facturado_EmpresaColaboradora", 0, "@Facturado_Prescriptor", 0, "@Facturado_Consultor", 0)
         Next
-        Dim contratos = Control(Of DataGridView)(FacturacionDeMarzo(), "uxgrdContratosAFacturar")
+        Dim contratos = Control(Of DataGridView)(FacturacionDeMarzo(Of FacturacionNuevoClientesForm)(), "uxgrdContratosAFacturar")
         Espera(Function() contratos.Rows.Count = 1)
         contratos.CurrentCell = contratos.Rows(0).Cells("uxColumnVerTarifas")
         GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(contratos, {New DataGridViewCellEventArgs(contratos.CurrentCell.ColumnIndex, 0)})
