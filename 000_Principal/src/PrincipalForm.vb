@@ -90,6 +90,7 @@ Public Class PrincipalForm
         Opcion(Of General.AulasForm)(general, "Aulas")
         ' Contactos, incidencias, campañas
         Opcion(Of General.ContactosConArbolForm)(general, "Contactos")
+        Opcion(Of General.ContactosSinAgruparForm)(general, "Contactos sin agrupar")
         Opcion(Of General.ContactosPermisosForm)(general, "Permisos de contactos")
         Opcion(Of General.ContactosPlantillasModiForm)(general, "Plantillas de horarios de contactos")
         Opcion(Of General.ContactosTipificacionLlamadasModiForm)(general, "Tipificación de llamadas")
@@ -97,6 +98,7 @@ Public Class PrincipalForm
         Opcion(Of General.IncidenciasConArbolForm)(general, "Incidencias en árbol")
         Opcion(Of General.IncidenciasClasificacionesForm)(general, "Clasificaciones de incidencias")
         Opcion(Of General.IncidenciasTipificacionModiForm)(general, "Tipificación de incidencias")
+        Opcion(Of General.ModuloCampañasForm)(general, "Campañas")
         Opcion(Of General.MarcadoresForm)(general, "Marcadores")
         Opcion(Of General.SegmentacionForm)(general, "Segmentación")
         Opcion(Of General.SegmentacionPorCampoForm)(general, "Segmentación por campo")
