@@ -833,7 +833,9 @@ Public Class InformesImpresion3Form
     Delegate Sub MostrarBotonActualizacionesCallBack(ByVal actualizar As Boolean)
     Private Sub MostrarBotonActualizaciones(ByVal actualizar As Boolean)
         ' Called from the worker thread. Invoke marshals the call to the UI thread and blocks
-        ' until it runs.
+        ' until it runs; a form already closed has no thread to run it (under Mono Invoke then
+        ' calls back here without end).
+        If IsDisposed OrElse Not IsHandleCreated Then Exit Sub
         If uxbtnActualizar.InvokeRequired Then
             Dim d As New MostrarBotonActualizacionesCallBack(AddressOf MostrarBotonActualizaciones)
             Me.Invoke(d, New Object() {actualizar})
