@@ -17,13 +17,18 @@ Public Class GeneralContactosTests
                                               "@ProcedimientoSelect", "up_Paises_Select", "@Formulario", "General.PaisesForm"}.Concat(mas).ToArray())
     End Sub
 
+    ''' <summary>The edit screen's save button, or its tool bar's when the screen uses the new bar.</summary>
     Private Shared Sub Guarda(ByVal modi As Form)
-        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        If modi.Controls.Find("uxToolStripBarra", False).Any() Then
+            Pulsa(modi, "uxToolStripButtonGuardar")
+        Else
+            Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        End If
         Application.DoEvents()
     End Sub
 
     Private Shared Function ErrorDe(ByVal modi As Form, ByVal nombre As String) As String
-        Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
+        Dim errores = Campo(Of ErrorProvider)(modi, "uxErrorProvider")
         Return errores.GetError(modi.Controls.Find(nombre, True).Single())
     End Function
 
@@ -31,6 +36,16 @@ Public Class GeneralContactosTests
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
         Return Filas(lista, "uxgrd").Select(Function(r) r(nombre)).ToArray()
     End Function
+
+    ''' <summary>A control of a screen that is not on it (a menu item of its context menu).</summary>
+    Private Shared Function Campo(Of T)(ByVal formulario As Form, ByVal nombre As String) As T
+        Return CType(formulario.GetType().GetProperty(nombre, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(formulario), T)
+    End Function
+
+    ''' <summary>The user ends editing a tree node's label with the text.</summary>
+    Private Shared Sub Etiqueta(ByVal arbol As TreeView, ByVal nodo As TreeNode, ByVal texto As String)
+        GetType(TreeView).GetMethod("OnAfterLabelEdit", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(arbol, {New NodeLabelEditEventArgs(nodo, texto)})
+    End Sub
 
     ''' <summary>Opens the grid's first record in its edit screen.</summary>
     Private Function Modifica(Of TModi As Form)(ByVal lista As Form) As TModi
@@ -64,7 +79,7 @@ Public Class GeneralContactosTests
 
     ''' <summary>Adds a record (refused first, with the screen's own message, while its text is empty), finds it,
     ''' renames it, finds it by its filter and deletes it.</summary>
-    Private Sub AñadeModificaElimina(Of TLista As Form, TModi As Form)(ByVal texto As String, ByVal mensaje As String, ByVal campo As String, ByVal filtro As String, Optional ByVal completa As Action(Of TModi) = Nothing)
+    Private Sub AñadeModificaElimina(Of TLista As Form, TModi As Form)(ByVal texto As String, ByVal mensaje As String, ByVal campo As String, ByVal filtro As String, Optional ByVal completa As Action(Of TModi) = Nothing, Optional ByVal elimina As Boolean = True)
         Dim lista = AbreDesdeMenu(Of TLista)()
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of TModi)()
@@ -79,6 +94,7 @@ Public Class GeneralContactosTests
         Guarda(modi)
         If filtro IsNot Nothing Then Control(Of FiltroText)(lista, filtro).Valor = "segundo"
         Assert.That(Columna(lista, campo), [Is].EqualTo({"Segundo"}))
+        If Not elimina Then Return
         Pulsa(lista, "uxToolStripButtonEliminar")
         Assert.That(Columna(lista, campo), [Is].Empty)
     End Sub
@@ -114,5 +130,246 @@ Public Class GeneralContactosTests
                                                                           Control(Of LabelCombo)(modi, "uxcmbTipoIntegrante").Valor = 3
                                                                           Control(Of LabelCombo)(modi, "uxcmbTipoCampo").Valor = 5
                                                                       End Sub)
+    End Sub
+    ''' <summary>A typification tree: a node without a name is dropped; a category and its subcategory are saved, read
+    ''' back, and the subcategory opens its owner types' screen.</summary>
+    Private Sub Tipificacion(Of TModi As Form, TAsociados As Form)()
+        Dim modi = AbreDesdeMenu(Of TModi)()
+        Dim arbol = Control(Of TreeView)(modi, "uxTree")
+        Campo(Of ToolStripMenuItem)(modi, "uxToolStripMenuItemNuevo").PerformClick()
+        Etiqueta(arbol, arbol.Nodes(0), "")
+        Assert.That(arbol.Nodes, [Is].Empty)
+        Campo(Of ToolStripMenuItem)(modi, "uxToolStripMenuItemNuevo").PerformClick()
+        Etiqueta(arbol, arbol.Nodes(0), "Comercial")
+        arbol.SelectedNode = arbol.Nodes(0)
+        Campo(Of ToolStripMenuItem)(modi, "uxToolStripMenuItemNuevoHijo").PerformClick()
+        Etiqueta(arbol, arbol.Nodes(0).Nodes(0), "Venta")
+        Guarda(modi)
+
+        modi = AbreDesdeMenu(Of TModi)()
+        arbol = Control(Of TreeView)(modi, "uxTree")
+        Assert.That(arbol.Nodes(0).Text, [Is].EqualTo("Comercial"))
+        Assert.That(arbol.Nodes(0).Nodes(0).Text, [Is].EqualTo("Venta"))
+        arbol.SelectedNode = arbol.Nodes(0).Nodes(0)
+        Campo(Of ToolStripMenuItem)(modi, "uxToolStripMenuItemAsignarAsociados").PerformClick()
+        Assert.That(CObj(Hijo(Of TAsociados)()).Id, [Is].GreaterThan(0))
+    End Sub
+
+    <Test>
+    Public Sub TipificacionDeLlamadas()
+        Tipificacion(Of ContactosTipificacionLlamadasModiForm, ContactosTipificacionLlamadasTiposPropietariosModiForm)()
+    End Sub
+
+    <Test>
+    Public Sub TipificacionDeIncidencias()
+        Tipificacion(Of IncidenciasTipificacionModiForm, IncidenciasTipificacionTiposPropietariosModiForm)()
+    End Sub
+
+    <Test>
+    Public Sub PermisosDeContactos()
+        TipoPaises("up_ContactosTiposPropietarios_Insert", 4)
+        Registra("up_Paises_Insert", "@IdPais", 9, "@Nombre", "Francia")
+        Dim lista = AbreDesdeMenu(Of ContactosPermisosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ContactosPermisosModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbTipoPropietario_Realizador").Valor = 4
+        Guarda(modi)
+        Assert.That(ErrorDe(modi, "uxfndPropietario_Realizador"), [Is].EqualTo("Debe seleccionar el propietario realizador."))
+        Control(Of LabelBuscar)(modi, "uxfndPropietario_Realizador").Valor = 9
+        Control(Of RadioButtonI)(modi, "uxoptGeneral").Checked = True
+        Control(Of LabelCombo)(modi, "uxcmbAccesoContacto").Valor = 1
+        Guarda(modi)
+
+        Control(Of FiltroCombo)(lista, "uxfltTipoPropietario_Realizador").Checked = True
+        Control(Of FiltroCombo)(lista, "uxfltTipoPropietario_Realizador").Valor = 4
+        Control(Of FiltroBuscar)(lista, "uxfltPropietario_Realizador").Valor = 9
+        Assert.That(Columna(lista, "IdPropietarioRealizador"), [Is].EqualTo({9}))
+        modi = Modifica(Of ContactosPermisosModiForm)(lista)
+        Assert.That(Control(Of LabelBuscar)(modi, "uxfndPropietario_Realizador").Valor, [Is].EqualTo(9))
+    End Sub
+    <Test>
+    Public Sub PlantillasDeHorarios()
+        Dim modi = AbreDesdeMenu(Of ContactosPlantillasModiForm)()
+        Guarda(modi)
+        Assert.That(ErrorDe(modi, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Mañanas"
+        Dim dias = Control(Of DataGridView)(modi, "uxgrdFechas")
+        dias.Rows(1).Cells(1).Value = #9:00:00 AM#
+        dias.Rows(2).Cells(1).Value = #1:00:00 PM#
+        Guarda(modi)
+        Dim plantilla = Comun.Datos.SelectRegistro("up_ContactosPlantillas_Select")
+        Assert.That(plantilla("Nombre"), [Is].EqualTo("Mañanas"))
+        Dim horarios = Comun.Datos.Select("up_ContactosPlantillasHorarios_Select", "@IdContactoPlantilla", plantilla("IdContactoPlantilla"))
+        Assert.That(horarios.Rows.Count, [Is].EqualTo(7))
+        Assert.That(CDate(horarios.Select("Dia = 1")(0)("InicioMañana")).Hour, [Is].EqualTo(9))
+    End Sub
+
+    <Test>
+    Public Sub Curriculums()
+        ' A CV the host already holds, with every column its procedure gives.
+        Registra("up_Curriculums_Insert", "@IdCurriculum", 1, "@Nombre", "Luis", "@PrimerApellido", "Pena", "@SegundoApellido", "Rey", "@FechaNacimiento", #1/2/1980#, "@IdTipoSexo", 1, "@Nuss", "1",
+                 "@IdTipoDocumento", 1, "@Documento", "00000000T", "@Direccion", "Rúa", "@Poblacion", "Lugo", "@CodigoPostal", "27001", "@IdPais", 1, "@IdProvincia", 1)
+        Dim lista = AbreDesdeMenu(Of CurriculumsForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of CurriculumsModiForm)()
+        Dim datos = Control(Of PanelDatosPersonales)(modi, "uxPanelDatosPersonales")
+        Guarda(modi)
+        Assert.That(Campo(Of ErrorProvider)(modi, "uxErrorProvider").GetError(datos.TextBoxNombre), [Is].EqualTo("Por favor, introduzca un nombre."))
+        datos.TextBoxNombre.Text = "Ana"
+        datos.TextBoxPrimerApellido.Text = "Souto"
+        Control(Of PanelDocumento)(modi, "uxPanelDocumento").TextBoxDocumento.Text = "12345678Z"
+        Guarda(modi)
+        Assert.That(Columna(lista, "Nombre"), [Is].EquivalentTo({"Luis", "Ana"}))
+        SeleccionaFila(lista, "uxgrd", Filas(lista, "uxgrd").FindIndex(Function(r) CStr(r("Nombre")) = "Ana"))
+        Pulsa(lista, "uxToolStripButtonModificar")
+        modi = Hijo(Of CurriculumsModiForm)()
+        Control(Of PanelDatosPersonales)(modi, "uxPanelDatosPersonales").TextBoxNombre.Text = "Eva"
+        Guarda(modi)
+        Assert.That(Columna(lista, "Nombre"), [Is].EquivalentTo({"Luis", "Eva"}))
+        SeleccionaFila(lista, "uxgrd", Filas(lista, "uxgrd").FindIndex(Function(r) CStr(r("Nombre")) = "Eva"))
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Luis"}))
+    End Sub
+
+    <Test>
+    Public Sub Incidencias()
+        TipoPaises("up_nc_IncidenciasTiposPropietarios_Insert", 6)
+        Registra("up_Paises_Insert", "@IdPais", 9, "@Nombre", "Francia")
+        Dim lista = AbreDesdeMenu(Of IncidenciasForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of IncidenciasModiForm)()
+        modi.uxcmbTipoPropietario_Asociado.Valor = 6
+        modi.uxfndPropietario_Asociado.Valor = 9
+        Guarda(modi)
+        Assert.That(ErrorDe(modi, "uxfndPropietario_Realizador"), [Is].EqualTo("Por favor, seleccione el registro que crea la incidencia."))
+        Control(Of LabelCombo)(modi, "uxcmbTipoPropietario_Realizador").Valor = 6
+        Control(Of LabelBuscar)(modi, "uxfndPropietario_Realizador").Valor = 9
+        Guarda(modi)
+
+        Control(Of FiltroCombo)(lista, "uxfltTipoPropietario_Asociado").Checked = True
+        Control(Of FiltroCombo)(lista, "uxfltTipoPropietario_Asociado").Valor = 6
+        Assert.That(Columna(lista, "IdIncidencia").Length, [Is].EqualTo(1))
+        Assert.That(Comun.Datos.Select("up_nc_Incidencias_Propietarios_Select", "@IdPropietario", 9).Rows.Count, [Is].EqualTo(2))
+    End Sub
+
+    <Test>
+    Public Sub AsignacionDeCheckLists()
+        Registra("up_MCL_CheckLists_Insert", "@IdCheckList", 3, "@Nombre", "Apertura", "@Fecha", Today)
+        Registra("up_MCL_CheckLists_Propietarios_Insert", "@IdCheckListPropietario", 1, "@IdTipoPropietario", 6, "@IdPropietario", 8, "@IdCheckList", 3, "@Nombre", "Apertura",
+                 "@Estado", "Cubierto", "@FechaAsignacion", Today, "@Fecha", Today)
+        Dim asignacion As New CheckListAsignacionModiForm With {.IdTipoPropietario = 6, .IdPropietario = 9, .MdiParent = Principal}
+        asignacion.Show()
+        Control(Of Button)(asignacion, "uxbtnAñadir").PerformClick()
+        Assert.That(ErrorDe(asignacion, "uxfndCheckList"), [Is].EqualTo("Por favor, introduzca un checklist."))
+        Control(Of LabelBuscar)(asignacion, "uxfndCheckList").Valor = 3
+        Control(Of Button)(asignacion, "uxbtnAñadir").PerformClick()
+        Assert.That(Comun.Datos.Select("up_MCL_CheckLists_Propietarios_Select", "@IdPropietario", 9).Rows.Count, [Is].EqualTo(1))
+        Assert.That(Filas(asignacion, "uxgrdAsignados").Select(Function(r) r("Nombre")), [Is].EqualTo({"Apertura"}))
+        Dim asignados = Control(Of DataGridView)(asignacion, "uxgrdAsignados")
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(asignados, {New DataGridViewCellEventArgs(asignados.Columns("uxColumnCubrir").Index, 0)})
+        Dim cubrir = Hijo(Of CheckListCubrirModiForm)()
+        Assert.That(cubrir.Id, [Is].EqualTo(3))
+        Assert.That(cubrir.IdPropietario, [Is].EqualTo(9))
+    End Sub
+    ''' <summary>While the button runs, the user picks in the countries' list, opened as a dialog, the record named so.</summary>
+    Private Shared Sub EligeEnDialogo(ByVal nombre As String, ByVal boton As Control)
+        Dim reloj As New Timer With {.Interval = 100}
+        AddHandler reloj.Tick, Sub()
+                                   Dim dialogo = Application.OpenForms.OfType(Of PaisesForm)().FirstOrDefault(Function(f) f.Modal)
+                                   If dialogo Is Nothing Then Return
+                                   reloj.Stop()
+                                   Control(Of Button)(dialogo, "uxbtnBuscar").PerformClick()
+                                   Dim fila = Filas(dialogo, "uxgrd").FindIndex(Function(r) CStr(r("Nombre")) = nombre)
+                                   SeleccionaFila(dialogo, "uxgrd", fila)
+                                   GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Control(Of DataGridView)(dialogo, "uxgrd"), {New DataGridViewCellEventArgs(0, fila)})
+                               End Sub
+        reloj.Start()
+        CType(boton.Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+        reloj.Dispose()
+    End Sub
+
+    ''' <summary>The owner filters of the contacts' list screens (opened as ModuloContactos opens them): checking a type
+    ''' enables its finder, choosing it points the finder at the type's records, and each finder's button picks one.</summary>
+    <TestCase(GetType(ContactosForm)), TestCase(GetType(ContactosConArbolForm))>
+    Public Sub PropietariosDeLosContactos(ByVal tipo As Type)
+        TipoPaises("up_ContactosTiposPropietarios_Insert", 4, "@IdTipoPropietarioSubasociado", 4)
+        Registra("up_Paises_Insert", "@IdPais", 9, "@Nombre", "Francia")
+        Registra("up_Paises_Insert", "@IdPais", 10, "@Nombre", "Italia")
+        Dim lista = CType(Activator.CreateInstance(tipo), Form)
+        lista.MdiParent = Principal
+        lista.Show()
+        For Each papel In {"Realizador", "Asociado"}
+            Dim tipoPropietario = Control(Of FiltroCombo)(lista, "uxfltTipoPropietario_" & papel)
+            Dim propietario = Control(Of FiltroBuscar)(lista, "uxfltPropietario_" & papel)
+            tipoPropietario.Checked = True
+            Assert.That(propietario.Enabled, [Is].True)
+            tipoPropietario.Valor = 4
+            Assert.That(propietario.ProcSelect, [Is].EqualTo("up_Paises_Select"))
+            EligeEnDialogo("Italia", propietario)
+            Assert.That(propietario.Valor, [Is].EqualTo(10))
+            tipoPropietario.Checked = False
+            Assert.That(propietario.Enabled, [Is].False)
+            tipoPropietario.Checked = True
+        Next
+        Dim subasociado = Control(Of FiltroBuscar)(lista, "uxfltPropietario_Subasociado")
+        Assert.That(subasociado.Visible AndAlso subasociado.Enabled, [Is].True)
+        EligeEnDialogo("Italia", subasociado)
+        Assert.That(subasociado.Valor, [Is].EqualTo(10))
+    End Sub
+    ''' <summary>G33: a contact added from the contacts' screen, refused first without who makes it; listed, counted and edited.</summary>
+    <Test>
+    Public Sub Contactos()
+        TipoPaises("up_ContactosTiposPropietarios_Insert", 4)
+        Registra("up_Paises_Insert", "@IdPais", 9, "@Nombre", "Francia")
+        Dim lista = AbreDesdeMenu(Of ContactosConArbolForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ContactosModiForm)()
+        modi.uxcmbTipoPropietario_Asociado.Valor = 4
+        modi.uxfndPropietario_Asociado.Valor = 9
+        Guarda(modi)
+        Assert.That(ErrorDe(modi, "uxfndPropietario_Realizador"), [Is].EqualTo("Por favor, seleccione el registro que realiza el contacto."))
+        modi.uxcmbTipoPropietario_Realizador.Valor = 4
+        modi.uxfndPropietario_Realizador.Valor = 9
+        modi.uxtxtObservaciones.Valor = "Llamada de bienvenida"
+        Guarda(modi)
+
+        Assert.That(Columna(lista, "Observaciones"), [Is].EqualTo({"Llamada de bienvenida"}))
+        Assert.That(Control(Of TextBoxI)(lista, "uxtxtTotal").Text, [Is].EqualTo("1"))
+        Assert.That(Comun.Datos.Select("up_Contactos_Propietarios_Select", "@IdPropietario", 9).Rows.Count, [Is].EqualTo(2))
+        ' The host's procedure gives each contact the owners it links (up_Contactos_Propietarios).
+        Registra("up_Contactos_Update", "@IdContacto", Columna(lista, "IdContacto")(0), "@IdTipoPropietarioAsociado", 4, "@IdPropietarioAsociado", 9, "@NombrePropietarioAsociado", "Francia",
+                 "@IdTipoPropietarioRealizador", 4, "@IdPropietarioRealizador", 9, "@NombrePropietarioRealizador", "Francia")
+        modi = Modifica(Of ContactosModiForm)(lista)
+        modi.uxtxtObservaciones.Valor = "Segunda llamada"
+        Guarda(modi)
+        Assert.That(Columna(lista, "Observaciones"), [Is].EqualTo({"Segunda llamada"}))
+    End Sub
+
+    ''' <summary>G34: the classifications, from the contacts' screen without groups.</summary>
+    <Test>
+    Public Sub ClasificacionesDeContactos()
+        Dim contactos = AbreDesdeMenu(Of ContactosSinAgruparForm)()
+        Pulsa(contactos, "uxToolStripButtonContactosClasificacion")
+        Dim lista = Hijo(Of ContactosClasificacionesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ContactosClasificacionesModiForm)()
+        Guarda(modi)
+        Assert.That(ErrorDe(modi, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Interesado"
+        Guarda(modi)
+        Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Interesado"}))
+        modi = Modifica(Of ContactosClasificacionesModiForm)(lista)
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Cliente"
+        Guarda(modi)
+        Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Cliente"}))
+    End Sub
+    ''' <summary>G41: campaigns added, found by name, renamed, and their members' screen opened from the list.</summary>
+    <Test>
+    Public Sub Campañas()
+        AñadeModificaElimina(Of ModuloCampañasForm, ModuloCampañasModiForm)("uxtxtNombre", "Por favor, introduzca un nombre.", "Nombre", "uxfltNombre", Nothing, False)
+        Dim lista = Hijo(Of ModuloCampañasForm)()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonIntegrantes")
+        Assert.That(Hijo(Of ModuloCampañasIntegrantesForm)().IdCampaña, [Is].EqualTo(CInt(Filas(lista, "uxgrd")(0)("IdCampaña"))))
     End Sub
 End Class
