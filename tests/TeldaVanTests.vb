@@ -179,7 +179,7 @@ Public Class TeldaVanTests
         Dim comercial = Inserta("up_cf_Personal_Insert", "@IdPersonal", "@NombreCompleto", "Rosa Díaz")
         Dim visita = Inserta("up_cf_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", 26, "@Nombre", "Visita")
         Inserta("up_cf_Entidades_ContactosComerciales_Insert", "@IdEntidadContactoComercial", "@IdPersonal", comercial, "@Fecha", #3/2/2026#, "@IdAsesoria", otra,
-                "@IdTipoEntidadContactoComercial", visita, "@Observaciones", "Primera visita", "@Recontacto", 0, "@FechaRecontacto", DBNull.Value, "@ObservacionesRecontacto", "")
+                "@IdTipoEntidadContactoComercial", visita, "@Observaciones", "Primera visita", "@Recontacto", 1, "@FechaRecontacto", #4/1/2026#, "@ObservacionesRecontacto", "")
         Dim lista As New ContactoComercialAsesoriaForm With {.LlamadoDesdeEntidades = True, .IdAsesoria = asesoria, .MdiParent = Principal}
         lista.Show()
         Assert.That(Filas(lista, "uxgrdContactos"), [Is].Empty)
@@ -206,5 +206,161 @@ Public Class TeldaVanTests
         Acepta(Sub() Pulsa(lista, "uxToolStripButtonEliminar"))
         Assert.That(Filas(lista, "uxgrdContactos"), [Is].Empty)
         Assert.That(Comun.Datos.Select("up_cf_Entidades_ContactosComerciales_Select").Rows.Count, [Is].EqualTo(1))
+    End Sub
+    ''' <summary>Clicks a list screen's search button and waits for its search thread.</summary>
+    Private Shared Sub Busca(ByVal lista As Form, Optional ByVal nombre As String = "uxbtnBuscar")
+        Dim boton = Control(Of Button)(lista, nombre)
+        boton.PerformClick()
+        Dim limite = Now.AddSeconds(10)
+        Do Until boton.Enabled OrElse Now > limite
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>Picks the first record of the entities' list that a finder's button opens.</summary>
+    Private Function EligeEntidad(ByVal formulario As Form, ByVal buscador As String) As Integer
+        CType(Control(Of LabelBuscar)(formulario, buscador).Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+        Dim entidades = Hijo(Of EntidadesForm)()
+        Busca(entidades)
+        SeleccionaFila(entidades, "uxgrdEntidades", 0)
+        entidades.SeleccionaRegistroActual()
+        Return CInt(Control(Of LabelBuscar)(formulario, buscador).Valor)
+    End Function
+
+    ''' <summary>An entity as its procedure gives it, with every column its screens read.</summary>
+    Private Shared Function Entidad(ByVal nombre As String, ByVal documento As String) As Integer
+        Dim parametros As New Comun.Datos.GestorParametros
+        parametros.Add("@IdEntidad", 0, ParameterDirection.Output)
+        For Each columna In ("RazonSocial IdTipoDocumentoIdentificacion Direccion Poblacion CodigoPostal IdProvincia IdPais DocumentoIdentificacionRepresentante Representante " &
+                "CargoRepresentante Observaciones IdTipoEntidad Logotipo MarcoColaboracion ComunicarAcuerdoMarcoRecibido EnvioAcuerdoMarcoFirmado IdEntidadEmpresaColaboradora " &
+                "IdEntidadEmpresaColaboradoraPrograma CodigoProvinciaIdentificadorCentroFormacion NumeroIdentificadorCentroFormacion IdProveedorBasicPyme IdClienteBasicPyme " &
+                "FechaEnvioUsuario CccEntidad CccOficina CccDigitosControl CccNumeroCuenta Exportable IdIdentidad Iban IdCliente IdConsultor IdPrescriptor ConsultorCliente " &
+                "IdCentroFormacionPagadorComisionAsesoria EntidadExisteEnGlobe").Split(" "c)
+            parametros.Add("@" & columna, If(columna = "IdTipoDocumentoIdentificacion", 12, 0))
+        Next
+        parametros.Add("@NombreComercial", nombre)
+        parametros.Add("@DocumentoIdentificacion", documento)
+        Return CInt(Comun.Datos.Execute("up_cf_Entidades_Insert", parametros))
+    End Function
+
+    ' T2: entities added (a document already used refused), filtered, edited and deleted.
+    <Test>
+    Public Sub Entidades()
+        Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "AnchuraMaximaLogotipoEntidad", "@Valor", "200")
+        Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 12, "@IdTipoDefinicion", 4, "@Nombre", "CIF")
+        Entidad("Hostal Sil", "B27111111")
+        Dim lista = AbreDesdeMenu(Of EntidadesForm)()
+        Busca(lista)
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim nueva = Hijo(Of EntidadesModiForm)()
+        Texto(nueva, "uxtxtNombreComercial").Text = "Bar Miño"
+        Texto(nueva, "uxtxtRazonSocial").Text = "Miño SL"
+        Texto(nueva, "uxtxtDocumentoIdentificacion").Text = "B27111111"
+        Acepta(Sub() Control(Of Button)(nueva, "uxbtnGuardar").PerformClick())
+        Assert.That(Errores(nueva).GetError(Texto(nueva, "uxtxtDocumentoIdentificacion")), [Is].EqualTo("Ya existe un registro con este CIF"))
+        Texto(nueva, "uxtxtDocumentoIdentificacion").Text = "B27222223"
+        Acepta(Sub() Control(Of Button)(nueva, "uxbtnGuardar").PerformClick())
+        Assert.That(Filas(lista, "uxgrdEntidades").Select(Function(r) r("NombreComercial")), [Is].EqualTo({"Hostal Sil", "Bar Miño"}))
+
+        Control(Of CheckBox)(lista, "uxchkNombre").Checked = True
+        Texto(lista, "uxtxtNombre").Text = "bar miño"
+        Busca(lista)
+        Assert.That(Filas(lista, "uxgrdEntidades").Select(Function(r) r("RazonSocial")), [Is].EqualTo({"Miño SL"}))
+        SeleccionaFila(lista, "uxgrdEntidades", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Dim cambio = Hijo(Of EntidadesModiForm)()
+        Texto(cambio, "uxtxtObservaciones").Text = "Cliente nuevo"
+        Acepta(Sub() Control(Of Button)(cambio, "uxbtnGuardar").PerformClick())
+        Assert.That(Filas(lista, "uxgrdEntidades").Select(Function(r) r("Observaciones")), [Is].EqualTo({"Cliente nuevo"}))
+
+        SeleccionaFila(lista, "uxgrdEntidades", 0)
+        Acepta(Sub() Pulsa(lista, "uxToolStripButtonEliminar"))
+        Assert.That(Filas(lista, "uxgrdEntidades"), [Is].Empty)
+        Assert.That(Comun.Datos.Select("up_cf_Entidades_Select").Rows.Cast(Of DataRow)().Select(Function(r) r("NombreComercial")), [Is].EqualTo({"Hostal Sil"}))
+    End Sub
+
+    ' T6: a new advisory firm takes its names from the CRM client picked in the clients' list.
+    <Test>
+    Public Sub ClientesCrm()
+        Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "AnchuraMaximaLogotipoEntidad", "@Valor", "200")
+        Dim cliente = Inserta("up_fx_Clientes_Insert", "@IdCliente", "@Nombre", "Hostal Sil SL", "@NombreComercial", "Hostal Sil", "@RazonSocial", "Hostal Sil SL",
+                              "@IdTipoDocumentoIdentificacion", 0, "@CIF", "B27111111", "@CP", "27001",
+                              "@Direccion", "Rúa Nova 2", "@Poblacion", "Lugo", "@IdProvincia", 0, "@IdConsultor", 0, "@IdColaborador", 0,
+                              "@Email", DBNull.Value, "@Telefono", DBNull.Value, "@Fax", DBNull.Value, "@DireccionWeb", DBNull.Value)
+        ' Another client, with the contact data that the procedure gives in columns of their own.
+        Inserta("up_fx_Clientes_Insert", "@IdCliente", "@Nombre", "Bar Miño", "@Email", "mino@example.com", "@Telefono", "982000000", "@Fax", "982000001", "@DireccionWeb", "mino.example")
+        ' The advisory firms' list of the agreements' finder, where a new firm is added.
+        Pulsa(AbreDesdeMenu(Of AcuerdosForm)(), "uxToolStripButtonNuevo")
+        CType(Control(Of LabelBuscar)(Hijo(Of AcuerdosModiForm)(), "uxfndAsesorias").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+        Dim asesorias = Hijo(Of EntidadesForm)()
+        Pulsa(asesorias, "uxToolStripButtonNuevo")
+        Dim asesoria = Hijo(Of EntidadesModiForm)()
+        CType(Control(Of LabelBuscar)(asesoria, "uxfndCliente").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+        Dim clientes = Hijo(Of ClientesTelrivelForm)()
+        Control(Of Button)(clientes, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(clientes, "uxgrd", 0)
+        clientes.SeleccionaRegistroActual()
+        Assert.That(Control(Of LabelBuscar)(asesoria, "uxfndCliente").Valor, [Is].EqualTo(cliente))
+        Assert.That({Texto(asesoria, "uxtxtNombreComercial").Text, Texto(asesoria, "uxtxtRazonSocial").Text}, [Is].EqualTo({"Hostal Sil", "Hostal Sil SL"}))
+    End Sub
+
+    ' T3: an agreement with an advisory firm picked from the entities; one without a description is refused.
+    <Test>
+    Public Sub Acuerdos()
+        Dim consultor = Inserta("up_cf_Personal_Insert", "@IdPersonal", "@NombreCompleto", "Rosa Díaz", "@Consultor", 1)
+        Dim asesoria = Entidad("Asesoría Miño", "B27111111")
+        Dim lista = AbreDesdeMenu(Of AcuerdosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim acuerdo = Hijo(Of AcuerdosModiForm)()
+        Control(Of LabelCombo)(acuerdo, "uxcmbConsultor").Valor = consultor
+        Assert.That(EligeEntidad(acuerdo, "uxfndAsesorias"), [Is].EqualTo(asesoria))
+        Acepta(Sub() Control(Of Button)(acuerdo, "uxbtnGuardar").PerformClick())
+        Assert.That(Errores(acuerdo).GetError(Control(Of LabelText)(acuerdo, "uxtxtDescripcion")), [Is].EqualTo("Por favor, introduzca una descripción."))
+        Control(Of LabelText)(acuerdo, "uxtxtDescripcion").Valor = "Acuerdo marco"
+        Acepta(Sub() Control(Of Button)(acuerdo, "uxbtnGuardar").PerformClick())
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Descripcion") & "/" & r("IdEntidad") & "/" & r("IdConsultor")), [Is].EqualTo({"Acuerdo marco/" & asesoria & "/" & consultor}))
+    End Sub
+
+    ' T5: an occupation with its training centre, a module, and its training programme sent to the FTP server.
+    <Test>
+    Public Sub Ocupaciones()
+        For Each nombre In {"DiasFechaLimiteEnvioMaterialesDidacticos", "DiasRetrasoAltaAlumno"}
+            Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", nombre, "@Valor", "10")
+        Next
+        Inserta("up_cf_Directorios_Insert", "@IdDirectorio", "@Direccion", "ftp.example", "@Usuario", "cf", "@Contrasena", "clave", "@Principal", 1)
+        Dim examen = Inserta("up_cf_Examenes_Insert", "@IdExamen", "@Nombre", "Sala 1")
+        Dim centro = Entidad("Academia Sil", "B27111111")
+        Inserta("up_cf_OcupacionesProfesionales_Insert", "@IdOcupacionProfesional", "@Nombre", "Cocinero", "@Codigo", "HOTR.002.1", "@IdEntidadImpartidora", centro)
+        Dim registro = IO.Path.Combine(GLOBAL_Ruta, "SubirFTP", "SubirFTP.log")
+        IO.File.Delete(registro)
+        Dim lista = AbreDesdeMenu(Of OcupacionesProfesionalesForm)()
+        Busca(lista, "uxButtonBuscar")
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim ocupacion = Hijo(Of OcupacionesProfesionalesModiForm)()
+        Texto(ocupacion, "uxtxtNombre").Text = "Camarero"
+        Assert.That(EligeEntidad(ocupacion, "uxfndEntidadImpartidora"), [Is].EqualTo(centro))
+        Acepta(Sub() Control(Of Button)(ocupacion, "uxbtnGuardar").PerformClick())
+        Assert.That(Errores(ocupacion).GetError(Control(Of TextBoxI)(ocupacion, "uxtxtCodigo3")), [Is].EqualTo("Por favor, introduzca correctamente el código."))
+        For Each parte In {"1|HOTR", "2|001", "3|1"}
+            Control(Of TextBoxI)(ocupacion, "uxtxtCodigo" & parte.Split("|"c)(0)).Text = parte.Split("|"c)(1)
+        Next
+        Dim modulos = Control(Of Button)(ocupacion, "uxbtnAñadir")
+        Dim pestaña As Control = modulos
+        Do Until TypeOf pestaña Is TabPage
+            pestaña = pestaña.Parent
+        Loop
+        CType(pestaña.Parent, TabControl).SelectedTab = CType(pestaña, TabPage)
+        Texto(ocupacion, "uxtxtModulo").Text = "Servicio en sala"
+        Control(Of NumericUpDown)(ocupacion, "uxNumericUpDownHoras").Value = 40
+        modulos.PerformClick()
+        Texto(ocupacion, "uxtxtProgramaFormativo").Text = "/tmp/programa.pdf"
+        Acepta(Sub() Control(Of Button)(ocupacion, "uxbtnGuardar").PerformClick())
+        Assert.That(Filas(lista, "uxDataGridView").Select(Function(r) r("Nombre") & "/" & r("Codigo")), [Is].EqualTo({"Cocinero/HOTR.002.1", "Camarero/HOTR.001.1"}))
+        Dim id = Filas(lista, "uxDataGridView")(1)("IdOcupacionProfesional")
+        Assert.That(Comun.Datos.Select("up_cf_Modulos_Select", "@IdOcupacionProfesional", id).Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre") & "/" & r("IdExamen") & "/" & r("Horas")),
+                    [Is].EqualTo({"Servicio en sala/" & examen & "/40"}))
+        Assert.That(IO.File.ReadAllText(registro).Trim(), [Is].EqualTo("/a /tmp/programa.pdf /s ftp.example /u cf /c clave"))
+        Assert.That(Comun.Datos.SelectRegistro("up_cf_Documentos_Propietarios_Select", "@IdPropietario", id), [Is].Not.Null)
     End Sub
 End Class

@@ -44,12 +44,15 @@ Public Class PrincipalForm
     End Sub
 
     Private Sub MenuTeldaVan()
-        Dim teldaVan As ToolStripMenuItem = Menu("TeldaVan")
-        Opcion(Of TeldaVan.AlumnosModiForm)(teldaVan, "Alumnos")
-        Opcion(Of TeldaVan.DatosContactoTelrivelModiForm)(teldaVan, "Datos de contacto de la empresa")
-        Opcion(Of TeldaVan.DelegacionesInemModiForm)(teldaVan, "Delegaciones del INEM")
-        Opcion(Of TeldaVan.DocumentosModiForm)(teldaVan, "Plantillas de documentos")
-        Opcion(Of TeldaVan.PersonalModiForm)(teldaVan, "Personal")
+        Dim formacion As ToolStripMenuItem = Menu("TeldaVan")
+        Opcion(Of TeldaVan.EntidadesForm)(formacion, "Entidades")
+        Opcion(Of TeldaVan.OcupacionesProfesionalesForm)(formacion, "Ocupaciones profesionales")
+        Opcion(Of TeldaVan.AcuerdosForm)(formacion, "Acuerdos")
+        Opcion(Of TeldaVan.AlumnosModiForm)(formacion, "Alumnos")
+        Opcion(Of TeldaVan.DatosContactoTelrivelModiForm)(formacion, "Datos de contacto de la empresa")
+        Opcion(Of TeldaVan.DelegacionesInemModiForm)(formacion, "Delegaciones del INEM")
+        Opcion(Of TeldaVan.DocumentosModiForm)(formacion, "Plantillas de documentos")
+        Opcion(Of TeldaVan.PersonalModiForm)(formacion, "Personal")
     End Sub
 
     Private Sub MenuGestionWeb()
