@@ -363,4 +363,107 @@ Public Class TeldaVanTests
         Assert.That(IO.File.ReadAllText(registro).Trim(), [Is].EqualTo("/a /tmp/programa.pdf /s ftp.example /u cf /c clave"))
         Assert.That(Comun.Datos.SelectRegistro("up_cf_Documentos_Propietarios_Select", "@IdPropietario", id), [Is].Not.Null)
     End Sub
+
+    ' T1: training contracts: a contract found, its withdrawal dated (one without a date refused), extended, and opened.
+    <Test>
+    Public Sub Contratos()
+        Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "PaisPorDefecto", "@Valor", "1")
+        ' A contract as its procedure gives it, with every column its screens read.
+        Dim parametros As New Comun.Datos.GestorParametros
+        parametros.Add("@IdContratoFormacion", 0, ParameterDirection.Output)
+        For Each columna In ("Anulado Asesoria CPAlumno CPCentroFormacion CPEntidadCliente CargoRepresEntidadCliente CccEntidadClienteDigitosControl " &
+                "CccEntidadClienteEntidad CccEntidadClienteNumeroCuenta CccEntidadClienteOficina CodPoblacionAlumno CodPoblacionCentroTrabajoEntidadCliente " &
+                "CodPoblacionEntidadCliente CodProvinciaCotizacionEntidadCliente CodigoCnaeCotizacionEntidadCliente CodigoPaisCentroTrabajoEntidadCliente " &
+                "CodigoPaisEntidadCliente CodigoPaisNacionalidadAlumno CodigoProvinciaIdentificadorCentroFormacion CodigoYDenominacionConvenio " &
+                "ConsultorCliente ContratoConExamenesHechos ContratoConProrrogas ConvenioColectivo ConvenioPermiteAmpliarPrueba " &
+                "DCCuentaCotizacionEntidadCliente DelegacionInemFinContrato DelegacionInemInicioContrato DiasTrabajoEfectivoYHorario DireccionAlumno " &
+                "DireccionCentroFormacion DireccionEntidadCliente DiscapacidadAlumno DocumentoIdentificacionAlumno DocumentoIdentificacionCentroFormacion " &
+                "DocumentoIdentificacionEntidadCliente DocumentoIdentificacionRepresEntidadCliente DocumentoIdentificacionTutorLegalAlumno " &
+                "DuracionInicialContrato DuracionPeriodoPrueba DuracionTotalContrato DuracionVacaciones Edad16A21Alumno EmailAlumno EmailCentroFormacion " &
+                "EmailEntidadCliente EscolaridadObligatoriaFinalizadaAlumno EsoAlumno Facturable FaxCentroFormacion FaxEntidadCliente " &
+                "FechaCelebracionContrato FechaFinContrato FechaFinContratoPadre FechaInicioContrato FechaInicioContratoPadre FechaNacimientoAlumno " &
+                "HorarioFormativo HorasJornada HorasMaximasFacturables HorasTotalesFormacionTeorica IbanEntidadCliente IdAlumno IdConsultor " &
+                "IdContratoFormacionPadre IdConvenio IdEmpresaColaboradora IdEntidadCentroFormacion IdEntidadCliente IdEntidadDeudoraComision " &
+                "IdEntidadFacturacion IdEntidadProveedor IdOcupacionProfesional IdPrescriptor IdProvinciaAlumno IdProvinciaCentroFormacion " &
+                "IdProvinciaCentroTrabajoEntidadCliente IdProvinciaEntidadCliente IdTipoContratoFormacion IdTipoDocumentoIdentificacionAlumno " &
+                "IdTipoDocumentoIdentificacionEntidadCliente IdTipoModalidadDocencia IdTipoSexoAlumno ImprimirContratoFormacion IncorporadoTalleresAlumno " &
+                "LugarCelebracionContrato NacionalidadAlumno NivelFormativoAlumno NivelProfesionalAlumno NivelProfesionalTutorEntidadCliente NombreAlumno " &
+                "NombreCnaeCotizacionEntidadCliente NombreComercialCentroFormacion NombreOcupacionEntidadImpartidora " &
+                "NumContratosFormacionDiscapacidadEntidadCliente NumContratosFormacionEntidadCliente NumCuentaCotizacionEntidadCliente " &
+                "NumeroIdentificadorCentroFormacion NussAlumno PaisAlumno PaisCentroTrabajoEntidadCliente PaisEntidadCliente ParadoMayor21Alumno " &
+                "PersonaContactoCentroFormacion PersonaContactoEntidadCliente PoblacionAlumno PoblacionCentroFormacion PoblacionCentroTrabajoEntidadCliente " &
+                "PoblacionEntidadCliente PorcentajeHorasFormacionTeorica PrimerApellidoAlumno PuestoTrabajoObjetoFormacion RazonSocialCentroFormacion " &
+                "RazonSocialEntidadCliente RazonSocialEntidadFacturacion RegimenCotizacionEntidadCliente RepresEntidadCliente SegundoApellidoAlumno " &
+                "SueldoBruto SuponeIncrementoPlantillaAlumno SuspensionImplicaAmpliacionContrato TelefonoCentroFormacion TelefonoFijoAlumno " &
+                "TelefonoFijoEntidadCliente TelefonoMovilAlumno TelefonoMovilEntidadCliente TiempoFormacionYHorario TipoPeriodicidadSueldoBruto " &
+                "TipoTutorLegalAlumno TutorEntidadCliente TutorLegalAlumno FechaFinContratoDate IdTipoOrigenInsert IdTipoOrigenUpdate IdIdentidad NumeroContratos").Split(" "c)
+            parametros.Add("@" & columna, If(columna.StartsWith("Fecha"), CObj(#3/1/2027#), 0))
+        Next
+        parametros.Add("@IdentificadorContratoFormacion", "CF-1")
+        parametros.Add("@FechaSolicitudBaja", #5/4/2026#)
+        parametros.Add("@BajaRealTelrivel", 0)
+        parametros.Add("@ObservacionesBaja", "")
+        Dim contrato = CInt(Comun.Datos.Execute("up_cf_ContratosFormacion_Insert", parametros))
+        Dim lista = AbreDesdeMenu(Of ContratosFormacionForm)()
+        Busca(lista)
+        SeleccionaFila(lista, "uxgrdContratos", 0)
+        Pulsa(lista, "uxToolStripButtonModificarBaja")
+        Dim baja = Hijo(Of ContratosFormacionBajaModiForm)()
+        Control(Of DateTimePicker)(baja, "uxpckFechaSolicitudBaja").Checked = False
+        Control(Of CheckBox)(baja, "uxchkBajaRealTelrivel").Checked = True
+        Acepta(Sub() Control(Of Button)(baja, "uxbtnGuardar").PerformClick())
+        Assert.That(Errores(baja).GetError(Control(Of CheckBox)(baja, "uxchkBajaRealTelrivel")), [Is].EqualTo("Se ha marcado la baja real de Telrivel, pero no se ha especificado la fecha de solicitud de baja"))
+        Control(Of DateTimePicker)(baja, "uxpckFechaSolicitudBaja").Checked = True
+        Control(Of DateTimePicker)(baja, "uxpckFechaSolicitudBaja").Value = #6/1/2026#
+        Acepta(Sub() Control(Of Button)(baja, "uxbtnGuardar").PerformClick())
+        Dim fila = Comun.Datos.SelectRegistro("up_cf_ContratosFormacion_Select", "@IdContratoFormacion", contrato)
+        Assert.That({CDate(fila("FechaSolicitudBaja")), fila("BajaRealTelrivel")}, [Is].EqualTo({#6/1/2026#, 1}))
+
+        ' The extension is the procedure's own work: the list shows the new contract it gives back.
+        SeleccionaFila(lista, "uxgrdContratos", 0)
+        Acepta(Sub() Pulsa(lista, "uxToolStripButtonProrrogar"))
+        Assert.That(Filas(lista, "uxgrdContratos").Count, [Is].EqualTo(2))
+
+        SeleccionaFila(lista, "uxgrdContratos", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Dim modi = Hijo(Of ContratosFormacionModiForm)()
+        Dim identificador = Texto(modi, "uxtxtIdentificadorContratoFormacion")
+        Dim limite = Now.AddSeconds(10)
+        Do While identificador.Text = String.Empty AndAlso Now < limite
+            Application.DoEvents()
+        Loop
+        Assert.That(identificador.Text, [Is].EqualTo("CF-1"))
+        ' A contract with a period already invoiced may not be cancelled.
+        Inserta("up_cf_ContratosFormacionFacturacion_Insert", "@IdContratoFormacionFacturacion", "@IdContratoFormacion", contrato, "@Facturado_Cliente", 1)
+        Control(Of CheckBox)(modi, "uxchkAnulado").Checked = True
+        Acepta(Sub() Control(Of Button)(modi, "uxbtnGuardar").PerformClick())
+        Assert.That(Errores(modi).GetError(Control(Of CheckBox)(modi, "uxchkAnulado")), [Is].EqualTo("No se puede anular al tener períodos facturados."))
+    End Sub
+
+    ' T1, communications: the date the students of a quarter were told is sent for the chosen contracts, and their letter goes to the report viewer.
+    <Test>
+    Public Sub ComunicacionesDelTrimestre()
+        For numero As Integer = 1 To 4
+            Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 104 + numero, "@IdTipoDefinicion", 25, "@Nombre", numero & "º trimestre")
+        Next
+        Dim contrato = Inserta("up_cf_ContratosFormacion_Insert", "@IdContratoFormacion", "@IdentificadorContratoFormacion", "CF-1", "@FechaComunicacionTrimestre", #1/10/2026#)
+        Dim item = Principal.MainMenuStrip.Items.Cast(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripItem)()).First(Function(i) i.Text = "Comunicaciones a los alumnos del trimestre")
+        item.PerformClick()
+        Dim lista = Hijo(Of ContratosFormacionForm)()
+        Busca(lista)
+        Dim trimestre = 104 + DatePart(DateInterval.Quarter, Today)
+        SeleccionaFila(lista, "uxgrdContratos", 0)
+        Pulsa(lista, "uxToolStripButtonAlumnosEnTrimestre")
+        Dim comunicacion = Hijo(Of ContratosFormacionComunicacionAlumnosTrimestreModiForm)()
+        Assert.That({comunicacion.CadenaIdsContratosFormacion, comunicacion.Trimestre, comunicacion.Año}, [Is].EqualTo({CStr(contrato), trimestre, Today.Year}))
+        Control(Of DateTimePicker)(comunicacion, "uxpckFechaComunicacionTrimestre").Value = #4/15/2026#
+        Control(Of Button)(comunicacion, "uxbtnGuardar").PerformClick()
+        Assert.That(comunicacion.IsDisposed)
+
+        SeleccionaFila(lista, "uxgrdContratos", 0)
+        Pulsa(lista, "uxToolStripButtonImprimirComunicacionAlumnosEnTrimestre")
+        Dim informe = Hijo(Of ReportExternoPlantillaForm)()
+        Assert.That(informe.Ruta, [Does].EndWith("\Listados\rptComunicacionSeguimientoAlumnosEnTrimestre.rpt"))
+        Assert.That(informe.Filtro, [Is].EqualTo("{vw_cf_ContratosFormacion_Trimestral.IdContratoFormacion} IN [" & contrato & "] AND {vw_cf_ContratosFormacion_Trimestral.Trimestre} = " & (trimestre - 104) & " AND {vw_cf_ContratosFormacion_Trimestral.Ano} = " & Today.Year))
+    End Sub
 End Class

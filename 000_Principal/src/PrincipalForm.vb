@@ -45,6 +45,10 @@ Public Class PrincipalForm
 
     Private Sub MenuTeldaVan()
         Dim formacion As ToolStripMenuItem = Menu("TeldaVan")
+        Opcion(Of TeldaVan.ContratosFormacionForm)(formacion, "Contratos de formación")
+        ' The contracts' list in its modes of communications, which nothing else sets.
+        Opcion(Of TeldaVan.ContratosFormacionForm)(formacion, "Comunicaciones de baja o fin de contrato", Sub(f) f.OrigenLlamada = TeldaVan.ContratosFormacionForm.EnumOrigenLlamada.ComunicacionesBajaFin)
+        Opcion(Of TeldaVan.ContratosFormacionForm)(formacion, "Comunicaciones a los alumnos del trimestre", Sub(f) f.OrigenLlamada = TeldaVan.ContratosFormacionForm.EnumOrigenLlamada.ComunicacionesAlumnosEnTrimestre)
         Opcion(Of TeldaVan.EntidadesForm)(formacion, "Entidades")
         Opcion(Of TeldaVan.OcupacionesProfesionalesForm)(formacion, "Ocupaciones profesionales")
         Opcion(Of TeldaVan.AcuerdosForm)(formacion, "Acuerdos")
