@@ -124,6 +124,9 @@ Namespace Comun
             Dim na, nb As Decimal
             If TypeOf b Is Boolean Then b = If(CBool(b), 1, 0)
             If TypeOf a Is Boolean Then a = If(CBool(a), 1, 0)
+            ' SQL Server takes an enum as its number.
+            If TypeOf b Is [Enum] Then b = Convert.ToInt64(b)
+            If TypeOf a Is [Enum] Then a = Convert.ToInt64(a)
             If Decimal.TryParse(Convert.ToString(a, Globalization.CultureInfo.InvariantCulture), Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, na) AndAlso
                Decimal.TryParse(Convert.ToString(b, Globalization.CultureInfo.InvariantCulture), Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, nb) Then
                 Return na = nb

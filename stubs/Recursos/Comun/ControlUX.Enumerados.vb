@@ -258,7 +258,6 @@ Namespace Comun
             SinTransacciones
             SoloEdicion
             SoloUnRegistro
-            TablaÚnica
             TableAdapter
             TipoConSPGeneralesConSQLGalvara
             TipoConSPPersonalizadosConSQLGalvara
@@ -266,6 +265,8 @@ Namespace Comun
             Todos
             TodosControlesEnlazadosSinTabla
             sp
+            ' The single-table screens' name for it.
+            TablaÚnica = StoredProcedure
         End Enum
 
         Public Enum TipoActualizacionGrid
