@@ -155,4 +155,25 @@ Public Class GeneralDocumentosTests
         Assert.That(LeerTextoArchivos.LeerPdf(ruta, 100).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries), [Is].EqualTo({"Hola mundo", "Segunda linea"}))
         Assert.That(LeerTextoArchivos.LeerPdf2(ruta), Does.Contain("Hola mundo"))
     End Sub
+    ' G55: file types, and the owner types that may use them; a type needs its name.
+    <Test>
+    Public Sub TiposDeArchivos()
+        Comun.Datos.Execute("up_TiposPropietarios_Insert", "@IdTipoPropietario", 9, "@Nombre", "Albaranes")
+        Comun.Datos.Execute("up_ArchivosTipos_TiposPropietario_ConAcceso_Insert", "@IdArchivoTipoTipoPropietarioConAcceso", 1, "@IdArchivoTipo", 50, "@IdTipoPropietario", 5)
+        Dim lista = AbreDesdeMenu(Of ArchivosTiposForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ArchivosTiposModiForm)()
+        Guarda(modi)
+        Assert.That(Aviso(modi, Texto(modi, "uxtxtNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Texto(modi, "uxtxtNombre").Valor = "Contratos"
+        Control(Of Button)(modi, "uxbtnSeleccionarTodo").PerformClick()
+        Guarda(modi)
+        Assert.That(Comun.Datos.Select("up_ArchivosTipos_TiposPropietario_ConAcceso_Select", "@IdArchivoTipo", 1).Rows(0)("IdTipoPropietario"), [Is].EqualTo(9))
+
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Contratos"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Responde(Sub() Pulsa(lista, "uxToolStripButtonEliminar"))
+        Assert.That(Columna("up_ArchivosTipos_Select", "Nombre"), [Is].Empty)
+    End Sub
 End Class

@@ -118,6 +118,7 @@ Public Class PrincipalForm
         Opcion(Of General.ArchivosMovimientosForm)(general, "Movimientos de archivos")
         Opcion(Of General.ArchivosHotFoldersModiForm)(general, "Carpetas de importación")
         Opcion(Of General.ProcesarImagenesModiForm)(general, "Procesar imágenes")
+        Opcion(Of General.ArchivosTiposForm)(general, "Tipos de archivos")
         ' Informes
         Opcion(Of General.InformesForm)(general, "Informes")
         Opcion(Of General.InformesFiltrosForm)(general, "Filtros de los orígenes de impresión")
