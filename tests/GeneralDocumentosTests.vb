@@ -176,4 +176,30 @@ Public Class GeneralDocumentosTests
         Responde(Sub() Pulsa(lista, "uxToolStripButtonEliminar"))
         Assert.That(Columna("up_ArchivosTipos_Select", "Nombre"), [Is].Empty)
     End Sub
+    ' G61: an import type takes the files of its folder into the database; it needs a folder or an FTP server.
+    <Test>
+    Public Sub ImportacionDeArchivos()
+        IO.File.WriteAllText(IO.Path.Combine(myCarpeta, "factura.txt"), "F-1")
+        Dim lista = AbreDesdeMenu(Of TiposImportacionArchivosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of TiposImportacionArchivosModiForm)()
+        Texto(modi, "uxtxtNombre").Valor = "Facturas"
+        Guarda(modi)
+        Assert.That(Aviso(modi, Texto(modi, "uxtxtRutaOrigen")), Does.StartWith("Por favor, introduzca una ruta local o de red"))
+        Texto(modi, "uxtxtRutaOrigen").Valor = myCarpeta.Replace("/", "\")
+        Guarda(modi)
+
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Assert.That(Acepta(Sub() Pulsa(lista, "uxToolStripButtonImportar")), [Is].EqualTo(2))
+        Assert.That(IO.Directory.GetFiles(myCarpeta), [Is].Empty)
+        Dim archivo = Comun.Datos.Select("up_Archivos_Select").Rows.Cast(Of DataRow)().Single()
+        Assert.That({archivo("Documento"), Text.Encoding.UTF8.GetString(CType(archivo("Archivo"), Byte()))}, [Is].EqualTo({"factura.txt", "F-1"}))
+        Assert.That(Comun.Datos.Select("up_Archivos_Propietarios_Select").Rows.Cast(Of DataRow)().Select(Function(r) {r("IdTipoPropietario"), r("IdPropietario")}),
+                    [Is].EquivalentTo({New Object() {71, 1}, New Object() {72, 1}}))
+
+        Pulsa(lista, "uxToolStripButtonVerImportaciones")
+        Control(Of Button)(Hijo(Of ImportacionesArchivosForm)(), "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(Hijo(Of ImportacionesArchivosForm)(), "uxgrd").Single()("RutaCompletaOriginal"), Does.EndWith("factura.txt"))
+    End Sub
 End Class

@@ -119,6 +119,12 @@ Public Class PrincipalForm
         Opcion(Of General.ArchivosHotFoldersModiForm)(general, "Carpetas de importación")
         Opcion(Of General.ProcesarImagenesModiForm)(general, "Procesar imágenes")
         Opcion(Of General.ArchivosTiposForm)(general, "Tipos de archivos")
+        ' The owner types of the imports and of their types, as RecursosCF names them.
+        Opcion(Of General.TiposImportacionArchivosForm)(general, "Tipos de importación de archivos",
+                                                         Sub(f)
+                                                             f.IdTipoPropietarioArchivos_ImportacionArchivos = RecursosCF.ComunCF.Datos.TiposPropietariosArchivos.ImportacionesArchivos
+                                                             f.IdTipoPropietarioArchivos_TiposImportacionArchivos = RecursosCF.ComunCF.Datos.TiposPropietariosArchivos.TiposImportacionArchivos
+                                                         End Sub)
         ' Informes
         Opcion(Of General.InformesForm)(general, "Informes")
         Opcion(Of General.InformesFiltrosForm)(general, "Filtros de los orígenes de impresión")

@@ -417,7 +417,7 @@ Public Class Otros
         Dim rutaOrigenBarraFinal As String
 
         Try
-            If Not String.IsNullOrEmpty(contraseñaFtp) Then contraseñaFtp = Comun.Datos.Encriptacion.DecryptData(contraseñaFtp, "XXXXXXXX")
+            If Not String.IsNullOrEmpty(contraseñaFtp) Then contraseñaFtp = Comun.Datos.Encriptacion.DecryptData(contraseñaFtp, "CLAVE_ENCRIPTACION")
             usarFTP = Not String.IsNullOrEmpty(servidorFtp)
             gp = New Comun.Datos.GestorParametros
             listaArchivos = New List(Of String)
@@ -430,7 +430,7 @@ Public Class Otros
                 rutaOrigenUsada = rutaOrigen
                 rutaArchivos = Directory.GetFiles(rutaOrigen)
                 For Each rutaCompleta In rutaArchivos
-                    listaArchivos.Add(Right(rutaCompleta, rutaCompleta.Length - rutaCompleta.LastIndexOf("\"c) - 1))
+                    listaArchivos.Add(Path.GetFileName(rutaCompleta))
                 Next
             End If
             For Each rutaArchivoCarpeta As String In listaArchivos

@@ -1,6 +1,6 @@
 Namespace ModuloArchivos
     ''' <summary>How the user works on a file (the Archivos.ModoTrabajo column). The names of one way
-    ''' share its value.</summary>
+    ''' share its value: the working modes' combos give 1 a copied file, 2 a shortcut, 3 a working folder.</summary>
     Public Enum TipoModoTrabajo
         Archivo = 1
         ArchivoPadre = Archivo
@@ -8,12 +8,12 @@ Namespace ModuloArchivos
         CopiarArchivo = Archivo
         LocalACarga = Archivo
         Normal = Archivo
-        RemotoACarga = Archivo
-        CarpetaTrabajo = 2
+        CarpetaTrabajo = 3
         Carpeta = CarpetaTrabajo
         FTPCarpeta = CarpetaTrabajo
         RemotoACarpeta = CarpetaTrabajo
-        AccesoDirecto = 3
+        AccesoDirecto = 2
+        RemotoACarga = AccesoDirecto
         DireccionWeb = AccesoDirecto
         UNC = AccesoDirecto
         SoloLectura = 4
