@@ -202,4 +202,26 @@ Public Class GeneralDocumentosTests
         Control(Of Button)(Hijo(Of ImportacionesArchivosForm)(), "uxbtnBuscar").PerformClick()
         Assert.That(Filas(Hijo(Of ImportacionesArchivosForm)(), "uxgrd").Single()("RutaCompletaOriginal"), Does.EndWith("factura.txt"))
     End Sub
+    ' G60: a document matrix of an owner type; its members' documents; one with members is kept.
+    <Test>
+    Public Sub MatrizDeArchivos()
+        Comun.Datos.Execute("up_TiposPropietarios_Insert", "@IdTipoPropietario", 9, "@Nombre", "Alumnos", "@ParametroBuscar", "@Nombre", "@RegistroId", "IdAlumno",
+                            "@RegistroMostrar", "Nombre", "@ProcedimientoSelect", "up_cf_Alumnos_Select", "@Formulario", "TeldaVan.AlumnosForm")
+        Dim lista = AbreDesdeMenu(Of MatrizArchivosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of MatrizArchivosModiForm)()
+        Guarda(modi)
+        Assert.That(Aviso(modi, Texto(modi, "uxtxtNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Texto(modi, "uxtxtNombre").Valor = "Documentación del alumno"
+        Control(Of LabelCombo)(modi, "uxcmbTipoPropietario").Valor = 9
+        Guarda(modi)
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) {r("Nombre"), r("IdTipoPropietario")}), [Is].EqualTo({New Object() {"Documentación del alumno", 9}}))
+
+        Comun.Datos.Execute("up_MatrizArchivosIntegrantes_Insert", "@IdMatrizArchivoIntegrante", 1, "@IdMatrizArchivo", 1, "@IdPropietario", 7, "@NombreIntegrante", "Ana Pérez")
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonVerEstadoDocumentacion")
+        Assert.That(Filas(Hijo(Of MatrizArchivosIntegrantesForm)(), "uxgrd").Select(Function(r) r("NombreIntegrante")), [Is].EqualTo({"Ana Pérez"}))
+        Assert.That(Acepta(Sub() Pulsa(lista, "uxToolStripButtonEliminar")), [Is].GreaterThan(0))
+        Assert.That(Columna("up_MatrizArchivos_Select", "Nombre"), [Is].EqualTo({"Documentación del alumno"}))
+    End Sub
 End Class

@@ -119,6 +119,7 @@ Public Class PrincipalForm
         Opcion(Of General.ArchivosHotFoldersModiForm)(general, "Carpetas de importación")
         Opcion(Of General.ProcesarImagenesModiForm)(general, "Procesar imágenes")
         Opcion(Of General.ArchivosTiposForm)(general, "Tipos de archivos")
+        Opcion(Of General.MatrizArchivosForm)(general, "Matrices de archivos")
         ' The owner types of the imports and of their types, as RecursosCF names them.
         Opcion(Of General.TiposImportacionArchivosForm)(general, "Tipos de importación de archivos",
                                                          Sub(f)
