@@ -45,14 +45,39 @@ Public Class GeneralDocumentosTests
         Return Comun.Datos.Select(procedimiento).Rows.Cast(Of DataRow)().Select(Function(r) r(campo))
     End Function
 
+    ''' <summary>Runs an action choosing, as the user would, a file in each file dialog it opens: its
+    ''' folder first, then its name.</summary>
+    Private Shared Sub EligeArchivo(ByVal ruta As String, ByVal accion As Action)
+        Using reloj As New Timer With {.Interval = 50}
+            AddHandler reloj.Tick, Sub()
+                                       For Each dialogo In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible AndAlso f.Text = "Open").ToList()
+                                           Dim nombre = dialogo.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList)
+                                           Dim abrir = dialogo.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open")
+                                           nombre.Text = IO.Path.GetDirectoryName(ruta)
+                                           abrir.PerformClick()
+                                           nombre.Text = IO.Path.GetFileName(ruta)
+                                           abrir.PerformClick()
+                                       Next
+                                   End Sub
+            reloj.Start()
+            accion()
+        End Using
+    End Sub
+
+    Private Function Archivo(ByVal nombre As String, ByVal texto As String) As String
+        Dim ruta As String = IO.Path.Combine(myCarpeta, nombre)
+        IO.File.WriteAllText(ruta, texto)
+        Return ruta
+    End Function
+
     ''' <summary>Runs an action answering Yes, as the user would, to each modal box it opens; returns their texts.</summary>
-    Private Shared Function Responde(ByVal accion As Action) As List(Of String)
+    Private Shared Function Responde(ByVal accion As Action, ByVal ParamArray respuestas() As DialogResult) As List(Of String)
         Dim vistos As New List(Of String)
         Using reloj As New Timer With {.Interval = 50}
             AddHandler reloj.Tick, Sub()
                                        For Each modal In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
                                            vistos.Add(String.Join(" ", modal.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & modal.Text)
-                                           modal.DialogResult = DialogResult.Yes
+                                           modal.DialogResult = If(vistos.Count <= respuestas.Length, respuestas(vistos.Count - 1), DialogResult.Yes)
                                        Next
                                    End Sub
             reloj.Start()
@@ -223,5 +248,62 @@ Public Class GeneralDocumentosTests
         Assert.That(Filas(Hijo(Of MatrizArchivosIntegrantesForm)(), "uxgrd").Select(Function(r) r("NombreIntegrante")), [Is].EqualTo({"Ana Pérez"}))
         Assert.That(Acepta(Sub() Pulsa(lista, "uxToolStripButtonEliminar")), [Is].GreaterThan(0))
         Assert.That(Columna("up_MatrizArchivos_Select", "Nombre"), [Is].EqualTo({"Documentación del alumno"}))
+    End Sub
+    ' G49: the files of a record, from its list's files button (ArchivosForm, made from General.dll by its
+    ' name): one kept in the database and linked to the record; a file is needed; deleting it.
+    <Test>
+    Public Sub ArchivosDeUnRegistro()
+        Dim ruta = Archivo("cv.txt", "Currículum de Luis")
+        Comun.Datos.Execute("up_Curriculums_Insert", "@IdCurriculum", 4, "@Nombre", "Luis", "@Descripcion", "Luis Pena")
+        Dim curriculums = AbreDesdeMenu(Of CurriculumsForm)()
+        Control(Of Button)(curriculums, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(curriculums, "uxgrd", 0)
+        Pulsa(curriculums, "uxToolStripButtonArchivos")
+        Pulsa(curriculums, "uxToolStripButtonVerArchivos")
+        Dim lista = Hijo(Of ArchivosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ArchivosModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbModoTrabajo").Valor = 1
+        Control(Of LabelCombo)(modi, "uxcmbModoGuardado").Valor = 2
+        Guarda(modi)
+        Assert.That(Aviso(modi, Control(Of Button)(modi, "uxbtnEscanear")), [Is].EqualTo("Por favor, debe especificar un archivo."))
+        EligeArchivo(ruta, Sub() Control(Of Button)(modi, "uxbtnExaminar").PerformClick())
+        Guarda(modi)
+        Dim fila = Comun.Datos.Select("up_Archivos_Select").Rows.Cast(Of DataRow)().Single()
+        Assert.That({fila("Documento"), fila("Nombre"), Text.Encoding.UTF8.GetString(CType(fila("Archivo"), Byte()))}, [Is].EqualTo({"cv.txt", "cv", "Currículum de Luis"}))
+        Dim propietario = Comun.Datos.Select("up_Archivos_Propietarios_Select").Rows.Cast(Of DataRow)().Single()
+        Assert.That({propietario("IdTipoPropietario"), propietario("IdPropietario"), propietario("IdArchivo")}, [Is].EqualTo({59, 4, fila("IdArchivo")}))
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Documento")), [Is].EqualTo({"cv.txt"}))
+
+        SeleccionaFila(lista, "uxgrd", 0)
+        Responde(Sub() Pulsa(lista, "uxToolStripButtonEliminar"))
+        Assert.That(Columna("up_Archivos_Select", "Documento"), [Is].Empty)
+    End Sub
+
+    ' G50: files with versions, from the bundles' file finder (Archivos2Form): a file over the size its
+    ' extension allows is refused; one kept in the database; a new version of it asked of the host.
+    <Test>
+    Public Sub ArchivosConVersiones()
+        Comun.Datos.Execute("up_ArchivosConfiguracionExtensiones_Insert", "@Extension", "txt", "@TamañoMaximo", 1, "@Comprimible", 0)
+        Dim grande = Archivo("grande.txt", New String("x"c, 2048))
+        Dim acta = Archivo("acta.txt", "Acta de la reunión")
+        Dim agrupacion = AbreDesdeMenu(Of ArchivosAgrupacionesModiForm)()
+        CType(Control(Of LabelBuscar)(agrupacion, "uxfndArchivo").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+        Dim lista = Hijo(Of Archivos2Form)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of Archivos2ModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbModoTrabajo").Valor = 1
+        Assert.That(Acepta(Sub() EligeArchivo(grande, Sub() Control(Of Button)(modi, "uxbtnExaminar").PerformClick())), [Is].EqualTo(1))
+        Assert.That(Texto(modi, "uxtxtArchivoOrigen").Valor, [Is].Empty)
+        EligeArchivo(acta, Sub() Control(Of Button)(modi, "uxbtnExaminar").PerformClick())
+        Guarda(modi)
+        Dim fila = Comun.Datos.Select("up_Archivos_Select").Rows.Cast(Of DataRow)().Single()
+        Assert.That({fila("Documento"), fila("Nombre"), fila("VersionPrincipal"), Text.Encoding.UTF8.GetString(CType(fila("Archivo"), Byte()))}, [Is].EqualTo({"acta.txt", "acta", 1, "Acta de la reunión"}))
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Documento")), [Is].EqualTo({"acta.txt"}))
+
+        SeleccionaFila(lista, "uxgrd", 0)
+        Responde(Sub() Pulsa(lista, "uxToolStripButtonNuevaVersionConArchivo"), DialogResult.Yes, DialogResult.No)
+        Dim version = Comun.Datos.Select("up_Archivos_Select", "@IdArchivo", 2).Rows.Cast(Of DataRow)().Single()
+        Assert.That({version("NuevaVersionPrincipal"), version("NuevaVersionSecundaria"), version("CopiamosArchivo")}, [Is].EqualTo({1, 0, 1}))
     End Sub
 End Class

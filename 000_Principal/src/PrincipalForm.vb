@@ -120,6 +120,8 @@ Public Class PrincipalForm
         Opcion(Of General.ProcesarImagenesModiForm)(general, "Procesar imágenes")
         Opcion(Of General.ArchivosTiposForm)(general, "Tipos de archivos")
         Opcion(Of General.MatrizArchivosForm)(general, "Matrices de archivos")
+        Opcion(Of General.ArchivosAgrupacionesModiForm)(general, "Agrupaciones de archivos")
+        Opcion(Of General.ArchivosArbolForm)(general, "Árbol de archivos")
         ' The owner types of the imports and of their types, as RecursosCF names them.
         Opcion(Of General.TiposImportacionArchivosForm)(general, "Tipos de importación de archivos",
                                                          Sub(f)

@@ -332,7 +332,7 @@ Partial Public Class Archivos2ModiForm
     Private Function DevuelveNombre(ByVal ruta As String) As String
         Try
             Dim sReverServer As String = StrReverse(ruta)
-            Dim reversePos As Integer = InStr(sReverServer, "\")
+            Dim reversePos As Integer = InStr(sReverServer, IO.Path.DirectorySeparatorChar)
             Dim sAutor As String
             ' InStr returns 0 when no backslash is found, and False converts to 0, so this tests
             ' "found".

@@ -447,7 +447,7 @@ Partial Public Class ArchivosModiForm
         Try
             Dim longitud As Int32
             Dim rutainversa As String = StrReverse(ruta)
-            longitud = InStr(rutainversa, "\")
+            longitud = InStr(rutainversa, IO.Path.DirectorySeparatorChar)
             Dim Documento As String
             If longitud <> 0 Then
                 Documento = Mid(rutainversa, 1, longitud - 1)

@@ -260,14 +260,14 @@ Namespace Comun
             SoloEdicion
             SoloUnRegistro
             TableAdapter
-            TipoConSPGeneralesConSQLGalvara
             TipoConSPPersonalizadosConSQLGalvara
             TipoModIn
             Todos
             TodosControlesEnlazadosSinTabla
             sp
-            ' The single-table screens' name for it.
+            ' The single-table screens' name for it, and the files screen's.
             TablaÚnica = StoredProcedure
+            TipoConSPGeneralesConSQLGalvara = StoredProcedure
         End Enum
 
         Public Enum TipoActualizacionGrid

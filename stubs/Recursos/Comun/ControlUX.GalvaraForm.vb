@@ -20,6 +20,14 @@ Namespace Comun
                 MyBase.OnLoad(e)
             End Sub
 
+            ''' <summary>A screen shown inside a control keeps at least one pixel a side, as Windows keeps
+            ''' a window: under Mono one docked in a box that its form's layout shrinks to nothing lays
+            ''' itself out without end.</summary>
+            Protected Overrides Sub SetBoundsCore(ByVal x As Integer, ByVal y As Integer, ByVal width As Integer, ByVal height As Integer, ByVal specified As BoundsSpecified)
+                If Not TopLevel Then width = Math.Max(1, width) : height = Math.Max(1, height)
+                MyBase.SetBoundsCore(x, y, width, height, specified)
+            End Sub
+
             ''' <summary>True (and the user is told) when a lock of the company (up_BloqueosRegistros) reaches
             ''' the record's date; the users assigned to the lock are exempt from it.</summary>
             Protected Function RegistroBloqueado(ByVal idSociedad As Object, ByVal fecha As Object) As Boolean
