@@ -201,4 +201,47 @@ Public Class GeneralContabilidadTests
         Control(Of Button)(tipoDiario, "uxbtnGuardar").PerformClick()
         Assert.That(tipoDiario.IsDisposed, [Is].True)
     End Sub
+
+    <Test>
+    Public Sub PlantillasDeAsientosYSuCopia()
+        Dim año = Ejercicio(2025)
+        Dim otro = Ejercicio(2026)
+        Dim clientes = Cuenta(año, "43000001", "Clientes")
+        Dim ejercicios = AbreDesdeMenu(Of ContabilidadEjerciciosForm)()
+        Control(Of Button)(ejercicios, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(ejercicios, "uxgrd", 0)
+        Pulsa(ejercicios, "uxToolStripButtonAsientosPlantillas")
+        Dim lista = Hijo(Of ContabilidadAsientosPlantillasForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim plantilla = Hijo(Of ContabilidadAsientosPlantillasModiForm)()
+        Control(Of LabelText)(plantilla, "uxtxtDescripcion").Valor = "Venta a clientes"
+        Control(Of Button)(plantilla, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(plantilla, "uxgrd"), [Is].EqualTo("Por favor, introduzca las líneas de la plantilla de asiento."))
+        Control(Of LabelBuscar)(plantilla, "uxfndCuentaContable").Valor = clientes
+        Control(Of LabelText)(plantilla, "uxtxtDescripcionLinea").Valor = "Cliente"
+        Control(Of LabelCombo)(plantilla, "uxcmbTipo").Valor = 0
+        Control(Of Button)(plantilla, "uxbtnAñadir").PerformClick()
+        Control(Of Button)(plantilla, "uxbtnGuardar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Descripcion")), [Is].EqualTo({"Venta a clientes"}))
+        Assert.That(Convert.ToInt32(Registros("up_cb_AsientosPlantillasLineas_Select").Single()("IdCuentaContable")), [Is].EqualTo(clientes))
+
+        Pulsa(lista, "uxToolStripButtonCopiarPlantillasAsientos")
+        Dim copia = Hijo(Of ContabilidadAsientosPlantillasCopiarForm)()
+        Control(Of LabelComboSociedad)(copia, "uxcmbSociedadDestino").Valor = 1
+        Control(Of LabelCombo)(copia, "uxcmbEjercicioDestino").Valor = año
+        Control(Of Button)(copia, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(copia, "uxcmbEjercicioDestino"), [Is].EqualTo("El ejercicio de origen debe ser diferente al ejercicio de destino."))
+        ' The copy and its result are the database's own (up_cb_AsientosPlantillas_DeEjerciciosCopiar).
+        Control(Of LabelCombo)(copia, "uxcmbEjercicioDestino").Valor = otro
+        Assert.That(Acepta(Sub() Control(Of Button)(copia, "uxbtnGuardar").PerformClick()), [Is].EqualTo(1))
+
+        ' The templates of a general chart of accounts, from its accounts.
+        Inserta("up_cb_PlanesGeneralesCuentas_Insert", "@IdPlanGeneralCuenta", "@IdPlanGeneral", 1, "@CodigoCuenta", "430", "@LongitudCodigoCuenta", 3)
+        Dim planes = AbreDesdeMenu(Of ContabilidadPlanesGeneralesCuentasForm)()
+        Control(Of FiltroCombo)(planes, "uxcmbPlanGeneral").Valor = 1
+        Control(Of Button)(planes, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(planes, "uxgrd").Select(Function(r) r("CodigoCuenta")), [Is].EqualTo({"430"}))
+        Pulsa(planes, "uxToolStripButtonAsientosPlantillas")
+        Assert.That(Hijo(Of ContabilidadAsientosPlantillasForm)().Text, [Is].EqualTo("Plantillas de plan contable"))
+    End Sub
 End Class

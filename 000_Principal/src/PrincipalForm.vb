@@ -75,6 +75,7 @@ Public Class PrincipalForm
         Opcion(Of General.ContabilidadCuentasContablesForm)(general, "Cuentas contables")
         Opcion(Of General.ContabilidadAsientosForm)(general, "Libro diario")
         Opcion(Of General.ContabilidadAsientosConceptosForm)(general, "Conceptos de asientos")
+        Opcion(Of General.ContabilidadPlanesGeneralesCuentasForm)(general, "Planes generales de cuentas")
         Opcion(Of General.ContabilidadBalancesForm)(general, "Balances")
         Opcion(Of General.ContabilidadAnaliticaEjerciciosForm)(general, "Ejercicios de contabilidad analítica")
         Opcion(Of General.ContabilidadAnaliticaAsientosForm)(general, "Asientos de contabilidad analítica")

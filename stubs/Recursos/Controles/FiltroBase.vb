@@ -92,6 +92,12 @@ Public Class FiltroBase
         If marcarAlCambiarTexto Then AddHandler control.TextChanged, Sub() MarcaSegunValor()
     End Sub
 
+    ''' <summary>The value control fills the filter's width beside the check box, whatever the size the filter had when it was added.</summary>
+    Protected Overrides Sub OnLayout(ByVal e As LayoutEventArgs)
+        MyBase.OnLayout(e)
+        If myControl IsNot Nothing Then myControl.Width = Math.Max(Width - myControl.Left, 60)
+    End Sub
+
     ''' <summary>Switches the filter on when the value control shows a value, off when it shows none.</summary>
     Protected Sub MarcaSegunValor()
         If Not myCargando Then uxchkFiltro.Checked = myControl.Text <> String.Empty
