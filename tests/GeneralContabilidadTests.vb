@@ -244,4 +244,31 @@ Public Class GeneralContabilidadTests
         Pulsa(planes, "uxToolStripButtonAsientosPlantillas")
         Assert.That(Hijo(Of ContabilidadAsientosPlantillasForm)().Text, [Is].EqualTo("Plantillas de plan contable"))
     End Sub
+
+    <Test>
+    Public Sub BalancesYSuVisor()
+        Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
+        Dim lista = AbreDesdeMenu(Of ContabilidadBalancesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim balance = Hijo(Of ContabilidadBalancesModiForm)()
+        Control(Of LabelCombo)(balance, "uxcmbPlanGeneral").Valor = 1
+        Pulsa(balance, "uxToolStripButtonGuardar")
+        Assert.That(Aviso(balance, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre para el balance."))
+        Control(Of LabelText)(balance, "uxtxtNombre").Valor = "Situación"
+        Control(Of LabelText)(balance, "uxtxtPartida").Valor = "Activo"
+        Control(Of Button)(balance, "uxbtnAñadirPartida").PerformClick()
+        Pulsa(balance, "uxToolStripButtonGuardar")
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Situación"}))
+        Dim id = Registros("up_cb_Balances_Select").Single()("IdBalance")
+        Assert.That(Registros("up_cb_BalancesPartidas_Select", "@IdBalance", id).Single()("Nombre"), [Is].EqualTo("Activo"))
+
+        ' An official balance (as the database marks it) is not deleted.
+        Comun.Datos.Execute("up_cb_Balances_Update", "@IdBalance", id, "@Oficial", 1)
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Assert.That(Acepta(Sub() Pulsa(lista, "uxToolStripButtonEliminar")), [Is].EqualTo(1))
+        Assert.That(Registros("up_cb_Balances_Select").Count, [Is].EqualTo(1))
+        Pulsa(lista, "uxToolStripButtonVisor")
+        Assert.That(Convert.ToInt32(Control(Of FiltroCombo)(Hijo(Of ContabilidadBalancesVisorForm)(), "uxfltBalance").Valor), [Is].EqualTo(Convert.ToInt32(id)))
+    End Sub
 End Class
