@@ -271,4 +271,25 @@ Public Class GeneralContabilidadTests
         Pulsa(lista, "uxToolStripButtonVisor")
         Assert.That(Convert.ToInt32(Control(Of FiltroCombo)(Hijo(Of ContabilidadBalancesVisorForm)(), "uxfltBalance").Valor), [Is].EqualTo(Convert.ToInt32(id)))
     End Sub
+
+    <Test>
+    Public Sub ConceptosDeAsientos()
+        Dim lista = AbreDesdeMenu(Of ContabilidadAsientosConceptosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim concepto = Hijo(Of ContabilidadAsientosConceptosModiForm)()
+        Control(Of Button)(concepto, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(concepto, "uxtxtConcepto"), [Is].EqualTo("Por favor, introduzca un concepto."))
+        Control(Of LabelText)(concepto, "uxtxtConcepto").Valor = "Cobro de factura"
+        Control(Of Button)(concepto, "uxbtnGuardar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        concepto = Hijo(Of ContabilidadAsientosConceptosModiForm)()
+        Assert.That(Control(Of LabelText)(concepto, "uxtxtConcepto").Valor, [Is].EqualTo("Cobro de factura"))
+        Control(Of LabelText)(concepto, "uxtxtConcepto").Valor = "Pago de factura"
+        Control(Of Button)(concepto, "uxbtnGuardar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Concepto")), [Is].EqualTo({"Pago de factura"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
+    End Sub
 End Class
