@@ -292,4 +292,38 @@ Public Class GeneralContabilidadTests
         Pulsa(lista, "uxToolStripButtonEliminar")
         Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
     End Sub
+
+    <Test>
+    Public Sub CuentasDeTesoreria()
+        Inserta("up_Sociedades_Insert", "@IdSociedad", "@NombreComercial", "Galvara")
+        Dim lista = AbreDesdeMenu(Of CuentasTesoreriaForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim cuenta = Hijo(Of CuentasTesoreriaModiForm)()
+        Pulsa(cuenta, "uxToolStripButtonGuardar")
+        Assert.That(Aviso(cuenta, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Control(Of LabelText)(cuenta, "uxtxtNombre").Valor = "Banco"
+        Control(Of LabelCombo)(cuenta, "uxcmbSociedad").Valor = 1
+        Control(Of CheckBox)(cuenta, "uxchkDatosBancarios").Checked = True
+        For Each campo In {"uxtxtEntidad=2100", "uxtxtOficina=0418", "uxtxtDC=00", "uxtxtCuenta=0200051332"}
+            Control(Of TextBoxI)(cuenta, campo.Split("="c)(0)).Text = campo.Split("="c)(1)
+        Next
+        Pulsa(cuenta, "uxToolStripButtonGuardar")
+        Assert.That(Aviso(cuenta, "uxtxtCuenta"), [Is].EqualTo("La cuenta introducida no es válida."))
+        Control(Of TextBoxI)(cuenta, "uxtxtDC").Text = "45"
+        Pulsa(cuenta, "uxToolStripButtonGuardar")
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Iban1").ToString() & r("Cuenta").ToString()), [Is].EqualTo({"ES910200051332"}))
+
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        cuenta = Hijo(Of CuentasTesoreriaModiForm)()
+        Control(Of LabelText)(cuenta, "uxtxtNombre").Valor = "Banco principal"
+        Pulsa(cuenta, "uxToolStripButtonGuardar")
+        Control(Of FiltroText)(lista, "uxfltNombre").Valor = "Banco principal"
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Count, [Is].EqualTo(1))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Registros("up_CuentasTesoreria_Select"), [Is].Empty)
+    End Sub
 End Class
