@@ -19,7 +19,7 @@ Public Module Declaraciones
 	''' <summary>
 	''' The framework's globals, reached here as Declaraciones.GLOBAL_…: each one reads and sets Recursos.Declaraciones.
 	''' </summary>
-	Public Property GLOBAL_Ruta As String
+	Friend Property GLOBAL_Ruta As String
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_Ruta
 		End Get
@@ -27,7 +27,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_Ruta = value
 		End Set
 	End Property
-	Public Property GLOBAL_Conexion As Conexion.ConexionSQL
+	Friend Property GLOBAL_Conexion As Conexion.ConexionSQL
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_Conexion
 		End Get
@@ -35,7 +35,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_Conexion = value
 		End Set
 	End Property
-	Public Property GLOBAL_ResourceManager As GestorRecursosImagenes
+	Friend Property GLOBAL_ResourceManager As GestorRecursosImagenes
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_ResourceManager
 		End Get
@@ -43,7 +43,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_ResourceManager = value
 		End Set
 	End Property
-	Public Property GLOBAL_FormularioPrincipalInstancia As Form
+	Friend Property GLOBAL_FormularioPrincipalInstancia As Form
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia
 		End Get
@@ -51,7 +51,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_FormularioPrincipalInstancia = value
 		End Set
 	End Property
-	Public Property GLOBAL_IdIdentidad As Integer
+	Friend Property GLOBAL_IdIdentidad As Integer
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_IdIdentidad
 		End Get
@@ -59,7 +59,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_IdIdentidad = value
 		End Set
 	End Property
-	Public Property GLOBAL_IdUsuario As Integer
+	Friend Property GLOBAL_IdUsuario As Integer
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_IdUsuario
 		End Get
@@ -67,7 +67,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_IdUsuario = value
 		End Set
 	End Property
-	Public Property GLOBAL_IdTipoUsuario As Integer
+	Friend Property GLOBAL_IdTipoUsuario As Integer
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_IdTipoUsuario
 		End Get
@@ -75,7 +75,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_IdTipoUsuario = value
 		End Set
 	End Property
-	Public Property GLOBAL_UsuarioNombre As String
+	Friend Property GLOBAL_UsuarioNombre As String
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_UsuarioNombre
 		End Get
@@ -83,7 +83,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_UsuarioNombre = value
 		End Set
 	End Property
-	Public Property GLOBAL_IdAplicacion As Integer
+	Friend Property GLOBAL_IdAplicacion As Integer
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_IdAplicacion
 		End Get
@@ -91,7 +91,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_IdAplicacion = value
 		End Set
 	End Property
-	Public Property GLOBAL_IdAplicacionDistribucion As Integer
+	Friend Property GLOBAL_IdAplicacionDistribucion As Integer
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_IdAplicacionDistribucion
 		End Get
@@ -99,7 +99,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_IdAplicacionDistribucion = value
 		End Set
 	End Property
-	Public Property GLOBAL_TiempoDiseno As Boolean
+	Friend Property GLOBAL_TiempoDiseno As Boolean
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_TiempoDiseno
 		End Get
@@ -108,7 +108,7 @@ Public Module Declaraciones
 		End Set
 	End Property
 
-	Public Property GLOBAL_ArchivosTipoAlmacenamientoActual As Global.Recursos.ModuloArchivos.TipoModoGuardado
+	Friend Property GLOBAL_ArchivosTipoAlmacenamientoActual As Global.Recursos.ModuloArchivos.TipoModoGuardado
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_ArchivosTipoAlmacenamientoActual
 		End Get
@@ -116,7 +116,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_ArchivosTipoAlmacenamientoActual = value
 		End Set
 	End Property
-	Public Property GLOBAL_ArchivosDireccionDestino As String
+	Friend Property GLOBAL_ArchivosDireccionDestino As String
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_ArchivosDireccionDestino
 		End Get
@@ -124,7 +124,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_ArchivosDireccionDestino = value
 		End Set
 	End Property
-	Public Property GLOBAL_ArchivosServidorFtp As String
+	Friend Property GLOBAL_ArchivosServidorFtp As String
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_ArchivosServidorFtp
 		End Get
@@ -132,7 +132,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_ArchivosServidorFtp = value
 		End Set
 	End Property
-	Public Property GLOBAL_ArchivosUsuarioFtp As String
+	Friend Property GLOBAL_ArchivosUsuarioFtp As String
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_ArchivosUsuarioFtp
 		End Get
@@ -140,7 +140,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_ArchivosUsuarioFtp = value
 		End Set
 	End Property
-	Public Property GLOBAL_ArchivosContrasenaFtp As String
+	Friend Property GLOBAL_ArchivosContrasenaFtp As String
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_ArchivosContrasenaFtp
 		End Get
@@ -148,7 +148,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_ArchivosContrasenaFtp = value
 		End Set
 	End Property
-	Public Property GLOBAL_ArchivosDireccionWeb As String
+	Friend Property GLOBAL_ArchivosDireccionWeb As String
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_ArchivosDireccionWeb
 		End Get
@@ -156,7 +156,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_ArchivosDireccionWeb = value
 		End Set
 	End Property
-	Public Property GLOBAL_UsoBloqueoDocumentos As Boolean
+	Friend Property GLOBAL_UsoBloqueoDocumentos As Boolean
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_UsoBloqueoDocumentos
 		End Get
@@ -164,7 +164,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_UsoBloqueoDocumentos = value
 		End Set
 	End Property
-	Public Property GLOBAL_UsoActividadDocumentos As Boolean
+	Friend Property GLOBAL_UsoActividadDocumentos As Boolean
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_UsoActividadDocumentos
 		End Get
@@ -172,7 +172,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_UsoActividadDocumentos = value
 		End Set
 	End Property
-	Public Property GLOBAL_VentanaControlErroresPersonalizada As Boolean
+	Friend Property GLOBAL_VentanaControlErroresPersonalizada As Boolean
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_VentanaControlErroresPersonalizada
 		End Get
@@ -180,7 +180,7 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_VentanaControlErroresPersonalizada = value
 		End Set
 	End Property
-	Public Property GLOBAL_OdbcTemporalAplicacion As String
+	Friend Property GLOBAL_OdbcTemporalAplicacion As String
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_OdbcTemporalAplicacion
 		End Get
