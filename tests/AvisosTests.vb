@@ -46,31 +46,218 @@ Public Class AvisosTests
 
     ''' <summary>The closed types the notice screens' combos show (the database's own rows).</summary>
     Private Shared Sub TiposCerrados()
-        For Each t In {({2, 4, "Email"}), ({2, 6, "SMS"}), ({1, 1, "Periódica"}), ({1, 2, "Por evento"}), ({8, 20, "Diaria"}), ({8, 21, "Semanal"})}
+        For Each t In {({2, 4, "Email"}), ({2, 6, "SMS"}), ({1, 1, "Periódica"}), ({1, 2, "Por evento"}), ({8, 20, "Diaria"}), ({4, 11, "Visible"})}
             Comun.Datos.Execute("up_av_TiposCerrados_Insert", "@IdTipoDefinicion", t(0), "@IdTipo", t(1), "@Nombre", t(2))
         Next
     End Sub
 
     ''' <summary>Adds a notice through the list's Nuevo and the edit screen's Guardar.</summary>
-    Private Function NuevoAviso(ByVal lista As AvisosForm, ByVal nombre As String) As AvisosModiForm
+    Private Function NuevoAviso(ByVal lista As AvisosForm, ByVal nombre As String, ByVal destinatarios As String) As AvisosModiForm
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of AvisosModiForm)()
         Texto(modi, "uxtxtNombre").Valor = nombre
         Control(Of LabelCombo)(modi, "uxcmbIdTipoEjecucion").Valor = 1
-        Texto(modi, "uxtxtListaDestinatarios").Valor = "ana@ejemplo.es"
+        Texto(modi, "uxtxtListaDestinatarios").Valor = destinatarios
         Texto(modi, "uxtxtAsunto").Valor = "Asunto"
         Texto(modi, "uxtxtTexto").Valor = "Texto del aviso"
-        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        Guarda(modi)
         Return modi
     End Function
 
-    ' A1: notice definitions; a wrong recipient is refused; the log, send order and origins open from the list.
+    Private Shared Sub Guarda(ByVal modi As Form)
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+    End Sub
+
+    ''' <summary>Clicks a finder's button and returns the list screen it opens to pick from.</summary>
+    Private Function Elige(Of T As Form)(ByVal formulario As Form, ByVal buscador As String) As T
+        CType(Control(Of LabelBuscar)(formulario, buscador).Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+        Return Hijo(Of T)()
+    End Function
+
+    ''' <summary>Adds a record in the list a finder opens.</summary>
+    Private Function Nuevo(Of TLista As Form, TModi As Form)(ByVal formulario As Form, ByVal buscador As String, ByVal datos As String()) As TModi
+        Pulsa(Elige(Of TLista)(formulario, buscador), "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of TModi)()
+        For i = 0 To datos.Length - 1 Step 2
+            Texto(modi, datos(i)).Valor = datos(i + 1)
+        Next
+        Guarda(modi)
+        Return modi
+    End Function
+
+    ''' <summary>Picks the first record of the list a finder opened.</summary>
+    Private Sub EligePrimero(Of TLista As GalvaraFormBusqueda20)()
+        Dim lista = Hijo(Of TLista)()
+        SeleccionaFila(lista, "uxgrd", 0)
+        lista.SeleccionaRegistroActual()
+    End Sub
+
+    ' A1 notice definitions, A2 its log, A5 its send origins: from the list of notices.
     <Test>
     Public Sub Avisos()
         TiposCerrados()
+        Comun.Datos.Execute("up_av_OrigenesEnvio_Insert", "@IdOrigenEnvio", 1, "@Nombre", "Facturas", "@Descripcion", "Facturas emitidas")
+        Comun.Datos.Execute("up_av_RegistroAvisos_Insert", "@IdRegistroAviso", 1, "@IdAviso", 1, "@NombreAviso", "Primero", "@IdTipoEstadoEnvio", 16, "@TieneArchivosAdjuntos", 0, "@IdTipoEnvio", 4)
         Dim lista = AbreDesdeMenu(Of AvisosForm)()
-        NuevoAviso(lista, "Primero")
+        Dim modi = NuevoAviso(lista, "Primero", "no es un correo")
+        Assert.That(ErrorDe(modi, Texto(modi, "uxtxtListaDestinatarios")), Does.StartWith("Uno o más elementos de la lista de destinatarios es incorrecto"))
+        modi.Close()
+        NuevoAviso(lista, "Primero", "ana@ejemplo.es")
+        NuevoAviso(lista, "Segundo", "luis@ejemplo.es")
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
-        Assert.That(Filas(lista, "uxgrdAvisos").Select(Function(r) r("Nombre")), [Is].EqualTo({"Primero"}))
+        Assert.That(Filas(lista, "uxgrdAvisos").Select(Function(r) r("Nombre")), [Is].EquivalentTo({"Primero", "Segundo"}))
+
+        SeleccionaFila(lista, "uxgrdAvisos", 1)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        modi = Hijo(Of AvisosModiForm)()
+        Assert.That(Texto(modi, "uxtxtListaDestinatarios").Valor, [Is].EqualTo("luis@ejemplo.es"))
+        Texto(modi, "uxtxtNombre").Valor = "Tercero"
+        Guarda(modi)
+        Assert.That(Filas(lista, "uxgrdAvisos").Select(Function(r) r("Nombre")), [Is].EquivalentTo({"Primero", "Tercero"}))
+
+        SeleccionaFila(lista, "uxgrdAvisos", 0)
+        Pulsa(lista, "uxToolStripButtonRegistroAvisos")
+        Assert.That(Filas(Hijo(Of AvisosRegistroForm)(), "uxgrd").Select(Function(r) r("NombreAviso")), [Is].EqualTo({"Primero"}))
+
+        Pulsa(lista, "uxToolStripButtonOrigenesEnvioAviso")
+        Dim origenes = Hijo(Of AvisosOrigenesEnvioAvisosForm)()
+        For i = 1 To 2
+            Pulsa(origenes, "uxToolStripButtonNuevo")
+            Dim enlace = Hijo(Of AvisosOrigenesEnvioAvisosModiForm)()
+            Dim picker = Elige(Of AvisosOrigenesEnvioForm)(enlace, "uxfndIdOrigenEnvio")
+            SeleccionaFila(picker, "uxgrd", 0)
+            picker.SeleccionaRegistroActual()
+            Guarda(enlace)
+        Next
+        Dim repetido = Hijo(Of AvisosOrigenesEnvioAvisosModiForm)()
+        Assert.That(ErrorDe(repetido, Control(Of LabelBuscar)(repetido, "uxfndIdOrigenEnvio")), [Is].EqualTo("Ya existe una relación entre el aviso y el origen de envío seleccionados."))
+        Assert.That(Comun.Datos.Select("up_av_AvisosOrigenesEnvio_Select", "@IdAviso", 1, "@IdOrigenEnvio", 1).Rows.Count, [Is].EqualTo(1))
+    End Sub
+
+    ' A6 general configuration (one record), with A3 templates and A4 service providers picked from it.
+    <Test>
+    Public Sub ConfiguracionGeneral()
+        TiposCerrados()
+        Dim modi = AbreDesdeMenu(Of AvisosConfiguracionGeneralModiForm)()
+        Dim fondo = Nuevo(Of AvisosFondosForm, AvisosFondosModiForm)(modi, "uxfndIdFondoEmail", {"uxtxtNombre", "Corporativo", "uxtxtPie", "<p>Pie</p>"})
+        Assert.That(ErrorDe(fondo, Texto(fondo, "uxtxtCabecera")), [Is].EqualTo("Por favor, introduzca la cabecera."))
+        Texto(fondo, "uxtxtCabecera").Valor = "<h1>Empresa</h1>"
+        Guarda(fondo)
+        EligePrimero(Of AvisosFondosForm)()
+        Nuevo(Of AvisosProveedoresServiciosForm, AvisosProveedoresServiciosModiForm)(modi, "uxfndIdProveedorServicioEmail", {"uxtxtNombre", "Correo propio"})
+        EligePrimero(Of AvisosProveedoresServiciosForm)()
+        Texto(modi, "uxtxtRutaTemporalArchivosAdjuntosEmail").Valor = "/tmp/adjuntos"
+        Guarda(modi)
+
+        modi = AbreDesdeMenu(Of AvisosConfiguracionGeneralModiForm)()
+        Assert.That(Control(Of LabelBuscar)(modi, "uxfndIdFondoEmail").TextBox.Text, [Is].EqualTo("Corporativo"))
+        Assert.That(Control(Of LabelBuscar)(modi, "uxfndIdProveedorServicioEmail").TextBox.Text, [Is].EqualTo("Correo propio"))
+        Texto(modi, "uxtxtRutaTemporalArchivosAdjuntosEmail").Valor = "/tmp/otra"
+        Guarda(modi)
+        Assert.That(Comun.Datos.Select("up_av_ConfiguracionGeneralAvisos_Select").Rows.Cast(Of DataRow)().Select(Function(r) r("RutaTemporalArchivosAdjuntosEmail")), [Is].EqualTo({"/tmp/otra"}))
+    End Sub
+
+    ' A10 send origins: a repeated name is refused; delete from the list.
+    <Test>
+    Public Sub OrigenesEnvio()
+        Dim lista = AbreDesdeMenu(Of AvisosOrigenesEnvioForm)()
+        For Each nombre In {"Facturas", "Facturas"}
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim nuevo = Hijo(Of AvisosOrigenesEnvioModiForm)()
+            Texto(nuevo, "uxtxtNombre").Valor = nombre
+            Texto(nuevo, "uxtxtDescripcion").Valor = "Facturas emitidas"
+            Guarda(nuevo)
+        Next
+        Dim repetido = Hijo(Of AvisosOrigenesEnvioModiForm)()
+        Assert.That(ErrorDe(repetido, Texto(repetido, "uxtxtNombre")), [Is].EqualTo("Ya existe un origen de envío con este mismo nombre. Los nombres deben ser distintos."))
+        Assert.That(Columna(lista, "Descripcion"), [Is].EqualTo({"Facturas emitidas"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
+    End Sub
+
+    ' A11 recipient templates: a template needs a name; its sending mode is kept.
+    <Test>
+    Public Sub PlantillasDestinatarios()
+        Dim lista = AbreDesdeMenu(Of AvisosPlantillasDestinatariosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of AvisosPlantillasDestinatariosModiForm)()
+        Guarda(modi)
+        Assert.That(ErrorDe(modi, Texto(modi, "uxtxtNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Texto(modi, "uxtxtNombre").Valor = "Dirección"
+        Texto(modi, "uxtxtDireccionesDestinatarios").Valor = "dir@ejemplo.es"
+        Control(Of RadioButton)(modi, "uxoptEnvioEnPila").Checked = True
+        Guarda(modi)
+        Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Dirección"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Assert.That(Control(Of RadioButton)(Hijo(Of AvisosPlantillasDestinatariosModiForm)(), "uxoptEnvioEnPila").Checked, [Is].True)
+    End Sub
+
+    ''' <summary>A screen of another part's records: a grid of customers with every row selected.</summary>
+    Private Function Clientes() As DataGridView
+        Dim tabla As New DataTable
+        tabla.Columns.Add("IdCliente", GetType(Integer)) : tabla.Columns.Add("Nombre") : tabla.Columns.Add("Movil")
+        tabla.Rows.Add(1, "Ana", "612345678") : tabla.Rows.Add(2, "Luis", "sin móvil")
+        Dim grid As New DataGridView With {.Dock = DockStyle.Fill, .DataSource = tabla}
+        Dim pantalla As New Form With {.MdiParent = Principal}
+        pantalla.Controls.Add(grid)
+        pantalla.Show()
+        grid.SelectAll()
+        Return grid
+    End Function
+
+    ' A8 a generic event notice for the records of a grid: each record with a valid mobile is sent, with progress.
+    <Test>
+    Public Sub AvisoGenericoPorEvento()
+        Dim sms As Integer = DatosAvisos.TiposAvisoPorEvento.EnvioSmsCartera
+        Comun.Datos.Execute("up_av_Avisos_Insert", "@IdAviso", 1, "@IdTipoAvisoPorEvento", sms, "@IdTipoEnvio", 6, "@TipoEnvio", "SMS")
+        Dim envio As New EnvioAvisosPorEvento With {.CadenaIdsTipoAvisoPorEvento = CStr(sms)}
+        Dim formulario As New AvisosEnviarAvisoGenericoPorEventoModiForm With {.EnvioAvisosPorEvento = envio, .DataGridView = Clientes(), .CampoDestinatarios = "Movil", .CampoIdPropietario = "IdCliente", .MdiParent = Principal}
+        formulario.Show()
+        Texto(formulario, "uxtxtTextoSinFormato").Valor = "Hola <#Nombre#>, su recibo está pendiente."
+        Assert.That(formulario.Enviar(), [Is].True)
+        Dim progreso = Hijo(Of AvisosProgresoEnvioForm)()
+        Dim limite = Now.AddSeconds(20)
+        While progreso.DataTableDestinatarios.Rows(0)("EstadoEnvioAvisoPorEvento").ToString() <> "Enviado" AndAlso Now < limite
+            Application.DoEvents()
+        End While
+        Assert.That(progreso.DataTableDestinatarios.Rows.Cast(Of DataRow)().Select(Function(r) r("EstadoEnvioAvisoPorEvento").ToString()), [Is].EqualTo({"Enviado", ""}))
+        Assert.That(envio.ParametrosProcedimientoSql("@Texto").Value, [Is].EqualTo("Hola Ana, su recibo está pendiente."))
+    End Sub
+
+    ' A12 a manual run of saved notices, and a resend of a log record, reach the database's sending procedure and end.
+    <Test>
+    Public Sub EnvioManual()
+        Comun.Datos.Execute("up_av_Avisos_Insert", "@IdAviso", 7, "@Nombre", "Semanal")
+        Dim envio As New EnvioAvisosEjecucionManual With {.CadenaIdsAvisos = "7", .PedirConfirmacion = False, .MostrarMensajeResumen = False}
+        Dim terminado As Boolean
+        AddHandler envio.FinProcesado, Sub() terminado = True
+        envio.Procesar()
+        Assert.That(terminado, [Is].True)
+        Assert.That(envio.CadenaIdsRegistroAvisoGenerados, [Is].Empty)
+
+        Dim reenvio As New EnvioRegistroAviso With {.PedirConfirmacion = False, .MostrarMensajeResumen = False}
+        Dim reenviado As Boolean
+        AddHandler reenvio.FinProcesado, Sub() reenviado = True
+        reenvio.Procesar()
+        Assert.That(reenviado, [Is].False, "a resend needs the log record")
+        reenvio.IdRegistroAviso = 3
+        reenvio.Procesar()
+        Assert.That(reenviado, [Is].True)
+    End Sub
+
+    ' A7 notices of a send origin for another screen's records: both lists load and a notice can be left out.
+    <Test>
+    Public Sub EnvioPorOrigen()
+        Comun.Datos.Execute("up_av_Avisos_Insert", "@IdAviso", 1, "@Nombre", "Factura emitida", "@IdTipoEnvio", 4, "@Predeterminado", 1)
+        Dim grid = Clientes()
+        Dim origen As New EnvioAvisosOrigen With {.NombreOrigenEnvio = "Facturas", .DataTableElementosOrigen = CType(grid.DataSource, DataTable), .CampoValorId = "IdCliente"}
+        Dim formulario As New AvisosEnvioOrigenForm With {.EnvioAvisosOrigen = origen, .DataGridViewOrigenes = grid, .MdiParent = Principal}
+        formulario.Show()
+        Assert.That(Control(Of DataGridView)(formulario, "uxgrdElementosOrigen").Rows.Count, [Is].EqualTo(2))
+        Assert.That(origen.DataTableAvisos.Rows.Cast(Of DataRow)().Select(Function(r) r("Enviar")), [Is].EqualTo({"Sí"}))
+        Control(Of Button)(formulario, "uxbtnAvisosTodosNo").PerformClick()
+        Assert.That(origen.DataTableAvisos.Rows(0)("Enviar"), [Is].EqualTo("No"))
     End Sub
 End Class

@@ -157,4 +157,230 @@ Public Class GeneralInformesTests
         Assert.That(impresion.ImpresionInformes.IdConfiguracionEnvios, [Is].EqualTo(1))
         Assert.That(impresion.ImpresionInformes.IdArchivoTipo, [Is].EqualTo(3))
     End Sub
+    ''' <summary>Two print origins, each with a filter on a master table of its own.</summary>
+    Private Shared Sub OrigenesConFiltros()
+        Datos.Execute("up_in_OrigenesImpresion_Insert", "@IdOrigenImpresion", 1, "@Nombre", "Clientes")
+        Datos.Execute("up_in_OrigenesImpresion_Insert", "@IdOrigenImpresion", 2, "@Nombre", "Proveedores")
+        Datos.Execute("up_in_OrigenesImpresion_Filtros_Insert", "@IdOrigenImpresionFiltro", 1, "@IdOrigenImpresion", 1, "@Nombre", "País", "@ProcedimientoSelect", "up_Paises_Select", "@RegistroId", "IdPais", "@RegistroNombre", "Nombre", "@ParametroCadenaIds", "@IdPais", "@Formulario", "", "@ParametroFiltrado", "")
+        Datos.Execute("up_in_OrigenesImpresion_Filtros_Insert", "@IdOrigenImpresionFiltro", 2, "@IdOrigenImpresion", 2, "@Nombre", "Comunidad", "@ProcedimientoSelect", "up_Comunidades_Select", "@RegistroId", "IdComunidad", "@RegistroNombre", "Nombre", "@ParametroCadenaIds", "@IdComunidad", "@Formulario", "", "@ParametroFiltrado", "")
+    End Sub
+
+    ' G65: the filters of each print origin.
+    <Test>
+    Public Sub FiltrosPorOrigen()
+        OrigenesConFiltros()
+        Dim lista = AbreDesdeMenu(Of InformesFiltrosForm)()
+        Control(Of FiltroCombo)(lista, "uxfltOrigenImpresion").Valor = 2
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Comunidad"}))
+    End Sub
+
+    ' G66: values of a filter for a report, chosen among the filter's own records.
+    <Test>
+    Public Sub ValoresDeFiltros()
+        OrigenesConFiltros()
+        Datos.Execute("up_Paises_Insert", "@IdPais", 7, "@Nombre", "Francia")
+        Datos.Execute("up_in_Informes_OrigenesImpresion_Insert", "@IdInformeOrigenImpresion", 4, "@IdOrigenImpresion", 1, "@IdInforme", 9, "@Informe", "Ficha del cliente")
+        ' A value saved before, of another report.
+        Dim valor As New Datos.GestorParametros
+        valor.Add("@IdInformeOrigenImpresionFiltro", 0, ParameterDirection.InputOutput)
+        valor.Add("@IdInformeOrigenImpresion", 5)
+        valor.Add("@IdOrigenImpresionFiltro", 2)
+        valor.Add("@ValorId", 3)
+        valor.Add("@ValorNombre", "Andalucía")
+        Datos.Execute("up_in_Informes_OrigenesImpresion_Filtros_Insert", valor)
+        Dim lista = AbreDesdeMenu(Of InformesFiltrosValoresForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of InformesFiltrosModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbOrigenImpresion").Valor = 1
+        Control(Of LabelCombo)(modi, "uxcmbInforme").Valor = 4
+        Control(Of Button)(modi, "uxbtnAñadir").PerformClick()
+        Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
+        Assert.That(errores.GetError(Control(Of LabelCombo)(modi, "uxcmbFiltro")), [Is].EqualTo("Por favor, selecciona un filtro."))
+
+        Control(Of LabelCombo)(modi, "uxcmbFiltro").Valor = 1
+        Control(Of LabelCombo)(modi, "uxcmbValores").Valor = 7
+        Control(Of Button)(modi, "uxbtnAñadir").PerformClick()
+        Pulsa(modi, "uxToolStripButtonGuardar")
+        ' The list joins values with reports and origins in its procedure (the host's own logic).
+        Dim guardados = Datos.Select("up_in_Informes_OrigenesImpresion_Filtros_Select", "@IdInformeOrigenImpresion", 4).Rows.Cast(Of DataRow)()
+        Assert.That(guardados.Select(Function(r) r("ValorNombre")), [Is].EqualTo({"Francia"}))
+        Assert.That(guardados.Single()("IdOrigenImpresionFiltro"), [Is].EqualTo(1))
+    End Sub
+
+    ''' <summary>Starts the stand-in of the report service on this machine over a catalogue of the
+    ''' test's own, and points the program's setting at it; Detener stops it.</summary>
+    Private Shared Function ServidorInformes(ByVal catalogo As DataSet) As Object
+        Dim libre As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        libre.Start()
+        Dim direccion As String = "http://127.0.0.1:" & CType(libre.LocalEndpoint, Net.IPEndPoint).Port & "/ReportsSrv.asmx/"
+        libre.Stop()
+        Dim archivo As String = IO.Path.Combine(IO.Path.GetTempPath(), "Catalogo_" & Guid.NewGuid().ToString("N") & ".xml")
+        catalogo.WriteXml(archivo, XmlWriteMode.WriteSchema)
+        Dim ajustes = GetType(InformesForm).Assembly.GetType("General.My.MySettings").GetProperty("Default").GetValue(Nothing)
+        CType(ajustes, Configuration.ApplicationSettingsBase)("General_com_intecoingenieria_intecoinformes_GalvaraInformesSrv") = direccion
+        Dim servidor = Reflection.Assembly.LoadFrom(IO.Path.Combine(Recursos.Declaraciones.GLOBAL_Ruta, "GalvaraInformesSrv.exe")).GetType("GalvaraInformes.Servidor")
+        Return Activator.CreateInstance(servidor, direccion, archivo)
+    End Function
+
+    ' G68: the e-mail recipient queries of a print origin, brought up to date from the report service.
+    <Test>
+    Public Sub ConsultasDeEmail()
+        Datos.Execute("up_in_OrigenesImpresionConsultasEmail_Insert", "@IdOrigenImpresionConsultaEmail", 1, "@IdOrigenImpresion", 1, "@Nombre", "Email de la empresa", "@Consulta", "SELECT Email FROM Empresas", "@Version", 1, "@Seleccionado", 1, "@VersionTexto", "1", "@SeleccionadoTexto", "Sí")
+        Dim catalogo As New DataSet
+        Dim consultas = catalogo.Tables.Add("ConsultasEmail")
+        For Each c In {"IdOrigenImpresionConsultaEmail", "IdOrigenImpresion", "Version"}
+            consultas.Columns.Add(c, GetType(Integer))
+        Next
+        consultas.Columns.Add("Nombre")
+        consultas.Columns.Add("Consulta")
+        consultas.Rows.Add(1, 1, 1, "Email de la empresa", "SELECT Email FROM Empresas")
+        consultas.Rows.Add(2, 1, 3, "Email del contacto", "SELECT Email FROM Contactos")
+        consultas.Rows.Add(3, 2, 1, "Email del proveedor", "SELECT Email FROM Proveedores")
+        Dim servidor = ServidorInformes(catalogo)
+        Try
+            Dim formulario As New InformesConsultasEmailModiForm With {.IdOrigenImpresion = 1, .MdiParent = Principal}
+            formulario.Show()
+            Application.DoEvents()
+            Assert.That(Filas(formulario, "uxgrdInformes").Select(Function(r) CStr(r("NombreDisponible")) & ":" & CStr(r("ActualizarTexto"))), [Is].EqualTo({"Email de la empresa:No", "Email del contacto:Sí"}))
+
+            Assert.That(Mensajes(Sub() Control(Of Button)(formulario, "uxbtnActualizar").PerformClick()), [Is].EqualTo({"Datos actualizados."}))
+            Assert.That(Datos.Select("up_in_OrigenesImpresionConsultasEmail_Select", "@IdOrigenImpresion", 1).Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EquivalentTo({"Email de la empresa", "Email del contacto"}))
+            Assert.That(Filas(formulario, "uxgrdInformes").Select(Function(r) r("ActualizarTexto")), [Is].EqualTo({"No", "No"}))
+        Finally
+            servidor.Detener()
+        End Try
+    End Sub
+    ' G69: a report's own type, among the types of its print origin.
+    <Test>
+    Public Sub TipoPropioDelInforme()
+        Datos.Execute("up_in_OrigenesImpresion_Insert", "@IdOrigenImpresion", 1, "@Nombre", "Clientes")
+        Datos.Execute("up_InformesPropiosTipos_Insert", "@IdTipoInformePropio", 1, "@IdOrigenImpresion", 1, "@Nombre", "Facturas")
+        Datos.Execute("up_InformesPropiosTipos_Insert", "@IdTipoInformePropio", 2, "@IdOrigenImpresion", 1, "@Nombre", "Albaranes")
+        Datos.Execute("up_InformesPropiosTipos_Insert", "@IdTipoInformePropio", 3, "@IdOrigenImpresion", 2, "@Nombre", "Pedidos")
+        Dim tipo As New Datos.GestorParametros
+        tipo.Add("@IdInforme", 0, ParameterDirection.InputOutput)
+        tipo.Add("@IdOrigenImpresion", 1)
+        tipo.Add("@IdTipoInformePropio", 1)
+        Dim idInforme = CInt(Datos.Execute("up_In_Informes_OrigenesImpresion_TiposPropios_Insert", tipo))
+
+        Dim modi As New InformesTiposModiForm With {.Id = idInforme, .IdOrigenImpresion = 1, .MdiParent = Principal}
+        modi.Show()
+        Application.DoEvents()
+        Dim combo = Control(Of LabelCombo)(modi, "uxcmbTipoInforme")
+        Assert.That(combo.ComboBox.Items.Cast(Of DataRowView)().Select(Function(r) r("Nombre")), [Is].EquivalentTo({"Facturas", "Albaranes"}))
+        Assert.That(combo.Valor, [Is].EqualTo(1))
+        combo.ComboBox.SelectedIndex = -1
+        Pulsa(modi, "uxToolStripButtonGuardar")
+        Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
+        Assert.That(errores.GetError(combo), [Is].EqualTo("Por favor, introduzca un tipo de informe."))
+
+        combo.Valor = 2
+        Pulsa(modi, "uxToolStripButtonGuardar")
+        Assert.That(Datos.SelectRegistro("up_In_Informes_OrigenesImpresion_TiposPropios_Select", "@IdInforme", idInforme)("IdTipoInformePropio"), [Is].EqualTo(2))
+    End Sub
+    ' G70 with the version 2 engine (InformesImpresion3Form, Recursos.ImpresionInformes2): a Word letter
+    ' filled by its external function for each record.
+    <Test>
+    Public Sub CartaDeCadaRegistroConElMotorDeVersion2()
+        Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
+        Informe("Carta.doc", "Carta de la ficha", "Ficha de xNombreAlumnox xPrimerApellidoAlumnox", "@FuncionExterna", 1, "@Ensamblado", "General.dll", "@Clase", "FuncionesExternas", "@Funcion", "CartaEnvioFichaAlumno")
+        Dim envio As New Datos.GestorParametros
+        envio.Add("@IdEnvioManuales", 0, ParameterDirection.InputOutput)
+        For Each campo In {"NifAlumno", "NombreAlumno", "PrimerApellidoAlumno", "SegundoApellidoAlumno", "TelefonoFijoAlumno", "TelefonoMovilAlumno", "EmailAlumno"}
+            envio.Add("@" & campo, If(campo = "NombreAlumno", "Ana", If(campo = "PrimerApellidoAlumno", "Pérez", "-")))
+        Next
+        Dim id = CInt(Datos.Execute("up_cf_EnviosManuales_Insert", envio))
+        Dim registros As New DataTable
+        registros.Columns.Add("IdEnvioManuales", GetType(Integer))
+        registros.Rows.Add(id)
+
+        Dim motor As New ImpresionInformes2.ImpresionInformes2 With {.IdOrigenImpresion = 190, .DataTableElementosOrigen = registros, .CampoId = "IdEnvioManuales", .CampoIdentificador = "IdEnvioManuales"}
+        Dim formulario As New InformesImpresion3Form With {.ImpresionInformes = motor, .MdiParent = Principal}
+        formulario.Show()
+        Application.DoEvents()
+        Control(Of Button)(formulario, "uxbtnVisualizar").PerformClick()
+        Dim visor = Hijo(Of VisualizadorForm)()
+        Assert.That(IO.Path.GetFileName(visor.Ruta), [Is].EqualTo("Carta - " & id & ".doc"))
+        Assert.That(IO.File.ReadAllText(visor.Ruta), [Is].EqualTo("Ficha de Ana Pérez"))
+    End Sub
+    ''' <summary>Runs an action that opens a modal dialog of type T, and works the dialog with the steps given.</summary>
+    Private Shared Sub EnDialogo(Of T As Form)(ByVal accion As Action, ByVal pasos As Action(Of T))
+        Using reloj As New Timer With {.Interval = 100}
+            AddHandler reloj.Tick, Sub()
+                                       Dim dialogo = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Modal)
+                                       If dialogo Is Nothing Then Return
+                                       reloj.Stop()
+                                       pasos(dialogo)
+                                       dialogo.Close()
+                                   End Sub
+            reloj.Start()
+            accion()
+        End Using
+    End Sub
+
+    ' G70: a report of the user's own, registered in the report service and added to the print screen.
+    <Test>
+    Public Sub InformePersonalizadoRegistradoEnElServicio()
+        Datos.Execute("up_in_OrigenesImpresion_Insert", "@IdOrigenImpresion", 1, "@Nombre", "Clientes")
+        Datos.Execute("up_in_TiposDato_Insert", "@IdTipoDato", 2, "@Nombre", "Entidades", "@CampoValor", "IdEntidad")
+        Dim plantilla = IO.Path.Combine(IO.Path.GetTempPath(), "Propio_" & Guid.NewGuid().ToString("N") & ".xml")
+        IO.File.WriteAllText(plantilla, "<propio/>")
+        Dim servidor = ServidorInformes(New DataSet)
+        Try
+            Dim registros As New DataTable
+            registros.Columns.Add("IdEntidad", GetType(Integer))
+            registros.Rows.Add(8)
+            Dim impresion = AbreImpresion(registros, "IdEntidad")
+            EnDialogo(Of InformesPersonalizadosModiForm)(Sub() Control(Of Button)(impresion, "uxbtnAñadirInformePersonalizado").PerformClick(),
+                                                         Sub(dialogo)
+                                                             Control(Of LabelText)(dialogo, "uxtxtInforme").Valor = plantilla
+                                                             Control(Of LabelText)(dialogo, "uxtxtDescripcion").Valor = "Informe propio"
+                                                             Pulsa(dialogo, "uxToolStripButtonGuardar")
+                                                         End Sub)
+            Dim local = Datos.SelectRegistro("up_in_Informes_Select", "@Nombre", IO.Path.GetFileName(plantilla))
+            Assert.That({local("Descripcion"), Text.Encoding.UTF8.GetString(CType(local("Informe"), Byte()))}, [Is].EqualTo({"Informe propio", "<propio/>"}))
+            Dim catalogo As New DataSet
+            catalogo.ReadXml(New IO.StringReader(New GalvaraInformes.GalvaraInformesSrv().ObtenerInformesSinBinarios(0, 7, 1, 0)))
+            Assert.That(catalogo.Tables("Informes").Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EqualTo({IO.Path.GetFileName(plantilla)}))
+        Finally
+            servidor.Detener()
+            IO.File.Delete(plantilla)
+        End Try
+    End Sub
+    ' G63: barcode labels of records, printed through the basic print screen.
+    <Test>
+    Public Sub EtiquetasDeCodigoDeBarras()
+        Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
+        Informe("Etiquetas.rpt", "Etiquetas de cajas", "informe")
+        Dim etiquetas As New ImprimirCodigoBarras With {.IdTipoPropietario = 5, .CadenaIdsPropietarios = "11,12", .CadenaDescripcion = "Caja A#Caja B", .CampoValorId = "CodigoBarrasPropio", .MdiParent = Principal}
+        etiquetas.Show()
+        Control(Of LabelNumeric)(etiquetas, "uxnudCantidad").Valor = 2
+        Control(Of Button)(etiquetas, "uxbtnImprimir").PerformClick()
+
+        Dim basico = Hijo(Of InformesImpresionBasicoForm)()
+        Assert.That(Filas(basico, "uxgrdInformes").Select(Function(r) r("Descripcion")), [Is].EqualTo({"Etiquetas de cajas"}))
+        Dim motor = basico.myInformesImpresion2Form.ImpresionInformes
+        Assert.That(motor.DataTableElementosOrigen.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("CodigoDescripcion")) & "x" & CStr(r("CantidadEtiquetas"))), [Is].EqualTo({"Caja Ax2", "Caja Bx2"}))
+        Assert.That(motor.DataSet.Tables("DataTableEtiquetas").Rows.Count, [Is].EqualTo(4))
+    End Sub
+    ' G70: the reports of each record sent by e-mail through Outlook's stand-in, one e-mail an address.
+    <Test>
+    Public Sub EnvioPorEmailDeCadaRegistro()
+        Informe("Ficha.xml", "Ficha del cliente", "<ficha/>")
+        Dim correo = IO.Path.Combine(Recursos.Declaraciones.GLOBAL_Ruta, "Correo")
+        If IO.Directory.Exists(correo) Then IO.Directory.Delete(correo, True)
+        Dim registros As New DataTable
+        registros.Columns.Add("IdEntidad", GetType(Integer))
+        registros.Columns.Add("Email")
+        registros.Rows.Add(12, "ana@example.com")
+        registros.Rows.Add(15, "luis@example.com")
+        Dim impresion = AbreImpresion(registros, "IdEntidad")
+        impresion.ImpresionInformes.CampoValorEmail = "Email"
+        Control(Of CheckBox)(impresion, "uxchkEnviarSinVisualizar").Checked = True
+        Control(Of Button)(impresion, "uxbtnEnviarEmail").PerformClick()
+
+        Dim enviados = IO.Directory.GetFiles(correo).Select(Function(f) String.Join("|", IO.File.ReadAllLines(f).Take(4)))
+        Assert.That(enviados, [Is].EquivalentTo({"Enviado|Para: ana@example.com|Asunto: Ficha del cliente|Adjunto: Ficha - 12.xml", "Enviado|Para: luis@example.com|Asunto: Ficha del cliente|Adjunto: Ficha - 15.xml"}))
+    End Sub
 End Class

@@ -25,9 +25,38 @@ Public Class PrincipalForm
 
     ' Each part's screens that nothing else opens.
     Private Sub MenuFacturacion()
+        Dim facturacion As ToolStripMenuItem = Menu("Facturación")
+        ' The invoicing screens invoice one type of entity, set as their callers do.
+        For Each tipo As Tuple(Of Integer, String) In {Tuple.Create(CInt(RecursosCF.ComunCF.Datos.TipoEntidad.Cliente), "clientes"), Tuple.Create(CInt(RecursosCF.ComunCF.Datos.TipoEntidad.Asesoria), "asesorías"), Tuple.Create(CInt(RecursosCF.ComunCF.Datos.TipoEntidad.EmpresaColaboradora), "empresas colaboradoras")}
+            Dim id As Integer = tipo.Item1
+            Opcion(Of Facturacion.FacturacionForm)(facturacion, "Facturación a " & tipo.Item2, Sub(f) f.IdTipoEntidad = id)
+            Opcion(Of Facturacion.FacturacionNuevoForm)(facturacion, "Facturación (nueva) a " & tipo.Item2, Sub(f) f.IdTipoEntidad = id)
+        Next
+        Opcion(Of Facturacion.FacturacionNuevoAsesoriasForm)(facturacion, "Facturación a asesorías (por tipo)", Sub(f) f.IdTipoEntidad = RecursosCF.ComunCF.Datos.TipoEntidad.Asesoria)
+        Opcion(Of Facturacion.FacturacionNuevoClientesForm)(facturacion, "Facturación a clientes (por tipo)", Sub(f) f.IdTipoEntidad = RecursosCF.ComunCF.Datos.TipoEntidad.Cliente)
+        Opcion(Of Facturacion.FacturacionNuevoEmpresasColaboradorasForm)(facturacion, "Facturación a empresas colaboradoras (por tipo)", Sub(f) f.IdTipoEntidad = RecursosCF.ComunCF.Datos.TipoEntidad.EmpresaColaboradora)
+        Opcion(Of Facturacion.FacturacionTarifasClientesModiForm)(facturacion, "Tarifas de clientes")
+        Opcion(Of Facturacion.FacturacionTarifasNuevoModiForm)(facturacion, "Tipos de tarifas de proveedores")
+        Opcion(Of Facturacion.FacturacionHorasMesFinModiForm)(facturacion, "Horas del mes final")
+        Opcion(Of Facturacion.FacturacionAuditoriaGlobeClientesForm)(facturacion, "Auditoría de Globe")
+        Opcion(Of Facturacion.FacturacionClientesResumenMensualForm)(facturacion, "Resumen mensual de facturación")
+        Opcion(Of Facturacion.PanelDeControlForm)(facturacion, "Cuadro de mando")
     End Sub
 
     Private Sub MenuTeldaVan()
+        Dim formacion As ToolStripMenuItem = Menu("TeldaVan")
+        Opcion(Of TeldaVan.ContratosFormacionForm)(formacion, "Contratos de formación")
+        ' The contracts' list in its modes of communications, which nothing else sets.
+        Opcion(Of TeldaVan.ContratosFormacionForm)(formacion, "Comunicaciones de baja o fin de contrato", Sub(f) f.OrigenLlamada = TeldaVan.ContratosFormacionForm.EnumOrigenLlamada.ComunicacionesBajaFin)
+        Opcion(Of TeldaVan.ContratosFormacionForm)(formacion, "Comunicaciones a los alumnos del trimestre", Sub(f) f.OrigenLlamada = TeldaVan.ContratosFormacionForm.EnumOrigenLlamada.ComunicacionesAlumnosEnTrimestre)
+        Opcion(Of TeldaVan.EntidadesForm)(formacion, "Entidades")
+        Opcion(Of TeldaVan.OcupacionesProfesionalesForm)(formacion, "Ocupaciones profesionales")
+        Opcion(Of TeldaVan.AcuerdosForm)(formacion, "Acuerdos")
+        Opcion(Of TeldaVan.AlumnosModiForm)(formacion, "Alumnos")
+        Opcion(Of TeldaVan.DatosContactoTelrivelModiForm)(formacion, "Datos de contacto de la empresa")
+        Opcion(Of TeldaVan.DelegacionesInemModiForm)(formacion, "Delegaciones del INEM")
+        Opcion(Of TeldaVan.DocumentosModiForm)(formacion, "Plantillas de documentos")
+        Opcion(Of TeldaVan.PersonalModiForm)(formacion, "Personal")
     End Sub
 
     Private Sub MenuGestionWeb()
@@ -64,8 +93,31 @@ Public Class PrincipalForm
         Opcion(Of General.TiposDefinicionesForm)(general, "Definiciones de tipos")
         Opcion(Of General.TiposForm)(general, "Tipos")
         ' Sociedades
+        Opcion(Of General.ConfiguracionSociedadModiForm)(general, "Sociedad, almacén y centro de trabajo del usuario")
+        Opcion(Of General.AulasForm)(general, "Aulas")
         ' Contactos, incidencias, campañas
+        Opcion(Of General.ContactosConArbolForm)(general, "Contactos")
+        Opcion(Of General.ContactosSinAgruparForm)(general, "Contactos sin agrupar")
+        Opcion(Of General.ContactosPermisosForm)(general, "Permisos de contactos")
+        Opcion(Of General.ContactosPlantillasModiForm)(general, "Plantillas de horarios de contactos")
+        Opcion(Of General.ContactosTipificacionLlamadasModiForm)(general, "Tipificación de llamadas")
+        Opcion(Of General.IncidenciasForm)(general, "Incidencias")
+        Opcion(Of General.IncidenciasConArbolForm)(general, "Incidencias en árbol")
+        Opcion(Of General.IncidenciasClasificacionesForm)(general, "Clasificaciones de incidencias")
+        Opcion(Of General.IncidenciasTipificacionModiForm)(general, "Tipificación de incidencias")
+        Opcion(Of General.ModuloCampañasForm)(general, "Campañas")
+        Opcion(Of General.MarcadoresForm)(general, "Marcadores")
+        Opcion(Of General.SegmentacionForm)(general, "Segmentación")
+        Opcion(Of General.SegmentacionPorCampoForm)(general, "Segmentación por campo")
+        Opcion(Of General.AlertasForm)(general, "Alertas")
+        Opcion(Of General.CurriculumsForm)(general, "Currículums")
+        Opcion(Of General.CheckListsForm)(general, "Checklists")
         ' Documentos
+        Opcion(Of General.ArchivosTiposPropietariosConfiguracionForm)(general, "Configuración de archivos por tipo de propietario")
+        Opcion(Of General.ArchivosConfiguracionExtensionesForm)(general, "Extensiones de archivos")
+        Opcion(Of General.ArchivosMovimientosForm)(general, "Movimientos de archivos")
+        Opcion(Of General.ArchivosHotFoldersModiForm)(general, "Carpetas de importación")
+        Opcion(Of General.ProcesarImagenesModiForm)(general, "Procesar imágenes")
         ' Informes
         Opcion(Of General.InformesForm)(general, "Informes")
         Opcion(Of General.InformesFiltrosForm)(general, "Filtros de los orígenes de impresión")
@@ -82,9 +134,24 @@ Public Class PrincipalForm
         Opcion(Of General.CuentasTesoreriaForm)(general, "Cuentas de tesorería")
         Opcion(Of General.CuentasTesoreriaSaldosForm)(general, "Saldos de tesorería")
         ' Elearning, administración
+        Opcion(Of General.PlataformasElearningInstanciasForm)(general, "Instancias de plataformas e-learning")
+        Opcion(Of General.PlataformasElearningInstanciasUsuariosForm)(general, "Usuarios de instancias de plataformas e-learning")
+        Opcion(Of General.PlataformasElearningInstanciasUsuariosModiForm)(general, "Usuario de instancia de plataforma e-learning")
+        Opcion(Of General.BloqueosRegistrosForm)(general, "Bloqueo de documentos")
+        Opcion(Of General.ConsultasSQLModiForm)(general, "Consultas SQL")
+        Opcion(Of General.ConsultasSQLVisorForm)(general, "Visor de consultas SQL")
+        Opcion(Of General.ControlCopiasSeguridadForm)(general, "Control de copias de seguridad")
+        Opcion(Of General.HistoricosForm)(general, "Históricos")
+        Opcion(Of General.HistoricosModificacionesTablasForm)(general, "Tablas con histórico de modificaciones")
+        Opcion(Of General.RegistroDeCambiosForm)(general, "Registro de cambios")
+        Opcion(Of General.ManualesAplicacionForm)(general, "Manuales de la aplicación")
+        Opcion(Of General.ConveniosForm)(general, "Convenios")
     End Sub
 
     Private Sub MenuMateriales()
+        Dim materiales As ToolStripMenuItem = Menu("Materiales")
+        Opcion(Of Materiales.MaterialesModiForm)(materiales, "Materiales didácticos")
+        Opcion(Of Materiales.TiposMaterialesModiForm)(materiales, "Tipos de materiales")
     End Sub
 
     Private Sub MenuTutorizacionAlumnos()
@@ -99,10 +166,11 @@ Public Class PrincipalForm
     End Function
 
     ''' <summary>An item that opens a new screen as an MDI child; it is named after the screen's class.</summary>
-    Private Sub Opcion(Of T As {Form, New})(ByVal menu As ToolStripMenuItem, ByVal texto As String)
+    Private Sub Opcion(Of T As {Form, New})(ByVal menu As ToolStripMenuItem, ByVal texto As String, Optional ByVal prepara As Action(Of T) = Nothing)
         Dim item As New ToolStripMenuItem(texto) With {.Name = GetType(T).Name}
         AddHandler item.Click, Sub()
                                    Dim formulario As New T
+                                   If prepara IsNot Nothing Then prepara(formulario)
                                    formulario.MdiParent = Me
                                    formulario.Show()
                                End Sub

@@ -45,6 +45,8 @@ Namespace Comun
             Dim accion As String = partes(posicion).ToLowerInvariant()
             SyncLock Bloqueo
                 Dim tabla As DataTable = Tablas().Tables(nombreTabla)
+                ' up_Table_Qualifier_Action (up_Contactos_Nuevo_Select): the table is the word before the qualifier.
+                If accion = "select" AndAlso tabla Is Nothing AndAlso posicion >= 3 AndAlso Tablas().Tables.Contains(partes(posicion - 2)) Then tabla = Tablas().Tables(partes(posicion - 2))
                 If accion = "select" Then Return Consulta(tabla, parametros)
                 If tabla Is Nothing Then
                     If accion <> "insert" Then Return New DataTable
@@ -84,9 +86,13 @@ Namespace Comun
 
         Private Shared Sub Inserta(ByVal tabla As DataTable, ByVal parametros As Datos.GestorParametros)
             Dim salida As SqlParameter = parametros.Values.FirstOrDefault(Function(p) p.Direction <> ParameterDirection.Input)
-            If salida IsNot Nothing AndAlso ClaveDe(tabla) Is Nothing Then tabla.ExtendedProperties("Clave") = NombreColumna(salida)
+            If ClaveDe(tabla) Is Nothing Then
+                ' The key: the output parameter, else (a key given by the caller) the first Id parameter.
+                Dim clave As SqlParameter = If(salida, parametros.Values.FirstOrDefault(Function(p) NombreColumna(p).StartsWith("Id")))
+                If clave IsNot Nothing Then tabla.ExtendedProperties("Clave") = NombreColumna(clave)
+            End If
             Dim fila As DataRow = tabla.NewRow()
-            AsignaValores(fila, parametros, ClaveDe(tabla))
+            AsignaValores(fila, parametros, Nothing)
             If salida IsNot Nothing Then
                 Dim clave As DataColumn = Columna(tabla, NombreColumna(salida))
                 Dim siguiente As Integer = 1 + tabla.Rows.Cast(Of DataRow)().Select(Function(r) If(IsDBNull(r(clave)), 0, Convert.ToInt32(r(clave)))).DefaultIfEmpty(0).Max()
@@ -120,6 +126,9 @@ Namespace Comun
             Dim na, nb As Decimal
             If TypeOf b Is Boolean Then b = If(CBool(b), 1, 0)
             If TypeOf a Is Boolean Then a = If(CBool(a), 1, 0)
+            ' SQL Server takes an enum as its number.
+            If TypeOf b Is [Enum] Then b = Convert.ToInt64(b)
+            If TypeOf a Is [Enum] Then a = Convert.ToInt64(a)
             If Decimal.TryParse(Convert.ToString(a, Globalization.CultureInfo.InvariantCulture), Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, na) AndAlso
                Decimal.TryParse(Convert.ToString(b, Globalization.CultureInfo.InvariantCulture), Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, nb) Then
                 Return na = nb

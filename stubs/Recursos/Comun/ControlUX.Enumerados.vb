@@ -13,12 +13,13 @@ Namespace Comun
             Borrado = Eliminar
         End Enum
 
-        ' How an edit screen was opened; the names of one way share its value.
+        ' How an edit screen was opened; the names of one way share its value. Opened by default is opened
+        ' for a new record (the screens save a new record's links when TipoApertura is Normal, that is 0).
         Public Enum TipoAperturaFormularioModificacion
             Defecto
             Normal = Defecto
             Apertura = Defecto
-            Alta
+            Alta = Defecto
             Add = Alta
             Anadiendo = Alta
             Añadir = Alta
@@ -88,6 +89,7 @@ Namespace Comun
             TipoComparacionCadena
             Todo
             esLaMismaCadenaDe
+            [Nothing]
         End Enum
 
         Public Enum ComprobarSeguridadFormulario
@@ -158,6 +160,7 @@ Namespace Comun
             ControldeTexto
             CualquierTecla
             DataTable
+            [Default]
             Delimitada
             Desactivada
             Descripcion
@@ -229,6 +232,8 @@ Namespace Comun
         End Enum
 
         Public Enum TipoAccesoDatosFormulario
+            ' Screens that set none work through their stored procedures.
+            StoredProcedure
             Acceso_a_datos_sin_DataSet
             AccessProgress
             Completo
@@ -254,8 +259,6 @@ Namespace Comun
             SinTransacciones
             SoloEdicion
             SoloUnRegistro
-            StoredProcedure
-            TablaÚnica
             TableAdapter
             TipoConSPGeneralesConSQLGalvara
             TipoConSPPersonalizadosConSQLGalvara
@@ -263,6 +266,8 @@ Namespace Comun
             Todos
             TodosControlesEnlazadosSinTabla
             sp
+            ' The single-table screens' name for it.
+            TablaÚnica = StoredProcedure
         End Enum
 
         Public Enum TipoActualizacionGrid
@@ -270,6 +275,21 @@ Namespace Comun
             Eliminación
             NoActualizar
             Normal
+        End Enum
+
+        ' The kind of change made to a list screen's grid, under the two names the screens give it.
+        Public Enum Actualizaciones
+            NoDefinido = -1
+            Nuevo
+            Modificar
+            Eliminar
+        End Enum
+
+        Public Enum TipoActualizacionGridEnum
+            ActualizaciónDesconocida = -1
+            Alta
+            Modificación
+            Borrado
         End Enum
 
         Public Enum TipoPosicionInsercionRegistros

@@ -252,6 +252,12 @@ Namespace Comun
             tabla.AcceptChanges()
         End Sub
 
+        ''' <summary>A column whose text wraps over several lines, the rows growing to show it.</summary>
+        Public Sub EstablecerColumnaLineaMultiple(ByVal grid As DataGridView, ByVal columna As DataGridViewColumn)
+            columna.DefaultCellStyle.WrapMode = DataGridViewTriState.True
+            grid.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
+        End Sub
+
         ''' <summary>Sizes the columns of a grid to their content, and sets how they sort.</summary>
         Public Sub FormatoRapidoGrid(ByVal grid As DataGridView, ByVal modoTamano As DataGridViewAutoSizeColumnsMode, Optional ByVal ordenacion As DataGridViewColumnSortMode = DataGridViewColumnSortMode.Automatic)
             For Each columna As DataGridViewColumn In grid.Columns
@@ -293,8 +299,16 @@ Namespace Comun
         ''' <summary>Fills a combo with a table.</summary>
         Public Sub CargaCombo(ByVal combo As Object, ByVal tabla As DataTable, Optional ByVal miembroMostrar As String = Nothing, Optional ByVal miembroValor As String = Nothing)
             Dim lista As ComboBox = ComboDe(combo)
+            ' Without members given, a framework combo shows and gives its own.
+            Dim propio As ComboBoxI = TryCast(lista, ComboBoxI)
+            If propio IsNot Nothing AndAlso miembroMostrar Is Nothing AndAlso Not String.IsNullOrEmpty(propio.MiembroMostrar) Then miembroMostrar = propio.MiembroMostrar
+            If propio IsNot Nothing AndAlso miembroValor Is Nothing AndAlso Not String.IsNullOrEmpty(propio.MiembroValor) Then miembroValor = propio.MiembroValor
             If miembroMostrar IsNot Nothing Then lista.DisplayMember = miembroMostrar
             If miembroValor IsNot Nothing Then lista.ValueMember = miembroValor
+            ' A procedure's result has the columns its callers name, even with no rows.
+            For Each miembro As String In {miembroMostrar, miembroValor}
+                If tabla IsNot Nothing AndAlso Not String.IsNullOrEmpty(miembro) AndAlso Not tabla.Columns.Contains(miembro) Then tabla.Columns.Add(miembro)
+            Next
             lista.DataSource = tabla
         End Sub
 

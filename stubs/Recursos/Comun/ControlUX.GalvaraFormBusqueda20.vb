@@ -21,7 +21,7 @@ Namespace Comun
             Public Property Posicion As Point
             Public Property DarFormatoAlGrid As Boolean = True
             Public Property ComprobarSeguridad As ComprobarSeguridadFormulario
-            Public Property TipoAccesoDatos As TipoAccesoDatosFormulario
+            Public Property TipoAccesoDatos As TipoAccesoDatosFormulario = TipoAccesoDatosFormulario.TablaÚnica
             Public Property AbrirFormulariosModificacionConDobleClick As Boolean = True
             Public Property AbrirFormulariosModificacionComoModales As Boolean
             Public Property RealizarEfectoAtenuacion As Boolean
@@ -248,6 +248,28 @@ Namespace Comun
                 End Try
             End Sub
 
+            ''' <summary>Sends the notice of the generator's row indice (its IdAviso) with the record's
+            ''' values as parameters, through the notices module (Avisos.dll).</summary>
+            Public Sub GenerarAviso(ByVal generadores As DataTable, ByVal registro As DataRow, ByVal indice As Integer, ByVal formulario As Object)
+                Try
+                    Dim generador As DataRow = generadores.Rows(indice)
+                    If Not generador.Table.Columns.Contains("IdAviso") OrElse IsDBNull(generador("IdAviso")) Then Return
+                    Dim parametros As New GestorParametros
+                    For Each columna As DataColumn In registro.Table.Columns
+                        parametros.Add("@" & columna.ColumnName, registro(columna))
+                    Next
+                    Dim avisos As Reflection.Assembly = Reflection.Assembly.LoadFrom(IO.Path.Combine(GLOBAL_Ruta, "Avisos.dll"))
+                    Dim envio As Object = avisos.CreateInstance("Avisos.ComunAvisos.EnvioAvisosPorEvento")
+                    envio.CadenaIdsAvisos = CStr(generador("IdAviso"))
+                    envio.ParametrosProcedimientoSql = parametros
+                    envio.PedirConfirmacion = False
+                    envio.MostrarMensajeResumen = False
+                    envio.Procesar()
+                Catch ex As Exception
+                    ControlErrores.Log(ex, Me)
+                End Try
+            End Sub
+
             ''' <summary>Opens the reports screen on the rows the screen shows.</summary>
             Public Overridable Sub myBotonInformes_Click(ByVal sender As Object, ByVal e As EventArgs)
                 Try
@@ -284,8 +306,17 @@ Namespace Comun
                     Next
                     CogeInformacionFiltros(parametros, cadenaFiltrado)
                     Dim cargados As Object = CargarDatos(Nothing)
-                    myDataTable = If(TryCast(cargados, DataTable), If(String.IsNullOrEmpty(ProcSelect), New DataTable, Datos.Select(ProcSelect, parametros)))
-                    If GridPrincipal IsNot Nothing Then CargaGrid(myDataTable, GridPrincipal, DarFormatoAlGrid)
+                    If TypeOf cargados Is DataTable OrElse String.IsNullOrEmpty(ProcSelect) OrElse myThreadConsulta Is Nothing Then
+                        myDataTable = If(TryCast(cargados, DataTable), If(String.IsNullOrEmpty(ProcSelect), New DataTable, Datos.Select(ProcSelect, parametros)))
+                        If GridPrincipal IsNot Nothing Then CargaGrid(myDataTable, GridPrincipal, DarFormatoAlGrid)
+                    Else
+                        ' The query runs through the screen's ThreadConsulta, on this thread, which tells the screen it starts and ends.
+                        myThreadConsulta.NombreProcedimiento = ProcSelect
+                        myThreadConsulta.GestorParametros = parametros
+                        myThreadConsulta.DataGridView = GridPrincipal
+                        myThreadConsulta.FormatearColumnas = DarFormatoAlGrid
+                        myThreadConsulta.EjecutaSincrono()
+                    End If
                     If ToolStripStatusLabelFiltro IsNot Nothing Then ToolStripStatusLabelFiltro.Text = If(cadenaFiltrado = String.Empty, "Sin filtro", cadenaFiltrado)
                     If myThreadConsulta IsNot Nothing Then myThreadConsulta.DataTable = myDataTable
                     ActualizaContador()

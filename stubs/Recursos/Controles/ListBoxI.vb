@@ -19,6 +19,14 @@ Public Class ListBoxI
     ''' <summary>Raised before the items are read from ProcSelect, so that the screen can set ParametrosSelect.</summary>
     Public Event DatosNecesitados As EventHandler
 
+    ''' <summary>A list shown without selection takes its items too: Mono would select the first one.</summary>
+    Protected Overrides Sub OnDataSourceChanged(ByVal e As EventArgs)
+        Try
+            MyBase.OnDataSourceChanged(e)
+        Catch ex As ArgumentException When SelectionMode = SelectionMode.None
+        End Try
+    End Sub
+
     Public Sub Cargar()
         Dim tabla As DataTable
         If UsarCustomTable Then
@@ -44,6 +52,12 @@ Public Class ListBoxI
         DisplayMember = MiembroMostrar
         DataSource = tabla
         ClearSelected()
+    End Sub
+
+    ''' <summary>A list of its own rows fills itself when it is shown.</summary>
+    Protected Overrides Sub OnCreateControl()
+        MyBase.OnCreateControl()
+        If DataSource Is Nothing AndAlso UsarCustomTable Then Cargar()
     End Sub
 
     ''' <summary>The values of the selected items, separated by commas; setting it selects them.</summary>
