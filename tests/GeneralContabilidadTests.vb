@@ -326,4 +326,37 @@ Public Class GeneralContabilidadTests
         Pulsa(lista, "uxToolStripButtonEliminar")
         Assert.That(Registros("up_CuentasTesoreria_Select"), [Is].Empty)
     End Sub
+
+    <Test>
+    Public Sub CuentasContablesDeUnaCuentaDeTesoreria()
+        Dim año = Ejercicio(2025)
+        Dim banco = Cuenta(año, "57200001", "Banco")
+        Inserta("up_CuentasTesoreria_Insert", "@IdCuentaTesoreria", "@IdSociedad", 1, "@Nombre", "Banco", "@Predeterminado", 0)
+        ' The owner type of treasury accounts, as the database describes it.
+        Dim tipo = Inserta("up_cb_TiposPropietarios_Insert", "@IdTipoPropietario", "@Nombre", "Cuentas de tesorería", "@RegistroMostrar", "Nombre",
+                           "@RegistroId", "IdCuentaTesoreria", "@ProcedimientoSelect", "up_CuentasTesoreria_Select", "@NombreParametroFiltroSociedad", "@IdSociedad",
+                           "@CuentaContablePrimeraActiva", 1, "@CuentaContablePrimeraDescripcion", "C.C. Banco", "@CuentaContableSegundaActiva", 0,
+                           "@CuentaContableTerceraActiva", 0, "@CuentaContableCuartaActiva", 0, "@CuentaContableQuintaActiva", 0,
+                           "@CuentaContableSextaActiva", 0, "@CuentaContableGastoActiva", 0, "@CuentaContableIngresoActiva", 0)
+        ' The accounts of another treasury account, already set.
+        Inserta("up_cb_CuentasContables_Propietarios_Insert", "@IdCuentaContablePropietario", "@IdEjercicio", año, "@IdTipoPropietario", tipo, "@IdPropietario", 9)
+        Dim tesoreria = AbreDesdeMenu(Of CuentasTesoreriaForm)()
+        Control(Of Button)(tesoreria, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(tesoreria, "uxgrd", 0)
+        Pulsa(tesoreria, "uxToolStripButtonCuentasContablesTesoreriaSeleccionada")
+        Dim lista = Hijo(Of ContabilidadCuentasContablesPropietariosForm)()
+        For Each intento In {1, 2}
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim modi = Hijo(Of ContabilidadCuentasContablesPropietariosModiForm)()
+            Control(Of LabelComboSociedad)(modi, "uxcmbSociedad").Valor = 1
+            Control(Of LabelCombo)(modi, "uxcmbEjercicio").Valor = año
+            Control(Of LabelCombo)(modi, "uxcmbTipoPropietario").Valor = tipo
+            Assert.That(Control(Of LabelBuscar)(modi, "uxfndCCEntidad1").Texto, [Is].EqualTo("C.C. Banco"))
+            Control(Of LabelBuscar)(modi, "uxfndCCEntidad1").Valor = banco
+            Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+            If intento = 2 Then Assert.That(Aviso(modi, "uxcmbPropietario"), [Is].EqualTo("Ya existe un registro para el ejercicio y la entidad seleccionada."))
+        Next
+        Dim registro = Registros("up_cb_CuentasContables_Propietarios_Select", "@IdPropietario", 1).Single()
+        Assert.That({registro("IdPropietario"), registro("IdCuentaContablePrimera")}.Select(Function(v) Convert.ToInt32(v)), [Is].EqualTo({1, banco}))
+    End Sub
 End Class
