@@ -359,4 +359,30 @@ Public Class GeneralContabilidadTests
         Dim registro = Registros("up_cb_CuentasContables_Propietarios_Select", "@IdPropietario", 1).Single()
         Assert.That({registro("IdPropietario"), registro("IdCuentaContablePrimera")}.Select(Function(v) Convert.ToInt32(v)), [Is].EqualTo({1, banco}))
     End Sub
+
+    <Test>
+    Public Sub ContabilidadAnalitica()
+        Dim año = Ejercicio(2025)
+        Dim ejercicios = AbreDesdeMenu(Of ContabilidadAnaliticaEjerciciosForm)()
+        Control(Of Button)(ejercicios, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(ejercicios, "uxgrd", 0)
+        Pulsa(ejercicios, "uxToolStripButtonCuentasContables")
+        Dim cuentas = Hijo(Of ContabilidadAnaliticaCuentasContablesForm)()
+        Pulsa(cuentas, "uxToolStripButtonNuevo")
+        Dim cuenta = Hijo(Of ContabilidadAnaliticaCuentasContablesModiForm)()
+        Control(Of LabelText)(cuenta, "uxtxtCodigoCuenta").Valor = "A01"
+        Control(Of Button)(cuenta, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(cuenta, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Control(Of LabelText)(cuenta, "uxtxtNombre").Valor = "Formación"
+        Control(Of Button)(cuenta, "uxbtnGuardar").PerformClick()
+        ' The database's select gives each account its year's company and its code with its name.
+        Comun.Datos.Execute("up_cb_CuentasContablesAnalitica_Update", "@IdCuentaContableAnalitica", 1, "@IdSociedad", 1, "@CodigoCuentaNombre", "A01 Formación")
+        Control(Of Button)(cuentas, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(cuentas, "uxgrd").Select(Function(r) r("CodigoCuenta")), [Is].EqualTo({"A01"}))
+        SeleccionaFila(cuentas, "uxgrd", 0)
+        Pulsa(cuentas, "uxToolStripButtonSaldos")
+        Assert.That(Filas(Hijo(Of ContabilidadAnaliticaCuentasContablesSaldosForm)(), "uxgrd").Select(Function(r) r("CodigoCuenta")), [Is].EqualTo({"A01"}))
+        Pulsa(cuentas, "uxToolStripButtonLibroMayor")
+        Assert.That(Control(Of FiltroBuscar)(Hijo(Of ContabilidadAnaliticaLibroMayorForm)(), "uxfltCuentaContableAnalitica").TextoTextBox, [Is].EqualTo("A01 Formación"))
+    End Sub
 End Class
