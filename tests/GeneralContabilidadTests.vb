@@ -385,4 +385,28 @@ Public Class GeneralContabilidadTests
         Pulsa(cuentas, "uxToolStripButtonLibroMayor")
         Assert.That(Control(Of FiltroBuscar)(Hijo(Of ContabilidadAnaliticaLibroMayorForm)(), "uxfltCuentaContableAnalitica").TextoTextBox, [Is].EqualTo("A01 Formación"))
     End Sub
+
+    <Test>
+    Public Sub AsientosDeContabilidadAnalitica()
+        Dim año = Ejercicio(2025)
+        Dim formacion = Inserta("up_cb_CuentasContablesAnalitica_Insert", "@IdCuentaContableAnalitica", "@IdSociedad", 1, "@IdEjercicio", año, "@CodigoCuenta", "A01", "@Nombre", "Formación")
+        Dim diario = AbreDesdeMenu(Of ContabilidadAnaliticaAsientosForm)()
+        Pulsa(diario, "uxToolStripButtonNuevo")
+        Dim asiento = Hijo(Of ContabilidadAnaliticaAsientosModiForm)()
+        Control(Of LabelComboSociedad)(asiento, "uxcmbSociedad").Valor = 1
+        Control(Of LabelCombo)(asiento, "uxcmbEjercicio").Valor = año
+        Control(Of LabelText)(asiento, "uxtxtDescripcion").Valor = "Reparto de la factura 1"
+        Control(Of Button)(asiento, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(asiento, "uxgrd"), [Is].EqualTo("Por favor, introduzca las líneas del asiento."))
+        Control(Of LabelBuscar)(asiento, "uxfndCuentaContableAnalitica").Valor = formacion
+        Control(Of LabelText)(asiento, "uxtxtConcepto").Valor = "Curso"
+        Control(Of LabelNumeric)(asiento, "uxnudDebe").Valor = 60
+        Control(Of Button)(asiento, "uxbtnAñadir").PerformClick()
+        Control(Of Button)(asiento, "uxbtnGuardar").PerformClick()
+        Assert.That(Registros("up_cb_AsientosAnalitica_Select").Single()("Descripcion"), [Is].EqualTo("Reparto de la factura 1"))
+        Dim linea = Registros("up_cb_AsientosAnaliticaLineas_Select").Single()
+        Assert.That({linea("IdCuentaContableAnalitica"), linea("Debe")}.Select(Function(v) Convert.ToDecimal(v)), [Is].EqualTo({formacion, 60D}))
+        Control(Of Button)(diario, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(diario, "uxgrd").Select(Function(r) r("Descripcion")), [Is].EqualTo({"Curso"}))
+    End Sub
 End Class

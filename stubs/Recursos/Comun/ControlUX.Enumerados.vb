@@ -28,7 +28,7 @@ Namespace Comun
             Nuevo = Alta
             NuevoFormulario = Alta
             Modificacion
-            ModificacionNueva = Modificacion
+            ModificacionNueva = Alta
             Modificando = Modificacion
             Modificar = Modificacion
             ModificarRegistroEnlazado = Modificacion
