@@ -409,4 +409,35 @@ Public Class GeneralContabilidadTests
         Control(Of Button)(diario, "uxbtnBuscar").PerformClick()
         Assert.That(Filas(diario, "uxgrd").Select(Function(r) r("Descripcion")), [Is].EqualTo({"Curso"}))
     End Sub
+
+    ''' <summary>A company with a treasury account and its list of accounts open from the menu on it.</summary>
+    Private Function AbreTesoreria() As Form
+        Inserta("up_Sociedades_Insert", "@IdSociedad", "@NombreComercial", "Galvara")
+        Inserta("up_CuentasTesoreria_Insert", "@IdCuentaTesoreria", "@IdSociedad", 1, "@Nombre", "Banco", "@Predeterminado", 0, "@Tarjeta", 1)
+        Dim lista = AbreDesdeMenu(Of CuentasTesoreriaForm)()
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Return lista
+    End Function
+
+    <Test>
+    Public Sub MovimientosDeTesoreria()
+        Dim tesoreria = AbreTesoreria()
+        ' A movement of the account, as the database's own procedures record it.
+        Inserta("up_Transacciones_Insert", "@IdTransaccion", "@IdSociedad", 1, "@IdTesoreria", 1, "@fecha", Today, "@Descripcion", "Cobro",
+                "@ingreso", 100, "@manual", 1, "@punteoparcial", 0, "@verificado", 0)
+        Pulsa(tesoreria, "uxToolStripButtonVerMovimientos")
+        Dim movimientos = Hijo(Of CuentasTesoreriaMovimientosForm)()
+        Assert.That(Filas(movimientos, "uxgrd").Select(Function(r) r("Descripcion")), [Is].EqualTo({"Cobro"}))
+        SeleccionaFila(movimientos, "uxgrd", 0)
+        Pulsa(movimientos, "uxToolStripButtonPunteoParcial")
+        Assert.That(Convert.ToInt32(Filas(movimientos, "uxgrd")(0)("punteoparcial")), [Is].EqualTo(1))
+        ' Posting asks first; the entries are the database's own (up_cb_Asientos_InsertYUpdate_DePropietarios).
+        Assert.That(Acepta(Sub() Pulsa(movimientos, "uxToolStripButtonGenerarAsiento")), [Is].EqualTo(1))
+
+        Pulsa(movimientos, "uxToolStripButtonNuevo")
+        Dim movimiento = Hijo(Of CuentasTesoreriaMovimientosModiForm)()
+        Pulsa(movimiento, "uxToolStripButtonGuardar")
+        Assert.That(Aviso(movimiento, "uxtxtConcepto"), [Is].EqualTo("Por favor, introduzca un concepto."))
+    End Sub
 End Class

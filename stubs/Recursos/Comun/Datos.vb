@@ -109,6 +109,16 @@ Namespace Comun
             Return If(salida Is Nothing, Nothing, salida.Value)
         End Function
 
+        ''' <summary>Runs a procedure; a failure is logged, and shown to the user only when mostrarError.</summary>
+        Public Function Execute(ByVal procedimiento As String, ByVal parametros As GestorParametros, ByVal mostrarError As Boolean) As Object
+            Try
+                Return Execute(procedimiento, parametros)
+            Catch ex As Exception
+                ControlErrores.Log(ex, procedimiento, mostrarError)
+                Return Nothing
+            End Try
+        End Function
+
         ' True when the value is Nothing or DBNull.
         Public Function IsNullOrNothing(ByVal valor As Object) As Boolean
             Return valor Is Nothing OrElse IsDBNull(valor)

@@ -18,6 +18,8 @@ Public Class FiltroMesTrimestre
             tabla.Rows.Add(0, trimestre, trimestre & "º Trimestre")
         Next
         myComboBox.DisplayMember = "Nombre"
+        ' Its own binding context gives the list its items at once, for a designer that sets Mes.
+        myComboBox.BindingContext = New BindingContext()
         myComboBox.DataSource = tabla
         AñadeControl(myComboBox)
     End Sub
