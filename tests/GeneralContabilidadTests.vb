@@ -440,4 +440,28 @@ Public Class GeneralContabilidadTests
         Pulsa(movimiento, "uxToolStripButtonGuardar")
         Assert.That(Aviso(movimiento, "uxtxtConcepto"), [Is].EqualTo("Por favor, introduzca un concepto."))
     End Sub
+
+    <Test>
+    Public Sub LiquidacionesDeTesoreria()
+        Dim tesoreria = AbreTesoreria()
+        Inserta("up_bp_Tesorerias_Insert", "@IdTesoreria", "@IdSociedad", 1, "@Nombre", "Banco")
+        Pulsa(tesoreria, "uxToolStripButtonVerLiquidaciones")
+        Dim lista = Hijo(Of CuentasTesoreriaLiquidacionesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim liquidacion = Hijo(Of CuentasTesoreriaLiquidacionesModiForm)()
+        Pulsa(liquidacion, "uxToolStripButtonGuardar")
+        Assert.That(Aviso(liquidacion, "uxtxtConcepto"), [Is].EqualTo("Por favor, introduzca una descripcion."))
+        Control(Of LabelText)(liquidacion, "uxtxtConcepto").Valor = "Intereses del trimestre"
+        Control(Of LabelDate)(liquidacion, "uxpckFecha").Valor = Today
+        Control(Of RadioButtonI)(liquidacion, "uxoptIngreso").Checked = True
+        Control(Of LabelText)(liquidacion, "uxtxtImporte").Valor = "100"
+        Control(Of LabelText)(liquidacion, "uxtxtRetencion").Valor = "19"
+        Assert.That(Control(Of LabelText)(liquidacion, "uxtxtTotal").Valor, [Is].EqualTo("81,00"))
+        Pulsa(liquidacion, "uxToolStripButtonGuardar")
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Descripcion")), [Is].EqualTo({"Intereses del trimestre"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Assert.That(Acepta(Sub() Pulsa(lista, "uxToolStripButtonEliminar")), [Is].EqualTo(1))
+        Assert.That(Registros("up_Tesorerias_Liquidaciones_Select"), [Is].Empty)
+    End Sub
 End Class
