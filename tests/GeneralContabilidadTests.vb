@@ -464,4 +464,28 @@ Public Class GeneralContabilidadTests
         Assert.That(Acepta(Sub() Pulsa(lista, "uxToolStripButtonEliminar")), [Is].EqualTo(1))
         Assert.That(Registros("up_Tesorerias_Liquidaciones_Select"), [Is].Empty)
     End Sub
+
+    <Test>
+    Public Sub TraspasosEntreCuentasDeTesoreria()
+        Dim tesoreria = AbreTesoreria()
+        For Each nombre In {"Banco", "Caja"}
+            Inserta("up_bp_Tesorerias_Insert", "@IdTesoreria", "@IdSociedad", 1, "@Nombre", nombre)
+        Next
+        Pulsa(tesoreria, "uxToolStripButtonVerTraspasos")
+        Dim lista = Hijo(Of CuentasTesoreriaTraspasosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim traspaso = Hijo(Of CuentasTesoreriaTraspasosModiForm)()
+        Control(Of LabelText)(traspaso, "uxtxtConcepto").Valor = "A caja"
+        Control(Of LabelDate)(traspaso, "uxpckFecha").Valor = Today
+        Control(Of LabelText)(traspaso, "uxtxtImporte").Valor = "50"
+        Control(Of LabelCombo)(traspaso, "uxcmbTesoreriaDestino").Valor = 1
+        Pulsa(traspaso, "uxToolStripButtonGuardar")
+        Assert.That(Aviso(traspaso, "uxcmbTesoreriaDestino"), [Is].EqualTo("La Tesorería de destino no puede ser igual a la de origen."))
+        Control(Of LabelCombo)(traspaso, "uxcmbTesoreriaDestino").Valor = 2
+        Pulsa(traspaso, "uxToolStripButtonGuardar")
+        Dim guardado = Registros("up_Traspasos_Select").Single()
+        Assert.That({guardado("IdTesoreriaOrigen"), guardado("IdTesoreriaDestino")}.Select(Function(v) Convert.ToInt32(v)), [Is].EqualTo({1, 2}))
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Concepto")), [Is].EqualTo({"A caja"}))
+    End Sub
 End Class
