@@ -413,7 +413,7 @@ Public Class GeneralContabilidadTests
     ''' <summary>A company with a treasury account and its list of accounts open from the menu on it.</summary>
     Private Function AbreTesoreria() As Form
         Inserta("up_Sociedades_Insert", "@IdSociedad", "@NombreComercial", "Galvara")
-        Inserta("up_CuentasTesoreria_Insert", "@IdCuentaTesoreria", "@IdSociedad", 1, "@Nombre", "Banco", "@Predeterminado", 0, "@Tarjeta", 1)
+        Inserta("up_CuentasTesoreria_Insert", "@IdCuentaTesoreria", "@IdSociedad", 1, "@Nombre", "Banco", "@Predeterminado", 0, "@Tarjeta", 1, "@IdTesoreria", 1)
         Dim lista = AbreDesdeMenu(Of CuentasTesoreriaForm)()
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
         SeleccionaFila(lista, "uxgrd", 0)
@@ -487,5 +487,41 @@ Public Class GeneralContabilidadTests
         Assert.That({guardado("IdTesoreriaOrigen"), guardado("IdTesoreriaDestino")}.Select(Function(v) Convert.ToInt32(v)), [Is].EqualTo({1, 2}))
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Concepto")), [Is].EqualTo({"A caja"}))
+    End Sub
+
+    <Test>
+    Public Sub ExtractosDeTarjetaYSusVencimientos()
+        Dim tesoreria = AbreTesoreria()
+        For Each importe In {100D, -30D}
+            Inserta("up_Transacciones_Insert", "@IdTransaccion", "@IdTesoreria", 1, "@IdTipo", 1, "@fecha", Today, "@descripcion", "Compra",
+                    If(importe > 0, "@ingreso", "@gasto"), Math.Abs(importe), "@saldo", importe)
+        Next
+        Pulsa(tesoreria, "uxToolStripButtonVerExtracto")
+        Dim lista = Hijo(Of CuentasTesoreriaExtractosForm)()
+        For Each intento In {1, 2}
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim extracto = Hijo(Of CuentasTesoreriaExtractosModiForm)()
+            Assert.That(Control(Of LabelText)(extracto, "uxtxtSaldo").Valor, [Is].EqualTo("70,00"))
+            Pulsa(extracto, "uxToolStripButtonGuardar")
+            If intento = 2 Then Assert.That(Aviso(extracto, "uxbtnGuardar"), [Is].EqualTo("Error, ya existe un extracto para esa fecha."))
+        Next
+        Dim guardado = Registros("up_Tesorerias_ExtractosTarjetas_Select").Single()
+        Assert.That({guardado("IdTesoreria"), guardado("Mes")}.Select(Function(v) Convert.ToInt32(v)), [Is].EqualTo({1, Today.Month}))
+        Assert.That(Registros("up_Tesorerias_ExtractosTarjetas_Movimientos_Select").Count, [Is].EqualTo(2))
+
+        ' Its due dates: the statement's company and total come from the database's select.
+        Comun.Datos.Execute("up_Tesorerias_ExtractosTarjetas_Update", "@IdTesoreriaExtractoTarjeta", guardado("IdTesoreriaExtractoTarjeta"), "@IdSociedad", 1, "@Total", 70)
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonVencimientos")
+        Dim vencimientos = Hijo(Of CuentasTesoreriaExtractosVencimientosForm)()
+        Pulsa(vencimientos, "uxToolStripButtonNuevo")
+        Dim vencimiento = Hijo(Of CuentasTesoreriaExtractosVencimientosModiForm)()
+        Control(Of Button)(vencimiento, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(vencimiento, "uxnudImporte"), [Is].EqualTo("Por favor, introduzca un importe positivo."))
+        Control(Of LabelNumeric)(vencimiento, "uxnudImporte").Valor = 70
+        Control(Of LabelDate)(vencimiento, "uxpckFecha").Valor = Today
+        Control(Of Button)(vencimiento, "uxbtnGuardar").PerformClick()
+        Assert.That(Convert.ToDecimal(Registros("up_Tesorerias_ExtractosTarjetas_Vencimientos_Select").Single()("Importe")), [Is].EqualTo(70D))
     End Sub
 End Class
