@@ -524,4 +524,21 @@ Public Class GeneralContabilidadTests
         Control(Of Button)(vencimiento, "uxbtnGuardar").PerformClick()
         Assert.That(Convert.ToDecimal(Registros("up_Tesorerias_ExtractosTarjetas_Vencimientos_Select").Single()("Importe")), [Is].EqualTo(70D))
     End Sub
+
+    <Test>
+    Public Sub SaldosDeTesoreria()
+        Inserta("up_Sociedades_Insert", "@IdSociedad", "@NombreComercial", "Galvara")
+        ' The balances are the database's own sums of each account's movements.
+        For Each saldo In {"Banco=1250,5=250", "Caja=80=0"}
+            Dim datos = saldo.Split("="c)
+            Inserta("up_Tesorerias_Saldos_Insert", "@IdTesoreria", "@IdSociedad", 1, "@Tesoreria", datos(0), "@Ingresos", CDec(datos(1)), "@Gastos", CDec(datos(2)), "@Saldo", CDec(datos(1)) - CDec(datos(2)), "@FechaHasta", Today)
+        Next
+        Dim saldos = AbreDesdeMenu(Of CuentasTesoreriaSaldosForm)()
+        Control(Of Button)(saldos, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(saldos, "uxgrd").Select(Function(r) r("Tesoreria")), [Is].EquivalentTo({"Banco", "Caja"}))
+        Assert.That(Control(Of LabelText)(saldos, "uxtxtSaldo").Valor, [Is].EqualTo("1.080,50"))
+        SeleccionaFila(saldos, "uxgrd", 0)
+        Pulsa(saldos, "uxToolStripButtonVer")
+        Assert.That(Hijo(Of CuentasTesoreriaMovimientosForm)().IdTesoreria, [Is].EqualTo(Convert.ToInt32(Filas(saldos, "uxgrd")(0)("IdTesoreria"))))
+    End Sub
 End Class
