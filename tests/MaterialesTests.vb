@@ -39,4 +39,123 @@ Public Class MaterialesTests
         Dim tipo = Comun.Datos.SelectRegistro("up_fx_TiposMateriales_Select", "@NombreTipo", "Cuaderno")
         Assert.That(tipo("Comentarios"), [Is].EqualTo("De ejercicios"))
     End Sub
+
+    ''' <summary>A contract with its student's address, the address types (the first one is relabelled "Otra"), a
+    ''' shipment type and two manuals, one of them a semester material of the contract for that type.</summary>
+    Private myMensajeria As Integer
+
+    Private Function Siembra() As Integer
+        Dim contrato = Inserta("up_cf_ContratosFormacion_Insert", "@IdContratoFormacion", "@DenominacionContratoFormacion", "CF-7", "@TutorizacionAlumnosCF", "CF-7",
+                               "@ApellidosNombreAlumno", "Pérez, Ana", "@DireccionAlumno", "Rúa Nova 2", "@PoblacionAlumno", "Lugo", "@CodPoblacionAlumno", "27028",
+                               "@CPAlumno", "27001", "@IdProvinciaAlumno", 27, "@PaisAlumno", "España", "@CodigoPaisAlumno", "ES", "@TelefonoMovilAlumno", "600000000", "@TelefonoFijoAlumno", "")
+        Inserta("up_cf_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", 31, "@Nombre", "-")
+        Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 140, "@IdTipoDefinicion", 31, "@Nombre", "Alumno")
+        myMensajeria = Inserta("up_cf_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", 23, "@Nombre", "Mensajería")
+        Comun.Datos.Execute("up_fx_Manuales_Insert", "@IdManual", 1, "@NumeroNombre", "1 Cocina", "@Nombre", "Cocina")
+        Comun.Datos.Execute("up_fx_Manuales_Insert", "@IdManual", 2, "@NumeroNombre", "2 Sala", "@Nombre", "Sala")
+        Inserta("up_cf_MaterialesSemestre_Insert", "@IdMaterialSemestre", "@IdContratoFormacion", contrato, "@IdTipoEnvio", myMensajeria, "@IdManual", 1, "@Manual", "Cocina")
+        Return contrato
+    End Function
+
+    ''' <summary>M1: a shipment order of a contract with its shipment type, its materials and the student's address.</summary>
+    <Test>
+    Public Sub OrdenDeEnvio()
+        Dim contrato = Siembra()
+        Dim lista = AbreDesdeMenu(Of OrdenEnvioMaterialesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim orden = Hijo(Of OrdenEnvioMaterialesModiForm)()
+        CType(Control(Of LabelBuscar)(orden, "uxfndContratoFormacion").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+        Dim contratos = Hijo(Of TeldaVan.ContratosFormacionForm)()
+        Control(Of Button)(contratos, "uxbtnBuscar").PerformClick()
+        Dim limite = Now.AddSeconds(10)
+        Do Until Control(Of DataGridView)(contratos, "uxgrdContratos").RowCount > 0 OrElse Now > limite
+            Application.DoEvents()
+        Loop
+        SeleccionaFila(contratos, "uxgrdContratos", 0)
+        contratos.SeleccionaRegistroActual()
+        Assert.That(Control(Of LabelBuscar)(orden, "uxfndContratoFormacion").TextoTextBox, [Is].EqualTo("CF-7"))
+        Control(Of LabelCombo)(orden, "uxcmbTipoDireccionEnvio").Valor = 140
+        Assert.That(Control(Of LabelText)(orden, "uxtxtNombreEnvio").Valor, [Is].EqualTo("Pérez, Ana"))
+        Control(Of LabelCombo)(orden, "uxcmbTipoEnvio").Valor = myMensajeria
+        Control(Of Button)(orden, "uxbtnAñadirTipoEnvio").PerformClick()
+        Dim material = Control(Of LabelBuscar)(orden, "uxfndManual")
+        CType(material.Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+        Dim manuales = Hijo(Of MaterialesTelrivelForm)()
+        Control(Of Button)(manuales, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(manuales, "uxgrd", 1)
+        manuales.SeleccionaRegistroActual()
+        Control(Of LabelNumeric)(orden, "uxnudCantidad").Valor = 2
+        Control(Of Button)(orden, "uxbtnAñadirManual").PerformClick()
+        material.Valor = 2
+        Assert.That(Acepta(Sub() Control(Of Button)(orden, "uxbtnAñadirManual").PerformClick()), [Is].EqualTo(1))
+        Assert.That(Filas(orden, "uxgrdManuales").Select(Function(r) r("Manual") & "x" & r("Cantidad")), [Is].EqualTo({"Cocinax1", "2 Salax2"}))
+        Control(Of Button)(orden, "uxbtnGuardar").PerformClick()
+        Assert.That(orden.IsDisposed, [Is].True)
+        Dim fila = Filas(lista, "uxgrd").Single()
+        Assert.That({fila("IdContratoFormacion"), fila("IdTipoDireccionEnvio")}, [Is].EqualTo({contrato, 140}))
+        Dim lineas = Comun.Datos.Select("up_cf_ContratosFormacionOrdenEnvioMaterialesLineas_Select", "@IdContratoFormacionOrdenEnvioMaterial", fila("IdContratoFormacionOrdenEnvioMaterial"))
+        Assert.That(lineas.Rows.Cast(Of DataRow)().Select(Function(r) r("IdManual") & "x" & r("Cantidad")), [Is].EqualTo({"1x1", "2x2"}))
+        Assert.That(Comun.Datos.Select("up_cf_ContratosFormacionOrdenEnvioMateriales_TiposEnvios_Select").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("IdTipoEnvio"))), [Is].EqualTo({myMensajeria}))
+    End Sub
+
+    ''' <summary>M1: the labels of an order through General's report engine, and its mail boxes in Excel's stand-in.</summary>
+    <Test>
+    Public Sub EtiquetasYBuzones()
+        Dim orden = Inserta("up_cf_ContratosFormacionOrdenEnvioMateriales_Insert", "@IdContratoFormacionOrdenEnvioMaterial", "@IdContratoFormacion", 7, "@NombreEnvio", "Pérez, Ana")
+        Inserta("up_cf_EnviosManuales_Insert", "@IdEnvioManuales", "@IdContratoFormacionOrdenEnvioMaterial", orden, "@Telefono", "600000000", "@NombreEnvio", "Ana",
+                "@Alumno", "Pérez, Ana", "@DireccionEnvio", "Rúa Nova 2", "@CodigoPostalEnvio", "27001", "@PoblacionEnvio", "Lugo", "@OcupacionProfesional", "Cocina",
+                "@ObservacionesEntrega", "Tarde", "@TipoServicioCambioTexto", "No")
+        Comun.Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
+        Comun.Datos.Execute("up_in_Informes_Insert", "@IdInforme", 1, "@Nombre", "Etiquetas.xml", "@Descripcion", "Etiquetas", "@Informe", Text.Encoding.UTF8.GetBytes("<etiqueta/>"),
+                            "@Version", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@FuncionExterna", 0, "@TipoImpresion", "Individual")
+        Dim lista = AbreDesdeMenu(Of OrdenEnvioMaterialesForm)()
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+
+        Pulsa(lista, "uxToolStripButtonEtiquetas")
+        Dim impresion = Hijo(Of General.InformesImpresion2Form)()
+        Control(Of Button)(impresion, "uxbtnVisualizar").PerformClick()
+        Assert.That(IO.File.ReadAllText(Hijo(Of VisualizadorForm)().Ruta), [Is].EqualTo("<etiqueta/>"))
+
+        Dim carpeta = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Excel")
+        If IO.Directory.Exists(carpeta) Then IO.Directory.Delete(carpeta, True)
+        Pulsa(lista, "uxToolStripButtonExcelMailBoxes")
+        Dim hoja = IO.File.ReadAllLines(IO.Directory.GetFiles(carpeta).Single())
+        Assert.That(hoja, [Is].EqualTo({vbTab & vbTab & String.Join(vbTab, "600000000", "Ana", "Pérez, Ana", "Rúa Nova 2", "27001 Lugo", "Cocina", "Tarde", "No")}))
+    End Sub
+
+    ''' <summary>M2: a manual shipment of a contract's order, which takes the order's address, types and materials;
+    ''' it needs its dispatch date, and while it stands the order can't be deleted.</summary>
+    <Test>
+    Public Sub EnvioManual()
+        Dim contrato = Siembra()
+        Dim orden = Inserta("up_cf_ContratosFormacionOrdenEnvioMateriales_Insert", "@IdContratoFormacionOrdenEnvioMaterial", "@IdContratoFormacion", contrato, "@IdTipoDireccionEnvio", 0,
+                            "@NombreEnvio", "Academia", "@DireccionEnvio", "Rúa Vella 1", "@PoblacionEnvio", "Lugo", "@CodigoPoblacionEnvio", "27028", "@CodigoPostalEnvio", "27002",
+                            "@IdProvinciaEnvio", 27, "@PaisEnvio", "España", "@CodigoPaisEnvio", "ES", "@TelefonoEnvio", "982000000")
+        Inserta("up_cf_ContratosFormacionOrdenEnvioMateriales_TiposEnvios_Insert", "@IdContratoformacionOrdenEnvioMaterialTipoEnvio", "@IdContratoFormacionOrdenEnvioMaterial", orden, "@IdTipoEnvio", myMensajeria, "@TipoEnvio", "Mensajería")
+        Inserta("up_cf_ContratosFormacionOrdenEnvioMaterialesLineas_Insert", "@IdContratoFormacionOrdenEnvioMaterialesLinea", "@IdContratoFormacionOrdenEnvioMaterial", orden, "@IdManual", 2, "@Manual", "Sala", "@Cantidad", 3)
+        Dim lista = AbreDesdeMenu(Of EnviosManualesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim envio = Hijo(Of EnviosManualesModiForm)()
+        Control(Of LabelBuscar)(envio, "uxfndContratoFormacion").Valor = contrato
+        Control(Of LabelCombo)(envio, "uxcmbOrdenEnvio").Valor = orden
+        Assert.That(Control(Of LabelText)(envio, "uxtxtDireccion").Valor, [Is].EqualTo("Rúa Vella 1"))
+        Assert.That(Filas(envio, "uxgrdManuales").Select(Function(r) r("Manual") & "x" & r("Cantidad")), [Is].EqualTo({"Salax3"}))
+        Control(Of Button)(envio, "uxbtnGuardar").PerformClick()
+        Dim errores = CType(envio.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(envio), ErrorProvider)
+        Assert.That(errores.GetError(Control(Of LabelDate)(envio, "uxpckFechaExpedicion")), [Is].EqualTo("Por favor, introduzca la fecha de expedición."))
+        Control(Of LabelDate)(envio, "uxpckFechaExpedicion").DateChecked = True
+        Control(Of Button)(envio, "uxbtnGuardar").PerformClick()
+        Assert.That(envio.IsDisposed, [Is].True)
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Dim fila = Filas(lista, "uxgrd").Single()
+        Assert.That({fila("IdContratoFormacion"), fila("IdContratoFormacionOrdenEnvioMaterial"), fila("NombreEnvio")}, [Is].EqualTo({contrato, orden, "Academia"}))
+        Assert.That(Comun.Datos.Select("up_cf_EnviosManualesLineas_Select", "@IdEnvioManuales", fila("IdEnvioManuales")).Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("IdManual")) & "x" & CInt(r("Cantidad"))), [Is].EqualTo({"2x3"}))
+
+        Dim ordenes = AbreDesdeMenu(Of OrdenEnvioMaterialesForm)()
+        Control(Of Button)(ordenes, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(ordenes, "uxgrd", 0)
+        Assert.That(Acepta(Sub() Pulsa(ordenes, "uxToolStripButtonEliminar")), [Is].EqualTo(1))
+        Assert.That(Filas(ordenes, "uxgrd").Count, [Is].EqualTo(1))
+    End Sub
 End Class

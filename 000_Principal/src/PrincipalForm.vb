@@ -149,6 +149,8 @@ Public Class PrincipalForm
 
     Private Sub MenuMateriales()
         Dim materiales As ToolStripMenuItem = Menu("Materiales")
+        Opcion(Of Materiales.OrdenEnvioMaterialesForm)(materiales, "Órdenes de envío de material")
+        Opcion(Of Materiales.EnviosManualesForm)(materiales, "Envíos manuales")
         Opcion(Of Materiales.MaterialesModiForm)(materiales, "Materiales didácticos")
         Opcion(Of Materiales.TiposMaterialesModiForm)(materiales, "Tipos de materiales")
     End Sub
