@@ -259,7 +259,6 @@ Namespace Comun
             SinTransacciones
             SoloEdicion
             SoloUnRegistro
-            TablaÚnica
             TableAdapter
             TipoConSPGeneralesConSQLGalvara
             TipoConSPPersonalizadosConSQLGalvara
@@ -267,6 +266,8 @@ Namespace Comun
             Todos
             TodosControlesEnlazadosSinTabla
             sp
+            ' The single-table screens' name for it.
+            TablaÚnica = StoredProcedure
         End Enum
 
         Public Enum TipoActualizacionGrid
