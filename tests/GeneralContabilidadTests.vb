@@ -201,4 +201,129 @@ Public Class GeneralContabilidadTests
         Control(Of Button)(tipoDiario, "uxbtnGuardar").PerformClick()
         Assert.That(tipoDiario.IsDisposed, [Is].True)
     End Sub
+
+    <Test>
+    Public Sub PlantillasDeAsientosYSuCopia()
+        Dim año = Ejercicio(2025)
+        Dim otro = Ejercicio(2026)
+        Dim clientes = Cuenta(año, "43000001", "Clientes")
+        Dim ejercicios = AbreDesdeMenu(Of ContabilidadEjerciciosForm)()
+        Control(Of Button)(ejercicios, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(ejercicios, "uxgrd", 0)
+        Pulsa(ejercicios, "uxToolStripButtonAsientosPlantillas")
+        Dim lista = Hijo(Of ContabilidadAsientosPlantillasForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim plantilla = Hijo(Of ContabilidadAsientosPlantillasModiForm)()
+        Control(Of LabelText)(plantilla, "uxtxtDescripcion").Valor = "Venta a clientes"
+        Control(Of Button)(plantilla, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(plantilla, "uxgrd"), [Is].EqualTo("Por favor, introduzca las líneas de la plantilla de asiento."))
+        Control(Of LabelBuscar)(plantilla, "uxfndCuentaContable").Valor = clientes
+        Control(Of LabelText)(plantilla, "uxtxtDescripcionLinea").Valor = "Cliente"
+        Control(Of LabelCombo)(plantilla, "uxcmbTipo").Valor = 0
+        Control(Of Button)(plantilla, "uxbtnAñadir").PerformClick()
+        Control(Of Button)(plantilla, "uxbtnGuardar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Descripcion")), [Is].EqualTo({"Venta a clientes"}))
+        Assert.That(Convert.ToInt32(Registros("up_cb_AsientosPlantillasLineas_Select").Single()("IdCuentaContable")), [Is].EqualTo(clientes))
+
+        Pulsa(lista, "uxToolStripButtonCopiarPlantillasAsientos")
+        Dim copia = Hijo(Of ContabilidadAsientosPlantillasCopiarForm)()
+        Control(Of LabelComboSociedad)(copia, "uxcmbSociedadDestino").Valor = 1
+        Control(Of LabelCombo)(copia, "uxcmbEjercicioDestino").Valor = año
+        Control(Of Button)(copia, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(copia, "uxcmbEjercicioDestino"), [Is].EqualTo("El ejercicio de origen debe ser diferente al ejercicio de destino."))
+        ' The copy and its result are the database's own (up_cb_AsientosPlantillas_DeEjerciciosCopiar).
+        Control(Of LabelCombo)(copia, "uxcmbEjercicioDestino").Valor = otro
+        Assert.That(Acepta(Sub() Control(Of Button)(copia, "uxbtnGuardar").PerformClick()), [Is].EqualTo(1))
+
+        ' The templates of a general chart of accounts, from its accounts.
+        Inserta("up_cb_PlanesGeneralesCuentas_Insert", "@IdPlanGeneralCuenta", "@IdPlanGeneral", 1, "@CodigoCuenta", "430", "@LongitudCodigoCuenta", 3)
+        Dim planes = AbreDesdeMenu(Of ContabilidadPlanesGeneralesCuentasForm)()
+        Control(Of FiltroCombo)(planes, "uxcmbPlanGeneral").Valor = 1
+        Control(Of Button)(planes, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(planes, "uxgrd").Select(Function(r) r("CodigoCuenta")), [Is].EqualTo({"430"}))
+        Pulsa(planes, "uxToolStripButtonAsientosPlantillas")
+        Assert.That(Hijo(Of ContabilidadAsientosPlantillasForm)().Text, [Is].EqualTo("Plantillas de plan contable"))
+    End Sub
+
+    <Test>
+    Public Sub BalancesYSuVisor()
+        Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
+        Dim lista = AbreDesdeMenu(Of ContabilidadBalancesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim balance = Hijo(Of ContabilidadBalancesModiForm)()
+        Control(Of LabelCombo)(balance, "uxcmbPlanGeneral").Valor = 1
+        Pulsa(balance, "uxToolStripButtonGuardar")
+        Assert.That(Aviso(balance, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre para el balance."))
+        Control(Of LabelText)(balance, "uxtxtNombre").Valor = "Situación"
+        Control(Of LabelText)(balance, "uxtxtPartida").Valor = "Activo"
+        Control(Of Button)(balance, "uxbtnAñadirPartida").PerformClick()
+        Pulsa(balance, "uxToolStripButtonGuardar")
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Situación"}))
+        Dim id = Registros("up_cb_Balances_Select").Single()("IdBalance")
+        Assert.That(Registros("up_cb_BalancesPartidas_Select", "@IdBalance", id).Single()("Nombre"), [Is].EqualTo("Activo"))
+
+        ' An official balance (as the database marks it) is not deleted.
+        Comun.Datos.Execute("up_cb_Balances_Update", "@IdBalance", id, "@Oficial", 1)
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Assert.That(Acepta(Sub() Pulsa(lista, "uxToolStripButtonEliminar")), [Is].EqualTo(1))
+        Assert.That(Registros("up_cb_Balances_Select").Count, [Is].EqualTo(1))
+        Pulsa(lista, "uxToolStripButtonVisor")
+        Assert.That(Convert.ToInt32(Control(Of FiltroCombo)(Hijo(Of ContabilidadBalancesVisorForm)(), "uxfltBalance").Valor), [Is].EqualTo(Convert.ToInt32(id)))
+    End Sub
+
+    <Test>
+    Public Sub ConceptosDeAsientos()
+        Dim lista = AbreDesdeMenu(Of ContabilidadAsientosConceptosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim concepto = Hijo(Of ContabilidadAsientosConceptosModiForm)()
+        Control(Of Button)(concepto, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(concepto, "uxtxtConcepto"), [Is].EqualTo("Por favor, introduzca un concepto."))
+        Control(Of LabelText)(concepto, "uxtxtConcepto").Valor = "Cobro de factura"
+        Control(Of Button)(concepto, "uxbtnGuardar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        concepto = Hijo(Of ContabilidadAsientosConceptosModiForm)()
+        Assert.That(Control(Of LabelText)(concepto, "uxtxtConcepto").Valor, [Is].EqualTo("Cobro de factura"))
+        Control(Of LabelText)(concepto, "uxtxtConcepto").Valor = "Pago de factura"
+        Control(Of Button)(concepto, "uxbtnGuardar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Concepto")), [Is].EqualTo({"Pago de factura"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub CuentasDeTesoreria()
+        Inserta("up_Sociedades_Insert", "@IdSociedad", "@NombreComercial", "Galvara")
+        Dim lista = AbreDesdeMenu(Of CuentasTesoreriaForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim cuenta = Hijo(Of CuentasTesoreriaModiForm)()
+        Pulsa(cuenta, "uxToolStripButtonGuardar")
+        Assert.That(Aviso(cuenta, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Control(Of LabelText)(cuenta, "uxtxtNombre").Valor = "Banco"
+        Control(Of LabelCombo)(cuenta, "uxcmbSociedad").Valor = 1
+        Control(Of CheckBox)(cuenta, "uxchkDatosBancarios").Checked = True
+        For Each campo In {"uxtxtEntidad=2100", "uxtxtOficina=0418", "uxtxtDC=00", "uxtxtCuenta=0200051332"}
+            Control(Of TextBoxI)(cuenta, campo.Split("="c)(0)).Text = campo.Split("="c)(1)
+        Next
+        Pulsa(cuenta, "uxToolStripButtonGuardar")
+        Assert.That(Aviso(cuenta, "uxtxtCuenta"), [Is].EqualTo("La cuenta introducida no es válida."))
+        Control(Of TextBoxI)(cuenta, "uxtxtDC").Text = "45"
+        Pulsa(cuenta, "uxToolStripButtonGuardar")
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Iban1").ToString() & r("Cuenta").ToString()), [Is].EqualTo({"ES910200051332"}))
+
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        cuenta = Hijo(Of CuentasTesoreriaModiForm)()
+        Control(Of LabelText)(cuenta, "uxtxtNombre").Valor = "Banco principal"
+        Pulsa(cuenta, "uxToolStripButtonGuardar")
+        Control(Of FiltroText)(lista, "uxfltNombre").Valor = "Banco principal"
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Count, [Is].EqualTo(1))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Registros("up_CuentasTesoreria_Select"), [Is].Empty)
+    End Sub
 End Class
