@@ -61,6 +61,15 @@ Public Class GeneralSociedadesTests
         Return Filas(lista, "uxgrd").Select(Function(r) r(campo))
     End Function
 
+    ''' <summary>The companies screen on the company Alfa, selected.</summary>
+    Private Function AbreSociedades() As SociedadesForm
+        Inserta("up_Sociedades_Insert", "@IdSociedad", "@RazonSocial", "Alfa S.L.", "@NombreComercial", "Alfa", "@IdPais", 1)
+        Dim lista = AbreDesdeMenu(Of SociedadesForm)()
+        Busca(lista)
+        SeleccionaFila(lista, "uxgrd", 0)
+        Return lista
+    End Function
+
     ''' <summary>Opens the first record of a list screen, renames it, and deletes it.</summary>
     Private Sub ModificaYElimina(Of TModi As Form)(ByVal lista As Form, ByVal texto As String, ByVal campo As String)
         SeleccionaFila(lista, "uxgrd", 0)
@@ -84,6 +93,80 @@ Public Class GeneralSociedadesTests
         Inserta("up_bp_Retenciones_Insert", "@IdRetencion", "@RetencionCompuesto", "15 %")
     End Sub
 
+    ''' <summary>A company added through the companies screen.</summary>
+    Private Sub AñadeSociedad(ByVal lista As SociedadesForm, ByVal nombre As String)
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of SociedadesModiForm)()
+        Control(Of LabelText)(modi, "uxtxtRazonSocial").Valor = nombre & " S.L."
+        Control(Of LabelText)(modi, "uxtxtNombreComercial").Valor = nombre
+        Dim documento = Control(Of PanelDocumento)(modi, "uxPanelDocumento")
+        documento.ComboBoxTipoDocumento.SelectedValue = 29
+        documento.TextBoxDocumento.Text = "B12345674"
+        Control(Of LabelText)(modi, "uxtxtRutaDocumentos").Valor = "C:\Documentos"
+        Dim direccion = Control(Of PanelDireccion)(modi, "uxPanelDireccion")
+        direccion.ComboBoxPais.SelectedValue = 1
+        direccion.ComboBoxProvincia.SelectedValue = 1
+        Control(Of LabelCombo)(modi, "uxcmbIvaRepercutido").Valor = 1
+        Control(Of LabelCombo)(modi, "uxcmbRetencionFacturasClientes").Valor = 1
+        Control(Of PictureBox)(modi, "uxPictureBoxLogo").Image = New Bitmap(40, 10)
+        Control(Of PictureBox)(modi, "uxPictureBoxSello").Image = New Bitmap(20, 20)
+        Guarda(modi)
+    End Sub
+
+    <Test>
+    Public Sub Sociedades()
+        Dim lista = AbreDesdeMenu(Of SociedadesForm)()
+        AñadeSociedad(lista, "Alfa")
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of SociedadesModiForm)()
+        Control(Of LabelText)(modi, "uxtxtNombreComercial").Valor = "Sin razón social"
+        Guarda(modi)
+        Assert.That(Aviso(modi, "uxtxtRazonSocial"), [Is].EqualTo("Por favor, introduzca una razón social."))
+        modi.Close()
+        AñadeSociedad(lista, "Beta")
+        Control(Of FiltroText)(lista, "uxfltNombreComercial").Valor = "beta"
+        Busca(lista)
+        Assert.That(Columna(lista, "RazonSocial"), [Is].EqualTo({"Beta S.L."}))
+
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        modi = Hijo(Of SociedadesModiForm)()
+        Assert.That(Control(Of PanelDocumento)(modi, "uxPanelDocumento").TextBoxDocumento.Text, [Is].EqualTo("B12345674"))
+        Assert.That(Control(Of PictureBox)(modi, "uxPictureBoxLogo").Image.Width, [Is].EqualTo(40))
+        Control(Of LabelText)(modi, "uxtxtNombreComercial").Valor = "Gamma"
+        Guarda(modi)
+        Control(Of FiltroText)(lista, "uxfltNombreComercial").Valor = String.Empty
+        Busca(lista)
+        Assert.That(Columna(lista, "NombreComercial"), [Is].EquivalentTo({"Alfa", "Gamma"}))
+
+        SeleccionaFila(lista, "uxgrd", Filas(lista, "uxgrd").FindIndex(Function(r) r("NombreComercial").Equals("Alfa")))
+        Assert.That(Responde(Sub() Pulsa(lista, "uxToolStripButtonEliminar")), [Is].EqualTo({"¿Confirma la eliminación del registro?"}))
+        Busca(lista)
+        Assert.That(Columna(lista, "NombreComercial"), [Is].EqualTo({"Gamma"}))
+    End Sub
+
+    <Test>
+    Public Sub ConfiguracionDeLaSociedad()
+        Inserta("up_SociedadesConfiguracion_Insert", "@IdSociedadConfiguracion", "@Descripcion", "Serie de facturas", "@ExpresionRegular", "^[A-Za-z]+$")
+        Pulsa(AbreSociedades(), "uxToolStripButtonConfiguracion")
+        Dim lista = Hijo(Of SociedadConfiguracionForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of SociedadConfiguracionModiForm)()
+        Assert.That(Control(Of LabelCombo)(modi, "uxcmbSociedad").Valor, [Is].EqualTo(1))
+        Control(Of LabelCombo)(modi, "uxcmbDescripcion").Valor = 1
+        Guarda(modi)
+        Assert.That(Aviso(modi, "uxtxtValor"), [Is].EqualTo("Por favor, introduzca un valor."))
+        Control(Of LabelText)(modi, "uxtxtValor").Valor = "a1"
+        Guarda(modi)
+        Assert.That(Aviso(modi, "uxtxtValor"), [Is].EqualTo("Por favor, introduzca un valor que valide la expresión regular."))
+        Control(Of LabelText)(modi, "uxtxtValor").Valor = "A"
+        Guarda(modi)
+        Assert.That(Columna(lista, "Valor"), [Is].EqualTo({"A"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
+    End Sub
+
     <Test>
     Public Sub SociedadAlmacenYCentroDelUsuario()
         Inserta("up_Sociedades_Insert", "@IdSociedad", "@RazonSocial", "Alfa S.L.", "@NombreComercial", "Alfa")
@@ -104,6 +187,109 @@ Public Class GeneralSociedadesTests
         Assert.That(guardado.Tables("IdAlmacen").Rows(0)("Valor"), [Is].EqualTo("1"))
         Assert.That(guardado.Tables("IdCentroTrabajo").Rows(0)("Valor"), [Is].EqualTo("1"))
         Assert.That(Principal.MdiChildren.OfType(Of ConfiguracionSociedadModiForm)(), [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub Almacenes()
+        Pulsa(AbreSociedades(), "uxToolStripButtonAlmacenes")
+        Dim lista = Hijo(Of AlmacenesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of AlmacenesModiForm)()
+        Guarda(modi)
+        Assert.That(Aviso(modi, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Central"
+        Control(Of PanelDireccion)(modi, "uxPanelDireccion").ComboBoxPais.SelectedValue = 1
+        Control(Of PanelDireccion)(modi, "uxPanelDireccion").ComboBoxProvincia.SelectedValue = 1
+        Guarda(modi)
+        Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Central"}))
+        ModificaYElimina(Of AlmacenesModiForm)(lista, "uxtxtNombre", "Nombre")
+    End Sub
+
+    ''' <summary>Adds a record of a module (work centres, shipping addresses) of the company Alfa, assigns it
+    ''' to the owners of one type, renames it and deletes it.</summary>
+    Private Sub ModuloConAsignacion(Of TLista As Form, TModi As Form, TAsigna As Form)(ByVal boton As String, ByVal tabla As String)
+        Inserta("up_" & tabla & "TiposPropietarios_Insert", "@IdTipoPropietario", "@Nombre", "Clientes", "@ParametroBuscar", "@Nombre", "@RegistroId", "Id",
+                "@RegistroMostrar", "Nombre", "@ProcedimientoSelect", "up_Clientes_Select", "@Formulario", "")
+        For Each cliente In {"Cliente Uno", "Cliente Dos"}
+            Inserta("up_" & tabla & "TiposPropietariosDatos_Insert", "@IdPropietario", "@IdTipoPropietario", 1, "@Propietario", cliente)
+        Next
+        Pulsa(AbreSociedades(), boton)
+        Dim lista = Hijo(Of TLista)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of TModi)()
+        Guarda(modi)
+        Assert.That(Aviso(modi, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Sede"
+        Control(Of PanelDireccion)(modi, "uxPanelDireccion").ComboBoxPais.SelectedValue = 1
+        Control(Of PanelDireccion)(modi, "uxPanelDireccion").ComboBoxProvincia.SelectedValue = 1
+        Guarda(modi)
+        Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Sede"}))
+
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonAsignarPropietario")
+        Dim asigna = Hijo(Of TAsigna)()
+        Control(Of LabelCombo)(asigna, "uxcmbTipoPropietario").Valor = 1
+        Control(Of LabelBuscar)(asigna, "uxfndPropietario").Valor = 2
+        Control(Of Button)(asigna, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(asigna, "uxgrdDisponibles", 0)
+        Control(Of Button)(asigna, "uxbtnAsignar").PerformClick()
+        Guarda(asigna)
+        Dim asignados = Comun.Datos.Select("up_" & tabla & "_Propietarios_Select", "@IdTipoPropietario", 1)
+        Assert.That(asignados.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("IdPropietario"))), Has.Member(2))
+        ModificaYElimina(Of TModi)(lista, "uxtxtNombre", "Nombre")
+    End Sub
+
+    <Test>
+    Public Sub CentrosDeTrabajo()
+        ModuloConAsignacion(Of CentrosTrabajoForm, CentrosTrabajoModiForm, CentrosTrabajoAsignaModiForm)("uxToolStripButtonCentrosTrabajo", "CentrosTrabajo")
+    End Sub
+
+    <Test>
+    Public Sub DireccionesDeEnvio()
+        ModuloConAsignacion(Of DireccionesEnvioForm, DireccionesEnvioModiForm, DireccionesEnvioAsignaModiForm)("uxToolStripButtonDireccionesEnvio", "DireccionesEnvio")
+    End Sub
+
+    ''' <summary>The companies screen's calendar menu, which the main window's menu shows while the screen is active.</summary>
+    Private Function MenuCalendarios(ByVal lista As SociedadesForm) As ToolStripMenuItem
+        Return CType(If(Principal.MainMenuStrip.Items("Calendarios"), lista.MenuStrip.Items("Calendarios")), ToolStripMenuItem)
+    End Function
+
+    <Test>
+    Public Sub TiposDeCalendario()
+        Dim sociedades = AbreSociedades()
+        MenuCalendarios(sociedades).DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "Tipos de calendario").PerformClick()
+        Dim lista = Hijo(Of CalendariosTiposUsuarioForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of CalendariosTiposUsuarioModiForm)()
+        Guarda(modi)
+        Assert.That(Aviso(modi, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Laboral"
+        Control(Of LabelCombo)(modi, "uxcmbTipo").ComboBox.SelectedIndex = 1
+        Guarda(modi)
+        Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Laboral"}))
+    End Sub
+
+    <Test>
+    Public Sub Calendarios()
+        Inserta("up_CalendariosTiposUsuario_Insert", "@IdCalendarioTipoUsuario", "@Nombre", "Laboral", "@TipoHorario", 0, "@IdTipoPropietario", 0)
+        Dim sociedades = AbreSociedades()
+        Dim tipo = CType(MenuCalendarios(sociedades).DropDownItems(0), ToolStripMenuItem)
+        tipo.DropDownItems(0).PerformClick()
+        Dim lista = Hijo(Of CalendariosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of CalendariosModiForm)()
+        Guarda(modi)
+        Assert.That(Aviso(modi, "uxtxtDescripcion"), [Is].EqualTo("Por favor, introduzca una descripción para el calendario."))
+        Control(Of LabelText)(modi, "uxtxtDescripcion").Valor = "2027"
+        Control(Of PictureBox)(modi, "uxpbxColor").BackColor = Color.LightGreen
+        Guarda(modi)
+        Assert.That(Columna(lista, "Descripcion"), [Is].EqualTo({"2027"}))
+        Assert.That(Comun.Datos.Select("up_Calendarios_Propietarios_Select").Rows.Cast(Of DataRow)().Select(Function(r) r("IdPropietario")), [Is].EqualTo({"1"}))
+        tipo.DropDownItems(1).PerformClick()
+        Assert.That(Hijo(Of CalendariosVerCalendarioForm)().Text, [Is].EqualTo("Ver laboral"))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
     End Sub
 
     <Test>
@@ -137,5 +323,67 @@ Public Class GeneralSociedadesTests
         Guarda(ocupacion)
         Assert.That(Columna(ocupaciones, "Descripcion"), [Is].EqualTo({"Mantenimiento"}))
         ModificaYElimina(Of AulasOtrasOcupacionesModiForm)(ocupaciones, "uxtxtDescripcion", "Descripcion")
+    End Sub
+
+    <Test>
+    Public Sub CamposEspecificos()
+        Comun.Datos.Execute("up_TiposCerrados_Insert", "@IdTipo", 54, "@Nombre", "Texto", "@IdTipoDefinicion", 11)
+        Inserta("up_CamposEspecificos_Insert", "@IdCampoEspecifico", "@Nombre", "Web", "@IdTipoCampoEspecifico", 54, "@IdPropietario", 1,
+                "@IdCampoEspecificoTipoPropietario", 0, "@Obligatorio", 1, "@Encriptar", 0)
+        Dim sociedades = AbreSociedades()
+        Pulsa(sociedades, "uxToolStripButtonCamposEspecificosSociedadSeleccionada")
+        Dim campos = Hijo(Of CamposEspecificosModiForm)()
+        Dim tabla = CType(Control(Of DataGridView)(campos, "uxgrdCampos").DataSource, DataTable)
+        Assert.That(tabla.Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EqualTo({"Web"}))
+        tabla.Rows.Add(tabla.NewRow())
+        Guarda(campos)
+        Assert.That(Control(Of DataGridView)(campos, "uxgrdCampos").Rows(1).Cells("uxColumnNombre").ErrorText, [Is].EqualTo("Introduzca el nombre"))
+        tabla.Rows(1)("Nombre") = "Fax"
+        tabla.Rows(1)("IdTipoCampoEspecifico") = 54
+        tabla.Rows(1)("Obligatorio") = 0
+        tabla.Rows(1)("Encriptar") = 0
+        Guarda(campos)
+        Assert.That(Comun.Datos.Select("up_CamposEspecificos_Select").Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EqualTo({"Web", "Fax"}))
+
+        Pulsa(sociedades, "uxToolStripButtonCamposEspecificosDatosSociedadSeleccionada")
+        Dim datos = Hijo(Of CamposEspecificosDatosModiForm)()
+        Guarda(datos)
+        Assert.That(Aviso(datos, "uxtxtCampo1"), [Is].EqualTo("Por favor, introduzca web."))
+        Control(Of LabelText)(datos, "uxtxtCampo1").Valor = "www.alfa.es"
+        Guarda(datos)
+        Assert.That(Principal.MdiChildren.OfType(Of CamposEspecificosDatosModiForm)(), [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub PersonasDeContacto()
+        Inserta("up_PersonasContactoTiposPropietarios_Insert", "@IdTipoPropietario", "@Nombre", "Sociedades", "@ParametroBuscar", "@NombreComercial",
+                "@RegistroId", "IdSociedad", "@RegistroMostrar", "NombreComercial", "@ProcedimientoSelect", "up_Sociedades_Select", "@Formulario", "")
+        For Each sociedad In {"Alfa", "Beta"}
+            Inserta("up_PersonasContactoTiposPropietariosDatos_Insert", "@IdPropietario", "@IdTipoPropietario", 1, "@Propietario", sociedad)
+        Next
+        Pulsa(AbreDesdeMenu(Of ContactosConArbolForm)(), "uxToolStripButtonNuevo")
+        CType(Control(Of LabelBuscar)(Hijo(Of ContactosModiForm)(), "uxfndPersonaContacto").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+        Dim lista = Hijo(Of PersonasContactoForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of PersonasContactoModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbTipoPropietario").Valor = 1
+        Control(Of LabelBuscar)(modi, "uxfndPropietario").Valor = 1
+        Guarda(modi)
+        Assert.That(Aviso(modi, "uxPanelDatosPersonales"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Control(Of PanelDatosPersonales)(modi, "uxPanelDatosPersonales").TextBoxNombre.Text = "Ana"
+        Guarda(modi)
+        Busca(lista)
+        Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Ana"}))
+
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonAsignarPropietario")
+        Dim asigna = Hijo(Of PersonasContactoAsignaModiForm)()
+        Control(Of LabelCombo)(asigna, "uxcmbTipoPropietario").Valor = 1
+        Control(Of LabelBuscar)(asigna, "uxfndPropietario").Valor = 2
+        Control(Of Button)(asigna, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(asigna, "uxgrdDisponibles", 0)
+        Control(Of Button)(asigna, "uxbtnAsignar").PerformClick()
+        Guarda(asigna)
+        Assert.That(Comun.Datos.Select("up_PersonasContacto_Propietarios_Select", "@IdPersonaContacto", 1).Rows.Count, [Is].EqualTo(2))
     End Sub
 End Class

@@ -93,6 +93,7 @@ Public Class PrincipalForm
         Opcion(Of General.TiposDefinicionesForm)(general, "Definiciones de tipos")
         Opcion(Of General.TiposForm)(general, "Tipos")
         ' Sociedades
+        Opcion(Of General.SociedadesForm)(general, "Sociedades")
         Opcion(Of General.ConfiguracionSociedadModiForm)(general, "Sociedad, almacén y centro de trabajo del usuario")
         Opcion(Of General.AulasForm)(general, "Aulas")
         ' Contactos, incidencias, campañas

@@ -23,6 +23,8 @@ Public Class ColeccionParametrosGuardar
             Dim valor As Object = p.ValorPorDefecto
             If fila IsNot Nothing AndAlso Not String.IsNullOrEmpty(p.NombreColumna) AndAlso fila.Table.Columns.Contains(p.NombreColumna) Then
                 valor = fila(p.NombreColumna, If(fila.RowState = DataRowState.Deleted, DataRowVersion.Original, DataRowVersion.Current))
+                ' A row with no value of its own takes the one the screen gave for every row.
+                If IsDBNull(valor) AndAlso Not String.IsNullOrEmpty(Convert.ToString(p.ValorPorDefecto)) Then valor = p.ValorPorDefecto
             ElseIf TypeOf valor Is String AndAlso CStr(valor) = String.Empty AndAlso Not {SqlDbType.VarChar, SqlDbType.NVarChar, SqlDbType.Char, SqlDbType.NChar, SqlDbType.Text, SqlDbType.NText}.Contains(p.TipoDato) Then
                 valor = DBNull.Value
             End If
