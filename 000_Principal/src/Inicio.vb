@@ -8,6 +8,8 @@ Public Module Inicio
     Public Sub Main()
         Application.EnableVisualStyles()
         Application.SetCompatibleTextRenderingDefault(False)
+        ' An error that a screen lets through is logged and told, and the program goes on (as on .NET; Mono would end it).
+        AddHandler Application.ThreadException, Sub(sender, e) Comun.ControlErrores.Log(e.Exception, sender)
         Inicializa()
         Application.Run(New PrincipalForm)
     End Sub
