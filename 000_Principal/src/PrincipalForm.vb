@@ -93,6 +93,7 @@ Public Class PrincipalForm
         Opcion(Of General.TiposDefinicionesForm)(general, "Definiciones de tipos")
         Opcion(Of General.TiposForm)(general, "Tipos")
         ' Sociedades
+        Opcion(Of General.SociedadesForm)(general, "Sociedades")
         Opcion(Of General.ConfiguracionSociedadModiForm)(general, "Sociedad, almacén y centro de trabajo del usuario")
         Opcion(Of General.AulasForm)(general, "Aulas")
         ' Contactos, incidencias, campañas
@@ -118,6 +119,7 @@ Public Class PrincipalForm
         Opcion(Of General.ArchivosMovimientosForm)(general, "Movimientos de archivos")
         Opcion(Of General.ArchivosHotFoldersModiForm)(general, "Carpetas de importación")
         Opcion(Of General.ProcesarImagenesModiForm)(general, "Procesar imágenes")
+        Opcion(Of General.ArchivosTiposForm)(general, "Tipos de archivos")
         ' Informes
         Opcion(Of General.InformesForm)(general, "Informes")
         Opcion(Of General.InformesFiltrosForm)(general, "Filtros de los orígenes de impresión")
@@ -150,6 +152,8 @@ Public Class PrincipalForm
 
     Private Sub MenuMateriales()
         Dim materiales As ToolStripMenuItem = Menu("Materiales")
+        Opcion(Of Materiales.OrdenEnvioMaterialesForm)(materiales, "Órdenes de envío de material")
+        Opcion(Of Materiales.EnviosManualesForm)(materiales, "Envíos manuales")
         Opcion(Of Materiales.MaterialesModiForm)(materiales, "Materiales didácticos")
         Opcion(Of Materiales.TiposMaterialesModiForm)(materiales, "Tipos de materiales")
     End Sub
