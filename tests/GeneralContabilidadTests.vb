@@ -510,13 +510,16 @@ Public Class GeneralContabilidadTests
         Assert.That(Registros("up_Tesorerias_ExtractosTarjetas_Movimientos_Select").Count, [Is].EqualTo(2))
 
         ' Its due dates: the statement's company and total come from the database's select.
-        Comun.Datos.Execute("up_Tesorerias_ExtractosTarjetas_Update", "@IdTesoreriaExtractoTarjeta", guardado("IdTesoreriaExtractoTarjeta"), "@IdSociedad", 1, "@Total", 70)
+        Comun.Datos.Execute("up_Tesorerias_ExtractosTarjetas_Update", "@IdTesoreriaExtractoTarjeta", guardado("IdTesoreriaExtractoTarjeta"), "@IdSociedad", 1, "@Total", 70,
+                            "@PendientePago", 70, "@NumVencimientos", 0)
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
         SeleccionaFila(lista, "uxgrd", 0)
         Pulsa(lista, "uxToolStripButtonVencimientos")
         Dim vencimientos = Hijo(Of CuentasTesoreriaExtractosVencimientosForm)()
         Pulsa(vencimientos, "uxToolStripButtonNuevo")
         Dim vencimiento = Hijo(Of CuentasTesoreriaExtractosVencimientosModiForm)()
+        Assert.That(Control(Of LabelNumeric)(vencimiento, "uxnudImporte").Valor, [Is].EqualTo(70D))
+        Control(Of LabelNumeric)(vencimiento, "uxnudImporte").Valor = 0
         Control(Of Button)(vencimiento, "uxbtnGuardar").PerformClick()
         Assert.That(Aviso(vencimiento, "uxnudImporte"), [Is].EqualTo("Por favor, introduzca un importe positivo."))
         Control(Of LabelNumeric)(vencimiento, "uxnudImporte").Valor = 70
