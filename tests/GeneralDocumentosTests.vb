@@ -176,4 +176,52 @@ Public Class GeneralDocumentosTests
         Responde(Sub() Pulsa(lista, "uxToolStripButtonEliminar"))
         Assert.That(Columna("up_ArchivosTipos_Select", "Nombre"), [Is].Empty)
     End Sub
+    ' G61: an import type takes the files of its folder into the database; it needs a folder or an FTP server.
+    <Test>
+    Public Sub ImportacionDeArchivos()
+        IO.File.WriteAllText(IO.Path.Combine(myCarpeta, "factura.txt"), "F-1")
+        Dim lista = AbreDesdeMenu(Of TiposImportacionArchivosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of TiposImportacionArchivosModiForm)()
+        Texto(modi, "uxtxtNombre").Valor = "Facturas"
+        Guarda(modi)
+        Assert.That(Aviso(modi, Texto(modi, "uxtxtRutaOrigen")), Does.StartWith("Por favor, introduzca una ruta local o de red"))
+        Texto(modi, "uxtxtRutaOrigen").Valor = myCarpeta.Replace("/", "\")
+        Guarda(modi)
+
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Assert.That(Acepta(Sub() Pulsa(lista, "uxToolStripButtonImportar")), [Is].EqualTo(2))
+        Assert.That(IO.Directory.GetFiles(myCarpeta), [Is].Empty)
+        Dim archivo = Comun.Datos.Select("up_Archivos_Select").Rows.Cast(Of DataRow)().Single()
+        Assert.That({archivo("Documento"), Text.Encoding.UTF8.GetString(CType(archivo("Archivo"), Byte()))}, [Is].EqualTo({"factura.txt", "F-1"}))
+        Assert.That(Comun.Datos.Select("up_Archivos_Propietarios_Select").Rows.Cast(Of DataRow)().Select(Function(r) {r("IdTipoPropietario"), r("IdPropietario")}),
+                    [Is].EquivalentTo({New Object() {71, 1}, New Object() {72, 1}}))
+
+        Pulsa(lista, "uxToolStripButtonVerImportaciones")
+        Control(Of Button)(Hijo(Of ImportacionesArchivosForm)(), "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(Hijo(Of ImportacionesArchivosForm)(), "uxgrd").Single()("RutaCompletaOriginal"), Does.EndWith("factura.txt"))
+    End Sub
+    ' G60: a document matrix of an owner type; its members' documents; one with members is kept.
+    <Test>
+    Public Sub MatrizDeArchivos()
+        Comun.Datos.Execute("up_TiposPropietarios_Insert", "@IdTipoPropietario", 9, "@Nombre", "Alumnos", "@ParametroBuscar", "@Nombre", "@RegistroId", "IdAlumno",
+                            "@RegistroMostrar", "Nombre", "@ProcedimientoSelect", "up_cf_Alumnos_Select", "@Formulario", "TeldaVan.AlumnosForm")
+        Dim lista = AbreDesdeMenu(Of MatrizArchivosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of MatrizArchivosModiForm)()
+        Guarda(modi)
+        Assert.That(Aviso(modi, Texto(modi, "uxtxtNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Texto(modi, "uxtxtNombre").Valor = "Documentación del alumno"
+        Control(Of LabelCombo)(modi, "uxcmbTipoPropietario").Valor = 9
+        Guarda(modi)
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) {r("Nombre"), r("IdTipoPropietario")}), [Is].EqualTo({New Object() {"Documentación del alumno", 9}}))
+
+        Comun.Datos.Execute("up_MatrizArchivosIntegrantes_Insert", "@IdMatrizArchivoIntegrante", 1, "@IdMatrizArchivo", 1, "@IdPropietario", 7, "@NombreIntegrante", "Ana Pérez")
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonVerEstadoDocumentacion")
+        Assert.That(Filas(Hijo(Of MatrizArchivosIntegrantesForm)(), "uxgrd").Select(Function(r) r("NombreIntegrante")), [Is].EqualTo({"Ana Pérez"}))
+        Assert.That(Acepta(Sub() Pulsa(lista, "uxToolStripButtonEliminar")), [Is].GreaterThan(0))
+        Assert.That(Columna("up_MatrizArchivos_Select", "Nombre"), [Is].EqualTo({"Documentación del alumno"}))
+    End Sub
 End Class
