@@ -201,4 +201,347 @@ Public Class GeneralContabilidadTests
         Control(Of Button)(tipoDiario, "uxbtnGuardar").PerformClick()
         Assert.That(tipoDiario.IsDisposed, [Is].True)
     End Sub
+
+    <Test>
+    Public Sub PlantillasDeAsientosYSuCopia()
+        Dim año = Ejercicio(2025)
+        Dim otro = Ejercicio(2026)
+        Dim clientes = Cuenta(año, "43000001", "Clientes")
+        Dim ejercicios = AbreDesdeMenu(Of ContabilidadEjerciciosForm)()
+        Control(Of Button)(ejercicios, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(ejercicios, "uxgrd", 0)
+        Pulsa(ejercicios, "uxToolStripButtonAsientosPlantillas")
+        Dim lista = Hijo(Of ContabilidadAsientosPlantillasForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim plantilla = Hijo(Of ContabilidadAsientosPlantillasModiForm)()
+        Control(Of LabelText)(plantilla, "uxtxtDescripcion").Valor = "Venta a clientes"
+        Control(Of Button)(plantilla, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(plantilla, "uxgrd"), [Is].EqualTo("Por favor, introduzca las líneas de la plantilla de asiento."))
+        Control(Of LabelBuscar)(plantilla, "uxfndCuentaContable").Valor = clientes
+        Control(Of LabelText)(plantilla, "uxtxtDescripcionLinea").Valor = "Cliente"
+        Control(Of LabelCombo)(plantilla, "uxcmbTipo").Valor = 0
+        Control(Of Button)(plantilla, "uxbtnAñadir").PerformClick()
+        Control(Of Button)(plantilla, "uxbtnGuardar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Descripcion")), [Is].EqualTo({"Venta a clientes"}))
+        Assert.That(Convert.ToInt32(Registros("up_cb_AsientosPlantillasLineas_Select").Single()("IdCuentaContable")), [Is].EqualTo(clientes))
+
+        Pulsa(lista, "uxToolStripButtonCopiarPlantillasAsientos")
+        Dim copia = Hijo(Of ContabilidadAsientosPlantillasCopiarForm)()
+        Control(Of LabelComboSociedad)(copia, "uxcmbSociedadDestino").Valor = 1
+        Control(Of LabelCombo)(copia, "uxcmbEjercicioDestino").Valor = año
+        Control(Of Button)(copia, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(copia, "uxcmbEjercicioDestino"), [Is].EqualTo("El ejercicio de origen debe ser diferente al ejercicio de destino."))
+        ' The copy and its result are the database's own (up_cb_AsientosPlantillas_DeEjerciciosCopiar).
+        Control(Of LabelCombo)(copia, "uxcmbEjercicioDestino").Valor = otro
+        Assert.That(Acepta(Sub() Control(Of Button)(copia, "uxbtnGuardar").PerformClick()), [Is].EqualTo(1))
+
+        ' The templates of a general chart of accounts, from its accounts.
+        Inserta("up_cb_PlanesGeneralesCuentas_Insert", "@IdPlanGeneralCuenta", "@IdPlanGeneral", 1, "@CodigoCuenta", "430", "@LongitudCodigoCuenta", 3)
+        Dim planes = AbreDesdeMenu(Of ContabilidadPlanesGeneralesCuentasForm)()
+        Control(Of FiltroCombo)(planes, "uxcmbPlanGeneral").Valor = 1
+        Control(Of Button)(planes, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(planes, "uxgrd").Select(Function(r) r("CodigoCuenta")), [Is].EqualTo({"430"}))
+        Pulsa(planes, "uxToolStripButtonAsientosPlantillas")
+        Assert.That(Hijo(Of ContabilidadAsientosPlantillasForm)().Text, [Is].EqualTo("Plantillas de plan contable"))
+    End Sub
+
+    <Test>
+    Public Sub BalancesYSuVisor()
+        Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
+        Dim lista = AbreDesdeMenu(Of ContabilidadBalancesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim balance = Hijo(Of ContabilidadBalancesModiForm)()
+        Control(Of LabelCombo)(balance, "uxcmbPlanGeneral").Valor = 1
+        Pulsa(balance, "uxToolStripButtonGuardar")
+        Assert.That(Aviso(balance, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre para el balance."))
+        Control(Of LabelText)(balance, "uxtxtNombre").Valor = "Situación"
+        Control(Of LabelText)(balance, "uxtxtPartida").Valor = "Activo"
+        Control(Of Button)(balance, "uxbtnAñadirPartida").PerformClick()
+        Pulsa(balance, "uxToolStripButtonGuardar")
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Situación"}))
+        Dim id = Registros("up_cb_Balances_Select").Single()("IdBalance")
+        Assert.That(Registros("up_cb_BalancesPartidas_Select", "@IdBalance", id).Single()("Nombre"), [Is].EqualTo("Activo"))
+
+        ' An official balance (as the database marks it) is not deleted.
+        Comun.Datos.Execute("up_cb_Balances_Update", "@IdBalance", id, "@Oficial", 1)
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Assert.That(Acepta(Sub() Pulsa(lista, "uxToolStripButtonEliminar")), [Is].EqualTo(1))
+        Assert.That(Registros("up_cb_Balances_Select").Count, [Is].EqualTo(1))
+        Pulsa(lista, "uxToolStripButtonVisor")
+        Assert.That(Convert.ToInt32(Control(Of FiltroCombo)(Hijo(Of ContabilidadBalancesVisorForm)(), "uxfltBalance").Valor), [Is].EqualTo(Convert.ToInt32(id)))
+    End Sub
+
+    <Test>
+    Public Sub ConceptosDeAsientos()
+        Dim lista = AbreDesdeMenu(Of ContabilidadAsientosConceptosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim concepto = Hijo(Of ContabilidadAsientosConceptosModiForm)()
+        Control(Of Button)(concepto, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(concepto, "uxtxtConcepto"), [Is].EqualTo("Por favor, introduzca un concepto."))
+        Control(Of LabelText)(concepto, "uxtxtConcepto").Valor = "Cobro de factura"
+        Control(Of Button)(concepto, "uxbtnGuardar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        concepto = Hijo(Of ContabilidadAsientosConceptosModiForm)()
+        Assert.That(Control(Of LabelText)(concepto, "uxtxtConcepto").Valor, [Is].EqualTo("Cobro de factura"))
+        Control(Of LabelText)(concepto, "uxtxtConcepto").Valor = "Pago de factura"
+        Control(Of Button)(concepto, "uxbtnGuardar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Concepto")), [Is].EqualTo({"Pago de factura"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub CuentasDeTesoreria()
+        Inserta("up_Sociedades_Insert", "@IdSociedad", "@NombreComercial", "Galvara")
+        Dim lista = AbreDesdeMenu(Of CuentasTesoreriaForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim cuenta = Hijo(Of CuentasTesoreriaModiForm)()
+        Pulsa(cuenta, "uxToolStripButtonGuardar")
+        Assert.That(Aviso(cuenta, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Control(Of LabelText)(cuenta, "uxtxtNombre").Valor = "Banco"
+        Control(Of LabelCombo)(cuenta, "uxcmbSociedad").Valor = 1
+        Control(Of CheckBox)(cuenta, "uxchkDatosBancarios").Checked = True
+        For Each campo In {"uxtxtEntidad=2100", "uxtxtOficina=0418", "uxtxtDC=00", "uxtxtCuenta=0200051332"}
+            Control(Of TextBoxI)(cuenta, campo.Split("="c)(0)).Text = campo.Split("="c)(1)
+        Next
+        Pulsa(cuenta, "uxToolStripButtonGuardar")
+        Assert.That(Aviso(cuenta, "uxtxtCuenta"), [Is].EqualTo("La cuenta introducida no es válida."))
+        Control(Of TextBoxI)(cuenta, "uxtxtDC").Text = "45"
+        Pulsa(cuenta, "uxToolStripButtonGuardar")
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Iban1").ToString() & r("Cuenta").ToString()), [Is].EqualTo({"ES910200051332"}))
+
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        cuenta = Hijo(Of CuentasTesoreriaModiForm)()
+        Control(Of LabelText)(cuenta, "uxtxtNombre").Valor = "Banco principal"
+        Pulsa(cuenta, "uxToolStripButtonGuardar")
+        Control(Of FiltroText)(lista, "uxfltNombre").Valor = "Banco principal"
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Count, [Is].EqualTo(1))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Registros("up_CuentasTesoreria_Select"), [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub CuentasContablesDeUnaCuentaDeTesoreria()
+        Dim año = Ejercicio(2025)
+        Dim banco = Cuenta(año, "57200001", "Banco")
+        Inserta("up_CuentasTesoreria_Insert", "@IdCuentaTesoreria", "@IdSociedad", 1, "@Nombre", "Banco", "@Predeterminado", 0)
+        ' The owner type of treasury accounts, as the database describes it.
+        Dim tipo = Inserta("up_cb_TiposPropietarios_Insert", "@IdTipoPropietario", "@Nombre", "Cuentas de tesorería", "@RegistroMostrar", "Nombre",
+                           "@RegistroId", "IdCuentaTesoreria", "@ProcedimientoSelect", "up_CuentasTesoreria_Select", "@NombreParametroFiltroSociedad", "@IdSociedad",
+                           "@CuentaContablePrimeraActiva", 1, "@CuentaContablePrimeraDescripcion", "C.C. Banco", "@CuentaContableSegundaActiva", 0,
+                           "@CuentaContableTerceraActiva", 0, "@CuentaContableCuartaActiva", 0, "@CuentaContableQuintaActiva", 0,
+                           "@CuentaContableSextaActiva", 0, "@CuentaContableGastoActiva", 0, "@CuentaContableIngresoActiva", 0)
+        ' The accounts of another treasury account, already set.
+        Inserta("up_cb_CuentasContables_Propietarios_Insert", "@IdCuentaContablePropietario", "@IdEjercicio", año, "@IdTipoPropietario", tipo, "@IdPropietario", 9)
+        Dim tesoreria = AbreDesdeMenu(Of CuentasTesoreriaForm)()
+        Control(Of Button)(tesoreria, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(tesoreria, "uxgrd", 0)
+        Pulsa(tesoreria, "uxToolStripButtonCuentasContablesTesoreriaSeleccionada")
+        Dim lista = Hijo(Of ContabilidadCuentasContablesPropietariosForm)()
+        For Each intento In {1, 2}
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim modi = Hijo(Of ContabilidadCuentasContablesPropietariosModiForm)()
+            Control(Of LabelComboSociedad)(modi, "uxcmbSociedad").Valor = 1
+            Control(Of LabelCombo)(modi, "uxcmbEjercicio").Valor = año
+            Control(Of LabelCombo)(modi, "uxcmbTipoPropietario").Valor = tipo
+            Assert.That(Control(Of LabelBuscar)(modi, "uxfndCCEntidad1").Texto, [Is].EqualTo("C.C. Banco"))
+            Control(Of LabelBuscar)(modi, "uxfndCCEntidad1").Valor = banco
+            Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+            If intento = 2 Then Assert.That(Aviso(modi, "uxcmbPropietario"), [Is].EqualTo("Ya existe un registro para el ejercicio y la entidad seleccionada."))
+        Next
+        Dim registro = Registros("up_cb_CuentasContables_Propietarios_Select", "@IdPropietario", 1).Single()
+        Assert.That({registro("IdPropietario"), registro("IdCuentaContablePrimera")}.Select(Function(v) Convert.ToInt32(v)), [Is].EqualTo({1, banco}))
+    End Sub
+
+    <Test>
+    Public Sub ContabilidadAnalitica()
+        Dim año = Ejercicio(2025)
+        Dim ejercicios = AbreDesdeMenu(Of ContabilidadAnaliticaEjerciciosForm)()
+        Control(Of Button)(ejercicios, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(ejercicios, "uxgrd", 0)
+        Pulsa(ejercicios, "uxToolStripButtonCuentasContables")
+        Dim cuentas = Hijo(Of ContabilidadAnaliticaCuentasContablesForm)()
+        Pulsa(cuentas, "uxToolStripButtonNuevo")
+        Dim cuenta = Hijo(Of ContabilidadAnaliticaCuentasContablesModiForm)()
+        Control(Of LabelText)(cuenta, "uxtxtCodigoCuenta").Valor = "A01"
+        Control(Of Button)(cuenta, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(cuenta, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Control(Of LabelText)(cuenta, "uxtxtNombre").Valor = "Formación"
+        Control(Of Button)(cuenta, "uxbtnGuardar").PerformClick()
+        ' The database's select gives each account its year's company and its code with its name.
+        Comun.Datos.Execute("up_cb_CuentasContablesAnalitica_Update", "@IdCuentaContableAnalitica", 1, "@IdSociedad", 1, "@CodigoCuentaNombre", "A01 Formación")
+        Control(Of Button)(cuentas, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(cuentas, "uxgrd").Select(Function(r) r("CodigoCuenta")), [Is].EqualTo({"A01"}))
+        SeleccionaFila(cuentas, "uxgrd", 0)
+        Pulsa(cuentas, "uxToolStripButtonSaldos")
+        Assert.That(Filas(Hijo(Of ContabilidadAnaliticaCuentasContablesSaldosForm)(), "uxgrd").Select(Function(r) r("CodigoCuenta")), [Is].EqualTo({"A01"}))
+        Pulsa(cuentas, "uxToolStripButtonLibroMayor")
+        Assert.That(Control(Of FiltroBuscar)(Hijo(Of ContabilidadAnaliticaLibroMayorForm)(), "uxfltCuentaContableAnalitica").TextoTextBox, [Is].EqualTo("A01 Formación"))
+    End Sub
+
+    <Test>
+    Public Sub AsientosDeContabilidadAnalitica()
+        Dim año = Ejercicio(2025)
+        Dim formacion = Inserta("up_cb_CuentasContablesAnalitica_Insert", "@IdCuentaContableAnalitica", "@IdSociedad", 1, "@IdEjercicio", año, "@CodigoCuenta", "A01", "@Nombre", "Formación")
+        Dim diario = AbreDesdeMenu(Of ContabilidadAnaliticaAsientosForm)()
+        Pulsa(diario, "uxToolStripButtonNuevo")
+        Dim asiento = Hijo(Of ContabilidadAnaliticaAsientosModiForm)()
+        Control(Of LabelComboSociedad)(asiento, "uxcmbSociedad").Valor = 1
+        Control(Of LabelCombo)(asiento, "uxcmbEjercicio").Valor = año
+        Control(Of LabelText)(asiento, "uxtxtDescripcion").Valor = "Reparto de la factura 1"
+        Control(Of Button)(asiento, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(asiento, "uxgrd"), [Is].EqualTo("Por favor, introduzca las líneas del asiento."))
+        Control(Of LabelBuscar)(asiento, "uxfndCuentaContableAnalitica").Valor = formacion
+        Control(Of LabelText)(asiento, "uxtxtConcepto").Valor = "Curso"
+        Control(Of LabelNumeric)(asiento, "uxnudDebe").Valor = 60
+        Control(Of Button)(asiento, "uxbtnAñadir").PerformClick()
+        Control(Of Button)(asiento, "uxbtnGuardar").PerformClick()
+        Assert.That(Registros("up_cb_AsientosAnalitica_Select").Single()("Descripcion"), [Is].EqualTo("Reparto de la factura 1"))
+        Dim linea = Registros("up_cb_AsientosAnaliticaLineas_Select").Single()
+        Assert.That({linea("IdCuentaContableAnalitica"), linea("Debe")}.Select(Function(v) Convert.ToDecimal(v)), [Is].EqualTo({formacion, 60D}))
+        Control(Of Button)(diario, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(diario, "uxgrd").Select(Function(r) r("Descripcion")), [Is].EqualTo({"Curso"}))
+    End Sub
+
+    ''' <summary>A company with a treasury account and its list of accounts open from the menu on it.</summary>
+    Private Function AbreTesoreria() As Form
+        Inserta("up_Sociedades_Insert", "@IdSociedad", "@NombreComercial", "Galvara")
+        Inserta("up_CuentasTesoreria_Insert", "@IdCuentaTesoreria", "@IdSociedad", 1, "@Nombre", "Banco", "@Predeterminado", 0, "@Tarjeta", 1, "@IdTesoreria", 1)
+        Dim lista = AbreDesdeMenu(Of CuentasTesoreriaForm)()
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Return lista
+    End Function
+
+    <Test>
+    Public Sub MovimientosDeTesoreria()
+        Dim tesoreria = AbreTesoreria()
+        ' A movement of the account, as the database's own procedures record it.
+        Inserta("up_Transacciones_Insert", "@IdTransaccion", "@IdSociedad", 1, "@IdTesoreria", 1, "@fecha", Today, "@Descripcion", "Cobro",
+                "@ingreso", 100, "@manual", 1, "@punteoparcial", 0, "@verificado", 0)
+        Pulsa(tesoreria, "uxToolStripButtonVerMovimientos")
+        Dim movimientos = Hijo(Of CuentasTesoreriaMovimientosForm)()
+        Assert.That(Filas(movimientos, "uxgrd").Select(Function(r) r("Descripcion")), [Is].EqualTo({"Cobro"}))
+        SeleccionaFila(movimientos, "uxgrd", 0)
+        Pulsa(movimientos, "uxToolStripButtonPunteoParcial")
+        Assert.That(Convert.ToInt32(Filas(movimientos, "uxgrd")(0)("punteoparcial")), [Is].EqualTo(1))
+        ' Posting asks first; the entries are the database's own (up_cb_Asientos_InsertYUpdate_DePropietarios).
+        Assert.That(Acepta(Sub() Pulsa(movimientos, "uxToolStripButtonGenerarAsiento")), [Is].EqualTo(1))
+
+        Pulsa(movimientos, "uxToolStripButtonNuevo")
+        Dim movimiento = Hijo(Of CuentasTesoreriaMovimientosModiForm)()
+        Pulsa(movimiento, "uxToolStripButtonGuardar")
+        Assert.That(Aviso(movimiento, "uxtxtConcepto"), [Is].EqualTo("Por favor, introduzca un concepto."))
+    End Sub
+
+    <Test>
+    Public Sub LiquidacionesDeTesoreria()
+        Dim tesoreria = AbreTesoreria()
+        Inserta("up_bp_Tesorerias_Insert", "@IdTesoreria", "@IdSociedad", 1, "@Nombre", "Banco")
+        Pulsa(tesoreria, "uxToolStripButtonVerLiquidaciones")
+        Dim lista = Hijo(Of CuentasTesoreriaLiquidacionesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim liquidacion = Hijo(Of CuentasTesoreriaLiquidacionesModiForm)()
+        Pulsa(liquidacion, "uxToolStripButtonGuardar")
+        Assert.That(Aviso(liquidacion, "uxtxtConcepto"), [Is].EqualTo("Por favor, introduzca una descripcion."))
+        Control(Of LabelText)(liquidacion, "uxtxtConcepto").Valor = "Intereses del trimestre"
+        Control(Of LabelDate)(liquidacion, "uxpckFecha").Valor = Today
+        Control(Of RadioButtonI)(liquidacion, "uxoptIngreso").Checked = True
+        Control(Of LabelText)(liquidacion, "uxtxtImporte").Valor = "100"
+        Control(Of LabelText)(liquidacion, "uxtxtRetencion").Valor = "19"
+        Assert.That(Control(Of LabelText)(liquidacion, "uxtxtTotal").Valor, [Is].EqualTo("81,00"))
+        Pulsa(liquidacion, "uxToolStripButtonGuardar")
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Descripcion")), [Is].EqualTo({"Intereses del trimestre"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Assert.That(Acepta(Sub() Pulsa(lista, "uxToolStripButtonEliminar")), [Is].EqualTo(1))
+        Assert.That(Registros("up_Tesorerias_Liquidaciones_Select"), [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub TraspasosEntreCuentasDeTesoreria()
+        Dim tesoreria = AbreTesoreria()
+        For Each nombre In {"Banco", "Caja"}
+            Inserta("up_bp_Tesorerias_Insert", "@IdTesoreria", "@IdSociedad", 1, "@Nombre", nombre)
+        Next
+        Pulsa(tesoreria, "uxToolStripButtonVerTraspasos")
+        Dim lista = Hijo(Of CuentasTesoreriaTraspasosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim traspaso = Hijo(Of CuentasTesoreriaTraspasosModiForm)()
+        Control(Of LabelText)(traspaso, "uxtxtConcepto").Valor = "A caja"
+        Control(Of LabelDate)(traspaso, "uxpckFecha").Valor = Today
+        Control(Of LabelText)(traspaso, "uxtxtImporte").Valor = "50"
+        Control(Of LabelCombo)(traspaso, "uxcmbTesoreriaDestino").Valor = 1
+        Pulsa(traspaso, "uxToolStripButtonGuardar")
+        Assert.That(Aviso(traspaso, "uxcmbTesoreriaDestino"), [Is].EqualTo("La Tesorería de destino no puede ser igual a la de origen."))
+        Control(Of LabelCombo)(traspaso, "uxcmbTesoreriaDestino").Valor = 2
+        Pulsa(traspaso, "uxToolStripButtonGuardar")
+        Dim guardado = Registros("up_Traspasos_Select").Single()
+        Assert.That({guardado("IdTesoreriaOrigen"), guardado("IdTesoreriaDestino")}.Select(Function(v) Convert.ToInt32(v)), [Is].EqualTo({1, 2}))
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Concepto")), [Is].EqualTo({"A caja"}))
+    End Sub
+
+    <Test>
+    Public Sub ExtractosDeTarjetaYSusVencimientos()
+        Dim tesoreria = AbreTesoreria()
+        For Each importe In {100D, -30D}
+            Inserta("up_Transacciones_Insert", "@IdTransaccion", "@IdTesoreria", 1, "@IdTipo", 1, "@fecha", Today, "@descripcion", "Compra",
+                    If(importe > 0, "@ingreso", "@gasto"), Math.Abs(importe), "@saldo", importe)
+        Next
+        Pulsa(tesoreria, "uxToolStripButtonVerExtracto")
+        Dim lista = Hijo(Of CuentasTesoreriaExtractosForm)()
+        For Each intento In {1, 2}
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim extracto = Hijo(Of CuentasTesoreriaExtractosModiForm)()
+            Assert.That(Control(Of LabelText)(extracto, "uxtxtSaldo").Valor, [Is].EqualTo("70,00"))
+            Pulsa(extracto, "uxToolStripButtonGuardar")
+            If intento = 2 Then Assert.That(Aviso(extracto, "uxbtnGuardar"), [Is].EqualTo("Error, ya existe un extracto para esa fecha."))
+        Next
+        Dim guardado = Registros("up_Tesorerias_ExtractosTarjetas_Select").Single()
+        Assert.That({guardado("IdTesoreria"), guardado("Mes")}.Select(Function(v) Convert.ToInt32(v)), [Is].EqualTo({1, Today.Month}))
+        Assert.That(Registros("up_Tesorerias_ExtractosTarjetas_Movimientos_Select").Count, [Is].EqualTo(2))
+
+        ' Its due dates: the statement's company and total come from the database's select.
+        Comun.Datos.Execute("up_Tesorerias_ExtractosTarjetas_Update", "@IdTesoreriaExtractoTarjeta", guardado("IdTesoreriaExtractoTarjeta"), "@IdSociedad", 1, "@Total", 70,
+                            "@PendientePago", 70, "@NumVencimientos", 0)
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonVencimientos")
+        Dim vencimientos = Hijo(Of CuentasTesoreriaExtractosVencimientosForm)()
+        Pulsa(vencimientos, "uxToolStripButtonNuevo")
+        Dim vencimiento = Hijo(Of CuentasTesoreriaExtractosVencimientosModiForm)()
+        Assert.That(Control(Of LabelNumeric)(vencimiento, "uxnudImporte").Valor, [Is].EqualTo(70D))
+        Control(Of LabelNumeric)(vencimiento, "uxnudImporte").Valor = 0
+        Control(Of Button)(vencimiento, "uxbtnGuardar").PerformClick()
+        Assert.That(Aviso(vencimiento, "uxnudImporte"), [Is].EqualTo("Por favor, introduzca un importe positivo."))
+        Control(Of LabelNumeric)(vencimiento, "uxnudImporte").Valor = 70
+        Control(Of LabelDate)(vencimiento, "uxpckFecha").Valor = Today
+        Control(Of Button)(vencimiento, "uxbtnGuardar").PerformClick()
+        Assert.That(Convert.ToDecimal(Registros("up_Tesorerias_ExtractosTarjetas_Vencimientos_Select").Single()("Importe")), [Is].EqualTo(70D))
+    End Sub
+
+    <Test>
+    Public Sub SaldosDeTesoreria()
+        Inserta("up_Sociedades_Insert", "@IdSociedad", "@NombreComercial", "Galvara")
+        ' The balances are the database's own sums of each account's movements.
+        For Each saldo In {"Banco=1250,5=250", "Caja=80=0"}
+            Dim datos = saldo.Split("="c)
+            Inserta("up_Tesorerias_Saldos_Insert", "@IdTesoreria", "@IdSociedad", 1, "@Tesoreria", datos(0), "@Ingresos", CDec(datos(1)), "@Gastos", CDec(datos(2)), "@Saldo", CDec(datos(1)) - CDec(datos(2)), "@FechaHasta", Today)
+        Next
+        Dim saldos = AbreDesdeMenu(Of CuentasTesoreriaSaldosForm)()
+        Control(Of Button)(saldos, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(saldos, "uxgrd").Select(Function(r) r("Tesoreria")), [Is].EquivalentTo({"Banco", "Caja"}))
+        Assert.That(Control(Of LabelText)(saldos, "uxtxtSaldo").Valor, [Is].EqualTo("1.080,50"))
+        SeleccionaFila(saldos, "uxgrd", 0)
+        Pulsa(saldos, "uxToolStripButtonVer")
+        Assert.That(Hijo(Of CuentasTesoreriaMovimientosForm)().IdTesoreria, [Is].EqualTo(Convert.ToInt32(Filas(saldos, "uxgrd")(0)("IdTesoreria"))))
+    End Sub
 End Class

@@ -93,6 +93,7 @@ Public Class PrincipalForm
         Opcion(Of General.TiposDefinicionesForm)(general, "Definiciones de tipos")
         Opcion(Of General.TiposForm)(general, "Tipos")
         ' Sociedades
+        Opcion(Of General.SociedadesForm)(general, "Sociedades")
         Opcion(Of General.ConfiguracionSociedadModiForm)(general, "Sociedad, almacén y centro de trabajo del usuario")
         Opcion(Of General.AulasForm)(general, "Aulas")
         ' Contactos, incidencias, campañas
@@ -137,6 +138,7 @@ Public Class PrincipalForm
         Opcion(Of General.ContabilidadCuentasContablesForm)(general, "Cuentas contables")
         Opcion(Of General.ContabilidadAsientosForm)(general, "Libro diario")
         Opcion(Of General.ContabilidadAsientosConceptosForm)(general, "Conceptos de asientos")
+        Opcion(Of General.ContabilidadPlanesGeneralesCuentasForm)(general, "Planes generales de cuentas")
         Opcion(Of General.ContabilidadBalancesForm)(general, "Balances")
         Opcion(Of General.ContabilidadAnaliticaEjerciciosForm)(general, "Ejercicios de contabilidad analítica")
         Opcion(Of General.ContabilidadAnaliticaAsientosForm)(general, "Asientos de contabilidad analítica")
@@ -159,6 +161,8 @@ Public Class PrincipalForm
 
     Private Sub MenuMateriales()
         Dim materiales As ToolStripMenuItem = Menu("Materiales")
+        Opcion(Of Materiales.OrdenEnvioMaterialesForm)(materiales, "Órdenes de envío de material")
+        Opcion(Of Materiales.EnviosManualesForm)(materiales, "Envíos manuales")
         Opcion(Of Materiales.MaterialesModiForm)(materiales, "Materiales didácticos")
         Opcion(Of Materiales.TiposMaterialesModiForm)(materiales, "Tipos de materiales")
     End Sub
