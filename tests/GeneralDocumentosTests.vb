@@ -306,4 +306,63 @@ Public Class GeneralDocumentosTests
         Dim version = Comun.Datos.Select("up_Archivos_Select", "@IdArchivo", 2).Rows.Cast(Of DataRow)().Single()
         Assert.That({version("NuevaVersionPrincipal"), version("NuevaVersionSecundaria"), version("CopiamosArchivo")}, [Is].EqualTo({1, 0, 1}))
     End Sub
+    ''' <summary>A file as the host's procedure gives it, with every column its lists show.</summary>
+    Private Shared Sub ArchivoDelHost(ByVal procedimiento As String, ByVal ParamArray clave() As Object)
+        Dim valores As New List(Of Object)(clave)
+        valores.AddRange({"@IdArchivo", 1, "@CodigoNombre", "1 - Acta", "@Nombre", "Acta", "@Documento", "acta.pdf", "@IdArchivoPadre", 1, "@Carpeta", "Actas",
+                          "@NombreArchivoTipo", "Actas", "@VersionTotal", "1.0", "@VersionPrincipal", 1, "@VersionSecundaria", 0, "@UsuarioModificacion", "ana",
+                          "@TipoUsuarioModificacion", "Personal", "@FechaCreacionArchivo", #3/2/2026#, "@FechaModificacionArchivo", #3/2/2026#, "@FechaCreacionRegistro", #3/2/2026#,
+                          "@FechaModificacionRegistro", #3/2/2026#, "@RutaDestinoTexto", "Base de datos", "@RutaDestino", "-", "@ModoGuardado", 2, "@ModoTrabajo", 1,
+                          "@TamanoTexto", "1 KB", "@DireccionWeb", "-", "@DireccionFtp", "-", "@ServidorFtp", "-", "@UsuarioFtp", "-", "@ContrasenaFtp", "-"})
+        Comun.Datos.Execute(procedimiento, valores.ToArray())
+    End Sub
+
+    ' G52: a bundle of files, each picked in the files' list; one file goes in once; a bundle needs its name.
+    <Test>
+    Public Sub AgrupacionDeArchivos()
+        ArchivoDelHost("up_Archivos_Insert")
+        ArchivoDelHost("up_ArchivosAgrupaciones_Archivos_Insert", "@IdArchivoAgrupacionArchivo", 1, "@IdArchivoAgrupacion", 9)
+        Dim agrupacion = AbreDesdeMenu(Of ArchivosAgrupacionesModiForm)()
+        For vez = 1 To 2
+            CType(Control(Of LabelBuscar)(agrupacion, "uxfndArchivo").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+            Dim archivos = Hijo(Of Archivos2Form)()
+            Pulsa(archivos, "uxToolStripButtonBuscar")
+            SeleccionaFila(archivos, "uxgrd", 0)
+            archivos.SeleccionaRegistroActual()
+            Control(Of Button)(agrupacion, "uxbtnAñadir").PerformClick()
+        Next
+        Assert.That(Aviso(agrupacion, Control(Of LabelBuscar)(agrupacion, "uxfndArchivo")), [Is].EqualTo("Este archivo ya se ha añadido a la agrupación."))
+        Assert.That(Filas(agrupacion, "uxgrd").Select(Function(r) r("Documento")), [Is].EqualTo({"acta.pdf"}))
+        Guarda(agrupacion)
+        Assert.That(Aviso(agrupacion, Texto(agrupacion, "uxtxtNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Texto(agrupacion, "uxtxtNombre").Valor = "Reunión de marzo"
+        Guarda(agrupacion)
+        Dim id = Comun.Datos.Select("up_ArchivosAgrupaciones_Select").Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("Nombre")) = "Reunión de marzo")("IdArchivoAgrupacion")
+        Assert.That(Columna("up_ArchivosAgrupaciones_Archivos_Select", "IdArchivoAgrupacion"), [Is].EquivalentTo({9, id}))
+    End Sub
+
+    ' G53: the files' family tree: a family added by naming a new root and deleted; a family's files.
+    <Test>
+    Public Sub ArbolDeArchivos()
+        Comun.Datos.Execute("up_ArchivosArbol_Insert", "@IdArchivosArbol", 1, "@Nombre", "Contratos", "@ArbolPadreGalvara", 0)
+        Comun.Datos.Execute("up_ArchivosArbol_Insert", "@IdArchivosArbol", 2, "@Nombre", "Firmados", "@IdArchivosArbolPadre", 1, "@ArbolPadreGalvara", 0)
+        Dim arbol = AbreDesdeMenu(Of ArchivosArbolForm)()
+        Dim familias = Control(Of TreeView)(arbol, "uxTreeViewFamilias")
+        Assert.That(familias.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text & ">" & n.Nodes(0).Text), [Is].EqualTo({"Contratos>Firmados"}))
+
+        Control(Of Button)(arbol, "uxbtnNuevoPadre").PerformClick()
+        Dim nuevo = familias.Nodes(1)
+        familias.Controls.OfType(Of TextBox)().Single().Text = "Facturas"
+        nuevo.EndEdit(False)
+        Assert.That(Comun.Datos.Select("up_ArchivosArbol_Select", "@Nombre", "Facturas").Rows(0)("IdArchivosArbol"), [Is].EqualTo(3))
+
+        familias.SelectedNode = nuevo
+        Responde(Sub() Control(Of Button)(arbol, "uxbtnEliminar").PerformClick())
+        Assert.That(Columna("up_ArchivosArbol_Select", "Nombre"), [Is].EquivalentTo({"Contratos", "Firmados"}))
+
+        Dim firmados = familias.Nodes(0).Nodes(0)
+        GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(familias, {New TreeNodeMouseClickEventArgs(firmados, MouseButtons.Left, 1, 0, 0)})
+        Dim propietario = Control(Of FiltroBuscar)(Control(Of Archivos2Form)(arbol, "Archivos2Form"), "uxfltPropietario")
+        Assert.That({propietario.Valor, propietario.TextBox.Text}, [Is].EqualTo({2, "Firmados"}))
+    End Sub
 End Class
