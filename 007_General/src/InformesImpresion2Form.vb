@@ -1106,6 +1106,8 @@ Public Class InformesImpresion2Form
     End Sub
 
     Private Sub MostrarBotonActualizaciones(ByVal bActualizar As Boolean)
+        ' A screen already closed has no thread to run the call (under Mono Invoke then calls back here without end).
+        If IsDisposed OrElse Not IsHandleCreated Then Exit Sub
         If uxbtnActualizar.InvokeRequired Then
             Dim oCodigoLlamada As New MostrarBotonActualizacionesCallBack(AddressOf MostrarBotonActualizaciones)
             ' Invoke blocks the worker until the UI thread has run this call again with the same
