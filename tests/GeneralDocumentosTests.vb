@@ -365,4 +365,21 @@ Public Class GeneralDocumentosTests
         Dim propietario = Control(Of FiltroBuscar)(Control(Of Archivos2Form)(arbol, "Archivos2Form"), "uxfltPropietario")
         Assert.That({propietario.Valor, propietario.TextBox.Text}, [Is].EqualTo({2, "Firmados"}))
     End Sub
+    ' G51: files of every owner type, with the records each belongs to; a work folder is not downloaded.
+    <Test>
+    Public Sub ArchivosDeVariosTiposDePropietario()
+        ArchivoDelHost("up_Archivos_Insert")
+        Comun.Datos.Execute("up_Archivos_Insert", "@IdArchivo", 2, "@Nombre", "Contratos", "@Documento", "Contratos", "@ModoTrabajo", 3)
+        Comun.Datos.Execute("up_ArchivosPropietarios_Insert", "@IdArchivo", 1, "@Propietarios", "Alumno: Ana; Albarán: A-1")
+        Dim lista = AbreDesdeMenu(Of Archivos2VariosTiposPropietariosForm)()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre") & "|" & r("Propietarios").ToString()), [Is].EqualTo({"Acta|Alumno: Ana; Albarán: A-1", "Contratos|"}))
+        Pulsa(lista, "uxToolStripButtonFiltrar")
+        Control(Of FiltroText)(lista, "uxfltNombre").Valor = "Contratos"
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("IdArchivo")), [Is].EqualTo({2}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Dim grid = Control(Of DataGridView)(lista, "uxgrd")
+        Dim clic = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Assert.That(Acepta(Sub() clic.Invoke(grid, {New DataGridViewCellEventArgs(grid.Columns("uxColumnDescargar").Index, 0)})), [Is].EqualTo(1))
+    End Sub
 End Class

@@ -123,6 +123,7 @@ Public Class PrincipalForm
         Opcion(Of General.MatrizArchivosForm)(general, "Matrices de archivos")
         Opcion(Of General.ArchivosAgrupacionesModiForm)(general, "Agrupaciones de archivos")
         Opcion(Of General.ArchivosArbolForm)(general, "Árbol de archivos")
+        Opcion(Of General.Archivos2VariosTiposPropietariosForm)(general, "Archivos de varios tipos de propietario")
         ' The owner types of the imports and of their types, as RecursosCF names them.
         Opcion(Of General.TiposImportacionArchivosForm)(general, "Tipos de importación de archivos",
                                                          Sub(f)
