@@ -383,4 +383,50 @@ Public Class GeneralInformesTests
         Dim enviados = IO.Directory.GetFiles(correo).Select(Function(f) String.Join("|", IO.File.ReadAllLines(f).Take(4)))
         Assert.That(enviados, [Is].EquivalentTo({"Enviado|Para: ana@example.com|Asunto: Ficha del cliente|Adjunto: Ficha - 12.xml", "Enviado|Para: luis@example.com|Asunto: Ficha del cliente|Adjunto: Ficha - 15.xml"}))
     End Sub
+    ' G71: the import screen, opened by its caller on a print origin, brings the origin's reports up to date
+    ' from the report service.
+    <Test>
+    Public Sub ImportacionDeInformesDelServicio()
+        Assert.That(Mensajes(Sub() Call New InformesImportacionForm With {.MdiParent = Principal}.Show()), [Is].EqualTo({"No se ha especificado el IdOrigenImpresion."}))
+        Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
+        Informe("Ficha.xml", "Ficha del cliente", "<ficha/>")
+        Datos.Execute("up_in_Informes_OrigenesImpresion_Insert", "@IdInformeOrigenImpresion", 1, "@IdInforme", 1, "@IdOrigenImpresion", 1)
+        Datos.Execute("up_in_OrigenesImpresion_Filtros_Insert", "@IdOrigenImpresionFiltro", 1, "@IdOrigenImpresion", 1, "@Nombre", "País")
+        Dim catalogo As New DataSet
+        Dim informes = catalogo.Tables.Add("Informes")
+        informes.Columns.Add("Informe", GetType(Byte()))
+        For Each c In "IdInforme,IdAplicacion,Version,Publicado,Nombre,InformeBeta,EjecucionPosteriorActualizacion,Descripcion,FechaActualizacion,IdClienteAplicacion,PermitePaginacion,Comprimido,FuncionExterna,Ensamblado,Clase,Funcion,EjecucionPosteriorGeneracion,GeneracionDatosEnvioCorreo,ReferenciasFuncionExterna,CodigoFuncionExterna,FormularioConfiguracion".Split(","c)
+            informes.Columns.Add(c)
+        Next
+        informes.Rows.Add(Text.Encoding.UTF8.GetBytes("<ficha v='2'/>"), 1, 0, 2, 1, "Ficha.xml")
+        informes.Rows.Add(Text.Encoding.UTF8.GetBytes("carta"), 2, 0, 1, 1, "Carta.doc")
+        catalogo.Tables.Add("Informes_OrigenesImpresion").Columns.AddRange({New DataColumn("IdInformeOrigenImpresion"), New DataColumn("IdInforme"), New DataColumn("IdOrigenImpresion"), New DataColumn("IdSociedad")})
+        catalogo.Tables(1).Rows.Add(1, 1, 1)
+        catalogo.Tables(1).Rows.Add(2, 2, 1)
+        catalogo.Tables.Add("OrigenesImpresion").Columns.AddRange({New DataColumn("IdOrigenImpresion"), New DataColumn("Nombre"), New DataColumn("IdAplicacion")})
+        catalogo.Tables(2).Rows.Add(1, "Clientes", 0)
+        For Each t In {"Informes_OrigenesImpresion_TiposDato", "TiposDato", "Consultas", "Sustituciones", "TablasWord", "TablasWordPersonalizado", "Imagenes", "Parametros"}
+            catalogo.Tables.Add(t).Columns.Add("Id" & t)
+        Next
+        catalogo.Tables.Add("Filtros").Columns.Add("IdOrigenImpresionFiltro")
+        Dim servidor = ServidorInformes(catalogo)
+        Try
+            Dim formulario As New InformesImportacionForm With {.IdOrigenImpresion = 1, .MdiParent = Principal}
+            formulario.Show()
+            Application.DoEvents()
+            Assert.That(Filas(formulario, "uxgrdInformes").Select(Function(r) r("Nombre")), [Is].EqualTo({"Ficha.xml"}))
+            Assert.That(Control(Of Label)(formulario, "uxlblActualizaciones").Visible, [Is].True)
+
+            Dim textos As List(Of String) = Nothing
+            EnDialogo(Of InformesActualizacionForm)(Sub() Control(Of Button)(formulario, "uxbtnActualizar").PerformClick(),
+                                                    Sub(dialogo) textos = Mensajes(Sub() Control(Of Button)(dialogo, "uxbtnActualizar").PerformClick()))
+            Assert.That(textos, [Is].EqualTo({"Se han actualizado 2 y se han eliminado 0 informes."}))
+            Assert.That(Filas(formulario, "uxgrdInformes").Select(Function(r) CStr(r("Nombre")) & ":" & CStr(r("Version"))), [Is].EqualTo({"Ficha.xml:2", "Carta.doc:1"}))
+            Assert.That(Text.Encoding.UTF8.GetString(CType(Datos.SelectRegistro("up_in_Informes_Select", "@IdInforme", 1)("Informe"), Byte())), [Is].EqualTo("<ficha v='2'/>"))
+            Assert.That(Datos.Select("up_in_OrigenesImpresion_Filtros_Select", "@IdOrigenImpresion", 1).Rows.Count, [Is].EqualTo(0))
+            Assert.That(Control(Of Label)(formulario, "uxlblActualizaciones").Visible, [Is].False)
+        Finally
+            servidor.Detener()
+        End Try
+    End Sub
 End Class

@@ -80,7 +80,11 @@ Public Class Servidor
         For Each t As DataTable In tablas
             ds.Tables.Add(t)
         Next
-        Return ds.GetXml()
+        ' With its schema, as the callers read every table and column even when empty or null.
+        Using escritor As New IO.StringWriter
+            ds.WriteXml(escritor, XmlWriteMode.WriteSchema)
+            Return escritor.ToString()
+        End Using
     End Function
 
     Private Shared Function Copia(ByVal origen As DataTable, ByVal filas As IEnumerable(Of DataRow)) As DataTable
