@@ -326,6 +326,42 @@ Public Class GeneralSociedadesTests
     End Sub
 
     <Test>
+    Public Sub AulasDeLosPropietarios()
+        For Each tipo In {"Sociedades", "Otras sociedades"}
+            Inserta("up_au_AulasTiposPropietario_Insert", "@IdTipoPropietario", "@Nombre", tipo, "@ParametroBuscar", "@NombreComercial", "@RegistroId", "IdSociedad",
+                    "@RegistroMostrar", "NombreComercial", "@ProcedimientoSelect", "up_Sociedades_Select", "@Formulario", "General.SociedadesForm")
+        Next
+        Pulsa(AbreDesdeMenu(Of AulasForm)(), "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of AulasModiForm)()
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Aula 1"
+        Control(Of LabelText)(modi, "uxtxtSuperficie").Valor = "40"
+        Control(Of LabelText)(modi, "uxtxtCapacidadAlumnos").Valor = "20"
+        Control(Of PanelDireccion)(modi, "uxPanelDireccion").ComboBoxPais.SelectedValue = 1
+        Control(Of PanelDireccion)(modi, "uxPanelDireccion").ComboBoxProvincia.SelectedValue = 1
+        For Each tipo In {2, 1}
+            Control(Of LabelCombo)(modi, "uxcmbTipoPropietario").Valor = tipo
+            Control(Of LabelBuscar)(modi, "uxfndPropietario").Valor = 1
+            Control(Of Button)(modi, "uxbtnAñadirPropietario").PerformClick()
+        Next
+        Guarda(modi)
+
+        Dim lista = AbreDesdeMenu(Of AulasPropietariosForm)()
+        Assert.That(Responde(Sub() Pulsa(lista, "uxToolStripButtonOtrasOcupaciones")), [Is].EqualTo({"Atención. Seleccione un registro de aula."}))
+        Dim tipoPropietario = Control(Of FiltroCombo)(lista, "uxfltTipoPropietario")
+        tipoPropietario.Checked = True
+        tipoPropietario.Valor = 1
+        Busca(lista)
+        Assert.That(Columna(lista, "IdAulaPropietario"), [Is].EqualTo({2}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonVer")
+        modi = Hijo(Of AulasModiForm)()
+        Assert.That(Control(Of LabelText)(modi, "uxtxtNombre").Valor, [Is].EqualTo("Aula 1"))
+        Assert.That(Control(Of DataGridView)(modi, "uxgrdPropietarios").Rows.Count, [Is].EqualTo(2))
+        Pulsa(lista, "uxToolStripButtonOtrasOcupaciones")
+        Assert.That(Hijo(Of AulasOtrasOcupacionesForm)().IdAula, [Is].EqualTo(1))
+    End Sub
+
+    <Test>
     Public Sub CamposEspecificos()
         Comun.Datos.Execute("up_TiposCerrados_Insert", "@IdTipo", 54, "@Nombre", "Texto", "@IdTipoDefinicion", 11)
         Inserta("up_CamposEspecificos_Insert", "@IdCampoEspecifico", "@Nombre", "Web", "@IdTipoCampoEspecifico", 54, "@IdPropietario", 1,

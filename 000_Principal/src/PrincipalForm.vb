@@ -96,6 +96,7 @@ Public Class PrincipalForm
         Opcion(Of General.SociedadesForm)(general, "Sociedades")
         Opcion(Of General.ConfiguracionSociedadModiForm)(general, "Sociedad, almacén y centro de trabajo del usuario")
         Opcion(Of General.AulasForm)(general, "Aulas")
+        Opcion(Of General.AulasPropietariosForm)(general, "Aulas de los propietarios")
         ' Contactos, incidencias, campañas
         Opcion(Of General.ContactosConArbolForm)(general, "Contactos")
         Opcion(Of General.ContactosSinAgruparForm)(general, "Contactos sin agrupar")
