@@ -8,23 +8,6 @@ Imports General
 Public Class GeneralInformesTests
     Inherits Pantallas
 
-    ''' <summary>Runs an action and gives the texts of the message boxes it showed, closing each.</summary>
-    Private Shared Function Mensajes(ByVal accion As Action) As List(Of String)
-        Dim textos As New List(Of String)
-        Using reloj As New Timer With {.Interval = 100}
-            AddHandler reloj.Tick, Sub()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-                                           textos.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
-                                           f.Close()
-                                       Next
-                                   End Sub
-            reloj.Start()
-            accion()
-            Application.DoEvents()
-        End Using
-        Return textos
-    End Function
-
     ''' <summary>Adds a report to the catalogue through its own procedure.</summary>
     Private Shared Function Informe(ByVal nombre As String, ByVal descripcion As String, ByVal contenido As String, ParamArray otros() As Object) As Integer
         Dim gestor As New Datos.GestorParametros
@@ -81,7 +64,7 @@ Public Class GeneralInformesTests
 
         Pulsa(lista, "uxToolStripButtonVisualizar")
         Assert.That(IO.File.ReadAllText(Hijo(Of VisualizadorForm)().Ruta), [Is].EqualTo("<facturas/>"))
-        Assert.That(Mensajes(Sub() Pulsa(lista, "uxToolStripButtonVisualizarBeta")), [Is].EqualTo({"Este registro no tiene un informe beta asociado."}))
+        Assert.That(Responde(Sub() Pulsa(lista, "uxToolStripButtonVisualizarBeta")), [Is].EqualTo({"Este registro no tiene un informe beta asociado."}))
     End Sub
 
     <Test>
@@ -98,7 +81,7 @@ Public Class GeneralInformesTests
         Dim visores = Principal.MdiChildren.OfType(Of VisualizadorForm)().Select(Function(v) IO.Path.GetFileName(v.Ruta))
         Assert.That(visores, [Is].EquivalentTo({"Ficha - 12.xml", "Ficha - 15.xml"}))
         SeleccionaFila(impresion, "uxgrdInformes", 0)
-        Assert.That(Mensajes(Sub() Control(Of Button)(impresion, "uxbtnModificarInformePersonalizado").PerformClick()), [Is].EqualTo({"Por favor seleccione un registro de informe personalizado."}))
+        Assert.That(Responde(Sub() Control(Of Button)(impresion, "uxbtnModificarInformePersonalizado").PerformClick()), [Is].EqualTo({"Por favor seleccione un registro de informe personalizado."}))
     End Sub
     ''' <summary>A supplier's invoice in Facturae, with one line.</summary>
     Private Const FacturaElectronica As String =
@@ -244,7 +227,7 @@ Public Class GeneralInformesTests
             Application.DoEvents()
             Assert.That(Filas(formulario, "uxgrdInformes").Select(Function(r) CStr(r("NombreDisponible")) & ":" & CStr(r("ActualizarTexto"))), [Is].EqualTo({"Email de la empresa:No", "Email del contacto:Sí"}))
 
-            Assert.That(Mensajes(Sub() Control(Of Button)(formulario, "uxbtnActualizar").PerformClick()), [Is].EqualTo({"Datos actualizados."}))
+            Assert.That(Responde(Sub() Control(Of Button)(formulario, "uxbtnActualizar").PerformClick()), [Is].EqualTo({"Datos actualizados."}))
             Assert.That(Datos.Select("up_in_OrigenesImpresionConsultasEmail_Select", "@IdOrigenImpresion", 1).Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EquivalentTo({"Email de la empresa", "Email del contacto"}))
             Assert.That(Filas(formulario, "uxgrdInformes").Select(Function(r) r("ActualizarTexto")), [Is].EqualTo({"No", "No"}))
         Finally
@@ -387,7 +370,7 @@ Public Class GeneralInformesTests
     ' from the report service.
     <Test>
     Public Sub ImportacionDeInformesDelServicio()
-        Assert.That(Mensajes(Sub() Call New InformesImportacionForm With {.MdiParent = Principal}.Show()), [Is].EqualTo({"No se ha especificado el IdOrigenImpresion."}))
+        Assert.That(Responde(Sub() Call New InformesImportacionForm With {.MdiParent = Principal}.Show()), [Is].EqualTo({"No se ha especificado el IdOrigenImpresion."}))
         Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Informe("Ficha.xml", "Ficha del cliente", "<ficha/>")
         Datos.Execute("up_in_Informes_OrigenesImpresion_Insert", "@IdInformeOrigenImpresion", 1, "@IdInforme", 1, "@IdOrigenImpresion", 1)
@@ -419,7 +402,7 @@ Public Class GeneralInformesTests
 
             Dim textos As List(Of String) = Nothing
             EnDialogo(Of InformesActualizacionForm)(Sub() Control(Of Button)(formulario, "uxbtnActualizar").PerformClick(),
-                                                    Sub(dialogo) textos = Mensajes(Sub() Control(Of Button)(dialogo, "uxbtnActualizar").PerformClick()))
+                                                    Sub(dialogo) textos = Responde(Sub() Control(Of Button)(dialogo, "uxbtnActualizar").PerformClick()))
             Assert.That(textos, [Is].EqualTo({"Se han actualizado 2 y se han eliminado 0 informes."}))
             Assert.That(Filas(formulario, "uxgrdInformes").Select(Function(r) CStr(r("Nombre")) & ":" & CStr(r("Version"))), [Is].EqualTo({"Ficha.xml:2", "Carta.doc:1"}))
             Assert.That(Text.Encoding.UTF8.GetString(CType(Datos.SelectRegistro("up_in_Informes_Select", "@IdInforme", 1)("Informe"), Byte())), [Is].EqualTo("<ficha v='2'/>"))

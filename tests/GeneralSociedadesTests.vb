@@ -25,24 +25,6 @@ Public Class GeneralSociedadesTests
         Return errores.GetError(Control(Of Control)(formulario, nombre))
     End Function
 
-    ''' <summary>Runs an action and, as the user would, answers every message box it opens with
-    ''' its first button (Yes, OK); gives back their texts.</summary>
-    Private Shared Function Responde(ByVal accion As Action) As List(Of String)
-        Dim textos As New List(Of String)
-        Using reloj As New Timer With {.Interval = 50}
-            AddHandler reloj.Tick, Sub()
-                                       For Each cuadro In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                                           textos.Add(CStr(cuadro.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(cuadro)))
-                                           cuadro.Controls.OfType(Of Button)().First().PerformClick()
-                                       Next
-                                   End Sub
-            reloj.Start()
-            accion()
-            Application.DoEvents()
-        End Using
-        Return textos
-    End Function
-
     Private Shared Sub Busca(ByVal lista As Form)
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
     End Sub

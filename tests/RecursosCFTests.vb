@@ -71,18 +71,24 @@ Friend Module Ayudas
     ''' <summary>Runs an action and, as the user would, answers with the first button (Yes, OK) every
     ''' message box that it opens; gives back how many were answered.</summary>
     Friend Function Acepta(ByVal accion As Action) As Integer
-        Dim respondidos As Integer = 0
+        Return Responde(accion).Count
+    End Function
+
+    ''' <summary>Runs an action and, as the user would, answers every message box it opens with
+    ''' its first button (Yes, OK); gives back their texts.</summary>
+    Friend Function Responde(ByVal accion As Action) As List(Of String)
+        Dim textos As New List(Of String)
         Using reloj As New Timer With {.Interval = 50}
             AddHandler reloj.Tick, Sub()
-                                       Dim cuadro = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
-                                       If cuadro Is Nothing Then Return
-                                       respondidos += 1
-                                       cuadro.Controls.OfType(Of Button)().First().PerformClick()
+                                       For Each cuadro In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                                           textos.Add(CStr(cuadro.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(cuadro)))
+                                           cuadro.Controls.OfType(Of Button)().First().PerformClick()
+                                       Next
                                    End Sub
             reloj.Start()
             accion()
+            Application.DoEvents()
         End Using
-        Application.DoEvents()
-        Return respondidos
+        Return textos
     End Function
 End Module
