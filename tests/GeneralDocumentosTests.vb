@@ -382,4 +382,18 @@ Public Class GeneralDocumentosTests
         Dim clic = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
         Assert.That(Acepta(Sub() clic.Invoke(grid, {New DataGridViewCellEventArgs(grid.Columns("uxColumnDescargar").Index, 0)})), [Is].EqualTo(1))
     End Sub
+    ' G54: several files lists at once, from a list that gives its owner sets (the files button of the years).
+    <Test>
+    Public Sub VariosArchivosALaVez()
+        Comun.Datos.Execute("up_cb_Ejercicios_Insert", "@IdEjercicio", 1, "@Nombre", "2026")
+        ArchivoDelHost("up_Archivos_Insert", "@CadenaIdsPropietario", "1")
+        Comun.Datos.Execute("up_Archivos_Insert", "@IdArchivo", 2, "@Nombre", "Otro", "@Documento", "otro.pdf", "@CadenaIdsPropietario", "2")
+        Dim ejercicios = AbreDesdeMenu(Of ContabilidadEjerciciosForm)()
+        Control(Of Button)(ejercicios, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(ejercicios, "uxgrd", 0)
+        Pulsa(ejercicios, "uxToolStripButtonArchivos")
+        Pulsa(ejercicios, "uxToolStripButtonVerArchivos")
+        Dim grupo = Control(Of Archivos2Form)(Hijo(Of Archivos2MultipleForm)(), "Archivos2Form")
+        Assert.That(Filas(grupo, "uxgrd").Select(Function(r) r("Documento")), [Is].EqualTo({"acta.pdf"}))
+    End Sub
 End Class

@@ -1,8 +1,9 @@
 Imports System.Reflection
 
 ''' <summary>Small bar shown beside a list's row: its button opens the files screen of the
-''' owners (CadenaIdsPropietarios, of type IdTipoPropietario), from General.dll in the program's
-''' folder.</summary>
+''' owners (CadenaIdsPropietarios, of type IdTipoPropietario), or, given a list of owner sets
+''' (ListaPropiedadesArchivosForm), the screen of several files lists, one per set; both from
+''' General.dll in the program's folder.</summary>
 Public Class PanelArchivosAsignados
     Inherits UserControl
 
@@ -16,17 +17,26 @@ Public Class PanelArchivosAsignados
         AddHandler myBoton.Click, AddressOf uxToolStripButtonVerArchivos_Click
     End Sub
 
-    ''' <summary>Opens (or brings back) the files screen on the owners.</summary>
+    ''' <summary>Opens (or brings back) the files screen on the owners, or on each owner set of the list.</summary>
     Public Sub uxToolStripButtonVerArchivos_Click(ByVal sender As Object, ByVal e As EventArgs)
         Try
             If ArchivosForm Is Nothing OrElse ArchivosForm.IsDisposed Then
                 Dim general As Assembly = Assembly.LoadFrom(IO.Path.Combine(GLOBAL_Ruta, "General.dll"))
-                ArchivosForm = CType(general.CreateInstance("General.ArchivosForm"), Form)
-                Dim formulario As Object = ArchivosForm
-                formulario.IdTipoPropietario = IdTipoPropietario
-                formulario.CadenaIdsPropietario = CadenaIdsPropietarios
-                formulario.CadenaNombresPropietario = CadenaNombresPropietarios
-                formulario.CargarDatosAlIniciar = True
+                Dim lista As IList = TryCast(ListaPropiedadesArchivosForm, IList)
+                If lista IsNot Nothing AndAlso lista.Count > 0 Then
+                    ArchivosForm = CType(general.CreateInstance("General.Archivos2MultipleForm"), Form)
+                    Dim multiple As Object = ArchivosForm
+                    multiple.ListaArchivosForm = lista.Cast(Of Object)().Select(Function(p) general.CreateInstance("General.Archivos2Form")).ToList()
+                    multiple.ListaPropiedadesDatosArchivosForm = lista.Cast(Of Object)().ToList()
+                    multiple.AltoGrids = AltoGrids
+                Else
+                    ArchivosForm = CType(general.CreateInstance("General.ArchivosForm"), Form)
+                    Dim formulario As Object = ArchivosForm
+                    formulario.IdTipoPropietario = IdTipoPropietario
+                    formulario.CadenaIdsPropietario = CadenaIdsPropietarios
+                    formulario.CadenaNombresPropietario = CadenaNombresPropietarios
+                    formulario.CargarDatosAlIniciar = True
+                End If
                 If GLOBAL_FormularioPrincipalInstancia IsNot Nothing AndAlso GLOBAL_FormularioPrincipalInstancia.IsMdiContainer Then ArchivosForm.MdiParent = GLOBAL_FormularioPrincipalInstancia
             End If
             ArchivosForm.Show()
