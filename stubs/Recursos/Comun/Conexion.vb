@@ -41,11 +41,9 @@ Namespace Comun
                 CadenaConexion = cadena.ConnectionString
             End Sub
 
-            ''' <summary>A new, open connection to SQL Server.</summary>
+            ''' <summary>A new connection to SQL Server, still closed: its callers open it (or Fill does).</summary>
             Public Function CogeConexion() As SqlConnection
-                Dim cn As New SqlConnection(CadenaConexion)
-                cn.Open()
-                Return cn
+                Return New SqlConnection(CadenaConexion)
             End Function
         End Class
     End Module
