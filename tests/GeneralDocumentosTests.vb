@@ -396,4 +396,48 @@ Public Class GeneralDocumentosTests
         Dim grupo = Control(Of Archivos2Form)(Hijo(Of Archivos2MultipleForm)(), "Archivos2Form")
         Assert.That(Filas(grupo, "uxgrd").Select(Function(r) r("Documento")), [Is].EqualTo({"acta.pdf"}))
     End Sub
+    ' G49: a file kept on FTP (a server of this machine's, its address the list's setting) goes into the record's folder.
+    <Test>
+    Public Sub ArchivoEnFtp()
+        Dim ruta = Archivo("cv.txt", "Currículum de Luis")
+        Dim raiz = IO.Directory.CreateDirectory(IO.Path.Combine(myCarpeta, "ftp")).FullName
+        Dim libre As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        libre.Start()
+        Dim puerto As Integer = CType(libre.LocalEndpoint, Net.IPEndPoint).Port, servidor As String = "127.0.0.1:" & puerto
+        libre.Stop()
+        Dim ftp = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p " & puerto & " -w -d """ & raiz & """ -u luis -P clave") With {.UseShellExecute = False, .RedirectStandardError = True})
+        Try
+            For intento = 1 To 100
+                Try
+                    Using New Net.Sockets.TcpClient("127.0.0.1", puerto)
+                    End Using
+                    Exit For
+                Catch ex As Net.Sockets.SocketException
+                    Threading.Thread.Sleep(100)
+                End Try
+            Next
+            Comun.Datos.Execute("up_Curriculums_Insert", "@IdCurriculum", 4, "@Nombre", "Luis", "@Descripcion", "Luis Pena")
+            Dim curriculums = AbreDesdeMenu(Of CurriculumsForm)()
+            Control(Of Button)(curriculums, "uxbtnBuscar").PerformClick()
+            SeleccionaFila(curriculums, "uxgrd", 0)
+            Pulsa(curriculums, "uxToolStripButtonArchivos")
+            Pulsa(curriculums, "uxToolStripButtonVerArchivos")
+            Dim lista = Hijo(Of ArchivosForm)()
+            lista.ServidorFtp = servidor
+            lista.UsuarioFtp = "luis"
+            lista.ContrasenaFtp = "clave"
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim modi = Hijo(Of ArchivosModiForm)()
+            Control(Of LabelCombo)(modi, "uxcmbModoTrabajo").Valor = 1
+            Control(Of LabelCombo)(modi, "uxcmbModoGuardado").Valor = 4
+            EligeArchivo(ruta, Sub() Control(Of Button)(modi, "uxbtnExaminar").PerformClick())
+            Guarda(modi)
+            Dim fila = Comun.Datos.Select("up_Archivos_Select").Rows.Cast(Of DataRow)().Single()
+            Assert.That(IO.File.ReadAllText(IO.Path.Combine(raiz, CStr(fila("IdArchivo")), "cv.txt")), [Is].EqualTo("Currículum de Luis"))
+            Assert.That({fila("DireccionFtp"), fila("ServidorFtp")}, [Is].EqualTo({"ftp://" & servidor & "/" & CStr(fila("IdArchivo")) & "/", servidor}))
+        Finally
+            ftp.Kill()
+            ftp.WaitForExit()
+        End Try
+    End Sub
 End Class

@@ -2,7 +2,8 @@ Imports Recursos.Comun
 Imports Recursos.ModuloArchivos
 
 ''' <summary>The first files engine: copies one file up to (Subir) or down from its store (a path,
-''' a table's column through its procedures, a web address or an FTP server).</summary>
+''' a table's column through its procedures, a web address or an FTP server, where an upload goes
+''' into the record's folder, ServidorFtp/IdRegistro/).</summary>
 Public Class GestorArchivos
 
     Public Class FinTransferenciaEventArgs
@@ -44,8 +45,24 @@ Public Class GestorArchivos
         Return c
     End Function
 
+    ''' <summary>The server's folder of the file: the record's one (IdRegistro) for an upload.</summary>
+    Private Function CarpetaFtp() As String
+        Return "ftp://" & ServidorFtp.Replace("ftp://", String.Empty).TrimEnd("/"c) & "/" & If(Subir, IdRegistro & "/", String.Empty)
+    End Function
+
+    ''' <summary>Makes the record's folder on the server; one already there is no error.</summary>
+    Private Sub CreaCarpetaFtp()
+        Dim peticion As Net.WebRequest = Net.WebRequest.Create(CarpetaFtp())
+        peticion.Method = Net.WebRequestMethods.Ftp.MakeDirectory
+        If UsuarioFtp <> String.Empty Then peticion.Credentials = New Net.NetworkCredential(UsuarioFtp, ContrasenaFtp)
+        Try
+            peticion.GetResponse().Close()
+        Catch ex As Net.WebException When TypeOf ex.Response Is Net.FtpWebResponse AndAlso CType(ex.Response, Net.FtpWebResponse).StatusCode = Net.FtpStatusCode.ActionNotTakenFileUnavailable
+        End Try
+    End Sub
+
     Private Function DireccionRemota() As String
-        If Tipo = TipoModoGuardado.FTP Then Return "ftp://" & ServidorFtp.Replace("ftp://", String.Empty).TrimEnd("/"c) & "/" & NombreArchivoValor
+        If Tipo = TipoModoGuardado.FTP Then Return CarpetaFtp() & NombreArchivoValor
         Return PaginaWeb.TrimEnd("/"c) & "/" & NombreArchivoValor
     End Function
 
@@ -58,6 +75,7 @@ Public Class GestorArchivos
                 Case TipoModoGuardado.BaseDatos
                     Datos.Execute("up_" & Tabla & "_Update_" & Campo & "Varbinary", "@" & IdRegistroNombre, IdRegistro, "@" & Campo, Datos.ConvertirArchivoEnBinario(Origen))
                 Case TipoModoGuardado.FTP, TipoModoGuardado.Web
+                    If Tipo = TipoModoGuardado.FTP Then CreaCarpetaFtp()
                     Using c As Net.WebClient = Cliente()
                         c.UploadFile(DireccionRemota(), origenLocal)
                     End Using
