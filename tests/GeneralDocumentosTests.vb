@@ -396,7 +396,7 @@ Public Class GeneralDocumentosTests
         Dim grupo = Control(Of Archivos2Form)(Hijo(Of Archivos2MultipleForm)(), "Archivos2Form")
         Assert.That(Filas(grupo, "uxgrd").Select(Function(r) r("Documento")), [Is].EqualTo({"acta.pdf"}))
     End Sub
-    ' G49: a file kept on FTP (a server of this machine's, its address the list's setting) goes into the record's folder.
+    ' G49: a file kept on FTP (a server of this machine's, read from the files' configuration at the start) goes into the record's folder.
     <Test>
     Public Sub ArchivoEnFtp()
         Dim ruta = Archivo("cv.txt", "Currículum de Luis")
@@ -416,6 +416,8 @@ Public Class GeneralDocumentosTests
                     Threading.Thread.Sleep(100)
                 End Try
             Next
+            Comun.Datos.Execute("up_ArchivosConfiguracion_Insert", "@IdArchivosConfiguracion", 1, "@TipoAlmacenamientoActual", 4, "@RutaDestino", "\", "@DireccionWeb", "/", "@PaginaWebSubir", "", "@ServidorFtp", servidor, "@UsuarioFtp", "luis", "@ContrasenaFtp", "clave")
+            Global.Principal.Inicio.Inicializa()
             Comun.Datos.Execute("up_Curriculums_Insert", "@IdCurriculum", 4, "@Nombre", "Luis", "@Descripcion", "Luis Pena")
             Dim curriculums = AbreDesdeMenu(Of CurriculumsForm)()
             Control(Of Button)(curriculums, "uxbtnBuscar").PerformClick()
@@ -423,9 +425,6 @@ Public Class GeneralDocumentosTests
             Pulsa(curriculums, "uxToolStripButtonArchivos")
             Pulsa(curriculums, "uxToolStripButtonVerArchivos")
             Dim lista = Hijo(Of ArchivosForm)()
-            lista.ServidorFtp = servidor
-            lista.UsuarioFtp = "luis"
-            lista.ContrasenaFtp = "clave"
             Pulsa(lista, "uxToolStripButtonNuevo")
             Dim modi = Hijo(Of ArchivosModiForm)()
             Control(Of LabelCombo)(modi, "uxcmbModoTrabajo").Valor = 1

@@ -10,8 +10,8 @@ Public MustInherit Class Pantallas
     <SetUp>
     Public Sub Inicia()
         myArchivo = IO.Path.Combine(IO.Path.GetTempPath(), "BaseDatos_" & Guid.NewGuid().ToString("N") & ".xml")
-        Global.Principal.Inicio.Inicializa()
         Comun.BaseDatosSustituta.RutaArchivo = myArchivo
+        Global.Principal.Inicio.Inicializa()
         GLOBAL_SinMensajes = True
         Principal = New Principal.PrincipalForm
         Principal.Show()

@@ -14,7 +14,7 @@ Public Module Inicio
         Application.Run(New PrincipalForm)
     End Sub
 
-    ''' <summary>Sets the framework's globals from App.config.</summary>
+    ''' <summary>Sets the framework's globals from App.config and from the files' general configuration.</summary>
     Public Sub Inicializa()
         Dim cadena As ConnectionStringSettings = ConfigurationManager.ConnectionStrings("Conexion")
         GLOBAL_Ruta = My.Application.Info.DirectoryPath
@@ -24,7 +24,20 @@ Public Module Inicio
         GLOBAL_IdTipoUsuario = CInt(Valor("IdTipoUsuario", "0"))
         GLOBAL_UsuarioNombre = Valor("UsuarioNombre", String.Empty)
         GLOBAL_IdAplicacion = CInt(Valor("IdAplicacion", "0"))
+        ' Where new files are kept: the files' general configuration (General's ArchivosConfiguracionModiForm).
+        Dim archivos As DataRow = Comun.Datos.SelectRegistro("up_ArchivosConfiguracion_Select")
+        GLOBAL_ArchivosTipoAlmacenamientoActual = CType(Campo(archivos, "TipoAlmacenamientoActual", ModuloArchivos.TipoModoGuardado.BaseDatos), ModuloArchivos.TipoModoGuardado)
+        GLOBAL_ArchivosDireccionDestino = CStr(Campo(archivos, "RutaDestino", String.Empty))
+        GLOBAL_ArchivosDireccionWeb = CStr(Campo(archivos, "DireccionWeb", String.Empty))
+        GLOBAL_ArchivosPaginaWebSubir = CStr(Campo(archivos, "PaginaWebSubir", String.Empty))
+        GLOBAL_ArchivosServidorFtp = CStr(Campo(archivos, "ServidorFtp", String.Empty))
+        GLOBAL_ArchivosUsuarioFtp = CStr(Campo(archivos, "UsuarioFtp", String.Empty))
+        GLOBAL_ArchivosContrasenaFtp = CStr(Campo(archivos, "ContrasenaFtp", String.Empty))
     End Sub
+
+    Private Function Campo(ByVal fila As DataRow, ByVal nombre As String, ByVal porDefecto As Object) As Object
+        Return If(fila Is Nothing, porDefecto, Comun.Datos.IsNullOrNothing(fila(nombre), porDefecto))
+    End Function
 
     Private Function Valor(ByVal clave As String, ByVal porDefecto As String) As String
         Return If(ConfigurationManager.AppSettings(clave), porDefecto)

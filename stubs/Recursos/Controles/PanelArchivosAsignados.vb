@@ -36,6 +36,10 @@ Public Class PanelArchivosAsignados
                     formulario.CadenaIdsPropietario = CadenaIdsPropietarios
                     formulario.CadenaNombresPropietario = CadenaNombresPropietarios
                     formulario.CargarDatosAlIniciar = True
+                    formulario.DireccionWeb = GLOBAL_ArchivosDireccionWeb
+                    formulario.ServidorFtp = GLOBAL_ArchivosServidorFtp
+                    formulario.UsuarioFtp = GLOBAL_ArchivosUsuarioFtp
+                    formulario.ContrasenaFtp = GLOBAL_ArchivosContrasenaFtp
                 End If
                 If GLOBAL_FormularioPrincipalInstancia IsNot Nothing AndAlso GLOBAL_FormularioPrincipalInstancia.IsMdiContainer Then ArchivosForm.MdiParent = GLOBAL_FormularioPrincipalInstancia
             End If
