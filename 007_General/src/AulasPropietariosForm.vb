@@ -361,11 +361,6 @@ Public Class AulasPropietariosForm
         modiForm.IdTipoPropietario = Me.IdTipoPropietario
         modiForm.IdPropietario = Me.IdPropietario
         modiForm.CIF_Propietario = Me.CIF_Propietario
-        ' The rows are keyed by IdAulaPropietario; the classroom screen is keyed by IdAula, so it
-        ' opens the classroom of the current row.
-        Dim dtRegistro As System.Data.DataRow = CogeRegistroActual(uxgrd)
-        If tipoAccion <> Recursos.Comun.ControlUX.TipoAccionEstandarFormulario.Nuevo AndAlso dtRegistro IsNot Nothing Then _
-            AddHandler modiForm.Load, Sub() modiForm.Id = CInt(dtRegistro.Item("IdAula"))
         Return modiForm
     End Function
 #End Region

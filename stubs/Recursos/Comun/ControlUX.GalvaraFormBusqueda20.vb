@@ -348,10 +348,12 @@ Namespace Comun
             End Sub
 
             ''' <summary>The id of the grid's current record, or 0.</summary>
-            Private Function IdActual() As Integer
+            ''' <summary>The current row's key: the list's own column, or the one named.</summary>
+            Private Function IdActual(Optional ByVal columna As String = Nothing) As Integer
+                columna = If(columna, NombreIdRegistro)
                 Dim fila As DataRow = CogeRegistroActual(GridPrincipal)
-                If fila Is Nothing OrElse Not fila.Table.Columns.Contains(NombreIdRegistro) OrElse IsDBNull(fila(NombreIdRegistro)) Then Return 0
-                Return CInt(fila(NombreIdRegistro))
+                If fila Is Nothing OrElse Not fila.Table.Columns.Contains(columna) OrElse IsDBNull(fila(columna)) Then Return 0
+                Return CInt(fila(columna))
             End Function
 
             Private Sub AbreFormulario(ByVal tipoAccion As TipoAccionEstandarFormulario, Optional ByVal duplicar As Boolean = False)
@@ -360,6 +362,9 @@ Namespace Comun
                     If tipoAccion <> TipoAccionEstandarFormulario.Nuevo AndAlso id = 0 Then Return
                     myModiForm = FormularioAccion(tipoAccion)
                     If myModiForm Is Nothing Then Return
+                    ' The edit screen opens on its own key where the list's rows hold it under another (a
+                    ' classroom from the rows of its owners).
+                    If id <> 0 AndAlso IdActual(myModiForm.NombreIdRegistro) <> 0 Then id = IdActual(myModiForm.NombreIdRegistro)
                     myModiForm.Id = id
                     myModiForm.TipoApertura = If(id = 0, TipoAperturaFormularioModificacion.Alta, TipoAperturaFormularioModificacion.Modificacion)
                     myModiForm.ModoVer = tipoAccion = TipoAccionEstandarFormulario.Ver
