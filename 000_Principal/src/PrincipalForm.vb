@@ -16,7 +16,6 @@ Public Class PrincipalForm
 
         MenuFacturacion()
         MenuTeldaVan()
-        MenuGestionWeb()
         MenuAvisos()
         MenuGeneral()
         MenuMateriales()
@@ -57,9 +56,6 @@ Public Class PrincipalForm
         Opcion(Of TeldaVan.DelegacionesInemModiForm)(formacion, "Delegaciones del INEM")
         Opcion(Of TeldaVan.DocumentosModiForm)(formacion, "Plantillas de documentos")
         Opcion(Of TeldaVan.PersonalModiForm)(formacion, "Personal")
-    End Sub
-
-    Private Sub MenuGestionWeb()
     End Sub
 
     Private Sub MenuAvisos()
