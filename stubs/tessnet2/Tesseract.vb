@@ -1,9 +1,6 @@
 ' Stand-in for the tessnet2 OCR library (a native engine not to be had here): it recognises no words.
 Public Class Tesseract
-    Private ReadOnly myVariables As New Dictionary(Of String, String)
-
     Public Function SetVariable(ByVal nombre As String, ByVal valor As String) As Boolean
-        myVariables(nombre) = valor
         Return True
     End Function
 
