@@ -106,10 +106,9 @@ Public Class Hoja
 
     ''' <summary>The values of rows 1 to the last used, columns 1 to the last used, tab-separated.</summary>
     Friend Function Filas() As IEnumerable(Of String)
-        If myCeldas.Count = 0 Then Return New String() {}
-        Dim ultimaColumna As Integer = myCeldas.Keys.Max(Function(k) k.Item2)
-        Return Enumerable.Range(1, myCeldas.Keys.Max(Function(k) k.Item1)).Select(
-            Function(f) String.Join(vbTab, Enumerable.Range(1, ultimaColumna).Select(Function(c) If(myCeldas.ContainsKey(Tuple.Create(f, c)), Convert.ToString(myCeldas(Tuple.Create(f, c)).Value), String.Empty))))
+        Dim usado As Rango = UsedRange
+        Return Enumerable.Range(1, usado.Rows.Count).Select(
+            Function(f) String.Join(vbTab, Enumerable.Range(1, usado.Columns.Count).Select(Function(c) If(myCeldas.ContainsKey(Tuple.Create(f, c)), Convert.ToString(myCeldas(Tuple.Create(f, c)).Value), String.Empty))))
     End Function
 End Class
 
