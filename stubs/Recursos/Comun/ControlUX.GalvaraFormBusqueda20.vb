@@ -142,13 +142,13 @@ Namespace Comun
                 If DesignMode Then Return
                 Try
                     PreInicializacion()
-                    For Each filtro As FiltroBase In Filtros(Me)
+                    For Each filtro As FiltroBase In Descendientes(Me).OfType(Of FiltroBase)()
                         If TypeOf filtro Is FiltroCombo Then CType(filtro, FiltroCombo).Cargar()
                     Next
                     EstablecerManejadoresAcciones()
                     AñadeBotonesModulos()
                     If GridPrincipal IsNot Nothing Then AddHandler GridPrincipal.KeyDown, AddressOf Grid_KeyDown
-                    For Each barra As ToolStrip In Barras(Me)
+                    For Each barra As ToolStrip In Descendientes(Me).OfType(Of ToolStrip)()
                         For Each boton As ToolStripItem In barra.Items
                             If TypeOf boton.Tag Is EventHandler Then AddHandler boton.Click, Sub(s, a) CType(CType(s, ToolStripItem).Tag, EventHandler).Invoke(s, a)
                         Next
@@ -159,30 +159,9 @@ Namespace Comun
                 End Try
             End Sub
 
-            Private Iterator Function Filtros(ByVal contenedor As Control) As IEnumerable(Of FiltroBase)
-                For Each c As Control In contenedor.Controls
-                    If TypeOf c Is FiltroBase Then
-                        Yield CType(c, FiltroBase)
-                    Else
-                        For Each hijo As FiltroBase In Filtros(c)
-                            Yield hijo
-                        Next
-                    End If
-                Next
-            End Function
-
-            Private Iterator Function Barras(ByVal contenedor As Control) As IEnumerable(Of ToolStrip)
-                For Each c As Control In contenedor.Controls
-                    If TypeOf c Is ToolStrip Then Yield CType(c, ToolStrip)
-                    For Each hijo As ToolStrip In Barras(c)
-                        Yield hijo
-                    Next
-                Next
-            End Function
-
             ''' <summary>The files and reports buttons of the modules the screen has active.</summary>
             Private Sub AñadeBotonesModulos()
-                Dim barra As ToolStrip = Barras(Me).FirstOrDefault(Function(b) Not TypeOf b Is MenuStrip AndAlso Not TypeOf b Is StatusStrip)
+                Dim barra As ToolStrip = Descendientes(Me).OfType(Of ToolStrip)().FirstOrDefault(Function(b) Not TypeOf b Is MenuStrip AndAlso Not TypeOf b Is StatusStrip)
                 If barra Is Nothing Then Return
                 If InformacionArchivos.ModuloArchivosActivo Then
                     barra.Items.Add(New ToolStripButton("Archivos", Nothing, Sub(s, a)
@@ -298,7 +277,7 @@ Namespace Comun
                 Try
                     Dim parametros As New GestorParametros
                     Dim cadenaFiltrado As String = String.Empty
-                    For Each filtro As FiltroBase In Filtros(Me)
+                    For Each filtro As FiltroBase In Descendientes(Me).OfType(Of FiltroBase)()
                         If filtro.Checked AndAlso Not String.IsNullOrEmpty(filtro.NombreParametro) Then
                             parametros.Add(filtro.NombreParametro, CObj(filtro).Valor)
                             cadenaFiltrado &= If(cadenaFiltrado = String.Empty, "", ", ") & filtro.CheckBox.Text & ": " & Convert.ToString(CObj(filtro).Valor)
