@@ -175,9 +175,9 @@ Namespace Comun
 
             ''' <summary>A screen of General.dll, made by its name (the framework loads it at run time).</summary>
             Private Shared Function FormularioDeGeneral(ByVal nombre As String) As Object
-                Dim general As Reflection.Assembly = AppDomain.CurrentDomain.GetAssemblies().FirstOrDefault(Function(a) a.GetName().Name = "General")
-                If general Is Nothing Then general = Reflection.Assembly.LoadFrom(IO.Path.Combine(GLOBAL_Ruta, "General.dll"))
-                Return Activator.CreateInstance(general.GetType("General." & nombre, True))
+                Dim formulario As Object = Nothing, tipo As Type = Nothing
+                InstanciarObjetoSinReferencia(formulario, tipo, GLOBAL_Ruta & "\General.dll", "General." & nombre)
+                Return formulario
             End Function
 
             ''' <summary>The bar that opens the files of the selected records.</summary>
