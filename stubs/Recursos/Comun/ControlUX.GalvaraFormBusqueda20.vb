@@ -326,8 +326,7 @@ Namespace Comun
                 If ToolStripStatusLabelRegistros IsNot Nothing Then ToolStripStatusLabelRegistros.Text = String.Format("Mostrando {0} registro(s)", If(GridPrincipal Is Nothing, 0, GridPrincipal.Rows.Count))
             End Sub
 
-            ''' <summary>The id of the grid's current record, or 0.</summary>
-            ''' <summary>The current row's key: the list's own column, or the one named.</summary>
+            ''' <summary>The current row's key (the list's own column, or the one named), or 0.</summary>
             Private Function IdActual(Optional ByVal columna As String = Nothing) As Integer
                 columna = If(columna, NombreIdRegistro)
                 Dim fila As DataRow = CogeRegistroActual(GridPrincipal)
