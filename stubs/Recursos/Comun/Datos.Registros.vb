@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 Namespace Comun
     ' Helpers over tables and values that the screens use with the rows of their procedures.
     Partial Public Module Datos
@@ -123,17 +121,7 @@ Namespace Comun
                 resultado.Tables.Add(tabla)
                 Return resultado
             End If
-            Using cn As SqlConnection = GLOBAL_Conexion.CogeConexion(), cmd As New SqlCommand(procedimiento, cn)
-                cmd.CommandType = CommandType.StoredProcedure
-                cmd.CommandTimeout = TiempoEspera
-                For Each p As SqlParameter In parametros.Values
-                    cmd.Parameters.Add(p)
-                Next
-                Using da As New SqlDataAdapter(cmd)
-                    da.Fill(resultado)
-                End Using
-                cmd.Parameters.Clear()
-            End Using
+            EjecutaEnServidor(procedimiento, parametros, Sub(da) da.Fill(resultado))
             Return resultado
         End Function
     End Module

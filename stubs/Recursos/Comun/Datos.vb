@@ -75,20 +75,25 @@ Namespace Comun
             If String.IsNullOrEmpty(GLOBAL_Conexion.CadenaConexion) Then
                 Return BaseDatosSustituta.Ejecuta(procedimiento, parametros)
             End If
+            Dim tabla As New DataTable
+            EjecutaEnServidor(procedimiento, parametros, Sub(da) da.Fill(tabla))
+            Return tabla
+        End Function
+
+        ''' <summary>Runs a procedure on SQL Server; rellena fills the caller's table or data set from the adapter.</summary>
+        Private Sub EjecutaEnServidor(ByVal procedimiento As String, ByVal parametros As GestorParametros, ByVal rellena As Action(Of SqlDataAdapter))
             Using cn As SqlConnection = GLOBAL_Conexion.CogeConexion(), cmd As New SqlCommand(procedimiento, cn)
                 cmd.CommandType = CommandType.StoredProcedure
                 cmd.CommandTimeout = TiempoEspera
                 For Each p As SqlParameter In parametros.Values
                     cmd.Parameters.Add(p)
                 Next
-                Dim tabla As New DataTable
                 Using da As New SqlDataAdapter(cmd)
-                    da.Fill(tabla)
+                    rellena(da)
                 End Using
                 cmd.Parameters.Clear()
-                Return tabla
             End Using
-        End Function
+        End Sub
 
         ''' <summary>Runs a procedure and returns its rows.</summary>
         Public Function [Select](ByVal procedimiento As String, ByVal ParamArray valores() As Object) As DataTable
