@@ -39,7 +39,7 @@ Namespace Comun
         ''' <summary>The values of a column, joined by the separator.</summary>
         Public Function CogeCadenaValores(ByVal tabla As DataTable, ByVal columna As String, ByVal separador As Char) As String
             If tabla Is Nothing OrElse Not tabla.Columns.Contains(columna) Then Return String.Empty
-            Return String.Join(separador, FilasVivas(tabla).Where(Function(r) Not IsDBNull(r(columna))).Select(Function(r) Convert.ToString(r(columna))))
+            Return CogeCadenaValores(FilasVivas(tabla), columna, separador)
         End Function
 
         ''' <summary>The values of a column of some rows, joined by the separator.</summary>
