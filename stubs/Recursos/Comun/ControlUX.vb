@@ -47,9 +47,7 @@ Namespace Comun
         ''' <summary>The data row of the grid's current row, or Nothing.</summary>
         <Extension()>
         Public Function CogeRegistroActual(ByVal grid As DataGridView) As DataRow
-            If grid Is Nothing OrElse grid.CurrentRow Is Nothing Then Return Nothing
-            Dim vista As DataRowView = TryCast(grid.CurrentRow.DataBoundItem, DataRowView)
-            Return If(vista Is Nothing, Nothing, vista.Row)
+            Return If(grid Is Nothing, Nothing, FilaDe(grid.CurrentRow))
         End Function
 
         ''' <summary>Shows a table in a grid, through the grid's own columns when it has them.</summary>
