@@ -2,20 +2,27 @@ Namespace Comun
     ''' <summary>Reports and PDF files.</summary>
     Partial Public Module Impresiones
 
+        ''' <summary>Opens a report file in the report engine (a host reached by its automation name) with
+        ''' its filter, data and parameters.</summary>
+        Private Function AbreInforme(ByVal rutaInforme As String, ByVal filtro As String, ByVal parametros As IDictionary, ByVal origenDatos As DataSet) As Object
+            Dim motor As Object = CreateObject("CrystalRuntime.Application")
+            Dim informe As Object = motor.OpenReport(rutaInforme)
+            If Not String.IsNullOrEmpty(filtro) Then informe.RecordSelectionFormula = filtro
+            If origenDatos IsNot Nothing Then informe.Database.SetDataSource(origenDatos)
+            If parametros IsNot Nothing Then
+                For Each clave As Object In parametros.Keys
+                    informe.ParameterFields.GetItemByName(CStr(clave)).AddCurrentValue(parametros(clave))
+                Next
+            End If
+            Return informe
+        End Function
+
         ''' <summary>Exports a report file to PDF through the report engine (a host reached by its
         ''' automation name) and returns the PDF's path, or an empty string when it fails.</summary>
         Public Function ExportarReportAPDF(ByVal rutaInforme As String, ByVal filtro As String, Optional ByVal parametros As IDictionary = Nothing, Optional ByVal origenDatos As DataSet = Nothing, Optional ByVal usuario As String = "", Optional ByVal contrasena As String = "") As String
             Try
                 Dim destino As String = IO.Path.Combine(WindowsAPI.CogerCarpetaTemporalGalvara(), IO.Path.GetFileNameWithoutExtension(WindowsAPI.RutaLocal(rutaInforme)) & Datos.GenerarTimeStamp() & ".pdf")
-                Dim motor As Object = CreateObject("CrystalRuntime.Application")
-                Dim informe As Object = motor.OpenReport(rutaInforme)
-                If Not String.IsNullOrEmpty(filtro) Then informe.RecordSelectionFormula = filtro
-                If origenDatos IsNot Nothing Then informe.Database.SetDataSource(origenDatos)
-                If parametros IsNot Nothing Then
-                    For Each clave As Object In parametros.Keys
-                        informe.ParameterFields.GetItemByName(CStr(clave)).AddCurrentValue(parametros(clave))
-                    Next
-                End If
+                Dim informe As Object = AbreInforme(rutaInforme, filtro, parametros, origenDatos)
                 informe.ExportOptions.DestinationType = 1
                 informe.ExportOptions.FormatType = 31
                 informe.ExportOptions.DiskFileName = destino
@@ -33,15 +40,7 @@ Namespace Comun
         End Sub
 
         Public Sub ImprimirReport(ByVal rutaInforme As String, ByVal filtro As String, ByVal parametros As IDictionary, ByVal origenDatos As DataSet, ByVal impresora As String, ByVal copias As Integer, ByVal intercalar As Boolean)
-            Dim motor As Object = CreateObject("CrystalRuntime.Application")
-            Dim informe As Object = motor.OpenReport(rutaInforme)
-            If Not String.IsNullOrEmpty(filtro) Then informe.RecordSelectionFormula = filtro
-            If origenDatos IsNot Nothing Then informe.Database.SetDataSource(origenDatos)
-            If parametros IsNot Nothing Then
-                For Each clave As Object In parametros.Keys
-                    informe.ParameterFields.GetItemByName(CStr(clave)).AddCurrentValue(parametros(clave))
-                Next
-            End If
+            Dim informe As Object = AbreInforme(rutaInforme, filtro, parametros, origenDatos)
             If Not String.IsNullOrEmpty(impresora) Then informe.SelectPrinter(String.Empty, impresora, String.Empty)
             informe.PrintOut(False, copias, intercalar)
         End Sub
