@@ -83,28 +83,12 @@ Public Module Declaraciones
 			Global.Recursos.Declaraciones.GLOBAL_UsuarioNombre = value
 		End Set
 	End Property
-	Friend Property GLOBAL_IdAplicacion As Integer
-		Get
-			Return Global.Recursos.Declaraciones.GLOBAL_IdAplicacion
-		End Get
-		Set(value As Integer)
-			Global.Recursos.Declaraciones.GLOBAL_IdAplicacion = value
-		End Set
-	End Property
 	Friend Property GLOBAL_IdAplicacionDistribucion As Integer
 		Get
 			Return Global.Recursos.Declaraciones.GLOBAL_IdAplicacionDistribucion
 		End Get
 		Set(value As Integer)
 			Global.Recursos.Declaraciones.GLOBAL_IdAplicacionDistribucion = value
-		End Set
-	End Property
-	Friend Property GLOBAL_TiempoDiseno As Boolean
-		Get
-			Return Global.Recursos.Declaraciones.GLOBAL_TiempoDiseno
-		End Get
-		Set(value As Boolean)
-			Global.Recursos.Declaraciones.GLOBAL_TiempoDiseno = value
 		End Set
 	End Property
 
@@ -162,30 +146,6 @@ Public Module Declaraciones
 		End Get
 		Set(value As Boolean)
 			Global.Recursos.Declaraciones.GLOBAL_UsoBloqueoDocumentos = value
-		End Set
-	End Property
-	Friend Property GLOBAL_UsoActividadDocumentos As Boolean
-		Get
-			Return Global.Recursos.Declaraciones.GLOBAL_UsoActividadDocumentos
-		End Get
-		Set(value As Boolean)
-			Global.Recursos.Declaraciones.GLOBAL_UsoActividadDocumentos = value
-		End Set
-	End Property
-	Friend Property GLOBAL_VentanaControlErroresPersonalizada As Boolean
-		Get
-			Return Global.Recursos.Declaraciones.GLOBAL_VentanaControlErroresPersonalizada
-		End Get
-		Set(value As Boolean)
-			Global.Recursos.Declaraciones.GLOBAL_VentanaControlErroresPersonalizada = value
-		End Set
-	End Property
-	Friend Property GLOBAL_OdbcTemporalAplicacion As String
-		Get
-			Return Global.Recursos.Declaraciones.GLOBAL_OdbcTemporalAplicacion
-		End Get
-		Set(value As String)
-			Global.Recursos.Declaraciones.GLOBAL_OdbcTemporalAplicacion = value
 		End Set
 	End Property
 
