@@ -441,11 +441,6 @@ Public Class ArchivosAgrupacionesModiForm
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Normal-mode files are downloaded to the temp folder and remembered for upload after editing.
-    ''' UNC and FTPCarpeta files are opened in place and never uploaded from here. Any other mode
-    ''' does nothing.
-    ''' </summary>
     Private Sub Imprimir(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             Dim row As DataRow = CogeRegistroActual(If(CType(sender, DataGridView).Name = uxgrd.Name, uxgrd, uxgrdDetalles))
@@ -468,6 +463,11 @@ Public Class ArchivosAgrupacionesModiForm
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Normal-mode files are downloaded to the temp folder and remembered for upload after editing.
+    ''' UNC and FTPCarpeta files are opened in place and never uploaded from here. Any other mode
+    ''' does nothing.
+    ''' </summary>
     Private Sub AbrirArchivo(ByVal sender As Object, ByVal e As System.EventArgs)
 
         Try
