@@ -12,6 +12,8 @@ Public Class ComboBoxI
     Public Property IgnorarBorrarValor As Boolean
     ''' <summary>No empty item: the first item is chosen when the list is loaded.</summary>
     Public Property SeleccionarSiempre As Boolean
+    ''' <summary>With SeleccionarSiempre, the empty first item stays, and it is the one chosen.</summary>
+    Public Property AnadirElementoSinAsignar As Boolean
     Public ReadOnly Property CustomTable As New CustomTableI
     Public ReadOnly Property ParametrosSelect As New ColeccionParametros
 
@@ -73,7 +75,7 @@ Public Class ComboBoxI
         Else
             Return
         End If
-        If Not SeleccionarSiempre Then tabla.Rows.InsertAt(tabla.NewRow(), 0)
+        If Not SeleccionarSiempre OrElse AnadirElementoSinAsignar Then tabla.Rows.InsertAt(tabla.NewRow(), 0)
         DataSource = Nothing
         ValueMember = MiembroValor
         DisplayMember = MiembroMostrar

@@ -51,20 +51,12 @@ Public Class FiltroCombo
         CargaDatos()
     End Sub
 
-    ''' <summary>Loads the items, keeping the value chosen when it is still there; with
-    ''' SeleccionarSiempre the empty first item goes (unless AnadirElementoSinAsignar) and the
-    ''' first record is chosen.</summary>
+    ''' <summary>Loads the items (see ComboBoxI.SeleccionarSiempre), keeping the value chosen when it is still there.</summary>
     Public Sub CargaDatos()
         Dim anterior As Object = If(myComboBox.DataSource Is Nothing, Nothing, myComboBox.SelectedValue)
         SinMarcar(Sub()
                       myComboBox.Cargar()
-                      Dim tabla As DataTable = TryCast(myComboBox.DataSource, DataTable)
-                      If tabla Is Nothing Then Return
-                      If SeleccionarSiempre Then
-                          If Not AnadirElementoSinAsignar AndAlso tabla.Rows.Count > 0 Then tabla.Rows.RemoveAt(0)
-                          If tabla.Rows.Count > 0 Then myComboBox.SelectedIndex = 0
-                      End If
-                      If anterior IsNot Nothing AndAlso Not IsDBNull(anterior) Then myComboBox.Valor = anterior
+                      If TypeOf myComboBox.DataSource Is DataTable AndAlso anterior IsNot Nothing AndAlso Not IsDBNull(anterior) Then myComboBox.Valor = anterior
                   End Sub)
     End Sub
 
@@ -137,6 +129,22 @@ Public Class FiltroCombo
     Public Property ModoSeleccionLista As Comun.ControlUX.ModoSeleccionLista
     Public Property AutoCargarDatos As Boolean
     Public Property UsarComboEscribe As Boolean
+
     Public Property SeleccionarSiempre As Boolean
+        Get
+            Return myComboBox.SeleccionarSiempre
+        End Get
+        Set(ByVal value As Boolean)
+            myComboBox.SeleccionarSiempre = value
+        End Set
+    End Property
+
     Public Property AnadirElementoSinAsignar As Boolean
+        Get
+            Return myComboBox.AnadirElementoSinAsignar
+        End Get
+        Set(ByVal value As Boolean)
+            myComboBox.AnadirElementoSinAsignar = value
+        End Set
+    End Property
 End Class
