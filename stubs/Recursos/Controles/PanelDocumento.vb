@@ -1,11 +1,8 @@
-Imports System.Text.RegularExpressions
-
 ''' <summary>Identity document: its type (DNI, NIE, passport, CIF…, with the ids of the designer)
 ''' and number, which Validar checks for the Spanish types.</summary>
 Partial Public Class PanelDocumento
     Inherits UserControl
 
-    Private Const LetrasDni As String = "TRWAGMYFPDXBNJZSQVHLCKE"
     Private ReadOnly myComboBoxTipoDocumento As New ComboBoxI With {.DropDownStyle = ComboBoxStyle.DropDownList, .Location = New Point(0, 0), .Width = 90, .Name = "uxcmbTipoDocumento"}
     Private ReadOnly myLabelDocumento As New Label With {.Text = "Nº", .AutoSize = True, .Location = New Point(95, 3)}
     Private ReadOnly myTextBoxDocumento As New TextBoxI With {.CharacterCasing = CharacterCasing.Upper, .Location = New Point(120, 0), .Anchor = AnchorStyles.Left Or AnchorStyles.Top Or AnchorStyles.Right, .Name = "uxtxtDocumento"}
@@ -64,23 +61,20 @@ Partial Public Class PanelDocumento
             If IdPaisActual > 0 AndAlso IdPaisActual <> IdPaisEspana Then Return True
             Dim documento As String = myTextBoxDocumento.Text.Trim().ToUpperInvariant()
             Dim tipo As Integer = CInt(If(Comun.Datos.IsNullOrNothing(ComboBoxTipoDocumento.SelectedValue), 0, ComboBoxTipoDocumento.SelectedValue))
-            If tipo = 0 Then Return True
-            If tipo = IdTipoDni Then
-                Return Regex.IsMatch(documento, "^\d{8}[A-Z]$") AndAlso LetrasDni(CInt(documento.Substring(0, 8)) Mod 23) = documento(8)
+            Dim clase As Comun.Datos.RegExp.TipoDocumentoIdentificacion
+            If tipo = 0 Then
+                Return True
+            ElseIf tipo = IdTipoDni Then
+                clase = Comun.Datos.RegExp.TipoDocumentoIdentificacion.Nif
             ElseIf tipo = IdTipoNie Then
-                If Not Regex.IsMatch(documento, "^[XYZ]\d{7}[A-Z]$") Then Return False
-                Return LetrasDni(CInt("XYZ".IndexOf(documento(0)) & documento.Substring(1, 7)) Mod 23) = documento(8)
+                clase = Comun.Datos.RegExp.TipoDocumentoIdentificacion.Nie
             ElseIf tipo = IdTipoCif Then
-                If Not Regex.IsMatch(documento, "^[ABCDEFGHJKLMNPQRSUVW]\d{7}[0-9A-J]$") Then Return False
-                Dim suma As Integer = 0
-                For i As Integer = 1 To 7
-                    Dim cifra As Integer = CInt(CStr(documento(i)))
-                    suma += If(i Mod 2 = 0, cifra, (cifra * 2) \ 10 + (cifra * 2) Mod 10)
-                Next
-                Dim control As Integer = (10 - suma Mod 10) Mod 10
-                Return documento(8) = CChar(CStr(control)) OrElse documento(8) = "JABCDEFGHI"(control)
+                clase = Comun.Datos.RegExp.TipoDocumentoIdentificacion.Cif
+            Else
+                Return True
             End If
-            Return True
+            ' The number is taken as written: a space or hyphen inside it, which RegExp would drop, makes it wrong.
+            Return Not documento.Contains(" ") AndAlso Not documento.Contains("-") AndAlso Comun.Datos.RegExp.ValidarDocumentoIdentificacion(documento, clase)
         End Get
     End Property
 
