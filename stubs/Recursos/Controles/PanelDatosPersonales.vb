@@ -7,7 +7,7 @@ Public Class PanelDatosPersonales
     Private ReadOnly myTextBoxPrimerApellido As New TextBoxI With {.Name = "uxtxtPrimerApellido"}
     Private ReadOnly myTextBoxSegundoApellido As New TextBoxI With {.Name = "uxtxtSegundoApellido"}
     Private ReadOnly myDateTimePickerFechaNacimiento As New DateTimePicker With {.Format = DateTimePickerFormat.Short, .Name = "uxdtpFechaNacimiento"}
-    Private ReadOnly myComboBoxSexo As New ComboBoxI With {.DropDownStyle = ComboBoxStyle.DropDownList, .Name = "uxcmbSexo"}
+    Private ReadOnly myComboBoxSexo As New ComboBoxI With {.DropDownStyle = ComboBoxStyle.DropDownList, .SeleccionarSiempre = True, .Name = "uxcmbSexo"}
     Private ReadOnly myTextBoxNuss As New TextBoxI With {.Name = "uxtxtNuss"}
 
     Public Sub New()
@@ -29,13 +29,10 @@ Public Class PanelDatosPersonales
     ''' <summary>Loads the list of sexes once.</summary>
     Private Sub CargaSexos()
         If myComboBoxSexo.DataSource IsNot Nothing OrElse String.IsNullOrEmpty(ProcedimientoSexo) Then Return
-        Dim tabla As DataTable = Comun.Datos.Select(ProcedimientoSexo.Trim(), ParametrosSelect.Parametros.Clonar())
-        For Each columna As String In {MiembroValorSexo, MiembroMostrarSexo}
-            If Not String.IsNullOrEmpty(columna) AndAlso Not tabla.Columns.Contains(columna) Then tabla.Columns.Add(columna)
-        Next
-        myComboBoxSexo.ValueMember = MiembroValorSexo
-        myComboBoxSexo.DisplayMember = MiembroMostrarSexo
-        myComboBoxSexo.DataSource = tabla
+        myComboBoxSexo.ProcSelect = ProcedimientoSexo.Trim()
+        myComboBoxSexo.MiembroValor = MiembroValorSexo
+        myComboBoxSexo.MiembroMostrar = MiembroMostrarSexo
+        myComboBoxSexo.Cargar()
     End Sub
 
     Public ReadOnly Property TextBoxNombre As TextBoxI
@@ -75,7 +72,12 @@ Public Class PanelDatosPersonales
         End Get
     End Property
 
-    Public ReadOnly Property ParametrosSelect As New ColeccionParametros
+    Public ReadOnly Property ParametrosSelect As ColeccionParametros
+        Get
+            Return myComboBoxSexo.ParametrosSelect
+        End Get
+    End Property
+
     Public Property ProcedimientoSexo As String
     Public Property MiembroMostrarSexo As String
     Public Property MiembroValorSexo As String
