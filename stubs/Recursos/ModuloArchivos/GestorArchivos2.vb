@@ -163,10 +163,8 @@ Namespace ModuloArchivos
 
         ''' <summary>The address of the content on the FTP server or the web.</summary>
         Private Shared Function Direccion(ByVal archivo As Archivo) As String
-            If archivo.ModoGuardado = TipoModoGuardado.FTP Then
-                Return "ftp://" & archivo.ServidorFtp.TrimEnd("/"c) & "/" & archivo.RutaDestino.Replace("\"c, "/"c).Trim("/"c) & "/" & archivo.Documento
-            End If
-            Return archivo.DireccionWeb.TrimEnd("/"c) & "/" & archivo.RutaDestino.Replace("\"c, "/"c).Trim("/"c) & "/" & archivo.Documento
+            Dim servidor As String = If(archivo.ModoGuardado = TipoModoGuardado.FTP, "ftp://" & archivo.ServidorFtp.TrimEnd("/"c), archivo.DireccionWeb.TrimEnd("/"c))
+            Return servidor & "/" & archivo.RutaDestino.Replace("\"c, "/"c).Trim("/"c) & "/" & archivo.Documento
         End Function
 
         ''' <summary>Writes the content where the document keeps it: its folder, the FTP server or the web.</summary>
