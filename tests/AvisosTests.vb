@@ -17,11 +17,6 @@ Public Class AvisosTests
         Return Filas(formulario, "uxgrd").Select(Function(r) r(nombre)).ToArray()
     End Function
 
-    Private Shared Function ErrorDe(ByVal formulario As Form, ByVal control As Control) As String
-        Dim errores = CType(formulario.GetType().GetField("_uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(formulario), ErrorProvider)
-        Return errores.GetError(control)
-    End Function
-
     ' A9: FTP accounts; the password is kept encoded and shown decoded.
     <Test>
     Public Sub CuentasFTP()
@@ -29,7 +24,7 @@ Public Class AvisosTests
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of AvisosCuentasFTPModiForm)()
         Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
-        Assert.That(ErrorDe(modi, Texto(modi, "uxtxtDireccion")), [Is].EqualTo("Por favor, introduzca la dirección."))
+        Assert.That(Aviso(modi, Texto(modi, "uxtxtDireccion")), [Is].EqualTo("Por favor, introduzca la dirección."))
         Texto(modi, "uxtxtDireccion").Valor = "ftp://ftp.ejemplo.es"
         Texto(modi, "uxtxtUsuario").Valor = "usuario"
         Texto(modi, "uxtxtContraseña").Valor = "clave"
@@ -100,7 +95,7 @@ Public Class AvisosTests
         Comun.Datos.Execute("up_av_RegistroAvisos_Insert", "@IdRegistroAviso", 1, "@IdAviso", 1, "@NombreAviso", "Primero", "@IdTipoEstadoEnvio", 16, "@TieneArchivosAdjuntos", 0, "@IdTipoEnvio", 4)
         Dim lista = AbreDesdeMenu(Of AvisosForm)()
         Dim modi = NuevoAviso(lista, "Primero", "no es un correo")
-        Assert.That(ErrorDe(modi, Texto(modi, "uxtxtListaDestinatarios")), Does.StartWith("Uno o más elementos de la lista de destinatarios es incorrecto"))
+        Assert.That(Aviso(modi, Texto(modi, "uxtxtListaDestinatarios")), Does.StartWith("Uno o más elementos de la lista de destinatarios es incorrecto"))
         modi.Close()
         NuevoAviso(lista, "Primero", "ana@ejemplo.es")
         NuevoAviso(lista, "Segundo", "luis@ejemplo.es")
@@ -130,7 +125,7 @@ Public Class AvisosTests
             Guarda(enlace)
         Next
         Dim repetido = Hijo(Of AvisosOrigenesEnvioAvisosModiForm)()
-        Assert.That(ErrorDe(repetido, Control(Of LabelBuscar)(repetido, "uxfndIdOrigenEnvio")), [Is].EqualTo("Ya existe una relación entre el aviso y el origen de envío seleccionados."))
+        Assert.That(Aviso(repetido, Control(Of LabelBuscar)(repetido, "uxfndIdOrigenEnvio")), [Is].EqualTo("Ya existe una relación entre el aviso y el origen de envío seleccionados."))
         Assert.That(Comun.Datos.Select("up_av_AvisosOrigenesEnvio_Select", "@IdAviso", 1, "@IdOrigenEnvio", 1).Rows.Count, [Is].EqualTo(1))
     End Sub
 
@@ -140,7 +135,7 @@ Public Class AvisosTests
         TiposCerrados()
         Dim modi = AbreDesdeMenu(Of AvisosConfiguracionGeneralModiForm)()
         Dim fondo = Nuevo(Of AvisosFondosForm, AvisosFondosModiForm)(modi, "uxfndIdFondoEmail", {"uxtxtNombre", "Corporativo", "uxtxtPie", "<p>Pie</p>"})
-        Assert.That(ErrorDe(fondo, Texto(fondo, "uxtxtCabecera")), [Is].EqualTo("Por favor, introduzca la cabecera."))
+        Assert.That(Aviso(fondo, Texto(fondo, "uxtxtCabecera")), [Is].EqualTo("Por favor, introduzca la cabecera."))
         Texto(fondo, "uxtxtCabecera").Valor = "<h1>Empresa</h1>"
         Guarda(fondo)
         EligePrimero(Of AvisosFondosForm)()
@@ -169,7 +164,7 @@ Public Class AvisosTests
             Guarda(nuevo)
         Next
         Dim repetido = Hijo(Of AvisosOrigenesEnvioModiForm)()
-        Assert.That(ErrorDe(repetido, Texto(repetido, "uxtxtNombre")), [Is].EqualTo("Ya existe un origen de envío con este mismo nombre. Los nombres deben ser distintos."))
+        Assert.That(Aviso(repetido, Texto(repetido, "uxtxtNombre")), [Is].EqualTo("Ya existe un origen de envío con este mismo nombre. Los nombres deben ser distintos."))
         Assert.That(Columna(lista, "Descripcion"), [Is].EqualTo({"Facturas emitidas"}))
         SeleccionaFila(lista, "uxgrd", 0)
         Pulsa(lista, "uxToolStripButtonEliminar")
@@ -183,7 +178,7 @@ Public Class AvisosTests
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of AvisosPlantillasDestinatariosModiForm)()
         Guarda(modi)
-        Assert.That(ErrorDe(modi, Texto(modi, "uxtxtNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Assert.That(Aviso(modi, Texto(modi, "uxtxtNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
         Texto(modi, "uxtxtNombre").Valor = "Dirección"
         Texto(modi, "uxtxtDireccionesDestinatarios").Valor = "dir@ejemplo.es"
         Control(Of RadioButton)(modi, "uxoptEnvioEnPila").Checked = True

@@ -35,11 +35,6 @@ Public Class FacturacionTests
         Return textos
     End Function
 
-    ''' <summary>The error an edit screen shows beside a control.</summary>
-    Private Shared Function Aviso(ByVal formulario As Form, ByVal control As Control) As String
-        Return CType(formulario.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(formulario), ErrorProvider).GetError(control)
-    End Function
-
     ''' <summary>Lets the screen's background searches end.</summary>
     Private Shared Sub Espera(ByVal condicion As Func(Of Boolean))
         Dim limite As Date = Now.AddSeconds(10)

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports NUnit.Framework
 Imports Recursos
 Imports General
@@ -21,8 +20,7 @@ Public Class GeneralCarpetasTests
 
             modi.uxtxtDirectorio.Valor = carpeta
             Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
-            Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
-            Assert.That(errores.GetError(modi.uxtxtNombre), [Is].EqualTo("Por favor, introduzca un nombre."))
+            Assert.That(Aviso(modi, modi.uxtxtNombre), [Is].EqualTo("Por favor, introduzca un nombre."))
             Assert.That(Comun.Datos.Select("up_ArchivosHotFolders_Select").Rows, [Is].Empty)
 
             modi.uxtxtNombre.Valor = "Escáner"

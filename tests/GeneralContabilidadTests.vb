@@ -21,11 +21,6 @@ Public Class GeneralContabilidadTests
         Threading.Thread.CurrentThread.CurrentCulture = myCultura
     End Sub
 
-    Private Shared Function Aviso(ByVal formulario As Form, ByVal nombre As String) As String
-        Dim errores = CType(formulario.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(formulario), ErrorProvider)
-        Return errores.GetError(Control(Of Control)(formulario, nombre))
-    End Function
-
     Private Shared Function Registros(ByVal procedimiento As String, ByVal ParamArray filtro() As Object) As List(Of DataRow)
         Return Comun.Datos.Select(procedimiento, filtro).Rows.Cast(Of DataRow)().ToList()
     End Function

@@ -27,11 +27,6 @@ Public Class GeneralContactosTests
         Application.DoEvents()
     End Sub
 
-    Private Shared Function ErrorDe(ByVal modi As Form, ByVal nombre As String) As String
-        Dim errores = Campo(Of ErrorProvider)(modi, "uxErrorProvider")
-        Return errores.GetError(modi.Controls.Find(nombre, True).Single())
-    End Function
-
     Private Shared Function Columna(ByVal lista As Form, ByVal nombre As String) As Object()
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
         Return Filas(lista, "uxgrd").Select(Function(r) r(nombre)).ToArray()
@@ -62,7 +57,7 @@ Public Class GeneralContactosTests
         Dim modi = Hijo(Of AlertasModiForm)()
         Control(Of LabelText)(modi, "uxtxtDescripcion").Valor = "Recibo devuelto"
         Guarda(modi)
-        Assert.That(ErrorDe(modi, "uxcmbTipoAlerta"), [Is].EqualTo("Por favor, introduzca un tipo de alerta."))
+        Assert.That(Aviso(modi, "uxcmbTipoAlerta"), [Is].EqualTo("Por favor, introduzca un tipo de alerta."))
         Control(Of LabelCombo)(modi, "uxcmbTipoAlerta").Valor = 7
         Guarda(modi)
 
@@ -84,7 +79,7 @@ Public Class GeneralContactosTests
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of TModi)()
         Guarda(modi)
-        Assert.That(ErrorDe(modi, texto), [Is].EqualTo(mensaje))
+        Assert.That(Aviso(modi, texto), [Is].EqualTo(mensaje))
         If completa IsNot Nothing Then completa(modi)
         Control(Of LabelText)(modi, texto).Valor = "Primero"
         Guarda(modi)
@@ -174,7 +169,7 @@ Public Class GeneralContactosTests
         Dim modi = Hijo(Of ContactosPermisosModiForm)()
         Control(Of LabelCombo)(modi, "uxcmbTipoPropietario_Realizador").Valor = 4
         Guarda(modi)
-        Assert.That(ErrorDe(modi, "uxfndPropietario_Realizador"), [Is].EqualTo("Debe seleccionar el propietario realizador."))
+        Assert.That(Aviso(modi, "uxfndPropietario_Realizador"), [Is].EqualTo("Debe seleccionar el propietario realizador."))
         Control(Of LabelBuscar)(modi, "uxfndPropietario_Realizador").Valor = 9
         Control(Of RadioButtonI)(modi, "uxoptGeneral").Checked = True
         Control(Of LabelCombo)(modi, "uxcmbAccesoContacto").Valor = 1
@@ -191,7 +186,7 @@ Public Class GeneralContactosTests
     Public Sub PlantillasDeHorarios()
         Dim modi = AbreDesdeMenu(Of ContactosPlantillasModiForm)()
         Guarda(modi)
-        Assert.That(ErrorDe(modi, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Assert.That(Aviso(modi, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
         Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Mañanas"
         Dim dias = Control(Of DataGridView)(modi, "uxgrdFechas")
         dias.Rows(1).Cells(1).Value = #9:00:00 AM#
@@ -214,7 +209,7 @@ Public Class GeneralContactosTests
         Dim modi = Hijo(Of CurriculumsModiForm)()
         Dim datos = Control(Of PanelDatosPersonales)(modi, "uxPanelDatosPersonales")
         Guarda(modi)
-        Assert.That(Campo(Of ErrorProvider)(modi, "uxErrorProvider").GetError(datos.TextBoxNombre), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Assert.That(Aviso(modi, datos.TextBoxNombre), [Is].EqualTo("Por favor, introduzca un nombre."))
         datos.TextBoxNombre.Text = "Ana"
         datos.TextBoxPrimerApellido.Text = "Souto"
         Control(Of PanelDocumento)(modi, "uxPanelDocumento").TextBoxDocumento.Text = "12345678Z"
@@ -241,7 +236,7 @@ Public Class GeneralContactosTests
         modi.uxcmbTipoPropietario_Asociado.Valor = 6
         modi.uxfndPropietario_Asociado.Valor = 9
         Guarda(modi)
-        Assert.That(ErrorDe(modi, "uxfndPropietario_Realizador"), [Is].EqualTo("Por favor, seleccione el registro que crea la incidencia."))
+        Assert.That(Aviso(modi, "uxfndPropietario_Realizador"), [Is].EqualTo("Por favor, seleccione el registro que crea la incidencia."))
         Control(Of LabelCombo)(modi, "uxcmbTipoPropietario_Realizador").Valor = 6
         Control(Of LabelBuscar)(modi, "uxfndPropietario_Realizador").Valor = 9
         Guarda(modi)
@@ -260,7 +255,7 @@ Public Class GeneralContactosTests
         Dim asignacion As New CheckListAsignacionModiForm With {.IdTipoPropietario = 6, .IdPropietario = 9, .MdiParent = Principal}
         asignacion.Show()
         Control(Of Button)(asignacion, "uxbtnAñadir").PerformClick()
-        Assert.That(ErrorDe(asignacion, "uxfndCheckList"), [Is].EqualTo("Por favor, introduzca un checklist."))
+        Assert.That(Aviso(asignacion, "uxfndCheckList"), [Is].EqualTo("Por favor, introduzca un checklist."))
         Control(Of LabelBuscar)(asignacion, "uxfndCheckList").Valor = 3
         Control(Of Button)(asignacion, "uxbtnAñadir").PerformClick()
         Assert.That(Comun.Datos.Select("up_MCL_CheckLists_Propietarios_Select", "@IdPropietario", 9).Rows.Count, [Is].EqualTo(1))
@@ -327,7 +322,7 @@ Public Class GeneralContactosTests
         modi.uxcmbTipoPropietario_Asociado.Valor = 4
         modi.uxfndPropietario_Asociado.Valor = 9
         Guarda(modi)
-        Assert.That(ErrorDe(modi, "uxfndPropietario_Realizador"), [Is].EqualTo("Por favor, seleccione el registro que realiza el contacto."))
+        Assert.That(Aviso(modi, "uxfndPropietario_Realizador"), [Is].EqualTo("Por favor, seleccione el registro que realiza el contacto."))
         modi.uxcmbTipoPropietario_Realizador.Valor = 4
         modi.uxfndPropietario_Realizador.Valor = 9
         modi.uxtxtObservaciones.Valor = "Llamada de bienvenida"
@@ -354,7 +349,7 @@ Public Class GeneralContactosTests
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of ContactosClasificacionesModiForm)()
         Guarda(modi)
-        Assert.That(ErrorDe(modi, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Assert.That(Aviso(modi, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
         Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Interesado"
         Guarda(modi)
         Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Interesado"}))

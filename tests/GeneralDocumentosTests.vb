@@ -36,11 +36,6 @@ Public Class GeneralDocumentosTests
         End If
     End Sub
 
-    Private Shared Function Aviso(ByVal formulario As Form, ByVal control As Control) As String
-        Dim errores = CType(formulario.GetType().GetProperty("uxErrorProvider", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(formulario), ErrorProvider)
-        Return errores.GetError(control)
-    End Function
-
     Private Shared Function Columna(ByVal procedimiento As String, ByVal campo As String) As IEnumerable(Of Object)
         Return Comun.Datos.Select(procedimiento).Rows.Cast(Of DataRow)().Select(Function(r) r(campo))
     End Function

@@ -46,12 +46,6 @@ Public Class GeneralElearningTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>The message the screen's own check put beside a control.</summary>
-    Private Shared Function Aviso(ByVal formulario As Form, ByVal nombre As String) As String
-        Dim errores = CType(formulario.GetType().GetProperty("uxErrorProvider", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(formulario), ErrorProvider)
-        Return errores.GetError(Control(Of Control)(formulario, nombre))
-    End Function
-
     Private Shared Function Columna(ByVal procedimiento As String, ByVal campo As String) As IEnumerable(Of Object)
         Return Comun.Datos.Select(procedimiento).Rows.Cast(Of DataRow)().Select(Function(r) r(campo))
     End Function

@@ -126,8 +126,7 @@ Public Class GeneralInformesTests
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of InformesConfiguracionEnviosModiForm)()
         Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
-        Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
-        Assert.That(errores.GetError(Control(Of LabelText)(modi, "uxtxtNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Assert.That(Aviso(modi, Control(Of LabelText)(modi, "uxtxtNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
         Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Facturas a clientes"
         Control(Of LabelText)(modi, "uxtxtAsunto").Valor = "Su factura"
         Control(Of CheckBox)(modi, "uxchkAsignarAlRegistro").Checked = True
@@ -178,8 +177,7 @@ Public Class GeneralInformesTests
         Control(Of LabelCombo)(modi, "uxcmbOrigenImpresion").Valor = 1
         Control(Of LabelCombo)(modi, "uxcmbInforme").Valor = 4
         Control(Of Button)(modi, "uxbtnAñadir").PerformClick()
-        Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
-        Assert.That(errores.GetError(Control(Of LabelCombo)(modi, "uxcmbFiltro")), [Is].EqualTo("Por favor, selecciona un filtro."))
+        Assert.That(Aviso(modi, Control(Of LabelCombo)(modi, "uxcmbFiltro")), [Is].EqualTo("Por favor, selecciona un filtro."))
 
         Control(Of LabelCombo)(modi, "uxcmbFiltro").Valor = 1
         Control(Of LabelCombo)(modi, "uxcmbValores").Valor = 7
@@ -255,8 +253,7 @@ Public Class GeneralInformesTests
         Assert.That(combo.Valor, [Is].EqualTo(1))
         combo.ComboBox.SelectedIndex = -1
         Pulsa(modi, "uxToolStripButtonGuardar")
-        Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
-        Assert.That(errores.GetError(combo), [Is].EqualTo("Por favor, introduzca un tipo de informe."))
+        Assert.That(Aviso(modi, combo), [Is].EqualTo("Por favor, introduzca un tipo de informe."))
 
         combo.Valor = 2
         Pulsa(modi, "uxToolStripButtonGuardar")

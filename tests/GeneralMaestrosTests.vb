@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports NUnit.Framework
 Imports Recursos
 Imports General
@@ -12,12 +11,6 @@ Public Class GeneralMaestrosTests
 
     Private Shared Function Texto(ByVal formulario As Form, ByVal nombre As String) As LabelText
         Return Control(Of LabelText)(formulario, nombre)
-    End Function
-
-    ''' <summary>The message the screen's own check put beside a control.</summary>
-    Private Shared Function Aviso(ByVal formulario As Form, ByVal nombre As String) As String
-        Dim errores = CType(formulario.GetType().GetProperty("uxErrorProvider", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(formulario), ErrorProvider)
-        Return errores.GetError(Control(Of Control)(formulario, nombre))
     End Function
 
     Private Shared Function Columna(ByVal procedimiento As String, ByVal campo As String) As IEnumerable(Of Object)

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports NUnit.Framework
 Imports Recursos
 Imports General
@@ -17,12 +16,6 @@ Public Class GeneralSociedadesTests
         Dim salida = parametros.Add(clave, 0, ParameterDirection.Output)
         Comun.Datos.Execute(procedimiento, parametros)
         Return CInt(salida.Value)
-    End Function
-
-    ''' <summary>The message the screen's own check put beside a control.</summary>
-    Private Shared Function Aviso(ByVal formulario As Form, ByVal nombre As String) As String
-        Dim errores = CType(formulario.GetType().GetProperty("uxErrorProvider", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(formulario), ErrorProvider)
-        Return errores.GetError(Control(Of Control)(formulario, nombre))
     End Function
 
     Private Shared Sub Busca(ByVal lista As Form)

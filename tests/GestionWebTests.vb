@@ -28,8 +28,7 @@ Public Class GestionWebTests
         Control(Of ComboBoxI)(modi, "uxComboBoxIPublicar").Valor = 1
         ' A document without a title is refused with the screen's own message.
         Acepta(Sub() Control(Of Button)(modi, "uxButtonGuardar").PerformClick())
-        Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
-        Assert.That(errores.GetError(Control(Of TextBox)(modi, "uxTextBoxTitulo")), [Is].EqualTo("Por favor, introduzca un título."))
+        Assert.That(Aviso(modi, Control(Of TextBox)(modi, "uxTextBoxTitulo")), [Is].EqualTo("Por favor, introduzca un título."))
         Assert.That(Documentos().Count, [Is].EqualTo(1))
 
         Control(Of TextBox)(modi, "uxTextBoxTitulo").Text = "Matrícula"

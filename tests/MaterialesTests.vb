@@ -16,8 +16,7 @@ Public Class MaterialesTests
         Assert.That(Control(Of ComboBox)(modi, "uxComboBoxTipo").SelectedValue, [Is].EqualTo(libro))
 
         Acepta(Sub() Control(Of Button)(modi, "uxButtonGuardar").PerformClick())
-        Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
-        Assert.That(errores.GetError(Control(Of TextBox)(modi, "uxTextBoxNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Assert.That(Aviso(modi, Control(Of TextBox)(modi, "uxTextBoxNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
 
         Control(Of TextBox)(modi, "uxTextBoxCodigo").Text = "M-1"
         Control(Of TextBox)(modi, "uxTextBoxNombre").Text = "Cocina básica"
@@ -142,8 +141,7 @@ Public Class MaterialesTests
         Assert.That(Control(Of LabelText)(envio, "uxtxtDireccion").Valor, [Is].EqualTo("Rúa Vella 1"))
         Assert.That(Filas(envio, "uxgrdManuales").Select(Function(r) r("Manual") & "x" & r("Cantidad")), [Is].EqualTo({"Salax3"}))
         Control(Of Button)(envio, "uxbtnGuardar").PerformClick()
-        Dim errores = CType(envio.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(envio), ErrorProvider)
-        Assert.That(errores.GetError(Control(Of LabelDate)(envio, "uxpckFechaExpedicion")), [Is].EqualTo("Por favor, introduzca la fecha de expedición."))
+        Assert.That(Aviso(envio, Control(Of LabelDate)(envio, "uxpckFechaExpedicion")), [Is].EqualTo("Por favor, introduzca la fecha de expedición."))
         Control(Of LabelDate)(envio, "uxpckFechaExpedicion").DateChecked = True
         Control(Of Button)(envio, "uxbtnGuardar").PerformClick()
         Assert.That(envio.IsDisposed, [Is].True)

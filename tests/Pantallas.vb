@@ -57,6 +57,16 @@ Public MustInherit Class Pantallas
         Next
     End Function
 
+    ''' <summary>The message the screen's own check put beside a control.</summary>
+    Protected Shared Function Aviso(ByVal formulario As Form, ByVal control As Control) As String
+        Dim errores = CType(formulario.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(formulario), ErrorProvider)
+        Return errores.GetError(control)
+    End Function
+
+    Protected Shared Function Aviso(ByVal formulario As Form, ByVal nombre As String) As String
+        Return Aviso(formulario, Control(Of Control)(formulario, nombre))
+    End Function
+
     Protected Shared Function Filas(ByVal formulario As Form, ByVal grid As String) As List(Of DataRow)
         Return Control(Of DataGridView)(formulario, grid).Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, DataRowView).Row).ToList()
     End Function

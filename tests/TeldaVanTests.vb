@@ -7,10 +7,6 @@ Imports TeldaVan
 Public Class TeldaVanTests
     Inherits Pantallas
 
-    Private Shared Function Errores(ByVal formulario As Form) As ErrorProvider
-        Return CType(formulario.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(formulario), ErrorProvider)
-    End Function
-
     Private Shared Function Texto(ByVal formulario As Form, ByVal nombre As String) As TextBox
         Return Control(Of TextBox)(formulario, nombre)
     End Function
@@ -29,7 +25,7 @@ Public Class TeldaVanTests
             Texto(alumno, "uxtxtNuss").Text = "281234567840"
             Acepta(Sub() Control(Of Button)(alumno, "uxbtnGuardar").PerformClick())
             If nombre = "Eva" Then
-                Assert.That(Errores(alumno).GetError(Texto(alumno, "uxtxtDocumentoIdentificacion")), [Is].EqualTo("Ya existe un registro con este mismo DNI"))
+                Assert.That(Aviso(alumno, Texto(alumno, "uxtxtDocumentoIdentificacion")), [Is].EqualTo("Ya existe un registro con este mismo DNI"))
                 Assert.That(alumno.IsDisposed, [Is].False)
             Else
                 Assert.That(alumno.IsDisposed)
@@ -48,7 +44,7 @@ Public Class TeldaVanTests
                 "@Direccion", "Rúa do Paseo 1", "@Poblacion", "Ourense", "@CodigoPostal", "32003", "@Telefono", "988000000", "@Fax", "988000001")
         Dim delegacion = AbreDesdeMenu(Of DelegacionesInemModiForm)()
         Acepta(Sub() Control(Of Button)(delegacion, "uxButtonGuardar").PerformClick())
-        Assert.That(Errores(delegacion).GetError(Texto(delegacion, "uxTextBoxNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Assert.That(Aviso(delegacion, Texto(delegacion, "uxTextBoxNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
         Texto(delegacion, "uxTextBoxNombre").Text = "Oficina de Lugo"
         Control(Of ComboBox)(delegacion, "uxComboBoxProvincia").SelectedValue = lugo
         Acepta(Sub() Control(Of Button)(delegacion, "uxButtonGuardar").PerformClick())
@@ -61,7 +57,7 @@ Public Class TeldaVanTests
     Public Sub DatosContacto()
         Dim datos = AbreDesdeMenu(Of DatosContactoTelrivelModiForm)()
         Acepta(Sub() Control(Of Button)(datos, "uxButtonGuardar").PerformClick())
-        Assert.That(Errores(datos).GetError(Texto(datos, "uxTextBoxContacto")), [Is].EqualTo("Por favor, introduzca la persona decontacto."))
+        Assert.That(Aviso(datos, Texto(datos, "uxTextBoxContacto")), [Is].EqualTo("Por favor, introduzca la persona decontacto."))
         For Each campo In {"Contacto", "Telefono", "Fax", "Email", "Direccion"}
             Texto(datos, "uxTextBox" & campo).Text = campo & " de prueba"
         Next
@@ -78,7 +74,7 @@ Public Class TeldaVanTests
         Inserta("up_cf_Documentos_Insert", "@IdDocumento", "@Nombre", "Contrato", "@Descripcion", "", "@NombreArchivo", "contrato", "@ExtensionArchivo", "doc", "@IdDirectorio", carpeta)
         Dim documento = AbreDesdeMenu(Of DocumentosModiForm)()
         Acepta(Sub() Control(Of Button)(documento, "uxButtonGuardar").PerformClick())
-        Assert.That(Errores(documento).GetError(Texto(documento, "uxTextBoxNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Assert.That(Aviso(documento, Texto(documento, "uxTextBoxNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
         Texto(documento, "uxTextBoxNombre").Text = "Programa"
         Texto(documento, "uxTextBoxNombreArchivo").Text = "programa"
         Texto(documento, "uxTextBoxExtensionArchivo").Text = "pdf"
@@ -103,7 +99,7 @@ Public Class TeldaVanTests
         Control(Of CheckBox)(pregunta, "uxCheckBoxCorrectaA").Checked = True
         Control(Of CheckBox)(pregunta, "uxCheckBoxCorrectaC").Checked = True
         Acepta(Sub() Control(Of Button)(pregunta, "uxButtonGuardar").PerformClick())
-        Assert.That(Errores(pregunta).GetError(Control(Of Label)(pregunta, "uxLabelCorrecta")), [Is].EqualTo("No puede haber más de una respuesta correcta."))
+        Assert.That(Aviso(pregunta, Control(Of Label)(pregunta, "uxLabelCorrecta")), [Is].EqualTo("No puede haber más de una respuesta correcta."))
         Control(Of CheckBox)(pregunta, "uxCheckBoxCorrectaA").Checked = False
         Acepta(Sub() Control(Of Button)(pregunta, "uxButtonGuardar").PerformClick())
         Assert.That(pregunta.IsDisposed)
@@ -122,7 +118,7 @@ Public Class TeldaVanTests
             Control(Of LabelText)(modi, "uxtxtCodigo").Valor = convenio.Substring(0, 3).ToUpper()
             If convenio = "Comercio" Then
                 Acepta(Sub() Control(Of Button)(modi, "uxbtnGuardar").PerformClick())
-                Assert.That(Errores(modi).GetError(Control(Of LabelText)(modi, "uxtxtNombre")), [Is].EqualTo("Por favor, introduzca una denominación para el convenio."))
+                Assert.That(Aviso(modi, Control(Of LabelText)(modi, "uxtxtNombre")), [Is].EqualTo("Por favor, introduzca una denominación para el convenio."))
             End If
             Control(Of LabelText)(modi, "uxtxtNombre").Valor = convenio
             Acepta(Sub() Control(Of Button)(modi, "uxbtnGuardar").PerformClick())
@@ -162,7 +158,7 @@ Public Class TeldaVanTests
         Dim personal = AbreDesdeMenu(Of PersonalModiForm)()
         Assert.That(Texto(personal, "uxtxtDocumentoIdentificacion").Text, [Is].EqualTo("12345678Z"))
         Acepta(Sub() Control(Of Button)(personal, "uxbtnGuardar").PerformClick())
-        Assert.That(Errores(personal).GetError(Texto(personal, "uxtxtPrimerApellido")), [Is].EqualTo("Por favor, introduzca el primer apellido"))
+        Assert.That(Aviso(personal, Texto(personal, "uxtxtPrimerApellido")), [Is].EqualTo("Por favor, introduzca el primer apellido"))
         Texto(personal, "uxtxtPrimerApellido").Text = "Ríos"
         Control(Of ListBox)(personal, "uxlstTiposPersonal").SetSelected(0, True)
         Acepta(Sub() Control(Of Button)(personal, "uxbtnGuardar").PerformClick())
@@ -189,7 +185,7 @@ Public Class TeldaVanTests
         Assert.That({Control(Of ComboBox)(contacto, "uxcmbAsesoria").SelectedValue, Control(Of ComboBox)(contacto, "uxcmbAsesoria").Enabled}, [Is].EqualTo({asesoria, False}))
         Control(Of ComboBox)(contacto, "uxcmbPersona").SelectedIndex = -1
         Acepta(Sub() Control(Of Button)(contacto, "uxbtnGuardar").PerformClick())
-        Assert.That(Errores(contacto).GetError(Control(Of ComboBox)(contacto, "uxcmbPersona")), [Is].EqualTo("Por favor, introduzca la persona que realiza el contacto."))
+        Assert.That(Aviso(contacto, Control(Of ComboBox)(contacto, "uxcmbPersona")), [Is].EqualTo("Por favor, introduzca la persona que realiza el contacto."))
         Control(Of ComboBox)(contacto, "uxcmbPersona").SelectedValue = comercial
         Texto(contacto, "uxtxtObservaciones").Text = "Llamada"
         Acepta(Sub() Control(Of Button)(contacto, "uxbtnGuardar").PerformClick())
@@ -258,7 +254,7 @@ Public Class TeldaVanTests
         Texto(nueva, "uxtxtRazonSocial").Text = "Miño SL"
         Texto(nueva, "uxtxtDocumentoIdentificacion").Text = "B27111111"
         Acepta(Sub() Control(Of Button)(nueva, "uxbtnGuardar").PerformClick())
-        Assert.That(Errores(nueva).GetError(Texto(nueva, "uxtxtDocumentoIdentificacion")), [Is].EqualTo("Ya existe un registro con este CIF"))
+        Assert.That(Aviso(nueva, Texto(nueva, "uxtxtDocumentoIdentificacion")), [Is].EqualTo("Ya existe un registro con este CIF"))
         Texto(nueva, "uxtxtDocumentoIdentificacion").Text = "B27222223"
         Acepta(Sub() Control(Of Button)(nueva, "uxbtnGuardar").PerformClick())
         Assert.That(Filas(lista, "uxgrdEntidades").Select(Function(r) r("NombreComercial")), [Is].EqualTo({"Hostal Sil", "Bar Miño"}))
@@ -316,7 +312,7 @@ Public Class TeldaVanTests
         Control(Of LabelCombo)(acuerdo, "uxcmbConsultor").Valor = consultor
         Assert.That(EligeEntidad(acuerdo, "uxfndAsesorias"), [Is].EqualTo(asesoria))
         Acepta(Sub() Control(Of Button)(acuerdo, "uxbtnGuardar").PerformClick())
-        Assert.That(Errores(acuerdo).GetError(Control(Of LabelText)(acuerdo, "uxtxtDescripcion")), [Is].EqualTo("Por favor, introduzca una descripción."))
+        Assert.That(Aviso(acuerdo, Control(Of LabelText)(acuerdo, "uxtxtDescripcion")), [Is].EqualTo("Por favor, introduzca una descripción."))
         Control(Of LabelText)(acuerdo, "uxtxtDescripcion").Valor = "Acuerdo marco"
         Acepta(Sub() Control(Of Button)(acuerdo, "uxbtnGuardar").PerformClick())
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Descripcion") & "/" & r("IdEntidad") & "/" & r("IdConsultor")), [Is].EqualTo({"Acuerdo marco/" & asesoria & "/" & consultor}))
@@ -341,7 +337,7 @@ Public Class TeldaVanTests
         Texto(ocupacion, "uxtxtNombre").Text = "Camarero"
         Assert.That(EligeEntidad(ocupacion, "uxfndEntidadImpartidora"), [Is].EqualTo(centro))
         Acepta(Sub() Control(Of Button)(ocupacion, "uxbtnGuardar").PerformClick())
-        Assert.That(Errores(ocupacion).GetError(Control(Of TextBoxI)(ocupacion, "uxtxtCodigo3")), [Is].EqualTo("Por favor, introduzca correctamente el código."))
+        Assert.That(Aviso(ocupacion, Control(Of TextBoxI)(ocupacion, "uxtxtCodigo3")), [Is].EqualTo("Por favor, introduzca correctamente el código."))
         For Each parte In {"1|HOTR", "2|001", "3|1"}
             Control(Of TextBoxI)(ocupacion, "uxtxtCodigo" & parte.Split("|"c)(0)).Text = parte.Split("|"c)(1)
         Next
@@ -412,7 +408,7 @@ Public Class TeldaVanTests
         Control(Of DateTimePicker)(baja, "uxpckFechaSolicitudBaja").Checked = False
         Control(Of CheckBox)(baja, "uxchkBajaRealTelrivel").Checked = True
         Acepta(Sub() Control(Of Button)(baja, "uxbtnGuardar").PerformClick())
-        Assert.That(Errores(baja).GetError(Control(Of CheckBox)(baja, "uxchkBajaRealTelrivel")), [Is].EqualTo("Se ha marcado la baja real de Telrivel, pero no se ha especificado la fecha de solicitud de baja"))
+        Assert.That(Aviso(baja, Control(Of CheckBox)(baja, "uxchkBajaRealTelrivel")), [Is].EqualTo("Se ha marcado la baja real de Telrivel, pero no se ha especificado la fecha de solicitud de baja"))
         Control(Of DateTimePicker)(baja, "uxpckFechaSolicitudBaja").Checked = True
         Control(Of DateTimePicker)(baja, "uxpckFechaSolicitudBaja").Value = #6/1/2026#
         Acepta(Sub() Control(Of Button)(baja, "uxbtnGuardar").PerformClick())
@@ -437,7 +433,7 @@ Public Class TeldaVanTests
         Inserta("up_cf_ContratosFormacionFacturacion_Insert", "@IdContratoFormacionFacturacion", "@IdContratoFormacion", contrato, "@Facturado_Cliente", 1)
         Control(Of CheckBox)(modi, "uxchkAnulado").Checked = True
         Acepta(Sub() Control(Of Button)(modi, "uxbtnGuardar").PerformClick())
-        Assert.That(Errores(modi).GetError(Control(Of CheckBox)(modi, "uxchkAnulado")), [Is].EqualTo("No se puede anular al tener períodos facturados."))
+        Assert.That(Aviso(modi, Control(Of CheckBox)(modi, "uxchkAnulado")), [Is].EqualTo("No se puede anular al tener períodos facturados."))
     End Sub
 
     ' T1, communications: the date the students of a quarter were told is sent for the chosen contracts, and their letter goes to the report viewer.

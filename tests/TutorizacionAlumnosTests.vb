@@ -7,10 +7,6 @@ Imports TutorizacionAlumnos
 Public Class TutorizacionAlumnosTests
     Inherits Pantallas
 
-    Private Shared Function Errores(ByVal formulario As Form) As ErrorProvider
-        Return CType(formulario.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(formulario), ErrorProvider)
-    End Function
-
     ''' <summary>The evaluation of one exam as its procedure gives it: the contract, the exam and the calls made.</summary>
     Private Shared Sub Evaluacion(ByVal examen As Integer, ByVal contrato As Integer, ByVal alumno As String, ByVal llamada As Object)
         Comun.Datos.Execute("up_cf_EvaluacionAlumnos_Insert", "@IdExamenContratoFormacion", examen, "@IdContratoFormacion", contrato,
@@ -55,7 +51,7 @@ Public Class TutorizacionAlumnosTests
         Assert.That(Control(Of TextBox)(consulta, "uxTextBoxDocIdentificacion").Text, [Is].EqualTo("33333333P"))
         Control(Of ComboBox)(consulta, "uxComboBoxTutor").SelectedValue = tutora
         Acepta(Sub() Control(Of Button)(consulta, "uxButtonGuardar").PerformClick())
-        Assert.That(Errores(consulta).GetError(Control(Of TextBox)(consulta, "uxTextBoxConsulta")), [Is].EqualTo("Por favor, escriba el texto de la consulta."))
+        Assert.That(Aviso(consulta, Control(Of TextBox)(consulta, "uxTextBoxConsulta")), [Is].EqualTo("Por favor, escriba el texto de la consulta."))
         Control(Of TextBox)(consulta, "uxTextBoxConsulta").Text = "¿Cuándo es la reevaluación?"
         Acepta(Sub() Control(Of Button)(consulta, "uxButtonGuardar").PerformClick())
         Assert.That(consulta.IsDisposed)
@@ -95,7 +91,7 @@ Public Class TutorizacionAlumnosTests
         Control(Of TextBox)(modi, "uxTextBoxDireccionDirEnvioMateriales").Text = "Rúa Nova 1"
         Control(Of TextBox)(modi, "uxTextBoxPoblacionDirEnvioMateriales").Text = "Monforte"
         Acepta(Sub() Control(Of Button)(modi, "uxButtonGuardar").PerformClick())
-        Assert.That(Errores(modi).GetError(Control(Of TextBox)(modi, "uxTextBoxCPDirEnvioMateriales")), [Is].EqualTo("Por favor, introduzca el código postal para el envío de materiales."))
+        Assert.That(Aviso(modi, Control(Of TextBox)(modi, "uxTextBoxCPDirEnvioMateriales")), [Is].EqualTo("Por favor, introduzca el código postal para el envío de materiales."))
 
         Control(Of TextBox)(modi, "uxTextBoxCPDirEnvioMateriales").Text = "27400"
         Control(Of ComboBox)(modi, "uxComboBoxProvinciaDirEnvioMateriales").SelectedValue = lugo
