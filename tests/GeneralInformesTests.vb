@@ -10,22 +10,9 @@ Public Class GeneralInformesTests
 
     ''' <summary>Adds a report to the catalogue through its own procedure.</summary>
     Private Shared Function Informe(ByVal nombre As String, ByVal descripcion As String, ByVal contenido As String, ParamArray otros() As Object) As Integer
-        Dim gestor As New Datos.GestorParametros
-        gestor.Add("@IdInforme", 0, ParameterDirection.InputOutput)
-        gestor.Add("@Nombre", nombre)
-        gestor.Add("@Descripcion", descripcion)
-        gestor.Add("@Informe", Text.Encoding.UTF8.GetBytes(contenido))
-        gestor.Add("@Version", 1)
-        gestor.Add("@Predeterminado", 1)
-        gestor.Add("@Personalizado", 0)
-        gestor.Add("@PermitePaginacion", 1)
-        gestor.Add("@Comprimido", 0)
-        gestor.Add("@FuncionExterna", 0)
-        gestor.Add("@TipoImpresion", "Individual")
-        For i As Integer = 0 To otros.Length - 2 Step 2
-            gestor.Add(CStr(otros(i)), otros(i + 1))
-        Next
-        Return CInt(Datos.Execute("up_in_Informes_Insert", gestor))
+        Return Inserta("up_in_Informes_Insert", "@IdInforme", New Object() {"@Nombre", nombre, "@Descripcion", descripcion, "@Informe", Text.Encoding.UTF8.GetBytes(contenido),
+                       "@Version", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@FuncionExterna", 0,
+                       "@TipoImpresion", "Individual"}.Concat(otros).ToArray())
     End Function
 
     ''' <summary>The print screen as its callers open it, on records of an origin.</summary>
@@ -164,13 +151,8 @@ Public Class GeneralInformesTests
         Datos.Execute("up_Paises_Insert", "@IdPais", 7, "@Nombre", "Francia")
         Datos.Execute("up_in_Informes_OrigenesImpresion_Insert", "@IdInformeOrigenImpresion", 4, "@IdOrigenImpresion", 1, "@IdInforme", 9, "@Informe", "Ficha del cliente")
         ' A value saved before, of another report.
-        Dim valor As New Datos.GestorParametros
-        valor.Add("@IdInformeOrigenImpresionFiltro", 0, ParameterDirection.InputOutput)
-        valor.Add("@IdInformeOrigenImpresion", 5)
-        valor.Add("@IdOrigenImpresionFiltro", 2)
-        valor.Add("@ValorId", 3)
-        valor.Add("@ValorNombre", "Andalucía")
-        Datos.Execute("up_in_Informes_OrigenesImpresion_Filtros_Insert", valor)
+        Inserta("up_in_Informes_OrigenesImpresion_Filtros_Insert", "@IdInformeOrigenImpresionFiltro", "@IdInformeOrigenImpresion", 5, "@IdOrigenImpresionFiltro", 2,
+                "@ValorId", 3, "@ValorNombre", "Andalucía")
         Dim lista = AbreDesdeMenu(Of InformesFiltrosValoresForm)()
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of InformesFiltrosModiForm)()
@@ -239,11 +221,7 @@ Public Class GeneralInformesTests
         Datos.Execute("up_InformesPropiosTipos_Insert", "@IdTipoInformePropio", 1, "@IdOrigenImpresion", 1, "@Nombre", "Facturas")
         Datos.Execute("up_InformesPropiosTipos_Insert", "@IdTipoInformePropio", 2, "@IdOrigenImpresion", 1, "@Nombre", "Albaranes")
         Datos.Execute("up_InformesPropiosTipos_Insert", "@IdTipoInformePropio", 3, "@IdOrigenImpresion", 2, "@Nombre", "Pedidos")
-        Dim tipo As New Datos.GestorParametros
-        tipo.Add("@IdInforme", 0, ParameterDirection.InputOutput)
-        tipo.Add("@IdOrigenImpresion", 1)
-        tipo.Add("@IdTipoInformePropio", 1)
-        Dim idInforme = CInt(Datos.Execute("up_In_Informes_OrigenesImpresion_TiposPropios_Insert", tipo))
+        Dim idInforme = Inserta("up_In_Informes_OrigenesImpresion_TiposPropios_Insert", "@IdInforme", "@IdOrigenImpresion", 1, "@IdTipoInformePropio", 1)
 
         Dim modi As New InformesTiposModiForm With {.Id = idInforme, .IdOrigenImpresion = 1, .MdiParent = Principal}
         modi.Show()
@@ -265,12 +243,8 @@ Public Class GeneralInformesTests
     Public Sub CartaDeCadaRegistroConElMotorDeVersion2()
         Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Informe("Carta.doc", "Carta de la ficha", "Ficha de xNombreAlumnox xPrimerApellidoAlumnox", "@FuncionExterna", 1, "@Ensamblado", "General.dll", "@Clase", "FuncionesExternas", "@Funcion", "CartaEnvioFichaAlumno")
-        Dim envio As New Datos.GestorParametros
-        envio.Add("@IdEnvioManuales", 0, ParameterDirection.InputOutput)
-        For Each campo In {"NifAlumno", "NombreAlumno", "PrimerApellidoAlumno", "SegundoApellidoAlumno", "TelefonoFijoAlumno", "TelefonoMovilAlumno", "EmailAlumno"}
-            envio.Add("@" & campo, If(campo = "NombreAlumno", "Ana", If(campo = "PrimerApellidoAlumno", "Pérez", "-")))
-        Next
-        Dim id = CInt(Datos.Execute("up_cf_EnviosManuales_Insert", envio))
+        Dim id = Inserta("up_cf_EnviosManuales_Insert", "@IdEnvioManuales", "@NifAlumno", "-", "@NombreAlumno", "Ana", "@PrimerApellidoAlumno", "Pérez", "@SegundoApellidoAlumno", "-",
+                         "@TelefonoFijoAlumno", "-", "@TelefonoMovilAlumno", "-", "@EmailAlumno", "-")
         Dim registros As New DataTable
         registros.Columns.Add("IdEnvioManuales", GetType(Integer))
         registros.Rows.Add(id)

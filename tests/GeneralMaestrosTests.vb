@@ -17,17 +17,6 @@ Public Class GeneralMaestrosTests
         Return Comun.Datos.Select(procedimiento).Rows.Cast(Of DataRow)().Select(Function(r) r(campo))
     End Function
 
-    ''' <summary>A record added through the procedure, as another screen would; returns its id.</summary>
-    Private Shared Function Inserta(ByVal procedimiento As String, ByVal clave As String, ByVal ParamArray valores() As Object) As Integer
-        Dim parametros As New Comun.Datos.GestorParametros
-        For i As Integer = 0 To valores.Length - 2 Step 2
-            parametros.Add(CStr(valores(i)), valores(i + 1))
-        Next
-        Dim salida = parametros.Add(clave, 0, ParameterDirection.Output)
-        Comun.Datos.Execute(procedimiento, parametros)
-        Return CInt(salida.Value)
-    End Function
-
     ''' <summary>Runs an action while answering, as the user would, each modal box or screen it opens
     ''' (Yes to a question); returns what mira reads of each, by default its title.</summary>
     Private Shared Function Responde(ByVal accion As Action, Optional ByVal mira As Func(Of Form, Object) = Nothing) As List(Of Object)

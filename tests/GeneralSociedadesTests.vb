@@ -7,17 +7,6 @@ Imports General
 Public Class GeneralSociedadesTests
     Inherits Pantallas
 
-    ''' <summary>A record added through the procedure, as another screen would; returns its id.</summary>
-    Private Shared Function Inserta(ByVal procedimiento As String, ByVal clave As String, ByVal ParamArray valores() As Object) As Integer
-        Dim parametros As New Comun.Datos.GestorParametros
-        For i As Integer = 0 To valores.Length - 2 Step 2
-            parametros.Add(CStr(valores(i)), valores(i + 1))
-        Next
-        Dim salida = parametros.Add(clave, 0, ParameterDirection.Output)
-        Comun.Datos.Execute(procedimiento, parametros)
-        Return CInt(salida.Value)
-    End Function
-
     Private Shared Sub Busca(ByVal lista As Form)
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
     End Sub
