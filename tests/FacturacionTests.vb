@@ -8,33 +8,6 @@ Imports Facturacion
 Public Class FacturacionTests
     Inherits Pantallas
 
-    ''' <summary>Runs an action answering as the user would: each message box with its first button
-    ''' (its text is given back), each password dialog with the next password given, cancelled when
-    ''' none is left.</summary>
-    Private Shared Function Responde(ByVal accion As Action, ByVal ParamArray contraseñas() As String) As List(Of String)
-        Dim textos As New List(Of String)
-        Dim siguiente As Integer = 0
-        Using reloj As New Timer With {.Interval = 50}
-            AddHandler reloj.Tick, Sub()
-                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                           If f.GetType().Name = "MessageBoxForm" Then
-                                               textos.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
-                                               f.Controls.OfType(Of Button)().First().PerformClick()
-                                           ElseIf TypeOf f Is RecursosCF.ComprobarContraseñaForm Then
-                                               If siguiente = contraseñas.Length Then Control(Of Button)(f, "uxbtnCancelar").PerformClick() : Continue For
-                                               Control(Of TextBox)(f, "uxtxtContraseña").Text = contraseñas(siguiente)
-                                               siguiente += 1
-                                               Control(Of Button)(f, "uxbtnAceptar").PerformClick()
-                                           End If
-                                       Next
-                                   End Sub
-            reloj.Start()
-            accion()
-            Application.DoEvents()
-        End Using
-        Return textos
-    End Function
-
     ''' <summary>Lets the screen's background searches end.</summary>
     Private Shared Sub Espera(ByVal condicion As Func(Of Boolean))
         Dim limite As Date = Now.AddSeconds(10)

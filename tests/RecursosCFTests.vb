@@ -75,14 +75,23 @@ Friend Module Ayudas
     End Function
 
     ''' <summary>Runs an action and, as the user would, answers every message box it opens with
-    ''' its first button (Yes, OK); gives back their texts.</summary>
-    Friend Function Responde(ByVal accion As Action) As List(Of String)
+    ''' its first button (Yes, OK), and each password dialog with the next password given, cancelled
+    ''' when none is left; gives back the message boxes' texts.</summary>
+    Friend Function Responde(ByVal accion As Action, ByVal ParamArray contraseñas() As String) As List(Of String)
         Dim textos As New List(Of String)
+        Dim siguiente As Integer = 0
         Using reloj As New Timer With {.Interval = 50}
             AddHandler reloj.Tick, Sub()
-                                       For Each cuadro In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                                           textos.Add(CStr(cuadro.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(cuadro)))
-                                           cuadro.Controls.OfType(Of Button)().First().PerformClick()
+                                       For Each cuadro In Application.OpenForms.Cast(Of Form)().ToList()
+                                           If cuadro.GetType().Name = "MessageBoxForm" Then
+                                               textos.Add(CStr(cuadro.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(cuadro)))
+                                               cuadro.Controls.OfType(Of Button)().First().PerformClick()
+                                           ElseIf TypeOf cuadro Is RecursosCF.ComprobarContraseñaForm Then
+                                               If siguiente = contraseñas.Length Then CType(cuadro.Controls.Find("uxbtnCancelar", True).Single(), Button).PerformClick() : Continue For
+                                               CType(cuadro.Controls.Find("uxtxtContraseña", True).Single(), TextBox).Text = contraseñas(siguiente)
+                                               siguiente += 1
+                                               CType(cuadro.Controls.Find("uxbtnAceptar", True).Single(), Button).PerformClick()
+                                           End If
                                        Next
                                    End Sub
             reloj.Start()
