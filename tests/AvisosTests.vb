@@ -213,10 +213,7 @@ Public Class AvisosTests
         Texto(formulario, "uxtxtTextoSinFormato").Valor = "Hola <#Nombre#>, su recibo está pendiente."
         Assert.That(formulario.Enviar(), [Is].True)
         Dim progreso = Hijo(Of AvisosProgresoEnvioForm)()
-        Dim limite = Now.AddSeconds(20)
-        While progreso.DataTableDestinatarios.Rows(0)("EstadoEnvioAvisoPorEvento").ToString() <> "Enviado" AndAlso Now < limite
-            Application.DoEvents()
-        End While
+        Espera(Function() progreso.DataTableDestinatarios.Rows(0)("EstadoEnvioAvisoPorEvento").ToString() = "Enviado", 20)
         Assert.That(progreso.DataTableDestinatarios.Rows.Cast(Of DataRow)().Select(Function(r) r("EstadoEnvioAvisoPorEvento").ToString()), [Is].EqualTo({"Enviado", ""}))
         Assert.That(envio.ParametrosProcedimientoSql("@Texto").Value, [Is].EqualTo("Hola Ana, su recibo está pendiente."))
     End Sub

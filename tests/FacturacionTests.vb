@@ -8,15 +8,6 @@ Imports Facturacion
 Public Class FacturacionTests
     Inherits Pantallas
 
-    ''' <summary>Lets the screen's background searches end.</summary>
-    Private Shared Sub Espera(ByVal condicion As Func(Of Boolean))
-        Dim limite As Date = Now.AddSeconds(10)
-        Do Until condicion() OrElse Now > limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
     Private Shared ReadOnly Ajustes As Configuration.ApplicationSettingsBase = CType(GetType(General.InformesForm).Assembly.GetType("General.My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
     Private Const ServicioInformes As String = "General_com_intecoingenieria_intecoinformes_GalvaraInformesSrv"
     Private myServicioInformes As Object

@@ -21,10 +21,6 @@ Public Class GeneralElearningTests
         Return Control(Of LabelText)(formulario, nombre)
     End Function
 
-    Private Shared Sub Busca(ByVal lista As Form)
-        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
-    End Sub
-
     Private Function Nuevo(Of T As Form)(ByVal lista As Form) As T
         Pulsa(lista, "uxToolStripButtonNuevo")
         Return Hijo(Of T)()

@@ -34,10 +34,6 @@ Public Class GeneralMaestrosTests
         Return vistos
     End Function
 
-    Private Shared Sub Busca(ByVal lista As Form)
-        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
-    End Sub
-
     ''' <summary>Adds two records through the list screen's Nuevo, finds one with the name filter,
     ''' renames it and deletes the other.</summary>
     Private Sub AñadeFiltraModificaElimina(Of TModi As Form)(ByVal lista As Form, ByVal campo As String, Optional ByVal rellena As Action(Of Form) = Nothing)

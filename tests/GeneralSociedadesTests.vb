@@ -7,10 +7,6 @@ Imports General
 Public Class GeneralSociedadesTests
     Inherits Pantallas
 
-    Private Shared Sub Busca(ByVal lista As Form)
-        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
-    End Sub
-
     ''' <summary>Saves an edit screen: its tool bar's Guardar, or its own button when it has no bar.</summary>
     Private Shared Sub Guarda(ByVal modi As Form)
         If modi.Controls.Find("uxToolStripBarra", False).Any() Then

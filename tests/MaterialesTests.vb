@@ -66,10 +66,7 @@ Public Class MaterialesTests
         CType(Control(Of LabelBuscar)(orden, "uxfndContratoFormacion").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
         Dim contratos = Hijo(Of TeldaVan.ContratosFormacionForm)()
         Control(Of Button)(contratos, "uxbtnBuscar").PerformClick()
-        Dim limite = Now.AddSeconds(10)
-        Do Until Control(Of DataGridView)(contratos, "uxgrdContratos").RowCount > 0 OrElse Now > limite
-            Application.DoEvents()
-        Loop
+        Espera(Function() Control(Of DataGridView)(contratos, "uxgrdContratos").RowCount > 0)
         SeleccionaFila(contratos, "uxgrdContratos", 0)
         contratos.SeleccionaRegistroActual()
         Assert.That(Control(Of LabelBuscar)(orden, "uxfndContratoFormacion").TextoTextBox, [Is].EqualTo("CF-7"))

@@ -41,6 +41,22 @@ Public MustInherit Class Pantallas
         Return CType(formulario.Controls.Find(nombre, True).Single(), T)
     End Function
 
+    ''' <summary>Lets the screens' background work end: waits until the condition holds, for the seconds given at most.</summary>
+    Protected Shared Sub Espera(ByVal condicion As Func(Of Boolean), Optional ByVal segundos As Integer = 10)
+        Dim limite As Date = Now.AddSeconds(segundos)
+        Do Until condicion() OrElse Now > limite
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>Clicks a list screen's search button and waits for its search thread.</summary>
+    Protected Shared Sub Busca(ByVal lista As Form, Optional ByVal nombre As String = "uxbtnBuscar")
+        Dim boton = Control(Of Button)(lista, nombre)
+        boton.PerformClick()
+        Espera(Function() boton.Enabled)
+    End Sub
+
     ''' <summary>Clicks a tool bar button of a screen.</summary>
     Protected Shared Sub Pulsa(ByVal formulario As Form, ByVal nombre As String)
         Dim boton = Todos(formulario).OfType(Of ToolStrip)().SelectMany(Function(b) b.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Name = nombre)

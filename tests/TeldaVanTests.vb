@@ -203,17 +203,6 @@ Public Class TeldaVanTests
         Assert.That(Filas(lista, "uxgrdContactos"), [Is].Empty)
         Assert.That(Comun.Datos.Select("up_cf_Entidades_ContactosComerciales_Select").Rows.Count, [Is].EqualTo(1))
     End Sub
-    ''' <summary>Clicks a list screen's search button and waits for its search thread.</summary>
-    Private Shared Sub Busca(ByVal lista As Form, Optional ByVal nombre As String = "uxbtnBuscar")
-        Dim boton = Control(Of Button)(lista, nombre)
-        boton.PerformClick()
-        Dim limite = Now.AddSeconds(10)
-        Do Until boton.Enabled OrElse Now > limite
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
     ''' <summary>Picks the first record of the entities' list that a finder's button opens.</summary>
     Private Function EligeEntidad(ByVal formulario As Form, ByVal buscador As String) As Integer
         CType(Control(Of LabelBuscar)(formulario, buscador).Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
@@ -424,10 +413,7 @@ Public Class TeldaVanTests
         Pulsa(lista, "uxToolStripButtonModificar")
         Dim modi = Hijo(Of ContratosFormacionModiForm)()
         Dim identificador = Texto(modi, "uxtxtIdentificadorContratoFormacion")
-        Dim limite = Now.AddSeconds(10)
-        Do While identificador.Text = String.Empty AndAlso Now < limite
-            Application.DoEvents()
-        Loop
+        Espera(Function() identificador.Text <> String.Empty)
         Assert.That(identificador.Text, [Is].EqualTo("CF-1"))
         ' A contract with a period already invoiced may not be cancelled.
         Inserta("up_cf_ContratosFormacionFacturacion_Insert", "@IdContratoFormacionFacturacion", "@IdContratoFormacion", contrato, "@Facturado_Cliente", 1)
