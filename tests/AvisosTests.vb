@@ -9,10 +9,6 @@ Imports Avisos.ComunAvisos
 Public Class AvisosTests
     Inherits Pantallas
 
-    Private Shared Function Texto(ByVal formulario As Form, ByVal nombre As String) As LabelText
-        Return Control(Of LabelText)(formulario, nombre)
-    End Function
-
     Private Shared Function Columna(ByVal formulario As Form, ByVal nombre As String) As Object()
         Return Filas(formulario, "uxgrd").Select(Function(r) r(nombre)).ToArray()
     End Function
@@ -62,12 +58,6 @@ Public Class AvisosTests
     Private Shared Sub Guarda(ByVal modi As Form)
         Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
     End Sub
-
-    ''' <summary>Clicks a finder's button and returns the list screen it opens to pick from.</summary>
-    Private Function Elige(Of T As Form)(ByVal formulario As Form, ByVal buscador As String) As T
-        CType(Control(Of LabelBuscar)(formulario, buscador).Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
-        Return Hijo(Of T)()
-    End Function
 
     ''' <summary>Adds a record in the list a finder opens.</summary>
     Private Function Nuevo(Of TLista As Form, TModi As Form)(ByVal formulario As Form, ByVal buscador As String, ByVal datos As String()) As TModi

@@ -228,7 +228,7 @@ Public Class FacturacionTests
         modi.Show()
         ' The centre's configuration: each field holds its own name.
         Dim configuracion As New Datos.GestorParametros From {{"@IdEntidadCentroFormacion", New SqlClient.SqlParameter("@IdEntidadCentroFormacion", id)}}
-        For Each texto In modi.GetType().GetProperties(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Where(Function(p) p.PropertyType Is GetType(LabelText)).Select(Function(p) CType(p.GetValue(modi), LabelText))
+        For Each texto As LabelText In modi.GetType().GetProperties(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Where(Function(p) p.PropertyType Is GetType(LabelText)).Select(Function(p) CType(p.GetValue(modi), LabelText))
             configuracion.Add("@" & texto.NombreCampo, texto.NombreCampo)
         Next
         Datos.Execute("up_cf_ConfiguracionesExportacion_Insert", configuracion)

@@ -22,10 +22,6 @@ Public Class GeneralDocumentosTests
         IO.Directory.Delete(myCarpeta, True)
     End Sub
 
-    Private Shared Function Texto(ByVal formulario As Form, ByVal nombre As String) As LabelText
-        Return Control(Of LabelText)(formulario, nombre)
-    End Function
-
     ''' <summary>Guardar: the save bar's button where the screen has the bar, else its own.</summary>
     Private Shared Sub Guarda(ByVal modi As Form)
         If modi.Controls.Find("uxToolStripBarra", True).Any() Then

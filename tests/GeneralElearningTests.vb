@@ -17,18 +17,8 @@ Public Class GeneralElearningTests
         myServidor = Nothing
     End Sub
 
-    Private Shared Function Texto(ByVal formulario As Form, ByVal nombre As String) As LabelText
-        Return Control(Of LabelText)(formulario, nombre)
-    End Function
-
     Private Function Nuevo(Of T As Form)(ByVal lista As Form) As T
         Pulsa(lista, "uxToolStripButtonNuevo")
-        Return Hijo(Of T)()
-    End Function
-
-    ''' <summary>Clicks a finder's button and returns the list screen it opens to pick from.</summary>
-    Private Function Elige(Of T As Form)(ByVal formulario As Form, ByVal buscador As String) As T
-        CType(Control(Of LabelBuscar)(formulario, buscador).Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
         Return Hijo(Of T)()
     End Function
 

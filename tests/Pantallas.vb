@@ -41,6 +41,16 @@ Public MustInherit Class Pantallas
         Return CType(formulario.Controls.Find(nombre, True).Single(), T)
     End Function
 
+    Protected Shared Function Texto(ByVal formulario As Form, ByVal nombre As String) As LabelText
+        Return Control(Of LabelText)(formulario, nombre)
+    End Function
+
+    ''' <summary>Clicks a finder's button and returns the list screen it opens to pick from.</summary>
+    Protected Function Elige(Of T As Form)(ByVal formulario As Form, ByVal buscador As String) As T
+        CType(Control(Of LabelBuscar)(formulario, buscador).Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+        Return Hijo(Of T)()
+    End Function
+
     ''' <summary>Lets the screens' background work end: waits until the condition holds, for the seconds given at most.</summary>
     Protected Shared Sub Espera(ByVal condicion As Func(Of Boolean), Optional ByVal segundos As Integer = 10)
         Dim limite As Date = Now.AddSeconds(segundos)

@@ -7,7 +7,7 @@ Imports TeldaVan
 Public Class TeldaVanTests
     Inherits Pantallas
 
-    Private Shared Function Texto(ByVal formulario As Form, ByVal nombre As String) As TextBox
+    Private Shared Shadows Function Texto(ByVal formulario As Form, ByVal nombre As String) As TextBox
         Return Control(Of TextBox)(formulario, nombre)
     End Function
 
