@@ -30,36 +30,6 @@ Public Class GeneralMaestrosTests
         Return vistos
     End Function
 
-    ''' <summary>Adds two records through the list screen's Nuevo, finds one with the name filter,
-    ''' renames it and deletes the other.</summary>
-    Private Sub AñadeFiltraModificaElimina(Of TModi As Form)(ByVal lista As Form, ByVal campo As String, Optional ByVal rellena As Action(Of Form) = Nothing)
-        For Each nombre In {"Primero", "Segundo"}
-            Pulsa(lista, "uxToolStripButtonNuevo")
-            Dim modi = Hijo(Of TModi)()
-            Texto(modi, "uxtxtNombre").Valor = nombre
-            If rellena IsNot Nothing Then rellena(modi)
-            Pulsa(modi, Guardar)
-        Next
-        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EquivalentTo({"Primero", "Segundo"}))
-
-        Control(Of FiltroText)(lista, "uxfltNombre").Valor = "segundo"
-        Busca(lista)
-        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EqualTo({"Segundo"}))
-        SeleccionaFila(lista, "uxgrd", 0)
-        Pulsa(lista, "uxToolStripButtonModificar")
-        Dim edita = Hijo(Of TModi)()
-        Assert.That(Texto(edita, "uxtxtNombre").Valor, [Is].EqualTo("Segundo"))
-        Texto(edita, "uxtxtNombre").Valor = "Tercero"
-        Pulsa(edita, Guardar)
-
-        Control(Of FiltroText)(lista, "uxfltNombre").Valor = String.Empty
-        Busca(lista)
-        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EquivalentTo({"Primero", "Tercero"}))
-        SeleccionaFila(lista, "uxgrd", 0)
-        Pulsa(lista, "uxToolStripButtonEliminar")
-        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EqualTo({"Tercero"}))
-    End Sub
-
     <Test>
     Public Sub Provincias()
         Dim idPais = Inserta("up_Paises_Insert", "@IdPais", "@Nombre", "España")

@@ -37,6 +37,36 @@ Public MustInherit Class Pantallas
         Return Principal.MdiChildren.OfType(Of T)().Last()
     End Function
 
+    ''' <summary>Adds two records through the list screen's Nuevo, finds one with the name filter,
+    ''' renames it and deletes the other.</summary>
+    Protected Sub AñadeFiltraModificaElimina(Of TModi As Form)(ByVal lista As Form, ByVal campo As String, Optional ByVal rellena As Action(Of Form) = Nothing)
+        For Each nombre In {"Primero", "Segundo"}
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim modi = Hijo(Of TModi)()
+            Texto(modi, "uxtxtNombre").Valor = nombre
+            If rellena IsNot Nothing Then rellena(modi)
+            Pulsa(modi, "uxToolStripButtonGuardar")
+        Next
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EquivalentTo({"Primero", "Segundo"}))
+
+        Control(Of FiltroText)(lista, "uxfltNombre").Valor = "segundo"
+        Busca(lista)
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EqualTo({"Segundo"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Dim edita = Hijo(Of TModi)()
+        Assert.That(Texto(edita, "uxtxtNombre").Valor, [Is].EqualTo("Segundo"))
+        Texto(edita, "uxtxtNombre").Valor = "Tercero"
+        Pulsa(edita, "uxToolStripButtonGuardar")
+
+        Control(Of FiltroText)(lista, "uxfltNombre").Valor = String.Empty
+        Busca(lista)
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EquivalentTo({"Primero", "Tercero"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EqualTo({"Tercero"}))
+    End Sub
+
     Protected Shared Function Control(Of T As Control)(ByVal formulario As Form, ByVal nombre As String) As T
         Return CType(formulario.Controls.Find(nombre, True).Single(), T)
     End Function
