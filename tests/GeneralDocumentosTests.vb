@@ -22,10 +22,6 @@ Public Class GeneralDocumentosTests
         IO.Directory.Delete(myCarpeta, True)
     End Sub
 
-    Private Shared Function Texto(ByVal formulario As Form, ByVal nombre As String) As LabelText
-        Return Control(Of LabelText)(formulario, nombre)
-    End Function
-
     ''' <summary>Guardar: the save bar's button where the screen has the bar, else its own.</summary>
     Private Shared Sub Guarda(ByVal modi As Form)
         If modi.Controls.Find("uxToolStripBarra", True).Any() Then
@@ -35,11 +31,6 @@ Public Class GeneralDocumentosTests
             Application.DoEvents()
         End If
     End Sub
-
-    Private Shared Function Aviso(ByVal formulario As Form, ByVal control As Control) As String
-        Dim errores = CType(formulario.GetType().GetProperty("uxErrorProvider", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(formulario), ErrorProvider)
-        Return errores.GetError(control)
-    End Function
 
     Private Shared Function Columna(ByVal procedimiento As String, ByVal campo As String) As IEnumerable(Of Object)
         Return Comun.Datos.Select(procedimiento).Rows.Cast(Of DataRow)().Select(Function(r) r(campo))

@@ -17,22 +17,8 @@ Public Class GeneralElearningTests
         myServidor = Nothing
     End Sub
 
-    Private Shared Function Texto(ByVal formulario As Form, ByVal nombre As String) As LabelText
-        Return Control(Of LabelText)(formulario, nombre)
-    End Function
-
-    Private Shared Sub Busca(ByVal lista As Form)
-        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
-    End Sub
-
     Private Function Nuevo(Of T As Form)(ByVal lista As Form) As T
         Pulsa(lista, "uxToolStripButtonNuevo")
-        Return Hijo(Of T)()
-    End Function
-
-    ''' <summary>Clicks a finder's button and returns the list screen it opens to pick from.</summary>
-    Private Function Elige(Of T As Form)(ByVal formulario As Form, ByVal buscador As String) As T
-        CType(Control(Of LabelBuscar)(formulario, buscador).Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
         Return Hijo(Of T)()
     End Function
 
@@ -45,12 +31,6 @@ Public Class GeneralElearningTests
         If boton.Visible Then boton.PerformClick() Else Pulsa(modi, "uxToolStripButtonGuardar")
         Application.DoEvents()
     End Sub
-
-    ''' <summary>The message the screen's own check put beside a control.</summary>
-    Private Shared Function Aviso(ByVal formulario As Form, ByVal nombre As String) As String
-        Dim errores = CType(formulario.GetType().GetProperty("uxErrorProvider", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(formulario), ErrorProvider)
-        Return errores.GetError(Control(Of Control)(formulario, nombre))
-    End Function
 
     Private Shared Function Columna(ByVal procedimiento As String, ByVal campo As String) As IEnumerable(Of Object)
         Return Comun.Datos.Select(procedimiento).Rows.Cast(Of DataRow)().Select(Function(r) r(campo))

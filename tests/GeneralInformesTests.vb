@@ -10,22 +10,9 @@ Public Class GeneralInformesTests
 
     ''' <summary>Adds a report to the catalogue through its own procedure.</summary>
     Private Shared Function Informe(ByVal nombre As String, ByVal descripcion As String, ByVal contenido As String, ParamArray otros() As Object) As Integer
-        Dim gestor As New Datos.GestorParametros
-        gestor.Add("@IdInforme", 0, ParameterDirection.InputOutput)
-        gestor.Add("@Nombre", nombre)
-        gestor.Add("@Descripcion", descripcion)
-        gestor.Add("@Informe", Text.Encoding.UTF8.GetBytes(contenido))
-        gestor.Add("@Version", 1)
-        gestor.Add("@Predeterminado", 1)
-        gestor.Add("@Personalizado", 0)
-        gestor.Add("@PermitePaginacion", 1)
-        gestor.Add("@Comprimido", 0)
-        gestor.Add("@FuncionExterna", 0)
-        gestor.Add("@TipoImpresion", "Individual")
-        For i As Integer = 0 To otros.Length - 2 Step 2
-            gestor.Add(CStr(otros(i)), otros(i + 1))
-        Next
-        Return CInt(Datos.Execute("up_in_Informes_Insert", gestor))
+        Return Inserta("up_in_Informes_Insert", "@IdInforme", New Object() {"@Nombre", nombre, "@Descripcion", descripcion, "@Informe", Text.Encoding.UTF8.GetBytes(contenido),
+                       "@Version", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@FuncionExterna", 0,
+                       "@TipoImpresion", "Individual"}.Concat(otros).ToArray())
     End Function
 
     ''' <summary>The print screen as its callers open it, on records of an origin.</summary>
@@ -126,8 +113,7 @@ Public Class GeneralInformesTests
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of InformesConfiguracionEnviosModiForm)()
         Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
-        Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
-        Assert.That(errores.GetError(Control(Of LabelText)(modi, "uxtxtNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Assert.That(Aviso(modi, Control(Of LabelText)(modi, "uxtxtNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
         Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Facturas a clientes"
         Control(Of LabelText)(modi, "uxtxtAsunto").Valor = "Su factura"
         Control(Of CheckBox)(modi, "uxchkAsignarAlRegistro").Checked = True
@@ -165,21 +151,15 @@ Public Class GeneralInformesTests
         Datos.Execute("up_Paises_Insert", "@IdPais", 7, "@Nombre", "Francia")
         Datos.Execute("up_in_Informes_OrigenesImpresion_Insert", "@IdInformeOrigenImpresion", 4, "@IdOrigenImpresion", 1, "@IdInforme", 9, "@Informe", "Ficha del cliente")
         ' A value saved before, of another report.
-        Dim valor As New Datos.GestorParametros
-        valor.Add("@IdInformeOrigenImpresionFiltro", 0, ParameterDirection.InputOutput)
-        valor.Add("@IdInformeOrigenImpresion", 5)
-        valor.Add("@IdOrigenImpresionFiltro", 2)
-        valor.Add("@ValorId", 3)
-        valor.Add("@ValorNombre", "Andalucía")
-        Datos.Execute("up_in_Informes_OrigenesImpresion_Filtros_Insert", valor)
+        Inserta("up_in_Informes_OrigenesImpresion_Filtros_Insert", "@IdInformeOrigenImpresionFiltro", "@IdInformeOrigenImpresion", 5, "@IdOrigenImpresionFiltro", 2,
+                "@ValorId", 3, "@ValorNombre", "Andalucía")
         Dim lista = AbreDesdeMenu(Of InformesFiltrosValoresForm)()
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of InformesFiltrosModiForm)()
         Control(Of LabelCombo)(modi, "uxcmbOrigenImpresion").Valor = 1
         Control(Of LabelCombo)(modi, "uxcmbInforme").Valor = 4
         Control(Of Button)(modi, "uxbtnAñadir").PerformClick()
-        Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
-        Assert.That(errores.GetError(Control(Of LabelCombo)(modi, "uxcmbFiltro")), [Is].EqualTo("Por favor, selecciona un filtro."))
+        Assert.That(Aviso(modi, Control(Of LabelCombo)(modi, "uxcmbFiltro")), [Is].EqualTo("Por favor, selecciona un filtro."))
 
         Control(Of LabelCombo)(modi, "uxcmbFiltro").Valor = 1
         Control(Of LabelCombo)(modi, "uxcmbValores").Valor = 7
@@ -241,11 +221,7 @@ Public Class GeneralInformesTests
         Datos.Execute("up_InformesPropiosTipos_Insert", "@IdTipoInformePropio", 1, "@IdOrigenImpresion", 1, "@Nombre", "Facturas")
         Datos.Execute("up_InformesPropiosTipos_Insert", "@IdTipoInformePropio", 2, "@IdOrigenImpresion", 1, "@Nombre", "Albaranes")
         Datos.Execute("up_InformesPropiosTipos_Insert", "@IdTipoInformePropio", 3, "@IdOrigenImpresion", 2, "@Nombre", "Pedidos")
-        Dim tipo As New Datos.GestorParametros
-        tipo.Add("@IdInforme", 0, ParameterDirection.InputOutput)
-        tipo.Add("@IdOrigenImpresion", 1)
-        tipo.Add("@IdTipoInformePropio", 1)
-        Dim idInforme = CInt(Datos.Execute("up_In_Informes_OrigenesImpresion_TiposPropios_Insert", tipo))
+        Dim idInforme = Inserta("up_In_Informes_OrigenesImpresion_TiposPropios_Insert", "@IdInforme", "@IdOrigenImpresion", 1, "@IdTipoInformePropio", 1)
 
         Dim modi As New InformesTiposModiForm With {.Id = idInforme, .IdOrigenImpresion = 1, .MdiParent = Principal}
         modi.Show()
@@ -255,8 +231,7 @@ Public Class GeneralInformesTests
         Assert.That(combo.Valor, [Is].EqualTo(1))
         combo.ComboBox.SelectedIndex = -1
         Pulsa(modi, "uxToolStripButtonGuardar")
-        Dim errores = CType(modi.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(modi), ErrorProvider)
-        Assert.That(errores.GetError(combo), [Is].EqualTo("Por favor, introduzca un tipo de informe."))
+        Assert.That(Aviso(modi, combo), [Is].EqualTo("Por favor, introduzca un tipo de informe."))
 
         combo.Valor = 2
         Pulsa(modi, "uxToolStripButtonGuardar")
@@ -268,12 +243,8 @@ Public Class GeneralInformesTests
     Public Sub CartaDeCadaRegistroConElMotorDeVersion2()
         Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Informe("Carta.doc", "Carta de la ficha", "Ficha de xNombreAlumnox xPrimerApellidoAlumnox", "@FuncionExterna", 1, "@Ensamblado", "General.dll", "@Clase", "FuncionesExternas", "@Funcion", "CartaEnvioFichaAlumno")
-        Dim envio As New Datos.GestorParametros
-        envio.Add("@IdEnvioManuales", 0, ParameterDirection.InputOutput)
-        For Each campo In {"NifAlumno", "NombreAlumno", "PrimerApellidoAlumno", "SegundoApellidoAlumno", "TelefonoFijoAlumno", "TelefonoMovilAlumno", "EmailAlumno"}
-            envio.Add("@" & campo, If(campo = "NombreAlumno", "Ana", If(campo = "PrimerApellidoAlumno", "Pérez", "-")))
-        Next
-        Dim id = CInt(Datos.Execute("up_cf_EnviosManuales_Insert", envio))
+        Dim id = Inserta("up_cf_EnviosManuales_Insert", "@IdEnvioManuales", "@NifAlumno", "-", "@NombreAlumno", "Ana", "@PrimerApellidoAlumno", "Pérez", "@SegundoApellidoAlumno", "-",
+                         "@TelefonoFijoAlumno", "-", "@TelefonoMovilAlumno", "-", "@EmailAlumno", "-")
         Dim registros As New DataTable
         registros.Columns.Add("IdEnvioManuales", GetType(Integer))
         registros.Rows.Add(id)

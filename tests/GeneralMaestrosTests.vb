@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports NUnit.Framework
 Imports Recursos
 Imports General
@@ -10,29 +9,8 @@ Public Class GeneralMaestrosTests
 
     Private Const Guardar As String = "uxToolStripButtonGuardar"
 
-    Private Shared Function Texto(ByVal formulario As Form, ByVal nombre As String) As LabelText
-        Return Control(Of LabelText)(formulario, nombre)
-    End Function
-
-    ''' <summary>The message the screen's own check put beside a control.</summary>
-    Private Shared Function Aviso(ByVal formulario As Form, ByVal nombre As String) As String
-        Dim errores = CType(formulario.GetType().GetProperty("uxErrorProvider", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(formulario), ErrorProvider)
-        Return errores.GetError(Control(Of Control)(formulario, nombre))
-    End Function
-
     Private Shared Function Columna(ByVal procedimiento As String, ByVal campo As String) As IEnumerable(Of Object)
         Return Comun.Datos.Select(procedimiento).Rows.Cast(Of DataRow)().Select(Function(r) r(campo))
-    End Function
-
-    ''' <summary>A record added through the procedure, as another screen would; returns its id.</summary>
-    Private Shared Function Inserta(ByVal procedimiento As String, ByVal clave As String, ByVal ParamArray valores() As Object) As Integer
-        Dim parametros As New Comun.Datos.GestorParametros
-        For i As Integer = 0 To valores.Length - 2 Step 2
-            parametros.Add(CStr(valores(i)), valores(i + 1))
-        Next
-        Dim salida = parametros.Add(clave, 0, ParameterDirection.Output)
-        Comun.Datos.Execute(procedimiento, parametros)
-        Return CInt(salida.Value)
     End Function
 
     ''' <summary>Runs an action while answering, as the user would, each modal box or screen it opens
@@ -51,40 +29,6 @@ Public Class GeneralMaestrosTests
         End Using
         Return vistos
     End Function
-
-    Private Shared Sub Busca(ByVal lista As Form)
-        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
-    End Sub
-
-    ''' <summary>Adds two records through the list screen's Nuevo, finds one with the name filter,
-    ''' renames it and deletes the other.</summary>
-    Private Sub AñadeFiltraModificaElimina(Of TModi As Form)(ByVal lista As Form, ByVal campo As String, Optional ByVal rellena As Action(Of Form) = Nothing)
-        For Each nombre In {"Primero", "Segundo"}
-            Pulsa(lista, "uxToolStripButtonNuevo")
-            Dim modi = Hijo(Of TModi)()
-            Texto(modi, "uxtxtNombre").Valor = nombre
-            If rellena IsNot Nothing Then rellena(modi)
-            Pulsa(modi, Guardar)
-        Next
-        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EquivalentTo({"Primero", "Segundo"}))
-
-        Control(Of FiltroText)(lista, "uxfltNombre").Valor = "segundo"
-        Busca(lista)
-        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EqualTo({"Segundo"}))
-        SeleccionaFila(lista, "uxgrd", 0)
-        Pulsa(lista, "uxToolStripButtonModificar")
-        Dim edita = Hijo(Of TModi)()
-        Assert.That(Texto(edita, "uxtxtNombre").Valor, [Is].EqualTo("Segundo"))
-        Texto(edita, "uxtxtNombre").Valor = "Tercero"
-        Pulsa(edita, Guardar)
-
-        Control(Of FiltroText)(lista, "uxfltNombre").Valor = String.Empty
-        Busca(lista)
-        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EquivalentTo({"Primero", "Tercero"}))
-        SeleccionaFila(lista, "uxgrd", 0)
-        Pulsa(lista, "uxToolStripButtonEliminar")
-        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EqualTo({"Tercero"}))
-    End Sub
 
     <Test>
     Public Sub Provincias()

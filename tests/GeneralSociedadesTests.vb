@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports NUnit.Framework
 Imports Recursos
 Imports General
@@ -7,27 +6,6 @@ Imports General
 <TestFixture>
 Public Class GeneralSociedadesTests
     Inherits Pantallas
-
-    ''' <summary>A record added through the procedure, as another screen would; returns its id.</summary>
-    Private Shared Function Inserta(ByVal procedimiento As String, ByVal clave As String, ByVal ParamArray valores() As Object) As Integer
-        Dim parametros As New Comun.Datos.GestorParametros
-        For i As Integer = 0 To valores.Length - 2 Step 2
-            parametros.Add(CStr(valores(i)), valores(i + 1))
-        Next
-        Dim salida = parametros.Add(clave, 0, ParameterDirection.Output)
-        Comun.Datos.Execute(procedimiento, parametros)
-        Return CInt(salida.Value)
-    End Function
-
-    ''' <summary>The message the screen's own check put beside a control.</summary>
-    Private Shared Function Aviso(ByVal formulario As Form, ByVal nombre As String) As String
-        Dim errores = CType(formulario.GetType().GetProperty("uxErrorProvider", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(formulario), ErrorProvider)
-        Return errores.GetError(Control(Of Control)(formulario, nombre))
-    End Function
-
-    Private Shared Sub Busca(ByVal lista As Form)
-        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
-    End Sub
 
     ''' <summary>Saves an edit screen: its tool bar's Guardar, or its own button when it has no bar.</summary>
     Private Shared Sub Guarda(ByVal modi As Form)

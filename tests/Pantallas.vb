@@ -37,9 +37,65 @@ Public MustInherit Class Pantallas
         Return Principal.MdiChildren.OfType(Of T)().Last()
     End Function
 
+    ''' <summary>Adds two records through the list screen's Nuevo, finds one with the name filter,
+    ''' renames it and deletes the other.</summary>
+    Protected Sub AñadeFiltraModificaElimina(Of TModi As Form)(ByVal lista As Form, ByVal campo As String, Optional ByVal rellena As Action(Of Form) = Nothing)
+        For Each nombre In {"Primero", "Segundo"}
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim modi = Hijo(Of TModi)()
+            Texto(modi, "uxtxtNombre").Valor = nombre
+            If rellena IsNot Nothing Then rellena(modi)
+            Pulsa(modi, "uxToolStripButtonGuardar")
+        Next
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EquivalentTo({"Primero", "Segundo"}))
+
+        Control(Of FiltroText)(lista, "uxfltNombre").Valor = "segundo"
+        Busca(lista)
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EqualTo({"Segundo"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Dim edita = Hijo(Of TModi)()
+        Assert.That(Texto(edita, "uxtxtNombre").Valor, [Is].EqualTo("Segundo"))
+        Texto(edita, "uxtxtNombre").Valor = "Tercero"
+        Pulsa(edita, "uxToolStripButtonGuardar")
+
+        Control(Of FiltroText)(lista, "uxfltNombre").Valor = String.Empty
+        Busca(lista)
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EquivalentTo({"Primero", "Tercero"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r(campo)), [Is].EqualTo({"Tercero"}))
+    End Sub
+
     Protected Shared Function Control(Of T As Control)(ByVal formulario As Form, ByVal nombre As String) As T
         Return CType(formulario.Controls.Find(nombre, True).Single(), T)
     End Function
+
+    Protected Shared Function Texto(ByVal formulario As Form, ByVal nombre As String) As LabelText
+        Return Control(Of LabelText)(formulario, nombre)
+    End Function
+
+    ''' <summary>Clicks a finder's button and returns the list screen it opens to pick from.</summary>
+    Protected Function Elige(Of T As Form)(ByVal formulario As Form, ByVal buscador As String) As T
+        CType(Control(Of LabelBuscar)(formulario, buscador).Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+        Return Hijo(Of T)()
+    End Function
+
+    ''' <summary>Lets the screens' background work end: waits until the condition holds, for the seconds given at most.</summary>
+    Protected Shared Sub Espera(ByVal condicion As Func(Of Boolean), Optional ByVal segundos As Integer = 10)
+        Dim limite As Date = Now.AddSeconds(segundos)
+        Do Until condicion() OrElse Now > limite
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>Clicks a list screen's search button and waits for its search thread.</summary>
+    Protected Shared Sub Busca(ByVal lista As Form, Optional ByVal nombre As String = "uxbtnBuscar")
+        Dim boton = Control(Of Button)(lista, nombre)
+        boton.PerformClick()
+        Espera(Function() boton.Enabled)
+    End Sub
 
     ''' <summary>Clicks a tool bar button of a screen.</summary>
     Protected Shared Sub Pulsa(ByVal formulario As Form, ByVal nombre As String)
@@ -55,6 +111,16 @@ Public MustInherit Class Pantallas
                 Yield descendiente
             Next
         Next
+    End Function
+
+    ''' <summary>The message the screen's own check put beside a control.</summary>
+    Protected Shared Function Aviso(ByVal formulario As Form, ByVal control As Control) As String
+        Dim errores = CType(formulario.GetType().GetProperty("uxErrorProvider", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(formulario), ErrorProvider)
+        Return errores.GetError(control)
+    End Function
+
+    Protected Shared Function Aviso(ByVal formulario As Form, ByVal nombre As String) As String
+        Return Aviso(formulario, Control(Of Control)(formulario, nombre))
     End Function
 
     Protected Shared Function Filas(ByVal formulario As Form, ByVal grid As String) As List(Of DataRow)
