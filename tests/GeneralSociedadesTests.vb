@@ -107,7 +107,7 @@ Public Class GeneralSociedadesTests
 
     <Test>
     Public Sub ConfiguracionDeLaSociedad()
-        Inserta("up_SociedadesConfiguracion_Insert", "@IdSociedadConfiguracion", "@Descripcion", "Serie de facturas", "@ExpresionRegular", "^[A-Za-z]+$")
+        Inserta("up_SociedadesConfiguracion_Insert", "@IdSociedadConfiguracion", "@Descripcion", "Serie de facturas", "@ExpresionRegular", "^[A-Z]+$")
         Pulsa(AbreSociedades(), "uxToolStripButtonConfiguracion")
         Dim lista = Hijo(Of SociedadConfiguracionForm)()
         Pulsa(lista, "uxToolStripButtonNuevo")
@@ -116,12 +116,12 @@ Public Class GeneralSociedadesTests
         Control(Of LabelCombo)(modi, "uxcmbDescripcion").Valor = 1
         Guarda(modi)
         Assert.That(Aviso(modi, "uxtxtValor"), [Is].EqualTo("Por favor, introduzca un valor."))
-        Control(Of LabelText)(modi, "uxtxtValor").Valor = "a1"
+        Control(Of LabelText)(modi, "uxtxtValor").Valor = "fac"
         Guarda(modi)
         Assert.That(Aviso(modi, "uxtxtValor"), [Is].EqualTo("Por favor, introduzca un valor que valide la expresión regular."))
-        Control(Of LabelText)(modi, "uxtxtValor").Valor = "A"
+        Control(Of LabelText)(modi, "uxtxtValor").Valor = "FAC"
         Guarda(modi)
-        Assert.That(Columna(lista, "Valor"), [Is].EqualTo({"A"}))
+        Assert.That(Columna(lista, "Valor"), [Is].EqualTo({"FAC"}))
         SeleccionaFila(lista, "uxgrd", 0)
         Pulsa(lista, "uxToolStripButtonEliminar")
         Assert.That(Filas(lista, "uxgrd"), [Is].Empty)

@@ -152,7 +152,7 @@ Public Class SociedadConfiguracionModiForm
 
                     If Len(CStr(myDataTableValidacion.Rows(0).Item("ExpresionRegular"))) > 0 Then
 
-                        If Not Datos.RegExp.ValidarExpresion(CStr(myDataTableValidacion.Rows(0).Item("ExpresionRegular")), uxtxtValor.Valor) Then
+                        If Not Datos.RegExp.ValidarExpresion(uxtxtValor.Valor, CStr(myDataTableValidacion.Rows(0).Item("ExpresionRegular"))) Then
 
                             uxErrorProvider.SetError(uxtxtValor, "Por favor, introduzca un valor que valide la expresión regular.")
                             bValido = False
