@@ -94,7 +94,7 @@ Public Class GeneralInformesTests
         Dim factura As DataRow = Datos.SelectRegistro("up_FacturasProveedores_Select", "@NumeroFacturaCompleto", "F-7")
         Assert.That({factura("DocumentoSociedad"), factura("RazonSocialSociedad"), factura("DocumentoCliente"), factura("PaisClienteISO2")}, [Is].EqualTo({"B11111111", "Proveedor SL", "B22222222", "ES"}))
         Dim linea As DataRow = Datos.SelectRegistro("up_FacturasProveedoresLineas_Select", "@IdFacturaProveedor", factura("IdFacturaProveedor"))
-        Assert.That({linea("Concepto"), linea("PorcentajeIVAYRecargo")}, [Is].EqualTo({"Curso", "21.00"}))
+        Assert.That({linea("Concepto"), linea("PorcentajeIVAYRecargo"), linea("PorcentajeRetencion")}, [Is].EqualTo({"Curso", "21.00", "0.00"}))
     End Sub
     ' G67: the print screen picks a send configuration that its list screen adds.
     <Test>

@@ -411,13 +411,13 @@ Public Class FuncionesExternas
             ' This finds the line's TaxesOutputs row through InvoiceLine_Id, then the Tax row
             ' under it through TaxesOutputs_Id, and takes only the first rate found. If nothing
             ' matches, @PorcentajeIVAYRecargo is not added at all rather than sent as null. Null
-            ' ids are compared as 0.
+            ' line ids are compared as 0; a Tax row without the group's id matches no group.
             For Each filaTaxesOutputs As DataRow In ds.Tables("TaxesOutputs").Rows
                 If CInt(IsNullOrNothing(filaTaxesOutputs("InvoiceLine_Id"), 0)) = CInt(IsNullOrNothing(fila("InvoiceLine_Id"), 0)) Then
                     ' Tax elements under TaxesOutputs and under TaxesWithheld all land in the same
                     ' inferred Tax table. Which parent id column is filled tells them apart.
                     For Each filaTax As DataRow In ds.Tables("Tax").Rows
-                        If CInt(IsNullOrNothing(filaTaxesOutputs("TaxesOutputs_Id"), 0)) = CInt(IsNullOrNothing(filaTax("TaxesOutputs_Id"), 0)) Then
+                        If CInt(IsNullOrNothing(filaTaxesOutputs("TaxesOutputs_Id"), 0)) = CInt(IsNullOrNothing(filaTax("TaxesOutputs_Id"), -1)) Then
                             gestor2.Add("@PorcentajeIVAYRecargo", filaTax("TaxRate"))
                             Exit For
                         End If
@@ -428,7 +428,7 @@ Public Class FuncionesExternas
             For Each filaTaxesWithheld As DataRow In ds.Tables("TaxesWithheld").Rows
                 If CInt(IsNullOrNothing(filaTaxesWithheld("InvoiceLine_Id"), 0)) = CInt(IsNullOrNothing(fila("InvoiceLine_Id"), 0)) Then
                     For Each filaTax As DataRow In ds.Tables("Tax").Rows
-                        If CInt(IsNullOrNothing(filaTaxesWithheld("TaxesWithheld_Id"), 0)) = CInt(IsNullOrNothing(filaTax("TaxesWithheld_Id"), 0)) Then
+                        If CInt(IsNullOrNothing(filaTaxesWithheld("TaxesWithheld_Id"), 0)) = CInt(IsNullOrNothing(filaTax("TaxesWithheld_Id"), -1)) Then
                             gestor2.Add("@PorcentajeRetencion", filaTax("TaxRate"))
                             Exit For
                         End If
