@@ -83,7 +83,7 @@ Partial Public Class ImpresionInformes
                     MsgBox("Puede que el archivo " & IO.Path.GetFileName(sArchivo) & " esté en uso.", MsgBoxStyle.Information, "Información")
                     Continue For
                 End If
-                IO.File.Copy(sRuta, sArchivo, True)
+                If CogeSufijo(myListRegistros) <> String.Empty Then IO.File.Copy(sRuta, sArchivo, True)
 
                 If CInt(Datos.IsNullOrNothing(myDataRowInforme("FuncionExterna"), 0)) = 1 Then
                     ' With no action the function shows its document itself.
