@@ -119,6 +119,39 @@ Public Class AvisosTests
         Assert.That(Comun.Datos.Select("up_av_AvisosOrigenesEnvio_Select", "@IdAviso", 1, "@IdOrigenEnvio", 1).Rows.Count, [Is].EqualTo(1))
     End Sub
 
+    ' A2: a logged notice sent again from its log, with the sender account picked in the senders' list.
+    <Test>
+    Public Sub EnvioDeUnRegistroConSuRemitente()
+        TiposCerrados()
+        Comun.Datos.Execute("up_av_RegistroAvisos_Insert", "@IdRegistroAviso", 1, "@IdAviso", 1, "@NombreAviso", "Primero", "@IdTipoEstadoEnvio", 17, "@TieneArchivosAdjuntos", 0, "@IdTipoEnvio", 4, "@NombreTipoEnvio", "Email")
+        Comun.Datos.Execute("up_av_Remitentes_Insert", "@IdRemitente", 1, "@IdTipoEnvio", 4, "@TipoEnvio", "Email", "@Cuenta", "avisos@ejemplo.es", "@NombreYCuenta", "Avisos (avisos@ejemplo.es)")
+        Dim lista = AbreDesdeMenu(Of AvisosForm)()
+        NuevoAviso(lista, "Primero", "ana@ejemplo.es")
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrdAvisos", 0)
+        Pulsa(lista, "uxToolStripButtonRegistroAvisos")
+        Dim registro = Hijo(Of AvisosRegistroForm)()
+        SeleccionaFila(registro, "uxgrd", 0)
+        Dim mensaje As String = Nothing
+        Using reloj As New Timer With {.Interval = 100}
+            AddHandler reloj.Tick, Sub()
+                                       Dim dialogo = Application.OpenForms.OfType(Of AvisosEnviarRegistroModiForm)().FirstOrDefault(Function(f) f.Modal)
+                                       If dialogo Is Nothing Then Return
+                                       reloj.Stop()
+                                       Dim remitentes = Elige(Of AvisosRemitentesForm)(dialogo, "uxfndIdRemitente")
+                                       SeleccionaFila(remitentes, "uxgrd", 0)
+                                       remitentes.SeleccionaRegistroActual()
+                                       Acepta(Sub() Control(Of Button)(dialogo, "uxbtnGuardarEnviar").PerformClick())
+                                       mensaje = Aviso(dialogo, "uxfndIdRemitente")
+                                       dialogo.Close()
+                                   End Sub
+            reloj.Start()
+            Pulsa(registro, "uxToolStripButtonEnviar")
+        End Using
+        Assert.That(mensaje, [Is].Empty)
+        Assert.That(Comun.Datos.Select("up_av_RegistroAvisos_Select").Rows(0)("CuentaRemitente"), [Is].EqualTo("avisos@ejemplo.es"))
+    End Sub
+
     ' A6 general configuration (one record), with A3 templates and A4 service providers picked from it.
     <Test>
     Public Sub ConfiguracionGeneral()

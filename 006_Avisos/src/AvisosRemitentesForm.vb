@@ -8,7 +8,7 @@ Public Class AvisosRemitentesForm
     Public Property IdTipoEnvio As Integer
 
     Public Sub New()
-        MyBase.New("Remitentes", "Remitentes", {"IdRemitente", "", "NombreYCuenta", "Remitente", "TipoEnvio", "Tipo de envío"}, Nothing)
+        MyBase.New("Remitentes", "Remitentes", {"IdRemitente", "", "Cuenta", "Remitente", "TipoEnvio", "Tipo de envío"}, Nothing)
     End Sub
 
     Public Overrides Sub CogeInformacionFiltros(ByRef parametros As GestorParametros, ByRef cadenaFiltrado As String)
