@@ -218,7 +218,7 @@ Public Class GeneralDocumentosTests
         Control(Of Button)(Hijo(Of ImportacionesArchivosForm)(), "uxbtnBuscar").PerformClick()
         Assert.That(Filas(Hijo(Of ImportacionesArchivosForm)(), "uxgrd").Single()("RutaCompletaOriginal"), Does.EndWith("factura.txt"))
     End Sub
-    ' G60: a document matrix of an owner type; its members' documents; one with members is kept.
+    ' G60: a document matrix of an owner type, which asks for the file type or member to add; its members' documents; one with members is kept.
     <Test>
     Public Sub MatrizDeArchivos()
         Comun.Datos.Execute("up_TiposPropietarios_Insert", "@IdTipoPropietario", 9, "@Nombre", "Alumnos", "@ParametroBuscar", "@Nombre", "@RegistroId", "IdAlumno",
@@ -228,10 +228,18 @@ Public Class GeneralDocumentosTests
         Dim modi = Hijo(Of MatrizArchivosModiForm)()
         Guarda(modi)
         Assert.That(Aviso(modi, Texto(modi, "uxtxtNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
+        Control(Of Button)(modi, "uxbtnAnadirTipoArchivo").PerformClick()
+        Assert.That(Aviso(modi, "uxcmbTipoArchivo"), [Is].EqualTo("Por favor, seleccione el tipo de archivo."))
         Texto(modi, "uxtxtNombre").Valor = "Documentación del alumno"
         Control(Of LabelCombo)(modi, "uxcmbTipoPropietario").Valor = 9
         Guarda(modi)
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) {r("Nombre"), r("IdTipoPropietario")}), [Is].EqualTo({New Object() {"Documentación del alumno", 9}}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonAnadirIntegrantes")
+        Dim integrantes = Hijo(Of MatrizArchivosAñadirIntegrantesModiForm)()
+        Control(Of Button)(integrantes, "uxbtnAñadir").PerformClick()
+        Assert.That(Aviso(integrantes, "uxfndIntegrante"), [Is].EqualTo("Por favor, selecciona un integrante."))
+        integrantes.Close()
 
         Comun.Datos.Execute("up_MatrizArchivosIntegrantes_Insert", "@IdMatrizArchivoIntegrante", 1, "@IdMatrizArchivo", 1, "@IdPropietario", 7, "@NombreIntegrante", "Ana Pérez")
         SeleccionaFila(lista, "uxgrd", 0)

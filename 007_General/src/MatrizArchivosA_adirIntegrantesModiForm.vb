@@ -41,8 +41,8 @@ Public Class MatrizArchivosAñadirIntegrantesModiForm
         Try
             ValidarDatos = True
 
-            ' This is evaluated as (value > 0) = False, so an id of zero or less is rejected.
-            If uxcmbMatriz.ValorNullableOfInteger > 0 = False Then
+            ' An id of zero or less, or none, is rejected.
+            If Not (uxcmbMatriz.ValorNullableOfInteger > 0).GetValueOrDefault() Then
                 Me.uxErrorProvider.SetError(uxcmbMatriz, "Por favor, seleccione una matriz.")
                 Return False
             Else
@@ -323,14 +323,14 @@ Public Class MatrizArchivosAñadirIntegrantesModiForm
             ' selected rows.
             If modo <> eModo.ModificarMultiple Then
 
-                If uxcmbTipo.ValorNullableOfInteger > 0 = False Then
+                If Not (uxcmbTipo.ValorNullableOfInteger > 0).GetValueOrDefault() Then
                     Me.uxErrorProvider.SetError(uxcmbTipo, "Por favor, selecciona un tipo de integrante.")
                     bComprobado = False
                 Else
                     Me.uxErrorProvider.SetError(uxcmbTipo, String.Empty)
                 End If
 
-                If uxfndIntegrante.ValorNullableOfInteger > 0 = False Then
+                If Not (uxfndIntegrante.ValorNullableOfInteger > 0).GetValueOrDefault() Then
                     Me.uxErrorProvider.SetError(uxfndIntegrante, "Por favor, selecciona un integrante.")
                     bComprobado = False
                 Else

@@ -468,7 +468,7 @@ Partial Public Class MatrizArchivosModiForm
         Try
             ValidacionDatosTipoArchivo = True
 
-            If (Not uxcmbTipoArchivo.ValorNullableOfInteger > 0) Then
+            If Not (uxcmbTipoArchivo.ValorNullableOfInteger > 0).GetValueOrDefault() Then
                 uxErrorProvider.SetError(uxcmbTipoArchivo, "Por favor, seleccione el tipo de archivo.")
 
                 ValidacionDatosTipoArchivo = False
