@@ -177,11 +177,18 @@ Public Class GeneralContabilidadTests
         Control(Of LabelText)(asiento, "uxtxtDescripcion").Valor = "Factura 1"
         AñadeLinea(asiento, clientes, 121, 121)
         Assert.That(Aviso(asiento, "uxnudDebe"), [Is].EqualTo("No puede introducir debe y haber en el mismo apunte."))
+        Control(Of LabelBuscar)(asiento, "uxfndContrapartida").Valor = ventas
         AñadeLinea(asiento, clientes, 121, 0)
+        Control(Of LabelBuscar)(asiento, "uxfndContrapartida").Valor = 0
         AñadeLinea(asiento, ventas, 0, 121)
         Control(Of Button)(asiento, "uxbtnGuardar").PerformClick()
         Assert.That(Registros("up_cb_Asientos_Select").Single()("Descripcion"), [Is].EqualTo("Factura 1"))
         Assert.That(Filas(diario, "uxgrd").Select(Function(r) Convert.ToDecimal(r("Haber"))), [Is].EqualTo({0D, 121D}))
+        ' Reopened, the first line keeps its counterpart account.
+        SeleccionaFila(diario, "uxgrd", 0)
+        Pulsa(diario, "uxToolStripButtonModificar")
+        Assert.That(Filas(Hijo(Of ContabilidadAsientosModiForm)(), "uxgrd").Select(Function(r) Convert.ToString(r("IdCuentaContableContrapartida"))), [Is].EqualTo({CStr(ventas), ""}))
+        Hijo(Of ContabilidadAsientosModiForm)().Close()
 
         ' The journal type of the selected entries: their numbers come from the database's own select.
         For Each linea In Registros("up_cb_AsientosLineas_Select")

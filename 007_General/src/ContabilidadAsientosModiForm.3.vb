@@ -409,7 +409,7 @@ salirForEach:
                 .Add("IdAsiento", "@IdAsiento")
                 .Add("NumeroOrden", "@NumeroOrden")
                 .Add("IdCuentaContable", "@IdCuentaContable")
-                .Add("IdCuentaContableContrapartida", "@IdCuentaContableContrapartida ")
+                .Add("IdCuentaContableContrapartida", "@IdCuentaContableContrapartida")
                 .Add("Descripcion", "@Descripcion")
                 .Add("Debe", "@Debe")
                 .Add("Haber", "@Haber")
