@@ -7,20 +7,6 @@ Imports General
 Public Class GeneralContabilidadTests
     Inherits Pantallas
 
-    Private myCultura As Globalization.CultureInfo
-
-    ''' <summary>The screens write dates as day/month/year text: they run in Spanish, as the program's users do.</summary>
-    <SetUp>
-    Public Sub EnEspañol()
-        myCultura = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.GetCultureInfo("es-ES")
-    End Sub
-
-    <TearDown>
-    Public Sub CulturaAnterior()
-        Threading.Thread.CurrentThread.CurrentCulture = myCultura
-    End Sub
-
     Private Shared Function Registros(ByVal procedimiento As String, ByVal ParamArray filtro() As Object) As List(Of DataRow)
         Return Comun.Datos.Select(procedimiento, filtro).Rows.Cast(Of DataRow)().ToList()
     End Function

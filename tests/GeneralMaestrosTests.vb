@@ -227,7 +227,7 @@ Public Class GeneralMaestrosTests
 
             Assert.That(Responde(Sub() Pulsa(lista, "uxToolStripButtonDescargarUltimasConversiones")), [Is].EqualTo({"Actualización de conversiones", "Actualización correcta"}))
             Dim cambios = Comun.Datos.Select("up_MonedasHistoricoConversiones_Select").Rows.Cast(Of DataRow)()
-            Assert.That(cambios.Select(Function(r) r("Codigo") & " " & CDec(r("Conversion"))), [Is].EqualTo({"USD 1.1214", "JPY 163.25"}))
+            Assert.That(cambios.Select(Function(r) r("Codigo") & " " & CDec(r("Conversion"))), [Is].EqualTo({"USD 1,1214", "JPY 163,25"}))
             Assert.That(cambios.Select(Function(r) CDate(r("FechaConversion"))).Distinct(), [Is].EqualTo({New Date(2025, 5, 9)}))
 
             ' The same day's rates are not stored twice.

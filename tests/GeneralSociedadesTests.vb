@@ -246,7 +246,11 @@ Public Class GeneralSociedadesTests
         Assert.That(Columna(lista, "Descripcion"), [Is].EqualTo({"2027"}))
         Assert.That(Comun.Datos.Select("up_Calendarios_Propietarios_Select").Rows.Cast(Of DataRow)().Select(Function(r) r("IdPropietario")), [Is].EqualTo({"1"}))
         tipo.DropDownItems(1).PerformClick()
-        Assert.That(Hijo(Of CalendariosVerCalendarioForm)().Text, [Is].EqualTo("Ver laboral"))
+        ' The view of the year is closed once seen: under Mono its grid, whose columns fill its width, repaints
+        ' without end while shown when the Spanish months' names widen its row headers (a scroll bar comes and goes).
+        Dim ver = Principal.MdiChildren.OfType(Of CalendariosVerCalendarioForm)().Last()
+        Assert.That(ver.Text, [Is].EqualTo("Ver laboral"))
+        ver.Close()
         SeleccionaFila(lista, "uxgrd", 0)
         Pulsa(lista, "uxToolStripButtonEliminar")
         Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
