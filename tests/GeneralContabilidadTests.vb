@@ -28,6 +28,8 @@ Public Class GeneralContabilidadTests
         Next
         Dim ejercicio = Registros("up_cb_Ejercicios_Select").Single()
         Assert.That(ejercicio("Nombre"), [Is].EqualTo("Ejercicio"))
+        ' A new year runs from 1 January to 31 December of this year, which the screen writes day first.
+        Assert.That({ejercicio("FechaInicio"), ejercicio("FechaFin")}, [Is].EqualTo({New Date(Now.Year, 1, 1), New Date(Now.Year, 12, 31)}))
 
         ' The close and its undoing: the year's state comes as text from the database's own select.
         Comun.Datos.Execute("up_cb_Ejercicios_Update", "@IdEjercicio", ejercicio("IdEjercicio"), "@CerradoTexto", "No")
@@ -99,24 +101,40 @@ Public Class GeneralContabilidadTests
                        "@CodigoCuenta", codigo, "@Nombre", nombre, "@CodigoCuentaNombre", codigo & " " & nombre)
     End Function
 
+    ''' <summary>Searches a screen of balances up to the end of a month or a quarter (its filter
+    ''' uxfltMesHasta or uxfltTrimestreHasta); gives back the accounts' codes.</summary>
+    Private Shared Function SaldosHasta(ByVal saldos As Form, ByVal filtro As String, ByVal valor As Integer) As IEnumerable(Of Object)
+        For Each f In {"uxfltMesHasta", "uxfltTrimestreHasta"}
+            Control(Of FiltroCombo)(saldos, f).Checked = (f = filtro)
+        Next
+        Control(Of FiltroCombo)(saldos, filtro).Valor = valor
+        Busca(saldos)
+        Return Filas(saldos, "uxgrd").Select(Function(r) r("CodigoCuenta"))
+    End Function
+
     <Test>
     Public Sub SaldosDeLasCuentasDeUnEjercicio()
         Dim año = Ejercicio(2025)
-        Cuenta(año, "43000001", "Clientes")
+        ' The balances are the database's own, up to the cut-off that the search sends: each account stands for one.
+        For Each corte In {New Date(2025, 2, 28), New Date(2025, 6, 30), New Date(2025, 12, 31)}
+            Comun.Datos.Execute("up_cb_CuentasContables_Update", "@IdCuentaContable", Cuenta(año, "4300" & corte.ToString("MMdd"), "Clientes"), "@FechaAsientoHasta", corte)
+        Next
         Cuenta(Ejercicio(2026), "57000001", "Caja")
         Dim ejercicios = AbreDesdeMenu(Of ContabilidadEjerciciosForm)()
         Control(Of Button)(ejercicios, "uxbtnBuscar").PerformClick()
         SeleccionaFila(ejercicios, "uxgrd", 0)
         Pulsa(ejercicios, "uxToolStripButtonCuentasContablesSaldos")
         Dim saldos = Hijo(Of ContabilidadCuentasContablesSaldosForm)()
-        Assert.That(Filas(saldos, "uxgrd").Select(Function(r) r("CodigoCuenta")), [Is].EqualTo({"43000001"}))
+        Assert.That(Filas(saldos, "uxgrd").Select(Function(r) r("CodigoCuenta")), [Is].EquivalentTo({"43000228", "43000630", "43001231"}))
+        ' The cut-off of a month or a quarter is its last day.
+        Assert.That(SaldosHasta(saldos, "uxfltMesHasta", 2), [Is].EqualTo({"43000228"}))
+        Assert.That(SaldosHasta(saldos, "uxfltTrimestreHasta", 4), [Is].EqualTo({"43001231"}))
+        Assert.That(SaldosHasta(saldos, "uxfltTrimestreHasta", 2), [Is].EqualTo({"43000630"}))
         ' Ver opens the account's ledger up to the end of the quarter chosen.
-        Control(Of FiltroCombo)(saldos, "uxfltTrimestreHasta").Checked = True
-        Control(Of FiltroCombo)(saldos, "uxfltTrimestreHasta").Valor = 2
         SeleccionaFila(saldos, "uxgrd", 0)
         Pulsa(saldos, "uxToolStripButtonVer")
         Dim mayor = Hijo(Of ContabilidadLibroMayorForm)()
-        Assert.That(Control(Of FiltroBuscar)(mayor, "uxfltCuentaContable").TextoTextBox, [Is].EqualTo("43000001 Clientes"))
+        Assert.That(Control(Of FiltroBuscar)(mayor, "uxfltCuentaContable").TextoTextBox, [Is].EqualTo("43000630 Clientes"))
         Assert.That(Control(Of FiltroDate)(mayor, "uxfltFechaHasta").Valor, [Is].EqualTo(New Date(2025, 6, 30)))
     End Sub
 
@@ -362,7 +380,13 @@ Public Class GeneralContabilidadTests
         Assert.That(Filas(cuentas, "uxgrd").Select(Function(r) r("CodigoCuenta")), [Is].EqualTo({"A01"}))
         SeleccionaFila(cuentas, "uxgrd", 0)
         Pulsa(cuentas, "uxToolStripButtonSaldos")
-        Assert.That(Filas(Hijo(Of ContabilidadAnaliticaCuentasContablesSaldosForm)(), "uxgrd").Select(Function(r) r("CodigoCuenta")), [Is].EqualTo({"A01"}))
+        Dim saldos = Hijo(Of ContabilidadAnaliticaCuentasContablesSaldosForm)()
+        Assert.That(Filas(saldos, "uxgrd").Select(Function(r) r("CodigoCuenta")), [Is].EqualTo({"A01"}))
+        ' The balances up to a month's or a quarter's last day are the database's own: each account stands for one cut-off.
+        Comun.Datos.Execute("up_cb_CuentasContablesAnalitica_Update", "@IdCuentaContableAnalitica", 1, "@FechaAsientoHasta", New Date(2025, 2, 28))
+        Inserta("up_cb_CuentasContablesAnalitica_Insert", "@IdCuentaContableAnalitica", "@IdSociedad", 1, "@IdEjercicio", año, "@CodigoCuenta", "A02", "@FechaAsientoHasta", New Date(2025, 6, 30))
+        Assert.That(SaldosHasta(saldos, "uxfltMesHasta", 2), [Is].EqualTo({"A01"}))
+        Assert.That(SaldosHasta(saldos, "uxfltTrimestreHasta", 2), [Is].EqualTo({"A02"}))
         Pulsa(cuentas, "uxToolStripButtonLibroMayor")
         Assert.That(Control(Of FiltroBuscar)(Hijo(Of ContabilidadAnaliticaLibroMayorForm)(), "uxfltCuentaContableAnalitica").TextoTextBox, [Is].EqualTo("A01 Formación"))
     End Sub
