@@ -19,7 +19,6 @@ Public Class PrincipalForm
         MenuAvisos()
         MenuGeneral()
         MenuMateriales()
-        MenuTutorizacionAlumnos()
     End Sub
 
     ' Each part's screens that nothing else opens.
@@ -48,7 +47,21 @@ Public Class PrincipalForm
         ' The contracts' list in its modes of communications, which nothing else sets.
         Opcion(Of TeldaVan.ContratosFormacionForm)(formacion, "Comunicaciones de baja o fin de contrato", Sub(f) f.OrigenLlamada = TeldaVan.ContratosFormacionForm.EnumOrigenLlamada.ComunicacionesBajaFin)
         Opcion(Of TeldaVan.ContratosFormacionForm)(formacion, "Comunicaciones a los alumnos del trimestre", Sub(f) f.OrigenLlamada = TeldaVan.ContratosFormacionForm.EnumOrigenLlamada.ComunicacionesAlumnosEnTrimestre)
-        Opcion(Of TeldaVan.EntidadesForm)(formacion, "Entidades")
+        ' The entities' list in each definition (and type of entity) that its callers give it, as they give it.
+        For Each entidades In {Tuple.Create("Clientes", "Cliente16", RecursosCF.ComunCF.Datos.TipoDefinicion.Cliente, CType(0, RecursosCF.ComunCF.Datos.TipoEntidad)),
+                               Tuple.Create("Centros formación", "Casa16", RecursosCF.ComunCF.Datos.TipoDefinicion.CentroFormacion, CType(0, RecursosCF.ComunCF.Datos.TipoEntidad)),
+                               Tuple.Create("Asesorias", "Proveedor16", RecursosCF.ComunCF.Datos.TipoDefinicion.Asesoria, RecursosCF.ComunCF.Datos.TipoEntidad.Asesoria),
+                               Tuple.Create("Prescriptores", "Casa16", RecursosCF.ComunCF.Datos.TipoDefinicion.PrescriptorFormacion, RecursosCF.ComunCF.Datos.TipoEntidad.Prescriptor),
+                               Tuple.Create("Empresas colaboradoras", "", RecursosCF.ComunCF.Datos.TipoDefinicion.EmpresaColaboradora, RecursosCF.ComunCF.Datos.TipoEntidad.EmpresaColaboradora)}
+            Dim entidad = entidades
+            Opcion(Of TeldaVan.EntidadesForm)(formacion, "Entidades: " & entidad.Item1.ToLower(),
+                                              Sub(f)
+                                                  f.Text = entidad.Item1
+                                                  f.Tag = entidad.Item2
+                                                  f.TipoDefinicion = entidad.Item3
+                                                  f.Tipo = entidad.Item4
+                                              End Sub)
+        Next
         Opcion(Of TeldaVan.OcupacionesProfesionalesForm)(formacion, "Ocupaciones profesionales")
         Opcion(Of TeldaVan.AcuerdosForm)(formacion, "Acuerdos")
         Opcion(Of TeldaVan.AlumnosModiForm)(formacion, "Alumnos")
@@ -86,10 +99,25 @@ Public Class PrincipalForm
         Opcion(Of General.CnaeAñosModiForm)(general, "Años de CNAE")
         Opcion(Of General.MonedasForm)(general, "Monedas")
         Opcion(Of General.UnidadesMedidaForm)(general, "Unidades de medida")
-        Opcion(Of General.TiposDefinicionesForm)(general, "Definiciones de tipos")
-        Opcion(Of General.TiposForm)(general, "Tipos")
+        ' The types open only through their definition, with the types' own procedures, and may be edited there.
+        Opcion(Of General.TiposDefinicionesForm)(general, "Definiciones de tipos",
+                                                 Sub(f)
+                                                     f.ProcedimientoSelectTipos = "up_Tipos_Select"
+                                                     f.ProcedimientoInsertTipos = "up_Tipos_Insert"
+                                                     f.ProcedimientoUpdateTipos = "up_Tipos_Update"
+                                                     f.ProcedimientoDeleteTipos = "up_Tipos_Delete"
+                                                     f.PermitirModificarTipos = True
+                                                 End Sub)
         ' Sociedades
-        Opcion(Of General.SociedadesForm)(general, "Sociedades")
+        ' The owner types of a company that the code names; the others stay 0 (README).
+        Opcion(Of General.SociedadesForm)(general, "Sociedades",
+                                          Sub(f)
+                                              f.TipoPropietario = 11
+                                              f.IdCampoEspecificoTipoPropietarioArchivosTipos = 6
+                                              f.IdTipoPropietarioCalendario = Global.General.ComunGeneral.Datos.TiposPropietariosCalendario.Sociedad
+                                              f.IdTipoPropietarioCentrosTrabajo = Global.General.ComunGeneral.Datos.TipoPropietario.Sociedad
+                                              f.IdTipoPropietarioDireccionesEnvio = Global.General.ComunGeneral.Datos.TipoPropietario.Sociedad
+                                          End Sub)
         Opcion(Of General.ConfiguracionSociedadModiForm)(general, "Sociedad, almacén y centro de trabajo del usuario")
         Opcion(Of General.AulasForm)(general, "Aulas")
         Opcion(Of General.AulasPropietariosForm)(general, "Aulas de los propietarios")
@@ -163,11 +191,6 @@ Public Class PrincipalForm
         Opcion(Of Materiales.EnviosManualesForm)(materiales, "Envíos manuales")
         Opcion(Of Materiales.MaterialesModiForm)(materiales, "Materiales didácticos")
         Opcion(Of Materiales.TiposMaterialesModiForm)(materiales, "Tipos de materiales")
-    End Sub
-
-    Private Sub MenuTutorizacionAlumnos()
-        Dim tutorizacion As ToolStripMenuItem = Menu("Tutorización de alumnos")
-        Opcion(Of TutorizacionAlumnos.EvaluacionesAlumnosModiForm)(tutorizacion, "Evaluaciones de alumnos")
     End Sub
 
     Private Function Menu(ByVal texto As String) As ToolStripMenuItem
