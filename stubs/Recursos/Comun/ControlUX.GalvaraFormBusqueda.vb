@@ -121,7 +121,8 @@ Namespace Comun
                 Get
                     Dim menu As MenuStrip = Descendientes(Me).OfType(Of MenuStrip)().FirstOrDefault()
                     If menu Is Nothing Then
-                        menu = New MenuStrip With {.Name = "uxMenuStrip"}
+                        ' Not stretched: Mono lays a stretched menu out again without end beside the tool bars of some screens' top panel (work centres).
+                        menu = New MenuStrip With {.Name = "uxMenuStrip", .Stretch = False}
                         If ToolStripContainer IsNot Nothing Then ToolStripContainer.TopToolStripPanel.Controls.Add(menu) Else Controls.Add(menu)
                     End If
                     Return menu
