@@ -282,12 +282,10 @@ Public Class GeneralMaestrosTests
         Busca(definiciones)
         SeleccionaFila(definiciones, "uxgrd", 0)
         Pulsa(definiciones, "uxToolStripButtonVerTipos")
-        Dim deLaDefinicion = Hijo(Of TiposForm)()
-        Assert.That(deLaDefinicion.Text, [Is].EqualTo("Tipos (Sectores de actividad)"))
-        Assert.That(Control(Of ToolStrip)(deLaDefinicion, "uxToolStripGeneral").Items.ContainsKey("uxToolStripButtonNuevo"), [Is].False)
-
-        Dim lista = AbreDesdeMenu(Of TiposForm)()
-        Busca(lista)
+        ' The types open only through their definition, listed and edited with their own procedures.
+        Dim lista = Hijo(Of TiposForm)()
+        Assert.That(lista.Text, [Is].EqualTo("Tipos (Sectores de actividad)"))
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Fijo", "Libre"}))
         SeleccionaFila(lista, "uxgrd", 0)
         Assert.That(Responde(Sub() Pulsa(lista, "uxToolStripButtonModificar")), [Is].EqualTo({"Atención"}))
         SeleccionaFila(lista, "uxgrd", 1)
@@ -300,6 +298,7 @@ Public Class GeneralMaestrosTests
         Texto(modi, "uxtxtNombre").Valor = "Nuevo"
         Pulsa(modi, Guardar)
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Fijo", "Cambiado", "Nuevo"}))
+        Assert.That(Comun.Datos.Select("up_Tipos_Select", "@IdTipoDefinicion", idDefinicion).Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EquivalentTo({"Fijo", "Cambiado", "Nuevo"}))
         Control(Of FiltroText)(lista, "uxfltNombre").Valor = "nuevo"
         Busca(lista)
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Nuevo"}))

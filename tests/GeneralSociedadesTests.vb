@@ -231,8 +231,11 @@ Public Class GeneralSociedadesTests
 
     <Test>
     Public Sub Calendarios()
-        Inserta("up_CalendariosTiposUsuario_Insert", "@IdCalendarioTipoUsuario", "@Nombre", "Laboral", "@TipoHorario", 0, "@IdTipoPropietario", 0)
+        ' A calendar type of companies (their calendars' owner type, 4) and one of another owner: only the first is on the companies' menu.
+        Inserta("up_CalendariosTiposUsuario_Insert", "@IdCalendarioTipoUsuario", "@Nombre", "Laboral", "@TipoHorario", 0, "@IdTipoPropietario", 4)
+        Inserta("up_CalendariosTiposUsuario_Insert", "@IdCalendarioTipoUsuario", "@Nombre", "Vacaciones", "@TipoHorario", 0, "@IdTipoPropietario", 1)
         Dim sociedades = AbreSociedades()
+        Assert.That(MenuCalendarios(sociedades).DropDownItems.Cast(Of ToolStripItem)().Select(Function(i) i.Text), [Is].EqualTo({"Laboral", "Tipos de calendario"}))
         Dim tipo = CType(MenuCalendarios(sociedades).DropDownItems(0), ToolStripMenuItem)
         tipo.DropDownItems(0).PerformClick()
         Dim lista = Hijo(Of CalendariosForm)()
@@ -250,6 +253,23 @@ Public Class GeneralSociedadesTests
         SeleccionaFila(lista, "uxgrd", 0)
         Pulsa(lista, "uxToolStripButtonEliminar")
         Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
+    End Sub
+
+    ''' <summary>The companies' files buttons open the files of the companies listed, under the files' owner type of companies.</summary>
+    <Test>
+    Public Sub ArchivosDeLasSociedades()
+        Inserta("up_Sociedades_Insert", "@IdSociedad", "@RazonSocial", "Alfa S.L.", "@NombreComercial", "Alfa", "@IdPais", 1, "@RutaDocumentos", "/tmp/Alfa")
+        Dim lista = AbreDesdeMenu(Of SociedadesForm)()
+        Busca(lista)
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonVerArchivos")
+        Dim archivos = Hijo(Of ArchivosForm)()
+        Assert.That({archivos.IdTipoPropietario, archivos.CadenaIdsPropietario, archivos.ModoVisor}, [Is].EqualTo({11, "1", False}))
+        Pulsa(lista, "uxToolStripButtonVerArchivosMiniaturas")
+        Assert.That(Hijo(Of ArchivosForm)().ModoVisor, [Is].True)
+        Pulsa(lista, "uxToolStripButtonAsignarArchivo")
+        Dim nuevo = Hijo(Of ArchivosModiForm)()
+        Assert.That({nuevo.IdTipoPropietario, nuevo.RutaDestino}, [Is].EqualTo({11, "/tmp/Alfa"}))
     End Sub
 
     <Test>

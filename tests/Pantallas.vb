@@ -24,9 +24,9 @@ Public MustInherit Class Pantallas
         IO.File.Delete(myArchivo)
     End Sub
 
-    ''' <summary>Clicks the main window's menu item of a screen and returns the screen.</summary>
-    Protected Function AbreDesdeMenu(Of T As Form)() As T
-        Dim item = Principal.MainMenuStrip.Items.Cast(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripItem)()).First(Function(i) i.Name = GetType(T).Name)
+    ''' <summary>Clicks the main window's menu item of a screen (the one of that text, where the screen has several) and returns the screen.</summary>
+    Protected Function AbreDesdeMenu(Of T As Form)(Optional ByVal texto As String = Nothing) As T
+        Dim item = Principal.MainMenuStrip.Items.Cast(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripItem)()).First(Function(i) i.Name = GetType(T).Name AndAlso (texto Is Nothing OrElse i.Text = texto))
         item.PerformClick()
         Return Hijo(Of T)()
     End Function

@@ -214,7 +214,7 @@ Public Class TeldaVanTests
     End Function
 
     ''' <summary>An entity as its procedure gives it, with every column its screens read.</summary>
-    Private Shared Function Entidad(ByVal nombre As String, ByVal documento As String) As Integer
+    Private Shared Function Entidad(ByVal nombre As String, ByVal documento As String, Optional ByVal tipo As Integer = 0) As Integer
         Dim parametros As New Comun.Datos.GestorParametros
         parametros.Add("@IdEntidad", 0, ParameterDirection.Output)
         For Each columna In ("RazonSocial IdTipoDocumentoIdentificacion Direccion Poblacion CodigoPostal IdProvincia IdPais DocumentoIdentificacionRepresentante Representante " &
@@ -222,20 +222,23 @@ Public Class TeldaVanTests
                 "IdEntidadEmpresaColaboradoraPrograma CodigoProvinciaIdentificadorCentroFormacion NumeroIdentificadorCentroFormacion IdProveedorBasicPyme IdClienteBasicPyme " &
                 "FechaEnvioUsuario CccEntidad CccOficina CccDigitosControl CccNumeroCuenta Exportable IdIdentidad Iban IdCliente IdConsultor IdPrescriptor ConsultorCliente " &
                 "IdCentroFormacionPagadorComisionAsesoria EntidadExisteEnGlobe").Split(" "c)
-            parametros.Add("@" & columna, If(columna = "IdTipoDocumentoIdentificacion", 12, 0))
+            parametros.Add("@" & columna, If(columna = "IdTipoDocumentoIdentificacion", 12, If(columna = "IdTipoEntidad", tipo, 0)))
         Next
         parametros.Add("@NombreComercial", nombre)
         parametros.Add("@DocumentoIdentificacion", documento)
         Return CInt(Comun.Datos.Execute("up_cf_Entidades_Insert", parametros))
     End Function
 
-    ' T2: entities added (a document already used refused), filtered, edited and deleted.
+    ' T2: clients added from the main window's clients' list, of a client's type (a client's document already used refused), filtered, edited and deleted.
     <Test>
     Public Sub Entidades()
         Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "AnchuraMaximaLogotipoEntidad", "@Valor", "200")
         Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 12, "@IdTipoDefinicion", 4, "@Nombre", "CIF")
-        Entidad("Hostal Sil", "B27111111")
-        Dim lista = AbreDesdeMenu(Of EntidadesForm)()
+        Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 74, "@IdTipoDefinicion", 19, "@Nombre", "Empresa")
+        Entidad("Hostal Sil", "B27111111", 74)
+        Dim lista = AbreDesdeMenu(Of EntidadesForm)("Entidades: clientes")
+        Control(Of CheckBox)(lista, "uxchkTipoEntidad").Checked = True
+        Assert.That(Control(Of ComboBox)(lista, "uxcmbTipoEntidad").Text, [Is].EqualTo("Empresa"))
         Busca(lista)
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim nueva = Hijo(Of EntidadesModiForm)()
@@ -247,6 +250,7 @@ Public Class TeldaVanTests
         Texto(nueva, "uxtxtDocumentoIdentificacion").Text = "B27222223"
         Acepta(Sub() Control(Of Button)(nueva, "uxbtnGuardar").PerformClick())
         Assert.That(Filas(lista, "uxgrdEntidades").Select(Function(r) r("NombreComercial")), [Is].EqualTo({"Hostal Sil", "Bar Miño"}))
+        Assert.That(Comun.Datos.Select("up_cf_Entidades_Select", "@IdTipoEntidad", 74).Rows.Cast(Of DataRow)().Select(Function(r) r("NombreComercial")), [Is].EqualTo({"Hostal Sil", "Bar Miño"}))
 
         Control(Of CheckBox)(lista, "uxchkNombre").Checked = True
         Texto(lista, "uxtxtNombre").Text = "bar miño"
@@ -256,6 +260,8 @@ Public Class TeldaVanTests
         Pulsa(lista, "uxToolStripButtonModificar")
         Dim cambio = Hijo(Of EntidadesModiForm)()
         Texto(cambio, "uxtxtObservaciones").Text = "Cliente nuevo"
+        ' The stand-in database does not yet leave the client itself out of the check of its document (@IdsEntidadesNotIn, issue 18): a new one is given.
+        Texto(cambio, "uxtxtDocumentoIdentificacion").Text = "B27333335"
         Acepta(Sub() Control(Of Button)(cambio, "uxbtnGuardar").PerformClick())
         Assert.That(Filas(lista, "uxgrdEntidades").Select(Function(r) r("Observaciones")), [Is].EqualTo({"Cliente nuevo"}))
 

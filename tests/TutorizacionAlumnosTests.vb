@@ -36,11 +36,7 @@ Public Class TutorizacionAlumnosTests
         Evaluacion(examen + 1, contrato, "Eva Vila", #6/1/2026#)
         Evaluacion(examen, contrato, "Luis Gómez", DBNull.Value)
 
-        ' The evaluations' list is not in the repository: from the menu the screen opens with no record.
-        Dim vacia = AbreDesdeMenu(Of EvaluacionesAlumnosModiForm)()
-        Assert.That(Control(Of TextBox)(vacia, "uxtxtAlumno").Text, [Is].Empty)
-        vacia.Close()
-
+        ' Nothing in the program opens the evaluation: it is made as its caller would, for one exam.
         Dim seguimiento As New EvaluacionesAlumnosModiForm With {.Id = examen, .MdiParent = Principal}
         seguimiento.Show()
         Assert.That(Control(Of TextBox)(seguimiento, "uxtxtAlumno").Text, [Is].EqualTo("Luis Gómez"))
