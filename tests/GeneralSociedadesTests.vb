@@ -261,22 +261,6 @@ Public Class GeneralSociedadesTests
 
     ''' <summary>The companies' files buttons open the files of the companies listed, under the files' owner type of companies.</summary>
     <Test>
-    Public Sub ArchivosDeLasSociedades()
-        Inserta("up_Sociedades_Insert", "@IdSociedad", "@RazonSocial", "Alfa S.L.", "@NombreComercial", "Alfa", "@IdPais", 1, "@RutaDocumentos", "/tmp/Alfa")
-        Dim lista = AbreDesdeMenu(Of SociedadesForm)()
-        Busca(lista)
-        SeleccionaFila(lista, "uxgrd", 0)
-        Pulsa(lista, "uxToolStripButtonVerArchivos")
-        Dim archivos = Hijo(Of ArchivosForm)()
-        Assert.That({archivos.IdTipoPropietario, archivos.CadenaIdsPropietario, archivos.ModoVisor}, [Is].EqualTo({11, "1", False}))
-        Pulsa(lista, "uxToolStripButtonVerArchivosMiniaturas")
-        Assert.That(Hijo(Of ArchivosForm)().ModoVisor, [Is].True)
-        Pulsa(lista, "uxToolStripButtonAsignarArchivo")
-        Dim nuevo = Hijo(Of ArchivosModiForm)()
-        Assert.That({nuevo.IdTipoPropietario, nuevo.RutaDestino}, [Is].EqualTo({11, "/tmp/Alfa"}))
-    End Sub
-
-    <Test>
     Public Sub AulasYOtrasOcupaciones()
         Inserta("up_au_AulasTiposPropietario_Insert", "@IdTipoPropietario", "@Nombre", "Sociedades", "@ParametroBuscar", "@NombreComercial", "@RegistroId", "IdSociedad",
                 "@RegistroMostrar", "NombreComercial", "@ProcedimientoSelect", "up_Sociedades_Select", "@Formulario", "General.SociedadesForm")

@@ -65,9 +65,10 @@ Public Class SociedadesForm
         Me.uxToolStripButtonConfiguracion.Tag = New EventHandler(AddressOf ConfiguracionSociedad)
 
         ' Archivos
-        Me.uxToolStripButtonVerArchivos.Tag = New EventHandler(AddressOf VerArchivos)
-        Me.uxToolStripButtonVerArchivosMiniaturas.Tag = New EventHandler(AddressOf VerArchivosMiniatura)
-        Me.uxToolStripButtonAsignarArchivo.Tag = New EventHandler(AddressOf NuevoArchivo)
+        Call EliminaBotonBarra(Me.uxToolStripArchivos, Me.uxToolStripButtonVerArchivos)
+        Call EliminaBotonBarra(Me.uxToolStripArchivos, Me.uxToolStripButtonVerArchivosMiniaturas)
+        Call EliminaBotonBarra(Me.uxToolStripArchivos, Me.uxToolStripButtonAsignarArchivo)
+        Call EliminaBarra(Me.uxToolStripArchivos)
 
         ' Contabilidad 
         If Me.IdTipoPropietarioContabilidad = 0 Then
