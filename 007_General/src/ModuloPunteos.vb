@@ -199,7 +199,7 @@ Public Class ModuloPunteos
 
     ''' <summary>
     ''' The dialog is modal. The filter string is passed in and read back, so the next opening
-    ''' starts from the last filter.
+    ''' starts from the last filter; the screen's search keeps the records it names.
     ''' </summary>
     Public Sub Filtrar(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim frm As New MarcadoresFiltrosForm
@@ -209,6 +209,7 @@ Public Class ModuloPunteos
             frm.CadenaValoresFiltro = CadenaValoresFiltro
             frm.ShowDialog()
             CadenaValoresFiltro = frm.CadenaValoresFiltro
+            myFormBusqueda.InformacionPunteos.CadenaValoresFiltro = CadenaValoresFiltro
         Catch ex As Exception
             ControlErrores.Log(ex, myFormBusqueda)
         End Try

@@ -367,12 +367,12 @@ Namespace Comun
         End Function
 
         ''' <summary>Makes the type named clase of the assembly at ruta (the one already loaded when it is)
-        ''' and gives it and its type back.</summary>
-        Public Sub InstanciarObjetoSinReferencia(ByRef objeto As Object, ByRef tipo As Type, ByVal ruta As String, ByVal clase As String)
+        ''' with the arguments given to its constructor, and gives it and its type back.</summary>
+        Public Sub InstanciarObjetoSinReferencia(ByRef objeto As Object, ByRef tipo As Type, ByVal ruta As String, ByVal clase As String, Optional ByVal argumentos As Object() = Nothing)
             Dim nombre As String = IO.Path.GetFileNameWithoutExtension(WindowsAPI.RutaLocal(ruta))
             Dim ensamblado As Reflection.Assembly = AppDomain.CurrentDomain.GetAssemblies().FirstOrDefault(Function(a) String.Equals(a.GetName().Name, nombre, StringComparison.OrdinalIgnoreCase))
             If ensamblado Is Nothing Then ensamblado = Reflection.Assembly.LoadFrom(WindowsAPI.RutaLocal(ruta))
-            WindowsAPI.CogerObjetosParaInvocacion(ensamblado, objeto, tipo, clase)
+            WindowsAPI.CogerObjetosParaInvocacion(ensamblado, objeto, tipo, clase, argumentos)
         End Sub
 
         ''' <summary>Hides a tool bar that has no visible item left.</summary>

@@ -146,20 +146,22 @@ Namespace Comun
                         If TypeOf filtro Is FiltroCombo Then CType(filtro, FiltroCombo).Cargar()
                     Next
                     EstablecerManejadoresAcciones()
-                    AñadeBotonesModulos()
                     If GridPrincipal IsNot Nothing Then AddHandler GridPrincipal.KeyDown, AddressOf Grid_KeyDown
                     For Each barra As ToolStrip In Descendientes(Me).OfType(Of ToolStrip)()
                         For Each boton As ToolStripItem In barra.Items
                             If TypeOf boton.Tag Is EventHandler Then AddHandler boton.Click, Sub(s, a) CType(CType(s, ToolStripItem).Tag, EventHandler).Invoke(s, a)
                         Next
                     Next
+                    ' After the buttons' Tags are joined: the markers' bar joins its own buttons.
+                    AñadeBotonesModulos()
                     PostInicializacion()
                 Catch ex As Exception
                     ControlErrores.Log(ex, Me)
                 End Try
             End Sub
 
-            ''' <summary>The files and reports buttons of the modules the screen has active.</summary>
+            ''' <summary>The buttons of the modules the screen has active (files, reports, notices, custom fields),
+            ''' and the markers' bar and menu of General's ModuloPunteos.</summary>
             Private Sub AñadeBotonesModulos()
                 Dim barra As ToolStrip = Descendientes(Me).OfType(Of ToolStrip)().FirstOrDefault(Function(b) Not TypeOf b Is MenuStrip AndAlso Not TypeOf b Is StatusStrip)
                 If barra Is Nothing Then Return
@@ -171,14 +173,97 @@ Namespace Comun
                 If InformacionInformes.ModuloInformesActivo Then
                     barra.Items.Add(New ToolStripButton("Informes", Nothing, AddressOf myBotonInformes_Click) With {.Name = "uxToolStripButtonInformes"})
                 End If
+                If InformacionAvisos.ModuloAvisosActivo Then
+                    barra.Items.Add(New ToolStripButton("Avisos", Nothing, AddressOf myBotonAvisos_Click) With {.Name = "uxToolStripButtonAvisos"})
+                End If
+                If InformacionCamposEspecificos.ModuloCamposEscpecificosActivo Then
+                    barra.Items.Add(New ToolStripButton("Campos específicos", Nothing, AddressOf myBotonCamposEspecificos_Click) With {.Name = "uxToolStripButtonCamposEspecificos"})
+                End If
+                If InformacionPunteos.ModuloActivo AndAlso ToolStripContainer IsNot Nothing Then
+                    ' ModuloPunteos lists the markers under the screen's "Punteos" menu, and adds its bar itself.
+                    MenuStrip.Items.Add(New ToolStripMenuItem("Punteos") With {.Name = "Punteos"})
+                    ObjetoSinReferencia("General.dll", "General.ModuloPunteos", Me, InformacionPunteos.IdTipoPropietario)
+                End If
             End Sub
 
-            ''' <summary>A screen of General.dll, made by its name (the framework loads it at run time).</summary>
-            Private Shared Function FormularioDeGeneral(ByVal nombre As String) As Object
-                Dim formulario As Object = Nothing, tipo As Type = Nothing
-                InstanciarObjetoSinReferencia(formulario, tipo, GLOBAL_Ruta & "\General.dll", "General." & nombre)
-                Return formulario
+            ''' <summary>An object of a part that the framework can't reference (General.dll, Avisos.dll), made by its
+            ''' class's name and its constructor's arguments (the framework loads the part at run time).</summary>
+            Private Shared Function ObjetoSinReferencia(ByVal dll As String, ByVal clase As String, ByVal ParamArray argumentos() As Object) As Object
+                Dim objeto As Object = Nothing, tipo As Type = Nothing
+                InstanciarObjetoSinReferencia(objeto, tipo, GLOBAL_Ruta & "\" & dll, clase, argumentos)
+                Return objeto
             End Function
+
+            ''' <summary>The selected rows of the grid (the current one when none is selected); the user is told when there is none.</summary>
+            Private Function RegistrosSeleccionados() As DataTable
+                Dim registros As DataTable = CogeDataTableRegistrosSeleccionados(GridPrincipal)
+                If registros.Rows.Count = 0 AndAlso CogeRegistroActual(GridPrincipal) IsNot Nothing Then registros.ImportRow(CogeRegistroActual(GridPrincipal))
+                If registros.Rows.Count = 0 AndAlso Not GLOBAL_SinMensajes Then MessageBox.Show("Seleccione un registro.", Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Return registros
+            End Function
+
+            ''' <summary>Opens the notices of the screen's send origin (InformacionAvisos.NombreOrigenEnvio, else the
+            ''' screen's name) for the selected records, in the notices module's AvisosEnvioOrigenForm (Avisos.dll).</summary>
+            Public Overridable Sub myBotonAvisos_Click(ByVal sender As Object, ByVal e As EventArgs)
+                Try
+                    Dim registros As DataTable = RegistrosSeleccionados()
+                    If registros.Rows.Count = 0 Then Return
+                    Dim envio As Object = ObjetoSinReferencia("Avisos.dll", "Avisos.ComunAvisos.EnvioAvisosOrigen")
+                    envio.NombreOrigenEnvio = If(String.IsNullOrEmpty(InformacionAvisos.NombreOrigenEnvio), Name, InformacionAvisos.NombreOrigenEnvio)
+                    envio.DataTableElementosOrigen = registros
+                    envio.CampoValorId = If(String.IsNullOrEmpty(InformacionAvisos.CampoIdPropietario), NombreIdRegistro, InformacionAvisos.CampoIdPropietario)
+                    Dim formulario As Object = ObjetoSinReferencia("Avisos.dll", "Avisos.AvisosEnvioOrigenForm")
+                    formulario.EnvioAvisosOrigen = envio
+                    formulario.DataGridViewOrigenes = GridPrincipal
+                    Dim titulo As String = InformacionAvisos.CampoCadenaParaAñadirATitulo
+                    If registros.Rows.Count = 1 AndAlso Not String.IsNullOrEmpty(titulo) AndAlso registros.Columns.Contains(titulo) Then formulario.Text &= " " & Convert.ToString(registros.Rows(0)(titulo))
+                    formulario.MdiParent = GLOBAL_FormularioPrincipalInstancia
+                    formulario.Show()
+                Catch ex As Exception
+                    ControlErrores.Log(ex, Me)
+                End Try
+            End Sub
+
+            ''' <summary>Opens the custom fields of the current record (General's CamposEspecificosModiForm).</summary>
+            Public Overridable Sub myBotonCamposEspecificos_Click(ByVal sender As Object, ByVal e As EventArgs)
+                Try
+                    Dim id As Integer = IdActual()
+                    If id = 0 Then Return
+                    Dim formulario As Object = ObjetoSinReferencia("General.dll", "General.CamposEspecificosModiForm")
+                    formulario.IdPropietario = id
+                    formulario.IdCampoEspecificoTipoPropietario = InformacionCamposEspecificos.IdCampoEspecificoTipoPropietario
+                    formulario.MdiParent = GLOBAL_FormularioPrincipalInstancia
+                    formulario.Show()
+                Catch ex As Exception
+                    ControlErrores.Log(ex, Me)
+                End Try
+            End Sub
+
+            ''' <summary>Keeps the rows whose record (InformacionPunteos.CampoID) carries a marker value of the filter
+            ''' that ModuloPunteos leaves in CadenaValoresFiltro; a negative value (-IdMarcador, "Sin asignar")
+            ''' keeps the rows with no value of that marker.</summary>
+            Private Sub FiltraPorMarcadores()
+                Dim filtro As String = InformacionPunteos.CadenaValoresFiltro
+                If Not InformacionPunteos.ModuloActivo OrElse String.IsNullOrEmpty(filtro) OrElse myDataTable Is Nothing Then Return
+                Dim columna As String = If(String.IsNullOrEmpty(InformacionPunteos.CampoID), NombreIdRegistro, InformacionPunteos.CampoID)
+                Dim elegidos As List(Of Integer) = filtro.Split(","c).Select(Function(v) CInt(v)).ToList()
+                Dim valores As DataTable = Datos.Select("up_mc_MarcadorValor_Select")
+                Dim marcadores = valores.AsEnumerable().Where(Function(v) elegidos.Contains(CInt(v("IdMarcadorValor")))).Select(Function(v) CInt(v("IdMarcador"))).Union(elegidos.Where(Function(v) v < 0).Select(Function(v) -v)).Distinct()
+                Dim conservados As New HashSet(Of String)
+                For Each idMarcador As Integer In marcadores
+                    Dim delMarcador As List(Of Integer) = valores.AsEnumerable().Where(Function(v) CInt(v("IdMarcador")) = idMarcador).Select(Function(v) CInt(v("IdMarcadorValor"))).ToList()
+                    Dim marcas = Datos.Select("up_mc_Marca_Select", "@IdMarcador", idMarcador).AsEnumerable().Where(Function(m) delMarcador.Contains(CInt(m("IdMarcadorValor")))).ToList()
+                    conservados.UnionWith(marcas.Where(Function(m) elegidos.Contains(CInt(m("IdMarcadorValor")))).Select(Function(m) Convert.ToString(m("IdPropietario"))))
+                    If elegidos.Contains(-idMarcador) Then
+                        Dim marcados As New HashSet(Of String)(marcas.Select(Function(m) Convert.ToString(m("IdPropietario"))))
+                        conservados.UnionWith(myDataTable.AsEnumerable().Select(Function(r) Convert.ToString(r(columna))).Where(Function(id) Not marcados.Contains(id)))
+                    End If
+                Next
+                For Each fila As DataRow In myDataTable.Select()
+                    If Not conservados.Contains(Convert.ToString(fila(columna))) Then fila.Delete()
+                Next
+                myDataTable.AcceptChanges()
+            End Sub
 
             ''' <summary>The bar that opens the files of the selected records.</summary>
             Public ReadOnly Property PanelArchivosAsignados As New PanelArchivosAsignados
@@ -252,7 +337,11 @@ Namespace Comun
             ''' <summary>Opens the reports screen on the rows the screen shows.</summary>
             Public Overridable Sub myBotonInformes_Click(ByVal sender As Object, ByVal e As EventArgs)
                 Try
-                    Dim impresion As Object = FormularioDeGeneral("ImpresionInformes")
+                    If InformacionInformes.UsarVersion2 Then
+                        AbreInformesVersion2()
+                        Return
+                    End If
+                    Dim impresion As Object = ObjetoSinReferencia("General.dll", "General.ImpresionInformes")
                     impresion.IdOrigenImpresion = InformacionInformes.IdOrigenImpresion
                     impresion.DataTableElementosOrigen = myDataTable
                     impresion.CampoValorId = NombreIdRegistro
@@ -261,7 +350,7 @@ Namespace Comun
                     impresion.IdTipoPropietario = InformacionArchivos.IdTipoPropietario
                     impresion.CampoValorEmail = InformacionInformes.CampoEmail
                     impresion.CampoIdentificador = InformacionInformes.CampoIdentificador
-                    Dim informes As Object = FormularioDeGeneral("InformesImpresion2Form")
+                    Dim informes As Object = ObjetoSinReferencia("General.dll", "General.InformesImpresion2Form")
                     informes.MostrarOpcionesInformesPersonalizados = InformacionInformes.MostrarOpcionesInformesPersonalizados
                     informes.DataGridView = GridPrincipal
                     informes.ImpresionInformes = impresion
@@ -270,6 +359,23 @@ Namespace Comun
                 Catch ex As Exception
                     ControlErrores.Log(ex, Me)
                 End Try
+            End Sub
+
+            ''' <summary>The print screen of version 2 (General's InformesImpresion3Form) with its engine
+            ''' Recursos.ImpresionInformes2 on a copy of the rows the screen shows.</summary>
+            Private Sub AbreInformesVersion2()
+                Dim motor As New ImpresionInformes2.ImpresionInformes2 With {.IdOrigenImpresion = InformacionInformes.IdOrigenImpresion, .DataTableElementosOrigen = If(myDataTable, New DataTable).Copy(),
+                    .CampoId = NombreIdRegistro, .CampoIdentificador = If(InformacionInformes.CampoIdentificador, String.Empty), .ConcatenarCampoValorId = InformacionInformes.ConcatenarCampoValorId,
+                    .IdTipoPropietario = InformacionArchivos.IdTipoPropietario}
+                If InformacionInformes.FiltroComboSociedad IsNot Nothing Then motor.IdSociedad = CInt(IsNullOrNothing(InformacionInformes.FiltroComboSociedad.Valor, 0))
+                motor.ConfiguracionEnviar.CampoEmail = If(InformacionInformes.CampoEmail, String.Empty)
+                Dim informes As Object = ObjetoSinReferencia("General.dll", "General.InformesImpresion3Form")
+                informes.MostrarOpcionesInformesPersonalizados = InformacionInformes.MostrarOpcionesInformesPersonalizados
+                informes.DataGridView = GridPrincipal
+                informes.ImpresionInformes = motor
+                myImpresionInformes2Form = informes
+                informes.MdiParent = GLOBAL_FormularioPrincipalInstancia
+                informes.Show()
             End Sub
 
             ''' <summary>Searches with the checked filters and shows the rows.</summary>
@@ -297,6 +403,7 @@ Namespace Comun
                         myThreadConsulta.EjecutaSincrono()
                     End If
                     If ToolStripStatusLabelFiltro IsNot Nothing Then ToolStripStatusLabelFiltro.Text = If(cadenaFiltrado = String.Empty, "Sin filtro", cadenaFiltrado)
+                    FiltraPorMarcadores()
                     If myThreadConsulta IsNot Nothing Then myThreadConsulta.DataTable = myDataTable
                     ActualizaContador()
                     DespuesCargarDatos()
