@@ -539,4 +539,68 @@ Public Class GeneralContabilidadTests
         Pulsa(saldos, "uxToolStripButtonVer")
         Assert.That(Hijo(Of CuentasTesoreriaMovimientosForm)().IdTesoreria, [Is].EqualTo(Convert.ToInt32(Filas(saldos, "uxgrd")(0)("IdTesoreria"))))
     End Sub
+
+    ''' <summary>The notices of the transfers' screen (its send origin is the screen's name), sent for two transfers:
+    ''' one send a notice and a record, each with the record's key, handed to the database's up_av_EnviarAvisos.</summary>
+    <Test>
+    Public Sub AvisosDeDosTraspasos()
+        Dim tesoreria = AbreTesoreria()
+        For Each concepto In {"A caja", "A banco", "Al socio"}
+            Inserta("up_Traspasos_Insert", "@IdTransaccionTraslado", "@IdSociedad", 1, "@Concepto", concepto)
+        Next
+        Comun.Datos.Execute("up_av_Avisos_Insert", "@IdAviso", 1, "@Nombre", "Traspaso hecho", "@NombreOrigenEnvio", "CuentasTesoreriaTraspasosForm", "@IdTipoEnvio", 4, "@Predeterminado", 1)
+        Comun.Datos.Execute("up_av_Parametros_Insert", "@IdParametro", 1, "@IdAviso", 1, "@NombreParametro", "@IdTransaccionTraslado", "@NombreCampo", "IdTransaccionTraslado")
+        Pulsa(tesoreria, "uxToolStripButtonVerTraspasos")
+        Dim lista = Hijo(Of CuentasTesoreriaTraspasosForm)()
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Dim grid = Control(Of DataGridView)(lista, "uxgrd")
+        grid.ClearSelection()
+        grid.Rows(0).Selected = True
+        grid.Rows(2).Selected = True
+        Pulsa(lista, "uxToolStripButtonAvisos")
+        Dim avisos = Hijo(Of Avisos.AvisosEnvioOrigenForm)()
+        Assert.That(Filas(avisos, "uxgrdElementosOrigen").Select(Function(r) r("Concepto")), [Is].EquivalentTo({"A caja", "Al socio"}))
+        Assert.That(Responde(Sub() Control(Of Button)(avisos, "uxbtnEnviar").PerformClick()),
+                    [Is].EqualTo({"Se van a enviar los avisos seleccionados. ¿Desea continuar?", "Se han enviado los avisos. Puede verse el detalle en el registro de avisos."}))
+        Assert.That(Control(Of ProgressBar)(avisos, "uxBarraProgreso").Maximum, [Is].EqualTo(2))
+    End Sub
+
+    ''' <summary>A marker assigned to two journal entries through ModuloPunteos, and the journal filtered by it.</summary>
+    <Test>
+    Public Sub PunteoDeDosAsientosYElDiarioFiltradoPorEl()
+        For Each asiento In {1, 2, 3}
+            Inserta("up_cb_AsientosLineas_Insert", "@IdAsientoLinea", "@IdAsiento", asiento, "@NumeroAsiento", asiento, "@NumeroIntroduccion", asiento, "@FechaAsiento", Today,
+                    "@DescripcionAsiento", "Asiento " & asiento, "@NumeroAsientoProvisional", asiento, "@Debe", 10D, "@Haber", 0D)
+        Next
+        Comun.Datos.Execute("up_mc_TipoPropietario_Insert", "@IdTipoPropietario", 1, "@CampoID", "IdAsiento")
+        Comun.Datos.Execute("up_mc_Marcador_Insert", "@IdMarcador", 1, "@IdTipoMarcador", 1, "@IdTipoPropietario", 1, "@Nombre", "Revisión")
+        Comun.Datos.Execute("up_mc_MarcadorValor_Insert", "@IdMarcadorValor", 1, "@IdMarcador", 1, "@Marcador", "Revisión", "@Nombre", "Revisado", "@Color", Color.Red.ToArgb())
+        Dim diario = AbreDesdeMenu(Of ContabilidadAsientosForm)()
+        Control(Of Button)(diario, "uxbtnBuscar").PerformClick()
+        Dim grid = Control(Of DataGridView)(diario, "uxgrd")
+        grid.ClearSelection()
+        grid.Rows(0).Selected = True
+        grid.Rows(1).Selected = True
+        Dim punteos = Control(Of ToolStrip)(diario, "uxToolStripPunteos")
+        punteos.Items("uxToolStripButtonAsignarPunteo").PerformClick()
+        Dim asignacion = Hijo(Of MarcadoresAsignacionForm)()
+        Assert.That(asignacion.DataTablePropietarios.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("IdAsiento"))), [Is].EquivalentTo({1, 2}))
+        Control(Of LabelCombo)(asignacion, "uxcmbMarcador").Valor = 1
+        Control(Of LabelCombo)(asignacion, "uxcmbValor").Valor = 1
+        Assert.That(Acepta(Sub() Control(Of Button)(asignacion, "uxbtnGuardar").PerformClick()), [Is].EqualTo(1))
+        Assert.That(asignacion.IsDisposed, [Is].True)
+        ' The stand-in database stops at up_mc_Marca_Actualizacion; the marks as SQL Server records them:
+        For Each asiento In {1, 2}
+            Inserta("up_mc_Marca_Insert", "@IdMarca", "@IdMarcadorValor", 1, "@IdPropietario", asiento)
+        Next
+
+        EnDialogo(Of MarcadoresFiltrosForm)(Sub() punteos.Items("uxToolStripButtonFiltrar").PerformClick(),
+                                            Sub(filtro)
+                                                Dim valores = CType(Control(Of DataGridView)(filtro, "uxgrdValores").DataSource, DataView).Table
+                                                valores.Select("IdMarcadorValor = 1").Single()("Check") = True
+                                                Control(Of Button)(filtro, "uxbtnGuardar").PerformClick()
+                                            End Sub)
+        Control(Of Button)(diario, "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(diario, "uxgrd").Select(Function(r) CInt(r("IdAsiento"))), [Is].EqualTo({1, 2}))
+    End Sub
 End Class

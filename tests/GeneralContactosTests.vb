@@ -367,4 +367,21 @@ Public Class GeneralContactosTests
         Pulsa(lista, "uxToolStripButtonIntegrantes")
         Assert.That(Hijo(Of ModuloCampañasIntegrantesForm)().IdCampaña, [Is].EqualTo(CInt(Filas(lista, "uxgrd")(0)("IdCampaña"))))
     End Sub
+
+    ''' <summary>G41: the campaigns' print screen, switched on by the campaigns' configuration, opens in version 2.</summary>
+    <Test>
+    Public Sub ImpresionDeCampañasEnVersion2()
+        Comun.Datos.Execute("up_cp_Configuracion_Insert", "@IdConfiguracion", 1, "@Version", 2, "@Clave", "Informes_IdOrigenImpresion_Campaña", "@Valor", "150")
+        ' The configuration is read once a run, as the program reads it at its start.
+        ModuloCampañasForm.Config.instance = CType(Activator.CreateInstance(GetType(ModuloCampañasForm.Config), True), ModuloCampañasForm.Config)
+        Inserta("up_cp_Campañas_Insert", "@IdCampaña", "@Nombre", "Verano")
+        Comun.Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
+        Dim lista = AbreDesdeMenu(Of ModuloCampañasForm)()
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonInformes")
+        Dim impresion = Hijo(Of InformesImpresion3Form)()
+        Assert.That(impresion.ImpresionInformes.IdOrigenImpresion, [Is].EqualTo(150))
+        Assert.That(impresion.ImpresionInformes.DataTableElementosOrigen.Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EqualTo({"Verano"}))
+    End Sub
 End Class

@@ -237,40 +237,25 @@ Public Class GeneralInformesTests
         Pulsa(modi, "uxToolStripButtonGuardar")
         Assert.That(Datos.SelectRegistro("up_In_Informes_OrigenesImpresion_TiposPropios_Select", "@IdInforme", idInforme)("IdTipoInformePropio"), [Is].EqualTo(2))
     End Sub
-    ' G70 with the version 2 engine (InformesImpresion3Form, Recursos.ImpresionInformes2): a Word letter
-    ' filled by its external function for each record.
+    ' G70 with the version 2 engine (InformesImpresion3Form, Recursos.ImpresionInformes2), as the manual shipments'
+    ' list opens it (UsarVersion2): a Word letter filled by its external function for each record.
     <Test>
     Public Sub CartaDeCadaRegistroConElMotorDeVersion2()
         Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
-        Informe("Carta.doc", "Carta de la ficha", "Ficha de xNombreAlumnox xPrimerApellidoAlumnox", "@FuncionExterna", 1, "@Ensamblado", "General.dll", "@Clase", "FuncionesExternas", "@Funcion", "CartaEnvioFichaAlumno")
+        Informe("Carta.doc", "Carta de la ficha", "Ficha de xNombreAlumnox xPrimerApellidoAlumnox", "@FuncionExterna", 1, "@Ensamblado", "General.dll", "@Clase", "FuncionesExternas", "@Funcion", "CartaEnvioFichaAlumno",
+                "@IdOrigenImpresion", 190)
         Dim id = Inserta("up_cf_EnviosManuales_Insert", "@IdEnvioManuales", "@NifAlumno", "-", "@NombreAlumno", "Ana", "@PrimerApellidoAlumno", "Pérez", "@SegundoApellidoAlumno", "-",
                          "@TelefonoFijoAlumno", "-", "@TelefonoMovilAlumno", "-", "@EmailAlumno", "-")
-        Dim registros As New DataTable
-        registros.Columns.Add("IdEnvioManuales", GetType(Integer))
-        registros.Rows.Add(id)
-
-        Dim motor As New ImpresionInformes2.ImpresionInformes2 With {.IdOrigenImpresion = 190, .DataTableElementosOrigen = registros, .CampoId = "IdEnvioManuales", .CampoIdentificador = "IdEnvioManuales"}
-        Dim formulario As New InformesImpresion3Form With {.ImpresionInformes = motor, .MdiParent = Principal}
-        formulario.Show()
-        Application.DoEvents()
+        Dim lista = AbreDesdeMenu(Of Materiales.EnviosManualesForm)()
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonInformes")
+        Dim formulario = Hijo(Of InformesImpresion3Form)()
+        Assert.That(formulario.ImpresionInformes.IdOrigenImpresion, [Is].EqualTo(190))
         Control(Of Button)(formulario, "uxbtnVisualizar").PerformClick()
         Dim visor = Hijo(Of VisualizadorForm)()
         Assert.That(IO.Path.GetFileName(visor.Ruta), [Is].EqualTo("Carta - " & id & ".doc"))
         Assert.That(IO.File.ReadAllText(visor.Ruta), [Is].EqualTo("Ficha de Ana Pérez"))
-    End Sub
-    ''' <summary>Runs an action that opens a modal dialog of type T, and works the dialog with the steps given.</summary>
-    Private Shared Sub EnDialogo(Of T As Form)(ByVal accion As Action, ByVal pasos As Action(Of T))
-        Using reloj As New Timer With {.Interval = 100}
-            AddHandler reloj.Tick, Sub()
-                                       Dim dialogo = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Modal)
-                                       If dialogo Is Nothing Then Return
-                                       reloj.Stop()
-                                       pasos(dialogo)
-                                       dialogo.Close()
-                                   End Sub
-            reloj.Start()
-            accion()
-        End Using
     End Sub
 
     ' G70: a report of the user's own, registered in the report service and added to the print screen.

@@ -153,4 +153,28 @@ Public Class MaterialesTests
         Assert.That(Acepta(Sub() Pulsa(ordenes, "uxToolStripButtonEliminar")), [Is].EqualTo(1))
         Assert.That(Filas(ordenes, "uxgrd").Count, [Is].EqualTo(1))
     End Sub
+
+    ''' <summary>M1: an order's certificate of practical use from the list's print screen of version 2, filled by
+    ''' RecursosCF's external function in Word's stand-in.</summary>
+    <Test>
+    Public Sub CertificadoDesdeLaImpresionDeVersion2()
+        Dim orden = Inserta("up_cf_ContratosFormacionOrdenEnvioMateriales_Insert", "@IdContratoFormacionOrdenEnvioMaterial", "@IdContratoFormacion", 5, "@NombreEnvio", "Pérez, Ana")
+        Inserta("up_cf_CertificacionFormacion_Insert", "@IdCertificacionFormacion", "@IdContratoFormacion", 5, "@RepresentanteCentroImparticion", "Luis Gil", "@DocumentoRepresentanteCentroImparticion", "1X",
+                "@Cliente", "Hotel Sol", "@DocumentoCliente", "B1", "@DireccionCliente", "-", "@CentroImparticion", "-", "@IdentificadorCentroImparticion", "-", "@DireccionCentroImparticion", "-",
+                "@LocalidadCentroImparticion", "Vigo", "@FechaFinContrato", "31/01/2027", "@Alumno", "Ana Pérez", "@DocumentoAlumno", "12345678Z", "@NombreOcupacion", "Camarera", "@HorasTotalesOCupacion", 37.5)
+        Comun.Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
+        Comun.Datos.Execute("up_in_Informes_Insert", "@IdInforme", 1, "@Nombre", "Certificado.doc", "@Descripcion", "Certificado de aprovechamiento",
+                            "@Informe", Text.Encoding.UTF8.GetBytes("xNombreAlumnox (xDocumentoAlumnox), xHorasTotalesOcupacionx h de xNombreOcupacionx en xClientex"),
+                            "@Version", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@TipoImpresion", "Individual",
+                            "@FuncionExterna", 1, "@Ensamblado", "RecursosCF.dll", "@Clase", "FuncionesExternas", "@Funcion", "ExportarCertificadoAprovechamientoPractico")
+        Dim lista = AbreDesdeMenu(Of OrdenEnvioMaterialesForm)()
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonInformes")
+        Dim impresion = Hijo(Of General.InformesImpresion3Form)()
+        Control(Of Button)(impresion, "uxbtnVisualizar").PerformClick()
+        Dim visor = Hijo(Of VisualizadorForm)()
+        Assert.That(IO.Path.GetFileName(visor.Ruta), [Is].EqualTo("Certificado - " & orden & ".doc"))
+        Assert.That(IO.File.ReadAllText(visor.Ruta), [Is].EqualTo("Ana Pérez (12345678Z), 38 h de Camarera en Hotel Sol"))
+    End Sub
 End Class

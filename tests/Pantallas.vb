@@ -131,4 +131,19 @@ Public MustInherit Class Pantallas
         Dim g = Control(Of DataGridView)(formulario, grid)
         g.CurrentCell = g.Rows(indice).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
     End Sub
+
+    ''' <summary>Runs an action that opens a modal dialog of type T, and works the dialog with the steps given.</summary>
+    Protected Shared Sub EnDialogo(Of T As Form)(ByVal accion As Action, ByVal pasos As Action(Of T))
+        Using reloj As New Timer With {.Interval = 100}
+            AddHandler reloj.Tick, Sub()
+                                       Dim dialogo = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Modal)
+                                       If dialogo Is Nothing Then Return
+                                       reloj.Stop()
+                                       pasos(dialogo)
+                                       dialogo.Close()
+                                   End Sub
+            reloj.Start()
+            accion()
+        End Using
+    End Sub
 End Class

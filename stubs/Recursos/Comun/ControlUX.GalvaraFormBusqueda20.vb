@@ -181,8 +181,8 @@ Namespace Comun
                 End If
                 If InformacionPunteos.ModuloActivo AndAlso ToolStripContainer IsNot Nothing Then
                     ' ModuloPunteos lists the markers under the screen's "Punteos" menu, and adds its bar itself.
-                    MenuStrip.Items.Add(New ToolStripMenuItem("Punteos") With {.Name = "Punteos"})
                     ObjetoSinReferencia("General.dll", "General.ModuloPunteos", Me, InformacionPunteos.IdTipoPropietario)
+                    MenuStrip.Items.Add(New ToolStripMenuItem("Punteos") With {.Name = "Punteos"})
                 End If
             End Sub
 
