@@ -244,7 +244,7 @@ Public Class GeneralInformesTests
         Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Informe("Carta.doc", "Carta de la ficha", "Ficha de xNombreAlumnox xPrimerApellidoAlumnox", "@FuncionExterna", 1, "@Ensamblado", "General.dll", "@Clase", "FuncionesExternas", "@Funcion", "CartaEnvioFichaAlumno",
                 "@IdOrigenImpresion", 190)
-        Dim id = Inserta("up_cf_EnviosManuales_Insert", "@IdEnvioManuales", "@NifAlumno", "-", "@NombreAlumno", "Ana", "@PrimerApellidoAlumno", "Pérez", "@SegundoApellidoAlumno", "-",
+        Inserta("up_cf_EnviosManuales_Insert", "@IdEnvioManuales", "@NifAlumno", "-", "@NombreAlumno", "Ana", "@PrimerApellidoAlumno", "Pérez", "@SegundoApellidoAlumno", "-",
                          "@TelefonoFijoAlumno", "-", "@TelefonoMovilAlumno", "-", "@EmailAlumno", "-")
         Dim lista = AbreDesdeMenu(Of Materiales.EnviosManualesForm)()
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
@@ -254,7 +254,7 @@ Public Class GeneralInformesTests
         Assert.That(formulario.ImpresionInformes.IdOrigenImpresion, [Is].EqualTo(190))
         Control(Of Button)(formulario, "uxbtnVisualizar").PerformClick()
         Dim visor = Hijo(Of VisualizadorForm)()
-        Assert.That(IO.Path.GetFileName(visor.Ruta), [Is].EqualTo("Carta - " & id & ".doc"))
+        Assert.That(IO.Path.GetFileName(visor.Ruta), [Is].EqualTo("Carta.doc"))
         Assert.That(IO.File.ReadAllText(visor.Ruta), [Is].EqualTo("Ficha de Ana Pérez"))
     End Sub
 

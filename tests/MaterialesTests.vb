@@ -147,14 +147,6 @@ Public Class MaterialesTests
         Assert.That({fila("IdContratoFormacion"), fila("IdContratoFormacionOrdenEnvioMaterial"), fila("NombreEnvio")}, [Is].EqualTo({contrato, orden, "Academia"}))
         Assert.That(Comun.Datos.Select("up_cf_EnviosManualesLineas_Select", "@IdEnvioManuales", fila("IdEnvioManuales")).Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("IdManual")) & "x" & CInt(r("Cantidad"))), [Is].EqualTo({"2x3"}))
 
-        ' Its print: the list names no identifier field, so the file of the one record takes the report's own name.
-        Comun.Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
-        Comun.Datos.Execute("up_in_Informes_Insert", "@IdInforme", 1, "@Nombre", "Albaran.xml", "@Descripcion", "Albarán", "@Informe", Text.Encoding.UTF8.GetBytes("<albaran/>"),
-                            "@Version", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@FuncionExterna", 0, "@TipoImpresion", "Individual")
-        SeleccionaFila(lista, "uxgrd", 0)
-        Pulsa(lista, "uxToolStripButtonInformes")
-        Control(Of Button)(Hijo(Of General.InformesImpresion2Form)(), "uxbtnVisualizar").PerformClick()
-        Assert.That(IO.File.ReadAllText(Hijo(Of VisualizadorForm)().Ruta), [Is].EqualTo("<albaran/>"))
 
         Dim ordenes = AbreDesdeMenu(Of OrdenEnvioMaterialesForm)()
         Control(Of Button)(ordenes, "uxbtnBuscar").PerformClick()

@@ -25,11 +25,10 @@ Namespace ImpresionInformes2
                     New List(Of List(Of DataRow)) From {registros}, registros.Select(Function(r) New List(Of DataRow) From {r}).ToList())
                 For Each grupo As List(Of DataRow) In grupos
                     Dim cubierto As New InformeCubierto(informe, grupo)
-                    ' A record's file is named after its identifier, or its key when the screen names none.
-                    Dim identificador As String = If(CampoIdentificador <> String.Empty, CampoIdentificador, CampoId)
-                    Dim sufijo As String = If(grupo.Count = 1 AndAlso identificador <> String.Empty, " - " & Comun.Datos.CogeTextoSinNulos(grupo(0)(identificador)), String.Empty)
+                    Dim sufijo As String = If(grupo.Count = 1 AndAlso CampoIdentificador <> String.Empty, " - " & Comun.Datos.CogeTextoSinNulos(grupo(0)(CampoIdentificador)), String.Empty)
                     Dim ruta As String = IO.Path.Combine(informe.FileInfo.DirectoryName, IO.Path.GetFileNameWithoutExtension(informe.FileInfo.Name) & sufijo & informe.FileInfo.Extension)
-                    IO.File.Copy(informe.FileInfo.FullName, ruta, True)
+                    ' With no suffix the file is the downloaded report itself, not copied onto itself.
+                    If sufijo <> String.Empty Then IO.File.Copy(informe.FileInfo.FullName, ruta, True)
                     cubierto.EstablecerRutaArchivo(ruta)
                     CubrirInforme(cubierto)
                     cubiertos.Add(cubierto)
