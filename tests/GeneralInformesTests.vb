@@ -57,16 +57,19 @@ Public Class GeneralInformesTests
     <Test>
     Public Sub VisualizarInformePorRegistro()
         Informe("Ficha.xml", "Ficha del cliente", "<ficha/>")
+        ' A paged report: one file for both records, the downloaded report itself.
+        Inserta("up_in_Informes_Insert", "@IdInforme", "@Nombre", "Lista.xml", "@Descripcion", "Lista de clientes", "@Informe", Text.Encoding.UTF8.GetBytes("<lista/>"),
+                "@Version", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@FuncionExterna", 0, "@TipoImpresion", "Paginado")
         Dim registros As New DataTable
         registros.Columns.Add("IdEntidad", GetType(Integer))
         registros.Rows.Add(12)
         registros.Rows.Add(15)
         Dim impresion = AbreImpresion(registros, "IdEntidad")
-        Assert.That(Filas(impresion, "uxgrdInformes").Select(Function(r) r("Imprimir")), [Is].EqualTo({"Sí"}))
+        Assert.That(Filas(impresion, "uxgrdInformes").Select(Function(r) r("Imprimir")), [Is].EqualTo({"Sí", "Sí"}))
 
         Control(Of Button)(impresion, "uxbtnVisualizar").PerformClick()
         Dim visores = Principal.MdiChildren.OfType(Of VisualizadorForm)().Select(Function(v) IO.Path.GetFileName(v.Ruta))
-        Assert.That(visores, [Is].EquivalentTo({"Ficha - 12.xml", "Ficha - 15.xml"}))
+        Assert.That(visores, [Is].EquivalentTo({"Ficha - 12.xml", "Ficha - 15.xml", "Lista.xml"}))
         SeleccionaFila(impresion, "uxgrdInformes", 0)
         Assert.That(Responde(Sub() Control(Of Button)(impresion, "uxbtnModificarInformePersonalizado").PerformClick()), [Is].EqualTo({"Por favor seleccione un registro de informe personalizado."}))
     End Sub
