@@ -1,14 +1,18 @@
 ' Plain stand-in for SQL Server (the host), used when the start's connection string is empty.
 ' It knows procedures only by their names, up_[prefix_]Table_Action[_...], and keeps its tables
-' in a DataSet read from and written back to an XML file in the program's folder.
+' in a DataSet read from and written back to an XML file in the program's folder. What SQL Server's
+' schema would tell (each table's columns and key, the defaults of new rows, the rows a new database
+' holds) it reads from BaseDatosSustituta.txt beside this library (stubs/Recursos/BaseDatosSustituta.txt).
 Imports System.Data.SqlClient
 
 Namespace Comun
     Public NotInheritable Class BaseDatosSustituta
-        Private Shared ReadOnly Acciones As String() = {"Select", "Insert", "Update", "Delete"}
+        Private Shared ReadOnly Acciones As String() = {"Select", "Insert", "Update", "Delete", "InsertYUpdate"}
         Private Shared ReadOnly Bloqueo As New Object
         Private Shared myDataSet As DataSet
         Private Shared myRutaArchivo As String
+        Private Shared myEsquema As Dictionary(Of String, String())
+        Private Shared myFilasIniciales As List(Of String())
 
         Private Sub New()
         End Sub
@@ -28,10 +32,79 @@ Namespace Comun
 
         Private Shared Function Tablas() As DataSet
             If myDataSet Is Nothing Then
+                LeeEsquema()
                 myDataSet = New DataSet("BaseDatos")
-                If IO.File.Exists(RutaArchivo) Then myDataSet.ReadXml(RutaArchivo, XmlReadMode.ReadSchema)
+                If IO.File.Exists(RutaArchivo) Then
+                    myDataSet.ReadXml(RutaArchivo, XmlReadMode.ReadSchema)
+                    For Each tabla As DataTable In myDataSet.Tables
+                        AplicaEsquema(tabla)
+                    Next
+                Else
+                    ' A new database holds the schema file's rows.
+                    For Each palabras As String() In myFilasIniciales
+                        Dim tabla As DataTable = CogeTabla(palabras(0).TrimStart("+"c))
+                        Dim fila As DataRow = tabla.NewRow()
+                        For Each palabra As String In palabras.Skip(1)
+                            Dim partes As String() = palabra.Split("="c)
+                            fila(Columna(tabla, partes(0)).ColumnName) = Valor(partes(1))
+                        Next
+                        tabla.Rows.Add(fila)
+                    Next
+                End If
             End If
             Return myDataSet
+        End Function
+
+        ''' <summary>Reads the schema file: "Table(Key) Column Column=Default …" per table, "+Table Column=Value …" per row
+        ''' of a new database; a key of several columns is written Key1,Key2.</summary>
+        Private Shared Sub LeeEsquema()
+            If myEsquema IsNot Nothing Then Return
+            myEsquema = New Dictionary(Of String, String())(StringComparer.OrdinalIgnoreCase)
+            myFilasIniciales = New List(Of String())
+            Dim ruta As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(BaseDatosSustituta).Assembly.Location), "BaseDatosSustituta.txt")
+            For Each linea As String In IO.File.ReadAllLines(ruta)
+                Dim palabras As String() = linea.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+                If palabras.Length = 0 OrElse palabras(0).StartsWith("#") Then Continue For
+                If palabras(0).StartsWith("+") Then myFilasIniciales.Add(palabras) Else myEsquema(palabras(0).Split("("c)(0)) = palabras
+            Next
+        End Sub
+
+        ''' <summary>A table of the data, else a new empty one when the schema knows it, else Nothing.</summary>
+        Private Shared Function CogeTabla(ByVal nombre As String) As DataTable
+            If Tablas().Tables.Contains(nombre) Then Return Tablas().Tables(nombre)
+            If Not myEsquema.ContainsKey(nombre) Then Return Nothing
+            Dim nueva As DataTable = Tablas().Tables.Add(nombre)
+            AplicaEsquema(nueva)
+            Return nueva
+        End Function
+
+        Private Shared Sub AplicaEsquema(ByVal tabla As DataTable)
+            Dim palabras As String() = Nothing
+            If Not myEsquema.TryGetValue(tabla.TableName, palabras) Then Return
+            Dim cabecera As String() = palabras(0).Split("("c, ")"c)
+            If cabecera.Length > 1 Then
+                tabla.ExtendedProperties("Clave") = cabecera(1)
+                For Each clave As String In cabecera(1).Split(","c)
+                    Columna(tabla, clave)
+                Next
+            End If
+            For Each palabra As String In palabras.Skip(1)
+                Columna(tabla, palabra.Split("="c)(0))
+            Next
+        End Sub
+
+        ''' <summary>The values that the schema gives a new row of the table, by column.</summary>
+        Private Shared Function Defectos(ByVal tabla As DataTable) As IEnumerable(Of String())
+            Dim palabras As String() = Nothing
+            If Not myEsquema.TryGetValue(tabla.TableName, palabras) Then Return New List(Of String())
+            Return palabras.Skip(1).Select(Function(p) p.Split("="c)).Where(Function(p) p.Length > 1)
+        End Function
+
+        Private Shared Function Valor(ByVal texto As String) As Object
+            Dim logico As Boolean, numero As Integer
+            If Boolean.TryParse(texto, logico) Then Return logico
+            If Integer.TryParse(texto, numero) Then Return numero
+            Return texto
         End Function
 
         Public Shared Function Ejecuta(ByVal procedimiento As String, ByVal parametros As Datos.GestorParametros) As DataTable
@@ -44,18 +117,25 @@ Namespace Comun
             Dim nombreTabla As String = String.Join("_", partes, inicio, posicion - inicio)
             Dim accion As String = partes(posicion).ToLowerInvariant()
             SyncLock Bloqueo
-                Dim tabla As DataTable = Tablas().Tables(nombreTabla)
-                ' up_Table_Qualifier_Action (up_Contactos_Nuevo_Select): the table is the word before the qualifier.
-                If accion = "select" AndAlso tabla Is Nothing AndAlso posicion >= 3 AndAlso Tablas().Tables.Contains(partes(posicion - 2)) Then tabla = Tablas().Tables(partes(posicion - 2))
+                Dim tabla As DataTable = CogeTabla(nombreTabla)
+                ' up_Table_Qualifier_Select (up_Contactos_Nuevo_Select), where neither the data nor the schema knows
+                ' Table_Qualifier: the table is the longest leading part that one of them knows.
+                For fin As Integer = posicion - 2 To inicio Step -1
+                    If accion <> "select" OrElse tabla IsNot Nothing Then Exit For
+                    tabla = CogeTabla(String.Join("_", partes, inicio, fin - inicio + 1))
+                Next
                 If accion = "select" Then Return Consulta(tabla, parametros)
                 If tabla Is Nothing Then
-                    If accion <> "insert" Then Return New DataTable
+                    If accion <> "insert" AndAlso accion <> "insertyupdate" Then Return New DataTable
                     tabla = Tablas().Tables.Add(nombreTabla)
                 End If
                 Select Case accion
                     Case "insert" : Inserta(tabla, parametros)
                     Case "update" : Modifica(tabla, parametros)
                     Case "delete" : Elimina(tabla, parametros)
+                    Case "insertyupdate"
+                        ' Updates the row with the key given, else inserts one.
+                        If FilasConClave(tabla, parametros).Count > 0 Then Modifica(tabla, parametros) Else Inserta(tabla, parametros)
                 End Select
                 Tablas().WriteXml(RutaArchivo, XmlWriteMode.WriteSchema)
             End SyncLock
@@ -71,14 +151,14 @@ Namespace Comun
             Return tabla.Columns(nombre)
         End Function
 
-        ''' <summary>The key column: the output parameter of the first insert.</summary>
-        Private Shared Function ClaveDe(ByVal tabla As DataTable) As String
-            Return CStr(tabla.ExtendedProperties("Clave"))
+        ''' <summary>The key columns: the schema's, else the output parameter of the first insert.</summary>
+        Private Shared Function ClavesDe(ByVal tabla As DataTable) As String()
+            Return If(CStr(tabla.ExtendedProperties("Clave")), String.Empty).Split({","c}, StringSplitOptions.RemoveEmptyEntries)
         End Function
 
-        Private Shared Sub AsignaValores(ByVal fila As DataRow, ByVal parametros As Datos.GestorParametros, ByVal clave As String)
+        Private Shared Sub AsignaValores(ByVal fila As DataRow, ByVal parametros As Datos.GestorParametros, ByVal claves As String())
             For Each p As SqlParameter In parametros.Values
-                If p.Direction = ParameterDirection.Input AndAlso Not NombreColumna(p).Equals(clave, StringComparison.OrdinalIgnoreCase) Then
+                If p.Direction = ParameterDirection.Input AndAlso Not claves.Contains(NombreColumna(p), StringComparer.OrdinalIgnoreCase) Then
                     fila(Columna(fila.Table, NombreColumna(p)).ColumnName) = If(p.Value, DBNull.Value)
                 End If
             Next
@@ -86,13 +166,16 @@ Namespace Comun
 
         Private Shared Sub Inserta(ByVal tabla As DataTable, ByVal parametros As Datos.GestorParametros)
             Dim salida As SqlParameter = parametros.Values.FirstOrDefault(Function(p) p.Direction <> ParameterDirection.Input)
-            If ClaveDe(tabla) Is Nothing Then
+            If ClavesDe(tabla).Length = 0 Then
                 ' The key: the output parameter, else (a key given by the caller) the first Id parameter.
                 Dim clave As SqlParameter = If(salida, parametros.Values.FirstOrDefault(Function(p) NombreColumna(p).StartsWith("Id")))
                 If clave IsNot Nothing Then tabla.ExtendedProperties("Clave") = NombreColumna(clave)
             End If
             Dim fila As DataRow = tabla.NewRow()
-            AsignaValores(fila, parametros, Nothing)
+            For Each defecto As String() In Defectos(tabla)
+                fila(defecto(0)) = Valor(defecto(1))
+            Next
+            AsignaValores(fila, parametros, {})
             If salida IsNot Nothing Then
                 Dim clave As DataColumn = Columna(tabla, NombreColumna(salida))
                 Dim siguiente As Integer = 1 + tabla.Rows.Cast(Of DataRow)().Select(Function(r) If(IsDBNull(r(clave)), 0, Convert.ToInt32(r(clave)))).DefaultIfEmpty(0).Max()
@@ -102,21 +185,31 @@ Namespace Comun
             tabla.Rows.Add(fila)
         End Sub
 
+        ''' <summary>The rows whose key columns equal the key parameters given as input; none when one is not given.</summary>
         Private Shared Function FilasConClave(ByVal tabla As DataTable, ByVal parametros As Datos.GestorParametros) As List(Of DataRow)
-            Dim clave As String = ClaveDe(tabla)
-            If clave Is Nothing OrElse Not parametros.ContainsKey("@" & clave) OrElse Not tabla.Columns.Contains(clave) Then Return New List(Of DataRow)
-            Dim valor As Object = parametros("@" & clave).Value
-            Return tabla.Rows.Cast(Of DataRow)().Where(Function(r) Iguales(r(clave), valor)).ToList()
+            Dim claves As String() = ClavesDe(tabla)
+            If claves.Length = 0 OrElse Not claves.All(Function(c) parametros.ContainsKey("@" & c) AndAlso parametros("@" & c).Direction <> ParameterDirection.Output AndAlso tabla.Columns.Contains(c)) Then Return New List(Of DataRow)
+            Return tabla.Rows.Cast(Of DataRow)().Where(Function(r) claves.All(Function(c) Iguales(r(c), parametros("@" & c).Value))).ToList()
         End Function
 
         Private Shared Sub Modifica(ByVal tabla As DataTable, ByVal parametros As Datos.GestorParametros)
             For Each fila As DataRow In FilasConClave(tabla, parametros)
-                AsignaValores(fila, parametros, ClaveDe(tabla))
+                AsignaValores(fila, parametros, ClavesDe(tabla))
             Next
         End Sub
 
+        ''' <summary>Removes the row with the key given; without the key, the rows that every parameter restricting
+        ''' a column matches (none when no parameter does).</summary>
         Private Shared Sub Elimina(ByVal tabla As DataTable, ByVal parametros As Datos.GestorParametros)
-            For Each fila As DataRow In FilasConClave(tabla, parametros)
+            Dim claves As String() = ClavesDe(tabla)
+            Dim filas As New List(Of DataRow)
+            If claves.Length > 0 AndAlso claves.All(Function(c) parametros.ContainsKey("@" & c)) Then
+                filas = FilasConClave(tabla, parametros)
+            Else
+                Dim restricciones As List(Of Func(Of DataRow, Boolean)) = Filtros(tabla, parametros)
+                If restricciones.Count > 0 Then filas = tabla.Rows.Cast(Of DataRow)().Where(Function(r) restricciones.All(Function(f) f(r))).ToList()
+            End If
+            For Each fila As DataRow In filas
                 tabla.Rows.Remove(fila)
             Next
         End Sub
@@ -136,16 +229,36 @@ Namespace Comun
             Return String.Equals(Convert.ToString(a), Convert.ToString(b), StringComparison.OrdinalIgnoreCase)
         End Function
 
-        ''' <summary>The rows whose columns equal every non-empty parameter that names a column.</summary>
+        ''' <summary>What each non-empty input parameter asks of a row: @Column its value, where some row holds one; @ColumnExacto the same;
+        ''' @CadenaIdsX[NotIn] the column IdX (or its singular) in [not in] the comma-separated list. A parameter
+        ''' that names no column restricts nothing.</summary>
+        Private Shared Function Filtros(ByVal tabla As DataTable, ByVal parametros As Datos.GestorParametros) As List(Of Func(Of DataRow, Boolean))
+            Dim resultado As New List(Of Func(Of DataRow, Boolean))
+            For Each p As SqlParameter In parametros.Values
+                If p.Direction <> ParameterDirection.Input OrElse p.Value Is Nothing OrElse IsDBNull(p.Value) OrElse Convert.ToString(p.Value) = String.Empty Then Continue For
+                Dim nombre As String = NombreColumna(p), valor As Object = p.Value
+                If Not tabla.Columns.Contains(nombre) AndAlso nombre.EndsWith("Exacto") Then nombre = nombre.Substring(0, nombre.Length - "Exacto".Length)
+                If tabla.Columns.Contains(nombre) Then
+                    ' A column that no row holds a value in may be the procedure's own (a join, a flag): it restricts nothing.
+                    If tabla.Rows.Cast(Of DataRow)().Any(Function(r) Not IsDBNull(r(nombre))) Then resultado.Add(Function(r) Iguales(r(nombre), valor))
+                ElseIf nombre.StartsWith("CadenaIds", StringComparison.OrdinalIgnoreCase) Then
+                    Dim excluye As Boolean = nombre.EndsWith("NotIn")
+                    Dim ids As String = "Id" & nombre.Substring("CadenaIds".Length, nombre.Length - "CadenaIds".Length - If(excluye, "NotIn".Length, 0))
+                    Dim columna As String = tabla.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).FirstOrDefault(Function(c) {c, c & "s", c & "es"}.Contains(ids, StringComparer.OrdinalIgnoreCase))
+                    Dim lista As String() = Convert.ToString(valor).Split(","c)
+                    If columna IsNot Nothing Then resultado.Add(Function(r) lista.Any(Function(i) Iguales(r(columna), i.Trim())) <> excluye)
+                End If
+            Next
+            Return resultado
+        End Function
+
+        ''' <summary>The rows that every parameter's restriction lets through, with all the table's columns.</summary>
         Private Shared Function Consulta(ByVal tabla As DataTable, ByVal parametros As Datos.GestorParametros) As DataTable
             If tabla Is Nothing Then Return New DataTable
             Dim resultado As DataTable = tabla.Clone()
-            Dim filtros = parametros.Values.Where(Function(p) p.Direction = ParameterDirection.Input AndAlso p.Value IsNot Nothing AndAlso Not IsDBNull(p.Value) AndAlso Convert.ToString(p.Value) <> String.Empty AndAlso tabla.Columns.Contains(NombreColumna(p))).ToList()
+            Dim restricciones As List(Of Func(Of DataRow, Boolean)) = Filtros(tabla, parametros)
             For Each fila As DataRow In tabla.Rows
-                If filtros.All(Function(p) Iguales(fila(NombreColumna(p)), p.Value)) Then resultado.ImportRow(fila)
-            Next
-            For Each c As DataColumn In tabla.Columns
-                If tabla.Rows.Cast(Of DataRow)().All(Function(r) IsDBNull(r(c.ColumnName))) Then resultado.Columns.Remove(c.ColumnName)
+                If restricciones.All(Function(f) f(fila)) Then resultado.ImportRow(fila)
             Next
             resultado.AcceptChanges()
             Return resultado
