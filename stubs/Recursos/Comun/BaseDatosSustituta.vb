@@ -229,24 +229,29 @@ Namespace Comun
             Return String.Equals(Convert.ToString(a), Convert.ToString(b), StringComparison.OrdinalIgnoreCase)
         End Function
 
-        ''' <summary>What each non-empty input parameter asks of a row: @Column its value, where some row holds one; @ColumnExacto the same;
-        ''' @CadenaIdsX[NotIn] the column IdX (or its singular) in [not in] the comma-separated list. A parameter
-        ''' that names no column restricts nothing.</summary>
+        ''' <summary>What each non-empty input parameter asks of a row: @Column its value; @ColumnExacto the same;
+        ''' @CadenaIdsX[NotIn] and @IdsX[NotIn] the column IdX (or its singular) in [not in] the comma-separated list. A parameter
+        ''' that names no column, or a column that no row holds a value in, restricts nothing.</summary>
         Private Shared Function Filtros(ByVal tabla As DataTable, ByVal parametros As Datos.GestorParametros) As List(Of Func(Of DataRow, Boolean))
             Dim resultado As New List(Of Func(Of DataRow, Boolean))
             For Each p As SqlParameter In parametros.Values
                 If p.Direction <> ParameterDirection.Input OrElse p.Value Is Nothing OrElse IsDBNull(p.Value) OrElse Convert.ToString(p.Value) = String.Empty Then Continue For
                 Dim nombre As String = NombreColumna(p), valor As Object = p.Value
                 If Not tabla.Columns.Contains(nombre) AndAlso nombre.EndsWith("Exacto") Then nombre = nombre.Substring(0, nombre.Length - "Exacto".Length)
-                If tabla.Columns.Contains(nombre) Then
-                    ' A column that no row holds a value in may be the procedure's own (a join, a flag): it restricts nothing.
-                    If tabla.Rows.Cast(Of DataRow)().Any(Function(r) Not IsDBNull(r(nombre))) Then resultado.Add(Function(r) Iguales(r(nombre), valor))
-                ElseIf nombre.StartsWith("CadenaIds", StringComparison.OrdinalIgnoreCase) Then
-                    Dim excluye As Boolean = nombre.EndsWith("NotIn")
-                    Dim ids As String = "Id" & nombre.Substring("CadenaIds".Length, nombre.Length - "CadenaIds".Length - If(excluye, "NotIn".Length, 0))
-                    Dim columna As String = tabla.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).FirstOrDefault(Function(c) {c, c & "s", c & "es"}.Contains(ids, StringComparer.OrdinalIgnoreCase))
-                    Dim lista As String() = Convert.ToString(valor).Split(","c)
-                    If columna IsNot Nothing Then resultado.Add(Function(r) lista.Any(Function(i) Iguales(r(columna), i.Trim())) <> excluye)
+                Dim lista As String() = Nothing, excluye As Boolean = False
+                Dim prefijo As String = If(nombre.StartsWith("CadenaIds"), "CadenaIds", If(nombre.StartsWith("Ids"), "Ids", Nothing))
+                If Not tabla.Columns.Contains(nombre) AndAlso prefijo IsNot Nothing Then
+                    excluye = nombre.EndsWith("NotIn")
+                    Dim ids As String = "Id" & nombre.Substring(prefijo.Length, nombre.Length - prefijo.Length - If(excluye, "NotIn".Length, 0))
+                    nombre = tabla.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).FirstOrDefault(Function(c) {c, c & "s", c & "es"}.Contains(ids, StringComparer.OrdinalIgnoreCase))
+                    lista = Convert.ToString(valor).Split(","c).Select(Function(i) i.Trim()).ToArray()
+                End If
+                ' A column that no row holds a value in may be the procedure's own (a join, a flag): it restricts nothing.
+                If nombre Is Nothing OrElse Not tabla.Columns.Contains(nombre) OrElse tabla.Rows.Cast(Of DataRow)().All(Function(r) IsDBNull(r(nombre))) Then Continue For
+                If lista Is Nothing Then
+                    resultado.Add(Function(r) Iguales(r(nombre), valor))
+                Else
+                    resultado.Add(Function(r) lista.Any(Function(i) Iguales(r(nombre), i)) <> excluye)
                 End If
             Next
             Return resultado
