@@ -7,11 +7,10 @@ Imports Materiales
 Public Class MaterialesTests
     Inherits Pantallas
 
-    ''' <summary>M3: a teaching material with its type; a material with no name is refused.</summary>
+    ''' <summary>M3: the first teaching material, with its type; a material with no name is refused.</summary>
     <Test>
     Public Sub MaterialDidactico()
         Dim libro = Inserta("up_cf_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", CInt(RecursosCF.ComunCF.Datos.TipoDefinicion.TiposMateriales), "@Nombre", "Libro")
-        Inserta("up_cf_Materiales_Insert", "@IdMaterial", "@IdTipoMaterial", libro, "@Codigo", "M-0", "@Nombre", "Sala", "@Isbn", "84-0", "@Observaciones", "")
         Dim modi = AbreDesdeMenu(Of MaterialesModiForm)()
         Assert.That(Control(Of ComboBox)(modi, "uxComboBoxTipo").SelectedValue, [Is].EqualTo(libro))
 
@@ -26,10 +25,9 @@ Public Class MaterialesTests
         Assert.That({material("Nombre"), material("IdTipoMaterial")}, [Is].EqualTo({"Cocina básica", libro}))
     End Sub
 
-    ''' <summary>M4: a material type of the manuals.</summary>
+    ''' <summary>M4: the first material type of the manuals.</summary>
     <Test>
     Public Sub TipoDeMaterial()
-        Inserta("up_fx_TiposMateriales_Insert", "@IdTipoMaterial", "@NombreTipo", "Libro", "@Comentarios", "")
         Dim modi = AbreDesdeMenu(Of TiposMaterialesModiForm)()
         Control(Of LabelText)(modi, "uxtxtNombreTipo").Valor = "Cuaderno"
         Control(Of LabelText)(modi, "uxtxtComentarios").Valor = "De ejercicios"

@@ -35,13 +35,11 @@ Public Class TeldaVanTests
         Assert.That({fila("Nombre"), fila("DocumentoIdentificacion"), fila("IdTipoSexo")}, [Is].EqualTo({"Ana", "12345678Z", 2}))
     End Sub
 
-    ' T10: an INEM delegation of a province.
+    ' T10: the first INEM delegation, of a province.
     <Test>
     Public Sub DelegacionesInem()
         Dim lugo = Inserta("up_cf_Provincias_Insert", "@IdProvincia", "@Nombre", "Lugo")
         Inserta("up_cf_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", 9, "@Nombre", "Oficina de empleo")
-        Inserta("up_cf_DelegacionesInem_Insert", "@IdDelegacionInem", "@Nombre", "Oficina de Ourense", "@IdTipoDelegacionInem", 1, "@IdProvincia", lugo + 1,
-                "@Direccion", "Rúa do Paseo 1", "@Poblacion", "Ourense", "@CodigoPostal", "32003", "@Telefono", "988000000", "@Fax", "988000001")
         Dim delegacion = AbreDesdeMenu(Of DelegacionesInemModiForm)()
         Acepta(Sub() Control(Of Button)(delegacion, "uxButtonGuardar").PerformClick())
         Assert.That(Aviso(delegacion, Texto(delegacion, "uxTextBoxNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
@@ -66,12 +64,11 @@ Public Class TeldaVanTests
         Assert.That({fila("PersonaContacto"), fila("Email"), fila("IdPropietario"), fila("IdTipoPropietario")}, [Is].EqualTo({"Contacto de prueba", "Email de prueba", 8, 18}))
     End Sub
 
-    ' T11: a document template in a folder, with its types.
+    ' T11: the first document template, in a folder, with its types.
     <Test>
     Public Sub Documentos()
         Dim carpeta = Inserta("up_cf_Directorios_Insert", "@IdDirectorio", "@Direccion", "Plantillas")
         Inserta("up_cf_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", 11, "@Nombre", "Programa formativo")
-        Inserta("up_cf_Documentos_Insert", "@IdDocumento", "@Nombre", "Contrato", "@Descripcion", "", "@NombreArchivo", "contrato", "@ExtensionArchivo", "doc", "@IdDirectorio", carpeta)
         Dim documento = AbreDesdeMenu(Of DocumentosModiForm)()
         Acepta(Sub() Control(Of Button)(documento, "uxButtonGuardar").PerformClick())
         Assert.That(Aviso(documento, Texto(documento, "uxTextBoxNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
@@ -213,30 +210,24 @@ Public Class TeldaVanTests
         Return CInt(Control(Of LabelBuscar)(formulario, buscador).Valor)
     End Function
 
-    ''' <summary>An entity as its procedure gives it, with every column its screens read.</summary>
+    ''' <summary>An entity, as its screen saves it.</summary>
     Private Shared Function Entidad(ByVal nombre As String, ByVal documento As String) As Integer
-        Dim parametros As New Comun.Datos.GestorParametros
-        parametros.Add("@IdEntidad", 0, ParameterDirection.Output)
-        For Each columna In ("RazonSocial IdTipoDocumentoIdentificacion Direccion Poblacion CodigoPostal IdProvincia IdPais DocumentoIdentificacionRepresentante Representante " &
-                "CargoRepresentante Observaciones IdTipoEntidad Logotipo MarcoColaboracion ComunicarAcuerdoMarcoRecibido EnvioAcuerdoMarcoFirmado IdEntidadEmpresaColaboradora " &
-                "IdEntidadEmpresaColaboradoraPrograma CodigoProvinciaIdentificadorCentroFormacion NumeroIdentificadorCentroFormacion IdProveedorBasicPyme IdClienteBasicPyme " &
-                "FechaEnvioUsuario CccEntidad CccOficina CccDigitosControl CccNumeroCuenta Exportable IdIdentidad Iban IdCliente IdConsultor IdPrescriptor ConsultorCliente " &
-                "IdCentroFormacionPagadorComisionAsesoria EntidadExisteEnGlobe").Split(" "c)
-            parametros.Add("@" & columna, If(columna = "IdTipoDocumentoIdentificacion", 12, 0))
-        Next
-        parametros.Add("@NombreComercial", nombre)
-        parametros.Add("@DocumentoIdentificacion", documento)
-        Return CInt(Comun.Datos.Execute("up_cf_Entidades_Insert", parametros))
+        Return Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", nombre, "@DocumentoIdentificacion", documento)
     End Function
 
-    ' T2: entities added (a document already used refused), filtered, edited and deleted.
+    ' T2: entities added, the first one on an empty database (a document already used refused), filtered, edited and deleted.
     <Test>
     Public Sub Entidades()
         Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "AnchuraMaximaLogotipoEntidad", "@Valor", "200")
         Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 12, "@IdTipoDefinicion", 4, "@Nombre", "CIF")
-        Entidad("Hostal Sil", "B27111111")
         Dim lista = AbreDesdeMenu(Of EntidadesForm)()
         Busca(lista)
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim primera = Hijo(Of EntidadesModiForm)()
+        Texto(primera, "uxtxtNombreComercial").Text = "Hostal Sil"
+        Texto(primera, "uxtxtRazonSocial").Text = "Sil SL"
+        Texto(primera, "uxtxtDocumentoIdentificacion").Text = "B27111111"
+        Acepta(Sub() Control(Of Button)(primera, "uxbtnGuardar").PerformClick())
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim nueva = Hijo(Of EntidadesModiForm)()
         Texto(nueva, "uxtxtNombreComercial").Text = "Bar Miño"
@@ -246,6 +237,8 @@ Public Class TeldaVanTests
         Assert.That(Aviso(nueva, Texto(nueva, "uxtxtDocumentoIdentificacion")), [Is].EqualTo("Ya existe un registro con este CIF"))
         Texto(nueva, "uxtxtDocumentoIdentificacion").Text = "B27222223"
         Acepta(Sub() Control(Of Button)(nueva, "uxbtnGuardar").PerformClick())
+        ' The list searched on an empty table does not show the new records until it searches again.
+        Busca(lista)
         Assert.That(Filas(lista, "uxgrdEntidades").Select(Function(r) r("NombreComercial")), [Is].EqualTo({"Hostal Sil", "Bar Miño"}))
 
         Control(Of CheckBox)(lista, "uxchkNombre").Checked = True
@@ -307,7 +300,7 @@ Public Class TeldaVanTests
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Descripcion") & "/" & r("IdEntidad") & "/" & r("IdConsultor")), [Is].EqualTo({"Acuerdo marco/" & asesoria & "/" & consultor}))
     End Sub
 
-    ' T5: an occupation with its training centre, a module, and its training programme sent to the FTP server.
+    ' T5: the first occupation, with its training centre, a module, and its training programme sent to the FTP server.
     <Test>
     Public Sub Ocupaciones()
         For Each nombre In {"DiasFechaLimiteEnvioMaterialesDidacticos", "DiasRetrasoAltaAlumno"}
@@ -316,7 +309,6 @@ Public Class TeldaVanTests
         Inserta("up_cf_Directorios_Insert", "@IdDirectorio", "@Direccion", "ftp.example", "@Usuario", "cf", "@Contrasena", "clave", "@Principal", 1)
         Dim examen = Inserta("up_cf_Examenes_Insert", "@IdExamen", "@Nombre", "Sala 1")
         Dim centro = Entidad("Academia Sil", "B27111111")
-        Inserta("up_cf_OcupacionesProfesionales_Insert", "@IdOcupacionProfesional", "@Nombre", "Cocinero", "@Codigo", "HOTR.002.1", "@IdEntidadImpartidora", centro)
         Dim registro = IO.Path.Combine(GLOBAL_Ruta, "SubirFTP", "SubirFTP.log")
         IO.File.Delete(registro)
         Dim lista = AbreDesdeMenu(Of OcupacionesProfesionalesForm)()
@@ -341,8 +333,10 @@ Public Class TeldaVanTests
         modulos.PerformClick()
         Texto(ocupacion, "uxtxtProgramaFormativo").Text = "/tmp/programa.pdf"
         Acepta(Sub() Control(Of Button)(ocupacion, "uxbtnGuardar").PerformClick())
-        Assert.That(Filas(lista, "uxDataGridView").Select(Function(r) r("Nombre") & "/" & r("Codigo")), [Is].EqualTo({"Cocinero/HOTR.002.1", "Camarero/HOTR.001.1"}))
-        Dim id = Filas(lista, "uxDataGridView")(1)("IdOcupacionProfesional")
+        ' The list searched on an empty table does not show the new record until it searches again.
+        Busca(lista, "uxButtonBuscar")
+        Assert.That(Filas(lista, "uxDataGridView").Select(Function(r) r("Nombre") & "/" & r("Codigo")), [Is].EqualTo({"Camarero/HOTR.001.1"}))
+        Dim id = Filas(lista, "uxDataGridView")(0)("IdOcupacionProfesional")
         Assert.That(Comun.Datos.Select("up_cf_Modulos_Select", "@IdOcupacionProfesional", id).Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre") & "/" & r("IdExamen") & "/" & r("Horas")),
                     [Is].EqualTo({"Servicio en sala/" & examen & "/40"}))
         Assert.That(IO.File.ReadAllText(registro).Trim(), [Is].EqualTo("/a /tmp/programa.pdf /s ftp.example /u cf /c clave"))
