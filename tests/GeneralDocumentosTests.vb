@@ -407,7 +407,8 @@ Public Class GeneralDocumentosTests
                     Threading.Thread.Sleep(100)
                 End Try
             Next
-            Comun.Datos.Execute("up_ArchivosConfiguracion_Insert", "@IdArchivosConfiguracion", 1, "@TipoAlmacenamientoActual", 4, "@RutaDestino", "\", "@DireccionWeb", "/", "@PaginaWebSubir", "", "@ServidorFtp", servidor, "@UsuarioFtp", "luis", "@ContrasenaFtp", "clave")
+            ' The configuration a new database holds (Id 1), as its screen saves it.
+            Comun.Datos.Execute("up_ArchivosConfiguracion_Update", "@IdArchivosConfiguracion", 1, "@TipoAlmacenamientoActual", 4, "@RutaDestino", "\", "@DireccionWeb", "/", "@PaginaWebSubir", "", "@ServidorFtp", servidor, "@UsuarioFtp", "luis", "@ContrasenaFtp", "clave")
             Global.Principal.Inicio.Inicializa()
             Comun.Datos.Execute("up_Curriculums_Insert", "@IdCurriculum", 4, "@Nombre", "Luis", "@Descripcion", "Luis Pena")
             Dim curriculums = AbreDesdeMenu(Of CurriculumsForm)()
