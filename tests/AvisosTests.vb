@@ -119,6 +119,40 @@ Public Class AvisosTests
         Assert.That(Comun.Datos.Select("up_av_AvisosOrigenesEnvio_Select", "@IdAviso", 1, "@IdOrigenEnvio", 1).Rows.Count, [Is].EqualTo(1))
     End Sub
 
+    ' A2 a log record sent again: the send dialog is modal, and its sender finder's list opens over it and hands back the account picked.
+    <Test>
+    Public Sub ReenvioConRemitente()
+        Comun.Datos.Execute("up_av_RegistroAvisos_Insert", "@IdRegistroAviso", 1, "@IdAviso", 1, "@NombreAviso", "Primero", "@IdTipoEstadoEnvio", 17, "@IdTipoEnvio", 4, "@NombreTipoEnvio", "Email")
+        Comun.Datos.Execute("up_av_Remitentes_Insert", "@IdRemitente", 3, "@Cuenta", "avisos@ejemplo.es", "@NombreYCuenta", "Avisos (avisos@ejemplo.es)", "@IdTipoEnvio", 4)
+        Comun.Datos.Execute("up_av_Avisos_Insert", "@IdAviso", 1, "@Nombre", "Primero", "@IdTipoEnvio", 4)
+        Dim lista = AbreDesdeMenu(Of AvisosForm)()
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrdAvisos", 0)
+        Pulsa(lista, "uxToolStripButtonRegistroAvisos")
+        Dim registro = Hijo(Of AvisosRegistroForm)()
+        SeleccionaFila(registro, "uxgrd", 0)
+        Dim visto As Object() = Nothing
+        Dim reloj As New Timer With {.Interval = 100}
+        AddHandler reloj.Tick, Sub()
+                                   Dim dialogo = Application.OpenForms.OfType(Of AvisosEnviarRegistroModiForm)().FirstOrDefault(Function(f) f.Modal)
+                                   If dialogo Is Nothing Then Return
+                                   reloj.Stop()
+                                   Dim remitente = Control(Of LabelBuscar)(dialogo, "uxfndIdRemitente")
+                                   CType(remitente.Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+                                   Dim remitentes = Application.OpenForms.OfType(Of AvisosRemitentesForm)().Single()
+                                   Dim sobreDialogo = remitentes.Owner Is dialogo
+                                   Busca(remitentes)
+                                   SeleccionaFila(remitentes, "uxgrd", 0)
+                                   remitentes.SeleccionaRegistroActual()
+                                   visto = {sobreDialogo, remitente.Valor, remitente.TextoTextBox, dialogo.ValidarDatos()}
+                                   dialogo.Close()
+                               End Sub
+        reloj.Start()
+        Pulsa(registro, "uxToolStripButtonEnviar")
+        reloj.Dispose()
+        Assert.That(visto, [Is].EqualTo({True, 3, "avisos@ejemplo.es", True}))
+    End Sub
+
     ' A6 general configuration (one record), with A3 templates and A4 service providers picked from it.
     <Test>
     Public Sub ConfiguracionGeneral()

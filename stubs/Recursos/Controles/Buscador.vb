@@ -41,7 +41,11 @@ Public Class Buscador
                                                        RaiseEvent AsignacionCompletada(Parent, EventArgs.Empty)
                                                    End Sub
         Dim formulario As Form = CType(ControlEnlazado, Form)
-        If GLOBAL_FormularioPrincipalInstancia IsNot Nothing AndAlso GLOBAL_FormularioPrincipalInstancia.IsMdiContainer Then
+        ' A modal dialog disables the main window: the list opens over the dialog.
+        Dim ventana As Form = TryCast(TopLevelControl, Form)
+        If ventana IsNot Nothing AndAlso ventana.Modal Then
+            formulario.Show(ventana)
+        ElseIf GLOBAL_FormularioPrincipalInstancia IsNot Nothing AndAlso GLOBAL_FormularioPrincipalInstancia.IsMdiContainer Then
             formulario.MdiParent = GLOBAL_FormularioPrincipalInstancia
             formulario.Show()
         Else

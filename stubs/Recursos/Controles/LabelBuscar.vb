@@ -22,7 +22,8 @@ Partial Public Class LabelBuscar
         AñadeControl(myBuscador)
         AddHandler myBuscador.ClickBoton, Sub(s, e) RaiseEvent ClickBoton(Me, e)
         AddHandler myBuscador.AsignacionCompletada, Sub(s, e)
-                                                         myTextoEscrito = False
+                                                         ' The record picked in the list shows its own text (MiembroMostrar) where it is found.
+                                                         Valor = myBuscador.Valor
                                                          RaiseEvent AsignacionCompletada(Me, New AsignacionCompletadaEventArgs)
                                                          RaiseEvent IdSeleccionadoCambiado(Me, EventArgs.Empty)
                                                      End Sub
