@@ -301,7 +301,7 @@ Public Class GeneralContactosTests
             tipoPropietario.Valor = 4
             Assert.That(propietario.ProcSelect, [Is].EqualTo("up_Paises_Select"))
             EligeEnDialogo("Italia", propietario)
-            Assert.That(propietario.Valor, [Is].EqualTo(10))
+            Assert.That({propietario.Valor, propietario.Checked}, [Is].EqualTo({10, True}))
             tipoPropietario.Checked = False
             Assert.That(propietario.Enabled, [Is].False)
             tipoPropietario.Checked = True

@@ -1,5 +1,6 @@
 ''' <summary>Text box and button of the finders (LabelBuscar, FiltroBuscar): the button raises
-''' ClickBoton, then opens the linked list screen (ControlEnlazado) to pick a record.</summary>
+''' ClickBoton, then opens the linked list screen (ControlEnlazado) to pick a record. Its text is
+''' its box's, so that a filter sees what is picked or typed.</summary>
 Public Class Buscador
     Inherits UserControl
 
@@ -28,7 +29,17 @@ Public Class Buscador
         Controls.Add(TextBox)
         Controls.Add(myBoton)
         AddHandler myBoton.Click, AddressOf Boton_Click
+        AddHandler TextBox.TextChanged, Sub(s, e) OnTextChanged(e)
     End Sub
+
+    Public Overrides Property Text As String
+        Get
+            Return TextBox.Text
+        End Get
+        Set(ByVal value As String)
+            TextBox.Text = value
+        End Set
+    End Property
 
     Public Sub Boton_Click(ByVal sender As Object, ByVal e As EventArgs)
         RaiseEvent ClickBoton(Parent, e)
