@@ -357,6 +357,10 @@ Public Class GeneralContactosTests
         Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Cliente"
         Guarda(modi)
         Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Cliente"}))
+        ' The configuration saves in its own GuardarOtrosDatos: its bar has Guardar.
+        Pulsa(lista, "uxToolStripButtonConfiguración")
+        Dim barra = Control(Of ToolStrip)(Hijo(Of ContactosClasificacionesConfiguracionModiForm)(), "uxToolStripBarra")
+        Assert.That(barra.Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text), [Is].EqualTo({"Guardar", "Salir"}))
     End Sub
     ''' <summary>G41: campaigns added, found by name, renamed, and their members' screen opened from the list.</summary>
     <Test>

@@ -163,10 +163,12 @@ Namespace Comun
                 Next
             End Sub
 
-            ''' <summary>The save bar: Guardar and Salir, as the screen's own buttons.</summary>
+            ''' <summary>The save bar: Salir, and Guardar when the screen saves: through its procedures, its
+            ''' own button or its own GuardarOtrosDatos.</summary>
             Private Sub CreaBarra()
                 Dim barra As New ToolStrip With {.Name = "uxToolStripBarra", .Dock = DockStyle.Top}
-                If BotonGuardar IsNot Nothing OrElse Not String.IsNullOrEmpty(ProcInsert & ProcUpdate) Then barra.Items.Add(New ToolStripButton("Guardar", Nothing, Sub() GuardarDatosInterno()) With {.Name = "uxToolStripButtonGuardar"})
+                Dim guardaSola As Boolean = Me.GetType().GetMethod("GuardarOtrosDatos").DeclaringType IsNot GetType(GalvaraFormModi20)
+                If BotonGuardar IsNot Nothing OrElse Not String.IsNullOrEmpty(ProcInsert & ProcUpdate) OrElse guardaSola Then barra.Items.Add(New ToolStripButton("Guardar", Nothing, Sub() GuardarDatosInterno()) With {.Name = "uxToolStripButtonGuardar"})
                 barra.Items.Add(New ToolStripButton("Salir", Nothing, Sub() Close()) With {.Name = "uxToolStripButtonSalir"})
                 Controls.Add(barra)
             End Sub
