@@ -76,6 +76,8 @@ Public Class GeneralSociedadesTests
     <Test>
     Public Sub Sociedades()
         Dim lista = AbreDesdeMenu(Of SociedadesForm)()
+        ' Opened with no accounting owner type, the screen removes its accounting bar.
+        Assert.That(Control(Of ToolStrip)(lista, "uxToolStripContabilidad").Visible, [Is].False)
         AñadeSociedad(lista, "Alfa")
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of SociedadesModiForm)()

@@ -1,4 +1,4 @@
-Imports System.Runtime.CompilerServices
+﻿Imports System.Runtime.CompilerServices
 
 Namespace Comun
     ' More helpers of the screens: grids, combos, lists, tool bars and forms.
@@ -375,9 +375,9 @@ Namespace Comun
             WindowsAPI.CogerObjetosParaInvocacion(ensamblado, objeto, tipo, clase)
         End Sub
 
-        ''' <summary>Hides a tool bar that has no visible item left.</summary>
+        ''' <summary>Removes a tool bar from the screen, whatever buttons it still has.</summary>
         Public Sub EliminaBarra(ByVal barra As ToolStrip)
-            If barra.Items.Cast(Of ToolStripItem)().All(Function(e) Not e.Available OrElse TypeOf e Is ToolStripSeparator) Then barra.Visible = False
+            barra.Visible = False
         End Sub
 
         ''' <summary>Shows a form inside a group box (called on the group box).</summary>
