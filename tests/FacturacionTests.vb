@@ -104,9 +104,12 @@ Public Class FacturacionTests
     End Sub
 
     ''' <summary>An entity's tariffs, opened as TeldaVan's entities screen opens them: a renewal tariff of
-    ''' the year is added and listed; a second one of the same type and dates is refused.</summary>
+    ''' the year is added and listed; a second one of the same type and dates is refused; no handler of
+    ''' the screen failed on the way (a combo read while it loads).</summary>
     Private Sub TarifasDeEntidad(Of TLista As Form, TModi As Form)(ByVal lista As TLista, ByVal porcentaje As Decimal)
         Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 125, "@IdTipoDefinicion", 27, "@Nombre", "Renovación")
+        Dim errores = IO.Path.Combine(GLOBAL_Ruta, "Errores.log")
+        Dim anotados = If(IO.File.Exists(errores), IO.File.ReadAllText(errores), String.Empty).Length
         lista.MdiParent = Principal
         lista.Show()
         For i As Integer = 1 To 2
@@ -118,6 +121,7 @@ Public Class FacturacionTests
             If i = 2 Then Assert.That(Aviso(modi, Control(Of LabelDate)(modi, "uxpckFechaFin")), [Is].EqualTo("Error. Ya existe una tarifa de ese tipo en el período de fechas indicado."))
         Next
         Assert.That(Filas(lista, "uxgrd").Count, [Is].EqualTo(1))
+        Assert.That(If(IO.File.Exists(errores), IO.File.ReadAllText(errores), String.Empty).Substring(anotados), [Is].Empty)
     End Sub
 
     <Test>

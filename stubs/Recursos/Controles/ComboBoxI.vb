@@ -20,6 +20,7 @@ Public Class ComboBoxI
     ''' <summary>Raised before the items are read from ProcSelect, so that the screen can set ParametrosSelect.</summary>
     Public Event DatosNecesitados As EventHandler
     Private myPidiendoDatos As Boolean
+    Private myCargando As Boolean
 
     ''' <summary>An item of the combo's own list.</summary>
     Public Class CustomTableRow
@@ -76,11 +77,24 @@ Public Class ComboBoxI
             Return
         End If
         If Not SeleccionarSiempre OrElse AnadirElementoSinAsignar Then tabla.Rows.InsertAt(tabla.NewRow(), 0)
-        DataSource = Nothing
-        ValueMember = MiembroValor
-        DisplayMember = MiembroMostrar
-        DataSource = tabla
-        SelectedIndex = If(SeleccionarSiempre AndAlso tabla.Rows.Count > 0, 0, -1)
+        Dim anterior As Object = Valor
+        myCargando = True
+        Try
+            DataSource = Nothing
+            ValueMember = MiembroValor
+            DisplayMember = MiembroMostrar
+            DataSource = tabla
+            SelectedIndex = If(SeleccionarSiempre AndAlso tabla.Rows.Count > 0, 0, -1)
+        Finally
+            myCargando = False
+        End Try
+        If Not Object.Equals(anterior, Valor) Then OnSelectedValueChanged(EventArgs.Empty)
+    End Sub
+
+    ''' <summary>While its items load the combo tells no change of its value: the screens' handlers
+    ''' read it loaded, told once when the load changed its value.</summary>
+    Protected Overrides Sub OnSelectedValueChanged(ByVal e As EventArgs)
+        If Not myCargando Then MyBase.OnSelectedValueChanged(e)
     End Sub
 
     ''' <summary>A combo of its own list fills itself when it is shown.</summary>
