@@ -332,7 +332,7 @@ Public Class GeneralDocumentosTests
         Assert.That(Columna("up_ArchivosAgrupaciones_Archivos_Select", "IdArchivoAgrupacion"), [Is].EquivalentTo({9, id}))
     End Sub
 
-    ' G53: the files' family tree: a family added by naming a new root and deleted; a family's files.
+    ' G53: the files' family tree: a family added by naming a new root and deleted; a family's files, one added to it alone.
     <Test>
     Public Sub ArbolDeArchivos()
         Comun.Datos.Execute("up_ArchivosArbol_Insert", "@IdArchivosArbol", 1, "@Nombre", "Contratos", "@ArbolPadreGalvara", 0)
@@ -353,8 +353,17 @@ Public Class GeneralDocumentosTests
 
         Dim firmados = familias.Nodes(0).Nodes(0)
         GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(familias, {New TreeNodeMouseClickEventArgs(firmados, MouseButtons.Left, 1, 0, 0)})
-        Dim propietario = Control(Of FiltroBuscar)(Control(Of Archivos2Form)(arbol, "Archivos2Form"), "uxfltPropietario")
+        Dim archivos = Control(Of Archivos2Form)(arbol, "Archivos2Form")
+        Dim propietario = Control(Of FiltroBuscar)(archivos, "uxfltPropietario")
         Assert.That({propietario.Valor, propietario.TextBox.Text}, [Is].EqualTo({2, "Firmados"}))
+
+        Comun.Datos.Execute("up_ArchivosConfiguracionExtensiones_Insert", "@Extension", "txt", "@TamañoMaximo", 10, "@Comprimible", 0)
+        Pulsa(archivos, "uxToolStripButtonNuevo")
+        Dim modi = Application.OpenForms.OfType(Of Archivos2ModiForm)().Single()
+        Control(Of LabelCombo)(modi, "uxcmbModoTrabajo").Valor = 1
+        EligeArchivo(Archivo("acta.txt", "Acta"), Sub() Control(Of Button)(modi, "uxbtnExaminar").PerformClick())
+        Guarda(modi)
+        Assert.That(Comun.Datos.Select("up_Archivos_Propietarios_Select").Rows.Cast(Of DataRow)().Select(Function(r) {r("IdTipoPropietario"), r("IdPropietario")}), [Is].EqualTo({({7, 2})}))
     End Sub
     ' G51: files of every owner type, with the records each belongs to; a work folder is not downloaded.
     <Test>

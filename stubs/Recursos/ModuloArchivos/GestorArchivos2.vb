@@ -52,7 +52,7 @@ Namespace ModuloArchivos
             If archivo.ModoGuardado <> TipoModoGuardado.BaseDatos AndAlso datos IsNot Nothing Then Guarda(archivo, datos)
             If archivo.IdPropietario <> 0 Then AsignarPropietarioAArchivo(archivo.IdTipoPropietario, archivo.IdPropietario, archivo.IdArchivo)
             For Each id As String In CogeListaValores(archivo.CadenaIdsPropietarios, ","c)
-                If CInt(id) <> archivo.IdPropietario Then AsignarPropietarioAArchivo(archivo.IdTipoPropietario, CInt(id), archivo.IdArchivo)
+                If CInt(id) <> 0 AndAlso CInt(id) <> archivo.IdPropietario Then AsignarPropietarioAArchivo(archivo.IdTipoPropietario, CInt(id), archivo.IdArchivo)
             Next
             If archivo.EliminarArchivoOrigen AndAlso Not String.IsNullOrEmpty(archivo.RutaOrigenAlSubir) Then IO.File.Delete(WindowsAPI.RutaLocal(archivo.RutaOrigenAlSubir))
             RaiseEvent TransferenciaFinalizada(Me, New FinTransferenciaEventArgs(archivo.RutaOrigenAlSubir, archivo.IdArchivo, archivo.Documento, archivo.ModoGuardado))
