@@ -119,7 +119,7 @@ Public Class AvisosTests
         Assert.That(Comun.Datos.Select("up_av_AvisosOrigenesEnvio_Select", "@IdAviso", 1, "@IdOrigenEnvio", 1).Rows.Count, [Is].EqualTo(1))
     End Sub
 
-    ' A2: a logged notice sent again from its log, with the sender account picked in the senders' list.
+    ' A2: a logged notice sent again from its log: the send dialog is modal, and its sender finder's list opens over it and hands back the account picked.
     <Test>
     Public Sub EnvioDeUnRegistroConSuRemitente()
         TiposCerrados()
@@ -133,12 +133,16 @@ Public Class AvisosTests
         Dim registro = Hijo(Of AvisosRegistroForm)()
         SeleccionaFila(registro, "uxgrd", 0)
         Dim mensaje As String = Nothing
+        Dim sobreDialogo As Boolean
         Using reloj As New Timer With {.Interval = 100}
             AddHandler reloj.Tick, Sub()
                                        Dim dialogo = Application.OpenForms.OfType(Of AvisosEnviarRegistroModiForm)().FirstOrDefault(Function(f) f.Modal)
                                        If dialogo Is Nothing Then Return
                                        reloj.Stop()
-                                       Dim remitentes = Elige(Of AvisosRemitentesForm)(dialogo, "uxfndIdRemitente")
+                                       CType(Control(Of LabelBuscar)(dialogo, "uxfndIdRemitente").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+                                       Dim remitentes = Application.OpenForms.OfType(Of AvisosRemitentesForm)().Single()
+                                       sobreDialogo = remitentes.Owner Is dialogo
+                                       Busca(remitentes)
                                        SeleccionaFila(remitentes, "uxgrd", 0)
                                        remitentes.SeleccionaRegistroActual()
                                        Acepta(Sub() Control(Of Button)(dialogo, "uxbtnGuardarEnviar").PerformClick())
@@ -148,6 +152,7 @@ Public Class AvisosTests
             reloj.Start()
             Pulsa(registro, "uxToolStripButtonEnviar")
         End Using
+        Assert.That(sobreDialogo, [Is].True)
         Assert.That(mensaje, [Is].Empty)
         Assert.That(Comun.Datos.Select("up_av_RegistroAvisos_Select").Rows(0)("CuentaRemitente"), [Is].EqualTo("avisos@ejemplo.es"))
     End Sub
