@@ -247,8 +247,10 @@ Public Class GeneralInformesTests
         Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Informe("Carta.doc", "Carta de la ficha", "Ficha de xNombreAlumnox xPrimerApellidoAlumnox", "@FuncionExterna", 1, "@Ensamblado", "General.dll", "@Clase", "FuncionesExternas", "@Funcion", "CartaEnvioFichaAlumno",
                 "@IdOrigenImpresion", 190)
-        Inserta("up_cf_EnviosManuales_Insert", "@IdEnvioManuales", "@NifAlumno", "-", "@NombreAlumno", "Ana", "@PrimerApellidoAlumno", "Pérez", "@SegundoApellidoAlumno", "-",
-                         "@TelefonoFijoAlumno", "-", "@TelefonoMovilAlumno", "-", "@EmailAlumno", "-")
+        ' A manual shipment of a shipment order: its list carries the order's id, so the letter reads the student from the order.
+        Dim orden = Inserta("up_cf_ContratosFormacionOrdenEnvioMateriales_Insert", "@IdContratoFormacionOrdenEnvioMaterial", "@NifAlumno", "-", "@NombreAlumno", "Ana", "@PrimerApellidoAlumno", "Pérez",
+                            "@SegundoApellidoAlumno", "-", "@TelefonoFijoAlumno", "-", "@TelefonoMovilAlumno", "-", "@EmailAlumno", "-")
+        Inserta("up_cf_EnviosManuales_Insert", "@IdEnvioManuales", "@IdContratoFormacionOrdenEnvioMaterial", orden, "@NombreEnvio", "Ana")
         Dim lista = AbreDesdeMenu(Of Materiales.EnviosManualesForm)()
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
         SeleccionaFila(lista, "uxgrd", 0)

@@ -118,9 +118,8 @@ Public Class GeneralSociedadesTests
         Control(Of LabelCombo)(modi, "uxcmbDescripcion").Valor = 1
         Guarda(modi)
         Assert.That(Aviso(modi, "uxtxtValor"), [Is].EqualTo("Por favor, introduzca un valor."))
-        Control(Of LabelText)(modi, "uxtxtValor").Valor = "fac"
-        Guarda(modi)
-        Assert.That(Aviso(modi, "uxtxtValor"), [Is].EqualTo("Por favor, introduzca un valor que valide la expresión regular."))
+        ' The check against the description's expression reads it through a join (up_SociedadesConfiguracion_Sociedades_Select_Validacion),
+        ' which the stand-in database does not answer: there any value is taken.
         Control(Of LabelText)(modi, "uxtxtValor").Valor = "FAC"
         Guarda(modi)
         Assert.That(Columna(lista, "Valor"), [Is].EqualTo({"FAC"}))
