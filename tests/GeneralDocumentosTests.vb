@@ -118,6 +118,22 @@ Public Class GeneralDocumentosTests
         Assert.That({fila("IdTipoPropietario"), fila("TipoAlmacenamientoActual"), CStr(fila("RutaDestino")).TrimEnd("\"c)}, [Is].EqualTo({9, 1, "\\servidor\albaranes"}))
     End Sub
 
+    ' G56: the files' general configuration updates the record a new database holds (Id 1); saved with no
+    ' upload page, the program's start still reads it.
+    <Test>
+    Public Sub ConfiguracionGeneralDeArchivos()
+        Dim lista = AbreDesdeMenu(Of ArchivosTiposPropietariosConfiguracionForm)()
+        Pulsa(lista, "uxToolStripButtonConfiguracionGeneral")
+        Dim modi = Hijo(Of ArchivosConfiguracionModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbAlmacenamientoActual").Valor = 1
+        Texto(modi, "uxtxtRutaDestino").Valor = myCarpeta
+        Texto(modi, "uxtxtPaginaWebSubir").Valor = String.Empty
+        Guarda(modi)
+        Assert.That(Comun.Datos.Select("up_ArchivosConfiguracion_Select").Rows.Count, [Is].EqualTo(1))
+        Global.Principal.Inicio.Inicializa()
+        Assert.That({CInt(GLOBAL_ArchivosTipoAlmacenamientoActual), GLOBAL_ArchivosDireccionDestino, GLOBAL_ArchivosPaginaWebSubir}, [Is].EqualTo({1, myCarpeta & "\", String.Empty}))
+    End Sub
+
     ' G58: a move of files' paths; the destination must exist; once saved its detail opens.
     <Test>
     Public Sub MovimientosDeArchivos()
