@@ -91,6 +91,10 @@ Public Class AvisosTests
         NuevoAviso(lista, "Segundo", "luis@ejemplo.es")
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
         Assert.That(Filas(lista, "uxgrdAvisos").Select(Function(r) r("Nombre")), [Is].EquivalentTo({"Primero", "Segundo"}))
+        ' A new notice is active and has no attachments (what a new database gives it), so Activar/Desactivar offers to deactivate it.
+        Assert.That(Filas(lista, "uxgrdAvisos").Select(Function(r) {r("Activo"), r("TieneArchivosAdjuntos")}), [Is].EqualTo({({1, 0}), ({1, 0})}))
+        SeleccionaFila(lista, "uxgrdAvisos", 0)
+        Assert.That(Responde(Sub() Pulsa(lista, "uxToolStripButtonActivarDesactivar")), [Is].EqualTo({"¿Confirma que desea desactivar el aviso seleccionado?"}))
 
         SeleccionaFila(lista, "uxgrdAvisos", 1)
         Pulsa(lista, "uxToolStripButtonModificar")
