@@ -244,6 +244,16 @@ Public Class FacturacionTests
         Assert.That(Control(Of LabelText)(modi, "uxtxtBaseDatosEjecutableImportacion").Valor, [Is].EqualTo("BaseDatosEjecutableImportacion"))
         Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
         Assert.That(modi.IsDisposed, [Is].True)
+        ' A centre with no configuration yet, saved twice: it keeps one, with the last export password.
+        Dim sur = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Centro Sur")
+        For Each clave In {"primera", "segunda"}
+            modi = New ConfiguracionesExportacionModiForm With {.MdiParent = Principal}
+            modi.Show()
+            Control(Of LabelCombo)(modi, "uxcmbEntidadCentroFormacion").Valor = sur
+            Control(Of LabelText)(modi, "uxtxtContraseña").Valor = clave
+            Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        Next
+        Assert.That(Datos.Select("up_cf_ConfiguracionesExportacion_Select", "@IdEntidadCentroFormacion", sur).Rows.Cast(Of DataRow)().Select(Function(r) r("Contraseña")), [Is].EqualTo({"segunda"}))
     End Sub
 
     ' F9: the hours of the last month of the contracts, from the main window.
