@@ -101,6 +101,10 @@ Public Class FacturacionTests
         Assert.That({factura("ConceptoFactura"), factura("FechaFactura")}, [Is].EqualTo({"Facturación de la formación correspondiente al mes de marzo de 2026", "01/4/2026"}))
         Assert.That(Datos.SelectRegistro("up_cf_FacturacionBPymeLineas_Select", "@IdFacturacionBPyme", factura("IdFacturacionBPyme"))("IdContratoFormacion"), [Is].EqualTo(7))
         Assert.That(Responde(Sub() boton.PerformClick()), [Is].EqualTo({"Las facturas del período seleccionado ya están exportadas al BasicPyme."}))
+        ' Deleted from BasicPyme, the period's invoices are gone.
+        Dim elimina = Control(Of Button)(pantalla, "uxbtnEliminarDeBasicPyme")
+        Assert.That(Responde(Sub() elimina.PerformClick()), [Is].EqualTo({"¿Confirma que desea eliminar las facturas de BasicPyme?", "Las facturas han sido eliminadas del BasicPyme correctamente."}))
+        Assert.That(Datos.Select("up_cf_FacturacionBPyme_Select", "@IdTipoPeriodoFormacion", 95).Rows.Count, [Is].EqualTo(0))
     End Sub
 
     ''' <summary>An entity's tariffs, opened as TeldaVan's entities screen opens them: a renewal tariff of
