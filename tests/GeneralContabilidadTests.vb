@@ -206,6 +206,17 @@ Public Class GeneralContabilidadTests
         Control(Of LabelCombo)(tipoDiario, "uxcmbTipoDiario").Valor = tipo
         Control(Of Button)(tipoDiario, "uxbtnGuardar").PerformClick()
         Assert.That(tipoDiario.IsDisposed, [Is].True)
+
+        ' A second entry loads and keeps only its own lines (by its id in @CadenaIdsAsiento), not the first one's.
+        Pulsa(diario, "uxToolStripButtonNuevo")
+        asiento = Hijo(Of ContabilidadAsientosModiForm)()
+        Control(Of LabelComboSociedad)(asiento, "uxcmbSociedad").Valor = 1
+        Control(Of LabelCombo)(asiento, "uxcmbEjercicio").Valor = año
+        Control(Of LabelText)(asiento, "uxtxtDescripcion").Valor = "Factura 2"
+        AñadeLinea(asiento, clientes, 50, 0)
+        AñadeLinea(asiento, ventas, 0, 50)
+        Control(Of Button)(asiento, "uxbtnGuardar").PerformClick()
+        Assert.That(Registros("up_cb_AsientosLineas_Select").GroupBy(Function(l) l("IdAsiento")).Select(Function(g) g.Sum(Function(l) Convert.ToDecimal(l("Debe")))), [Is].EqualTo({121D, 50D}))
     End Sub
 
     <Test>
