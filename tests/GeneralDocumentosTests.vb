@@ -290,9 +290,22 @@ Public Class GeneralDocumentosTests
         Assert.That({propietario("IdTipoPropietario"), propietario("IdPropietario"), propietario("IdArchivo")}, [Is].EqualTo({59, 4, fila("IdArchivo")}))
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Documento")), [Is].EqualTo({"cv.txt"}))
 
-        SeleccionaFila(lista, "uxgrd", 0)
+        ' A second file of another name is kept; one of the same name is refused.
+        For Each otro In {Archivo("carta.txt", "Carta de Luis"), ruta}
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            modi = Hijo(Of ArchivosModiForm)()
+            Control(Of LabelCombo)(modi, "uxcmbModoTrabajo").Valor = 1
+            Control(Of LabelCombo)(modi, "uxcmbModoGuardado").Valor = 2
+            EligeArchivo(otro, Sub() Control(Of Button)(modi, "uxbtnExaminar").PerformClick())
+            Guarda(modi)
+        Next
+        Assert.That(Aviso(modi, Control(Of Button)(modi, "uxbtnExaminar")), Does.StartWith("Existe un archivo en la carpeta donde va guardar con el mismo nombre"))
+        modi.Close()
+        Assert.That(Columna("up_Archivos_Select", "Documento"), [Is].EquivalentTo({"cv.txt", "carta.txt"}))
+
+        SeleccionaFila(lista, "uxgrd", Filas(lista, "uxgrd").FindIndex(Function(r) CStr(r("Documento")) = "cv.txt"))
         Responde(Sub() Pulsa(lista, "uxToolStripButtonEliminar"))
-        Assert.That(Columna("up_Archivos_Select", "Documento"), [Is].Empty)
+        Assert.That(Columna("up_Archivos_Select", "Documento"), [Is].EqualTo({"carta.txt"}))
     End Sub
 
     ' G50: files with versions, from the bundles' file finder (Archivos2Form): a file over the size its
