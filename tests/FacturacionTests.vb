@@ -101,6 +101,10 @@ Public Class FacturacionTests
         Assert.That({factura("ConceptoFactura"), factura("FechaFactura")}, [Is].EqualTo({"Facturación de la formación correspondiente al mes de marzo de 2026", "01/4/2026"}))
         Assert.That(Datos.SelectRegistro("up_cf_FacturacionBPymeLineas_Select", "@IdFacturacionBPyme", factura("IdFacturacionBPyme"))("IdContratoFormacion"), [Is].EqualTo(7))
         Assert.That(Responde(Sub() boton.PerformClick()), [Is].EqualTo({"Las facturas del período seleccionado ya están exportadas al BasicPyme."}))
+        ' Deleted from BasicPyme, the period's invoices are gone.
+        Dim elimina = Control(Of Button)(pantalla, "uxbtnEliminarDeBasicPyme")
+        Assert.That(Responde(Sub() elimina.PerformClick()), [Is].EqualTo({"¿Confirma que desea eliminar las facturas de BasicPyme?", "Las facturas han sido eliminadas del BasicPyme correctamente."}))
+        Assert.That(Datos.Select("up_cf_FacturacionBPyme_Select", "@IdTipoPeriodoFormacion", 95).Rows.Count, [Is].EqualTo(0))
     End Sub
 
     ''' <summary>An entity's tariffs, opened as TeldaVan's entities screen opens them: a renewal tariff of
@@ -244,6 +248,16 @@ Public Class FacturacionTests
         Assert.That(Control(Of LabelText)(modi, "uxtxtBaseDatosEjecutableImportacion").Valor, [Is].EqualTo("BaseDatosEjecutableImportacion"))
         Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
         Assert.That(modi.IsDisposed, [Is].True)
+        ' A centre with no configuration yet, saved twice: it keeps one, with the last export password.
+        Dim sur = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Centro Sur")
+        For Each clave In {"primera", "segunda"}
+            modi = New ConfiguracionesExportacionModiForm With {.MdiParent = Principal}
+            modi.Show()
+            Control(Of LabelCombo)(modi, "uxcmbEntidadCentroFormacion").Valor = sur
+            Control(Of LabelText)(modi, "uxtxtContraseña").Valor = clave
+            Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        Next
+        Assert.That(Datos.Select("up_cf_ConfiguracionesExportacion_Select", "@IdEntidadCentroFormacion", sur).Rows.Cast(Of DataRow)().Select(Function(r) r("Contraseña")), [Is].EqualTo({"segunda"}))
     End Sub
 
     ' F9: the hours of the last month of the contracts, from the main window.
