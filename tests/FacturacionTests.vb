@@ -231,33 +231,29 @@ Public Class FacturacionTests
     ' F8: the export configuration of a training centre, opened as TeldaVan's entities screen opens it.
     <Test>
     Public Sub ConfiguracionDeExportacion()
-        Dim id = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Centro Norte")
-        Dim modi As New ConfiguracionesExportacionModiForm With {.MdiParent = Principal}
-        modi.Show()
-        ' The centre's configuration: each field holds its own name.
-        Dim configuracion As New Datos.GestorParametros From {{"@IdEntidadCentroFormacion", New SqlClient.SqlParameter("@IdEntidadCentroFormacion", id)}}
-        For Each texto As LabelText In modi.GetType().GetProperties(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Where(Function(p) p.PropertyType Is GetType(LabelText)).Select(Function(p) CType(p.GetValue(modi), LabelText))
-            configuracion.Add("@" & texto.NombreCampo, texto.NombreCampo)
-        Next
-        Datos.Execute("up_cf_ConfiguracionesExportacion_Insert", configuracion)
+        Dim norte = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Centro Norte")
+        Dim lista = AbreDesdeMenu(Of TeldaVan.EntidadesForm)("Entidades: centros formación")
+        Pulsa(lista, "uxToolStripButtonConfiguracionesExportaciones")
+        Dim modi = Hijo(Of ConfiguracionesExportacionModiForm)()
         Dim centro = Control(Of LabelCombo)(modi, "uxcmbEntidadCentroFormacion")
         centro.Valor = Nothing
         Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
         Assert.That(Aviso(modi, centro), [Is].EqualTo("Atención. Debe de seleccionar un centro de formación."))
-        centro.Valor = id
-        Assert.That(Control(Of LabelText)(modi, "uxtxtBaseDatosEjecutableImportacion").Valor, [Is].EqualTo("BaseDatosEjecutableImportacion"))
-        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
-        Assert.That(modi.IsDisposed, [Is].True)
-        ' A centre with no configuration yet, saved twice: it keeps one, with the last export password.
-        Dim sur = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Centro Sur")
+        modi.Close()
+        ' A centre with no configuration yet, saved twice: it keeps one, with the last export password, which the screen shows again.
         For Each clave In {"primera", "segunda"}
-            modi = New ConfiguracionesExportacionModiForm With {.MdiParent = Principal}
-            modi.Show()
-            Control(Of LabelCombo)(modi, "uxcmbEntidadCentroFormacion").Valor = sur
+            Pulsa(lista, "uxToolStripButtonConfiguracionesExportaciones")
+            modi = Hijo(Of ConfiguracionesExportacionModiForm)()
+            Control(Of LabelCombo)(modi, "uxcmbEntidadCentroFormacion").Valor = norte
             Control(Of LabelText)(modi, "uxtxtContraseña").Valor = clave
             Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+            Assert.That(modi.IsDisposed, [Is].True)
         Next
-        Assert.That(Datos.Select("up_cf_ConfiguracionesExportacion_Select", "@IdEntidadCentroFormacion", sur).Rows.Cast(Of DataRow)().Select(Function(r) r("Contraseña")), [Is].EqualTo({"segunda"}))
+        Assert.That(Datos.Select("up_cf_ConfiguracionesExportacion_Select", "@IdEntidadCentroFormacion", norte).Rows.Cast(Of DataRow)().Select(Function(r) r("Contraseña")), [Is].EqualTo({"segunda"}))
+        Pulsa(lista, "uxToolStripButtonConfiguracionesExportaciones")
+        modi = Hijo(Of ConfiguracionesExportacionModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbEntidadCentroFormacion").Valor = norte
+        Assert.That(Control(Of LabelText)(modi, "uxtxtContraseña").Valor, [Is].EqualTo("segunda"))
     End Sub
 
     ' F9: the hours of the last month of the contracts, from the main window.
