@@ -187,11 +187,10 @@ Public Class GeneralDocumentosTests
         Assert.That(LeerTextoArchivos.LeerPdf(ruta, 100).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries), [Is].EqualTo({"Hola mundo", "Segunda linea"}))
         Assert.That(LeerTextoArchivos.LeerPdf2(ruta), Does.Contain("Hola mundo"))
     End Sub
-    ' G55: file types, and the owner types that may use them; a type needs its name.
+    ' G55: file types, and the owner types that may use them (the first access row on an empty data file); a type needs its name.
     <Test>
     Public Sub TiposDeArchivos()
         Comun.Datos.Execute("up_TiposPropietarios_Insert", "@IdTipoPropietario", 9, "@Nombre", "Albaranes")
-        Comun.Datos.Execute("up_ArchivosTipos_TiposPropietario_ConAcceso_Insert", "@IdArchivoTipoTipoPropietarioConAcceso", 1, "@IdArchivoTipo", 50, "@IdTipoPropietario", 5)
         Dim lista = AbreDesdeMenu(Of ArchivosTiposForm)()
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of ArchivosTiposModiForm)()
