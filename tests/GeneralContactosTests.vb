@@ -311,11 +311,19 @@ Public Class GeneralContactosTests
         EligeEnDialogo("Italia", subasociado)
         Assert.That(subasociado.Valor, [Is].EqualTo(10))
     End Sub
-    ''' <summary>G33: a contact added from the contacts' screen, refused first without who makes it; listed, counted and edited.</summary>
+    ''' <summary>What the program has logged (and shown the user) in Errores.log.</summary>
+    Private Shared Function Anotado() As String
+        Dim errores = IO.Path.Combine(GLOBAL_Ruta, "Errores.log")
+        Return If(IO.File.Exists(errores), IO.File.ReadAllText(errores), String.Empty)
+    End Function
+
+    ''' <summary>G33: a contact added from the contacts' screen, refused first without who makes it; listed, counted and edited.
+    ''' On a fresh data file, no classification configured yet: the edit screen's handlers fail on none.</summary>
     <Test>
     Public Sub Contactos()
         TipoPaises("up_ContactosTiposPropietarios_Insert", 4)
         Registra("up_Paises_Insert", "@IdPais", 9, "@Nombre", "Francia")
+        Dim anotados = Anotado().Length
         Dim lista = AbreDesdeMenu(Of ContactosConArbolForm)()
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of ContactosModiForm)()
@@ -331,6 +339,7 @@ Public Class GeneralContactosTests
         Assert.That(Columna(lista, "Observaciones"), [Is].EqualTo({"Llamada de bienvenida"}))
         Assert.That(Control(Of TextBoxI)(lista, "uxtxtTotal").Text, [Is].EqualTo("1"))
         Assert.That(Comun.Datos.Select("up_Contactos_Propietarios_Select", "@IdPropietario", 9).Rows.Count, [Is].EqualTo(2))
+        Assert.That(Anotado().Substring(anotados), [Is].Empty)
         ' The host's procedure gives each contact the owners it links (up_Contactos_Propietarios).
         Registra("up_Contactos_Update", "@IdContacto", Columna(lista, "IdContacto")(0), "@IdTipoPropietarioAsociado", 4, "@IdPropietarioAsociado", 9, "@NombrePropietarioAsociado", "Francia",
                  "@IdTipoPropietarioRealizador", 4, "@IdPropietarioRealizador", 9, "@NombrePropietarioRealizador", "Francia")
@@ -340,9 +349,11 @@ Public Class GeneralContactosTests
         Assert.That(Columna(lista, "Observaciones"), [Is].EqualTo({"Segunda llamada"}))
     End Sub
 
-    ''' <summary>G34: the classifications, from the contacts' screen without groups.</summary>
+    ''' <summary>G34: the classifications, from the contacts' screen without groups, and their configuration: a realizador's default.</summary>
     <Test>
     Public Sub ClasificacionesDeContactos()
+        TipoPaises("up_ContactosTiposPropietarios_Insert", 4)
+        Registra("up_Paises_Insert", "@IdPais", 9, "@Nombre", "Francia")
         Dim contactos = AbreDesdeMenu(Of ContactosSinAgruparForm)()
         Pulsa(contactos, "uxToolStripButtonContactosClasificacion")
         Dim lista = Hijo(Of ContactosClasificacionesForm)()
@@ -351,16 +362,30 @@ Public Class GeneralContactosTests
         Guarda(modi)
         Assert.That(Aviso(modi, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre."))
         Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Interesado"
+        Control(Of LabelCombo)(modi, "uxmbActivo").Valor = 1
         Guarda(modi)
         Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Interesado"}))
         modi = Modifica(Of ContactosClasificacionesModiForm)(lista)
         Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Cliente"
         Guarda(modi)
         Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Cliente"}))
-        ' The configuration saves in its own GuardarOtrosDatos: its bar has Guardar.
+        ' The configuration saves in its own GuardarOtrosDatos from its bar's Guardar: a realizador's default classification.
+        Dim anotados = Anotado().Length
         Pulsa(lista, "uxToolStripButtonConfiguración")
-        Dim barra = Control(Of ToolStrip)(Hijo(Of ContactosClasificacionesConfiguracionModiForm)(), "uxToolStripBarra")
+        Dim configuracion = Hijo(Of ContactosClasificacionesConfiguracionModiForm)()
+        Dim barra = Control(Of ToolStrip)(configuracion, "uxToolStripBarra")
         Assert.That(barra.Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text), [Is].EqualTo({"Guardar", "Salir"}))
+        Control(Of LabelCombo)(configuracion, "uxcmbTipoAsociado").Valor = 4
+        Control(Of LabelCombo)(configuracion, "uxcmbTipoRealizador").Valor = 4
+        Control(Of LabelBuscar)(configuracion, "uxfndRealizador").Valor = 9
+        Control(Of Button)(configuracion, "uxbtnAñadirRealizador").PerformClick()
+        SeleccionaFila(configuracion, "uxgrdRealizadores", 0)
+        Dim clasificaciones = Control(Of DataGridView)(configuracion, "uxgrdClasificaciones")
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(clasificaciones, {New DataGridViewCellEventArgs(clasificaciones.Columns("uxColumnPorDefecto").Index, 0)})
+        Guarda(configuracion)
+        Dim guardada = Comun.Datos.Select("up_ContactosClasificaciones_Configuracion_Select").Rows.Cast(Of DataRow)().Select(Function(r) {r("IdContactoClasificacion"), r("IdTipoPropietarioRealizador"), r("IdPropietarioRealizador"), r("PorDefecto")})
+        Assert.That(guardada, [Is].EqualTo({New Object() {Columna(lista, "IdContactoClasificacion")(0), 4, 9, 1}}))
+        Assert.That(Anotado().Substring(anotados), [Is].Empty)
     End Sub
     ''' <summary>G41: campaigns added, found by name, renamed, and their members' screen opened from the list.</summary>
     <Test>
