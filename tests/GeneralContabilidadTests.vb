@@ -265,6 +265,7 @@ Public Class GeneralContabilidadTests
     <Test>
     Public Sub BalancesYSuVisor()
         Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
+        Dim cuenta = Inserta("up_cb_PlanesGeneralesCuentas_Insert", "@IdPlanGeneralCuenta", "@IdPlanGeneral", 1, "@CodigoCuenta", "430", "@CodigoNombreCuenta", "430 Clientes")
         Dim lista = AbreDesdeMenu(Of ContabilidadBalancesForm)()
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim balance = Hijo(Of ContabilidadBalancesModiForm)()
@@ -274,10 +275,19 @@ Public Class GeneralContabilidadTests
         Control(Of LabelText)(balance, "uxtxtNombre").Valor = "Situación"
         Control(Of LabelText)(balance, "uxtxtPartida").Valor = "Activo"
         Control(Of Button)(balance, "uxbtnAñadirPartida").PerformClick()
+        ' The first item's first account, on a data file with none yet.
+        SeleccionaFila(balance, "uxgrdPartidas", 0)
+        Control(Of LabelCombo)(balance, "uxcmbCuenta").Valor = cuenta
+        Control(Of Button)(balance, "uxbtnAñadirCuenta").PerformClick()
+        Assert.That(Filas(balance, "uxgrdCuentas").Count, [Is].EqualTo(1))
         Pulsa(balance, "uxToolStripButtonGuardar")
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Situación"}))
         Dim id = Registros("up_cb_Balances_Select").Single()("IdBalance")
-        Assert.That(Registros("up_cb_BalancesPartidas_Select", "@IdBalance", id).Single()("Nombre"), [Is].EqualTo("Activo"))
+        Dim partida = Registros("up_cb_BalancesPartidas_Select", "@IdBalance", id).Single()
+        Assert.That(partida("Nombre"), [Is].EqualTo("Activo"))
+        Dim cuentaGuardada = Registros("up_cb_BalancesPartidasCuentas_Select").Single()
+        Assert.That({Convert.ToInt32(cuentaGuardada("IdBalancePartida")), Convert.ToInt32(cuentaGuardada("IdPlanGeneralCuenta"))},
+                    [Is].EqualTo({Convert.ToInt32(partida("IdBalancePartida")), cuenta}))
 
         ' An official balance (as the database marks it) is not deleted.
         Comun.Datos.Execute("up_cb_Balances_Update", "@IdBalance", id, "@Oficial", 1)
