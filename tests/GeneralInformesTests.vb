@@ -153,9 +153,6 @@ Public Class GeneralInformesTests
         OrigenesConFiltros()
         Datos.Execute("up_Paises_Insert", "@IdPais", 7, "@Nombre", "Francia")
         Datos.Execute("up_in_Informes_OrigenesImpresion_Insert", "@IdInformeOrigenImpresion", 4, "@IdOrigenImpresion", 1, "@IdInforme", 9, "@Informe", "Ficha del cliente")
-        ' A value saved before, of another report.
-        Inserta("up_in_Informes_OrigenesImpresion_Filtros_Insert", "@IdInformeOrigenImpresionFiltro", "@IdInformeOrigenImpresion", 5, "@IdOrigenImpresionFiltro", 2,
-                "@ValorId", 3, "@ValorNombre", "Andalucía")
         Dim lista = AbreDesdeMenu(Of InformesFiltrosValoresForm)()
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of InformesFiltrosModiForm)()
@@ -168,7 +165,9 @@ Public Class GeneralInformesTests
         Control(Of LabelCombo)(modi, "uxcmbValores").Valor = 7
         Control(Of Button)(modi, "uxbtnAñadir").PerformClick()
         Pulsa(modi, "uxToolStripButtonGuardar")
-        ' The list joins values with reports and origins in its procedure (the host's own logic).
+        ' The first value of a data file with none, shown in the list.
+        Busca(lista)
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("ValorNombre")), [Is].EqualTo({"Francia"}))
         Dim guardados = Datos.Select("up_in_Informes_OrigenesImpresion_Filtros_Select", "@IdInformeOrigenImpresion", 4).Rows.Cast(Of DataRow)()
         Assert.That(guardados.Select(Function(r) r("ValorNombre")), [Is].EqualTo({"Francia"}))
         Assert.That(guardados.Single()("IdOrigenImpresionFiltro"), [Is].EqualTo(1))
