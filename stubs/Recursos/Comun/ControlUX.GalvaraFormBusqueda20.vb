@@ -322,8 +322,7 @@ Namespace Comun
                     For Each columna As DataColumn In registro.Table.Columns
                         parametros.Add("@" & columna.ColumnName, registro(columna))
                     Next
-                    Dim avisos As Reflection.Assembly = Reflection.Assembly.LoadFrom(IO.Path.Combine(GLOBAL_Ruta, "Avisos.dll"))
-                    Dim envio As Object = avisos.CreateInstance("Avisos.ComunAvisos.EnvioAvisosPorEvento")
+                    Dim envio As Object = ObjetoSinReferencia("Avisos.dll", "Avisos.ComunAvisos.EnvioAvisosPorEvento")
                     envio.CadenaIdsAvisos = CStr(generador("IdAviso"))
                     envio.ParametrosProcedimientoSql = parametros
                     envio.PedirConfirmacion = False
