@@ -391,4 +391,19 @@ Public Class GeneralSociedadesTests
         Guarda(asigna)
         Assert.That(Comun.Datos.Select("up_PersonasContacto_Propietarios_Select", "@IdPersonaContacto", 1).Rows.Count, [Is].EqualTo(2))
     End Sub
+    ' Issue 27: the files of a company, then of another while the first's screen is open, show the other's files.
+    <Test>
+    Public Sub ArchivosDeOtraSociedad()
+        Dim lista = AbreDesdeMenu(Of SociedadesForm)()
+        AñadeSociedad(lista, "Beta")
+        AñadeSociedad(lista, "Alfa")
+        Busca(lista)
+        For Each sociedad In {"Beta", "Alfa"}
+            SeleccionaFila(lista, "uxgrd", Filas(lista, "uxgrd").FindIndex(Function(r) r("NombreComercial").Equals(sociedad)))
+            Pulsa(lista, "uxToolStripButtonArchivos")
+            Pulsa(lista, "uxToolStripButtonVerArchivos")
+            Dim archivos = Control(Of Archivos2Form)(Hijo(Of Archivos2MultipleForm)(), "Archivos2Form")
+            Assert.That(Control(Of FiltroText)(archivos, "uxfltNombrePropietarios").Valor, [Is].EqualTo(sociedad))
+        Next
+    End Sub
 End Class

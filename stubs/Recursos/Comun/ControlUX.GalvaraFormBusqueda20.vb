@@ -280,7 +280,7 @@ Namespace Comun
                         .VerArbolConsulta = InformacionArchivos.VerArbolConsulta
                         .ProcSelectArbolConsulta = InformacionArchivos.ProcSelectArbolConsulta
                         .AltoGrids = InformacionArchivos.AltoGrids
-                        If .ArchivosForm IsNot Nothing AndAlso Not .ArchivosForm.Visible Then .ArchivosForm = Nothing
+                        Dim anteriores As String = .IdTipoPropietario & "|" & .CadenaIdsPropietarios
                         If propiedades IsNot Nothing Then
                             .IdTipoPropietario = propiedades.IdTipoPropietario
                             .CadenaIdsPropietarios = propiedades.CadenaIdsPropietario
@@ -298,6 +298,8 @@ Namespace Comun
                             .CadenaIdsPropietarios = String.Join(",", filas.Select(Function(f) Convert.ToString(f(columnaId))))
                             .CadenaNombresPropietarios = String.Join(",", filas.Select(Function(f) If(Not String.IsNullOrEmpty(columnaNombre) AndAlso f.Table.Columns.Contains(columnaNombre), Convert.ToString(f(columnaNombre)), String.Empty)))
                         End If
+                        ' The open files screen is brought back only for the same owners.
+                        If .ArchivosForm IsNot Nothing AndAlso (Not .ArchivosForm.Visible OrElse anteriores <> .IdTipoPropietario & "|" & .CadenaIdsPropietarios) Then .ArchivosForm = Nothing
                         If InformacionArchivos.UsarPanel Then
                             If Not Controls.Contains(PanelArchivosAsignados) Then Controls.Add(PanelArchivosAsignados)
                             .Location = PointToClient(Cursor.Position)
