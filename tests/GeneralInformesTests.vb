@@ -258,7 +258,7 @@ Public Class GeneralInformesTests
         Assert.That(formulario.ImpresionInformes.IdOrigenImpresion, [Is].EqualTo(190))
         Control(Of Button)(formulario, "uxbtnVisualizar").PerformClick()
         Dim visor = Hijo(Of VisualizadorForm)()
-        Assert.That(IO.Path.GetFileName(visor.Ruta), [Is].EqualTo("Carta.doc"))
+        Assert.That(IO.Path.GetFileName(visor.Ruta), [Is].EqualTo("Carta - 1.doc"))
         Assert.That(IO.File.ReadAllText(visor.Ruta), [Is].EqualTo("Ficha de Ana Pérez"))
     End Sub
 

@@ -176,4 +176,29 @@ Public Class MaterialesTests
         Assert.That(IO.Path.GetFileName(visor.Ruta), [Is].EqualTo("Certificado - " & orden & ".doc"))
         Assert.That(IO.File.ReadAllText(visor.Ruta), [Is].EqualTo("Ana Pérez (12345678Z), 38 h de Camarera en Hotel Sol"))
     End Sub
+    ''' <summary>Issue 27: two manual shipments, both marked, with a Word letter from the list's print screen of
+    ''' version 2: each gets its own letter, named by its id (the list names no identifier field).</summary>
+    <Test>
+    Public Sub CartasDeVariosEnviosManuales()
+        Dim contrato = Siembra()
+        Dim orden = Inserta("up_cf_ContratosFormacionOrdenEnvioMateriales_Insert", "@IdContratoFormacionOrdenEnvioMaterial", "@IdContratoFormacion", contrato, "@NombreEnvio", "Academia")
+        Comun.Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
+        Comun.Datos.Execute("up_in_Informes_Insert", "@IdInforme", 1, "@Nombre", "Carta.doc", "@Descripcion", "Carta", "@Informe", Text.Encoding.UTF8.GetBytes("Estimado alumno"),
+                            "@Version", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@FuncionExterna", 0, "@TipoImpresion", "Individual")
+        Dim lista = AbreDesdeMenu(Of EnviosManualesForm)()
+        For vez = 1 To 2
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim envio = Hijo(Of EnviosManualesModiForm)()
+            Control(Of LabelBuscar)(envio, "uxfndContratoFormacion").Valor = contrato
+            Control(Of LabelCombo)(envio, "uxcmbOrdenEnvio").Valor = orden
+            Control(Of LabelDate)(envio, "uxpckFechaExpedicion").DateChecked = True
+            Control(Of Button)(envio, "uxbtnGuardar").PerformClick()
+        Next
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        Pulsa(lista, "uxToolStripButtonInformes")
+        Control(Of Button)(Hijo(Of General.InformesImpresion3Form)(), "uxbtnVisualizar").PerformClick()
+        Dim visores = Principal.MdiChildren.OfType(Of VisualizadorForm)().ToList()
+        Assert.That(visores.Select(Function(v) IO.Path.GetFileName(v.Ruta)), [Is].EquivalentTo({"Carta - 1.doc", "Carta - 2.doc"}))
+        Assert.That(visores.Select(Function(v) IO.File.ReadAllText(v.Ruta)), [Is].EqualTo({"Estimado alumno", "Estimado alumno"}))
+    End Sub
 End Class

@@ -21,13 +21,14 @@ Namespace ImpresionInformes2
             For Each filaInforme As DataRow In informes
                 Dim informe As InformeBase = CrearInformeDesdeDataRow(filaInforme)
                 If informe Is Nothing Then Continue For
-                Dim grupos As List(Of List(Of DataRow)) = If(Comun.Datos.CogeTextoSinNulos(filaInforme("TipoImpresion")) = "Paginado",
+                Dim paginado As Boolean = Comun.Datos.CogeTextoSinNulos(filaInforme("TipoImpresion")) = "Paginado"
+                Dim grupos As List(Of List(Of DataRow)) = If(paginado,
                     New List(Of List(Of DataRow)) From {registros}, registros.Select(Function(r) New List(Of DataRow) From {r}).ToList())
                 For Each grupo As List(Of DataRow) In grupos
                     Dim cubierto As New InformeCubierto(informe, grupo)
-                    Dim sufijo As String = If(grupo.Count = 1 AndAlso CampoIdentificador <> String.Empty, " - " & Comun.Datos.CogeTextoSinNulos(grupo(0)(CampoIdentificador)), String.Empty)
+                    ' A record's file is named by its identifier field, else by its id; a paged or blank report is the downloaded one itself.
+                    Dim sufijo As String = If(paginado OrElse ConfiguracionVisualizar.VisualizarEnBlanco, String.Empty, " - " & Comun.Datos.CogeTextoSinNulos(grupo(0)(If(CampoIdentificador <> String.Empty, CampoIdentificador, CampoId))))
                     Dim ruta As String = IO.Path.Combine(informe.FileInfo.DirectoryName, IO.Path.GetFileNameWithoutExtension(informe.FileInfo.Name) & sufijo & informe.FileInfo.Extension)
-                    ' With no suffix the file is the downloaded report itself, not copied onto itself.
                     If sufijo <> String.Empty Then IO.File.Copy(informe.FileInfo.FullName, ruta, True)
                     cubierto.EstablecerRutaArchivo(ruta)
                     CubrirInforme(cubierto)
