@@ -280,6 +280,10 @@ Public Class GeneralContabilidadTests
         Control(Of LabelCombo)(balance, "uxcmbCuenta").Valor = cuenta
         Control(Of Button)(balance, "uxbtnAñadirCuenta").PerformClick()
         Assert.That(Filas(balance, "uxgrdCuentas").Count, [Is].EqualTo(1))
+        ' Añadir again, the account cleared by the first: no line without an account.
+        Control(Of Button)(balance, "uxbtnAñadirCuenta").PerformClick()
+        Assert.That(Aviso(balance, "uxcmbCuenta"), [Is].EqualTo("Por favor, seleccione la cuenta contable."))
+        Assert.That(Filas(balance, "uxgrdCuentas").Count, [Is].EqualTo(1))
         Pulsa(balance, "uxToolStripButtonGuardar")
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Situación"}))
         Dim id = Registros("up_cb_Balances_Select").Single()("IdBalance")

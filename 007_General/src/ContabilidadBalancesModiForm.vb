@@ -699,7 +699,7 @@ Public Class ContabilidadBalancesModiForm
             Else
                 uxErrorProvider.SetError(uxgrdPartidas, String.Empty)
             End If
-            If Not uxcmbCuenta.ValorNullableOfInteger > 0 Then
+            If Not (uxcmbCuenta.ValorNullableOfInteger > 0).GetValueOrDefault() Then
                 uxErrorProvider.SetError(uxcmbCuenta, "Por favor, seleccione la cuenta contable.")
                 ValidacionLineaCuenta = False
             Else
