@@ -73,7 +73,7 @@ Public Class GeneralContactosTests
     End Sub
 
     ''' <summary>Adds a record (refused first, with the screen's own message, while its text is empty), finds it,
-    ''' renames it, finds it by its filter and deletes it.</summary>
+    ''' renames it (completed again on its edit screen), finds it by its filter and deletes it.</summary>
     Private Sub AñadeModificaElimina(Of TLista As Form, TModi As Form)(ByVal texto As String, ByVal mensaje As String, ByVal campo As String, ByVal filtro As String, Optional ByVal completa As Action(Of TModi) = Nothing, Optional ByVal elimina As Boolean = True)
         Dim lista = AbreDesdeMenu(Of TLista)()
         Pulsa(lista, "uxToolStripButtonNuevo")
@@ -85,6 +85,7 @@ Public Class GeneralContactosTests
         Guarda(modi)
         Assert.That(Columna(lista, campo), [Is].EqualTo({"Primero"}))
         modi = Modifica(Of TModi)(lista)
+        If completa IsNot Nothing Then completa(modi)
         Control(Of LabelText)(modi, texto).Valor = "Segundo"
         Guarda(modi)
         If filtro IsNot Nothing Then Control(Of FiltroText)(lista, filtro).Valor = "segundo"
@@ -120,6 +121,8 @@ Public Class GeneralContactosTests
     Public Sub SegmentacionesPorCampo()
         TipoPaises("up_SegmentacionTiposPropietario_Insert", 3)
         Registra("up_SegmentacionTiposPropietario_TiposPropietarioCampo_Insert", "@IdTipoPropietarioSegmentacion", 3, "@IdTipoPropietarioCampo", 5, "@TipoPropietarioCampo", "Provincia")
+        ' Chosen again on the edit screen, which asks for them: the stand-in gives back no member type or field of a saved
+        ' segmentation (it saves the field as IdTipoPropietario; SQL Server's select joins them in).
         AñadeModificaElimina(Of SegmentacionPorCampoForm, SegmentacionPorCampoModiForm)("uxtxtDenominacion", "Por favor, introduzca un nombre.", "Denominacion", "uxfltDenominacion",
                                                                       Sub(modi)
                                                                           Control(Of LabelCombo)(modi, "uxcmbTipoIntegrante").Valor = 3
@@ -412,5 +415,18 @@ Public Class GeneralContactosTests
         Dim impresion = Hijo(Of InformesImpresion3Form)()
         Assert.That(impresion.ImpresionInformes.IdOrigenImpresion, [Is].EqualTo(150))
         Assert.That(impresion.ImpresionInformes.DataTableElementosOrigen.Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EqualTo({"Verano"}))
+    End Sub
+
+    ''' <summary>G44: with no member type or field to choose, a segmentation by field is not saved: the screen asks for them.</summary>
+    <Test>
+    Public Sub SegmentacionPorCampoSinCampo()
+        Dim lista = AbreDesdeMenu(Of SegmentacionPorCampoForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of SegmentacionPorCampoModiForm)()
+        Control(Of LabelText)(modi, "uxtxtDenominacion").Valor = "Por provincia"
+        Guarda(modi)
+        Assert.That({Aviso(modi, "uxcmbTipoIntegrante"), Aviso(modi, "uxcmbTipoCampo")},
+                    [Is].EqualTo({"Por favor, seleccione el tipo de integrante.", "Por favor, seleccione el campo."}))
+        Assert.That(Columna(lista, "Denominacion"), [Is].Empty)
     End Sub
 End Class

@@ -108,14 +108,14 @@ Public Class SegmentacionPorCampoModiForm
                 uxErrorProvider.SetError(uxtxtDenominacion, String.Empty)
             End If
 
-            If Not Me.uxcmbTipoIntegrante.ValorNullableOfInteger > 0 Then
+            If Not (Me.uxcmbTipoIntegrante.ValorNullableOfInteger > 0).GetValueOrDefault() Then
                 uxErrorProvider.SetError(uxcmbTipoIntegrante, "Por favor, seleccione el tipo de integrante.")
                 bDatosOK = False
             Else
                 uxErrorProvider.SetError(uxcmbTipoIntegrante, String.Empty)
             End If
 
-            If Not Me.uxcmbTipoCampo.ValorNullableOfInteger > 0 Then
+            If Not (Me.uxcmbTipoCampo.ValorNullableOfInteger > 0).GetValueOrDefault() Then
                 uxErrorProvider.SetError(uxcmbTipoCampo, "Por favor, seleccione el campo.")
                 bDatosOK = False
             Else
