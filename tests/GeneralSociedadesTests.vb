@@ -391,4 +391,18 @@ Public Class GeneralSociedadesTests
         Guarda(asigna)
         Assert.That(Comun.Datos.Select("up_PersonasContacto_Propietarios_Select", "@IdPersonaContacto", 1).Rows.Count, [Is].EqualTo(2))
     End Sub
+
+    ''' <summary>A shipping address added from a company is saved as that company's, of the owner type of a company (50).</summary>
+    <Test>
+    Public Sub DireccionDeEnvioDeUnaSociedad()
+        Comun.Datos.Execute("up_DireccionesEnvioTiposPropietarios_Insert", "@IdTipoPropietario", 50, "@Nombre", "Sociedades", "@ParametroBuscar", "@NombreComercial",
+                            "@RegistroId", "IdSociedad", "@RegistroMostrar", "NombreComercial", "@ProcedimientoSelect", "up_Sociedades_Select", "@Formulario", "")
+        Pulsa(AbreSociedades(), "uxToolStripButtonDireccionesEnvio")
+        Pulsa(Hijo(Of DireccionesEnvioForm)(), "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of DireccionesEnvioModiForm)()
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Sede"
+        Guarda(modi)
+        Dim propietario = Comun.Datos.Select("up_DireccionesEnvio_Propietarios_Select").Rows.Cast(Of DataRow)().Single()
+        Assert.That({propietario("IdTipoPropietario"), propietario("IdPropietario")}.Select(Function(v) CInt(v)), [Is].EqualTo({50, 1}))
+    End Sub
 End Class

@@ -414,7 +414,7 @@ Partial Class DireccionesEnvioModiForm
         Me.uxcmbTipoPropietario.Name = "uxcmbTipoPropietario"
         Me.uxcmbTipoPropietario.NombreCampo = "IdTipoPropietario"
         Me.uxcmbTipoPropietario.NombreParametro = "@IdTipoPropietario"
-        Me.uxcmbTipoPropietario.ProcSelect = "up_PersonasContactoTiposPropietarios_Select"
+        Me.uxcmbTipoPropietario.ProcSelect = "up_DireccionesEnvioTiposPropietarios_Select"
         Me.uxcmbTipoPropietario.SeleccionarSiempre = True
         Me.uxcmbTipoPropietario.Size = New System.Drawing.Size(509, 24)
         Me.uxcmbTipoPropietario.TabIndex = 16
