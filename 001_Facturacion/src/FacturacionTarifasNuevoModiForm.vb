@@ -106,7 +106,7 @@ Public Class FacturacionTarifasNuevoModiForm
 
             Dim myDataRow As DataRow = Comun.Datos.SelectRegistro(
                 "up_cf_TarifasFacturacionProveedores_Select", _
-                "@IdTipoTarifaFacturacion", IdTipoTarifa, _
+                "@IdTipoTarifaFacturacion", uxcmbTipoEntidad.Valor, _
                 "@EsGeneral", 1)
 
             'Actualizamos el porcentaje ya que aqui solo cargamos las lineas en el grid
@@ -121,7 +121,7 @@ Public Class FacturacionTarifasNuevoModiForm
             ' Reloading replaces any lines added or edited but not yet saved.
             myDataTable = Comun.Datos.Select(
                 "up_cf_TarifasFacturacionProveedores_Select", _
-                "@IdTipoTarifaFacturacion", IdTipoTarifa, _
+                "@IdTipoTarifaFacturacion", uxcmbTipoEntidad.Valor, _
                 "@EsGeneral", 0)
 
             ' Both fields point to one table, so grid edits are what GuardarOtrosDatos sends.
