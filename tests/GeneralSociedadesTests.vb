@@ -391,6 +391,7 @@ Public Class GeneralSociedadesTests
         Guarda(asigna)
         Assert.That(Comun.Datos.Select("up_PersonasContacto_Propietarios_Select", "@IdPersonaContacto", 1).Rows.Count, [Is].EqualTo(2))
     End Sub
+
     ' Issue 27: the files of a company, then of another while the first's screen is open, show the other's files.
     <Test>
     Public Sub ArchivosDeOtraSociedad()
