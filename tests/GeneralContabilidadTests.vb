@@ -641,4 +641,36 @@ Public Class GeneralContabilidadTests
         Control(Of Button)(diario, "uxbtnBuscar").PerformClick()
         Assert.That(Filas(diario, "uxgrd").Select(Function(r) CInt(r("IdAsiento"))), [Is].EqualTo({1, 2}))
     End Sub
+
+    ''' <summary>A marker made from the journal's markers bar, then shown from the journal's "Punteos" menu: its column and
+    ''' the entries' marks come into the grid (the main window merged the menu, and the module found it empty).</summary>
+    <Test>
+    Public Sub PunteoMostradoDesdeElMenuDelDiario()
+        For Each asiento In {1, 2}
+            Inserta("up_cb_AsientosLineas_Insert", "@IdAsientoLinea", "@IdAsiento", asiento, "@NumeroAsiento", asiento, "@NumeroIntroduccion", asiento, "@FechaAsiento", Today,
+                    "@DescripcionAsiento", "Asiento " & asiento, "@NumeroAsientoProvisional", asiento, "@Debe", 10D, "@Haber", 0D)
+        Next
+        Comun.Datos.Execute("up_mc_TipoPropietario_Insert", "@IdTipoPropietario", 1, "@CampoID", "IdAsiento")
+        Dim diario = AbreDesdeMenu(Of ContabilidadAsientosForm)()
+        Pulsa(diario, "uxToolStripButtonTiposPunteos")
+        Dim marcadores = Hijo(Of MarcadoresForm)()
+        Pulsa(marcadores, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of MarcadoresModiForm)()
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Revisión"
+        Control(Of LabelText)(modi, "uxtxtNombreValor").Valor = "Revisado"
+        Control(Of Button)(modi, "uxbtnAñadirValor").PerformClick()
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        marcadores.Close()
+        ' The stand-in database stops at up_mc_Marca_Actualizacion; the mark as SQL Server records it:
+        Inserta("up_mc_Marca_Insert", "@IdMarca", "@IdMarcadorValor", 1, "@IdPropietario", 2)
+        Control(Of Button)(diario, "uxbtnBuscar").PerformClick()
+        diario.Activate()
+        Dim punteos = CType(If(Principal.MainMenuStrip.Items("Punteos"), diario.MenuStrip.Items("Punteos")), ToolStripMenuItem)
+        Dim mostrar = CType(punteos.DropDownItems("Mostrar punteo"), ToolStripMenuItem)
+        CType(mostrar.DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "Revisión"), ToolStripMenuItem).PerformClick()
+        ' The marker's column first in the grid, with the second entry's mark (its value's id).
+        Dim grid = Control(Of DataGridView)(diario, "uxgrd")
+        Assert.That(grid.Columns("uxColumnPunteo").DisplayIndex, [Is].EqualTo(0))
+        Assert.That(grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells("uxColumnPunteo").Value)), [Is].EqualTo({"", "1"}))
+    End Sub
 End Class

@@ -391,4 +391,34 @@ Public Class GeneralSociedadesTests
         Guarda(asigna)
         Assert.That(Comun.Datos.Select("up_PersonasContacto_Propietarios_Select", "@IdPersonaContacto", 1).Rows.Count, [Is].EqualTo(2))
     End Sub
+
+    ''' <summary>Two calendar types made from the companies' Calendarios menu, which is rebuilt when their list closes; a
+    ''' new type's calendars then open with their tool bar (the main window merged the menu and failed to give it back), and one is made.</summary>
+    <Test>
+    Public Sub CalendariosDeUnTipoNuevoTrasReconstruirElMenu()
+        ' The calendars' owner type of companies, which no screen makes (the types' screen lists it).
+        Comun.Datos.Execute("up_CalendariosTiposPropietarios_Insert", "@IdTipoPropietario", 4, "@Nombre", "Sociedades")
+        Dim sociedades = AbreSociedades()
+        MenuCalendarios(sociedades).DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "Tipos de calendario").PerformClick()
+        Dim tipos = Hijo(Of CalendariosTiposUsuarioForm)()
+        For Each nombre In {"Laboral", "Turnos"}
+            Pulsa(tipos, "uxToolStripButtonNuevo")
+            Dim modi = Hijo(Of CalendariosTiposUsuarioModiForm)()
+            Control(Of LabelText)(modi, "uxtxtNombre").Valor = nombre
+            Control(Of LabelCombo)(modi, "uxcmbTipo").ComboBox.SelectedIndex = 1
+            Guarda(modi)
+        Next
+        tipos.Close()
+        sociedades.Activate()
+        Application.DoEvents()
+        Assert.That(MenuCalendarios(sociedades).DropDownItems.Cast(Of ToolStripItem)().Select(Function(i) i.Text), [Is].EqualTo({"Laboral", "Turnos", "Tipos de calendario"}))
+        CType(MenuCalendarios(sociedades).DropDownItems(1), ToolStripMenuItem).DropDownItems(0).PerformClick()
+        Dim lista = Hijo(Of CalendariosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim calendario = Hijo(Of CalendariosModiForm)()
+        Control(Of LabelText)(calendario, "uxtxtDescripcion").Valor = "Turnos 2027"
+        Control(Of PictureBox)(calendario, "uxpbxColor").BackColor = Color.LightGreen
+        Guarda(calendario)
+        Assert.That(Columna(lista, "Descripcion"), [Is].EqualTo({"Turnos 2027"}))
+    End Sub
 End Class

@@ -128,6 +128,7 @@ Public Class ModuloPunteos
             menuSeleccionPunteos = menuPadre.DropDownItems("Mostrar punteo")
             If menuSeleccionPunteos Is Nothing Then
                 menuSeleccionPunteos = menuPadre.DropDownItems.Add("Mostrar punteo")
+                menuSeleccionPunteos.Name = "Mostrar punteo"
                 menuSeleccionPunteos.Image = CType(GLOBAL_ResourceManager.GetObject("Derecha16"), Image)
             Else
                 menuSeleccionPunteos.DropDownItems.Clear()

@@ -437,18 +437,19 @@ Namespace Comun
             CargaIconos(formulario)
         End Sub
 
-        ''' <summary>Adds to the destination table the columns of the origin it lacks, with their types, and
-        ''' copies their values into the rows with the same key.</summary>
+        ''' <summary>Adds to the origin table the columns of the destination it lacks, with their types, and copies
+        ''' into each origin row the values of the destination row whose key (claveDestino) equals its own (claveOrigen),
+        ''' as the markers module merges its marks into the list's rows.</summary>
         Public Sub UnirColumnasTablasManteniendoTipos(ByVal origen As DataTable, ByVal destino As DataTable, ByVal claveOrigen As String, ByVal claveDestino As String)
-            For Each columna As DataColumn In origen.Columns
-                If Not destino.Columns.Contains(columna.ColumnName) Then destino.Columns.Add(columna.ColumnName, columna.DataType)
+            For Each columna As DataColumn In destino.Columns
+                If Not origen.Columns.Contains(columna.ColumnName) Then origen.Columns.Add(columna.ColumnName, columna.DataType)
             Next
-            For Each fila As DataRow In destino.Rows
+            For Each fila As DataRow In origen.Rows
                 If fila.RowState = DataRowState.Deleted Then Continue For
-                Dim par As DataRow = Datos.CompruebaValorRegistro(origen, claveOrigen, fila(claveDestino))
+                Dim par As DataRow = Datos.CompruebaValorRegistro(destino, claveDestino, fila(claveOrigen))
                 If par Is Nothing Then Continue For
-                For Each columna As DataColumn In origen.Columns
-                    If columna.ColumnName <> claveDestino AndAlso Not destino.Columns(columna.ColumnName).ReadOnly Then fila(columna.ColumnName) = par(columna)
+                For Each columna As DataColumn In destino.Columns
+                    If Not origen.Columns(columna.ColumnName).ReadOnly Then fila(columna.ColumnName) = par(columna)
                 Next
             Next
         End Sub

@@ -116,13 +116,14 @@ Namespace Comun
                 End Get
             End Property
 
-            ''' <summary>The screen's menu bar; one is added when the screen has none.</summary>
+            ''' <summary>The screen's menu bar; one is added when the screen has none. It is not merged into the main
+            ''' window's menu: its modules (markers, calendars) find and rebuild their menus in it.</summary>
             Public ReadOnly Property MenuStrip As MenuStrip
                 Get
                     Dim menu As MenuStrip = Descendientes(Me).OfType(Of MenuStrip)().FirstOrDefault()
                     If menu Is Nothing Then
                         ' Not stretched: Mono lays a stretched menu out again without end beside the tool bars of some screens' top panel (work centres).
-                        menu = New MenuStrip With {.Name = "uxMenuStrip", .Stretch = False}
+                        menu = New MenuStrip With {.Name = "uxMenuStrip", .Stretch = False, .AllowMerge = False}
                         If ToolStripContainer IsNot Nothing Then ToolStripContainer.TopToolStripPanel.Controls.Add(menu) Else Controls.Add(menu)
                     End If
                     Return menu
