@@ -35,13 +35,6 @@ Public Class AvisosTests
         Assert.That(Texto(modi, "uxtxtContraseña").Valor, [Is].EqualTo("clave"))
     End Sub
 
-    ''' <summary>The closed types the notice screens' combos show (the database's own rows).</summary>
-    Private Shared Sub TiposCerrados()
-        For Each t In {({2, 4, "Email"}), ({2, 6, "SMS"}), ({1, 1, "Periódica"}), ({1, 2, "Por evento"}), ({8, 20, "Diaria"}), ({4, 11, "Visible"})}
-            Comun.Datos.Execute("up_av_TiposCerrados_Insert", "@IdTipoDefinicion", t(0), "@IdTipo", t(1), "@Nombre", t(2))
-        Next
-    End Sub
-
     ''' <summary>Adds a notice through the list's Nuevo and the edit screen's Guardar.</summary>
     Private Function NuevoAviso(ByVal lista As AvisosForm, ByVal nombre As String, ByVal destinatarios As String) As AvisosModiForm
         Pulsa(lista, "uxToolStripButtonNuevo")
@@ -80,7 +73,6 @@ Public Class AvisosTests
     ' A1 notice definitions, A2 its log, A5 its send origins: from the list of notices.
     <Test>
     Public Sub Avisos()
-        TiposCerrados()
         Comun.Datos.Execute("up_av_OrigenesEnvio_Insert", "@IdOrigenEnvio", 1, "@Nombre", "Facturas", "@Descripcion", "Facturas emitidas")
         Comun.Datos.Execute("up_av_RegistroAvisos_Insert", "@IdRegistroAviso", 1, "@IdAviso", 1, "@NombreAviso", "Primero", "@IdTipoEstadoEnvio", 16, "@TieneArchivosAdjuntos", 0, "@IdTipoEnvio", 4)
         Dim lista = AbreDesdeMenu(Of AvisosForm)()
@@ -126,7 +118,6 @@ Public Class AvisosTests
     ' A2: a logged notice sent again from its log: the send dialog is modal, and its sender finder's list opens over it and hands back the account picked.
     <Test>
     Public Sub EnvioDeUnRegistroConSuRemitente()
-        TiposCerrados()
         Comun.Datos.Execute("up_av_RegistroAvisos_Insert", "@IdRegistroAviso", 1, "@IdAviso", 1, "@NombreAviso", "Primero", "@IdTipoEstadoEnvio", 17, "@TieneArchivosAdjuntos", 0, "@IdTipoEnvio", 4, "@NombreTipoEnvio", "Email")
         Comun.Datos.Execute("up_av_Remitentes_Insert", "@IdRemitente", 1, "@IdTipoEnvio", 4, "@TipoEnvio", "Email", "@Cuenta", "avisos@ejemplo.es", "@NombreYCuenta", "Avisos (avisos@ejemplo.es)")
         Dim lista = AbreDesdeMenu(Of AvisosForm)()
@@ -164,7 +155,6 @@ Public Class AvisosTests
     ' A6 general configuration (one record), with A3 templates and A4 service providers picked from it.
     <Test>
     Public Sub ConfiguracionGeneral()
-        TiposCerrados()
         Dim modi = AbreDesdeMenu(Of AvisosConfiguracionGeneralModiForm)()
         Dim fondo = Nuevo(Of AvisosFondosForm, AvisosFondosModiForm)(modi, "uxfndIdFondoEmail", {"uxtxtNombre", "Corporativo", "uxtxtPie", "<p>Pie</p>"})
         Assert.That(Aviso(fondo, Texto(fondo, "uxtxtCabecera")), [Is].EqualTo("Por favor, introduzca la cabecera."))

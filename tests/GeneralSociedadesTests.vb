@@ -332,7 +332,6 @@ Public Class GeneralSociedadesTests
 
     <Test>
     Public Sub CamposEspecificos()
-        Comun.Datos.Execute("up_TiposCerrados_Insert", "@IdTipo", 54, "@Nombre", "Texto", "@IdTipoDefinicion", 11)
         Inserta("up_CamposEspecificos_Insert", "@IdCampoEspecifico", "@Nombre", "Web", "@IdTipoCampoEspecifico", 54, "@IdPropietario", 1,
                 "@IdCampoEspecificoTipoPropietario", 0, "@Obligatorio", 1, "@Encriptar", 0)
         Dim sociedades = AbreSociedades()

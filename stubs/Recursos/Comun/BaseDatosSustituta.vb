@@ -112,8 +112,10 @@ Namespace Comun
             Dim posicion As Integer = Array.FindIndex(partes, Function(p) Acciones.Contains(p, StringComparer.OrdinalIgnoreCase))
             If Not partes(0).Equals("up", StringComparison.OrdinalIgnoreCase) OrElse posicion < 2 Then Return New DataTable
             ' The table is every part between the optional lower-case prefix (cf, av…) and the action:
-            ' up_TiposEstudios_Titulaciones_Insert keeps its own table apart from up_Titulaciones_Insert.
-            Dim inicio As Integer = If(posicion > 2 AndAlso partes(1) = partes(1).ToLowerInvariant(), 2, 1)
+            ' up_TiposEstudios_Titulaciones_Insert keeps its own table apart from up_Titulaciones_Insert;
+            ' a table that the schema names with its prefix (av_TiposCerrados) keeps it.
+            LeeEsquema()
+            Dim inicio As Integer = If(posicion > 2 AndAlso partes(1) = partes(1).ToLowerInvariant() AndAlso Not myEsquema.ContainsKey(String.Join("_", partes, 1, posicion - 1)), 2, 1)
             Dim nombreTabla As String = String.Join("_", partes, inicio, posicion - inicio)
             Dim accion As String = partes(posicion).ToLowerInvariant()
             SyncLock Bloqueo
