@@ -185,6 +185,9 @@ Public Class GeneralSociedadesTests
         Control(Of PanelDireccion)(modi, "uxPanelDireccion").ComboBoxProvincia.SelectedValue = 1
         Guarda(modi)
         Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Sede"}))
+        ' Of the company's owner type, which the companies' screen presets and a new database holds.
+        Dim sede = Comun.Datos.Select("up_" & tabla & "_Propietarios_Select").Rows(0)
+        Assert.That({sede("IdTipoPropietario"), sede("IdPropietario")}, [Is].EqualTo({50, 1}))
 
         SeleccionaFila(lista, "uxgrd", 0)
         Pulsa(lista, "uxToolStripButtonAsignarPropietario")
@@ -228,6 +231,7 @@ Public Class GeneralSociedadesTests
         Control(Of LabelCombo)(modi, "uxcmbTipo").ComboBox.SelectedIndex = 1
         Guarda(modi)
         Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Laboral"}))
+        Assert.That(Comun.Datos.Select("up_CalendariosTiposUsuario_Select").Rows(0)("IdTipoPropietario"), [Is].EqualTo(4))
     End Sub
 
     <Test>
