@@ -190,7 +190,6 @@ Public Class GeneralDocumentosTests
     ' G55: file types, and the owner types that may use them (the first access row on an empty data file); a type needs its name.
     <Test>
     Public Sub TiposDeArchivos()
-        Comun.Datos.Execute("up_TiposPropietarios_Insert", "@IdTipoPropietario", 9, "@Nombre", "Albaranes")
         Dim lista = AbreDesdeMenu(Of ArchivosTiposForm)()
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of ArchivosTiposModiForm)()
@@ -199,7 +198,7 @@ Public Class GeneralDocumentosTests
         Texto(modi, "uxtxtNombre").Valor = "Contratos"
         Control(Of Button)(modi, "uxbtnSeleccionarTodo").PerformClick()
         Guarda(modi)
-        Assert.That(Comun.Datos.Select("up_ArchivosTipos_TiposPropietario_ConAcceso_Select", "@IdArchivoTipo", 1).Rows(0)("IdTipoPropietario"), [Is].EqualTo(9))
+        Assert.That(Comun.Datos.Select("up_ArchivosTipos_TiposPropietario_ConAcceso_Select", "@IdArchivoTipo", 1).Rows(0)("IdTipoPropietario"), [Is].EqualTo(11))
 
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Contratos"}))
@@ -475,5 +474,25 @@ Public Class GeneralDocumentosTests
             ftp.Kill()
             ftp.WaitForExit()
         End Try
+    End Sub
+
+    ' G52: a file made in the program, on a fresh data file, goes into a bundle (its copy read 'Carpeta' of no file).
+    <Test>
+    Public Sub AgrupacionConUnArchivoHechoEnElPrograma()
+        Dim agrupacion = AbreDesdeMenu(Of ArchivosAgrupacionesModiForm)()
+        CType(Control(Of LabelBuscar)(agrupacion, "uxfndArchivo").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+        Dim archivos = Hijo(Of Archivos2Form)()
+        Pulsa(archivos, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of Archivos2ModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbModoTrabajo").Valor = 1
+        EligeArchivo(Archivo("acta.txt", "Acta"), Sub() Control(Of Button)(modi, "uxbtnExaminar").PerformClick())
+        Guarda(modi)
+        SeleccionaFila(archivos, "uxgrd", 0)
+        archivos.SeleccionaRegistroActual()
+        Control(Of Button)(agrupacion, "uxbtnAñadir").PerformClick()
+        Assert.That(Filas(agrupacion, "uxgrd").Select(Function(r) r("Documento")), [Is].EqualTo({"acta.txt"}))
+        Texto(agrupacion, "uxtxtNombre").Valor = "Reunión"
+        Guarda(agrupacion)
+        Assert.That(Columna("up_ArchivosAgrupaciones_Archivos_Select", "IdArchivo"), [Is].EqualTo({1}))
     End Sub
 End Class

@@ -90,6 +90,15 @@ Public Class MaterialesTests
         Dim lineas = Comun.Datos.Select("up_cf_ContratosFormacionOrdenEnvioMaterialesLineas_Select", "@IdContratoFormacionOrdenEnvioMaterial", fila("IdContratoFormacionOrdenEnvioMaterial"))
         Assert.That(lineas.Rows.Cast(Of DataRow)().Select(Function(r) r("IdManual") & "x" & r("Cantidad")), [Is].EqualTo({"1x1", "2x2"}))
         Assert.That(Comun.Datos.Select("up_cf_ContratosFormacionOrdenEnvioMateriales_TiposEnvios_Select").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("IdTipoEnvio"))), [Is].EqualTo({myMensajeria}))
+
+        ' M2: the order's "Realizar envío" saves a shipment with the order's types and materials.
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonRealizarEnvio")
+        Dim envio = Hijo(Of EnviosManualesModiForm)()
+        Control(Of LabelDate)(envio, "uxpckFechaExpedicion").DateChecked = True
+        Control(Of Button)(envio, "uxbtnGuardar").PerformClick()
+        Assert.That(Comun.Datos.Select("up_cf_EnviosManualesLineas_Select").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("IdManual")) & "x" & CInt(r("Cantidad"))), [Is].EqualTo({"1x1", "2x2"}))
+        Assert.That(Comun.Datos.Select("up_cf_EnviosManuales_TiposEnvios_Select").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("IdTipoEnvio"))), [Is].EqualTo({myMensajeria}))
     End Sub
 
     ''' <summary>M1: the labels of an order through General's report engine, and its mail boxes in Excel's stand-in.</summary>

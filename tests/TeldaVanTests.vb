@@ -285,6 +285,13 @@ Public Class TeldaVanTests
         clientes.SeleccionaRegistroActual()
         Assert.That(Control(Of LabelBuscar)(asesoria, "uxfndCliente").Valor, [Is].EqualTo(cliente))
         Assert.That({Texto(asesoria, "uxtxtNombreComercial").Text, Texto(asesoria, "uxtxtRazonSocial").Text}, [Is].EqualTo({"Hostal Sil", "Hostal Sil SL"}))
+        ' Another client's e-mail and phone go into the firm's contact data.
+        CType(Control(Of LabelBuscar)(asesoria, "uxfndCliente").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
+        clientes = Hijo(Of ClientesTelrivelForm)()
+        Control(Of Button)(clientes, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(clientes, "uxgrd", 1)
+        clientes.SeleccionaRegistroActual()
+        Assert.That({Filas(asesoria, "uxgrdEmail").Single()("Valor"), Filas(asesoria, "uxgrdTelefonoFijo").Single()("Valor")}, [Is].EqualTo({"mino@example.com", "982000000"}))
     End Sub
 
     ' T3: an agreement with an advisory firm picked from the entities; one without a description is refused.
