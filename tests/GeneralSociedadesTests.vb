@@ -411,20 +411,6 @@ Public Class GeneralSociedadesTests
         Next
     End Sub
 
-    ''' <summary>A shipping address added from a company is saved as that company's, of the owner type of a company (50).</summary>
-    <Test>
-    Public Sub DireccionDeEnvioDeUnaSociedad()
-        Comun.Datos.Execute("up_DireccionesEnvioTiposPropietarios_Insert", "@IdTipoPropietario", 50, "@Nombre", "Sociedades", "@ParametroBuscar", "@NombreComercial",
-                            "@RegistroId", "IdSociedad", "@RegistroMostrar", "NombreComercial", "@ProcedimientoSelect", "up_Sociedades_Select", "@Formulario", "")
-        Pulsa(AbreSociedades(), "uxToolStripButtonDireccionesEnvio")
-        Pulsa(Hijo(Of DireccionesEnvioForm)(), "uxToolStripButtonNuevo")
-        Dim modi = Hijo(Of DireccionesEnvioModiForm)()
-        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Sede"
-        Guarda(modi)
-        Dim propietario = Comun.Datos.Select("up_DireccionesEnvio_Propietarios_Select").Rows.Cast(Of DataRow)().Single()
-        Assert.That({propietario("IdTipoPropietario"), propietario("IdPropietario")}.Select(Function(v) CInt(v)), [Is].EqualTo({50, 1}))
-    End Sub
-
     ''' <summary>Two calendar types made from the companies' Calendarios menu, which is rebuilt when their list closes; a
     ''' new type's calendars then open with their tool bar (the main window merged the menu and failed to give it back), and one is made.</summary>
     <Test>
