@@ -13,6 +13,7 @@ Namespace Comun
         Private Shared myRutaArchivo As String
         Private Shared myEsquema As Dictionary(Of String, String())
         Private Shared myFilasIniciales As List(Of String())
+        Private Shared myUniones As Dictionary(Of String, String())
 
         Private Sub New()
         End Sub
@@ -56,16 +57,24 @@ Namespace Comun
         End Function
 
         ''' <summary>Reads the schema file: "Table(Key) Column Column=Default …" per table, "+Table Column=Value …" per row
-        ''' of a new database; a key of several columns is written Key1,Key2.</summary>
+        ''' of a new database, "*Table Column …" for the columns that SQL Server's procedures join into the table's rows
+        ''' (Une); a key of several columns is written Key1,Key2.</summary>
         Private Shared Sub LeeEsquema()
             If myEsquema IsNot Nothing Then Return
             myEsquema = New Dictionary(Of String, String())(StringComparer.OrdinalIgnoreCase)
             myFilasIniciales = New List(Of String())
+            myUniones = New Dictionary(Of String, String())(StringComparer.OrdinalIgnoreCase)
             Dim ruta As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(BaseDatosSustituta).Assembly.Location), "BaseDatosSustituta.txt")
             For Each linea As String In IO.File.ReadAllLines(ruta)
                 Dim palabras As String() = linea.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
                 If palabras.Length = 0 OrElse palabras(0).StartsWith("#") Then Continue For
-                If palabras(0).StartsWith("+") Then myFilasIniciales.Add(palabras) Else myEsquema(palabras(0).Split("("c)(0)) = palabras
+                If palabras(0).StartsWith("*") Then
+                    myUniones(palabras(0).Substring(1)) = palabras.Skip(1).ToArray()
+                ElseIf palabras(0).StartsWith("+") Then
+                    myFilasIniciales.Add(palabras)
+                Else
+                    myEsquema(palabras(0).Split("("c)(0)) = palabras
+                End If
             Next
         End Sub
 
@@ -257,15 +266,57 @@ Namespace Comun
             Return resultado
         End Function
 
-        ''' <summary>The rows that every parameter's restriction lets through, with all the table's columns.</summary>
+        ''' <summary>The rows that every parameter's restriction lets through, with all the table's columns and those that
+        ''' SQL Server's join gives them (Une), filled before the parameters filter; nothing (an empty table) when a
+        ''' parameter restricts a joined column that no row holds and no table the rows' keys name has.</summary>
         Private Shared Function Consulta(ByVal tabla As DataTable, ByVal parametros As Datos.GestorParametros) As DataTable
             If tabla Is Nothing Then Return New DataTable
             Dim resultado As DataTable = tabla.Clone()
-            Dim restricciones As List(Of Func(Of DataRow, Boolean)) = Filtros(tabla, parametros)
             For Each fila As DataRow In tabla.Rows
-                If restricciones.All(Function(f) f(fila)) Then resultado.ImportRow(fila)
+                resultado.ImportRow(fila)
+            Next
+            Dim uniones As String() = Nothing
+            If myUniones.TryGetValue(tabla.TableName, uniones) Then
+                For Each nombre As String In uniones
+                    Dim p As SqlParameter = If(parametros.ContainsKey("@" & nombre), parametros("@" & nombre), Nothing)
+                    If Not Une(tabla, resultado, nombre) AndAlso p IsNot Nothing AndAlso p.Direction = ParameterDirection.Input AndAlso
+                       Convert.ToString(p.Value) <> String.Empty Then Return resultado.Clone()
+                Next
+            End If
+            Dim restricciones As List(Of Func(Of DataRow, Boolean)) = Filtros(resultado, parametros)
+            For Each fila As DataRow In resultado.Rows.Cast(Of DataRow)().ToList()
+                If Not restricciones.All(Function(f) f(fila)) Then resultado.Rows.Remove(fila)
             Next
             resultado.AcceptChanges()
+            Return resultado
+        End Function
+
+        ''' <summary>A column that SQL Server's join gives the table's rows: where a row leaves it NULL, it takes it from the
+        ''' table whose key the row holds, that table's column of the same name, or for NombreX, X's Nombre by IdX. False
+        ''' when none of those tables has it and no row holds it.</summary>
+        Private Shared Function Une(ByVal tabla As DataTable, ByVal resultado As DataTable, ByVal nombre As String) As Boolean
+            Dim destino As DataColumn = Columna(resultado, nombre)
+            Dim rutas = From clave In resultado.Columns.Cast(Of DataColumn)()
+                        Where clave IsNot destino AndAlso clave.ColumnName.StartsWith("Id", StringComparison.OrdinalIgnoreCase)
+                        From origen In TablasDeClave(clave.ColumnName)
+                        Let campo = If(String.Equals(nombre, "Nombre" & clave.ColumnName.Substring(2), StringComparison.OrdinalIgnoreCase), "Nombre", nombre)
+                        Where origen IsNot tabla AndAlso origen.Columns.Contains(campo)
+                        Order By campo <> "Nombre"
+                        Select clave, origen, campo
+            Dim ruta = rutas.FirstOrDefault()
+            If ruta Is Nothing Then Return resultado.Rows.Cast(Of DataRow)().Any(Function(r) Not IsDBNull(r(destino)))
+            For Each fila As DataRow In resultado.Rows
+                If Not IsDBNull(fila(destino)) OrElse IsDBNull(fila(ruta.clave)) Then Continue For
+                Dim fuente As DataRow = ruta.origen.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Iguales(r(ruta.clave.ColumnName), fila(ruta.clave)))
+                If fuente IsNot Nothing Then fila(destino) = fuente(ruta.campo)
+            Next
+            Return True
+        End Function
+
+        ''' <summary>The tables whose key is the one column given: the schema's, then the data's.</summary>
+        Private Shared Function TablasDeClave(ByVal clave As String) As List(Of DataTable)
+            Dim resultado As List(Of DataTable) = myEsquema.Where(Function(e) e.Value(0).EndsWith("(" & clave & ")", StringComparison.OrdinalIgnoreCase)).Select(Function(e) CogeTabla(e.Key)).ToList()
+            resultado.AddRange(Tablas().Tables.Cast(Of DataTable)().Where(Function(t) Not resultado.Contains(t) AndAlso ClavesDe(t).Length = 1 AndAlso String.Equals(ClavesDe(t)(0), clave, StringComparison.OrdinalIgnoreCase)))
             Return resultado
         End Function
     End Class
