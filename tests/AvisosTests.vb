@@ -274,7 +274,7 @@ Public Class AvisosTests
     ' A7 notices of a send origin for another screen's records: both lists load and a notice can be left out.
     <Test>
     Public Sub EnvioPorOrigen()
-        Comun.Datos.Execute("up_av_Avisos_Insert", "@IdAviso", 1, "@Nombre", "Factura emitida", "@IdTipoEnvio", 4, "@Predeterminado", 1)
+        Comun.Datos.Execute("up_av_Avisos_Insert", "@IdAviso", 1, "@Nombre", "Factura emitida", "@NombreOrigenEnvio", "Facturas", "@IdTipoEnvio", 4, "@Predeterminado", 1)
         Dim grid = Clientes()
         Dim origen As New EnvioAvisosOrigen With {.NombreOrigenEnvio = "Facturas", .DataTableElementosOrigen = CType(grid.DataSource, DataTable), .CampoValorId = "IdCliente"}
         Dim formulario As New AvisosEnvioOrigenForm With {.EnvioAvisosOrigen = origen, .DataGridViewOrigenes = grid, .MdiParent = Principal}

@@ -641,4 +641,60 @@ Public Class GeneralContabilidadTests
         Control(Of Button)(diario, "uxbtnBuscar").PerformClick()
         Assert.That(Filas(diario, "uxgrd").Select(Function(r) CInt(r("IdAsiento"))), [Is].EqualTo({1, 2}))
     End Sub
+
+    ''' <summary>G78 a second balance starts with no accounts and saves its own: the accounts' select by balance joins in
+    ''' each account's balance from its item.</summary>
+    <Test>
+    Public Sub SegundoBalance()
+        Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
+        Dim cuenta = Inserta("up_cb_PlanesGeneralesCuentas_Insert", "@IdPlanGeneralCuenta", "@IdPlanGeneral", 1, "@CodigoCuenta", "430", "@CodigoNombreCuenta", "430 Clientes")
+        Dim lista = AbreDesdeMenu(Of ContabilidadBalancesForm)()
+        For Each nombre In {"Situación", "Gestión"}
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim balance = Hijo(Of ContabilidadBalancesModiForm)()
+            Control(Of LabelCombo)(balance, "uxcmbPlanGeneral").Valor = 1
+            Control(Of LabelText)(balance, "uxtxtNombre").Valor = nombre
+            Control(Of LabelText)(balance, "uxtxtPartida").Valor = "Activo"
+            Control(Of Button)(balance, "uxbtnAñadirPartida").PerformClick()
+            SeleccionaFila(balance, "uxgrdPartidas", 0)
+            Control(Of LabelCombo)(balance, "uxcmbCuenta").Valor = cuenta
+            Control(Of Button)(balance, "uxbtnAñadirCuenta").PerformClick()
+            Pulsa(balance, "uxToolStripButtonGuardar")
+        Next
+        Assert.That(Registros("up_cb_BalancesPartidasCuentas_Select").Select(Function(r) Convert.ToInt32(r("IdBalancePartida"))), [Is].EquivalentTo({1, 2}))
+        Assert.That(Registros("up_cb_BalancesPartidasCuentas_Select", "@IdBalance", 2).Select(Function(r) Convert.ToInt32(r("IdBalancePartida"))), [Is].EqualTo({2}))
+    End Sub
+
+    ''' <summary>A7 a transfer's notices screen, reopened after two notices were made from it while no send origin of that
+    ''' name exists: neither is linked to the screen's origin, so neither is listed (the database's join of notices and
+    ''' their origins, which the stand-in does not make: it answers nothing).</summary>
+    <Test>
+    Public Sub AvisosDeUnTraspasoReabiertos()
+        Dim tesoreria = AbreTesoreria()
+        Inserta("up_Traspasos_Insert", "@IdTransaccionTraslado", "@IdSociedad", 1, "@Concepto", "A caja")
+        For Each t In {({2, 4, "Email"}), ({1, 1, "Periódica"}), ({8, 20, "Diaria"}), ({4, 11, "Visible"})}
+            Comun.Datos.Execute("up_av_TiposCerrados_Insert", "@IdTipoDefinicion", t(0), "@IdTipo", t(1), "@Nombre", t(2))
+        Next
+        Pulsa(tesoreria, "uxToolStripButtonVerTraspasos")
+        Dim lista = Hijo(Of CuentasTesoreriaTraspasosForm)()
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonAvisos")
+        Dim avisos = Hijo(Of Avisos.AvisosEnvioOrigenForm)()
+        For Each nombre In {"Traspaso hecho", "Traspaso revisado"}
+            EnDialogo(Of Avisos.AvisosModiForm)(Sub() Control(Of Button)(avisos, "uxbtnNuevoAviso").PerformClick(),
+                Sub(modi)
+                    Texto(modi, "uxtxtNombre").Valor = nombre
+                    Control(Of LabelCombo)(modi, "uxcmbIdTipoEjecucion").Valor = 1
+                    Texto(modi, "uxtxtListaDestinatarios").Valor = "caja@ejemplo.es"
+                    Texto(modi, "uxtxtAsunto").Valor = "Asunto"
+                    Texto(modi, "uxtxtTexto").Valor = "Texto del aviso"
+                    Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+                End Sub)
+        Next
+        Assert.That(Comun.Datos.Select("up_av_Avisos_Select").Rows.Count, [Is].EqualTo(2))
+        avisos.Close()
+        Pulsa(lista, "uxToolStripButtonAvisos")
+        Assert.That(Filas(Hijo(Of Avisos.AvisosEnvioOrigenForm)(), "uxgrdAvisos"), [Is].Empty)
+    End Sub
 End Class

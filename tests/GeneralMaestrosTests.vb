@@ -325,4 +325,40 @@ Public Class GeneralMaestrosTests
         Assert.That(CInt(master("IdTipoPadre")), [Is].EqualTo(idGrado))
         Assert.That(tipos.Nodes(0).Nodes(0).Nodes(0).Name, [Is].EqualTo(CStr(master("IdTipo"))))
     End Sub
+
+    ''' <summary>G4 a locality's edit screen shows its province, and the province's its community (their selects join in
+    ''' the names): country, community, province and locality made on their screens.</summary>
+    <Test>
+    Public Sub LocalidadConSuProvincia()
+        Pulsa(AbreDesdeMenu(Of PaisesForm)(), "uxToolStripButtonNuevo")
+        Dim pais = Hijo(Of PaisesModiForm)()
+        Texto(pais, "uxtxtNombre").Valor = "España"
+        Pulsa(pais, Guardar)
+        Pulsa(AbreDesdeMenu(Of ComunidadesForm)(), "uxToolStripButtonNuevo")
+        Dim comunidad = Hijo(Of ComunidadesModiForm)()
+        Texto(comunidad, "uxtxtNombre").Valor = "Andalucía"
+        Control(Of LabelBuscar)(comunidad, "uxfndPais").Valor = 1
+        Pulsa(comunidad, Guardar)
+        Dim provincias = AbreDesdeMenu(Of ProvinciasForm)()
+        Pulsa(provincias, "uxToolStripButtonNuevo")
+        Dim provincia = Hijo(Of ProvinciasModiForm)()
+        Texto(provincia, "uxtxtNombre").Valor = "Sevilla"
+        Control(Of LabelBuscar)(provincia, "uxfndPais").Valor = 1
+        Control(Of LabelBuscar)(provincia, "uxfndComunidad").Valor = 1
+        Pulsa(provincia, Guardar)
+        Dim localidades = AbreDesdeMenu(Of LocalidadesForm)()
+        Pulsa(localidades, "uxToolStripButtonNuevo")
+        Dim localidad = Hijo(Of LocalidadesModiForm)()
+        Texto(localidad, "uxtxtNombre").Valor = "Dos Hermanas"
+        Control(Of LabelBuscar)(localidad, "uxfndPais").Valor = 1
+        Control(Of LabelBuscar)(localidad, "uxfndProvincia").Valor = 1
+        Pulsa(localidad, Guardar)
+        For Each lista In New Form() {provincias, localidades}
+            SeleccionaFila(lista, "uxgrd", 0)
+            Pulsa(lista, "uxToolStripButtonModificar")
+        Next
+        Assert.That(Control(Of LabelBuscar)(Hijo(Of ProvinciasModiForm)(), "uxfndComunidad").TextoTextBox, [Is].EqualTo("Andalucía"))
+        Dim edita = Hijo(Of LocalidadesModiForm)()
+        Assert.That({Control(Of LabelBuscar)(edita, "uxfndProvincia").TextoTextBox, Control(Of CheckBox)(edita, "uxchkProvincia").Checked}, [Is].EqualTo({"Sevilla", True}))
+    End Sub
 End Class

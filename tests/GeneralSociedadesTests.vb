@@ -118,8 +118,8 @@ Public Class GeneralSociedadesTests
         Control(Of LabelCombo)(modi, "uxcmbDescripcion").Valor = 1
         Guarda(modi)
         Assert.That(Aviso(modi, "uxtxtValor"), [Is].EqualTo("Por favor, introduzca un valor."))
-        ' The check against the description's expression reads it through a join (up_SociedadesConfiguracion_Sociedades_Select_Validacion),
-        ' which the stand-in database does not answer: there any value is taken.
+        ' The check against the description's expression reads it through the value's own row (up_SociedadesConfiguracion_Sociedades_Select_Validacion),
+        ' which a new value does not have yet on the stand-in database: there any value is taken.
         Control(Of LabelText)(modi, "uxtxtValor").Valor = "FAC"
         Guarda(modi)
         Assert.That(Columna(lista, "Valor"), [Is].EqualTo({"FAC"}))
@@ -390,5 +390,29 @@ Public Class GeneralSociedadesTests
         Control(Of Button)(asigna, "uxbtnAsignar").PerformClick()
         Guarda(asigna)
         Assert.That(Comun.Datos.Select("up_PersonasContacto_Propietarios_Select", "@IdPersonaContacto", 1).Rows.Count, [Is].EqualTo(2))
+    End Sub
+
+    ''' <summary>G21 an edited value of the company's configuration is checked against its description's expression, which
+    ''' up_SociedadesConfiguracion_Sociedades_Select_Validacion joins in from the description.</summary>
+    <Test>
+    Public Sub ConfiguracionModificadaComprobada()
+        Inserta("up_SociedadesConfiguracion_Insert", "@IdSociedadConfiguracion", "@Descripcion", "Serie de facturas", "@ExpresionRegular", "^[A-Z]+$")
+        Pulsa(AbreSociedades(), "uxToolStripButtonConfiguracion")
+        Dim lista = Hijo(Of SociedadConfiguracionForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of SociedadConfiguracionModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbDescripcion").Valor = 1
+        Control(Of LabelText)(modi, "uxtxtValor").Valor = "FAC"
+        Guarda(modi)
+        Assert.That(Columna(lista, "Descripcion"), [Is].EqualTo({"Serie de facturas"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Dim edita = Hijo(Of SociedadConfiguracionModiForm)()
+        Control(Of LabelText)(edita, "uxtxtValor").Valor = "fac 2"
+        Guarda(edita)
+        Assert.That(Aviso(edita, "uxtxtValor"), [Is].EqualTo("Por favor, introduzca un valor que valide la expresión regular."))
+        Control(Of LabelText)(edita, "uxtxtValor").Valor = "FACB"
+        Guarda(edita)
+        Assert.That(Columna(lista, "Valor"), [Is].EqualTo({"FACB"}))
     End Sub
 End Class
