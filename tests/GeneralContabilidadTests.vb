@@ -708,9 +708,6 @@ Public Class GeneralContabilidadTests
     Public Sub AvisosDeUnTraspasoReabiertos()
         Dim tesoreria = AbreTesoreria()
         Inserta("up_Traspasos_Insert", "@IdTransaccionTraslado", "@IdSociedad", 1, "@Concepto", "A caja")
-        For Each t In {({2, 4, "Email"}), ({1, 1, "Periódica"}), ({8, 20, "Diaria"}), ({4, 11, "Visible"})}
-            Comun.Datos.Execute("up_av_TiposCerrados_Insert", "@IdTipoDefinicion", t(0), "@IdTipo", t(1), "@Nombre", t(2))
-        Next
         Pulsa(tesoreria, "uxToolStripButtonVerTraspasos")
         Dim lista = Hijo(Of CuentasTesoreriaTraspasosForm)()
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
