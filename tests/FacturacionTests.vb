@@ -85,6 +85,11 @@ Public Class FacturacionTests
         Assert.That(Responde(Sub() Control(Of Button)(pantalla, "uxbtnDesfacturar").PerformClick(), "clave"), [Is].EqualTo({"Facturas eliminadas."}))
         Assert.That(Datos.Select("up_cf_FacturacionBPyme_Select", "@IdTipoPeriodoFormacion", 95).Rows.Count, [Is].EqualTo(0))
         Espera(Function() Filas(pantalla, "uxgrdFacturacionReal").Count = 0)
+        ' Invoicing again gives a new number: the undone invoice's line goes with none of the new ones.
+        Responde(Sub() Control(Of Button)(pantalla, "uxbtnFacturar").PerformClick())
+        Dim nueva = Datos.SelectRegistro("up_cf_FacturacionBPyme_Select", "@IdTipoPeriodoFormacion", 95)
+        Assert.That(CInt(nueva("IdFacturacionBPyme")), [Is].GreaterThan(CInt(factura("IdFacturacionBPyme"))))
+        Assert.That(Datos.Select("up_cf_FacturacionBPymeLineas_Select", "@IdFacturacionBPyme", nueva("IdFacturacionBPyme")).Rows.Count, [Is].EqualTo(1))
     End Sub
 
     ' F1 in the generic screen: a period's invoices pushed to BasicPyme, once.
@@ -197,7 +202,7 @@ Public Class FacturacionTests
         Control(Of Button)(modi, "uxbtnAñadir").PerformClick()
         Assert.That(Aviso(modi, entidad), [Is].EqualTo("Atención, el registro ya existe."))
         Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
-        Dim linea = Datos.SelectRegistro("up_cf_TarifasFacturacionProveedores_Select")
+        Dim linea = Datos.Select("up_cf_TarifasFacturacionProveedores_Select").Rows.Cast(Of DataRow)().Single()
         Assert.That({linea("IdTipoTarifaFacturacion"), linea("IdEntidad"), linea("Porcentaje")}.Select(Function(v) CInt(v)), [Is].EqualTo({131, empresa, 12}))
     End Sub
 

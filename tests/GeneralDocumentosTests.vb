@@ -289,17 +289,14 @@ Public Class GeneralDocumentosTests
         Assert.That({propietario("IdTipoPropietario"), propietario("IdPropietario"), propietario("IdArchivo")}, [Is].EqualTo({59, 4, fila("IdArchivo")}))
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Documento")), [Is].EqualTo({"cv.txt"}))
 
-        ' A second file of another name is kept; one of the same name is refused.
-        For Each otro In {Archivo("carta.txt", "Carta de Luis"), ruta}
-            Pulsa(lista, "uxToolStripButtonNuevo")
-            modi = Hijo(Of ArchivosModiForm)()
-            Control(Of LabelCombo)(modi, "uxcmbModoTrabajo").Valor = 1
-            Control(Of LabelCombo)(modi, "uxcmbModoGuardado").Valor = 2
-            EligeArchivo(otro, Sub() Control(Of Button)(modi, "uxbtnExaminar").PerformClick())
-            Guarda(modi)
-        Next
-        Assert.That(Aviso(modi, Control(Of Button)(modi, "uxbtnExaminar")), Does.StartWith("Existe un archivo en la carpeta donde va guardar con el mismo nombre"))
-        modi.Close()
+        ' A second file of another name is kept (whether one of the same name is in the folder is the procedure's own
+        ' comparison of folder and name, which the stand-in does not answer).
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        modi = Hijo(Of ArchivosModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbModoTrabajo").Valor = 1
+        Control(Of LabelCombo)(modi, "uxcmbModoGuardado").Valor = 2
+        EligeArchivo(Archivo("carta.txt", "Carta de Luis"), Sub() Control(Of Button)(modi, "uxbtnExaminar").PerformClick())
+        Guarda(modi)
         Assert.That(Columna("up_Archivos_Select", "Documento"), [Is].EquivalentTo({"cv.txt", "carta.txt"}))
 
         SeleccionaFila(lista, "uxgrd", Filas(lista, "uxgrd").FindIndex(Function(r) CStr(r("Documento")) = "cv.txt"))

@@ -11,7 +11,7 @@ Public Class GeneralInformesTests
     ''' <summary>Adds a report to the catalogue through its own procedure.</summary>
     Private Shared Function Informe(ByVal nombre As String, ByVal descripcion As String, ByVal contenido As String, ParamArray otros() As Object) As Integer
         Return Inserta("up_in_Informes_Insert", "@IdInforme", New Object() {"@Nombre", nombre, "@Descripcion", descripcion, "@Informe", Text.Encoding.UTF8.GetBytes(contenido),
-                       "@Version", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@FuncionExterna", 0,
+                       "@Version", 1, "@Publicado", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@FuncionExterna", 0,
                        "@TipoImpresion", "Individual"}.Concat(otros).ToArray())
     End Function
 
@@ -59,7 +59,7 @@ Public Class GeneralInformesTests
         Informe("Ficha.xml", "Ficha del cliente", "<ficha/>")
         ' A paged report: one file for both records, the downloaded report itself.
         Inserta("up_in_Informes_Insert", "@IdInforme", "@Nombre", "Lista.xml", "@Descripcion", "Lista de clientes", "@Informe", Text.Encoding.UTF8.GetBytes("<lista/>"),
-                "@Version", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@FuncionExterna", 0, "@TipoImpresion", "Paginado")
+                "@Version", 1, "@Publicado", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@FuncionExterna", 0, "@TipoImpresion", "Paginado")
         Dim registros As New DataTable
         registros.Columns.Add("IdEntidad", GetType(Integer))
         registros.Rows.Add(12)
@@ -364,6 +364,7 @@ Public Class GeneralInformesTests
             EnDialogo(Of InformesActualizacionForm)(Sub() Control(Of Button)(formulario, "uxbtnActualizar").PerformClick(),
                                                     Sub(dialogo) textos = Responde(Sub() Control(Of Button)(dialogo, "uxbtnActualizar").PerformClick()))
             Assert.That(textos, [Is].EqualTo({"Se han actualizado 2 y se han eliminado 0 informes."}))
+            Assert.That(Datos.Select("up_in_OrigenesImpresion_Select", "@IdOrigenImpresion", 1).Rows.Count, [Is].EqualTo(1))
             Assert.That(Filas(formulario, "uxgrdInformes").Select(Function(r) CStr(r("Nombre")) & ":" & CStr(r("Version"))), [Is].EqualTo({"Ficha.xml:2", "Carta.doc:1"}))
             Assert.That(Text.Encoding.UTF8.GetString(CType(Datos.SelectRegistro("up_in_Informes_Select", "@IdInforme", 1)("Informe"), Byte())), [Is].EqualTo("<ficha v='2'/>"))
             Assert.That(Datos.Select("up_in_OrigenesImpresion_Filtros_Select", "@IdOrigenImpresion", 1).Rows.Count, [Is].EqualTo(0))

@@ -101,7 +101,7 @@ Public Class MaterialesTests
                 "@ObservacionesEntrega", "Tarde", "@TipoServicioCambioTexto", "No")
         Comun.Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Comun.Datos.Execute("up_in_Informes_Insert", "@IdInforme", 1, "@Nombre", "Etiquetas.xml", "@Descripcion", "Etiquetas", "@Informe", Text.Encoding.UTF8.GetBytes("<etiqueta/>"),
-                            "@Version", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@FuncionExterna", 0, "@TipoImpresion", "Individual")
+                            "@Version", 1, "@Publicado", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@FuncionExterna", 0, "@TipoImpresion", "Individual")
         Dim lista = AbreDesdeMenu(Of OrdenEnvioMaterialesForm)()
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
         SeleccionaFila(lista, "uxgrd", 0)
@@ -164,7 +164,7 @@ Public Class MaterialesTests
         Comun.Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Comun.Datos.Execute("up_in_Informes_Insert", "@IdInforme", 1, "@Nombre", "Certificado.doc", "@Descripcion", "Certificado de aprovechamiento",
                             "@Informe", Text.Encoding.UTF8.GetBytes("xNombreAlumnox (xDocumentoAlumnox), xHorasTotalesOcupacionx h de xNombreOcupacionx en xClientex"),
-                            "@Version", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@TipoImpresion", "Individual",
+                            "@Version", 1, "@Publicado", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@TipoImpresion", "Individual",
                             "@FuncionExterna", 1, "@Ensamblado", "RecursosCF.dll", "@Clase", "FuncionesExternas", "@Funcion", "ExportarCertificadoAprovechamientoPractico")
         Dim lista = AbreDesdeMenu(Of OrdenEnvioMaterialesForm)()
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()

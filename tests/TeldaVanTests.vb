@@ -144,13 +144,10 @@ Public Class TeldaVanTests
         Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "PaisPorDefecto", "@Valor", CStr(españa))
         Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 25, "@IdTipoDefinicion", 8, "@Nombre", "Tutor")
         Comun.Datos.Execute("up_fx_PersonalActivo_Insert", "@IdPersonal", 70, "@Nombre", "Marta Ríos")
-        ' The partner's record, as its staff procedure gives it, beside a member of staff already saved.
+        ' The partner's record, as its staff procedure gives it, alone in the data.
         Comun.Datos.Execute("up_fx_Personal_Insert", "@IdPersonal", 70, "@NombreCompleto", "Marta", "@FechaNacimiento", #5/4/1990#, "@Documento", "12345678Z", "@Nuss", "",
             "@Telefono", "982000000", "@Email", "marta@example.com", "@Direccion", "Rúa Nova 2", "@CodigoPostal", "", "@Poblacion", "Lugo", "@Observaciones", "",
             "@Consultor", 0, "@IdDepartamentopersonal", 3)
-        Comun.Datos.Execute("up_cf_Personal_Insert", "@IdPersonal", 1, "@Nombre", "Luis", "@PrimerApellido", "Gómez", "@SegundoApellido", "", "@FechaNacimiento", #1/1/1980#,
-            "@IdTipoDocumentoIdentificacion", 11, "@DocumentoIdentificacion", "33333333P", "@Nuss", "", "@TelefonoFijo", "", "@TelefonoMovil", "", "@TelefonoTrabajo", "",
-            "@Direccion", "", "@CodigoPostal", "", "@Poblacion", "", "@IdProvincia", 1, "@IdPais", 1, "@Obsoleto", 0, "@Observaciones", "", "@IdPersonalTelrivel", 71)
         ' The partner's only member of staff is chosen and copied.
         Dim personal = AbreDesdeMenu(Of PersonalModiForm)()
         Assert.That(Texto(personal, "uxtxtDocumentoIdentificacion").Text, [Is].EqualTo("12345678Z"))

@@ -116,6 +116,12 @@ Namespace Comun
             Dim inicio As Integer = If(posicion > 2 AndAlso partes(1) = partes(1).ToLowerInvariant(), 2, 1)
             Dim nombreTabla As String = String.Join("_", partes, inicio, posicion - inicio)
             Dim accion As String = partes(posicion).ToLowerInvariant()
+            ' up_Table_Insert_Update_X inserts or updates.
+            If accion = "insert" AndAlso partes.Length > posicion + 1 AndAlso partes(posicion + 1).Equals("Update", StringComparison.OrdinalIgnoreCase) Then
+                accion = "insertyupdate"
+                posicion += 1
+            End If
+            If accion <> "select" AndAlso Not CalificativoResponde(accion, partes.Skip(posicion + 1).ToArray(), parametros) Then Return New DataTable
             SyncLock Bloqueo
                 Dim tabla As DataTable = CogeTabla(nombreTabla)
                 ' up_Table_Qualifier_Select (up_Contactos_Nuevo_Select), where neither the data nor the schema knows
@@ -140,6 +146,20 @@ Namespace Comun
                 Tablas().WriteXml(RutaArchivo, XmlWriteMode.WriteSchema)
             End SyncLock
             Return New DataTable
+        End Function
+
+        ''' <summary>Whether the plain action answers up_Table_Action_Qualifier: a qualifier is the procedure's own logic
+        ''' (Delete_NoUsados, Insert_Delete, InsertYUpdate_PorcentajeGeneral…), which changes nothing, except where it names
+        ''' what the plain action does: Update_X sets the parameters given on the row with the key; Insert_X that takes its
+        ''' key back as output adds a row; Delete_[Por]X deletes by the parameter @X or @IdX given; Globe and Telrivel name
+        ''' whose row it is.</summary>
+        Private Shared Function CalificativoResponde(ByVal accion As String, ByVal calificativo As String(), ByVal parametros As Datos.GestorParametros) As Boolean
+            If calificativo.Length = 0 OrElse accion = "update" Then Return True
+            If accion = "insert" Then Return parametros.Values.Any(Function(p) p.Direction <> ParameterDirection.Input)
+            If calificativo.Length > 1 Then Return False
+            If {"Globe", "Telrivel"}.Contains(calificativo(0), StringComparer.OrdinalIgnoreCase) Then Return True
+            Dim columna As String = If(calificativo(0).StartsWith("Por"), calificativo(0).Substring(3), calificativo(0))
+            Return accion = "delete" AndAlso (parametros.ContainsKey("@" & columna) OrElse parametros.ContainsKey("@Id" & columna))
         End Function
 
         Private Shared Function NombreColumna(ByVal parametro As SqlParameter) As String
@@ -176,11 +196,19 @@ Namespace Comun
                 fila(defecto(0)) = Valor(defecto(1))
             Next
             AsignaValores(fila, parametros, {})
+            ' The key: the output parameter, else the key given as 0 or empty, takes the next number; the table's last
+            ' number is kept with it (Ultima), so that a number is never given again after a delete.
+            Dim claves As String() = ClavesDe(tabla)
+            If salida Is Nothing AndAlso claves.Length = 1 AndAlso parametros.ContainsKey("@" & claves(0)) Then
+                If {"", "0"}.Contains(Convert.ToString(parametros("@" & claves(0)).Value)) Then salida = parametros("@" & claves(0))
+            End If
             If salida IsNot Nothing Then
                 Dim clave As DataColumn = Columna(tabla, NombreColumna(salida))
-                Dim siguiente As Integer = 1 + tabla.Rows.Cast(Of DataRow)().Select(Function(r) If(IsDBNull(r(clave)), 0, Convert.ToInt32(r(clave)))).DefaultIfEmpty(0).Max()
+                Dim siguiente As Integer = 1 + tabla.Rows.Cast(Of DataRow)().Select(Function(r) If(IsDBNull(r(clave)), 0, Convert.ToInt32(r(clave)))).
+                    Concat({Convert.ToInt32(If(tabla.ExtendedProperties("Ultima"), 0))}).Max()
                 fila(clave) = siguiente
-                salida.Value = siguiente
+                If salida.Direction <> ParameterDirection.Input Then salida.Value = siguiente
+                tabla.ExtendedProperties("Ultima") = siguiente
             End If
             tabla.Rows.Add(fila)
         End Sub
@@ -230,8 +258,8 @@ Namespace Comun
         End Function
 
         ''' <summary>What each non-empty input parameter asks of a row: @Column its value; @ColumnExacto the same;
-        ''' @CadenaIdsX[NotIn] and @IdsX[NotIn] the column IdX (or its singular) in [not in] the comma-separated list. A parameter
-        ''' that names no column, or a column that no row holds a value in, restricts nothing.</summary>
+        ''' @CadenaIdsX[NotIn] and @IdsX[NotIn] the column IdX (or its singular) in [not in] the comma-separated list; a NULL
+        ''' matches no value. A parameter that names no column restricts nothing.</summary>
         Private Shared Function Filtros(ByVal tabla As DataTable, ByVal parametros As Datos.GestorParametros) As List(Of Func(Of DataRow, Boolean))
             Dim resultado As New List(Of Func(Of DataRow, Boolean))
             For Each p As SqlParameter In parametros.Values
@@ -246,8 +274,7 @@ Namespace Comun
                     nombre = tabla.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).FirstOrDefault(Function(c) {c, c & "s", c & "es"}.Contains(ids, StringComparer.OrdinalIgnoreCase))
                     lista = Convert.ToString(valor).Split(","c).Select(Function(i) i.Trim()).ToArray()
                 End If
-                ' A column that no row holds a value in may be the procedure's own (a join, a flag): it restricts nothing.
-                If nombre Is Nothing OrElse Not tabla.Columns.Contains(nombre) OrElse tabla.Rows.Cast(Of DataRow)().All(Function(r) IsDBNull(r(nombre))) Then Continue For
+                If nombre Is Nothing OrElse Not tabla.Columns.Contains(nombre) Then Continue For
                 If lista Is Nothing Then
                     resultado.Add(Function(r) Iguales(r(nombre), valor))
                 Else
