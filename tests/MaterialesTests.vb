@@ -193,7 +193,7 @@ Public Class MaterialesTests
         Dim orden = Inserta("up_cf_ContratosFormacionOrdenEnvioMateriales_Insert", "@IdContratoFormacionOrdenEnvioMaterial", "@IdContratoFormacion", contrato, "@NombreEnvio", "Academia")
         Comun.Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Comun.Datos.Execute("up_in_Informes_Insert", "@IdInforme", 1, "@Nombre", "Carta.doc", "@Descripcion", "Carta", "@Informe", Text.Encoding.UTF8.GetBytes("Estimado alumno"),
-                            "@Version", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@FuncionExterna", 0, "@TipoImpresion", "Individual")
+                            "@Version", 1, "@Publicado", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@FuncionExterna", 0, "@TipoImpresion", "Individual")
         Dim lista = AbreDesdeMenu(Of EnviosManualesForm)()
         For vez = 1 To 2
             Pulsa(lista, "uxToolStripButtonNuevo")
