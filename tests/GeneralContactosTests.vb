@@ -413,4 +413,31 @@ Public Class GeneralContactosTests
         Assert.That(impresion.ImpresionInformes.IdOrigenImpresion, [Is].EqualTo(150))
         Assert.That(impresion.ImpresionInformes.DataTableElementosOrigen.Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EqualTo({"Verano"}))
     End Sub
+
+    ''' <summary>G38: the incidents' notice by event (its generator is existing data: no screen makes one) is sent for each incident
+    ''' deleted; the send looks its notice up first, and none is made here.</summary>
+    <Test>
+    Public Sub AvisoPorEventoDeIncidencias()
+        Registra("up_GeneradorEnvios_Insert", "@IdGeneradorEnvio", 1, "@NombreFormulario", "IncidenciasForm", "@Activo", 1, "@IdAviso", 7,
+                 "@IdTipo", CInt(Comun.ControlUX.TipoActualizacionGrid.DeleteRegistroExterno))
+        TipoPaises("up_nc_IncidenciasTiposPropietarios_Insert", 6)
+        Registra("up_Paises_Insert", "@IdPais", 9, "@Nombre", "Francia")
+        Dim lista = AbreDesdeMenu(Of IncidenciasForm)()
+        For Each incidencia In {1, 2}
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim modi = Hijo(Of IncidenciasModiForm)()
+            modi.uxcmbTipoPropietario_Asociado.Valor = 6
+            modi.uxfndPropietario_Asociado.Valor = 9
+            Control(Of LabelCombo)(modi, "uxcmbTipoPropietario_Realizador").Valor = 6
+            Control(Of LabelBuscar)(modi, "uxfndPropietario_Realizador").Valor = 9
+            Guarda(modi)
+        Next
+        Dim mensajes As New List(Of String)
+        For Each incidencia In Columna(lista, "IdIncidencia")
+            SeleccionaFila(lista, "uxgrd", 0)
+            mensajes.AddRange(Responde(Sub() Pulsa(lista, "uxToolStripButtonEliminar")))
+        Next
+        Assert.That(Columna(lista, "IdIncidencia"), [Is].Empty)
+        Assert.That(mensajes.Where(Function(m) m.StartsWith("No se han encontrado los avisos indicados (7)")).Count(), [Is].EqualTo(2))
+    End Sub
 End Class

@@ -24,6 +24,8 @@ Public Module Inicio
         GLOBAL_IdTipoUsuario = CInt(Valor("IdTipoUsuario", "0"))
         GLOBAL_UsuarioNombre = Valor("UsuarioNombre", String.Empty)
         GLOBAL_IdAplicacion = CInt(Valor("IdAplicacion", "0"))
+        ' Notices by event: the list screens load their active generators, which their code sends (true or false).
+        GLOBAL_GeneradorEnviosActivo = CBool(Valor("GeneradorEnviosActivo", "False"))
         ' Where new files are kept: the files' general configuration (General's ArchivosConfiguracionModiForm).
         Dim archivos As DataRow = Comun.Datos.SelectRegistro("up_ArchivosConfiguracion_Select")
         GLOBAL_ArchivosTipoAlmacenamientoActual = CType(Campo(archivos, "TipoAlmacenamientoActual", ModuloArchivos.TipoModoGuardado.BaseDatos), ModuloArchivos.TipoModoGuardado)

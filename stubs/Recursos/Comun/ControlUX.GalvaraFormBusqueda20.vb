@@ -141,6 +141,8 @@ Namespace Comun
                 MyBase.OnLoad(e)
                 If DesignMode Then Return
                 Try
+                    ' The screen's active generators of notices by event, when the start switches them on; the screen's own code sends them.
+                    If GLOBAL_GeneradorEnviosActivo Then myDataTableGeneradorEnvios = Datos.Select("up_GeneradorEnvios_Select", "@Activo", 1, "@NombreFormulario", Name)
                     PreInicializacion()
                     For Each filtro As FiltroBase In Descendientes(Me).OfType(Of FiltroBase)()
                         If TypeOf filtro Is FiltroCombo Then CType(filtro, FiltroCombo).Cargar()
