@@ -446,4 +446,24 @@ Public Class TeldaVanTests
         Assert.That(informe.Ruta, [Does].EndWith("\Listados\rptComunicacionSeguimientoAlumnosEnTrimestre.rpt"))
         Assert.That(informe.Filtro, [Is].EqualTo("{vw_cf_ContratosFormacion_Trimestral.IdContratoFormacion} IN [" & contrato & "] AND {vw_cf_ContratosFormacion_Trimestral.Trimestre} = " & (trimestre - 104) & " AND {vw_cf_ContratosFormacion_Trimestral.Ano} = " & Today.Year))
     End Sub
+
+    ' T2/F3: a collaborating company added from the main window's collaborating companies' list, of its type, opens its tariffs from that list.
+    <Test>
+    Public Sub TarifasDesdeEmpresasColaboradoras()
+        Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "AnchuraMaximaLogotipoEntidad", "@Valor", "200")
+        Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 12, "@IdTipoDefinicion", 4, "@Nombre", "CIF")
+        Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 16, "@IdTipoDefinicion", 13, "@Nombre", "Empresa colaboradora")
+        Dim lista = AbreDesdeMenu(Of EntidadesForm)("Entidades: empresas colaboradoras")
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim empresa = Hijo(Of EntidadesModiForm)()
+        Control(Of ComboBox)(empresa, "uxcmbTipoEntidad").SelectedValue = 16
+        Texto(empresa, "uxtxtNombreComercial").Text = "Formación Sil"
+        Texto(empresa, "uxtxtRazonSocial").Text = "Sil SL"
+        Texto(empresa, "uxtxtDocumentoIdentificacion").Text = "B27111111"
+        Acepta(Sub() Control(Of Button)(empresa, "uxbtnGuardar").PerformClick())
+        Busca(lista)
+        SeleccionaFila(lista, "uxgrdEntidades", 0)
+        Pulsa(lista, "uxToolStripButtonTarifasProveedor")
+        Assert.That(Hijo(Of Facturacion.FacturacionTarifasEmpresasColaboradorasForm)().IdEntidadProveedor, [Is].EqualTo(CInt(Filas(lista, "uxgrdEntidades")(0)("IdEntidad"))))
+    End Sub
 End Class

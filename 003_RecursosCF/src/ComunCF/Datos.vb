@@ -80,7 +80,6 @@ Public Class Datos
         EmpresasCliente = TipoCliente
         TipoEntidadCliente = TipoCliente
         Clientes_Basic_Pyme = TipoCliente
-        Proveedor = TipoProveedor
         EmpresasProveedoras = TipoProveedor
         TipoEntidadProveedor = TipoProveedor
         Proveedores_Basic_Pyme = TipoProveedor
@@ -99,6 +98,8 @@ Public Class Datos
         Persona = 33
         EntidadOrigen = 34
         BIC = 35
+        'La lista de proveedores, que no abre ningún llamador (las de asesorías, empresas colaboradoras y prescriptores son TipoProveedor)
+        Proveedor = 36
         'Tipo de propietario de los datos de contacto de una entidad (TipoPropietario.Entidades)
         Entidades = 18
         'Tipos de personal (TipoPersonal)
