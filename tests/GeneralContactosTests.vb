@@ -418,6 +418,8 @@ Public Class GeneralContactosTests
     ''' deleted; the send looks its notice up first, and none is made here.</summary>
     <Test>
     Public Sub AvisoPorEventoDeIncidencias()
+        ' As the program's start sets it from its App.config.
+        GLOBAL_GeneradorEnviosActivo = True
         Registra("up_GeneradorEnvios_Insert", "@IdGeneradorEnvio", 1, "@NombreFormulario", "IncidenciasForm", "@Activo", 1, "@IdAviso", 7,
                  "@IdTipo", CInt(Comun.ControlUX.TipoActualizacionGrid.DeleteRegistroExterno))
         TipoPaises("up_nc_IncidenciasTiposPropietarios_Insert", 6)
