@@ -730,4 +730,37 @@ Public Class GeneralContabilidadTests
         Pulsa(lista, "uxToolStripButtonAvisos")
         Assert.That(Filas(Hijo(Of Avisos.AvisosEnvioOrigenForm)(), "uxgrdAvisos"), [Is].Empty)
     End Sub
+
+    ''' <summary>A7 two notices made from a transfer's notices screen, with the screen's send origin made in the origins'
+    ''' screen: each is linked to the origin by a link of its own key (the screen gives the key as 0).</summary>
+    <Test>
+    Public Sub DosAvisosDeUnTraspasoLigadosASuOrigen()
+        Dim origenes = AbreDesdeMenu(Of Avisos.AvisosOrigenesEnvioForm)()
+        Pulsa(origenes, "uxToolStripButtonNuevo")
+        Dim origen = Hijo(Of Avisos.AvisosOrigenesEnvioModiForm)()
+        Texto(origen, "uxtxtNombre").Valor = "CuentasTesoreriaTraspasosForm"
+        Texto(origen, "uxtxtDescripcion").Valor = "Traspasos"
+        Control(Of Button)(origen, "uxbtnGuardar").PerformClick()
+        Dim tesoreria = AbreTesoreria()
+        Inserta("up_Traspasos_Insert", "@IdTransaccionTraslado", "@IdSociedad", 1, "@Concepto", "A caja")
+        Pulsa(tesoreria, "uxToolStripButtonVerTraspasos")
+        Dim lista = Hijo(Of CuentasTesoreriaTraspasosForm)()
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonAvisos")
+        Dim avisos = Hijo(Of Avisos.AvisosEnvioOrigenForm)()
+        For Each nombre In {"Traspaso hecho", "Traspaso revisado"}
+            EnDialogo(Of Avisos.AvisosModiForm)(Sub() Control(Of Button)(avisos, "uxbtnNuevoAviso").PerformClick(),
+                Sub(modi)
+                    Texto(modi, "uxtxtNombre").Valor = nombre
+                    Control(Of LabelCombo)(modi, "uxcmbIdTipoEjecucion").Valor = 1
+                    Texto(modi, "uxtxtListaDestinatarios").Valor = "caja@ejemplo.es"
+                    Texto(modi, "uxtxtAsunto").Valor = "Asunto"
+                    Texto(modi, "uxtxtTexto").Valor = "Texto del aviso"
+                    Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+                End Sub)
+        Next
+        Assert.That(Registros("up_av_AvisosOrigenesEnvio_Select").Select(Function(r) {Convert.ToInt32(r("IdAvisoOrigenEnvio")), Convert.ToInt32(r("IdAviso")), Convert.ToInt32(r("IdOrigenEnvio"))}),
+                    [Is].EqualTo({({1, 1, 1}), ({2, 2, 1})}))
+    End Sub
 End Class
