@@ -676,6 +676,10 @@ Public Class GeneralContabilidadTests
         Dim grid = Control(Of DataGridView)(diario, "uxgrd")
         Assert.That(grid.Columns("uxColumnPunteo").DisplayIndex, [Is].EqualTo(0))
         Assert.That(grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells("uxColumnPunteo").Value)), [Is].EqualTo({"", "1"}))
+        ' The first entry marked in the grid: the module saves its mark with its owner and note.
+        CType(grid.Rows(0).DataBoundItem, DataRowView).Row("IdMarcadorValorPunteo") = 1
+        GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(grid.Columns("uxColumnPunteo").Index, 0)})
+        Assert.That(Registros("up_mc_Marca_Select", "@IdMarcador", 1).Select(Function(r) Convert.ToInt32(r("IdPropietario"))), [Is].EquivalentTo({1, 2}))
     End Sub
 
     ''' <summary>G78 a second balance starts with no accounts and saves its own: the accounts' select by balance joins in

@@ -492,4 +492,23 @@ Public Class GeneralDocumentosTests
         Guarda(agrupacion)
         Assert.That(Columna("up_ArchivosAgrupaciones_Archivos_Select", "IdArchivo"), [Is].EqualTo({1}))
     End Sub
+    ' G55 on a fresh data file: a file type's "Campos específicos", opened from the file types' list, relates its
+    ' fields to their types with none yet (no custom field read of no column).
+    <Test>
+    Public Sub CamposEspecificosDeUnTipoDeArchivoNuevo()
+        Dim errores = IO.Path.Combine(GLOBAL_Ruta, "Errores.log")
+        Dim anotados = If(IO.File.Exists(errores), IO.File.ReadAllText(errores), String.Empty).Length
+        Dim lista = AbreDesdeMenu(Of ArchivosTiposForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ArchivosTiposModiForm)()
+        Texto(modi, "uxtxtNombre").Valor = "Contratos"
+        Control(Of Button)(modi, "uxbtnSeleccionarTodo").PerformClick()
+        Guarda(modi)
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonCamposEspecificos")
+        Dim campos = Hijo(Of CamposEspecificosModiForm)()
+        Assert.That(CType(Control(Of DataGridView)(campos, "uxgrdCampos").DataSource, DataTable).ParentRelations.Count, [Is].EqualTo(1))
+        Assert.That(If(IO.File.Exists(errores), IO.File.ReadAllText(errores), String.Empty).Substring(anotados), [Is].Empty)
+    End Sub
 End Class

@@ -188,6 +188,28 @@ Public Class GeneralInformesTests
         Return Activator.CreateInstance(servidor, direccion, archivo)
     End Function
 
+    ''' <summary>The report service's catalogue: Ficha.xml (version 2) and Carta.doc, both of a print origin.</summary>
+    Private Shared Function Catalogo(ByVal idOrigenImpresion As Integer) As DataSet
+        Dim servicio As New DataSet
+        Dim informes = servicio.Tables.Add("Informes")
+        informes.Columns.Add("Informe", GetType(Byte()))
+        For Each c In "IdInforme,IdAplicacion,Version,Publicado,Nombre,InformeBeta,EjecucionPosteriorActualizacion,Descripcion,FechaActualizacion,IdClienteAplicacion,PermitePaginacion,Comprimido,FuncionExterna,Ensamblado,Clase,Funcion,EjecucionPosteriorGeneracion,GeneracionDatosEnvioCorreo,ReferenciasFuncionExterna,CodigoFuncionExterna,FormularioConfiguracion".Split(","c)
+            informes.Columns.Add(c)
+        Next
+        informes.Rows.Add(Text.Encoding.UTF8.GetBytes("<ficha v='2'/>"), 1, 0, 2, 1, "Ficha.xml")
+        informes.Rows.Add(Text.Encoding.UTF8.GetBytes("carta"), 2, 0, 1, 1, "Carta.doc")
+        servicio.Tables.Add("Informes_OrigenesImpresion").Columns.AddRange({New DataColumn("IdInformeOrigenImpresion"), New DataColumn("IdInforme"), New DataColumn("IdOrigenImpresion"), New DataColumn("IdSociedad")})
+        servicio.Tables(1).Rows.Add(1, 1, idOrigenImpresion)
+        servicio.Tables(1).Rows.Add(2, 2, idOrigenImpresion)
+        servicio.Tables.Add("OrigenesImpresion").Columns.AddRange({New DataColumn("IdOrigenImpresion"), New DataColumn("Nombre"), New DataColumn("IdAplicacion")})
+        servicio.Tables(2).Rows.Add(idOrigenImpresion, "Clientes", 0)
+        For Each t In {"Informes_OrigenesImpresion_TiposDato", "TiposDato", "Consultas", "Sustituciones", "TablasWord", "TablasWordPersonalizado", "Imagenes", "Parametros"}
+            servicio.Tables.Add(t).Columns.Add("Id" & t)
+        Next
+        servicio.Tables.Add("Filtros").Columns.Add("IdOrigenImpresionFiltro")
+        Return servicio
+    End Function
+
     ' G68: the e-mail recipient queries of a print origin, brought up to date from the report service.
     <Test>
     Public Sub ConsultasDeEmail()
@@ -335,24 +357,7 @@ Public Class GeneralInformesTests
         Informe("Ficha.xml", "Ficha del cliente", "<ficha/>")
         Datos.Execute("up_in_Informes_OrigenesImpresion_Insert", "@IdInformeOrigenImpresion", 1, "@IdInforme", 1, "@IdOrigenImpresion", 1)
         Datos.Execute("up_in_OrigenesImpresion_Filtros_Insert", "@IdOrigenImpresionFiltro", 1, "@IdOrigenImpresion", 1, "@Nombre", "País")
-        Dim catalogo As New DataSet
-        Dim informes = catalogo.Tables.Add("Informes")
-        informes.Columns.Add("Informe", GetType(Byte()))
-        For Each c In "IdInforme,IdAplicacion,Version,Publicado,Nombre,InformeBeta,EjecucionPosteriorActualizacion,Descripcion,FechaActualizacion,IdClienteAplicacion,PermitePaginacion,Comprimido,FuncionExterna,Ensamblado,Clase,Funcion,EjecucionPosteriorGeneracion,GeneracionDatosEnvioCorreo,ReferenciasFuncionExterna,CodigoFuncionExterna,FormularioConfiguracion".Split(","c)
-            informes.Columns.Add(c)
-        Next
-        informes.Rows.Add(Text.Encoding.UTF8.GetBytes("<ficha v='2'/>"), 1, 0, 2, 1, "Ficha.xml")
-        informes.Rows.Add(Text.Encoding.UTF8.GetBytes("carta"), 2, 0, 1, 1, "Carta.doc")
-        catalogo.Tables.Add("Informes_OrigenesImpresion").Columns.AddRange({New DataColumn("IdInformeOrigenImpresion"), New DataColumn("IdInforme"), New DataColumn("IdOrigenImpresion"), New DataColumn("IdSociedad")})
-        catalogo.Tables(1).Rows.Add(1, 1, 1)
-        catalogo.Tables(1).Rows.Add(2, 2, 1)
-        catalogo.Tables.Add("OrigenesImpresion").Columns.AddRange({New DataColumn("IdOrigenImpresion"), New DataColumn("Nombre"), New DataColumn("IdAplicacion")})
-        catalogo.Tables(2).Rows.Add(1, "Clientes", 0)
-        For Each t In {"Informes_OrigenesImpresion_TiposDato", "TiposDato", "Consultas", "Sustituciones", "TablasWord", "TablasWordPersonalizado", "Imagenes", "Parametros"}
-            catalogo.Tables.Add(t).Columns.Add("Id" & t)
-        Next
-        catalogo.Tables.Add("Filtros").Columns.Add("IdOrigenImpresionFiltro")
-        Dim servidor = ServidorInformes(catalogo)
+        Dim servidor = ServidorInformes(Catalogo(1))
         Try
             Dim formulario As New InformesImportacionForm With {.IdOrigenImpresion = 1, .MdiParent = Principal}
             formulario.Show()
@@ -369,6 +374,30 @@ Public Class GeneralInformesTests
             Assert.That(Text.Encoding.UTF8.GetString(CType(Datos.SelectRegistro("up_in_Informes_Select", "@IdInforme", 1)("Informe"), Byte())), [Is].EqualTo("<ficha v='2'/>"))
             Assert.That(Datos.Select("up_in_OrigenesImpresion_Filtros_Select", "@IdOrigenImpresion", 1).Rows.Count, [Is].EqualTo(0))
             Assert.That(Control(Of Label)(formulario, "uxlblActualizaciones").Visible, [Is].False)
+        Finally
+            servidor.Detener()
+        End Try
+    End Sub
+    ' G71 on a fresh data file: the curricula's print screen, as their list opens it, brings its reports down with
+    ' "Actualizar"; a new report is neither default nor custom, so each shows its mark (none read a default of no value).
+    <Test>
+    Public Sub InformesNuevosTraidosPorLaPantallaDeImpresion()
+        Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
+        Dim errores = IO.Path.Combine(Recursos.Declaraciones.GLOBAL_Ruta, "Errores.log")
+        Dim anotados = If(IO.File.Exists(errores), IO.File.ReadAllText(errores), String.Empty).Length
+        Dim servidor = ServidorInformes(Catalogo(58))
+        Try
+            Dim lista = AbreDesdeMenu(Of CurriculumsForm)()
+            Busca(lista)
+            Pulsa(lista, "uxToolStripButtonInformes")
+            Dim impresion = Hijo(Of InformesImpresion2Form)()
+            ' The screen's own checks with the service, on their threads, end before it stops: the first finds the two reports.
+            Espera(Function() impresion.ResaltarBotonActualizacion)
+            EnDialogo(Of InformesActualizacionForm)(Sub() Control(Of Button)(impresion, "uxbtnActualizar").PerformClick(),
+                                                    Sub(dialogo) Responde(Sub() Control(Of Button)(dialogo, "uxbtnActualizar").PerformClick()))
+            Espera(Function() Not impresion.ResaltarBotonActualizacion)
+            Assert.That(Filas(impresion, "uxgrdInformes").Select(Function(r) r("Nombre").ToString() & ":" & r("Imprimir").ToString()), [Is].EquivalentTo({"Ficha.xml:No", "Carta.doc:No"}))
+            Assert.That(If(IO.File.Exists(errores), IO.File.ReadAllText(errores), String.Empty).Substring(anotados), [Is].Empty)
         Finally
             servidor.Detener()
         End Try
