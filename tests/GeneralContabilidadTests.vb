@@ -705,11 +705,9 @@ Public Class GeneralContabilidadTests
         Assert.That(Registros("up_cb_BalancesPartidasCuentas_Select", "@IdBalance", 2).Select(Function(r) Convert.ToInt32(r("IdBalancePartida"))), [Is].EqualTo({2}))
     End Sub
 
-    ''' <summary>A7 a transfer's notices screen, reopened after two notices were made from it while no send origin of that
-    ''' name exists: neither is linked to the screen's origin, so neither is listed (the database's join of notices and
-    ''' their origins, which the stand-in does not make: it answers nothing).</summary>
-    <Test>
-    Public Sub AvisosDeUnTraspasoReabiertos()
+    ''' <summary>Two notices made with "Nuevo aviso" on the notices screen of a transfer, opened from the transfers' list;
+    ''' returns the list.</summary>
+    Private Function DosAvisosDeUnTraspaso() As CuentasTesoreriaTraspasosForm
         Dim tesoreria = AbreTesoreria()
         Inserta("up_Traspasos_Insert", "@IdTransaccionTraslado", "@IdSociedad", 1, "@Concepto", "A caja")
         Pulsa(tesoreria, "uxToolStripButtonVerTraspasos")
@@ -729,8 +727,17 @@ Public Class GeneralContabilidadTests
                     Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
                 End Sub)
         Next
+        Return lista
+    End Function
+
+    ''' <summary>A7 a transfer's notices screen, reopened after two notices were made from it while no send origin of that
+    ''' name exists: neither is linked to the screen's origin, so neither is listed (the database's join of notices and
+    ''' their origins, which the stand-in does not make: it answers nothing).</summary>
+    <Test>
+    Public Sub AvisosDeUnTraspasoReabiertos()
+        Dim lista = DosAvisosDeUnTraspaso()
         Assert.That(Comun.Datos.Select("up_av_Avisos_Select").Rows.Count, [Is].EqualTo(2))
-        avisos.Close()
+        Hijo(Of Avisos.AvisosEnvioOrigenForm)().Close()
         Pulsa(lista, "uxToolStripButtonAvisos")
         Assert.That(Filas(Hijo(Of Avisos.AvisosEnvioOrigenForm)(), "uxgrdAvisos"), [Is].Empty)
     End Sub
@@ -745,25 +752,7 @@ Public Class GeneralContabilidadTests
         Texto(origen, "uxtxtNombre").Valor = "CuentasTesoreriaTraspasosForm"
         Texto(origen, "uxtxtDescripcion").Valor = "Traspasos"
         Control(Of Button)(origen, "uxbtnGuardar").PerformClick()
-        Dim tesoreria = AbreTesoreria()
-        Inserta("up_Traspasos_Insert", "@IdTransaccionTraslado", "@IdSociedad", 1, "@Concepto", "A caja")
-        Pulsa(tesoreria, "uxToolStripButtonVerTraspasos")
-        Dim lista = Hijo(Of CuentasTesoreriaTraspasosForm)()
-        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
-        SeleccionaFila(lista, "uxgrd", 0)
-        Pulsa(lista, "uxToolStripButtonAvisos")
-        Dim avisos = Hijo(Of Avisos.AvisosEnvioOrigenForm)()
-        For Each nombre In {"Traspaso hecho", "Traspaso revisado"}
-            EnDialogo(Of Avisos.AvisosModiForm)(Sub() Control(Of Button)(avisos, "uxbtnNuevoAviso").PerformClick(),
-                Sub(modi)
-                    Texto(modi, "uxtxtNombre").Valor = nombre
-                    Control(Of LabelCombo)(modi, "uxcmbIdTipoEjecucion").Valor = 1
-                    Texto(modi, "uxtxtListaDestinatarios").Valor = "caja@ejemplo.es"
-                    Texto(modi, "uxtxtAsunto").Valor = "Asunto"
-                    Texto(modi, "uxtxtTexto").Valor = "Texto del aviso"
-                    Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
-                End Sub)
-        Next
+        DosAvisosDeUnTraspaso()
         Assert.That(Registros("up_av_AvisosOrigenesEnvio_Select").Select(Function(r) {Convert.ToInt32(r("IdAvisoOrigenEnvio")), Convert.ToInt32(r("IdAviso")), Convert.ToInt32(r("IdOrigenEnvio"))}),
                     [Is].EqualTo({({1, 1, 1}), ({2, 2, 1})}))
     End Sub
