@@ -123,6 +123,17 @@ Public Class GeneralSociedadesTests
         Control(Of LabelText)(modi, "uxtxtValor").Valor = "FAC"
         Guarda(modi)
         Assert.That(Columna(lista, "Valor"), [Is].EqualTo({"FAC"}))
+        Assert.That(Columna(lista, "Descripcion"), [Is].EqualTo({"Serie de facturas"}))
+        ' G21 an edited value is checked against its description's expression, which the validation's select joins in.
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Dim edita = Hijo(Of SociedadConfiguracionModiForm)()
+        Control(Of LabelText)(edita, "uxtxtValor").Valor = "fac 2"
+        Guarda(edita)
+        Assert.That(Aviso(edita, "uxtxtValor"), [Is].EqualTo("Por favor, introduzca un valor que valide la expresión regular."))
+        Control(Of LabelText)(edita, "uxtxtValor").Valor = "FACB"
+        Guarda(edita)
+        Assert.That(Columna(lista, "Valor"), [Is].EqualTo({"FACB"}))
         SeleccionaFila(lista, "uxgrd", 0)
         Pulsa(lista, "uxToolStripButtonEliminar")
         Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
@@ -439,29 +450,5 @@ Public Class GeneralSociedadesTests
         Control(Of PictureBox)(calendario, "uxpbxColor").BackColor = Color.LightGreen
         Guarda(calendario)
         Assert.That(Columna(lista, "Descripcion"), [Is].EqualTo({"Turnos 2027"}))
-    End Sub
-
-    ''' <summary>G21 an edited value of the company's configuration is checked against its description's expression, which
-    ''' up_SociedadesConfiguracion_Sociedades_Select_Validacion joins in from the description.</summary>
-    <Test>
-    Public Sub ConfiguracionModificadaComprobada()
-        Inserta("up_SociedadesConfiguracion_Insert", "@IdSociedadConfiguracion", "@Descripcion", "Serie de facturas", "@ExpresionRegular", "^[A-Z]+$")
-        Pulsa(AbreSociedades(), "uxToolStripButtonConfiguracion")
-        Dim lista = Hijo(Of SociedadConfiguracionForm)()
-        Pulsa(lista, "uxToolStripButtonNuevo")
-        Dim modi = Hijo(Of SociedadConfiguracionModiForm)()
-        Control(Of LabelCombo)(modi, "uxcmbDescripcion").Valor = 1
-        Control(Of LabelText)(modi, "uxtxtValor").Valor = "FAC"
-        Guarda(modi)
-        Assert.That(Columna(lista, "Descripcion"), [Is].EqualTo({"Serie de facturas"}))
-        SeleccionaFila(lista, "uxgrd", 0)
-        Pulsa(lista, "uxToolStripButtonModificar")
-        Dim edita = Hijo(Of SociedadConfiguracionModiForm)()
-        Control(Of LabelText)(edita, "uxtxtValor").Valor = "fac 2"
-        Guarda(edita)
-        Assert.That(Aviso(edita, "uxtxtValor"), [Is].EqualTo("Por favor, introduzca un valor que valide la expresión regular."))
-        Control(Of LabelText)(edita, "uxtxtValor").Valor = "FACB"
-        Guarda(edita)
-        Assert.That(Columna(lista, "Valor"), [Is].EqualTo({"FACB"}))
     End Sub
 End Class
