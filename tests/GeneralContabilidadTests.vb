@@ -767,4 +767,25 @@ Public Class GeneralContabilidadTests
         Assert.That(Registros("up_av_AvisosOrigenesEnvio_Select").Select(Function(r) {Convert.ToInt32(r("IdAvisoOrigenEnvio")), Convert.ToInt32(r("IdAviso")), Convert.ToInt32(r("IdOrigenEnvio"))}),
                     [Is].EqualTo({({1, 1, 1}), ({2, 2, 1})}))
     End Sub
+
+    ''' <summary>G78 an item placed under another in the balance's parent list, which the screen fills again after each
+    ''' item: it is saved with its parent's id, a level below it (the screen counts the first item's "Sin Asignar",
+    ''' 0, as a parent: level 1, so its child's is 2).</summary>
+    <Test>
+    Public Sub PartidaBajoOtra()
+        Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
+        Pulsa(AbreDesdeMenu(Of ContabilidadBalancesForm)(), "uxToolStripButtonNuevo")
+        Dim balance = Hijo(Of ContabilidadBalancesModiForm)()
+        Control(Of LabelCombo)(balance, "uxcmbPlanGeneral").Valor = 1
+        Control(Of LabelText)(balance, "uxtxtNombre").Valor = "Situación"
+        Dim padre = Control(Of LabelCombo)(balance, "uxcmbPartidaPadre").ComboBox
+        Control(Of LabelText)(balance, "uxtxtPartida").Valor = "Activo"
+        Control(Of Button)(balance, "uxbtnAñadirPartida").PerformClick()
+        Control(Of LabelText)(balance, "uxtxtPartida").Valor = "Caja"
+        padre.SelectedIndex = padre.FindStringExact("Activo")
+        Control(Of Button)(balance, "uxbtnAñadirPartida").PerformClick()
+        Pulsa(balance, "uxToolStripButtonGuardar")
+        Dim partidas = Registros("up_cb_BalancesPartidas_Select").OrderBy(Function(r) r("NumeroOrden")).ToArray()
+        Assert.That({partidas(1)("IdBalancePartidaPadre"), partidas(1)("Nivel")}, [Is].EqualTo({partidas(0)("IdBalancePartida"), 2}))
+    End Sub
 End Class

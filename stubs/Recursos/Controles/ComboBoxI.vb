@@ -128,13 +128,21 @@ Public Class ComboBoxI
         End Set
     End Property
 
+    ''' <summary>Whether a combo of its own list shows its CustomTable as the screen left it (a screen may fill it again).</summary>
+    Private Function MuestraCustomTable() As Boolean
+        Dim tabla As DataTable = TryCast(DataSource, DataTable)
+        If Not UsarCustomTable OrElse CargarConSiNo OrElse tabla Is Nothing Then Return True
+        Return tabla.Rows.Cast(Of DataRow)().Skip(If(Not SeleccionarSiempre OrElse AnadirElementoSinAsignar, 1, 0)).Select(Function(r) Convert.ToString(r("Nombre")) & "|" & Convert.ToString(r("Valor"))).
+            SequenceEqual(CustomTable.Select(Function(f) f.Nombre & "|" & Convert.ToString(f.Valor)))
+    End Function
+
     ''' <summary>The chosen value; Nothing when none is chosen (the screens read it with CInt, so none is 0).</summary>
     Public Property Valor As Object
         Get
             Return If(SelectedValue Is Nothing OrElse IsDBNull(SelectedValue), Nothing, SelectedValue)
         End Get
         Set(ByVal value As Object)
-            If DataSource Is Nothing Then Cargar()
+            If DataSource Is Nothing OrElse Not MuestraCustomTable() Then Cargar()
             If value Is Nothing OrElse IsDBNull(value) Then
                 SelectedIndex = -1
             Else
