@@ -187,17 +187,33 @@ Public Class FacturacionTests
         Assert.That(Datos.SelectRegistro("up_cf_FacturacionTarifasClientes_Select", "@IdFacturacionTarifaCliente", id)("Precio"), [Is].EqualTo(470))
     End Sub
 
-    ' F6: a type of supplier tariff, its general percentage and a percentage for each supplier.
+    ' F6: a type of supplier tariff, its general percentage and a percentage for each supplier, made and picked
+    ' in the suppliers' list that the finder's button opens; with no supplier, Añadir warns and adds no line.
     <Test>
     Public Sub TiposDeTarifasDeProveedores()
         Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 130, "@IdTipoDefinicion", 28, "@Nombre", "Asesoría")
         Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 131, "@IdTipoDefinicion", 28, "@Nombre", "Entidad colaboradora")
-        Dim empresa = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Talleres Ría")
+        Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 12, "@IdTipoDefinicion", 4, "@Nombre", "CIF")
+        Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "AnchuraMaximaLogotipoEntidad", "@Valor", "200")
         Dim modi = AbreDesdeMenu(Of FacturacionTarifasNuevoModiForm)()
         Control(Of LabelCombo)(modi, "uxcmbTipoEntidad").Valor = 131
         Dim entidad = Control(Of LabelBuscar)(modi, "uxfndEntidad")
-        Comun.ControlUX.PonerValor(empresa, "Talleres Ría", entidad)
         Control(Of LabelNumeric)(modi, "uxnudPorcentaje").Valor = 12
+        Control(Of Button)(modi, "uxbtnAñadir").PerformClick()
+        Assert.That(Aviso(modi, entidad), [Is].EqualTo("Atención, seleccione una entidad proveedora."))
+        Assert.That(Filas(modi, "uxgrd"), [Is].Empty)
+        Dim proveedores = Elige(Of TeldaVan.EntidadesForm)(modi, "uxfndEntidad")
+        Pulsa(proveedores, "uxToolStripButtonNuevo")
+        Dim proveedor = Hijo(Of TeldaVan.EntidadesModiForm)()
+        Control(Of TextBox)(proveedor, "uxtxtNombreComercial").Text = "Talleres Ría"
+        Control(Of TextBox)(proveedor, "uxtxtRazonSocial").Text = "Talleres Ría SL"
+        Control(Of TextBox)(proveedor, "uxtxtDocumentoIdentificacion").Text = "B27111111"
+        Acepta(Sub() Control(Of Button)(proveedor, "uxbtnGuardar").PerformClick())
+        Busca(proveedores)
+        SeleccionaFila(proveedores, "uxgrdEntidades", 0)
+        proveedores.SeleccionaRegistroActual()
+        Dim empresa = CInt(Datos.Select("up_cf_Entidades_Select").Rows.Cast(Of DataRow)().Single()("IdEntidad"))
+        Assert.That({entidad.Valor, entidad.TextoTextBox}, [Is].EqualTo({empresa, "Talleres Ría"}))
         Control(Of Button)(modi, "uxbtnAñadir").PerformClick()
         Control(Of Button)(modi, "uxbtnAñadir").PerformClick()
         Assert.That(Aviso(modi, entidad), [Is].EqualTo("Atención, el registro ya existe."))

@@ -171,7 +171,7 @@ Partial Class FacturacionTarifasNuevoModiForm
         Me.uxfndEntidad.AutoCubrir = False
         Me.uxfndEntidad.AutoGuardar = False
         Me.uxfndEntidad.BackColor = System.Drawing.Color.Transparent
-        Me.uxfndEntidad.BotonBuscarVisible = False
+        Me.uxfndEntidad.BotonBuscarVisible = True
         Me.uxfndEntidad.Buscador = True
         Me.uxfndEntidad.CargadoDatos = Recursos.LabelBuscar.TipoCargadoDatos.Buscador
         Me.uxfndEntidad.CharacterCasing = System.Windows.Forms.CharacterCasing.Normal
@@ -194,8 +194,8 @@ Partial Class FacturacionTarifasNuevoModiForm
         Me.uxfndEntidad.MargenPanelControles = -30
         Me.uxfndEntidad.Margin = New System.Windows.Forms.Padding(0)
         Me.uxfndEntidad.MiembroFiltrar = Nothing
-        Me.uxfndEntidad.MiembroMostrar = Nothing
-        Me.uxfndEntidad.MiembroValor = Nothing
+        Me.uxfndEntidad.MiembroMostrar = "NombreComercial"
+        Me.uxfndEntidad.MiembroValor = "IdEntidad"
         Me.uxfndEntidad.MiembroValorSecundario = Nothing
         Me.uxfndEntidad.MinimumSize = New System.Drawing.Size(0, 24)
         Me.uxfndEntidad.Name = "uxfndEntidad"
@@ -203,7 +203,7 @@ Partial Class FacturacionTarifasNuevoModiForm
         Me.uxfndEntidad.NombreCampoMostrar = Nothing
         Me.uxfndEntidad.NombreParametro = Nothing
         Me.uxfndEntidad.NombreParametroFiltrado = Nothing
-        Me.uxfndEntidad.ProcSelect = Nothing
+        Me.uxfndEntidad.ProcSelect = "up_cf_Entidades_Select"
         Me.uxfndEntidad.Size = New System.Drawing.Size(583, 24)
         Me.uxfndEntidad.TabIndex = 2
         Me.uxfndEntidad.TextAlign = System.Windows.Forms.HorizontalAlignment.Left

@@ -135,6 +135,18 @@ Public Class FacturacionTarifasNuevoModiForm
     End Sub
 
     Private Sub uxfndEntidad_ClickBoton(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxfndEntidad.ClickBoton
+        Try
+            ' TeldaVan's list of supplier entities, loaded by name at run time, picks the line's entity.
+            Dim oObjeto As Object = Nothing
+            Dim myType As Type = Nothing
+            CogerObjetosParaInvocacion(System.Reflection.Assembly.Load("TeldaVan"), oObjeto, myType, "EntidadesForm", Nothing)
+            CType(oObjeto, Form).MdiParent = GLOBAL_FormularioPrincipalInstancia
+            myType.GetProperty("Tipo").SetValue(oObjeto, RecursosCF.ComunCF.Datos.TipoEntidad.Proveedor, Nothing)
+            myType.GetProperty("TipoDefinicion").SetValue(oObjeto, RecursosCF.ComunCF.Datos.TipoDefinicion.EmpresasProveedoras, Nothing)
+            uxfndEntidad.ControlEnlazado = oObjeto
+        Catch ex As Exception
+            Log(ex, Me, True, "[uxfndEntidad_ClickBoton]")
+        End Try
     End Sub
 
     Private Sub uxbtnAñadir_Click(sender As Object, e As EventArgs) Handles uxbtnAñadir.Click
@@ -190,7 +202,7 @@ Public Class FacturacionTarifasNuevoModiForm
             ValidacionLinea = True
 
             ' A line needs a positive entity id.
-            If Not uxfndEntidad.ValorNullableOfInteger > 0 Then
+            If Not (uxfndEntidad.ValorNullableOfInteger > 0).GetValueOrDefault() Then
                 uxErrorProvider.SetError(uxfndEntidad, "Atención, seleccione una entidad proveedora.")
                 ValidacionLinea = False
             Else
