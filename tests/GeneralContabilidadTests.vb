@@ -224,6 +224,8 @@ Public Class GeneralContabilidadTests
         Dim año = Ejercicio(2025)
         Dim otro = Ejercicio(2026)
         Dim clientes = Cuenta(año, "43000001", "Clientes")
+        ' G77: with a general plan, the list still shows the year's template (its hidden plan filter narrows nothing).
+        Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
         Dim ejercicios = AbreDesdeMenu(Of ContabilidadEjerciciosForm)()
         Control(Of Button)(ejercicios, "uxbtnBuscar").PerformClick()
         SeleccionaFila(ejercicios, "uxgrd", 0)

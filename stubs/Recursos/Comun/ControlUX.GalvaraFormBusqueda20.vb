@@ -381,15 +381,16 @@ Namespace Comun
                 informes.Show()
             End Sub
 
-            ''' <summary>Searches with the checked filters and shows the rows.</summary>
+            ''' <summary>Searches with the checked filters and shows the rows: a filter gives its parameter and its
+            ''' text unless the screen switched them off (GenerarParametros, GenerarCadenaFiltrado).</summary>
             Public Overridable Sub Busqueda()
                 Try
                     Dim parametros As New GestorParametros
                     Dim cadenaFiltrado As String = String.Empty
                     For Each filtro As FiltroBase In Descendientes(Me).OfType(Of FiltroBase)()
                         If filtro.Checked AndAlso Not String.IsNullOrEmpty(filtro.NombreParametro) Then
-                            parametros.Add(filtro.NombreParametro, CObj(filtro).Valor)
-                            cadenaFiltrado &= If(cadenaFiltrado = String.Empty, "", ", ") & filtro.CheckBox.Text & ": " & Convert.ToString(CObj(filtro).Valor)
+                            If filtro.GenerarParametros Then parametros.Add(filtro.NombreParametro, CObj(filtro).Valor)
+                            If filtro.GenerarCadenaFiltrado Then cadenaFiltrado &= If(cadenaFiltrado = String.Empty, "", ", ") & filtro.CheckBox.Text & ": " & Convert.ToString(CObj(filtro).Valor)
                         End If
                     Next
                     CogeInformacionFiltros(parametros, cadenaFiltrado)
