@@ -243,6 +243,11 @@ Public Class GeneralContabilidadTests
         Control(Of Button)(plantilla, "uxbtnGuardar").PerformClick()
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Descripcion")), [Is].EqualTo({"Venta a clientes"}))
         Assert.That(Convert.ToInt32(Registros("up_cb_AsientosPlantillasLineas_Select").Single()("IdCuentaContable")), [Is].EqualTo(clientes))
+        ' The other year's list shows none: its year, locked while the list opened, still narrows a search.
+        SeleccionaFila(ejercicios, "uxgrd", Filas(ejercicios, "uxgrd").FindIndex(Function(r) CInt(r("IdEjercicio")) = otro))
+        Pulsa(ejercicios, "uxToolStripButtonAsientosPlantillas")
+        Control(Of Button)(Hijo(Of ContabilidadAsientosPlantillasForm)(), "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(Hijo(Of ContabilidadAsientosPlantillasForm)(), "uxgrd"), [Is].Empty)
 
         Pulsa(lista, "uxToolStripButtonCopiarPlantillasAsientos")
         Dim copia = Hijo(Of ContabilidadAsientosPlantillasCopiarForm)()

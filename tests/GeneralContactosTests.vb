@@ -321,11 +321,13 @@ Public Class GeneralContactosTests
     End Function
 
     ''' <summary>G33: a contact added from the contacts' screen, refused first without who makes it; listed, counted and edited.
-    ''' On a fresh data file, no classification configured yet: the edit screen's handlers fail on none.</summary>
+    ''' On a fresh data file, no classification configured yet: the edit screen's handlers fail on none.
+    ''' A greyed filter narrows nothing: the realizer's owner, greyed when its type is unticked.</summary>
     <Test>
     Public Sub Contactos()
         TipoPaises("up_ContactosTiposPropietarios_Insert", 4)
         Registra("up_Paises_Insert", "@IdPais", 9, "@Nombre", "Francia")
+        Registra("up_Paises_Insert", "@IdPais", 10, "@Nombre", "Italia")
         Dim anotados = Anotado().Length
         Dim lista = AbreDesdeMenu(Of ContactosConArbolForm)()
         Pulsa(lista, "uxToolStripButtonNuevo")
@@ -349,6 +351,14 @@ Public Class GeneralContactosTests
         modi = Modifica(Of ContactosModiForm)(lista)
         modi.uxtxtObservaciones.Valor = "Segunda llamada"
         Guarda(modi)
+        Assert.That(Columna(lista, "Observaciones"), [Is].EqualTo({"Segunda llamada"}))
+
+        Dim tipo = Control(Of FiltroCombo)(lista, "uxfltTipoPropietario_Realizador")
+        tipo.Checked = True
+        tipo.Valor = 4
+        Control(Of FiltroBuscar)(lista, "uxfltPropietario_Realizador").Valor = 10
+        Assert.That(Columna(lista, "Observaciones"), [Is].Empty)
+        tipo.Checked = False
         Assert.That(Columna(lista, "Observaciones"), [Is].EqualTo({"Segunda llamada"}))
     End Sub
 

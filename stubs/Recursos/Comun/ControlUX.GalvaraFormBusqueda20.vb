@@ -38,6 +38,9 @@ Namespace Comun
             Public bResultadoEliminacion As Boolean
             Public myDataTableGeneradorEnvios As DataTable
             Public myImpresionInformes2Form As Form
+            ''' <summary>The filters the screen locked on while it opened (ticked and greyed, as a caller's presets);
+            ''' Nothing until it has opened.</summary>
+            Private myFiltrosFijados As List(Of FiltroBase)
             Public Property EliminarRegistrosConTeclaDelete As Boolean = True
 
             Public ReadOnly Property iTipoAccesoDatos As TipoAccesoDatosFormulario
@@ -157,6 +160,7 @@ Namespace Comun
                     ' After the buttons' Tags are joined: the markers' bar joins its own buttons.
                     AñadeBotonesModulos()
                     PostInicializacion()
+                    myFiltrosFijados = Descendientes(Me).OfType(Of FiltroBase)().Where(Function(f) f.Checked AndAlso Not f.Enabled).ToList()
                 Catch ex As Exception
                     ControlErrores.Log(ex, Me)
                 End Try
@@ -381,14 +385,15 @@ Namespace Comun
                 informes.Show()
             End Sub
 
-            ''' <summary>Searches with the checked filters and shows the rows: a filter gives its parameter and its
-            ''' text unless the screen switched them off (GenerarParametros, GenerarCadenaFiltrado).</summary>
+            ''' <summary>Searches with the checked filters and shows the rows: a filter that the screen greys once
+            ''' open (an owner whose type is unticked) narrows nothing, one it locked while opening does; a filter
+            ''' gives its parameter and its text unless the screen switched them off (GenerarParametros, GenerarCadenaFiltrado).</summary>
             Public Overridable Sub Busqueda()
                 Try
                     Dim parametros As New GestorParametros
                     Dim cadenaFiltrado As String = String.Empty
                     For Each filtro As FiltroBase In Descendientes(Me).OfType(Of FiltroBase)()
-                        If filtro.Checked AndAlso Not String.IsNullOrEmpty(filtro.NombreParametro) Then
+                        If filtro.Checked AndAlso Not String.IsNullOrEmpty(filtro.NombreParametro) AndAlso (filtro.Enabled OrElse myFiltrosFijados Is Nothing OrElse myFiltrosFijados.Contains(filtro)) Then
                             If filtro.GenerarParametros Then parametros.Add(filtro.NombreParametro, CObj(filtro).Valor)
                             If filtro.GenerarCadenaFiltrado Then cadenaFiltrado &= If(cadenaFiltrado = String.Empty, "", ", ") & filtro.CheckBox.Text & ": " & Convert.ToString(CObj(filtro).Valor)
                         End If
