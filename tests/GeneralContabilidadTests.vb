@@ -224,6 +224,8 @@ Public Class GeneralContabilidadTests
         Dim año = Ejercicio(2025)
         Dim otro = Ejercicio(2026)
         Dim clientes = Cuenta(año, "43000001", "Clientes")
+        ' G77: with a general plan, the list still shows the year's template (its hidden plan filter narrows nothing).
+        Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
         Dim ejercicios = AbreDesdeMenu(Of ContabilidadEjerciciosForm)()
         Control(Of Button)(ejercicios, "uxbtnBuscar").PerformClick()
         SeleccionaFila(ejercicios, "uxgrd", 0)
@@ -241,6 +243,11 @@ Public Class GeneralContabilidadTests
         Control(Of Button)(plantilla, "uxbtnGuardar").PerformClick()
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Descripcion")), [Is].EqualTo({"Venta a clientes"}))
         Assert.That(Convert.ToInt32(Registros("up_cb_AsientosPlantillasLineas_Select").Single()("IdCuentaContable")), [Is].EqualTo(clientes))
+        ' The other year's list shows none: its year, locked while the list opened, still narrows a search.
+        SeleccionaFila(ejercicios, "uxgrd", Filas(ejercicios, "uxgrd").FindIndex(Function(r) CInt(r("IdEjercicio")) = otro))
+        Pulsa(ejercicios, "uxToolStripButtonAsientosPlantillas")
+        Control(Of Button)(Hijo(Of ContabilidadAsientosPlantillasForm)(), "uxbtnBuscar").PerformClick()
+        Assert.That(Filas(Hijo(Of ContabilidadAsientosPlantillasForm)(), "uxgrd"), [Is].Empty)
 
         Pulsa(lista, "uxToolStripButtonCopiarPlantillasAsientos")
         Dim copia = Hijo(Of ContabilidadAsientosPlantillasCopiarForm)()
