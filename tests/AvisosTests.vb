@@ -260,18 +260,4 @@ Public Class AvisosTests
         reenvio.Procesar()
         Assert.That(reenviado, [Is].True)
     End Sub
-
-    ' A7 notices of a send origin for another screen's records: both lists load and a notice can be left out.
-    <Test>
-    Public Sub EnvioPorOrigen()
-        Comun.Datos.Execute("up_av_Avisos_Insert", "@IdAviso", 1, "@Nombre", "Factura emitida", "@NombreOrigenEnvio", "Facturas", "@IdTipoEnvio", 4, "@Predeterminado", 1)
-        Dim grid = Clientes()
-        Dim origen As New EnvioAvisosOrigen With {.NombreOrigenEnvio = "Facturas", .DataTableElementosOrigen = CType(grid.DataSource, DataTable), .CampoValorId = "IdCliente"}
-        Dim formulario As New AvisosEnvioOrigenForm With {.EnvioAvisosOrigen = origen, .DataGridViewOrigenes = grid, .MdiParent = Principal}
-        formulario.Show()
-        Assert.That(Control(Of DataGridView)(formulario, "uxgrdElementosOrigen").Rows.Count, [Is].EqualTo(2))
-        Assert.That(origen.DataTableAvisos.Rows.Cast(Of DataRow)().Select(Function(r) r("Enviar")), [Is].EqualTo({"Sí"}))
-        Control(Of Button)(formulario, "uxbtnAvisosTodosNo").PerformClick()
-        Assert.That(origen.DataTableAvisos.Rows(0)("Enviar"), [Is].EqualTo("No"))
-    End Sub
 End Class

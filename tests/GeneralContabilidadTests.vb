@@ -582,18 +582,17 @@ Public Class GeneralContabilidadTests
         Assert.That(Hijo(Of CuentasTesoreriaMovimientosForm)().IdTesoreria, [Is].EqualTo(Convert.ToInt32(Filas(saldos, "uxgrd")(0)("IdTesoreria"))))
     End Sub
 
-    ''' <summary>The notices of the transfers' screen (its send origin is the screen's name), sent for two transfers:
-    ''' one send a notice and a record, each with the record's key, handed to the database's up_av_EnviarAvisos.</summary>
+    ''' <summary>A7 the notices screen of two transfers, opened from the transfers' list after two notices were made from it
+    ''' for one: it lists them (SQL Server's select finds them through their links to the screen's send origin, made on the
+    ''' origins' screen); with both left out nothing is sent; each is sent for both transfers, handed to up_av_EnviarAvisos.</summary>
     <Test>
     Public Sub AvisosDeDosTraspasos()
-        Dim tesoreria = AbreTesoreria()
-        For Each concepto In {"A caja", "A banco", "Al socio"}
+        OrigenDeLosTraspasos()
+        Dim lista = DosAvisosDeUnTraspaso()
+        Hijo(Of Avisos.AvisosEnvioOrigenForm)().Close()
+        For Each concepto In {"A banco", "Al socio"}
             Inserta("up_Traspasos_Insert", "@IdTransaccionTraslado", "@IdSociedad", 1, "@Concepto", concepto)
         Next
-        Comun.Datos.Execute("up_av_Avisos_Insert", "@IdAviso", 1, "@Nombre", "Traspaso hecho", "@NombreOrigenEnvio", "CuentasTesoreriaTraspasosForm", "@IdTipoEnvio", 4, "@Predeterminado", 1)
-        Comun.Datos.Execute("up_av_Parametros_Insert", "@IdParametro", 1, "@IdAviso", 1, "@NombreParametro", "@IdTransaccionTraslado", "@NombreCampo", "IdTransaccionTraslado")
-        Pulsa(tesoreria, "uxToolStripButtonVerTraspasos")
-        Dim lista = Hijo(Of CuentasTesoreriaTraspasosForm)()
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
         Dim grid = Control(Of DataGridView)(lista, "uxgrd")
         grid.ClearSelection()
@@ -602,9 +601,14 @@ Public Class GeneralContabilidadTests
         Pulsa(lista, "uxToolStripButtonAvisos")
         Dim avisos = Hijo(Of Avisos.AvisosEnvioOrigenForm)()
         Assert.That(Filas(avisos, "uxgrdElementosOrigen").Select(Function(r) r("Concepto")), [Is].EquivalentTo({"A caja", "Al socio"}))
+        Assert.That(Filas(avisos, "uxgrdAvisos").Select(Function(r) r("Nombre")), [Is].EquivalentTo({"Traspaso hecho", "Traspaso revisado"}))
+        Control(Of Button)(avisos, "uxbtnAvisosTodosNo").PerformClick()
+        Assert.That(Responde(Sub() Control(Of Button)(avisos, "uxbtnEnviar").PerformClick()),
+                    [Is].EqualTo({"No hay ningún aviso o todos se han marcado como ""Enviar = No"". No puede realizarse ningún envío."}))
+        Control(Of Button)(avisos, "uxbtnAvisosTodosSi").PerformClick()
         Assert.That(Responde(Sub() Control(Of Button)(avisos, "uxbtnEnviar").PerformClick()),
                     [Is].EqualTo({"Se van a enviar los avisos seleccionados. ¿Desea continuar?", "Se han enviado los avisos. Puede verse el detalle en el registro de avisos."}))
-        Assert.That(Control(Of ProgressBar)(avisos, "uxBarraProgreso").Maximum, [Is].EqualTo(2))
+        Assert.That(Control(Of ProgressBar)(avisos, "uxBarraProgreso").Maximum, [Is].EqualTo(4))
     End Sub
 
     ''' <summary>A marker assigned to two journal entries through ModuloPunteos, and the journal filtered by it.</summary>
@@ -705,6 +709,16 @@ Public Class GeneralContabilidadTests
         Assert.That(Registros("up_cb_BalancesPartidasCuentas_Select", "@IdBalance", 2).Select(Function(r) Convert.ToInt32(r("IdBalancePartida"))), [Is].EqualTo({2}))
     End Sub
 
+    ''' <summary>The send origin of the transfers' screen (its name), made on the origins' screen.</summary>
+    Private Sub OrigenDeLosTraspasos()
+        Dim origenes = AbreDesdeMenu(Of Avisos.AvisosOrigenesEnvioForm)()
+        Pulsa(origenes, "uxToolStripButtonNuevo")
+        Dim origen = Hijo(Of Avisos.AvisosOrigenesEnvioModiForm)()
+        Texto(origen, "uxtxtNombre").Valor = "CuentasTesoreriaTraspasosForm"
+        Texto(origen, "uxtxtDescripcion").Valor = "Traspasos"
+        Control(Of Button)(origen, "uxbtnGuardar").PerformClick()
+    End Sub
+
     ''' <summary>Two notices made with "Nuevo aviso" on the notices screen of a transfer, opened from the transfers' list;
     ''' returns the list.</summary>
     Private Function DosAvisosDeUnTraspaso() As CuentasTesoreriaTraspasosForm
@@ -731,8 +745,7 @@ Public Class GeneralContabilidadTests
     End Function
 
     ''' <summary>A7 a transfer's notices screen, reopened after two notices were made from it while no send origin of that
-    ''' name exists: neither is linked to the screen's origin, so neither is listed (the database's join of notices and
-    ''' their origins, which the stand-in does not make: it answers nothing).</summary>
+    ''' name exists: neither is linked to the screen's origin, so neither is listed.</summary>
     <Test>
     Public Sub AvisosDeUnTraspasoReabiertos()
         Dim lista = DosAvisosDeUnTraspaso()
@@ -746,12 +759,7 @@ Public Class GeneralContabilidadTests
     ''' screen: each is linked to the origin by a link of its own key (the screen gives the key as 0).</summary>
     <Test>
     Public Sub DosAvisosDeUnTraspasoLigadosASuOrigen()
-        Dim origenes = AbreDesdeMenu(Of Avisos.AvisosOrigenesEnvioForm)()
-        Pulsa(origenes, "uxToolStripButtonNuevo")
-        Dim origen = Hijo(Of Avisos.AvisosOrigenesEnvioModiForm)()
-        Texto(origen, "uxtxtNombre").Valor = "CuentasTesoreriaTraspasosForm"
-        Texto(origen, "uxtxtDescripcion").Valor = "Traspasos"
-        Control(Of Button)(origen, "uxbtnGuardar").PerformClick()
+        OrigenDeLosTraspasos()
         DosAvisosDeUnTraspaso()
         Assert.That(Registros("up_av_AvisosOrigenesEnvio_Select").Select(Function(r) {Convert.ToInt32(r("IdAvisoOrigenEnvio")), Convert.ToInt32(r("IdAviso")), Convert.ToInt32(r("IdOrigenEnvio"))}),
                     [Is].EqualTo({({1, 1, 1}), ({2, 2, 1})}))

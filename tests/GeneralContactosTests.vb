@@ -117,16 +117,24 @@ Public Class GeneralContactosTests
                                                                       Sub(modi) Control(Of LabelCombo)(modi, "uxcmbTipoIntegrante").Valor = 3)
     End Sub
 
+    ''' <summary>G44 a segmentation by field with a value: opened again, it shows its member type and field, locked (SQL Server's
+    ''' select gives the field that it saved as IdTipoPropietario and that field's member type), and saves again.</summary>
     <Test>
     Public Sub SegmentacionesPorCampo()
         TipoPaises("up_SegmentacionTiposPropietario_Insert", 3)
         Registra("up_SegmentacionTiposPropietario_TiposPropietarioCampo_Insert", "@IdTipoPropietarioSegmentacion", 3, "@IdTipoPropietarioCampo", 5, "@TipoPropietarioCampo", "Provincia")
-        ' Chosen again on the edit screen, which asks for them: the stand-in gives back no member type or field of a saved
-        ' segmentation (it saves the field as IdTipoPropietario; SQL Server's select joins them in).
         AñadeModificaElimina(Of SegmentacionPorCampoForm, SegmentacionPorCampoModiForm)("uxtxtDenominacion", "Por favor, introduzca un nombre.", "Denominacion", "uxfltDenominacion",
                                                                       Sub(modi)
-                                                                          Control(Of LabelCombo)(modi, "uxcmbTipoIntegrante").Valor = 3
-                                                                          Control(Of LabelCombo)(modi, "uxcmbTipoCampo").Valor = 5
+                                                                          Dim integrante = Control(Of LabelCombo)(modi, "uxcmbTipoIntegrante"), campo = Control(Of LabelCombo)(modi, "uxcmbTipoCampo")
+                                                                          If modi.Id > 0 Then
+                                                                              Assert.That({Convert.ToInt32(integrante.Valor), Convert.ToInt32(campo.Valor)}, [Is].EqualTo({3, 5}))
+                                                                              Assert.That(integrante.Enabled OrElse campo.Enabled, [Is].False)
+                                                                              Return
+                                                                          End If
+                                                                          integrante.Valor = 3
+                                                                          campo.Valor = 5
+                                                                          Control(Of LabelBuscar)(modi, "uxfndPropietario").Valor = 9
+                                                                          Control(Of Button)(modi, "uxbtnAñadir").PerformClick()
                                                                       End Sub)
     End Sub
     ''' <summary>A typification tree: a node without a name is dropped; a category and its subcategory are saved, read

@@ -38,7 +38,7 @@ Public Class GeneralDocumentosTests
 
     ''' <summary>Runs an action choosing, as the user would, a file in each file dialog it opens: its
     ''' folder first, then its name.</summary>
-    Private Shared Sub EligeArchivo(ByVal ruta As String, ByVal accion As Action)
+    Friend Shared Sub EligeArchivo(ByVal ruta As String, ByVal accion As Action)
         Using reloj As New Timer With {.Interval = 50}
             AddHandler reloj.Tick, Sub()
                                        For Each dialogo In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible AndAlso f.Text = "Open").ToList()
@@ -232,11 +232,20 @@ Public Class GeneralDocumentosTests
         Control(Of Button)(Hijo(Of ImportacionesArchivosForm)(), "uxbtnBuscar").PerformClick()
         Assert.That(Filas(Hijo(Of ImportacionesArchivosForm)(), "uxgrd").Single()("RutaCompletaOriginal"), Does.EndWith("factura.txt"))
     End Sub
-    ' G60: a document matrix of an owner type, which asks for the file type or member to add; its members' documents; one with members is kept.
+    ' G60: a document matrix of an owner type, which asks for the file type or member to add, and takes a file type that
+    ' has access for its owner type (made on the file types' screen); its members' documents; one with members is kept.
     <Test>
     Public Sub MatrizDeArchivos()
         Comun.Datos.Execute("up_TiposPropietarios_Insert", "@IdTipoPropietario", 9, "@Nombre", "Alumnos", "@ParametroBuscar", "@Nombre", "@RegistroId", "IdAlumno",
                             "@RegistroMostrar", "Nombre", "@ProcedimientoSelect", "up_cf_Alumnos_Select", "@Formulario", "TeldaVan.AlumnosForm")
+        Dim tipos = AbreDesdeMenu(Of ArchivosTiposForm)()
+        For Each nombre In {"Títulos", "Nóminas"}
+            Pulsa(tipos, "uxToolStripButtonNuevo")
+            Dim tipo = Hijo(Of ArchivosTiposModiForm)()
+            Texto(tipo, "uxtxtNombre").Valor = nombre
+            If nombre = "Títulos" Then Control(Of Button)(tipo, "uxbtnSeleccionarTodo").PerformClick()
+            Guarda(tipo)
+        Next
         Dim lista = AbreDesdeMenu(Of MatrizArchivosForm)()
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of MatrizArchivosModiForm)()
@@ -246,7 +255,12 @@ Public Class GeneralDocumentosTests
         Assert.That(Aviso(modi, "uxcmbTipoArchivo"), [Is].EqualTo("Por favor, seleccione el tipo de archivo."))
         Texto(modi, "uxtxtNombre").Valor = "Documentación del alumno"
         Control(Of LabelCombo)(modi, "uxcmbTipoPropietario").Valor = 9
+        Dim tipoArchivo = Control(Of LabelCombo)(modi, "uxcmbTipoArchivo")
+        Assert.That(tipoArchivo.ComboBox.Items.Cast(Of DataRowView)().Select(Function(r) r("Nombre").ToString()), [Is].EqualTo({"", "Títulos"}))
+        tipoArchivo.Valor = 1
+        Control(Of Button)(modi, "uxbtnAnadirTipoArchivo").PerformClick()
         Guarda(modi)
+        Assert.That(Columna("up_MatrizArchivos_TiposArchivos_Select", "IdTipoArchivo").Select(Function(v) Convert.ToInt32(v)), [Is].EqualTo({1}))
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) {r("Nombre"), r("IdTipoPropietario")}), [Is].EqualTo({New Object() {"Documentación del alumno", 9}}))
         SeleccionaFila(lista, "uxgrd", 0)
         Pulsa(lista, "uxToolStripButtonAnadirIntegrantes")
@@ -414,19 +428,30 @@ Public Class GeneralDocumentosTests
         Dim clic = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
         Assert.That(Acepta(Sub() clic.Invoke(grid, {New DataGridViewCellEventArgs(grid.Columns("uxColumnDescargar").Index, 0)})), [Is].EqualTo(1))
     End Sub
-    ' G54: several files lists at once, from a list that gives its owner sets (the files button of the years).
+    ' G54: several files lists at once, from a list that gives its owner sets (the files button of the years): a file made
+    ' in a year's files is listed for that year, not for the other, and again when the year's files are opened once more.
     <Test>
     Public Sub VariosArchivosALaVez()
         Comun.Datos.Execute("up_cb_Ejercicios_Insert", "@IdEjercicio", 1, "@Nombre", "2026")
-        ArchivoDelHost("up_Archivos_Insert", "@CadenaIdsPropietario", "1")
-        Comun.Datos.Execute("up_Archivos_Insert", "@IdArchivo", 2, "@Nombre", "Otro", "@Documento", "otro.pdf", "@CadenaIdsPropietario", "2")
+        Comun.Datos.Execute("up_cb_Ejercicios_Insert", "@IdEjercicio", 2, "@Nombre", "2027")
         Dim ejercicios = AbreDesdeMenu(Of ContabilidadEjerciciosForm)()
         Control(Of Button)(ejercicios, "uxbtnBuscar").PerformClick()
-        SeleccionaFila(ejercicios, "uxgrd", 0)
-        Pulsa(ejercicios, "uxToolStripButtonArchivos")
-        Pulsa(ejercicios, "uxToolStripButtonVerArchivos")
-        Dim grupo = Control(Of Archivos2Form)(Hijo(Of Archivos2MultipleForm)(), "Archivos2Form")
-        Assert.That(Filas(grupo, "uxgrd").Select(Function(r) r("Documento")), [Is].EqualTo({"acta.pdf"}))
+        Dim hecho As Boolean
+        For Each año In {"2026", "2027", "2026"}
+            SeleccionaFila(ejercicios, "uxgrd", Filas(ejercicios, "uxgrd").FindIndex(Function(r) r("Nombre").Equals(año)))
+            Pulsa(ejercicios, "uxToolStripButtonArchivos")
+            Pulsa(ejercicios, "uxToolStripButtonVerArchivos")
+            Dim grupo = Control(Of Archivos2Form)(Hijo(Of Archivos2MultipleForm)(), "Archivos2Form")
+            If Not hecho Then
+                Pulsa(grupo, "uxToolStripButtonNuevo")
+                Dim modi = Application.OpenForms.OfType(Of Archivos2ModiForm)().Last()
+                Control(Of LabelCombo)(modi, "uxcmbModoTrabajo").Valor = 1
+                EligeArchivo(Archivo("acta.txt", "Acta"), Sub() Control(Of Button)(modi, "uxbtnExaminar").PerformClick())
+                Guarda(modi)
+                hecho = True
+            End If
+            Assert.That(Filas(grupo, "uxgrd").Select(Function(r) r("Documento")), [Is].EqualTo(If(año = "2026", {"acta.txt"}, {})))
+        Next
     End Sub
     ' G49: a file kept on FTP (a server of this machine's, read from the files' configuration at the start) goes into the record's folder.
     <Test>

@@ -99,16 +99,21 @@ Public Class GeneralInformesTests
         Dim linea As DataRow = Datos.SelectRegistro("up_FacturasProveedoresLineas_Select", "@IdFacturaProveedor", factura("IdFacturaProveedor"))
         Assert.That({linea("Concepto"), linea("PorcentajeIVAYRecargo"), linea("PorcentajeRetencion")}, [Is].EqualTo({"Curso", "21.00", "0.00"}))
     End Sub
-    ' G67: the print screen picks a send configuration that its list screen adds.
+    ' G67: the print screen picks a send configuration that its list screen adds, which files what it sends under a file
+    ' type with access for the records' owner type (the companies' files, 11), made on the file types' screen.
     <Test>
     Public Sub ConfiguracionDeEnvios()
         Datos.Execute("up_in_OrigenesImpresion_Insert", "@IdOrigenImpresion", 1, "@Nombre", "Clientes")
         Datos.Execute("up_Configuracion_Insert", "@Nombre", "InformesFuncionalidadPrueba", "@Valor", 1)
-        Datos.Execute("up_ArchivosTipos_Insert", "@IdArchivoTipo", 3, "@IdTipoPropietario", 5, "@Nombre", "Facturas enviadas")
+        Pulsa(AbreDesdeMenu(Of ArchivosTiposForm)(), "uxToolStripButtonNuevo")
+        Dim tipo = Hijo(Of ArchivosTiposModiForm)()
+        Control(Of LabelText)(tipo, "uxtxtNombre").Valor = "Facturas enviadas"
+        Control(Of Button)(tipo, "uxbtnSeleccionarTodo").PerformClick()
+        Pulsa(tipo, "uxToolStripButtonGuardar")
         Dim registros As New DataTable
-        registros.Columns.Add("IdEntidad", GetType(Integer))
+        registros.Columns.Add("IdSociedad", GetType(Integer))
         registros.Rows.Add(4)
-        Dim impresion = AbreImpresion(registros, "IdEntidad", 5)
+        Dim impresion = AbreImpresion(registros, "IdSociedad", 11)
         Control(Of CheckBox)(impresion, "uxchkPlantilla").Checked = True
         CType(Control(Of LabelBuscar)(impresion, "uxfndPlantilla").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
         Dim lista = Hijo(Of InformesConfiguracionEnviosForm)()
@@ -120,14 +125,14 @@ Public Class GeneralInformesTests
         Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Facturas a clientes"
         Control(Of LabelText)(modi, "uxtxtAsunto").Valor = "Su factura"
         Control(Of CheckBox)(modi, "uxchkAsignarAlRegistro").Checked = True
-        Control(Of LabelCombo)(modi, "uxcmbAsignarAlRegistroTipo").Valor = 3
+        Control(Of LabelCombo)(modi, "uxcmbAsignarAlRegistroTipo").Valor = 1
         Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Asunto")), [Is].EqualTo({"Su factura"}))
 
         SeleccionaFila(lista, "uxgrd", 0)
         GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Control(Of DataGridView)(lista, "uxgrd"), {New DataGridViewCellEventArgs(0, 0)})
         Assert.That(impresion.ImpresionInformes.IdConfiguracionEnvios, [Is].EqualTo(1))
-        Assert.That(impresion.ImpresionInformes.IdArchivoTipo, [Is].EqualTo(3))
+        Assert.That(impresion.ImpresionInformes.IdArchivoTipo, [Is].EqualTo(1))
     End Sub
     ''' <summary>Two print origins, each with a filter on a master table of its own.</summary>
     Private Shared Sub OrigenesConFiltros()

@@ -139,17 +139,26 @@ Public Class GeneralSociedadesTests
         Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
     End Sub
 
+    ''' <summary>G22 the user's company, warehouse and work centre, made on the companies' screen; the work centres offered
+    ''' are the company's (SQL Server's select gives each with its owner), not another company's.</summary>
     <Test>
     Public Sub SociedadAlmacenYCentroDelUsuario()
-        Inserta("up_Sociedades_Insert", "@IdSociedad", "@RazonSocial", "Alfa S.L.", "@NombreComercial", "Alfa")
-        Inserta("up_Almacenes_Insert", "@IdAlmacen", "@Nombre", "Central", "@IdSociedad", 1)
-        Inserta("up_CentrosTrabajo_Insert", "@IdCentroTrabajo", "@Nombre", "Sede", "@IdPropietario", 1)
+        Dim sociedades = AbreDesdeMenu(Of SociedadesForm)()
+        AñadeSociedad(sociedades, "Alfa")
+        AñadeSociedad(sociedades, "Beta")
+        Busca(sociedades)
+        AñadeDeSociedad(Of AlmacenesForm, AlmacenesModiForm)(sociedades, "Alfa", "uxToolStripButtonAlmacenes", "Central")
+        For Each sociedad In {"Beta", "Alfa"}
+            AñadeDeSociedad(Of CentrosTrabajoForm, CentrosTrabajoModiForm)(sociedades, sociedad, "uxToolStripButtonCentrosTrabajo", "Sede " & sociedad)
+        Next
         Dim modi = AbreDesdeMenu(Of ConfiguracionSociedadModiForm)()
         Guarda(modi)
         Assert.That(Aviso(modi, "uxcmbSociedad"), [Is].EqualTo("Por favor, selecciona una sociedad."))
         Control(Of LabelComboSociedad)(modi, "uxcmbSociedad").Valor = 1
         Control(Of LabelCombo)(modi, "uxcmbAlmacen").Valor = 1
-        Control(Of LabelCombo)(modi, "uxcmbCentroTrabajo").Valor = 1
+        Dim centro = Control(Of LabelCombo)(modi, "uxcmbCentroTrabajo")
+        Assert.That(centro.ComboBox.Items.Cast(Of DataRowView)().Select(Function(r) r("Nombre")), [Is].EqualTo({"Sin asignar", "Sede Alfa"}))
+        centro.Valor = 2
         Guarda(modi)
         Dim archivo = IO.Path.Combine(Recursos.Declaraciones.GLOBAL_Ruta, "ConfiguracionSociedad.xml")
         Dim guardado As New DataSet
@@ -157,7 +166,7 @@ Public Class GeneralSociedadesTests
         IO.File.Delete(archivo)
         Assert.That(guardado.Tables("IdSociedad").Rows(0)("Valor"), [Is].EqualTo("1"))
         Assert.That(guardado.Tables("IdAlmacen").Rows(0)("Valor"), [Is].EqualTo("1"))
-        Assert.That(guardado.Tables("IdCentroTrabajo").Rows(0)("Valor"), [Is].EqualTo("1"))
+        Assert.That(guardado.Tables("IdCentroTrabajo").Rows(0)("Valor"), [Is].EqualTo("2"))
         Assert.That(Principal.MdiChildren.OfType(Of ConfiguracionSociedadModiForm)(), [Is].Empty)
     End Sub
 
@@ -177,15 +186,34 @@ Public Class GeneralSociedadesTests
         ModificaYElimina(Of AlmacenesModiForm)(lista, "uxtxtNombre", "Nombre")
     End Sub
 
-    ''' <summary>Adds a record of a module (work centres, shipping addresses) of the company Alfa, assigns it
-    ''' to the owners of one type, renames it and deletes it.</summary>
+    ''' <summary>A record named as given (a warehouse, work centre or shipping address) made in the list that a button of
+    ''' the companies' screen opens for a company.</summary>
+    Private Sub AñadeDeSociedad(Of TLista As Form, TModi As Form)(ByVal sociedades As SociedadesForm, ByVal sociedad As String, ByVal boton As String, ByVal nombre As String)
+        SeleccionaFila(sociedades, "uxgrd", Filas(sociedades, "uxgrd").FindIndex(Function(r) r("NombreComercial").Equals(sociedad)))
+        Pulsa(sociedades, boton)
+        Pulsa(Hijo(Of TLista)(), "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of TModi)()
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = nombre
+        Control(Of PanelDireccion)(modi, "uxPanelDireccion").ComboBoxPais.SelectedValue = 1
+        Control(Of PanelDireccion)(modi, "uxPanelDireccion").ComboBoxProvincia.SelectedValue = 1
+        Guarda(modi)
+    End Sub
+
+    ''' <summary>Adds a record of a module (work centres, shipping addresses) of the company Alfa, which lists only
+    ''' Alfa's (not the one made for Beta), assigns it to the owners of one type, renames it and deletes it.</summary>
     Private Sub ModuloConAsignacion(Of TLista As Form, TModi As Form, TAsigna As Form)(ByVal boton As String, ByVal tabla As String)
         Inserta("up_" & tabla & "TiposPropietarios_Insert", "@IdTipoPropietario", "@Nombre", "Clientes", "@ParametroBuscar", "@Nombre", "@RegistroId", "Id",
                 "@RegistroMostrar", "Nombre", "@ProcedimientoSelect", "up_Clientes_Select", "@Formulario", "")
         For Each cliente In {"Cliente Uno", "Cliente Dos"}
             Inserta("up_" & tabla & "TiposPropietariosDatos_Insert", "@IdPropietario", "@IdTipoPropietario", 1, "@Propietario", cliente)
         Next
-        Pulsa(AbreSociedades(), boton)
+        Dim sociedades = AbreDesdeMenu(Of SociedadesForm)()
+        AñadeSociedad(sociedades, "Alfa")
+        AñadeSociedad(sociedades, "Beta")
+        Busca(sociedades)
+        AñadeDeSociedad(Of TLista, TModi)(sociedades, "Beta", boton, "Sede Beta")
+        SeleccionaFila(sociedades, "uxgrd", Filas(sociedades, "uxgrd").FindIndex(Function(r) r("NombreComercial").Equals("Alfa")))
+        Pulsa(sociedades, boton)
         Dim lista = Hijo(Of TLista)()
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of TModi)()
@@ -197,7 +225,7 @@ Public Class GeneralSociedadesTests
         Guarda(modi)
         Assert.That(Columna(lista, "Nombre"), [Is].EqualTo({"Sede"}))
         ' Of the company's owner type, which the companies' screen presets and a new database holds.
-        Dim sede = Comun.Datos.Select("up_" & tabla & "_Propietarios_Select").Rows(0)
+        Dim sede = Comun.Datos.Select("up_" & tabla & "_Propietarios_Select").Rows.Cast(Of DataRow)().Last()
         Assert.That({sede("IdTipoPropietario"), sede("IdPropietario")}, [Is].EqualTo({50, 1}))
 
         SeleccionaFila(lista, "uxgrd", 0)
@@ -407,18 +435,44 @@ Public Class GeneralSociedadesTests
     End Sub
 
     ' Issue 27: the files of a company, then of another while the first's screen is open, show the other's files.
+    ' G49, G60: a file made in a company's files, of a type with access for the companies' files (the only type its combo
+    ' offers), is listed for that company, not for the other, and again when the company's files are opened once more.
     <Test>
     Public Sub ArchivosDeOtraSociedad()
+        Dim tipos = AbreDesdeMenu(Of ArchivosTiposForm)()
+        For Each tipo In {"Escrituras", "Nóminas"}
+            Pulsa(tipos, "uxToolStripButtonNuevo")
+            Dim tipoModi = Hijo(Of ArchivosTiposModiForm)()
+            Control(Of LabelText)(tipoModi, "uxtxtNombre").Valor = tipo
+            If tipo = "Escrituras" Then Control(Of Button)(tipoModi, "uxbtnSeleccionarTodo").PerformClick()
+            Guarda(tipoModi)
+        Next
+        Dim carpeta = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "Escrituras_" & Guid.NewGuid().ToString("N"))).FullName
+        IO.File.WriteAllText(IO.Path.Combine(carpeta, "escritura.txt"), "Escritura de Beta")
+        Dim hecho As Boolean
         Dim lista = AbreDesdeMenu(Of SociedadesForm)()
         AñadeSociedad(lista, "Beta")
         AñadeSociedad(lista, "Alfa")
         Busca(lista)
-        For Each sociedad In {"Beta", "Alfa"}
+        For Each sociedad In {"Beta", "Alfa", "Beta"}
             SeleccionaFila(lista, "uxgrd", Filas(lista, "uxgrd").FindIndex(Function(r) r("NombreComercial").Equals(sociedad)))
             Pulsa(lista, "uxToolStripButtonArchivos")
             Pulsa(lista, "uxToolStripButtonVerArchivos")
             Dim archivos = Control(Of Archivos2Form)(Hijo(Of Archivos2MultipleForm)(), "Archivos2Form")
             Assert.That(Control(Of FiltroText)(archivos, "uxfltNombrePropietarios").Valor, [Is].EqualTo(sociedad))
+            If Not hecho Then
+                Pulsa(archivos, "uxToolStripButtonNuevo")
+                Dim modi = Application.OpenForms.OfType(Of Archivos2ModiForm)().Last()
+                Dim tipo = Control(Of LabelCombo)(modi, "uxcmbTipoArchivo")
+                Assert.That(tipo.ComboBox.Items.Cast(Of DataRowView)().Select(Function(r) r("Nombre").ToString()), [Is].EqualTo({"", "Escrituras"}))
+                Control(Of LabelCombo)(modi, "uxcmbModoTrabajo").Valor = 1
+                GeneralDocumentosTests.EligeArchivo(IO.Path.Combine(carpeta, "escritura.txt"), Sub() Control(Of Button)(modi, "uxbtnExaminar").PerformClick())
+                tipo.Valor = 1
+                Guarda(modi)
+                IO.Directory.Delete(carpeta, True)
+                hecho = True
+            End If
+            Assert.That(Filas(archivos, "uxgrd").Select(Function(r) r("Documento") & "|" & r("IdArchivoTipo").ToString()), [Is].EqualTo(If(sociedad = "Beta", {"escritura.txt|1"}, {})))
         Next
     End Sub
 

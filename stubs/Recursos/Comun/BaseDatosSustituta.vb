@@ -306,7 +306,20 @@ Namespace Comun
             Next
             Dim uniones As String() = Nothing
             If myUniones.TryGetValue(tabla.TableName, uniones) Then
+                Dim enlazada As Boolean = True
                 For Each nombre As String In uniones
+                    If myEsquema.ContainsKey(nombre) Then
+                        enlazada = Enlaza(tabla, resultado, nombre, uniones.SkipWhile(Function(u) u <> nombre).Skip(1).TakeWhile(Function(u) Not myEsquema.ContainsKey(u)).ToArray(), parametros)
+                        Continue For
+                    End If
+                    If nombre.Contains("=") Then
+                        Iguala(resultado, nombre.Split("="c))
+                        Continue For
+                    End If
+                    If Not enlazada Then
+                        Columna(resultado, nombre)
+                        Continue For
+                    End If
                     Dim p As SqlParameter = If(parametros.ContainsKey("@" & nombre), parametros("@" & nombre), Nothing)
                     If Not Une(tabla, resultado, nombre) AndAlso p IsNot Nothing AndAlso p.Direction = ParameterDirection.Input AndAlso
                        Convert.ToString(p.Value) <> String.Empty Then Return resultado.Clone()
@@ -341,6 +354,52 @@ Namespace Comun
             Next
             Return True
         End Function
+
+        ''' <summary>SQL Server's join through a link table that a "*Table Link Column…" line names: when a parameter asks
+        ''' for a column named after the link, each row goes once for each of its links (the link table's rows that hold
+        ''' the row's key), with the link's columns, those named taking the link's values and the others filling what the
+        ''' row leaves NULL; a row with no link goes. False, the rows left as they are, when no parameter asks for them.</summary>
+        Private Shared Function Enlaza(ByVal tabla As DataTable, ByVal resultado As DataTable, ByVal enlace As String, ByVal columnas As String(), ByVal parametros As Datos.GestorParametros) As Boolean
+            Dim claves As String() = ClavesDe(tabla)
+            If claves.Length <> 1 OrElse Not parametros.Values.Any(Function(p) p.Direction = ParameterDirection.Input AndAlso Convert.ToString(p.Value) <> String.Empty AndAlso
+                                                                   columnas.Any(Function(c) Pide(NombreColumna(p), c))) Then Return False
+            Dim vinculos As DataTable = CogeTabla(enlace)
+            If Not vinculos.Columns.Contains(claves(0)) Then vinculos = vinculos.Clone()
+            For Each campo As DataColumn In vinculos.Columns
+                Columna(resultado, campo.ColumnName)
+            Next
+            Dim filas As List(Of Object()) = resultado.Rows.Cast(Of DataRow)().Select(Function(r) r.ItemArray).ToList()
+            Dim clave As Integer = resultado.Columns(claves(0)).Ordinal
+            resultado.Rows.Clear()
+            For Each valores As Object() In filas
+                For Each vinculo As DataRow In vinculos.Rows.Cast(Of DataRow)().Where(Function(r) Iguales(r(claves(0)), valores(clave)))
+                    Dim fila As DataRow = resultado.Rows.Add(valores)
+                    For Each campo As DataColumn In vinculos.Columns
+                        If columnas.Contains(campo.ColumnName, StringComparer.OrdinalIgnoreCase) OrElse IsDBNull(fila(campo.ColumnName)) Then fila(campo.ColumnName) = vinculo(campo)
+                    Next
+                Next
+            Next
+            Return True
+        End Function
+
+        ''' <summary>Whether a parameter asks for a column as Filtros reads it: X, XExacto, and for IdX CadenaIdsX[NotIn], IdsX[NotIn].</summary>
+        Private Shared Function Pide(ByVal parametro As String, ByVal columna As String) As Boolean
+            Dim nombre As String = parametro
+            If nombre.EndsWith("Exacto") Then nombre = nombre.Substring(0, nombre.Length - "Exacto".Length)
+            For Each prefijo As String In {"CadenaIds", "Ids"}
+                If nombre.StartsWith(prefijo) Then nombre = "Id" & nombre.Substring(prefijo.Length, nombre.Length - prefijo.Length - If(nombre.EndsWith("NotIn"), "NotIn".Length, 0))
+            Next
+            Return {columna, columna & "s", columna & "es"}.Contains(nombre, StringComparer.OrdinalIgnoreCase)
+        End Function
+
+        ''' <summary>A column that SQL Server's procedure gives as another of the row's own ("*Table X=Y"): X takes Y where the row leaves X NULL.</summary>
+        Private Shared Sub Iguala(ByVal resultado As DataTable, ByVal columnas As String())
+            Dim destino As DataColumn = Columna(resultado, columnas(0))
+            If Not resultado.Columns.Contains(columnas(1)) Then Return
+            For Each fila As DataRow In resultado.Rows
+                If IsDBNull(fila(destino)) Then fila(destino) = fila(columnas(1))
+            Next
+        End Sub
 
         ''' <summary>The tables whose key is the one column given: the schema's, then the data's.</summary>
         Private Shared Function TablasDeClave(ByVal clave As String) As List(Of DataTable)
