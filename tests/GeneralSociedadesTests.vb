@@ -265,11 +265,18 @@ Public Class GeneralSociedadesTests
         Assert.That(Columna(lista, "Descripcion"), [Is].EqualTo({"2027"}))
         Assert.That(Comun.Datos.Select("up_Calendarios_Propietarios_Select").Rows.Cast(Of DataRow)().Select(Function(r) r("IdPropietario")), [Is].EqualTo({"1"}))
         tipo.DropDownItems(1).PerformClick()
-        ' The view of the year is closed once seen: under Mono its grid, whose columns fill its width, repaints
-        ' without end while shown when the Spanish months' names widen its row headers (a scroll bar comes and goes).
-        Dim ver = Principal.MdiChildren.OfType(Of CalendariosVerCalendarioForm)().Last()
+        ' The view of the year stays open and is drawn: its months, its days and its year.
+        Dim ver = Hijo(Of CalendariosVerCalendarioForm)()
         Assert.That(ver.Text, [Is].EqualTo("Ver laboral"))
-        ver.Close()
+        Dim año = CType(Control(Of Calendario)(ver, "uxCalendario").Controls("uxgrd"), DataGridView)
+        año.Refresh()
+        Espera(Function() False, 1)
+        Assert.That(año.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Displayed).Select(Function(r) r.HeaderCell.Value), [Is].EqualTo({"ENERO", "FEBRERO", "MARZO", "ABRIL", "MAYO", "JUNIO", "JULIO", "AGOSTO", "SEPTIEMBRE", "OCTUBRE", "NOVIEMBRE", "DICIEMBRE"}))
+        Assert.That({año.Columns.Cast(Of DataGridViewColumn)().Count(Function(c) c.Displayed), año.TopLeftHeaderCell.Value}, [Is].EqualTo({31, CStr(Today.Year)}))
+        ' The main window answers afterwards: another screen opens from its menu, and the view closes with its own button.
+        AbreDesdeMenu(Of PaisesForm)().Close()
+        Control(Of Button)(ver, "uxbtnSalir").PerformClick()
+        Assert.That(ver.IsDisposed)
         SeleccionaFila(lista, "uxgrd", 0)
         Pulsa(lista, "uxToolStripButtonEliminar")
         Assert.That(Filas(lista, "uxgrd"), [Is].Empty)

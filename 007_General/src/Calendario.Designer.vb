@@ -69,6 +69,7 @@ Partial Class Calendario
         DataGridViewCellStyle3.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.uxgrd.RowHeadersDefaultCellStyle = DataGridViewCellStyle3
         Me.uxgrd.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.AutoSizeToAllHeaders
+        Me.uxgrd.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.uxgrd.Size = New System.Drawing.Size(554, 257)
         Me.uxgrd.TabIndex = 0
         '
