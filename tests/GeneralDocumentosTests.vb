@@ -285,7 +285,8 @@ Public Class GeneralDocumentosTests
         Dim fila = Comun.Datos.Select("up_Archivos_Select").Rows.Cast(Of DataRow)().Single()
         Assert.That({fila("Documento"), fila("Nombre"), Text.Encoding.UTF8.GetString(CType(fila("Archivo"), Byte()))}, [Is].EqualTo({"cv.txt", "cv", "Currículum de Luis"}))
         Dim propietario = Comun.Datos.Select("up_Archivos_Propietarios_Select").Rows.Cast(Of DataRow)().Single()
-        Assert.That({propietario("IdTipoPropietario"), propietario("IdPropietario"), propietario("IdArchivo")}, [Is].EqualTo({59, 4, fila("IdArchivo")}))
+        ' The link's parameters are named without "@", which SqlClient takes as the same: its key is a number of its own.
+        Assert.That({propietario("IdArchivoPropietario"), propietario("IdTipoPropietario"), propietario("IdPropietario"), propietario("IdArchivo")}, [Is].EqualTo({1, 59, 4, fila("IdArchivo")}))
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Documento")), [Is].EqualTo({"cv.txt"}))
 
         ' A second file of another name is kept (whether one of the same name is in the folder is the procedure's own

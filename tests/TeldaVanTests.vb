@@ -267,8 +267,9 @@ Public Class TeldaVanTests
                               "@IdTipoDocumentoIdentificacion", 0, "@CIF", "B27111111", "@CP", "27001",
                               "@Direccion", "Rúa Nova 2", "@Poblacion", "Lugo", "@IdProvincia", 0, "@IdConsultor", 0, "@IdColaborador", 0,
                               "@Email", DBNull.Value, "@Telefono", DBNull.Value, "@Fax", DBNull.Value, "@DireccionWeb", DBNull.Value)
+        Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 12, "@IdTipoDefinicion", 4, "@Nombre", "CIF")
         ' Another client, with the contact data that the procedure gives in columns of their own.
-        Inserta("up_fx_Clientes_Insert", "@IdCliente", "@Nombre", "Bar Miño", "@Email", "mino@example.com", "@Telefono", "982000000", "@Fax", "982000001", "@DireccionWeb", "mino.example")
+        Inserta("up_fx_Clientes_Insert", "@IdCliente", "@Nombre", "Bar Miño", "@NombreComercial", "Bar Miño", "@RazonSocial", "Miño SL", "@Email", "mino@example.com", "@Telefono", "982000000", "@Fax", "982000001", "@DireccionWeb", "mino.example")
         ' The advisory firms' list of the agreements' finder, where a new firm is added.
         Pulsa(AbreDesdeMenu(Of AcuerdosForm)(), "uxToolStripButtonNuevo")
         CType(Control(Of LabelBuscar)(Hijo(Of AcuerdosModiForm)(), "uxfndAsesorias").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
@@ -289,6 +290,13 @@ Public Class TeldaVanTests
         SeleccionaFila(clientes, "uxgrd", 1)
         clientes.SeleccionaRegistroActual()
         Assert.That({Filas(asesoria, "uxgrdEmail").Single()("Valor"), Filas(asesoria, "uxgrdTelefonoFijo").Single()("Valor")}, [Is].EqualTo({"mino@example.com", "982000000"}))
+        ' Saved (the owner type given as an enum), the data file loads again at the next start.
+        Texto(asesoria, "uxtxtDocumentoIdentificacion").Text = "B27222223"
+        Acepta(Sub() Control(Of Button)(asesoria, "uxbtnGuardar").PerformClick())
+        Assert.That(asesoria.IsDisposed)
+        Comun.BaseDatosSustituta.RutaArchivo = Comun.BaseDatosSustituta.RutaArchivo
+        Global.Principal.Inicio.Inicializa()
+        Assert.That(Comun.Datos.Select("up_cf_DatosContacto_Select", "@Valor", "mino@example.com").Rows(0)("IdTipoPropietario"), [Is].EqualTo(18))
     End Sub
 
     ' T3: an agreement with an advisory firm picked from the entities; one without a description is refused.

@@ -132,6 +132,7 @@ Namespace Comun
                 accion = "insertyupdate"
                 posicion += 1
             End If
+            parametros = ConArroba(parametros)
             If accion <> "select" AndAlso Not CalificativoResponde(accion, partes.Skip(posicion + 1).ToArray(), parametros) Then Return New DataTable
             SyncLock Bloqueo
                 Dim tabla As DataTable = CogeTabla(nombreTabla)
@@ -173,6 +174,17 @@ Namespace Comun
             Return accion = "delete" AndAlso (parametros.ContainsKey("@" & columna) OrElse parametros.ContainsKey("@Id" & columna))
         End Function
 
+        ''' <summary>The parameters by their names with "@": SqlClient takes a parameter named without it (IdArchivo) as the
+        ''' same parameter (@IdArchivo). The caller's own parameters are kept, so that an output value reaches it.</summary>
+        Private Shared Function ConArroba(ByVal parametros As Datos.GestorParametros) As Datos.GestorParametros
+            If parametros.Keys.All(Function(k) k.StartsWith("@")) Then Return parametros
+            Dim resultado As New Datos.GestorParametros
+            For Each par As KeyValuePair(Of String, SqlParameter) In parametros
+                resultado("@" & par.Key.TrimStart("@"c)) = par.Value
+            Next
+            Return resultado
+        End Function
+
         Private Shared Function NombreColumna(ByVal parametro As SqlParameter) As String
             Return parametro.ParameterName.TrimStart("@"c)
         End Function
@@ -190,7 +202,8 @@ Namespace Comun
         Private Shared Sub AsignaValores(ByVal fila As DataRow, ByVal parametros As Datos.GestorParametros, ByVal claves As String())
             For Each p As SqlParameter In parametros.Values
                 If p.Direction = ParameterDirection.Input AndAlso Not claves.Contains(NombreColumna(p), StringComparer.OrdinalIgnoreCase) Then
-                    fila(Columna(fila.Table, NombreColumna(p)).ColumnName) = If(p.Value, DBNull.Value)
+                    ' SQL Server stores an enum as its number.
+                    fila(Columna(fila.Table, NombreColumna(p)).ColumnName) = If(TypeOf p.Value Is [Enum], Convert.ChangeType(p.Value, [Enum].GetUnderlyingType(p.Value.GetType())), If(p.Value, DBNull.Value))
                 End If
             Next
         End Sub
