@@ -382,6 +382,8 @@ Public Class GeneralContabilidadTests
             Control(Of LabelComboSociedad)(modi, "uxcmbSociedad").Valor = 1
             Control(Of LabelCombo)(modi, "uxcmbEjercicio").Valor = año
             Control(Of LabelCombo)(modi, "uxcmbTipoPropietario").Valor = tipo
+            ' The accounting's owner types are its own (up_cb_TiposPropietarios), not General's.
+            Assert.That(CType(Control(Of LabelCombo)(modi, "uxcmbTipoPropietario").ComboBox.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EqualTo({DBNull.Value, "Cuentas de tesorería"}))
             Assert.That(Control(Of LabelBuscar)(modi, "uxfndCCEntidad1").Texto, [Is].EqualTo("C.C. Banco"))
             Control(Of LabelBuscar)(modi, "uxfndCCEntidad1").Valor = banco
             Control(Of Button)(modi, "uxbtnGuardar").PerformClick()

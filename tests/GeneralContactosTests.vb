@@ -393,7 +393,11 @@ Public Class GeneralContactosTests
     ''' <summary>G41: campaigns added, found by name, renamed, and their members' screen opened from the list.</summary>
     <Test>
     Public Sub Campañas()
-        AñadeModificaElimina(Of ModuloCampañasForm, ModuloCampañasModiForm)("uxtxtNombre", "Por favor, introduzca un nombre.", "Nombre", "uxfltNombre", Nothing, False)
+        Dim anotados = Anotado().Length
+        ' The campaigns' member types are their own (up_cp_TiposPropietarios), not General's owner types.
+        AñadeModificaElimina(Of ModuloCampañasForm, ModuloCampañasModiForm)("uxtxtNombre", "Por favor, introduzca un nombre.", "Nombre", "uxfltNombre",
+                                                                          Sub(modi) Assert.That(Control(Of LabelCombo)(modi, "uxcmbTipoPropietario").ComboBox.Items, [Is].Empty), False)
+        Assert.That(Anotado().Substring(anotados), [Is].Empty)
         Dim lista = Hijo(Of ModuloCampañasForm)()
         SeleccionaFila(lista, "uxgrd", 0)
         Pulsa(lista, "uxToolStripButtonIntegrantes")
