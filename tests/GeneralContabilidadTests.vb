@@ -705,6 +705,10 @@ Public Class GeneralContabilidadTests
         Next
         Assert.That(Registros("up_cb_BalancesPartidasCuentas_Select").Select(Function(r) Convert.ToInt32(r("IdBalancePartida"))), [Is].EquivalentTo({1, 2}))
         Assert.That(Registros("up_cb_BalancesPartidasCuentas_Select", "@IdBalance", 2).Select(Function(r) Convert.ToInt32(r("IdBalancePartida"))), [Is].EqualTo({2}))
+        ' A balance made on its screen is not official (a new row's Oficial): it is deleted.
+        SeleccionaFila(lista, "uxgrd", 1)
+        Acepta(Sub() Pulsa(lista, "uxToolStripButtonEliminar"))
+        Assert.That(Registros("up_cb_Balances_Select").Select(Function(r) r("Nombre")), [Is].EqualTo({"Situación"}))
     End Sub
 
     ''' <summary>Two notices made with "Nuevo aviso" on the notices screen of a transfer, opened from the transfers' list;

@@ -196,6 +196,10 @@ Public Class GeneralInformesTests
         For Each c In "IdInforme,IdAplicacion,Version,Publicado,Nombre,InformeBeta,EjecucionPosteriorActualizacion,Descripcion,FechaActualizacion,IdClienteAplicacion,PermitePaginacion,Comprimido,FuncionExterna,Ensamblado,Clase,Funcion,EjecucionPosteriorGeneracion,GeneracionDatosEnvioCorreo,ReferenciasFuncionExterna,CodigoFuncionExterna,FormularioConfiguracion".Split(","c)
             informes.Columns.Add(c)
         Next
+        ' Neither report is compressed nor filled by an external function.
+        For Each c In {"Comprimido", "FuncionExterna"}
+            informes.Columns(c).DefaultValue = "0"
+        Next
         informes.Rows.Add(Text.Encoding.UTF8.GetBytes("<ficha v='2'/>"), 1, 0, 2, 1, "Ficha.xml")
         informes.Rows.Add(Text.Encoding.UTF8.GetBytes("carta"), 2, 0, 1, 1, "Carta.doc")
         servicio.Tables.Add("Informes_OrigenesImpresion").Columns.AddRange({New DataColumn("IdInformeOrigenImpresion"), New DataColumn("IdInforme"), New DataColumn("IdOrigenImpresion"), New DataColumn("IdSociedad")})
@@ -282,6 +286,33 @@ Public Class GeneralInformesTests
         Dim visor = Hijo(Of VisualizadorForm)()
         Assert.That(IO.Path.GetFileName(visor.Ruta), [Is].EqualTo("Carta - 1.doc"))
         Assert.That(IO.File.ReadAllText(visor.Ruta), [Is].EqualTo("Ficha de Ana Pérez"))
+    End Sub
+
+    ' G70 version 2 on a fresh data file: the reports that the manual shipments' print screen brings down with "Actualizar"
+    ' (which send no print type) are printed one file a record.
+    <Test>
+    Public Sub InformesTraidosConElMotorDeVersion2()
+        Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
+        For Each nombre In {"Ana", "Eva"}
+            Inserta("up_cf_EnviosManuales_Insert", "@IdEnvioManuales", "@NombreEnvio", nombre)
+        Next
+        Dim servidor = ServidorInformes(Catalogo(190))
+        Try
+            Dim lista = AbreDesdeMenu(Of Materiales.EnviosManualesForm)()
+            Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+            Pulsa(lista, "uxToolStripButtonInformes")
+            Dim impresion = Hijo(Of InformesImpresion3Form)()
+            EnDialogo(Of InformesActualizacionForm)(Sub() Control(Of Button)(impresion, "uxbtnActualizar").PerformClick(),
+                                                    Sub(dialogo) Responde(Sub() Control(Of Button)(dialogo, "uxbtnActualizar").PerformClick()))
+            ' The letter alone, of the two reports brought down.
+            Control(Of Button)(impresion, "uxbtnMarcarTodosNoInformes").PerformClick()
+            SeleccionaFila(impresion, "uxgrdInformes", Filas(impresion, "uxgrdInformes").FindIndex(Function(r) CStr(r("Nombre")) = "Carta.doc"))
+            Control(Of Button)(impresion, "uxbtnMarcarSiInformes").PerformClick()
+            Control(Of Button)(impresion, "uxbtnVisualizar").PerformClick()
+            Assert.That(Principal.MdiChildren.OfType(Of VisualizadorForm)().Select(Function(v) IO.Path.GetFileName(v.Ruta)), [Is].EquivalentTo({"Carta - 1.doc", "Carta - 2.doc"}))
+        Finally
+            servidor.Detener()
+        End Try
     End Sub
 
     ' G70: a report of the user's own, registered in the report service and added to the print screen.

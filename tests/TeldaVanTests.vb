@@ -62,6 +62,13 @@ Public Class TeldaVanTests
         Acepta(Sub() Control(Of Button)(datos, "uxButtonGuardar").PerformClick())
         Dim fila = Comun.Datos.Select("up_cf_DatosContacto_Select_Telrivel").Rows.Cast(Of DataRow)().Single()
         Assert.That({fila("PersonaContacto"), fila("Email"), fila("IdPropietario"), fila("IdTipoPropietario")}, [Is].EqualTo({"Contacto de prueba", "Email de prueba", 8, 18}))
+        ' Reopened, the screen reads the saved row without error; the phone, fax, e-mail and address that the procedure
+        ' pivots into TelefonoValor… the stand-in leaves empty.
+        Dim errores = IO.Path.Combine(GLOBAL_Ruta, "Errores.log")
+        Dim anotados = If(IO.File.Exists(errores), IO.File.ReadAllText(errores), String.Empty).Length
+        datos.Close()
+        Assert.That(Texto(AbreDesdeMenu(Of DatosContactoTelrivelModiForm)(), "uxTextBoxContacto").Text, [Is].EqualTo("Contacto de prueba"))
+        Assert.That(If(IO.File.Exists(errores), IO.File.ReadAllText(errores), String.Empty).Substring(anotados), [Is].Empty)
     End Sub
 
     ' T11: the first document template, in a folder, with its types.
