@@ -389,6 +389,8 @@ Public Class GeneralContabilidadTests
             Control(Of LabelComboSociedad)(modi, "uxcmbSociedad").Valor = 1
             Control(Of LabelCombo)(modi, "uxcmbEjercicio").Valor = año
             Control(Of LabelCombo)(modi, "uxcmbTipoPropietario").Valor = tipo
+            ' The accounting's owner types are its own (up_cb_TiposPropietarios), not General's.
+            Assert.That(CType(Control(Of LabelCombo)(modi, "uxcmbTipoPropietario").ComboBox.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EqualTo({DBNull.Value, "Cuentas de tesorería"}))
             Assert.That(Control(Of LabelBuscar)(modi, "uxfndCCEntidad1").Texto, [Is].EqualTo("C.C. Banco"))
             Control(Of LabelBuscar)(modi, "uxfndCCEntidad1").Valor = banco
             Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
@@ -714,6 +716,10 @@ Public Class GeneralContabilidadTests
         Next
         Assert.That(Registros("up_cb_BalancesPartidasCuentas_Select").Select(Function(r) Convert.ToInt32(r("IdBalancePartida"))), [Is].EquivalentTo({1, 2}))
         Assert.That(Registros("up_cb_BalancesPartidasCuentas_Select", "@IdBalance", 2).Select(Function(r) Convert.ToInt32(r("IdBalancePartida"))), [Is].EqualTo({2}))
+        ' A balance made on its screen is not official (a new row's Oficial): it is deleted.
+        SeleccionaFila(lista, "uxgrd", 1)
+        Acepta(Sub() Pulsa(lista, "uxToolStripButtonEliminar"))
+        Assert.That(Registros("up_cb_Balances_Select").Select(Function(r) r("Nombre")), [Is].EqualTo({"Situación"}))
     End Sub
 
     ''' <summary>The send origin of the transfers' screen (its name), made on the origins' screen.</summary>
