@@ -180,6 +180,7 @@ Namespace Comun
             ''' <summary>Validates, saves through ProcInsert or ProcUpdate, and raises FinGuardado.</summary>
             Public Overridable Sub GuardarDatosInterno()
                 Try
+                    MultiDataGridView.TerminaEdiciones(Me)
                     bResultadoValidacion = ValidarDatos()
                     If Not bResultadoValidacion Then Return
                     If ComprobarBloqueoRegistros AndAlso LabelComboIdSociedadBloqueo IsNot Nothing AndAlso LabelDateFechaBloqueo IsNot Nothing AndAlso
