@@ -93,8 +93,18 @@ Public Class AvisosTests
         modi = Hijo(Of AvisosModiForm)()
         Assert.That(Texto(modi, "uxtxtListaDestinatarios").Valor, [Is].EqualTo("luis@ejemplo.es"))
         Texto(modi, "uxtxtNombre").Valor = "Tercero"
+        ' Its subject taken from a procedure, whose parameters are added and typed in their grid.
+        Control(Of LabelCombo)(modi, "uxcmbAsuntoEsSQL").Valor = 1
+        Texto(modi, "uxtxtProcedimientoSQL").Valor = "up_Facturas_Select"
+        Dim parametros = Control(Of DataGridView)(modi, "uxgrdParametros")
+        For Each parametro In {"IdFactura", "IdCliente"}
+            Menu(parametros, "AñadirRegistro")
+            Escribe(parametros, "uxColumnNombreParametro", "@" & parametro)
+            Escribe(parametros, "uxColumnNombreCampo", parametro)
+        Next
         Guarda(modi)
         Assert.That(Filas(lista, "uxgrdAvisos").Select(Function(r) r("Nombre")), [Is].EquivalentTo({"Primero", "Tercero"}))
+        Assert.That(Comun.Datos.Select("up_av_Parametros_Select", "@IdAviso", 2).Rows.Cast(Of DataRow)().Select(Function(r) {r("NombreParametro"), r("NombreCampo")}), [Is].EqualTo({({"@IdFactura", "IdFactura"}), ({"@IdCliente", "IdCliente"})}))
 
         SeleccionaFila(lista, "uxgrdAvisos", 0)
         Pulsa(lista, "uxToolStripButtonRegistroAvisos")

@@ -149,28 +149,32 @@ Public Class FacturacionTests
         Assert.That({tarifa("IdEntidadProveedor"), tarifa("PorcentajeTarifa")}, [Is].EqualTo({empresa, 5}))
     End Sub
 
-    ' F4: a supplier's tariffs, opened as TeldaVan's entities screen opens them for a carrier.
+    ' F4: a supplier's tariffs, from the advisory firms' list (Tarifas): periods and percentages added and typed in the grid as a user does; a period with no rate refused.
     <Test>
     Public Sub TarifasDeProveedores()
-        Dim transportista = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Transportes Miño")
-        Inserta("up_cf_FacturacionTarifasProveedores_Insert", "@IdFacturacionTarifaProveedor", "@IdEntidadProveedor", transportista,
-                "@FechaInicio", New Date(2026, 1, 1), "@FechaFin", New Date(2026, 12, 31), "@ImporteTarifa", 30)
-        Inserta("up_cf_FacturacionTarifasProveedores_Insert", "@IdFacturacionTarifaProveedor", "@IdEntidadProveedor", transportista + 1, "@PorcentajeTarifa", 15)
-        Dim modi As New FacturacionTarifasProveedoresModiForm With {.Id = transportista, .IdTipoEntidad = 42, .MdiParent = Principal}
-        modi.Show()
+        Dim asesoria = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Asesoría Miño", "@IdTipoEntidad", 41)
+        Dim lista = AbreDesdeMenu(Of TeldaVan.EntidadesForm)("Entidades: asesorias")
+        Busca(lista)
+        SeleccionaFila(lista, "uxgrdEntidades", 0)
+        Pulsa(lista, "uxToolStripButtonTarifasProveedor")
+        Dim modi = Hijo(Of FacturacionTarifasProveedoresModiForm)()
         Dim grid = Control(Of MultiDataGridView)(modi, "uxgrdTarifas")
-        Espera(Function() grid.Rows.Count = 1)
-        Assert.That(modi.Text, [Is].EqualTo("Tarifas de transportista"))
-
-        ' A tariff with both an amount and a percentage is refused.
-        Dim tarifa = CType(grid.Rows(0).DataBoundItem, DataRowView).Row
-        tarifa("PorcentajeTarifa") = 10
+        Espera(Function() grid.DataSource IsNot Nothing)
+        Assert.That(modi.Text, [Is].EqualTo("Tarifas de asesoría"))
+        For Each periodo In {({"17/01/2026", "10/06/2026", "10"}), ({"01/07/2026", "31/12/2026", Nothing})}
+            Menu(grid, "AñadirRegistro")
+            Escribe(grid, "uxColumnFechaInicio", periodo(0))
+            Escribe(grid, "uxColumnFechaFin", periodo(1))
+            If periodo(2) IsNot Nothing Then Escribe(grid, "uxColumnPorcentajeTarifa", periodo(2))
+        Next
         Responde(Sub() Control(Of Button)(modi, "uxbtnGuardar").PerformClick())
         StringAssert.StartsWith("- Existe incorrección en las tarifas.", Aviso(modi, Control(Of Button)(modi, "uxbtnGuardar")))
-        tarifa("ImporteTarifa") = DBNull.Value
+        Escribe(grid, "uxColumnPorcentajeTarifa", "12")
         Assert.That(Responde(Sub() Control(Of Button)(modi, "uxbtnGuardar").PerformClick()), [Is].EqualTo({"¿Confirma que desea guardar los datos?"}))
-        Assert.That(Datos.SelectRegistro("up_cf_FacturacionTarifasProveedores_Select", "@IdEntidadProveedor", transportista)("PorcentajeTarifa"), [Is].EqualTo(10))
         Assert.That(modi.IsDisposed, [Is].True)
+        ' The screen takes each period from the first day of its start's month to the last day of its end's.
+        Assert.That(Datos.Select("up_cf_FacturacionTarifasProveedores_Select", "@IdEntidadProveedor", asesoria).Rows.Cast(Of DataRow)().Select(Function(r) {CDate(r("FechaInicio")), CDate(r("FechaFin")), CDec(r("PorcentajeTarifa")), CInt(r("IdTipoPeriodicidad"))}),
+                    [Is].EqualTo({({New Date(2026, 1, 1), New Date(2026, 6, 30), 10D, CInt(RecursosCF.ComunCF.Datos.TipoPeriodicidad.Asesoria)}), ({New Date(2026, 7, 1), New Date(2026, 12, 31), 12D, CInt(RecursosCF.ComunCF.Datos.TipoPeriodicidad.Asesoria)})}))
     End Sub
 
     ' F5: the clients' tariffs, from the main window.

@@ -345,24 +345,65 @@ Public Class GeneralSociedadesTests
         Assert.That(Hijo(Of AulasOtrasOcupacionesForm)().IdAula, [Is].EqualTo(1))
     End Sub
 
+    ''' <summary>The companies' custom fields screen and its grid, on the field of that name.</summary>
+    Private Function Campos(ByVal sociedades As SociedadesForm, Optional ByVal campo As String = Nothing) As DataGridView
+        Pulsa(sociedades, "uxToolStripButtonCamposEspecificosSociedadSeleccionada")
+        Dim grid = Control(Of DataGridView)(Hijo(Of CamposEspecificosModiForm)(), "uxgrdCampos")
+        If campo IsNot Nothing Then grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(f) campo.Equals(f.Cells("uxColumnNombre").Value)).Cells("uxColumnNombre")
+        Return grid
+    End Function
+
+    ''' <summary>Fills the current row of the custom fields' grid as a user does: type, mandatory or not, not
+    ''' encrypted, and the name, typed last in the cell that the grid opens as it is entered, and left there.</summary>
+    Private Shared Sub Rellena(ByVal grid As DataGridView, ByVal nombre As String, ByVal tipo As String, ByVal obligatorio As Boolean)
+        Escribe(grid, "uxColumnTipoCampoEspecifico", tipo)
+        Escribe(grid, "uxColumnObligatorio", obligatorio)
+        Escribe(grid, "uxColumnEncriptar", False)
+        grid.CurrentCell = grid.CurrentRow.Cells("uxColumnNombre")
+        Application.DoEvents()
+        grid.EditingControl.Text = nombre
+    End Sub
+
+    ' G29: custom fields added in their grid as a user adds them (a second one too), a field's values from its values cell, one deleted and one that has data kept.
     <Test>
     Public Sub CamposEspecificos()
-        Inserta("up_CamposEspecificos_Insert", "@IdCampoEspecifico", "@Nombre", "Web", "@IdTipoCampoEspecifico", 54, "@IdPropietario", 1,
-                "@IdCampoEspecificoTipoPropietario", 0, "@Obligatorio", 1, "@Encriptar", 0)
         Dim sociedades = AbreSociedades()
-        Pulsa(sociedades, "uxToolStripButtonCamposEspecificosSociedadSeleccionada")
-        Dim campos = Hijo(Of CamposEspecificosModiForm)()
-        Dim tabla = CType(Control(Of DataGridView)(campos, "uxgrdCampos").DataSource, DataTable)
-        Assert.That(tabla.Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EqualTo({"Web"}))
-        tabla.Rows.Add(tabla.NewRow())
-        Guarda(campos)
-        Assert.That(Control(Of DataGridView)(campos, "uxgrdCampos").Rows(1).Cells("uxColumnNombre").ErrorText, [Is].EqualTo("Introduzca el nombre"))
-        tabla.Rows(1)("Nombre") = "Fax"
-        tabla.Rows(1)("IdTipoCampoEspecifico") = 54
-        tabla.Rows(1)("Obligatorio") = 0
-        tabla.Rows(1)("Encriptar") = 0
-        Guarda(campos)
-        Assert.That(Comun.Datos.Select("up_CamposEspecificos_Select").Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EqualTo({"Web", "Fax"}))
+        Dim grid = Campos(sociedades)
+        Menu(grid, "AñadirRegistro")
+        Guarda(grid.FindForm())
+        Assert.That(grid.Rows(0).Cells("uxColumnNombre").ErrorText, [Is].EqualTo("Introduzca el nombre"))
+        Rellena(grid, "Web", "Texto", True)
+        Guarda(grid.FindForm())
+        grid = Campos(sociedades)
+        For Each campo In {"Talla", "Fax"}
+            Menu(grid, "AñadirRegistro")
+            Rellena(grid, campo, If(campo = "Talla", "Valores", "Texto"), False)
+        Next
+        Guarda(grid.FindForm())
+        Assert.That(Comun.Datos.Select("up_CamposEspecificos_Select").Rows.Cast(Of DataRow)().Select(Function(r) {r("Nombre"), r("IdTipoCampoEspecifico"), r("Orden"), r("Obligatorio")}),
+                    [Is].EqualTo({({"Web", 54, 1, "1"}), ({"Talla", 56, 2, "0"}), ({"Fax", 54, 3, "0"})}))
+
+        grid = Campos(sociedades, "Talla")
+        EnDialogo(Of CamposEspecificosValoresPosiblesModiForm)(
+            Sub() GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(grid.Columns("uxColumnValores").Index, grid.CurrentRow.Index)}),
+            Sub(valores)
+                Dim lista = Control(Of DataGridView)(valores, "uxgrdCampos")
+                For Each talla In {"S", "M"}
+                    Menu(lista, "AñadirRegistro")
+                    Escribe(lista, "uxColumnNombre", talla)
+                Next
+                Guarda(valores)
+            End Sub)
+        Assert.That(Comun.Datos.Select("up_CamposEspecificosValoresPosibles_Select").Rows.Cast(Of DataRow)().Select(Function(r) {r("Nombre"), r("Orden"), r("IdCampoEspecifico")}), [Is].EqualTo({({"S", 1, 2}), ({"M", 2, 2})}))
+
+        ' A field with values is not deleted; another one, then, is. The mandatory one shows ticked.
+        grid = Campos(sociedades, "Talla")
+        Assert.That(grid.Rows.Cast(Of DataGridViewRow)().Select(Function(f) f.Cells("uxColumnObligatorio").FormattedValue), [Is].EqualTo({True, False, False}))
+        Assert.That(Responde(Sub() Menu(grid, "EliminarRegistros")), [Is].EqualTo({"No puede eliminar el campo Talla porque tiene valores asignados."}))
+        grid.CurrentCell = grid.Rows(2).Cells("uxColumnNombre")
+        Menu(grid, "EliminarRegistros")
+        Guarda(grid.FindForm())
+        Assert.That(Comun.Datos.Select("up_CamposEspecificos_Select").Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EqualTo({"Web", "Talla"}))
 
         Pulsa(sociedades, "uxToolStripButtonCamposEspecificosDatosSociedadSeleccionada")
         Dim datos = Hijo(Of CamposEspecificosDatosModiForm)()

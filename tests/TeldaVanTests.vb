@@ -212,7 +212,7 @@ Public Class TeldaVanTests
         Return Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", nombre, "@DocumentoIdentificacion", documento)
     End Function
 
-    ' T2: clients added from the main window's clients' list, of a client's type, the first one on an empty database (a client's document already used refused), filtered, edited and deleted.
+    ' T2: clients added from the main window's clients' list, of a client's type, the first one on an empty database with its contact data typed in its grids (a client's document already used refused), filtered, edited and deleted.
     <Test>
     Public Sub Entidades()
         Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "AnchuraMaximaLogotipoEntidad", "@Valor", "200")
@@ -227,7 +227,16 @@ Public Class TeldaVanTests
         Texto(primera, "uxtxtNombreComercial").Text = "Hostal Sil"
         Texto(primera, "uxtxtRazonSocial").Text = "Sil SL"
         Texto(primera, "uxtxtDocumentoIdentificacion").Text = "B27111111"
+        ' Its e-mail, phones, fax, web page and contact person, each added and typed in its grid.
+        Dim contacto = {"Email", "sil@example.com", "TelefonoFijo", "982111111", "TelefonoMovil", "611111111", "Fax", "982111112", "PaginaWeb", "http://sil.example.com", "PersonaContacto", "Ana Gil"}
+        For i = 0 To contacto.Length - 1 Step 2
+            Dim grid = Control(Of DataGridView)(primera, "uxgrd" & contacto(i))
+            Menu(grid, "AñadirRegistro")
+            Escribe(grid, "uxColumn" & contacto(i) & "Valor", contacto(i + 1))
+        Next
         Acepta(Sub() Control(Of Button)(primera, "uxbtnGuardar").PerformClick())
+        Assert.That(Comun.Datos.Select("up_cf_DatosContacto_Select", "@IdPropietario", 1).Rows.Cast(Of DataRow)().Select(Function(r) {r("IdTipoDatoContacto"), r("Valor"), r("Prioridad")}),
+                    [Is].EquivalentTo({({"66", "sil@example.com", 1}), ({"62", "982111111", 1}), ({"63", "611111111", 1}), ({"65", "982111112", 1}), ({"67", "http://sil.example.com", 1}), ({"68", "Ana Gil", 1})}))
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim nueva = Hijo(Of EntidadesModiForm)()
         Texto(nueva, "uxtxtNombreComercial").Text = "Bar Miño"
