@@ -392,8 +392,7 @@ Public Class GeneralSociedadesTests
     ''' encrypted, and the name, typed last in the cell that the grid opens as it is entered, and left there.</summary>
     Private Shared Sub Rellena(ByVal grid As DataGridView, ByVal nombre As String, ByVal tipo As String, ByVal obligatorio As Boolean)
         Escribe(grid, "uxColumnTipoCampoEspecifico", tipo)
-        Escribe(grid, "uxColumnObligatorio", obligatorio)
-        Escribe(grid, "uxColumnEncriptar", False)
+        If obligatorio Then Escribe(grid, "uxColumnObligatorio", True)
         grid.CurrentCell = grid.CurrentRow.Cells("uxColumnNombre")
         Application.DoEvents()
         grid.EditingControl.Text = nombre

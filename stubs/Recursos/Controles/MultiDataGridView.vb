@@ -64,8 +64,8 @@ Public Class MultiDataGridView
         CType(DataSource, DataTable).Rows.Add(fila)
     End Sub
 
-    ''' <summary>The context menu's add: one empty row, last in CampoOrdenacion's order, with the user
-    ''' in its first cell that can be edited.</summary>
+    ''' <summary>The context menu's add: one empty row, last in CampoOrdenacion's order, its boxes unticked,
+    ''' with the user in its first cell that can be edited.</summary>
     Private Sub AñadeRegistroUsuario()
         Dim tabla As DataTable = TryCast(DataSource, DataTable)
         If tabla Is Nothing Then Return
@@ -74,6 +74,10 @@ Public Class MultiDataGridView
         If Not String.IsNullOrEmpty(CampoOrdenacion) AndAlso tabla.Columns.Contains(CampoOrdenacion) Then
             fila(CampoOrdenacion) = tabla.Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted AndAlso IsNumeric(r(CampoOrdenacion))).Select(Function(r) CInt(r(CampoOrdenacion))).DefaultIfEmpty(0).Max() + 1
         End If
+        ' A box shown unticked holds its column's FalseValue.
+        For Each casilla As DataGridViewCheckBoxColumn In Columns.OfType(Of DataGridViewCheckBoxColumn)().Where(Function(c) c.FalseValue IsNot Nothing AndAlso tabla.Columns.Contains(c.DataPropertyName))
+            fila(casilla.DataPropertyName) = casilla.FalseValue
+        Next
         AñadirRegistro(fila)
         Dim nueva As DataGridViewRow = Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) TryCast(r.DataBoundItem, DataRowView) IsNot Nothing AndAlso CType(r.DataBoundItem, DataRowView).Row Is fila)
         If nueva IsNot Nothing Then CurrentCell = nueva.Cells.Cast(Of DataGridViewCell)().Where(Function(c) c.Visible AndAlso Not c.ReadOnly).OrderBy(Function(c) c.OwningColumn.DisplayIndex).FirstOrDefault()
