@@ -238,6 +238,7 @@ Public Class TeldaVanTests
         Dim contacto = {"Email", "sil@example.com", "TelefonoFijo", "982111111", "TelefonoMovil", "611111111", "Fax", "982111112", "PaginaWeb", "http://sil.example.com", "PersonaContacto", "Ana Gil"}
         For i = 0 To contacto.Length - 1 Step 2
             Dim grid = Control(Of DataGridView)(primera, "uxgrd" & contacto(i))
+            Assert.That(grid.Columns.Contains("EmailValor"), [Is].False, "only the company's contact data pivot their values")
             Menu(grid, "AñadirRegistro")
             Escribe(grid, "uxColumn" & contacto(i) & "Valor", contacto(i + 1))
         Next

@@ -142,7 +142,7 @@ Namespace Comun
                     If accion <> "select" OrElse tabla IsNot Nothing Then Exit For
                     tabla = CogeTabla(String.Join("_", partes, inicio, fin - inicio + 1))
                 Next
-                If accion = "select" Then Return Consulta(tabla, parametros)
+                If accion = "select" Then Return Consulta(tabla, parametros, String.Join("_", partes.Skip(posicion + 1)))
                 If tabla Is Nothing Then
                     If accion <> "insert" AndAlso accion <> "insertyupdate" Then Return New DataTable
                     tabla = Tablas().Tables.Add(nombreTabla)
@@ -310,15 +310,16 @@ Namespace Comun
 
         ''' <summary>The rows that every parameter's restriction lets through, with all the table's columns and those that
         ''' SQL Server's join gives them (Une), filled before the parameters filter; nothing (an empty table) when a
-        ''' parameter restricts a joined column that no row holds and no table the rows' keys name has.</summary>
-        Private Shared Function Consulta(ByVal tabla As DataTable, ByVal parametros As Datos.GestorParametros) As DataTable
+        ''' parameter restricts a joined column that no row holds and no table the rows' keys name has. A select with a
+        ''' qualifier (up_Table_Select_X) takes the join line of Table_X where the schema has one.</summary>
+        Private Shared Function Consulta(ByVal tabla As DataTable, ByVal parametros As Datos.GestorParametros, ByVal calificativo As String) As DataTable
             If tabla Is Nothing Then Return New DataTable
             Dim resultado As DataTable = tabla.Clone()
             For Each fila As DataRow In tabla.Rows
                 resultado.ImportRow(fila)
             Next
             Dim uniones As String() = Nothing
-            If myUniones.TryGetValue(tabla.TableName, uniones) Then
+            If myUniones.TryGetValue(tabla.TableName & "_" & calificativo, uniones) OrElse myUniones.TryGetValue(tabla.TableName, uniones) Then
                 Dim enlazada As Boolean = True
                 For Each nombre As String In uniones
                     If myEsquema.ContainsKey(nombre) Then
