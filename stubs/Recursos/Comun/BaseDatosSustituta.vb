@@ -291,11 +291,10 @@ Namespace Comun
                 Dim nombre As String = NombreColumna(p), valor As Object = p.Value
                 If Not tabla.Columns.Contains(nombre) AndAlso nombre.EndsWith("Exacto") Then nombre = nombre.Substring(0, nombre.Length - "Exacto".Length)
                 Dim lista As String() = Nothing, excluye As Boolean = False
-                Dim prefijo As String = If(nombre.StartsWith("CadenaIds"), "CadenaIds", If(nombre.StartsWith("Ids"), "Ids", Nothing))
-                If Not tabla.Columns.Contains(nombre) AndAlso prefijo IsNot Nothing Then
+                If Not tabla.Columns.Contains(nombre) AndAlso (nombre.StartsWith("CadenaIds") OrElse nombre.StartsWith("Ids")) Then
                     excluye = nombre.EndsWith("NotIn")
-                    Dim ids As String = "Id" & nombre.Substring(prefijo.Length, nombre.Length - prefijo.Length - If(excluye, "NotIn".Length, 0))
-                    nombre = tabla.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).FirstOrDefault(Function(c) {c, c & "s", c & "es"}.Contains(ids, StringComparer.OrdinalIgnoreCase))
+                    Dim pedido As String = nombre
+                    nombre = tabla.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).FirstOrDefault(Function(c) Pide(pedido, c))
                     lista = Convert.ToString(valor).Split(","c).Select(Function(i) i.Trim()).ToArray()
                 End If
                 If nombre Is Nothing OrElse Not tabla.Columns.Contains(nombre) Then Continue For
