@@ -326,8 +326,7 @@ Public Class GeneralDocumentosTests
         Dim grande = Archivo("grande.txt", New String("x"c, 2048))
         Dim acta = Archivo("acta.txt", "Acta de la reunión")
         Dim agrupacion = AbreDesdeMenu(Of ArchivosAgrupacionesModiForm)()
-        CType(Control(Of LabelBuscar)(agrupacion, "uxfndArchivo").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
-        Dim lista = Hijo(Of Archivos2Form)()
+        Dim lista = Elige(Of Archivos2Form)(agrupacion, "uxfndArchivo")
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of Archivos2ModiForm)()
         Control(Of LabelCombo)(modi, "uxcmbModoTrabajo").Valor = 1
@@ -362,8 +361,7 @@ Public Class GeneralDocumentosTests
         ArchivoDelHost("up_ArchivosAgrupaciones_Archivos_Insert", "@IdArchivoAgrupacionArchivo", 1, "@IdArchivoAgrupacion", 9)
         Dim agrupacion = AbreDesdeMenu(Of ArchivosAgrupacionesModiForm)()
         For vez = 1 To 2
-            CType(Control(Of LabelBuscar)(agrupacion, "uxfndArchivo").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
-            Dim archivos = Hijo(Of Archivos2Form)()
+            Dim archivos = Elige(Of Archivos2Form)(agrupacion, "uxfndArchivo")
             Pulsa(archivos, "uxToolStripButtonBuscar")
             SeleccionaFila(archivos, "uxgrd", 0)
             archivos.SeleccionaRegistroActual()
@@ -503,8 +501,7 @@ Public Class GeneralDocumentosTests
     <Test>
     Public Sub AgrupacionConUnArchivoHechoEnElPrograma()
         Dim agrupacion = AbreDesdeMenu(Of ArchivosAgrupacionesModiForm)()
-        CType(Control(Of LabelBuscar)(agrupacion, "uxfndArchivo").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
-        Dim archivos = Hijo(Of Archivos2Form)()
+        Dim archivos = Elige(Of Archivos2Form)(agrupacion, "uxfndArchivo")
         Pulsa(archivos, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of Archivos2ModiForm)()
         Control(Of LabelCombo)(modi, "uxcmbModoTrabajo").Valor = 1

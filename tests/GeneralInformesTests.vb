@@ -115,8 +115,7 @@ Public Class GeneralInformesTests
         registros.Rows.Add(4)
         Dim impresion = AbreImpresion(registros, "IdSociedad", 11)
         Control(Of CheckBox)(impresion, "uxchkPlantilla").Checked = True
-        CType(Control(Of LabelBuscar)(impresion, "uxfndPlantilla").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
-        Dim lista = Hijo(Of InformesConfiguracionEnviosForm)()
+        Dim lista = Elige(Of InformesConfiguracionEnviosForm)(impresion, "uxfndPlantilla")
 
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of InformesConfiguracionEnviosModiForm)()

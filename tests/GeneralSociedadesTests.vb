@@ -456,8 +456,7 @@ Public Class GeneralSociedadesTests
             Inserta("up_PersonasContactoTiposPropietariosDatos_Insert", "@IdPropietario", "@IdTipoPropietario", 1, "@Propietario", sociedad)
         Next
         Pulsa(AbreDesdeMenu(Of ContactosConArbolForm)(), "uxToolStripButtonNuevo")
-        CType(Control(Of LabelBuscar)(Hijo(Of ContactosModiForm)(), "uxfndPersonaContacto").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
-        Dim lista = Hijo(Of PersonasContactoForm)()
+        Dim lista = Elige(Of PersonasContactoForm)(Hijo(Of ContactosModiForm)(), "uxfndPersonaContacto")
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of PersonasContactoModiForm)()
         Control(Of LabelCombo)(modi, "uxcmbTipoPropietario").Valor = 1

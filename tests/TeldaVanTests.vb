@@ -206,8 +206,7 @@ Public Class TeldaVanTests
     End Sub
     ''' <summary>Picks the first record of the entities' list that a finder's button opens.</summary>
     Private Function EligeEntidad(ByVal formulario As Form, ByVal buscador As String) As Integer
-        CType(Control(Of LabelBuscar)(formulario, buscador).Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
-        Dim entidades = Hijo(Of EntidadesForm)()
+        Dim entidades = Elige(Of EntidadesForm)(formulario, buscador)
         Busca(entidades)
         SeleccionaFila(entidades, "uxgrdEntidades", 0)
         entidades.SeleccionaRegistroActual()
@@ -289,20 +288,17 @@ Public Class TeldaVanTests
         Inserta("up_fx_Clientes_Insert", "@IdCliente", "@Nombre", "Bar Miño", "@NombreComercial", "Bar Miño", "@RazonSocial", "Miño SL", "@Email", "mino@example.com", "@Telefono", "982000000", "@Fax", "982000001", "@DireccionWeb", "mino.example")
         ' The advisory firms' list of the agreements' finder, where a new firm is added.
         Pulsa(AbreDesdeMenu(Of AcuerdosForm)(), "uxToolStripButtonNuevo")
-        CType(Control(Of LabelBuscar)(Hijo(Of AcuerdosModiForm)(), "uxfndAsesorias").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
-        Dim asesorias = Hijo(Of EntidadesForm)()
+        Dim asesorias = Elige(Of EntidadesForm)(Hijo(Of AcuerdosModiForm)(), "uxfndAsesorias")
         Pulsa(asesorias, "uxToolStripButtonNuevo")
         Dim asesoria = Hijo(Of EntidadesModiForm)()
-        CType(Control(Of LabelBuscar)(asesoria, "uxfndCliente").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
-        Dim clientes = Hijo(Of ClientesTelrivelForm)()
+        Dim clientes = Elige(Of ClientesTelrivelForm)(asesoria, "uxfndCliente")
         Control(Of Button)(clientes, "uxbtnBuscar").PerformClick()
         SeleccionaFila(clientes, "uxgrd", 0)
         clientes.SeleccionaRegistroActual()
         Assert.That(Control(Of LabelBuscar)(asesoria, "uxfndCliente").Valor, [Is].EqualTo(cliente))
         Assert.That({Texto(asesoria, "uxtxtNombreComercial").Text, Texto(asesoria, "uxtxtRazonSocial").Text}, [Is].EqualTo({"Hostal Sil", "Hostal Sil SL"}))
         ' Another client's e-mail and phone go into the firm's contact data.
-        CType(Control(Of LabelBuscar)(asesoria, "uxfndCliente").Controls.Find("uxbtnBuscador", True).Single(), Button).PerformClick()
-        clientes = Hijo(Of ClientesTelrivelForm)()
+        clientes = Elige(Of ClientesTelrivelForm)(asesoria, "uxfndCliente")
         Control(Of Button)(clientes, "uxbtnBuscar").PerformClick()
         SeleccionaFila(clientes, "uxgrd", 1)
         clientes.SeleccionaRegistroActual()
