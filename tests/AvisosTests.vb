@@ -87,6 +87,10 @@ Public Class AvisosTests
         Assert.That(Filas(lista, "uxgrdAvisos").Select(Function(r) {r("Activo"), r("TieneArchivosAdjuntos")}), [Is].EqualTo({({1, 0}), ({1, 0})}))
         SeleccionaFila(lista, "uxgrdAvisos", 0)
         Assert.That(Responde(Sub() Pulsa(lista, "uxToolStripButtonActivarDesactivar")), [Is].EqualTo({"¿Confirma que desea desactivar el aviso seleccionado?"}))
+        ' Enviar ahora: a notice none of whose fields comes from SQL requires no parameters, so it is sent.
+        Dim mensajes As List(Of String) = Nothing
+        EnDialogo(Of AvisosEnviarAvisosModiForm)(Sub() Pulsa(lista, "uxToolStripButtonEnviarAvisosSeleccionados"), Sub(envio) mensajes = Responde(Sub() Control(Of Button)(envio, "uxbtnEnviar").PerformClick()))
+        Assert.That(mensajes, [Is].EqualTo({"Se han enviado los siguientes avisos:" & vbCrLf & " - " & Filas(lista, "uxgrdAvisos")(0)("Nombre").ToString() & vbCrLf & "Puede verse el detalle en el registro de avisos."}))
 
         SeleccionaFila(lista, "uxgrdAvisos", 1)
         Pulsa(lista, "uxToolStripButtonModificar")

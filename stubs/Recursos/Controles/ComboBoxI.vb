@@ -78,13 +78,16 @@ Public Class ComboBoxI
         End If
         If Not SeleccionarSiempre OrElse AnadirElementoSinAsignar Then tabla.Rows.InsertAt(tabla.NewRow(), 0)
         Dim anterior As Object = Valor
+        ' A list of its own loaded again as it was keeps the item chosen: the edit screens load every
+        ' combo after those of their own list filled themselves when shown, and their handlers chose.
+        Dim elegido As Integer = If(anterior IsNot Nothing AndAlso (CargarConSiNo OrElse UsarCustomTable) AndAlso MuestraCustomTable(), SelectedIndex, -1)
         myCargando = True
         Try
             DataSource = Nothing
             ValueMember = MiembroValor
             DisplayMember = MiembroMostrar
             DataSource = tabla
-            SelectedIndex = If(SeleccionarSiempre AndAlso tabla.Rows.Count > 0, 0, -1)
+            SelectedIndex = If(elegido >= 0, elegido, If(SeleccionarSiempre AndAlso tabla.Rows.Count > 0, 0, -1))
         Finally
             myCargando = False
         End Try
