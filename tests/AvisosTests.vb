@@ -126,9 +126,15 @@ Public Class AvisosTests
     End Sub
 
     ' A2: a logged notice sent again from its log: the send dialog is modal, and its sender finder's list opens over it and hands back the account picked.
+    ' Its recipient's form opens from the log on the recipient's record, named as the sending job (SQL Server's) logs it, "Assembly.Class".
     <Test>
     Public Sub EnvioDeUnRegistroConSuRemitente()
-        Comun.Datos.Execute("up_av_RegistroAvisos_Insert", "@IdRegistroAviso", 1, "@IdAviso", 1, "@NombreAviso", "Primero", "@IdTipoEstadoEnvio", 17, "@TieneArchivosAdjuntos", 0, "@IdTipoEnvio", 4, "@NombreTipoEnvio", "Email")
+        Pulsa(AbreDesdeMenu(Of Global.General.PaisesForm)(), "uxToolStripButtonNuevo")
+        Dim pais = Hijo(Of Global.General.PaisesModiForm)()
+        Texto(pais, "uxtxtNombre").Valor = "España"
+        Pulsa(pais, "uxToolStripButtonGuardar")
+        Comun.Datos.Execute("up_av_RegistroAvisos_Insert", "@IdRegistroAviso", 1, "@IdAviso", 1, "@NombreAviso", "Primero", "@IdTipoEstadoEnvio", 17, "@TieneArchivosAdjuntos", 0, "@IdTipoEnvio", 4, "@NombreTipoEnvio", "Email",
+                            "@IdDestinatario", 1, "@FormularioModificacionDestinatario", "General.PaisesModiForm")
         Comun.Datos.Execute("up_av_Remitentes_Insert", "@IdRemitente", 1, "@IdTipoEnvio", 4, "@TipoEnvio", "Email", "@Cuenta", "avisos@ejemplo.es", "@NombreYCuenta", "Avisos (avisos@ejemplo.es)")
         Dim lista = AbreDesdeMenu(Of AvisosForm)()
         NuevoAviso(lista, "Primero", "ana@ejemplo.es")
@@ -160,6 +166,10 @@ Public Class AvisosTests
         Assert.That(sobreDialogo, [Is].True)
         Assert.That(mensaje, [Is].Empty)
         Assert.That(Comun.Datos.Select("up_av_RegistroAvisos_Select").Rows(0)("CuentaRemitente"), [Is].EqualTo("avisos@ejemplo.es"))
+
+        Dim destinatario As String = Nothing
+        EnDialogo(Of Global.General.PaisesModiForm)(Sub() Pulsa(registro, "uxToolStripButtonVerFormularioModificacion"), Sub(d) destinatario = Texto(d, "uxtxtNombre").Valor)
+        Assert.That(destinatario, [Is].EqualTo("España"))
     End Sub
 
     ' A6 general configuration (one record), with A3 templates and A4 service providers picked from it.

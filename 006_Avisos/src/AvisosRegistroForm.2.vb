@@ -410,13 +410,13 @@ Partial Public Class AvisosRegistroForm
                 MsgBox("No se puede mostrar el formulario con los datos del destinatario del registro seleccionado porque no hay ningún formulario asociado a dicho destinatario.", MsgBoxStyle.Information, "Atención")
             Else
                 Dim sNombreCompleto As String = CStr(Datos.IsNull(myRow(uxColumnFormularioModificacionDestinatario.DataPropertyName), String.Empty))
-                ' The stored value is split at its last dot into assembly name and type name. For
-                ' example, "A.B.C" gives assembly "A.B" and type "C".
+                ' The stored value is the type's full name; the text before its last dot names the
+                ' assembly. For example, "A.B.C" gives assembly "A.B" and type "A.B.C".
                 Dim iUltimoPunto As Integer = InStrRev(sNombreCompleto, ".")
                 Dim sNombreEnsamblado As String = Mid(sNombreCompleto, 1, iUltimoPunto - 1)
                 Dim sNombreObjeto As String = Mid(sNombreCompleto, iUltimoPunto + 1, sNombreCompleto.Length - iUltimoPunto)
                 Dim myObjectHandle As System.Runtime.Remoting.ObjectHandle
-                myObjectHandle = Activator.CreateInstance(sNombreEnsamblado, sNombreObjeto)
+                myObjectHandle = Activator.CreateInstance(sNombreEnsamblado, sNombreCompleto)
                 Dim myForm As ControlUX.GalvaraFormModi
                 ' The created object must derive from GalvaraFormModi. Otherwise the cast throws
                 ' and the error is only logged.
