@@ -428,9 +428,12 @@ Public Class GeneralDocumentosTests
         Assert.That(Acepta(Sub() clic.Invoke(grid, {New DataGridViewCellEventArgs(grid.Columns("uxColumnDescargar").Index, 0)})), [Is].EqualTo(1))
     End Sub
     ' G54: several files lists at once, from a list that gives its owner sets (the files button of the years): a file made
-    ' in a year's files is listed for that year, not for the other, and again when the year's files are opened once more.
+    ' in a year's files is linked to it under the years' owner type (27, which the main window gives the screen) and listed
+    ' for that year, not for the other, and again when the year's files are opened once more; a family's file is not.
     <Test>
     Public Sub VariosArchivosALaVez()
+        ArchivoDelHost("up_Archivos_Insert")
+        Comun.Datos.Execute("up_Archivos_Propietarios_Insert", "@IdArchivo", 1, "@IdTipoPropietario", 7, "@IdPropietario", 1)
         Comun.Datos.Execute("up_cb_Ejercicios_Insert", "@IdEjercicio", 1, "@Nombre", "2026")
         Comun.Datos.Execute("up_cb_Ejercicios_Insert", "@IdEjercicio", 2, "@Nombre", "2027")
         Dim ejercicios = AbreDesdeMenu(Of ContabilidadEjerciciosForm)()
@@ -451,6 +454,7 @@ Public Class GeneralDocumentosTests
             End If
             Assert.That(Filas(grupo, "uxgrd").Select(Function(r) r("Documento")), [Is].EqualTo(If(año = "2026", {"acta.txt"}, {})))
         Next
+        Assert.That(Comun.Datos.Select("up_Archivos_Propietarios_Select", "@IdArchivo", 2).Rows.Cast(Of DataRow)().Select(Function(r) {r("IdTipoPropietario"), r("IdPropietario")}), [Is].EqualTo({({27, 1})}))
     End Sub
     ' G49: a file kept on FTP (a server of this machine's, read from the files' configuration at the start) goes into the record's folder.
     <Test>

@@ -160,13 +160,22 @@ Public Class PrincipalForm
         Opcion(Of General.InformesFiltrosForm)(general, "Filtros de los orígenes de impresión")
         Opcion(Of General.InformesFiltrosValoresForm)(general, "Valores de los filtros de los informes")
         ' Contabilidad y tesorería
-        Opcion(Of General.ContabilidadEjerciciosForm)(general, "Ejercicios contables")
+        ' The years' files: the owner type and file types' custom field of their designers' files (27, 6).
+        Opcion(Of General.ContabilidadEjerciciosForm)(general, "Ejercicios contables",
+                                                      Sub(f)
+                                                          f.IdTiposPropietariosArchivosEjercicios = 27
+                                                          f.IdCampoEspecificoTipoPropietarioArchivosTipos = 6
+                                                      End Sub)
         Opcion(Of General.ContabilidadCuentasContablesForm)(general, "Cuentas contables")
         Opcion(Of General.ContabilidadAsientosForm)(general, "Libro diario")
         Opcion(Of General.ContabilidadAsientosConceptosForm)(general, "Conceptos de asientos")
         Opcion(Of General.ContabilidadPlanesGeneralesCuentasForm)(general, "Planes generales de cuentas")
         Opcion(Of General.ContabilidadBalancesForm)(general, "Balances")
-        Opcion(Of General.ContabilidadAnaliticaEjerciciosForm)(general, "Ejercicios de contabilidad analítica")
+        Opcion(Of General.ContabilidadAnaliticaEjerciciosForm)(general, "Ejercicios de contabilidad analítica",
+                                                               Sub(f)
+                                                                   f.IdTiposPropietariosArchivosEjercicios = 27
+                                                                   f.IdCampoEspecificoTipoPropietarioArchivosTipos = 6
+                                                               End Sub)
         Opcion(Of General.ContabilidadAnaliticaAsientosForm)(general, "Asientos de contabilidad analítica")
         Opcion(Of General.CuentasTesoreriaForm)(general, "Cuentas de tesorería")
         Opcion(Of General.CuentasTesoreriaSaldosForm)(general, "Saldos de tesorería")
