@@ -61,7 +61,8 @@ Public Class TeldaVanTests
         Next
         Acepta(Sub() Control(Of Button)(datos, "uxButtonGuardar").PerformClick())
         Dim fila = Comun.Datos.Select("up_cf_DatosContacto_Select_Telrivel").Rows.Cast(Of DataRow)().Single()
-        Assert.That({fila("PersonaContacto"), fila("Email"), fila("IdPropietario"), fila("IdTipoPropietario")}, [Is].EqualTo({"Contacto de prueba", "Email de prueba", 8, 18}))
+        ' The procedure sends no key: the new row takes the table's next number.
+        Assert.That({fila("IdDatoContacto"), fila("PersonaContacto"), fila("Email"), fila("IdPropietario"), fila("IdTipoPropietario")}, [Is].EqualTo({1, "Contacto de prueba", "Email de prueba", 8, 18}))
         ' Reopened, the screen reads the saved row without error; the phone, fax, e-mail and address that the procedure
         ' pivots into TelefonoValor… the stand-in leaves empty.
         Dim errores = IO.Path.Combine(GLOBAL_Ruta, "Errores.log")

@@ -220,18 +220,18 @@ Namespace Comun
                 fila(defecto(0)) = Valor(defecto(1))
             Next
             AsignaValores(fila, parametros, {})
-            ' The key: the output parameter, else the key given as 0 or empty, takes the next number; the table's last
-            ' number is kept with it (Ultima), so that a number is never given again after a delete.
+            ' The key: the output parameter, else the key not given or given as 0 or empty, takes the next number; the
+            ' table's last number is kept with it (Ultima), so that a number is never given again after a delete.
             Dim claves As String() = ClavesDe(tabla)
-            If salida Is Nothing AndAlso claves.Length = 1 AndAlso parametros.ContainsKey("@" & claves(0)) Then
-                If {"", "0"}.Contains(Convert.ToString(parametros("@" & claves(0)).Value)) Then salida = parametros("@" & claves(0))
-            End If
-            If salida IsNot Nothing Then
-                Dim clave As DataColumn = Columna(tabla, NombreColumna(salida))
+            Dim nombreClave As String = If(salida Is Nothing, Nothing, NombreColumna(salida))
+            If salida Is Nothing AndAlso claves.Length = 1 AndAlso (Not parametros.ContainsKey("@" & claves(0)) OrElse
+                                                                   {"", "0"}.Contains(Convert.ToString(parametros("@" & claves(0)).Value))) Then nombreClave = claves(0)
+            If nombreClave IsNot Nothing Then
+                Dim clave As DataColumn = Columna(tabla, nombreClave)
                 Dim siguiente As Integer = 1 + tabla.Rows.Cast(Of DataRow)().Select(Function(r) If(IsDBNull(r(clave)), 0, Convert.ToInt32(r(clave)))).
                     Concat({Convert.ToInt32(If(tabla.ExtendedProperties("Ultima"), 0))}).Max()
                 fila(clave) = siguiente
-                If salida.Direction <> ParameterDirection.Input Then salida.Value = siguiente
+                If salida IsNot Nothing Then salida.Value = siguiente
                 tabla.ExtendedProperties("Ultima") = siguiente
             End If
             tabla.Rows.Add(fila)
