@@ -73,7 +73,6 @@ Public Class AvisosTests
     ' A1 notice definitions, A2 its log, A5 its send origins: from the list of notices.
     <Test>
     Public Sub Avisos()
-        Comun.Datos.Execute("up_av_OrigenesEnvio_Insert", "@IdOrigenEnvio", 1, "@Nombre", "Facturas", "@Descripcion", "Facturas emitidas")
         Comun.Datos.Execute("up_av_RegistroAvisos_Insert", "@IdRegistroAviso", 1, "@IdAviso", 1, "@NombreAviso", "Primero", "@IdTipoEstadoEnvio", 16, "@TieneArchivosAdjuntos", 0, "@IdTipoEnvio", 4)
         Dim lista = AbreDesdeMenu(Of AvisosForm)()
         Dim modi = NuevoAviso(lista, "Primero", "no es un correo")
@@ -116,6 +115,14 @@ Public Class AvisosTests
             Pulsa(origenes, "uxToolStripButtonNuevo")
             Dim enlace = Hijo(Of AvisosOrigenesEnvioAvisosModiForm)()
             Dim picker = Elige(Of AvisosOrigenesEnvioForm)(enlace, "uxfndIdOrigenEnvio")
+            ' The first time, the origin is made in the list that the finder opens.
+            If i = 1 Then
+                Pulsa(picker, "uxToolStripButtonNuevo")
+                Dim origen = Hijo(Of AvisosOrigenesEnvioModiForm)()
+                Texto(origen, "uxtxtNombre").Valor = "Facturas"
+                Texto(origen, "uxtxtDescripcion").Valor = "Facturas emitidas"
+                Guarda(origen)
+            End If
             SeleccionaFila(picker, "uxgrd", 0)
             picker.SeleccionaRegistroActual()
             Guarda(enlace)
@@ -123,6 +130,8 @@ Public Class AvisosTests
         Dim repetido = Hijo(Of AvisosOrigenesEnvioAvisosModiForm)()
         Assert.That(Aviso(repetido, Control(Of LabelBuscar)(repetido, "uxfndIdOrigenEnvio")), [Is].EqualTo("Ya existe una relación entre el aviso y el origen de envío seleccionados."))
         Assert.That(Comun.Datos.Select("up_av_AvisosOrigenesEnvio_Select", "@IdAviso", 1, "@IdOrigenEnvio", 1).Rows.Count, [Is].EqualTo(1))
+        ' The list shows the link by its origin's description and its notice's name.
+        Assert.That(Filas(origenes, "uxgrd").Select(Function(r) {r("DescripcionOrigenEnvio"), r("NombreAviso")}), [Is].EqualTo({New Object() {"Facturas emitidas", "Primero"}}))
     End Sub
 
     ' A2: a logged notice sent again from its log: the send dialog is modal, and its sender finder's list opens over it and hands back the account picked.

@@ -224,10 +224,10 @@ Public Class FacturacionTests
         Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
         Dim linea = Datos.Select("up_cf_TarifasFacturacionProveedores_Select").Rows.Cast(Of DataRow)().Single()
         Assert.That({linea("IdTipoTarifaFacturacion"), linea("IdEntidad"), linea("Porcentaje")}.Select(Function(v) CInt(v)), [Is].EqualTo({131, empresa, 12}))
-        ' Opened again, the type chosen shows its saved line.
+        ' Opened again, the type chosen shows its saved line, with its supplier's name.
         modi = AbreDesdeMenu(Of FacturacionTarifasNuevoModiForm)()
         Control(Of LabelCombo)(modi, "uxcmbTipoEntidad").Valor = 131
-        Assert.That(Filas(modi, "uxgrd").Select(Function(r) r("IdEntidad").ToString()), Has.Member(empresa.ToString()))
+        Assert.That(Filas(modi, "uxgrd").Where(Function(r) r("IdEntidad").ToString() = empresa.ToString()).Select(Function(r) r("Entidad")), [Is].EqualTo({"Talleres Ría"}))
     End Sub
 
     ' F7: the billing periods of a contract, from the tariff mark of its row in the clients' invoicing.

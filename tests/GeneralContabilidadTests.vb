@@ -272,7 +272,7 @@ Public Class GeneralContabilidadTests
     <Test>
     Public Sub BalancesYSuVisor()
         Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
-        Dim cuenta = Inserta("up_cb_PlanesGeneralesCuentas_Insert", "@IdPlanGeneralCuenta", "@IdPlanGeneral", 1, "@CodigoCuenta", "430", "@CodigoNombreCuenta", "430 Clientes")
+        Dim cuenta = Inserta("up_cb_PlanesGeneralesCuentas_Insert", "@IdPlanGeneralCuenta", "@IdPlanGeneral", 1, "@CodigoCuenta", "430", "@Nombre", "Clientes", "@CodigoNombreCuenta", "430 Clientes")
         Dim lista = AbreDesdeMenu(Of ContabilidadBalancesForm)()
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim balance = Hijo(Of ContabilidadBalancesModiForm)()
@@ -299,6 +299,13 @@ Public Class GeneralContabilidadTests
         Dim cuentaGuardada = Registros("up_cb_BalancesPartidasCuentas_Select").Single()
         Assert.That({Convert.ToInt32(cuentaGuardada("IdBalancePartida")), Convert.ToInt32(cuentaGuardada("IdPlanGeneralCuenta"))},
                     [Is].EqualTo({Convert.ToInt32(partida("IdBalancePartida")), cuenta}))
+        ' Opened again, the item's account line shows the account's name.
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Dim abierto = Hijo(Of ContabilidadBalancesModiForm)()
+        SeleccionaFila(abierto, "uxgrdPartidas", 0)
+        Assert.That(Filas(abierto, "uxgrdCuentas").Select(Function(r) r("Nombre")), [Is].EqualTo({"Clientes"}))
+        abierto.Close()
 
         ' An official balance (as the database marks it) is not deleted.
         Comun.Datos.Execute("up_cb_Balances_Update", "@IdBalance", id, "@Oficial", 1)

@@ -243,6 +243,7 @@ Public Class GeneralDocumentosTests
             Pulsa(tipos, "uxToolStripButtonNuevo")
             Dim tipo = Hijo(Of ArchivosTiposModiForm)()
             Texto(tipo, "uxtxtNombre").Valor = nombre
+            Texto(tipo, "uxtxtDescripcion").Valor = nombre & " del alumno"
             If nombre = "Títulos" Then Control(Of Button)(tipo, "uxbtnSeleccionarTodo").PerformClick()
             Guarda(tipo)
         Next
@@ -262,6 +263,12 @@ Public Class GeneralDocumentosTests
         Guarda(modi)
         Assert.That(Columna("up_MatrizArchivos_TiposArchivos_Select", "IdTipoArchivo").Select(Function(v) Convert.ToInt32(v)), [Is].EqualTo({1}))
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) {r("Nombre"), r("IdTipoPropietario")}), [Is].EqualTo({New Object() {"Documentación del alumno", 9}}))
+        ' Opened again, its file type shows the type's name and description.
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Dim abierta = Hijo(Of MatrizArchivosModiForm)()
+        Assert.That(Filas(abierta, "uxgrdTiposArchivos").Select(Function(r) {r("TipoArchivo"), r("DescripcionTipoArchivo")}), [Is].EqualTo({New Object() {"Títulos", "Títulos del alumno"}}))
+        abierta.Close()
         SeleccionaFila(lista, "uxgrd", 0)
         Pulsa(lista, "uxToolStripButtonAnadirIntegrantes")
         Dim integrantes = Hijo(Of MatrizArchivosAñadirIntegrantesModiForm)()

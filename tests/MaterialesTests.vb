@@ -152,7 +152,10 @@ Public Class MaterialesTests
         Dim fila = Filas(lista, "uxgrd").Single()
         Assert.That({fila("IdContratoFormacion"), fila("IdContratoFormacionOrdenEnvioMaterial"), fila("NombreEnvio")}, [Is].EqualTo({contrato, orden, "Academia"}))
         Assert.That(Comun.Datos.Select("up_cf_EnviosManualesLineas_Select", "@IdEnvioManuales", fila("IdEnvioManuales")).Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("IdManual")) & "x" & CInt(r("Cantidad"))), [Is].EqualTo({"2x3"}))
-
+        ' Opened again, its material lines show the material's name.
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Assert.That(Filas(Hijo(Of EnviosManualesModiForm)(), "uxgrdManuales").Select(Function(r) r("Manual") & "x" & r("Cantidad")), [Is].EqualTo({"Salax3"}))
 
         Dim ordenes = AbreDesdeMenu(Of OrdenEnvioMaterialesForm)()
         Control(Of Button)(ordenes, "uxbtnBuscar").PerformClick()

@@ -311,6 +311,11 @@ Public Class TeldaVanTests
         Comun.BaseDatosSustituta.RutaArchivo = Comun.BaseDatosSustituta.RutaArchivo
         Global.Principal.Inicio.Inicializa()
         Assert.That(Comun.Datos.Select("up_cf_DatosContacto_Select", "@Valor", "mino@example.com").Rows(0)("IdTipoPropietario"), [Is].EqualTo(18))
+        ' Opened again from the list, the firm shows the name of its CRM client.
+        Busca(asesorias)
+        SeleccionaFila(asesorias, "uxgrdEntidades", 0)
+        Pulsa(asesorias, "uxToolStripButtonModificar")
+        Assert.That(Control(Of LabelBuscar)(Hijo(Of EntidadesModiForm)(), "uxfndCliente").TextoTextBox, [Is].EqualTo("Bar Miño"))
     End Sub
 
     ' T3: an agreement with an advisory firm picked from the entities; one without a description is refused.

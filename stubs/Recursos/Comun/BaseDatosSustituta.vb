@@ -326,7 +326,8 @@ Namespace Comun
                         Continue For
                     End If
                     If nombre.Contains("=") Then
-                        Iguala(resultado, nombre.Split("="c))
+                        Dim partes As String() = nombre.Split("="c)
+                        If partes(1).Contains(".") Then UneComo(tabla, resultado, partes(0), partes(1).Split("."c)) Else Iguala(resultado, partes)
                         Continue For
                     End If
                     If Not enlazada Then
@@ -360,13 +361,29 @@ Namespace Comun
                         Select clave, origen, campo
             Dim ruta = rutas.FirstOrDefault()
             If ruta Is Nothing Then Return resultado.Rows.Cast(Of DataRow)().Any(Function(r) Not IsDBNull(r(destino)))
-            For Each fila As DataRow In resultado.Rows
-                If Not IsDBNull(fila(destino)) OrElse IsDBNull(fila(ruta.clave)) Then Continue For
-                Dim fuente As DataRow = ruta.origen.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Iguales(r(ruta.clave.ColumnName), fila(ruta.clave)))
-                If fuente IsNot Nothing Then fila(destino) = fuente(ruta.campo)
-            Next
+            Rellena(resultado, destino, ruta.clave.ColumnName, ruta.origen, ruta.clave.ColumnName, ruta.campo)
             Return True
         End Function
+
+        ''' <summary>A column that SQL Server's join gives under another name ("*Table X=K.Y", "X=K.Table.Y"): where a row
+        ''' leaves X NULL, it takes column Y of the table whose key the row's column K holds (of Table, by its key).</summary>
+        Private Shared Sub UneComo(ByVal tabla As DataTable, ByVal resultado As DataTable, ByVal nombre As String, ByVal ruta As String())
+            Dim destino As DataColumn = Columna(resultado, nombre)
+            Dim clave As String = ruta(0), campo As String = ruta(ruta.Length - 1)
+            Dim origen As DataTable = If(ruta.Length > 2, CogeTabla(ruta(1)), TablasDeClave(clave).FirstOrDefault(Function(t) t IsNot tabla AndAlso t.Columns.Contains(campo)))
+            If origen Is Nothing OrElse ClavesDe(origen).Length <> 1 OrElse Not origen.Columns.Contains(campo) OrElse Not resultado.Columns.Contains(clave) Then Return
+            Rellena(resultado, destino, clave, origen, ClavesDe(origen)(0), campo)
+        End Sub
+
+        ''' <summary>Where a row leaves the column NULL, it takes the source's column given from the source's row whose key
+        ''' equals the row's.</summary>
+        Private Shared Sub Rellena(ByVal resultado As DataTable, ByVal destino As DataColumn, ByVal clave As String, ByVal origen As DataTable, ByVal claveOrigen As String, ByVal campo As String)
+            For Each fila As DataRow In resultado.Rows
+                If Not IsDBNull(fila(destino)) OrElse IsDBNull(fila(clave)) Then Continue For
+                Dim fuente As DataRow = origen.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Iguales(r(claveOrigen), fila(clave)))
+                If fuente IsNot Nothing Then fila(destino) = fuente(campo)
+            Next
+        End Sub
 
         ''' <summary>SQL Server's join through a link table that a "*Table Link Column…" line names: when a parameter asks
         ''' for a column named after the link, each row goes once for each of its links (the link table's rows that hold
