@@ -409,13 +409,13 @@ Public Class GeneralSociedadesTests
         Rellena(grid, "Web", "Texto", True)
         Guarda(grid.FindForm())
         grid = Campos(sociedades)
-        For Each campo In {"Talla", "Fax"}
+        For Each campo In {"Fax", "Talla"}
             Menu(grid, "AñadirRegistro")
             Rellena(grid, campo, If(campo = "Talla", "Valores", "Texto"), False)
         Next
         Guarda(grid.FindForm())
         Assert.That(Comun.Datos.Select("up_CamposEspecificos_Select").Rows.Cast(Of DataRow)().Select(Function(r) {r("Nombre"), r("IdTipoCampoEspecifico"), r("Orden"), r("Obligatorio")}),
-                    [Is].EqualTo({({"Web", 54, 1, "1"}), ({"Talla", 56, 2, "0"}), ({"Fax", 54, 3, "0"})}))
+                    [Is].EqualTo({({"Web", 54, 1, "1"}), ({"Fax", 54, 2, "0"}), ({"Talla", 56, 3, "0"})}))
 
         grid = Campos(sociedades, "Talla")
         EnDialogo(Of CamposEspecificosValoresPosiblesModiForm)(
@@ -428,13 +428,15 @@ Public Class GeneralSociedadesTests
                 Next
                 Guarda(valores)
             End Sub)
-        Assert.That(Comun.Datos.Select("up_CamposEspecificosValoresPosibles_Select").Rows.Cast(Of DataRow)().Select(Function(r) {r("Nombre"), r("Orden"), r("IdCampoEspecifico")}), [Is].EqualTo({({"S", 1, 2}), ({"M", 2, 2})}))
+        Assert.That(Comun.Datos.Select("up_CamposEspecificosValoresPosibles_Select").Rows.Cast(Of DataRow)().Select(Function(r) {r("Nombre"), r("Orden"), r("IdCampoEspecifico")}), [Is].EqualTo({({"S", 1, 3}), ({"M", 2, 3})}))
 
-        ' A field with values is not deleted; another one, then, is. The mandatory one shows ticked.
+        ' A field with values is not deleted; another one, then, is, from its name cell that the grid opened as it was
+        ' clicked, and the field that takes its row keeps its own name. The mandatory one shows ticked.
         grid = Campos(sociedades, "Talla")
         Assert.That(grid.Rows.Cast(Of DataGridViewRow)().Select(Function(f) f.Cells("uxColumnObligatorio").FormattedValue), [Is].EqualTo({True, False, False}))
         Assert.That(Responde(Sub() Menu(grid, "EliminarRegistros")), [Is].EqualTo({"No puede eliminar el campo Talla porque tiene valores asignados."}))
-        grid.CurrentCell = grid.Rows(2).Cells("uxColumnNombre")
+        grid.CurrentCell = grid.Rows(1).Cells("uxColumnNombre")
+        Application.DoEvents()
         Menu(grid, "EliminarRegistros")
         Guarda(grid.FindForm())
         Assert.That(Comun.Datos.Select("up_CamposEspecificos_Select").Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EqualTo({"Web", "Talla"}))

@@ -106,11 +106,13 @@ Public Class MultiDataGridView
         End If
     End Sub
 
-    ''' <summary>Marks the selected rows (or the current one) deleted; GuardaDatos deletes them.</summary>
+    ''' <summary>Marks the selected rows (or the current one) deleted; GuardaDatos deletes them. The cell
+    ''' still being typed in is ended first, so that its text stays in its own row.</summary>
     Public Sub EliminarRegistros(ByVal conTransaccion As Boolean)
         PermitirEliminarRegistrosSeleccionadosActualmente = True
         RaiseEvent AntesDeEliminar(Me, EventArgs.Empty)
         If Not PermitirEliminarRegistrosSeleccionadosActualmente Then Return
+        If Not EndEdit() Then CancelEdit()
         Dim filas As List(Of DataGridViewRow) = SelectedCells.Cast(Of DataGridViewCell)().Select(Function(c) c.OwningRow).Union(SelectedRows.Cast(Of DataGridViewRow)()).Distinct().ToList()
         If filas.Count = 0 AndAlso CurrentRow IsNot Nothing Then filas.Add(CurrentRow)
         If filas.Count = 0 AndAlso Rows.Count > 0 Then filas.Add(Rows(0))
