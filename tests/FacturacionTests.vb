@@ -252,9 +252,12 @@ Public Class FacturacionTests
         ' A period already invoiced is not edited.
         grid.CurrentCell = grid.Rows(0).Cells("uxColumnTarifa")
         Assert.That(Responde(Sub() grid.BeginEdit(False)), [Is].EqualTo({"Atención. No se puede modificar un período facturado."}))
-        CType(grid.Rows(1).DataBoundItem, DataRowView).Row("Horas_manual") = 35
+        ' The other's hours, still being typed as Guardar is pressed on the tool bar, are saved.
+        grid.CurrentCell = grid.Rows(1).Cells("uxColumnHoras_manual")
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = "38"
         Pulsa(periodos, "uxToolStripButtonGuardar")
-        Assert.That(Datos.SelectRegistro("up_cf_ContratosFormacionFacturacion_Select", "@IdContratoFormacionFacturacion", periodo)("Horas_manual"), [Is].EqualTo(35))
+        Assert.That(CInt(Datos.SelectRegistro("up_cf_ContratosFormacionFacturacion_Select", "@IdContratoFormacionFacturacion", periodo)("Horas_manual")), [Is].EqualTo(38))
     End Sub
 
     ' F8: the export configuration of a training centre, opened as TeldaVan's entities screen opens it.

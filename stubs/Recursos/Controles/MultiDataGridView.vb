@@ -122,11 +122,11 @@ Public Class MultiDataGridView
         Next
     End Sub
 
-    ''' <summary>Ends, in every such grid of the screen, the edit of the cell a user is still typing in:
+    ''' <summary>Ends, in every grid of the screen, the edit of the cell a user is still typing in:
     ''' a tool bar button takes no focus from the grid, and its save then sees what was typed.</summary>
     Public Shared Sub TerminaEdiciones(ByVal contenedor As Control)
         For Each c As Control In contenedor.Controls
-            If TypeOf c Is MultiDataGridView Then CType(c, MultiDataGridView).EndEdit() Else TerminaEdiciones(c)
+            If TypeOf c Is DataGridView Then CType(c, DataGridView).EndEdit() Else TerminaEdiciones(c)
         Next
     End Sub
 
