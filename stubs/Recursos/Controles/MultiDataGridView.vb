@@ -106,11 +106,13 @@ Public Class MultiDataGridView
         End If
     End Sub
 
-    ''' <summary>Marks the selected rows (or the current one) deleted; GuardaDatos deletes them.</summary>
+    ''' <summary>Marks the selected rows (or the current one) deleted; GuardaDatos deletes them. The cell
+    ''' still being typed in is ended first, so that its text stays in its own row.</summary>
     Public Sub EliminarRegistros(ByVal conTransaccion As Boolean)
         PermitirEliminarRegistrosSeleccionadosActualmente = True
         RaiseEvent AntesDeEliminar(Me, EventArgs.Empty)
         If Not PermitirEliminarRegistrosSeleccionadosActualmente Then Return
+        If Not EndEdit() Then CancelEdit()
         Dim filas As List(Of DataGridViewRow) = SelectedCells.Cast(Of DataGridViewCell)().Select(Function(c) c.OwningRow).Union(SelectedRows.Cast(Of DataGridViewRow)()).Distinct().ToList()
         If filas.Count = 0 AndAlso CurrentRow IsNot Nothing Then filas.Add(CurrentRow)
         If filas.Count = 0 AndAlso Rows.Count > 0 Then filas.Add(Rows(0))
@@ -120,11 +122,11 @@ Public Class MultiDataGridView
         Next
     End Sub
 
-    ''' <summary>Ends, in every such grid of the screen, the edit of the cell a user is still typing in:
+    ''' <summary>Ends, in every grid of the screen, the edit of the cell a user is still typing in:
     ''' a tool bar button takes no focus from the grid, and its save then sees what was typed.</summary>
     Public Shared Sub TerminaEdiciones(ByVal contenedor As Control)
         For Each c As Control In contenedor.Controls
-            If TypeOf c Is MultiDataGridView Then CType(c, MultiDataGridView).EndEdit() Else TerminaEdiciones(c)
+            If TypeOf c Is DataGridView Then CType(c, DataGridView).EndEdit() Else TerminaEdiciones(c)
         Next
     End Sub
 
