@@ -17,16 +17,14 @@ Public Class FacturacionTests
         If myServicioInformes IsNot Nothing Then Ajustes(ServicioInformes) = myServicioInformes
     End Sub
 
-    ''' <summary>The definitions and settings invoicing reads: months, the training centre, the export
-    ''' configuration with its password, and a client.</summary>
+    ''' <summary>The definitions invoicing reads: months, the training centre (the first entity, which a new database's
+    ''' IdEntidadCentroFormacion names), the export configuration with its password, and a client.</summary>
     Private Function Prepara() As Integer
         Dim meses = {"Enero", "Febrero", "Marzo", "Abril", "Mayo", "Junio", "Julio", "Agosto", "Septiembre", "Octubre", "Noviembre", "Diciembre"}
         For i As Integer = 0 To 11
             Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 93 + i, "@IdTipoDefinicion", 24, "@Nombre", meses(i))
         Next
-        Dim centro = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Centro Norte", "@RazonSocial", "Centro Norte S.L.", "@Representante", "Luis Gil")
-        Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "IdEntidadCentroFormacion", "@Valor", centro)
-        Inserta("up_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 1)
+        Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Centro Norte", "@RazonSocial", "Centro Norte S.L.", "@Representante", "Luis Gil")
         Inserta("up_cf_ConfiguracionesExportacion_Insert", "@IdConfiguracionExportacion", "@Contraseña", "clave", "@DirectorioArchivos", IO.Path.GetTempPath(),
                 "@DirectorioEjecutableImportacion", IO.Path.GetTempPath(), "@BaseDatosEjecutableImportacion", "GLOBE")
         ' The report service, which the export reaches, is looked for on this machine until the test ends.
@@ -198,7 +196,6 @@ Public Class FacturacionTests
         Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 130, "@IdTipoDefinicion", 28, "@Nombre", "Asesoría")
         Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 131, "@IdTipoDefinicion", 28, "@Nombre", "Entidad colaboradora")
         Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 12, "@IdTipoDefinicion", 4, "@Nombre", "CIF")
-        Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "AnchuraMaximaLogotipoEntidad", "@Valor", "200")
         Dim modi = AbreDesdeMenu(Of FacturacionTarifasNuevoModiForm)()
         Control(Of LabelCombo)(modi, "uxcmbTipoEntidad").Valor = 131
         Dim entidad = Control(Of LabelBuscar)(modi, "uxfndEntidad")

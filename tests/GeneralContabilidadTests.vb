@@ -153,7 +153,6 @@ Public Class GeneralContabilidadTests
         Assert.That(Filas(mayor, "uxgrd").Count, [Is].EqualTo(2))
         Assert.That({"uxtxtDebe", "uxtxtHaber", "uxtxtSaldo"}.Select(Function(t) Control(Of LabelText)(mayor, t).Valor), [Is].EqualTo({"150,00", "60,00", "90,00"}))
         ' Printing hands the account to the report screen of General.dll.
-        Comun.Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Assert.That(Acepta(Sub() Pulsa(mayor, "uxToolStripButtonInformes")), [Is].EqualTo(0))
         Assert.That(Hijo(Of InformesImpresion2Form)().ImpresionInformes.DataTableElementosOrigen.Rows(0)("CodigoCuentaNombre"), [Is].EqualTo("43000001 Clientes"))
     End Sub

@@ -429,7 +429,6 @@ Public Class GeneralContactosTests
         ' The configuration is read once a run, as the program reads it at its start.
         ModuloCampañasForm.Config.instance = CType(Activator.CreateInstance(GetType(ModuloCampañasForm.Config), True), ModuloCampañasForm.Config)
         Inserta("up_cp_Campañas_Insert", "@IdCampaña", "@Nombre", "Verano")
-        Comun.Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Dim lista = AbreDesdeMenu(Of ModuloCampañasForm)()
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
         SeleccionaFila(lista, "uxgrd", 0)

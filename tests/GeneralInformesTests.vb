@@ -17,7 +17,6 @@ Public Class GeneralInformesTests
 
     ''' <summary>The print screen as its callers open it, on records of an origin.</summary>
     Private Function AbreImpresion(ByVal registros As DataTable, ByVal campoId As String, Optional ByVal idTipoPropietario As Integer = 0) As InformesImpresion2Form
-        Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Dim formulario As New InformesImpresion2Form
         formulario.ImpresionInformes = New ImpresionInformes
         formulario.ImpresionInformes.IdOrigenImpresion = 1
@@ -99,12 +98,11 @@ Public Class GeneralInformesTests
         Dim linea As DataRow = Datos.SelectRegistro("up_FacturasProveedoresLineas_Select", "@IdFacturaProveedor", factura("IdFacturaProveedor"))
         Assert.That({linea("Concepto"), linea("PorcentajeIVAYRecargo"), linea("PorcentajeRetencion")}, [Is].EqualTo({"Curso", "21.00", "0.00"}))
     End Sub
-    ' G67: the print screen picks a send configuration that its list screen adds, which files what it sends under a file
+    ' G67: the print screen, its "Envío especial" ticked, picks a send configuration that its list screen adds, which files what it sends under a file
     ' type with access for the records' owner type (the companies' files, 11), made on the file types' screen.
     <Test>
     Public Sub ConfiguracionDeEnvios()
         Datos.Execute("up_in_OrigenesImpresion_Insert", "@IdOrigenImpresion", 1, "@Nombre", "Clientes")
-        Datos.Execute("up_Configuracion_Insert", "@Nombre", "InformesFuncionalidadPrueba", "@Valor", 1)
         Pulsa(AbreDesdeMenu(Of ArchivosTiposForm)(), "uxToolStripButtonNuevo")
         Dim tipo = Hijo(Of ArchivosTiposModiForm)()
         Control(Of LabelText)(tipo, "uxtxtNombre").Valor = "Facturas enviadas"
@@ -114,6 +112,7 @@ Public Class GeneralInformesTests
         registros.Columns.Add("IdSociedad", GetType(Integer))
         registros.Rows.Add(4)
         Dim impresion = AbreImpresion(registros, "IdSociedad", 11)
+        Control(Of CheckBox)(impresion, "uxchkPrueba").Checked = True
         Control(Of CheckBox)(impresion, "uxchkPlantilla").Checked = True
         Dim lista = Elige(Of InformesConfiguracionEnviosForm)(impresion, "uxfndPlantilla")
 
@@ -273,7 +272,6 @@ Public Class GeneralInformesTests
     ' list opens it (UsarVersion2): a Word letter filled by its external function for each record.
     <Test>
     Public Sub CartaDeCadaRegistroConElMotorDeVersion2()
-        Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Informe("Carta.doc", "Carta de la ficha", "Ficha de xNombreAlumnox xPrimerApellidoAlumnox", "@FuncionExterna", 1, "@Ensamblado", "General.dll", "@Clase", "FuncionesExternas", "@Funcion", "CartaEnvioFichaAlumno",
                 "@IdOrigenImpresion", 190)
         ' A manual shipment of a shipment order: its list carries the order's id, so the letter reads the student from the order.
@@ -296,7 +294,6 @@ Public Class GeneralInformesTests
     ' (which send no print type) are printed one file a record.
     <Test>
     Public Sub InformesTraidosConElMotorDeVersion2()
-        Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         For Each nombre In {"Ana", "Eva"}
             Inserta("up_cf_EnviosManuales_Insert", "@IdEnvioManuales", "@NombreEnvio", nombre)
         Next
@@ -341,7 +338,7 @@ Public Class GeneralInformesTests
             Dim local = Datos.SelectRegistro("up_in_Informes_Select", "@Nombre", IO.Path.GetFileName(plantilla))
             Assert.That({local("Descripcion"), Text.Encoding.UTF8.GetString(CType(local("Informe"), Byte()))}, [Is].EqualTo({"Informe propio", "<propio/>"}))
             Dim catalogo As New DataSet
-            catalogo.ReadXml(New IO.StringReader(New GalvaraInformes.GalvaraInformesSrv().ObtenerInformesSinBinarios(0, 7, 1, 0)))
+            catalogo.ReadXml(New IO.StringReader(New GalvaraInformes.GalvaraInformesSrv().ObtenerInformesSinBinarios(0, 1, 1, 0)))
             Assert.That(catalogo.Tables("Informes").Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EqualTo({IO.Path.GetFileName(plantilla)}))
         Finally
             servidor.Detener()
@@ -351,7 +348,6 @@ Public Class GeneralInformesTests
     ' G63: barcode labels of records, printed through the basic print screen.
     <Test>
     Public Sub EtiquetasDeCodigoDeBarras()
-        Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Informe("Etiquetas.rpt", "Etiquetas de cajas", "informe")
         Dim etiquetas As New ImprimirCodigoBarras With {.IdTipoPropietario = 5, .CadenaIdsPropietarios = "11,12", .CadenaDescripcion = "Caja A#Caja B", .CampoValorId = "CodigoBarrasPropio", .MdiParent = Principal}
         etiquetas.Show()
@@ -388,7 +384,6 @@ Public Class GeneralInformesTests
     <Test>
     Public Sub ImportacionDeInformesDelServicio()
         Assert.That(Responde(Sub() Call New InformesImportacionForm With {.MdiParent = Principal}.Show()), [Is].EqualTo({"No se ha especificado el IdOrigenImpresion."}))
-        Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Informe("Ficha.xml", "Ficha del cliente", "<ficha/>")
         Datos.Execute("up_in_Informes_OrigenesImpresion_Insert", "@IdInformeOrigenImpresion", 1, "@IdInforme", 1, "@IdOrigenImpresion", 1)
         Datos.Execute("up_in_OrigenesImpresion_Filtros_Insert", "@IdOrigenImpresionFiltro", 1, "@IdOrigenImpresion", 1, "@Nombre", "País")
@@ -417,7 +412,6 @@ Public Class GeneralInformesTests
     ' "Actualizar"; a new report is neither default nor custom, so each shows its mark (none read a default of no value).
     <Test>
     Public Sub InformesNuevosTraidosPorLaPantallaDeImpresion()
-        Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Dim errores = IO.Path.Combine(Recursos.Declaraciones.GLOBAL_Ruta, "Errores.log")
         Dim anotados = If(IO.File.Exists(errores), IO.File.ReadAllText(errores), String.Empty).Length
         Dim servidor = ServidorInformes(Catalogo(58))

@@ -107,7 +107,6 @@ Public Class MaterialesTests
         Inserta("up_cf_EnviosManuales_Insert", "@IdEnvioManuales", "@IdContratoFormacionOrdenEnvioMaterial", orden, "@Telefono", "600000000", "@NombreEnvio", "Ana",
                 "@Alumno", "Pérez, Ana", "@DireccionEnvio", "Rúa Nova 2", "@CodigoPostalEnvio", "27001", "@PoblacionEnvio", "Lugo", "@OcupacionProfesional", "Cocina",
                 "@ObservacionesEntrega", "Tarde", "@TipoServicioCambioTexto", "No")
-        Comun.Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Comun.Datos.Execute("up_in_Informes_Insert", "@IdInforme", 1, "@Nombre", "Etiquetas.xml", "@Descripcion", "Etiquetas", "@Informe", Text.Encoding.UTF8.GetBytes("<etiqueta/>"),
                             "@Version", 1, "@Publicado", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@FuncionExterna", 0, "@TipoImpresion", "Individual")
         Dim lista = AbreDesdeMenu(Of OrdenEnvioMaterialesForm)()
@@ -169,7 +168,6 @@ Public Class MaterialesTests
         Inserta("up_cf_CertificacionFormacion_Insert", "@IdCertificacionFormacion", "@IdContratoFormacion", 5, "@RepresentanteCentroImparticion", "Luis Gil", "@DocumentoRepresentanteCentroImparticion", "1X",
                 "@Cliente", "Hotel Sol", "@DocumentoCliente", "B1", "@DireccionCliente", "-", "@CentroImparticion", "-", "@IdentificadorCentroImparticion", "-", "@DireccionCentroImparticion", "-",
                 "@LocalidadCentroImparticion", "Vigo", "@FechaFinContrato", "31/01/2027", "@Alumno", "Ana Pérez", "@DocumentoAlumno", "12345678Z", "@NombreOcupacion", "Camarera", "@HorasTotalesOCupacion", 37.5)
-        Comun.Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Comun.Datos.Execute("up_in_Informes_Insert", "@IdInforme", 1, "@Nombre", "Certificado.doc", "@Descripcion", "Certificado de aprovechamiento",
                             "@Informe", Text.Encoding.UTF8.GetBytes("xNombreAlumnox (xDocumentoAlumnox), xHorasTotalesOcupacionx h de xNombreOcupacionx en xClientex"),
                             "@Version", 1, "@Publicado", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@TipoImpresion", "Individual",
@@ -190,7 +188,6 @@ Public Class MaterialesTests
     Public Sub CartasDeVariosEnviosManuales()
         Dim contrato = Siembra()
         Dim orden = Inserta("up_cf_ContratosFormacionOrdenEnvioMateriales_Insert", "@IdContratoFormacionOrdenEnvioMaterial", "@IdContratoFormacion", contrato, "@NombreEnvio", "Academia")
-        Comun.Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Comun.Datos.Execute("up_in_Informes_Insert", "@IdInforme", 1, "@Nombre", "Carta.doc", "@Descripcion", "Carta", "@Informe", Text.Encoding.UTF8.GetBytes("Estimado alumno"),
                             "@Version", 1, "@Publicado", 1, "@Predeterminado", 1, "@Personalizado", 0, "@PermitePaginacion", 1, "@Comprimido", 0, "@FuncionExterna", 0, "@TipoImpresion", "Individual")
         Dim lista = AbreDesdeMenu(Of EnviosManualesForm)()

@@ -147,8 +147,7 @@ Public Class TeldaVanTests
     Public Sub Personal()
         Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 11, "@IdTipoDefinicion", 4, "@Nombre", "NIF")
         Inserta("up_cf_Provincias_Insert", "@IdProvincia", "@Nombre", "Lugo")
-        Dim españa = Inserta("up_cf_Paises_Insert", "@IdPais", "@Nombre", "España")
-        Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "PaisPorDefecto", "@Valor", CStr(españa))
+        Inserta("up_cf_Paises_Insert", "@IdPais", "@Nombre", "España")
         Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 25, "@IdTipoDefinicion", 8, "@Nombre", "Tutor")
         Comun.Datos.Execute("up_fx_PersonalActivo_Insert", "@IdPersonal", 70, "@Nombre", "Marta Ríos")
         ' The partner's record, as its staff procedure gives it, alone in the data.
@@ -221,7 +220,6 @@ Public Class TeldaVanTests
     ' T2: clients added from the main window's clients' list, of a client's type, the first one on an empty database with its contact data typed in its grids (a client's document already used refused), filtered, edited and deleted.
     <Test>
     Public Sub Entidades()
-        Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "AnchuraMaximaLogotipoEntidad", "@Valor", "200")
         Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 12, "@IdTipoDefinicion", 4, "@Nombre", "CIF")
         Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 74, "@IdTipoDefinicion", 19, "@Nombre", "Empresa")
         Dim lista = AbreDesdeMenu(Of EntidadesForm)("Entidades: clientes")
@@ -278,7 +276,6 @@ Public Class TeldaVanTests
     ' T6: a new advisory firm takes its names from the CRM client picked in the clients' list.
     <Test>
     Public Sub ClientesCrm()
-        Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "AnchuraMaximaLogotipoEntidad", "@Valor", "200")
         Dim cliente = Inserta("up_fx_Clientes_Insert", "@IdCliente", "@Nombre", "Hostal Sil SL", "@NombreComercial", "Hostal Sil", "@RazonSocial", "Hostal Sil SL",
                               "@IdTipoDocumentoIdentificacion", 0, "@CIF", "B27111111", "@CP", "27001",
                               "@Direccion", "Rúa Nova 2", "@Poblacion", "Lugo", "@IdProvincia", 0, "@IdConsultor", 0, "@IdColaborador", 0,
@@ -329,12 +326,10 @@ Public Class TeldaVanTests
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Descripcion") & "/" & r("IdEntidad") & "/" & r("IdConsultor")), [Is].EqualTo({"Acuerdo marco/" & asesoria & "/" & consultor}))
     End Sub
 
-    ' T5: the first occupation, with its training centre, a module, and its training programme sent to the FTP server.
+    ' T5: the first occupation, with its training centre, a module, and its training programme sent to the FTP server; the new
+    ' occupation's screen loads without error (it reads a new database's days for the materials and the student's start).
     <Test>
     Public Sub Ocupaciones()
-        For Each nombre In {"DiasFechaLimiteEnvioMaterialesDidacticos", "DiasRetrasoAltaAlumno"}
-            Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", nombre, "@Valor", "10")
-        Next
         Inserta("up_cf_Directorios_Insert", "@IdDirectorio", "@Direccion", "ftp.example", "@Usuario", "cf", "@Contrasena", "clave", "@Principal", 1)
         Dim examen = Inserta("up_cf_Examenes_Insert", "@IdExamen", "@Nombre", "Sala 1")
         Dim centro = Entidad("Academia Sil", "B27111111")
@@ -342,8 +337,11 @@ Public Class TeldaVanTests
         IO.File.Delete(registro)
         Dim lista = AbreDesdeMenu(Of OcupacionesProfesionalesForm)()
         Busca(lista, "uxButtonBuscar")
+        Dim errores = IO.Path.Combine(GLOBAL_Ruta, "Errores.log")
+        Dim anotados = If(IO.File.Exists(errores), IO.File.ReadAllText(errores), String.Empty).Length
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim ocupacion = Hijo(Of OcupacionesProfesionalesModiForm)()
+        Assert.That(If(IO.File.Exists(errores), IO.File.ReadAllText(errores), String.Empty).Substring(anotados), [Is].Empty)
         Texto(ocupacion, "uxtxtNombre").Text = "Camarero"
         Assert.That(EligeEntidad(ocupacion, "uxfndEntidadImpartidora"), [Is].EqualTo(centro))
         Acepta(Sub() Control(Of Button)(ocupacion, "uxbtnGuardar").PerformClick())
@@ -375,7 +373,6 @@ Public Class TeldaVanTests
     ' T1: training contracts: a contract found, its withdrawal dated (one without a date refused), extended, and opened.
     <Test>
     Public Sub Contratos()
-        Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "PaisPorDefecto", "@Valor", "1")
         ' A contract as its procedure gives it, with every column its screens read.
         Dim parametros As New Comun.Datos.GestorParametros
         parametros.Add("@IdContratoFormacion", 0, ParameterDirection.Output)
@@ -475,7 +472,6 @@ Public Class TeldaVanTests
     ' T2/F3: a collaborating company added from the main window's collaborating companies' list, of its type, opens its tariffs from that list.
     <Test>
     Public Sub TarifasDesdeEmpresasColaboradoras()
-        Inserta("up_cf_Configuracion_Insert", "@IdConfiguracion", "@Nombre", "AnchuraMaximaLogotipoEntidad", "@Valor", "200")
         Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 12, "@IdTipoDefinicion", 4, "@Nombre", "CIF")
         Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 16, "@IdTipoDefinicion", 13, "@Nombre", "Empresa colaboradora")
         Dim lista = AbreDesdeMenu(Of EntidadesForm)("Entidades: empresas colaboradoras")
