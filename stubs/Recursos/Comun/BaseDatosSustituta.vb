@@ -14,6 +14,8 @@ Namespace Comun
         Private Shared myEsquema As Dictionary(Of String, String())
         Private Shared myFilasIniciales As List(Of String())
         Private Shared myUniones As Dictionary(Of String, String())
+        ''' <summary>The tables that the stand-in has answered, as it gave them to the caller.</summary>
+        Private Shared ReadOnly myRespuestas As New Runtime.CompilerServices.ConditionalWeakTable(Of DataTable, Object)
 
         Private Sub New()
         End Sub
@@ -116,7 +118,14 @@ Namespace Comun
             Return texto
         End Function
 
+        ''' <summary>Runs a procedure; the table it answers is kept in mind (CompletaColumnas).</summary>
         Public Shared Function Ejecuta(ByVal procedimiento As String, ByVal parametros As Datos.GestorParametros) As DataTable
+            Dim respuesta As DataTable = Responde(procedimiento, parametros)
+            myRespuestas.Add(respuesta, Nothing)
+            Return respuesta
+        End Function
+
+        Private Shared Function Responde(ByVal procedimiento As String, ByVal parametros As Datos.GestorParametros) As DataTable
             Dim partes As String() = procedimiento.Split("_"c)
             Dim posicion As Integer = Array.FindIndex(partes, Function(p) Acciones.Contains(p, StringComparer.OrdinalIgnoreCase))
             If Not partes(0).Equals("up", StringComparison.OrdinalIgnoreCase) OrElse posicion < 2 Then Return New DataTable
@@ -159,6 +168,17 @@ Namespace Comun
             End SyncLock
             Return New DataTable
         End Function
+
+        ''' <summary>Adds, empty, to the stand-in's answer that a grid shows the columns that the grid binds and the answer
+        ''' lacks: the host's procedure gives them (its joins and computed values, which the stand-in does not answer).
+        ''' Any other table (one that the caller makes, a copy of an answer) stays as it is.</summary>
+        Public Shared Sub CompletaColumnas(ByVal tabla As DataTable, ByVal columnas As IEnumerable(Of String))
+            Dim nada As Object = Nothing
+            If tabla Is Nothing OrElse Not myRespuestas.TryGetValue(tabla, nada) Then Return
+            For Each columna As String In columnas.Where(Function(c) Not String.IsNullOrEmpty(c) AndAlso Not tabla.Columns.Contains(c)).ToList()
+                tabla.Columns.Add(columna)
+            Next
+        End Sub
 
         ''' <summary>Whether the plain action answers up_Table_Action_Qualifier: a qualifier is the procedure's own logic
         ''' (Delete_NoUsados, Insert_Delete, InsertYUpdate_PorcentajeGeneral…), which changes nothing, except where it names

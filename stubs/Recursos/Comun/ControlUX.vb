@@ -50,15 +50,12 @@ Namespace Comun
             Return If(grid Is Nothing, Nothing, FilaDe(grid.CurrentRow))
         End Function
 
-        ''' <summary>Shows a table in a grid, through the grid's own columns when it has them.</summary>
+        ''' <summary>Shows a table in a grid, through the grid's own columns when it has them. The table stays as the
+        ''' caller made it; only the stand-in database's answer gets the columns the grid shows (BaseDatosSustituta.CompletaColumnas).</summary>
         Public Sub CargaGrid(ByVal tabla As DataTable, ByVal grid As DataGridView, Optional ByVal formatear As Boolean = True, Optional ByVal metodo As MetodoFormato = MetodoFormato.Automatico)
             ' Columns made from an earlier table are made again from the new one.
             grid.AutoGenerateColumns = grid.Columns.Count = 0 OrElse (grid.AutoGenerateColumns AndAlso grid.DataSource IsNot Nothing)
-            If tabla IsNot Nothing Then
-                For Each columna As DataGridViewColumn In grid.Columns
-                    If Not String.IsNullOrEmpty(columna.DataPropertyName) AndAlso Not tabla.Columns.Contains(columna.DataPropertyName) Then tabla.Columns.Add(columna.DataPropertyName)
-                Next
-            End If
+            BaseDatosSustituta.CompletaColumnas(tabla, grid.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.DataPropertyName))
             grid.DataSource = tabla
         End Sub
 
