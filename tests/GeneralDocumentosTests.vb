@@ -377,7 +377,8 @@ Public Class GeneralDocumentosTests
         Assert.That(Columna("up_ArchivosAgrupaciones_Archivos_Select", "IdArchivoAgrupacion"), [Is].EquivalentTo({9, id}))
     End Sub
 
-    ' G53: the files' family tree: a family added by naming a new root and deleted; a family's files, one added to it alone.
+    ' G53: the files' family tree: a family added by naming a new root and deleted; a family's files, one added to it alone
+    ' and listed under it alone.
     <Test>
     Public Sub ArbolDeArchivos()
         Comun.Datos.Execute("up_ArchivosArbol_Insert", "@IdArchivosArbol", 1, "@Nombre", "Contratos", "@ArbolPadreGalvara", 0)
@@ -396,8 +397,8 @@ Public Class GeneralDocumentosTests
         Responde(Sub() Control(Of Button)(arbol, "uxbtnEliminar").PerformClick())
         Assert.That(Columna("up_ArchivosArbol_Select", "Nombre"), [Is].EquivalentTo({"Contratos", "Firmados"}))
 
-        Dim firmados = familias.Nodes(0).Nodes(0)
-        GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(familias, {New TreeNodeMouseClickEventArgs(firmados, MouseButtons.Left, 1, 0, 0)})
+        Dim pulsaNodo = Sub(nodo As TreeNode) GetType(TreeView).GetMethod("OnNodeMouseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(familias, {New TreeNodeMouseClickEventArgs(nodo, MouseButtons.Left, 1, 0, 0)})
+        pulsaNodo(familias.Nodes(0).Nodes(0))
         Dim archivos = Control(Of Archivos2Form)(arbol, "Archivos2Form")
         Dim propietario = Control(Of FiltroBuscar)(archivos, "uxfltPropietario")
         Assert.That({propietario.Valor, propietario.TextBox.Text}, [Is].EqualTo({2, "Firmados"}))
@@ -409,6 +410,10 @@ Public Class GeneralDocumentosTests
         EligeArchivo(Archivo("acta.txt", "Acta"), Sub() Control(Of Button)(modi, "uxbtnExaminar").PerformClick())
         Guarda(modi)
         Assert.That(Comun.Datos.Select("up_Archivos_Propietarios_Select").Rows.Cast(Of DataRow)().Select(Function(r) {r("IdTipoPropietario"), r("IdPropietario")}), [Is].EqualTo({({7, 2})}))
+        pulsaNodo(familias.Nodes(0))
+        Assert.That(Filas(archivos, "uxgrd"), [Is].Empty)
+        pulsaNodo(familias.Nodes(0).Nodes(0))
+        Assert.That(Filas(archivos, "uxgrd").Select(Function(r) r("Documento")), [Is].EqualTo({"acta.txt"}))
     End Sub
     ' G51: files of every owner type, with the records each belongs to; a work folder is not downloaded.
     <Test>

@@ -38,9 +38,9 @@ Namespace Comun
             Public bResultadoEliminacion As Boolean
             Public myDataTableGeneradorEnvios As DataTable
             Public myImpresionInformes2Form As Form
-            ''' <summary>The filters the screen locked on while it opened (ticked and greyed, as a caller's presets);
-            ''' Nothing until it has opened.</summary>
-            Private myFiltrosFijados As List(Of FiltroBase)
+            ''' <summary>The filters the screen locked on while it opened or in a later run of its PostInicializacion
+            ''' (ticked and greyed, as a caller's presets); Nothing until it has opened.</summary>
+            Private myFiltrosFijados As HashSet(Of FiltroBase)
             Public Property EliminarRegistrosConTeclaDelete As Boolean = True
 
             Public ReadOnly Property iTipoAccesoDatos As TipoAccesoDatosFormulario
@@ -160,10 +160,21 @@ Namespace Comun
                     ' After the buttons' Tags are joined: the markers' bar joins its own buttons.
                     AñadeBotonesModulos()
                     PostInicializacion()
-                    myFiltrosFijados = Descendientes(Me).OfType(Of FiltroBase)().Where(Function(f) f.Checked AndAlso Not f.Enabled).ToList()
+                    myFiltrosFijados = New HashSet(Of FiltroBase)(Descendientes(Me).OfType(Of FiltroBase)().Where(Function(f) f.Checked AndAlso Not f.Enabled))
+                    For Each filtro As FiltroBase In Descendientes(Me).OfType(Of FiltroBase)()
+                        AddHandler filtro.CheckedChanged, AddressOf Filtro_Fijado
+                        AddHandler filtro.EnabledChanged, AddressOf Filtro_Fijado
+                    Next
                 Catch ex As Exception
                     ControlErrores.Log(ex, Me)
                 End Try
+            End Sub
+
+            ''' <summary>A filter that the screen ticks and greys in a later run of its PostInicializacion (a tree's node
+            ''' presetting its files list) is locked as those it locked while opening.</summary>
+            Private Sub Filtro_Fijado(ByVal sender As Object, ByVal e As EventArgs)
+                Dim filtro As FiltroBase = CType(sender, FiltroBase)
+                If filtro.Checked AndAlso Not filtro.Enabled AndAlso New StackTrace().GetFrames().Any(Function(f) f.GetMethod().Name = "PostInicializacion") Then myFiltrosFijados.Add(filtro)
             End Sub
 
             ''' <summary>The buttons of the modules the screen has active (files, reports, notices, custom fields),
@@ -386,8 +397,9 @@ Namespace Comun
             End Sub
 
             ''' <summary>Searches with the checked filters and shows the rows: a filter that the screen greys once
-            ''' open (an owner whose type is unticked) narrows nothing, one it locked while opening does; a filter
-            ''' gives its parameter and its text unless the screen switched them off (GenerarParametros, GenerarCadenaFiltrado).</summary>
+            ''' open (an owner whose type is unticked) narrows nothing, one it locked while opening or in a later run of
+            ''' its PostInicializacion does; a filter gives its parameter and its text unless the screen switched them
+            ''' off (GenerarParametros, GenerarCadenaFiltrado).</summary>
             Public Overridable Sub Busqueda()
                 Try
                     Dim parametros As New GestorParametros
