@@ -241,9 +241,10 @@ Public Class GeneralElearningTests
         Assert.That(Aviso(modi, "uxtxtPassword"), [Is].EqualTo("Por favor, introduzca una contraseña de conexión."))
     End Sub
 
-    ' G96: the saved versions of a record, its snapshot shown field by field.
+    ' G96: the saved versions of a record, its snapshot shown field by field; the table picked in its filter named in the status.
     <Test>
     Public Sub Historicos()
+        Inserta("up_HistoricosModificacionesTablas_Insert", "@IdHistoricoModificacionTabla", "@Nombre", "Paises", "@Descripcion", "Países", "@NombreIdRegistro", "IdPais")
         Inserta("up_HistoricosModificaciones_Insert", "@IdHistoricoModificacion", "@IdHistoricoModificacionTabla", 1, "@Tabla", "Paises", "@NombreTabla", "Países",
                 "@IdRegistro", 5, "@Borrado", "No", "@Usuario", "usuario", "@RegistroXML", "<Paises><IdPais>5</IdPais><Nombre>Francia</Nombre></Paises>")
         Dim lista = AbreDesdeMenu(Of HistoricosForm)()
@@ -254,6 +255,9 @@ Public Class GeneralElearningTests
         Pulsa(lista, "uxToolStripButtonVer")
         Dim linea = Hijo(Of HistoricosLineaForm)()
         Assert.That({linea.IdHistoricoModificacionTabla, linea.IdRegistro}, [Is].EqualTo({1, 5}))
+        Control(Of FiltroCombo)(lista, "uxfltTabla").Valor = 1
+        Busca(lista)
+        Assert.That(lista.ToolStripStatusLabelFiltro.Text, [Is].EqualTo("Tabla: Países"))
     End Sub
 
     ' G97: the tables whose changes are kept.

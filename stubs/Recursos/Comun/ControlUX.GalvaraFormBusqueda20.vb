@@ -398,8 +398,8 @@ Namespace Comun
 
             ''' <summary>Searches with the checked filters and shows the rows: a filter that the screen greys once
             ''' open (an owner whose type is unticked) narrows nothing, one it locked while opening or in a later run of
-            ''' its PostInicializacion does; a filter gives its parameter and its text unless the screen switched them
-            ''' off (GenerarParametros, GenerarCadenaFiltrado).</summary>
+            ''' its PostInicializacion does; a filter gives its parameter and its text as the user reads it (a combo's
+            ''' item, not its id) unless the screen switched them off (GenerarParametros, GenerarCadenaFiltrado).</summary>
             Public Overridable Sub Busqueda()
                 Try
                     Dim parametros As New GestorParametros
@@ -407,7 +407,7 @@ Namespace Comun
                     For Each filtro As FiltroBase In Descendientes(Me).OfType(Of FiltroBase)()
                         If filtro.Checked AndAlso Not String.IsNullOrEmpty(filtro.NombreParametro) AndAlso (filtro.Enabled OrElse myFiltrosFijados Is Nothing OrElse myFiltrosFijados.Contains(filtro)) Then
                             If filtro.GenerarParametros Then parametros.Add(filtro.NombreParametro, CObj(filtro).Valor)
-                            If filtro.GenerarCadenaFiltrado Then cadenaFiltrado &= If(cadenaFiltrado = String.Empty, "", ", ") & filtro.CheckBox.Text & ": " & Convert.ToString(CObj(filtro).Valor)
+                            If filtro.GenerarCadenaFiltrado Then cadenaFiltrado &= If(cadenaFiltrado = String.Empty, "", ", ") & filtro.CadenaFiltrado
                         End If
                     Next
                     CogeInformacionFiltros(parametros, cadenaFiltrado)
