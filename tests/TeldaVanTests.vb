@@ -264,6 +264,7 @@ Public Class TeldaVanTests
         SeleccionaFila(lista, "uxgrdEntidades", 0)
         Pulsa(lista, "uxToolStripButtonModificar")
         Dim cambio = Hijo(Of EntidadesModiForm)()
+        Assert.That({Texto(cambio, "uxtxtNombreComercial").Text, Texto(cambio, "uxtxtRazonSocial").Text}, [Is].EqualTo({"Bar Miño", "Miño SL"}))
         Texto(cambio, "uxtxtObservaciones").Text = "Cliente nuevo"
         Acepta(Sub() Control(Of Button)(cambio, "uxbtnGuardar").PerformClick())
         Assert.That(Filas(lista, "uxgrdEntidades").Select(Function(r) r("Observaciones")), [Is].EqualTo({"Cliente nuevo"}))
