@@ -218,7 +218,6 @@ Public Class GeneralContabilidadTests
         Assert.That(Registros("up_cb_AsientosLineas_Select").GroupBy(Function(l) l("IdAsiento")).Select(Function(g) g.Sum(Function(l) Convert.ToDecimal(l("Debe")))), [Is].EqualTo({121D, 50D}))
 
         ' The selected entries' print screen marks each numbered entry to print.
-        Comun.Datos.Execute("up_Configuracion_Insert", "@Nombre", "IdClienteAplicacionDistribucion", "@Valor", 7)
         Control(Of DataGridView)(diario, "uxgrd").SelectAll()
         Pulsa(diario, "uxToolStripButtonImpresionInformes")
         Assert.That(Filas(Hijo(Of InformesImpresionForm)(), "uxgrdOrigenes").Select(Function(r) r("Imprimir")), [Is].EqualTo({"Sí"}))
