@@ -244,7 +244,11 @@ Public Class GeneralElearningTests
     ' G96: the saved versions of a record, its snapshot shown field by field; the table picked in its filter named in the status.
     <Test>
     Public Sub Historicos()
-        Inserta("up_HistoricosModificacionesTablas_Insert", "@IdHistoricoModificacionTabla", "@Nombre", "Paises", "@Descripcion", "Países", "@NombreIdRegistro", "IdPais")
+        Dim tabla = Nuevo(Of HistoricosModificacionesTablasModiForm)(AbreDesdeMenu(Of HistoricosModificacionesTablasForm)())
+        Texto(tabla, "uxtxtNombre").Valor = "Paises"
+        Texto(tabla, "uxtxtDescripcion").Valor = "Países"
+        Texto(tabla, "uxtxtNombreIdRegistro").Valor = "IdPais"
+        Guarda(tabla)
         Inserta("up_HistoricosModificaciones_Insert", "@IdHistoricoModificacion", "@IdHistoricoModificacionTabla", 1, "@Tabla", "Paises", "@NombreTabla", "Países",
                 "@IdRegistro", 5, "@Borrado", "No", "@Usuario", "usuario", "@RegistroXML", "<Paises><IdPais>5</IdPais><Nombre>Francia</Nombre></Paises>")
         Dim lista = AbreDesdeMenu(Of HistoricosForm)()
