@@ -160,8 +160,9 @@ Namespace Comun
                     ' After the buttons' Tags are joined: the markers' bar joins its own buttons.
                     AñadeBotonesModulos()
                     PostInicializacion()
-                    myFiltrosFijados = New HashSet(Of FiltroBase)(Descendientes(Me).OfType(Of FiltroBase)().Where(Function(f) f.Checked AndAlso Not f.Enabled))
-                    For Each filtro As FiltroBase In Descendientes(Me).OfType(Of FiltroBase)()
+                    Dim filtros As List(Of FiltroBase) = Descendientes(Me).OfType(Of FiltroBase)().ToList()
+                    myFiltrosFijados = New HashSet(Of FiltroBase)(filtros.Where(Function(f) f.Checked AndAlso Not f.Enabled))
+                    For Each filtro As FiltroBase In filtros
                         AddHandler filtro.CheckedChanged, AddressOf Filtro_Fijado
                         AddHandler filtro.EnabledChanged, AddressOf Filtro_Fijado
                     Next
