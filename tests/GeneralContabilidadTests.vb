@@ -220,7 +220,14 @@ Public Class GeneralContabilidadTests
         ' The selected entries' print screen marks each numbered entry to print.
         Control(Of DataGridView)(diario, "uxgrd").SelectAll()
         Pulsa(diario, "uxToolStripButtonImpresionInformes")
-        Assert.That(Filas(Hijo(Of InformesImpresionForm)(), "uxgrdOrigenes").Select(Function(r) r("Imprimir")), [Is].EqualTo({"Sí"}))
+        ' The grid's "Imprimir" cells show the marks, also after "Todos no" and "Todos sí".
+        Dim impresion = Hijo(Of InformesImpresionForm)()
+        Dim marcas = Function() Control(Of DataGridView)(impresion, "uxgrdOrigenes").Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("Imprimir").FormattedValue)
+        Assert.That(marcas(), [Is].EqualTo({"Sí"}))
+        Control(Of Button)(impresion, "uxbtnTodosNoOrigenes").PerformClick()
+        Assert.That(marcas(), [Is].EqualTo({"No"}))
+        Control(Of Button)(impresion, "uxbtnTodosSiOrigenes").PerformClick()
+        Assert.That(marcas(), [Is].EqualTo({"Sí"}))
     End Sub
 
     <Test>

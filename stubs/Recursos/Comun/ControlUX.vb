@@ -1,3 +1,4 @@
+Imports System.ComponentModel
 Imports System.Runtime.CompilerServices
 
 Namespace Comun
@@ -56,8 +57,28 @@ Namespace Comun
             ' Columns made from an earlier table are made again from the new one.
             grid.AutoGenerateColumns = grid.Columns.Count = 0 OrElse (grid.AutoGenerateColumns AndAlso grid.DataSource IsNot Nothing)
             BaseDatosSustituta.CompletaColumnas(tabla, grid.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.DataPropertyName))
+            Dim anterior As Tuple(Of DataTable, CollectionChangeEventHandler) = Nothing
+            If myReenlaces.TryGetValue(grid, anterior) Then
+                RemoveHandler anterior.Item1.Columns.CollectionChanged, anterior.Item2
+                myReenlaces.Remove(grid)
+            End If
             grid.DataSource = tabla
+            If tabla Is Nothing Then Return
+            ' A column that the table gains later, named by one of the grid's columns, is bound by binding again.
+            Dim reenlaza As CollectionChangeEventHandler =
+                Sub(sender, e)
+                    If e.Action = CollectionChangeAction.Add AndAlso grid.DataSource Is tabla AndAlso grid.Columns.Cast(Of DataGridViewColumn)().Any(Function(c) String.Equals(c.DataPropertyName, CType(e.Element, DataColumn).ColumnName, StringComparison.OrdinalIgnoreCase)) Then
+                        grid.DataSource = Nothing
+                        grid.DataSource = tabla
+                    End If
+                End Sub
+            AddHandler tabla.Columns.CollectionChanged, reenlaza
+            myReenlaces.Add(grid, Tuple.Create(tabla, reenlaza))
         End Sub
+
+        ''' <summary>The table that each grid shows through CargaGrid and the handler on its columns that binds the grid
+        ''' again: Mono's grid leaves unbound a column whose DataPropertyName the table gains after binding; .NET's binds it.</summary>
+        Private ReadOnly myReenlaces As New ConditionalWeakTable(Of DataGridView, Tuple(Of DataTable, CollectionChangeEventHandler))
 
         ''' <summary>Takes a button off a tool bar.</summary>
         Public Sub EliminaBotonBarra(ByVal barra As ToolStrip, ByVal boton As ToolStripItem)
