@@ -89,11 +89,18 @@ Public Class MaterialesTests
         Dim lineas = Comun.Datos.Select("up_cf_ContratosFormacionOrdenEnvioMaterialesLineas_Select", "@IdContratoFormacionOrdenEnvioMaterial", fila("IdContratoFormacionOrdenEnvioMaterial"))
         Assert.That(lineas.Rows.Cast(Of DataRow)().Select(Function(r) r("IdManual") & "x" & r("Cantidad")), [Is].EqualTo({"1x1", "2x2"}))
         Assert.That(Comun.Datos.Select("up_cf_ContratosFormacionOrdenEnvioMateriales_TiposEnvios_Select").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("IdTipoEnvio"))), [Is].EqualTo({myMensajeria}))
+        ' Opened again, its materials and shipment type show their names.
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Dim abierta = Hijo(Of OrdenEnvioMaterialesModiForm)()
+        Assert.That(Filas(abierta, "uxgrdManuales").Select(Function(r) r("Manual") & "x" & r("Cantidad")).Concat(Filas(abierta, "uxgrdTiposEnvio").Select(Function(r) r("TipoEnvio").ToString())), [Is].EqualTo({"Cocinax1", "Salax2", "Mensajería"}))
+        abierta.Close()
 
-        ' M2: the order's "Realizar envío" saves a shipment with the order's types and materials.
+        ' M2: the order's "Realizar envío" saves a shipment with the order's types and materials, by their names.
         SeleccionaFila(lista, "uxgrd", 0)
         Pulsa(lista, "uxToolStripButtonRealizarEnvio")
         Dim envio = Hijo(Of EnviosManualesModiForm)()
+        Assert.That(Filas(envio, "uxgrdManuales").Select(Function(r) r("Manual") & "x" & r("Cantidad")).Concat(Filas(envio, "uxgrdTiposEnvio").Select(Function(r) r("TipoEnvio").ToString())), [Is].EqualTo({"Cocinax1", "Salax2", "Mensajería"}))
         Control(Of LabelDate)(envio, "uxpckFechaExpedicion").DateChecked = True
         Control(Of Button)(envio, "uxbtnGuardar").PerformClick()
         Assert.That(Comun.Datos.Select("up_cf_EnviosManualesLineas_Select").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("IdManual")) & "x" & CInt(r("Cantidad"))), [Is].EqualTo({"1x1", "2x2"}))
@@ -151,10 +158,11 @@ Public Class MaterialesTests
         Dim fila = Filas(lista, "uxgrd").Single()
         Assert.That({fila("IdContratoFormacion"), fila("IdContratoFormacionOrdenEnvioMaterial"), fila("NombreEnvio")}, [Is].EqualTo({contrato, orden, "Academia"}))
         Assert.That(Comun.Datos.Select("up_cf_EnviosManualesLineas_Select", "@IdEnvioManuales", fila("IdEnvioManuales")).Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("IdManual")) & "x" & CInt(r("Cantidad"))), [Is].EqualTo({"2x3"}))
-        ' Opened again, its material lines show the material's name.
+        ' Opened again, its material lines and shipment type show their names.
         SeleccionaFila(lista, "uxgrd", 0)
         Pulsa(lista, "uxToolStripButtonModificar")
-        Assert.That(Filas(Hijo(Of EnviosManualesModiForm)(), "uxgrdManuales").Select(Function(r) r("Manual") & "x" & r("Cantidad")), [Is].EqualTo({"Salax3"}))
+        Dim abierto = Hijo(Of EnviosManualesModiForm)()
+        Assert.That(Filas(abierto, "uxgrdManuales").Select(Function(r) r("Manual") & "x" & r("Cantidad")).Concat(Filas(abierto, "uxgrdTiposEnvio").Select(Function(r) r("TipoEnvio").ToString())), [Is].EqualTo({"Salax3", "Mensajería"}))
 
         Dim ordenes = AbreDesdeMenu(Of OrdenEnvioMaterialesForm)()
         Control(Of Button)(ordenes, "uxbtnBuscar").PerformClick()
