@@ -101,7 +101,7 @@ Public Class GeneralDocumentosTests
         Assert.That(GLOBAL_ArchivosConfiguracionExtensiones.Select("Extension='pdf'"), [Is].Empty)
     End Sub
 
-    ' G56: where the files of an owner type are kept; a folder needs its path.
+    ' G56: where the files of an owner type are kept, listed by the owner type's name; a folder needs its path.
     <Test>
     Public Sub AlmacenamientoPorTipoDePropietario()
         Comun.Datos.Execute("up_TiposPropietarios_Insert", "@IdTipoPropietario", 9, "@Nombre", "Albaranes")
@@ -116,6 +116,7 @@ Public Class GeneralDocumentosTests
         Guarda(modi)
         Dim fila = Comun.Datos.Select("up_ArchivosTiposPropietariosConfiguracion_Select").Rows.Cast(Of DataRow)().Single()
         Assert.That({fila("IdTipoPropietario"), fila("TipoAlmacenamientoActual"), CStr(fila("RutaDestino")).TrimEnd("\"c)}, [Is].EqualTo({9, 1, "\\servidor\albaranes"}))
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("NombreTipoPropietario")), [Is].EqualTo({"Albaranes"}))
     End Sub
 
     ' G56: the files' general configuration updates the record a new database holds (Id 1); saved with no
@@ -206,7 +207,8 @@ Public Class GeneralDocumentosTests
         Responde(Sub() Pulsa(lista, "uxToolStripButtonEliminar"))
         Assert.That(Columna("up_ArchivosTipos_Select", "Nombre"), [Is].Empty)
     End Sub
-    ' G61: an import type takes the files of its folder into the database; it needs a folder or an FTP server.
+    ' G61: an import type takes the files of its folder into the database, each import listed with its type's name; it
+    ' needs a folder or an FTP server.
     <Test>
     Public Sub ImportacionDeArchivos()
         IO.File.WriteAllText(IO.Path.Combine(myCarpeta, "factura.txt"), "F-1")
@@ -230,7 +232,9 @@ Public Class GeneralDocumentosTests
 
         Pulsa(lista, "uxToolStripButtonVerImportaciones")
         Control(Of Button)(Hijo(Of ImportacionesArchivosForm)(), "uxbtnBuscar").PerformClick()
-        Assert.That(Filas(Hijo(Of ImportacionesArchivosForm)(), "uxgrd").Single()("RutaCompletaOriginal"), Does.EndWith("factura.txt"))
+        Dim importacion = Filas(Hijo(Of ImportacionesArchivosForm)(), "uxgrd").Single()
+        Assert.That(importacion("RutaCompletaOriginal"), Does.EndWith("factura.txt"))
+        Assert.That(importacion("TipoImportacionArchivo"), [Is].EqualTo("Facturas"))
     End Sub
     ' G60: a document matrix of an owner type, which asks for the file type or member to add, and takes a file type that
     ' has access for its owner type (made on the file types' screen); its members' documents; one with members is kept.
@@ -262,7 +266,7 @@ Public Class GeneralDocumentosTests
         Control(Of Button)(modi, "uxbtnAnadirTipoArchivo").PerformClick()
         Guarda(modi)
         Assert.That(Columna("up_MatrizArchivos_TiposArchivos_Select", "IdTipoArchivo").Select(Function(v) Convert.ToInt32(v)), [Is].EqualTo({1}))
-        Assert.That(Filas(lista, "uxgrd").Select(Function(r) {r("Nombre"), r("IdTipoPropietario")}), [Is].EqualTo({New Object() {"Documentación del alumno", 9}}))
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) {r("Nombre"), r("TipoPropietario")}), [Is].EqualTo({New Object() {"Documentación del alumno", "Alumnos"}}))
         ' Opened again, its file type shows the type's name and description.
         SeleccionaFila(lista, "uxgrd", 0)
         Pulsa(lista, "uxToolStripButtonModificar")

@@ -484,7 +484,7 @@ Public Class GeneralSociedadesTests
 
     ' Issue 27: the files of a company, then of another while the first's screen is open, show the other's files.
     ' G49, G60: a file made in a company's files, of a type with access for the companies' files (the only type its combo
-    ' offers), is listed for that company, not for the other, and again when the company's files are opened once more.
+    ' offers), is listed with its type's name for that company, not for the other, and again when the company's files are opened once more.
     <Test>
     Public Sub ArchivosDeOtraSociedad()
         Dim tipos = AbreDesdeMenu(Of ArchivosTiposForm)()
@@ -520,7 +520,7 @@ Public Class GeneralSociedadesTests
                 IO.Directory.Delete(carpeta, True)
                 hecho = True
             End If
-            Assert.That(Filas(archivos, "uxgrd").Select(Function(r) r("Documento") & "|" & r("IdArchivoTipo").ToString()), [Is].EqualTo(If(sociedad = "Beta", {"escritura.txt|1"}, {})))
+            Assert.That(Filas(archivos, "uxgrd").Select(Function(r) r("Documento") & "|" & r("NombreArchivoTipo").ToString()), [Is].EqualTo(If(sociedad = "Beta", {"escritura.txt|Escrituras"}, {})))
         Next
     End Sub
 
