@@ -422,6 +422,32 @@ Public Class GeneralContactosTests
         Assert.That(Hijo(Of ModuloCampañasIntegrantesForm)().IdCampaña, [Is].EqualTo(CInt(Filas(lista, "uxgrd")(0)("IdCampaña"))))
     End Sub
 
+    ''' <summary>G41: a campaign's marker of a member type (the marker made from the journal's markers bar), opened again,
+    ''' shows the marker's and the member type's names.</summary>
+    <Test>
+    Public Sub MarcadorDeUnaCampaña()
+        ' The journal entries' markers owner type, their marker type and a campaigns' member type marked as them: no screen makes them.
+        Registra("up_mc_TipoPropietario_Insert", "@IdTipoPropietario", 1, "@CampoID", "IdAsiento")
+        Registra("up_mc_TipoMarcador_Insert", "@IdTipoMarcador", 1, "@Nombre", "Punteo")
+        Registra("up_cp_TiposPropietarios_Insert", "@IdTipoPropietario", 3, "@Nombre", "Asientos", "@IdTipoPropietarioMarcador", 1)
+        Pulsa(AbreDesdeMenu(Of ContabilidadAsientosForm)(), "uxToolStripButtonTiposPunteos")
+        Pulsa(Hijo(Of MarcadoresForm)(), "uxToolStripButtonNuevo")
+        Dim marcador = Hijo(Of MarcadoresModiForm)()
+        Control(Of LabelText)(marcador, "uxtxtNombre").Valor = "Revisión"
+        Guarda(marcador)
+        Dim lista = AbreDesdeMenu(Of ModuloCampañasForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ModuloCampañasModiForm)()
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Verano"
+        Control(Of LabelCombo)(modi, "uxcmbTipoPropietario").Valor = 3
+        Control(Of LabelCombo)(modi, "uxcmbTipoMarcador").Valor = 1
+        Control(Of LabelCombo)(modi, "uxcmbMarcador").Valor = 1
+        Control(Of Button)(modi, "uxbtnAñadirMarcador").PerformClick()
+        Guarda(modi)
+        modi = Modifica(Of ModuloCampañasModiForm)(lista)
+        Assert.That(Filas(modi, "uxgrdMarcadores").Select(Function(r) r("TipoPropietario") & "|" & r("Marcador")), [Is].EqualTo({"Asientos|Revisión"}))
+    End Sub
+
     ''' <summary>G41: the campaigns' print screen, switched on by the campaigns' configuration, opens in version 2.</summary>
     <Test>
     Public Sub ImpresionDeCampañasEnVersion2()
