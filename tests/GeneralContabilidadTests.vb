@@ -95,9 +95,9 @@ Public Class GeneralContabilidadTests
         Assert.That(copia.IsDisposed, [Is].True)
     End Sub
 
-    ''' <summary>An account of a year, as the database's select gives it (with its company and year); gives back its id.</summary>
+    ''' <summary>An account of a year, as the database's select gives it (with its company); gives back its id.</summary>
     Private Shared Function Cuenta(ByVal ejercicio As Integer, ByVal codigo As String, ByVal nombre As String) As Integer
-        Return Inserta("up_cb_CuentasContables_Insert", "@IdCuentaContable", "@IdSociedad", 1, "@IdEjercicio", ejercicio, "@Año", 2025,
+        Return Inserta("up_cb_CuentasContables_Insert", "@IdCuentaContable", "@IdSociedad", 1, "@IdEjercicio", ejercicio,
                        "@CodigoCuenta", codigo, "@Nombre", nombre, "@CodigoCuentaNombre", codigo & " " & nombre)
     End Function
 
@@ -125,7 +125,7 @@ Public Class GeneralContabilidadTests
         SeleccionaFila(ejercicios, "uxgrd", 0)
         Pulsa(ejercicios, "uxToolStripButtonCuentasContablesSaldos")
         Dim saldos = Hijo(Of ContabilidadCuentasContablesSaldosForm)()
-        Assert.That(Filas(saldos, "uxgrd").Select(Function(r) r("CodigoCuenta")), [Is].EquivalentTo({"43000228", "43000630", "43001231"}))
+        Assert.That(Filas(saldos, "uxgrd").Select(Function(r) r("CodigoCuenta") & " " & r("Año")), [Is].EquivalentTo({"43000228 2025", "43000630 2025", "43001231 2025"}))
         ' The cut-off of a month or a quarter is its last day.
         Assert.That(SaldosHasta(saldos, "uxfltMesHasta", 2), [Is].EqualTo({"43000228"}))
         Assert.That(SaldosHasta(saldos, "uxfltTrimestreHasta", 4), [Is].EqualTo({"43001231"}))

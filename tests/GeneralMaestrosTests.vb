@@ -118,6 +118,8 @@ Public Class GeneralMaestrosTests
                 Control(Of LabelCombo)(f, "uxcmbGrupoCnae").Valor = idGrupo
             End Sub)
         Assert.That(Columna("up_Cnae_Select", "IdCnaeGrupo"), [Is].EqualTo({idGrupo}))
+        ' The list shows each code's group and year by their names.
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("CodigoGrupoCnae") & " " & r("AñoCnae")), [Is].EqualTo({"C CNAE 2009"}))
     End Sub
     <Test>
     Public Sub Zonas()
@@ -144,6 +146,10 @@ Public Class GeneralMaestrosTests
         Pulsa(modi, Guardar)
         Dim asignadas = Comun.Datos.Select("up_TiposEstudios_Titulaciones_Select", "@IdTipoEstudios", idEstudio)
         Assert.That(asignadas.Rows.Cast(Of DataRow)().Select(Function(r) r("IdTitulacion")), [Is].EqualTo({idTitulacion}))
+        ' Opened again on the study, its assigned degree shows its name.
+        modi = AbreDesdeMenu(Of TiposEstudiosTitulacionesModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbTipoEstudio").Valor = idEstudio
+        Assert.That(Filas(modi, "uxgrdAsignados").Select(Function(r) r("Nombre")), [Is].EqualTo({"Ingeniería"}))
     End Sub
     <Test>
     Public Sub CodigosPostales()
@@ -270,7 +276,7 @@ Public Class GeneralMaestrosTests
         Assert.That(CDbl(Texto(conversion, "uxtxtFactorConversionInverso").Valor), [Is].EqualTo(0.001))
         Control(Of LabelCombo)(conversion, "uxcmbUnidadFinal").Valor = 2
         Pulsa(conversion, Guardar)
-        Assert.That(Filas(conversiones, "uxgrd").Select(Function(r) CInt(r("IdUnidadMedidaFinal")) & " " & CDec(r("FactorConversion"))), [Is].EqualTo({"2 1000"}))
+        Assert.That(Filas(conversiones, "uxgrd").Select(Function(r) r("NombreUnidadMedidaInicial") & " " & CDec(r("FactorConversion")) & " " & r("NombreUnidadMedidaFinal")), [Is].EqualTo({"Kilómetro 1000 Metro"}))
     End Sub
     <Test>
     Public Sub TiposDefinicionesYTipos()
@@ -326,8 +332,9 @@ Public Class GeneralMaestrosTests
         Assert.That(tipos.Nodes(0).Nodes(0).Nodes(0).Name, [Is].EqualTo(CStr(master("IdTipo"))))
     End Sub
 
-    ''' <summary>G4 a locality's edit screen shows its province, and the province's its community (their selects join in
-    ''' the names): country, community, province and locality made on their screens.</summary>
+    ''' <summary>G4 a locality's edit screen shows its province, the province's its community and country, and G5 the
+    ''' postal codes' list and edit screen its locality, province, community and country (their selects join in the names):
+    ''' country, community, province, locality and postal code made on their screens.</summary>
     <Test>
     Public Sub LocalidadConSuProvincia()
         Pulsa(AbreDesdeMenu(Of PaisesForm)(), "uxToolStripButtonNuevo")
@@ -353,11 +360,21 @@ Public Class GeneralMaestrosTests
         Control(Of LabelBuscar)(localidad, "uxfndPais").Valor = 1
         Control(Of LabelBuscar)(localidad, "uxfndProvincia").Valor = 1
         Pulsa(localidad, Guardar)
-        For Each lista In New Form() {provincias, localidades}
+        Dim codigos = AbreDesdeMenu(Of CodigosPostalesForm)()
+        Pulsa(codigos, "uxToolStripButtonNuevo")
+        Dim codigo = Hijo(Of CodigosPostalesModiForm)()
+        Texto(codigo, "uxtxtCodigo").Valor = "41700"
+        Control(Of LabelBuscar)(codigo, "uxfndLocalidad").Valor = 1
+        Pulsa(codigo, Guardar)
+        Assert.That(Filas(codigos, "uxgrd").Select(Function(r) String.Join("/", r("NombreLocalidad"), r("NombreProvincia"), r("NombreComunidad"), r("NombrePais"))),
+                    [Is].EqualTo({"Dos Hermanas/Sevilla/Andalucía/España"}))
+        For Each lista In New Form() {provincias, localidades, codigos}
             SeleccionaFila(lista, "uxgrd", 0)
             Pulsa(lista, "uxToolStripButtonModificar")
         Next
-        Assert.That(Control(Of LabelBuscar)(Hijo(Of ProvinciasModiForm)(), "uxfndComunidad").TextoTextBox, [Is].EqualTo("Andalucía"))
+        Dim provinciaAbierta = Hijo(Of ProvinciasModiForm)()
+        Assert.That({"uxfndComunidad", "uxfndPais"}.Select(Function(f) Control(Of LabelBuscar)(provinciaAbierta, f).TextoTextBox), [Is].EqualTo({"Andalucía", "España"}))
+        Assert.That(Control(Of LabelBuscar)(Hijo(Of CodigosPostalesModiForm)(), "uxfndLocalidad").TextoTextBox, [Is].EqualTo("Dos Hermanas"))
         Dim edita = Hijo(Of LocalidadesModiForm)()
         Assert.That({Control(Of LabelBuscar)(edita, "uxfndProvincia").TextoTextBox, Control(Of CheckBox)(edita, "uxchkProvincia").Checked}, [Is].EqualTo({"Sevilla", True}))
     End Sub

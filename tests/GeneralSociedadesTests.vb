@@ -350,6 +350,7 @@ Public Class GeneralSociedadesTests
             Inserta("up_au_AulasTiposPropietario_Insert", "@IdTipoPropietario", "@Nombre", tipo, "@ParametroBuscar", "@NombreComercial", "@RegistroId", "IdSociedad",
                     "@RegistroMostrar", "NombreComercial", "@ProcedimientoSelect", "up_Sociedades_Select", "@Formulario", "General.SociedadesForm")
         Next
+        AñadeSociedad(AbreDesdeMenu(Of SociedadesForm)(), "Alfa")
         Pulsa(AbreDesdeMenu(Of AulasForm)(), "uxToolStripButtonNuevo")
         Dim modi = Hijo(Of AulasModiForm)()
         Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Aula 1"
@@ -370,12 +371,12 @@ Public Class GeneralSociedadesTests
         tipoPropietario.Checked = True
         tipoPropietario.Valor = 1
         Busca(lista)
-        Assert.That(Columna(lista, "IdAulaPropietario"), [Is].EqualTo({2}))
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("IdAulaPropietario") & " " & r("Aula") & " " & r("TipoPropietario") & " " & r("Propietario")), [Is].EqualTo({"2 Aula 1 Sociedades Alfa"}))
         SeleccionaFila(lista, "uxgrd", 0)
         Pulsa(lista, "uxToolStripButtonVer")
         modi = Hijo(Of AulasModiForm)()
         Assert.That(Control(Of LabelText)(modi, "uxtxtNombre").Valor, [Is].EqualTo("Aula 1"))
-        Assert.That(Control(Of DataGridView)(modi, "uxgrdPropietarios").Rows.Count, [Is].EqualTo(2))
+        Assert.That(Filas(modi, "uxgrdPropietarios").Select(Function(r) r("TipoPropietario") & " " & r("Propietario")), [Is].EqualTo({"Otras sociedades Alfa", "Sociedades Alfa"}))
         Pulsa(lista, "uxToolStripButtonOtrasOcupaciones")
         Assert.That(Hijo(Of AulasOtrasOcupacionesForm)().IdAula, [Is].EqualTo(1))
     End Sub

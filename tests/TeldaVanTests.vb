@@ -330,7 +330,12 @@ Public Class TeldaVanTests
         Assert.That(Aviso(acuerdo, Control(Of LabelText)(acuerdo, "uxtxtDescripcion")), [Is].EqualTo("Por favor, introduzca una descripción."))
         Control(Of LabelText)(acuerdo, "uxtxtDescripcion").Valor = "Acuerdo marco"
         Acepta(Sub() Control(Of Button)(acuerdo, "uxbtnGuardar").PerformClick())
-        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Descripcion") & "/" & r("IdEntidad") & "/" & r("IdConsultor")), [Is].EqualTo({"Acuerdo marco/" & asesoria & "/" & consultor}))
+        ' The list names the advisory firm and the consultant, and so does the agreement opened again.
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Descripcion") & "/" & r("IdEntidad") & "/" & r("IdConsultor") & "/" & r("Entidad") & "/" & r("Consultor")),
+                    [Is].EqualTo({"Acuerdo marco/" & asesoria & "/" & consultor & "/Asesoría Miño/Rosa Díaz"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Assert.That(Control(Of LabelBuscar)(Hijo(Of AcuerdosModiForm)(), "uxfndAsesorias").TextoTextBox, [Is].EqualTo("Asesoría Miño"))
     End Sub
 
     ' T5: the first occupation, with its training centre, a module, and its training programme sent to the FTP server; the new

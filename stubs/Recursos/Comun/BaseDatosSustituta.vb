@@ -347,7 +347,13 @@ Namespace Comun
                     End If
                     If nombre.Contains("=") Then
                         Dim partes As String() = nombre.Split("="c)
-                        If partes(1).Contains(".") Then UneComo(tabla, resultado, partes(0), partes(1).Split("."c)) Else Iguala(resultado, partes)
+                        If partes(1).Contains("@") Then
+                            UnePropietario(resultado, partes(0), partes(1).Split("@"c))
+                        ElseIf partes(1).Contains(".") Then
+                            UneComo(tabla, resultado, partes(0), partes(1).Split("."c))
+                        Else
+                            Iguala(resultado, partes)
+                        End If
                         Continue For
                     End If
                     If Not enlazada Then
@@ -393,6 +399,27 @@ Namespace Comun
             Dim origen As DataTable = If(ruta.Length > 2, CogeTabla(ruta(1)), TablasDeClave(clave).FirstOrDefault(Function(t) t IsNot tabla AndAlso t.Columns.Contains(campo)))
             If origen Is Nothing OrElse ClavesDe(origen).Length <> 1 OrElse Not origen.Columns.Contains(campo) OrElse Not resultado.Columns.Contains(clave) Then Return
             Rellena(resultado, destino, clave, origen, ClavesDe(origen)(0), campo)
+        End Sub
+
+        ''' <summary>An owner's name that SQL Server's join gives ("*Table X=K@Types"): where a row leaves X NULL, the row's
+        ''' owner type (its row in Types, by the key that the row holds) names the procedure that gives its owners
+        ''' (ProcedimientoSelect), their key (RegistroId) and their name (RegistroMostrar); X takes the name of the owner
+        ''' whose key the row's K holds.</summary>
+        Private Shared Sub UnePropietario(ByVal resultado As DataTable, ByVal nombre As String, ByVal ruta As String())
+            Dim destino As DataColumn = Columna(resultado, nombre)
+            Dim tipos As DataTable = CogeTabla(ruta(1))
+            If tipos Is Nothing OrElse ClavesDe(tipos).Length <> 1 OrElse Not resultado.Columns.Contains(ClavesDe(tipos)(0)) OrElse Not resultado.Columns.Contains(ruta(0)) OrElse
+               Not {"ProcedimientoSelect", "RegistroId", "RegistroMostrar"}.All(Function(c) tipos.Columns.Contains(c)) Then Return
+            Dim claveTipo As String = ClavesDe(tipos)(0)
+            For Each fila As DataRow In resultado.Rows
+                Dim tipo As DataRow = tipos.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Iguales(r(claveTipo), fila(claveTipo)))
+                If tipo Is Nothing OrElse Not IsDBNull(fila(destino)) OrElse IsDBNull(fila(ruta(0))) Then Continue For
+                Dim clave As String = Convert.ToString(tipo("RegistroId")), campo As String = Convert.ToString(tipo("RegistroMostrar"))
+                Dim parametros As New Datos.GestorParametros
+                parametros.Add("@" & clave, fila(ruta(0)))
+                Dim propietarios As DataTable = Responde(Convert.ToString(tipo("ProcedimientoSelect")), parametros)
+                If propietarios.Rows.Count > 0 AndAlso propietarios.Columns.Contains(clave) AndAlso propietarios.Columns.Contains(campo) Then fila(destino) = propietarios.Rows(0)(campo)
+            Next
         End Sub
 
         ''' <summary>Where a row leaves the column NULL, it takes the source's column given from the source's row whose key
