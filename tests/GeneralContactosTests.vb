@@ -256,6 +256,26 @@ Public Class GeneralContactosTests
         Control(Of FiltroCombo)(lista, "uxfltTipoPropietario_Asociado").Valor = 6
         Assert.That(Columna(lista, "IdIncidencia").Length, [Is].EqualTo(1))
         Assert.That(Comun.Datos.Select("up_nc_Incidencias_Propietarios_Select", "@IdPropietario", 9).Rows.Count, [Is].EqualTo(2))
+
+        ' The date range: beside today's incident, one of 15/06/2020; a range that holds none, then 2020, which holds it alone.
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        modi = Hijo(Of IncidenciasModiForm)()
+        modi.uxcmbTipoPropietario_Asociado.Valor = 6
+        modi.uxfndPropietario_Asociado.Valor = 9
+        Control(Of LabelCombo)(modi, "uxcmbTipoPropietario_Realizador").Valor = 6
+        Control(Of LabelBuscar)(modi, "uxfndPropietario_Realizador").Valor = 9
+        Control(Of LabelDate)(modi, "uxpckFecha").Valor = New Date(2020, 6, 15)
+        Guarda(modi)
+        Control(Of FiltroCombo)(lista, "uxfltTipoPropietario_Asociado").Checked = False
+        Assert.That(Columna(lista, "IdIncidencia").Length, [Is].EqualTo(2))
+        Dim fechas = Control(Of FiltroDateDesdeHasta)(lista, "uxfltFechaIncidencia")
+        fechas.Checked = True
+        For Each año In {2019, 2020}
+            fechas.DateTimePickerDesde.Value = New Date(año, 1, 1)
+            fechas.DateTimePickerHasta.Value = New Date(año, 12, 31)
+            Assert.That(Columna(lista, "Fecha").Select(Function(f) CDate(f).Date), [Is].EqualTo(If(año = 2019, {}, {New Date(2020, 6, 15)})))
+        Next
+        Assert.That(lista.ToolStripStatusLabelFiltro.Text, [Is].EqualTo("Fec. indicencia: 01/01/2020 - 31/12/2020"))
     End Sub
 
     <Test>

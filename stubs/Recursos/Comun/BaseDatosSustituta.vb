@@ -115,6 +115,7 @@ Namespace Comun
             Dim logico As Boolean, numero As Integer
             If Boolean.TryParse(texto, logico) Then Return logico
             If Integer.TryParse(texto, numero) Then Return numero
+            If texto = "GETDATE()" Then Return Now
             Return texto
         End Function
 
@@ -301,9 +302,21 @@ Namespace Comun
             Return String.Equals(Convert.ToString(a), Convert.ToString(b), StringComparison.OrdinalIgnoreCase)
         End Function
 
+        ''' <summary>How a row's value compares with a parameter's for @XDesde and @XHasta: two dates by the day (a range
+        ''' filter's days hold the whole day), two numbers by their value; Nothing for a NULL or values of other kinds.</summary>
+        Private Shared Function Compara(ByVal a As Object, ByVal b As Object) As Integer?
+            If TypeOf a Is Date AndAlso TypeOf b Is Date Then Return CDate(a).Date.CompareTo(CDate(b).Date)
+            Dim na, nb As Decimal
+            If Decimal.TryParse(Convert.ToString(a, Globalization.CultureInfo.InvariantCulture), Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, na) AndAlso
+               Decimal.TryParse(Convert.ToString(b, Globalization.CultureInfo.InvariantCulture), Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, nb) Then Return na.CompareTo(nb)
+            Return Nothing
+        End Function
+
         ''' <summary>What each non-empty input parameter asks of a row: @Column its value; @ColumnExacto the same;
-        ''' @CadenaIdsX[NotIn] and @IdsX[NotIn] the column IdX (or its singular) in [not in] the comma-separated list; a NULL
-        ''' matches no value. A parameter that names no column restricts nothing.</summary>
+        ''' @CadenaIdsX[NotIn] and @IdsX[NotIn] the column IdX (or its singular) in [not in] the comma-separated list;
+        ''' @XDesde and @XHasta, where no column bears their own names, the column X at or after / at or before the value
+        ''' (Compara; a row whose X compares with neither goes); a NULL matches no value. A parameter that names no column
+        ''' restricts nothing.</summary>
         Private Shared Function Filtros(ByVal tabla As DataTable, ByVal parametros As Datos.GestorParametros) As List(Of Func(Of DataRow, Boolean))
             Dim resultado As New List(Of Func(Of DataRow, Boolean))
             For Each p As SqlParameter In parametros.Values
@@ -316,6 +329,12 @@ Namespace Comun
                     Dim pedido As String = nombre
                     nombre = tabla.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).FirstOrDefault(Function(c) Pide(pedido, c))
                     lista = Convert.ToString(valor).Split(","c).Select(Function(i) i.Trim()).ToArray()
+                End If
+                Dim lado As Integer = If(nombre Is Nothing, 0, If(nombre.EndsWith("Desde"), 1, If(nombre.EndsWith("Hasta"), -1, 0)))
+                If lado <> 0 AndAlso Not tabla.Columns.Contains(nombre) AndAlso tabla.Columns.Contains(nombre.Substring(0, nombre.Length - 5)) Then
+                    Dim campo As String = nombre.Substring(0, nombre.Length - 5)
+                    resultado.Add(Function(r) If(Compara(r(campo), valor) * lado >= 0, False))
+                    Continue For
                 End If
                 If nombre Is Nothing OrElse Not tabla.Columns.Contains(nombre) Then Continue For
                 If lista Is Nothing Then

@@ -399,15 +399,18 @@ Namespace Comun
 
             ''' <summary>Searches with the checked filters and shows the rows: a filter that the screen greys once
             ''' open (an owner whose type is unticked) narrows nothing, one it locked while opening or in a later run of
-            ''' its PostInicializacion does; a filter gives its parameter and its text as the user reads it (a combo's
-            ''' item, not its id) unless the screen switched them off (GenerarParametros, GenerarCadenaFiltrado).</summary>
+            ''' its PostInicializacion does; a filter gives its parameters through its own CogeParametros (a date range its
+            ''' pair NombreParametroDesde / NombreParametroHasta) and its text as the user reads it (a combo's item, not its
+            ''' id; a range's two dates) unless the screen switched them off (GenerarParametros, GenerarCadenaFiltrado).</summary>
             Public Overridable Sub Busqueda()
                 Try
                     Dim parametros As New GestorParametros
                     Dim cadenaFiltrado As String = String.Empty
                     For Each filtro As FiltroBase In Descendientes(Me).OfType(Of FiltroBase)()
-                        If filtro.Checked AndAlso Not String.IsNullOrEmpty(filtro.NombreParametro) AndAlso (filtro.Enabled OrElse myFiltrosFijados Is Nothing OrElse myFiltrosFijados.Contains(filtro)) Then
-                            If filtro.GenerarParametros Then parametros.Add(filtro.NombreParametro, CObj(filtro).Valor)
+                        Dim rango As FiltroDateDesdeHasta = TryCast(filtro, FiltroDateDesdeHasta)
+                        Dim nombres As String = filtro.NombreParametro & If(rango Is Nothing, "", rango.NombreParametroDesde & rango.NombreParametroHasta)
+                        If filtro.Checked AndAlso nombres <> String.Empty AndAlso (filtro.Enabled OrElse myFiltrosFijados Is Nothing OrElse myFiltrosFijados.Contains(filtro)) Then
+                            filtro.CogeParametros(parametros)
                             If filtro.GenerarCadenaFiltrado Then cadenaFiltrado &= If(cadenaFiltrado = String.Empty, "", ", ") & filtro.CadenaFiltrado
                         End If
                     Next
