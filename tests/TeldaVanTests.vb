@@ -50,7 +50,7 @@ Public Class TeldaVanTests
         Dim fila = Comun.Datos.Select("up_cf_DelegacionesInem_Select", "@IdProvincia", lugo).Rows.Cast(Of DataRow)().Single()
         Assert.That({fila("Nombre"), fila("IdProvincia"), fila("IdTipoDelegacionInem")}, [Is].EqualTo({"Oficina de Lugo", lugo, 1}))
     End Sub
-    ' T9: the company's contact data; each of its fields is required.
+    ' T9: the company's contact data; each of its fields is required; saved again, it changes the owner's one row.
     <Test>
     Public Sub DatosContacto()
         Dim datos = AbreDesdeMenu(Of DatosContactoTelrivelModiForm)()
@@ -63,13 +63,16 @@ Public Class TeldaVanTests
         Dim fila = Comun.Datos.Select("up_cf_DatosContacto_Select_Telrivel").Rows.Cast(Of DataRow)().Single()
         ' The procedure sends no key: the new row takes the table's next number.
         Assert.That({fila("IdDatoContacto"), fila("PersonaContacto"), fila("Email"), fila("IdPropietario"), fila("IdTipoPropietario")}, [Is].EqualTo({1, "Contacto de prueba", "Email de prueba", 8, 18}))
+        Texto(datos, "uxTextBoxContacto").Text = "Otro contacto"
+        Acepta(Sub() Control(Of Button)(datos, "uxButtonGuardar").PerformClick())
         ' Reopened, the screen reads the saved row without error; the phone, fax, e-mail and address that the procedure
         ' pivots into TelefonoValor… the stand-in leaves empty.
         Dim errores = IO.Path.Combine(GLOBAL_Ruta, "Errores.log")
         Dim anotados = If(IO.File.Exists(errores), IO.File.ReadAllText(errores), String.Empty).Length
         datos.Close()
-        Assert.That(Texto(AbreDesdeMenu(Of DatosContactoTelrivelModiForm)(), "uxTextBoxContacto").Text, [Is].EqualTo("Contacto de prueba"))
+        Assert.That(Texto(AbreDesdeMenu(Of DatosContactoTelrivelModiForm)(), "uxTextBoxContacto").Text, [Is].EqualTo("Otro contacto"))
         Assert.That(If(IO.File.Exists(errores), IO.File.ReadAllText(errores), String.Empty).Substring(anotados), [Is].Empty)
+        Assert.That(Comun.Datos.Select("up_cf_DatosContacto_Select_Telrivel").Rows.Cast(Of DataRow)().Select(Function(r) r("IdDatoContacto")), [Is].EqualTo({1}))
     End Sub
 
     ' T11: the first document template, in a folder, with its types.

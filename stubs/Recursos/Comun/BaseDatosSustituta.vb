@@ -161,8 +161,9 @@ Namespace Comun
                     Case "update" : Modifica(tabla, parametros)
                     Case "delete" : Elimina(tabla, parametros)
                     Case "insertyupdate"
-                        ' Updates the row with the key given, else inserts one.
-                        If FilasConClave(tabla, parametros).Count > 0 Then Modifica(tabla, parametros) Else Inserta(tabla, parametros)
+                        ' Updates the row with the key given (or, with no key sent, the owner's row), else inserts one.
+                        Dim filas As List(Of DataRow) = FilasConClave(tabla, parametros, True)
+                        If filas.Count > 0 Then Modifica(tabla, parametros, filas) Else Inserta(tabla, parametros)
                 End Select
                 Tablas().WriteXml(RutaArchivo, XmlWriteMode.WriteSchema)
             End SyncLock
@@ -257,15 +258,23 @@ Namespace Comun
             tabla.Rows.Add(fila)
         End Sub
 
-        ''' <summary>The rows whose key columns equal the key parameters given as input; none when one is not given.</summary>
-        Private Shared Function FilasConClave(ByVal tabla As DataTable, ByVal parametros As Datos.GestorParametros) As List(Of DataRow)
+        ''' <summary>The rows whose key columns equal the key parameters given as input; none when one is not given. With
+        ''' delPropietario, a save that sends no key (up_cf_DatosContacto_Insert_Update_Telrivel) finds the row of the same
+        ''' owner: the rows whose Id columns equal every non-empty Id parameter given (its owner type, owner, user type…, those
+        ''' its screen selects the row by); none when it gives none.</summary>
+        Private Shared Function FilasConClave(ByVal tabla As DataTable, ByVal parametros As Datos.GestorParametros, Optional ByVal delPropietario As Boolean = False) As List(Of DataRow)
             Dim claves As String() = ClavesDe(tabla)
+            If delPropietario AndAlso Not claves.Any(Function(c) parametros.ContainsKey("@" & c)) Then
+                Dim referencias As List(Of SqlParameter) = parametros.Values.Where(Function(p) p.Direction = ParameterDirection.Input AndAlso NombreColumna(p).StartsWith("Id") AndAlso
+                                                                                        tabla.Columns.Contains(NombreColumna(p)) AndAlso Convert.ToString(p.Value) <> String.Empty).ToList()
+                Return tabla.Rows.Cast(Of DataRow)().Where(Function(r) referencias.Count > 0 AndAlso referencias.All(Function(p) Iguales(r(NombreColumna(p)), p.Value))).ToList()
+            End If
             If claves.Length = 0 OrElse Not claves.All(Function(c) parametros.ContainsKey("@" & c) AndAlso parametros("@" & c).Direction <> ParameterDirection.Output AndAlso tabla.Columns.Contains(c)) Then Return New List(Of DataRow)
             Return tabla.Rows.Cast(Of DataRow)().Where(Function(r) claves.All(Function(c) Iguales(r(c), parametros("@" & c).Value))).ToList()
         End Function
 
-        Private Shared Sub Modifica(ByVal tabla As DataTable, ByVal parametros As Datos.GestorParametros)
-            For Each fila As DataRow In FilasConClave(tabla, parametros)
+        Private Shared Sub Modifica(ByVal tabla As DataTable, ByVal parametros As Datos.GestorParametros, Optional ByVal filas As List(Of DataRow) = Nothing)
+            For Each fila As DataRow In If(filas, FilasConClave(tabla, parametros))
                 AsignaValores(fila, parametros, ClavesDe(tabla))
             Next
         End Sub
