@@ -187,7 +187,7 @@ Public Class GeneralDocumentosTests
         Assert.That(LeerTextoArchivos.LeerPdf(ruta, 100).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries), [Is].EqualTo({"Hola mundo", "Segunda linea"}))
         Assert.That(LeerTextoArchivos.LeerPdf2(ruta), Does.Contain("Hola mundo"))
     End Sub
-    ' G55: file types, and the owner types that may use them (the first access row on an empty data file); a type needs its name.
+    ' G55: file types, and the owner types that may use them (all those of a new data file); a type needs its name.
     <Test>
     Public Sub TiposDeArchivos()
         Dim lista = AbreDesdeMenu(Of ArchivosTiposForm)()
@@ -198,7 +198,7 @@ Public Class GeneralDocumentosTests
         Texto(modi, "uxtxtNombre").Valor = "Contratos"
         Control(Of Button)(modi, "uxbtnSeleccionarTodo").PerformClick()
         Guarda(modi)
-        Assert.That(Comun.Datos.Select("up_ArchivosTipos_TiposPropietario_ConAcceso_Select", "@IdArchivoTipo", 1).Rows(0)("IdTipoPropietario"), [Is].EqualTo(11))
+        Assert.That(Comun.Datos.Select("up_ArchivosTipos_TiposPropietario_ConAcceso_Select", "@IdArchivoTipo", 1).Rows.Cast(Of DataRow)().Select(Function(r) r("IdTipoPropietario")), [Is].EquivalentTo({7, 11, 27}))
 
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Contratos"}))
@@ -385,7 +385,7 @@ Public Class GeneralDocumentosTests
     End Sub
 
     ' G53: the files' family tree: a family added by naming a new root and deleted; a family's files, one added to it alone
-    ' and listed under it alone.
+    ' and listed under it alone, its list locked on the families' owner type.
     <Test>
     Public Sub ArbolDeArchivos()
         Comun.Datos.Execute("up_ArchivosArbol_Insert", "@IdArchivosArbol", 1, "@Nombre", "Contratos", "@ArbolPadreGalvara", 0)
@@ -409,6 +409,9 @@ Public Class GeneralDocumentosTests
         Dim archivos = Control(Of Archivos2Form)(arbol, "Archivos2Form")
         Dim propietario = Control(Of FiltroBuscar)(archivos, "uxfltPropietario")
         Assert.That({propietario.Valor, propietario.TextBox.Text}, [Is].EqualTo({2, "Firmados"}))
+        ' Its owner type, the families' (7), which a new database holds, locked with its name.
+        Dim tipo = Control(Of FiltroCombo)(archivos, "uxfltTipoPropietario")
+        Assert.That({tipo.Checked, tipo.Enabled, tipo.Valor, tipo.ComboBox.Text}, [Is].EqualTo({True, False, 7, "Familia"}))
 
         Comun.Datos.Execute("up_ArchivosConfiguracionExtensiones_Insert", "@Extension", "txt", "@TamañoMaximo", 10, "@Comprimible", 0)
         Pulsa(archivos, "uxToolStripButtonNuevo")
