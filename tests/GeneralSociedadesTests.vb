@@ -310,6 +310,42 @@ Public Class GeneralSociedadesTests
         Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
     End Sub
 
+    ''' <summary>G27 each company's calendars, made from the companies' Calendarios menu: its list shows its own only (SQL
+    ''' Server's select finds them through their owner links), and each link gets its own number.</summary>
+    <Test>
+    Public Sub CalendariosDeCadaSociedad()
+        Dim sociedades = AbreDesdeMenu(Of SociedadesForm)()
+        AñadeSociedad(sociedades, "Alfa")
+        AñadeSociedad(sociedades, "Beta")
+        Busca(sociedades)
+        MenuCalendarios(sociedades).DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "Tipos de calendario").PerformClick()
+        Dim tipos = Hijo(Of CalendariosTiposUsuarioForm)()
+        Pulsa(tipos, "uxToolStripButtonNuevo")
+        Dim tipo = Hijo(Of CalendariosTiposUsuarioModiForm)()
+        Control(Of LabelText)(tipo, "uxtxtNombre").Valor = "Laboral"
+        Control(Of LabelCombo)(tipo, "uxcmbTipo").ComboBox.SelectedIndex = 1
+        Guarda(tipo)
+        tipos.Close()
+        Dim calendarios = Function(sociedad As String)
+                              sociedades.Activate()
+                              SeleccionaFila(sociedades, "uxgrd", Filas(sociedades, "uxgrd").FindIndex(Function(r) r("NombreComercial").Equals(sociedad)))
+                              CType(MenuCalendarios(sociedades).DropDownItems(0), ToolStripMenuItem).DropDownItems(0).PerformClick()
+                              Return Hijo(Of CalendariosForm)()
+                          End Function
+        For Each sociedad In {"Alfa", "Beta"}
+            Dim lista = calendarios(sociedad)
+            Pulsa(lista, "uxToolStripButtonNuevo")
+            Dim modi = Hijo(Of CalendariosModiForm)()
+            Control(Of LabelText)(modi, "uxtxtDescripcion").Valor = sociedad & " 2027"
+            Control(Of PictureBox)(modi, "uxpbxColor").BackColor = Color.LightGreen
+            Guarda(modi)
+            Assert.That(Columna(lista, "Descripcion"), [Is].EqualTo({sociedad & " 2027"}))
+            lista.Close()
+        Next
+        Assert.That(Columna(calendarios("Alfa"), "Descripcion"), [Is].EqualTo({"Alfa 2027"}))
+        Assert.That(Comun.Datos.Select("up_Calendarios_Propietarios_Select").Rows.Cast(Of DataRow)().Select(Function(r) r("IdCalendarioPropietario") & ":" & r("IdCalendario") & ":" & r("IdPropietario")), [Is].EqualTo({"1:1:1", "2:2:2"}))
+    End Sub
+
     ''' <summary>The companies' files buttons open the files of the companies listed, under the files' owner type of companies.</summary>
     <Test>
     Public Sub AulasYOtrasOcupaciones()
