@@ -304,11 +304,13 @@ Namespace Comun
             ' SQL Server takes an enum as its number.
             If TypeOf b Is [Enum] Then b = Convert.ToInt64(b)
             If TypeOf a Is [Enum] Then a = Convert.ToInt64(a)
-            If Decimal.TryParse(Convert.ToString(a, Globalization.CultureInfo.InvariantCulture), Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, na) AndAlso
-               Decimal.TryParse(Convert.ToString(b, Globalization.CultureInfo.InvariantCulture), Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, nb) Then
-                Return na = nb
-            End If
+            If Numero(a, na) AndAlso Numero(b, nb) Then Return na = nb
             Return String.Equals(Convert.ToString(a), Convert.ToString(b), StringComparison.OrdinalIgnoreCase)
+        End Function
+
+        ''' <summary>Whether the value reads as a number (written in the invariant culture), and that number.</summary>
+        Private Shared Function Numero(ByVal valor As Object, ByRef numeroLeido As Decimal) As Boolean
+            Return Decimal.TryParse(Convert.ToString(valor, Globalization.CultureInfo.InvariantCulture), Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, numeroLeido)
         End Function
 
         ''' <summary>How a row's value compares with a parameter's for @XDesde and @XHasta: two dates by the day (a range
@@ -316,8 +318,7 @@ Namespace Comun
         Private Shared Function Compara(ByVal a As Object, ByVal b As Object) As Integer?
             If TypeOf a Is Date AndAlso TypeOf b Is Date Then Return CDate(a).Date.CompareTo(CDate(b).Date)
             Dim na, nb As Decimal
-            If Decimal.TryParse(Convert.ToString(a, Globalization.CultureInfo.InvariantCulture), Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, na) AndAlso
-               Decimal.TryParse(Convert.ToString(b, Globalization.CultureInfo.InvariantCulture), Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture, nb) Then Return na.CompareTo(nb)
+            If Numero(a, na) AndAlso Numero(b, nb) Then Return na.CompareTo(nb)
             Return Nothing
         End Function
 
