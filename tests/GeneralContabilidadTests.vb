@@ -187,6 +187,8 @@ Public Class GeneralContabilidadTests
         Control(Of Button)(asiento, "uxbtnGuardar").PerformClick()
         Assert.That(Registros("up_cb_Asientos_Select").Single()("Descripcion"), [Is].EqualTo("Factura 1"))
         Assert.That(Filas(diario, "uxgrd").Select(Function(r) Convert.ToDecimal(r("Haber"))), [Is].EqualTo({0D, 121D}))
+        ' Its lines show the entry's date and description, which SQL Server's select joins from the entry.
+        Assert.That(Filas(diario, "uxgrd").Select(Function(r) CDate(r("FechaAsiento")).Date & "|" & CStr(r("DescripcionAsiento"))).Distinct(), [Is].EqualTo({Today & "|Factura 1"}))
         ' Reopened, the first line keeps its counterpart account.
         SeleccionaFila(diario, "uxgrd", 0)
         Pulsa(diario, "uxToolStripButtonModificar")
