@@ -68,9 +68,10 @@ Public Class ContratosFormacionPeriodosFacturacionModiForm
             myGestor = Nothing
 
         Catch ex As Exception
-            ' The exception is logged and not rethrown, so the caller carries on as if the save
+            ' The exception is logged and rethrown, so the caller does not carry on as if the save
             ' completed.
-            Recursos.Comun.ControlErrores.Log(ex, Me, True, "[GuardarOtrosDatos]")
+            Recursos.Comun.ControlErrores.Log(ex, Me, False, "[GuardarOtrosDatos]")
+            Throw
         End Try
     End Sub
 
@@ -84,7 +85,7 @@ Public Class ContratosFormacionPeriodosFacturacionModiForm
 
             ' Every selection change replaces myTablePeriodos, which is the table
             ' GuardarOtrosDatos later sends to the update procedure.
-            myTablePeriodos = Datos.Select("up_cf_ContratosFormacionFacturacion_Select", "@IdContratoFormacion", IdContratoFormacion)
+            myTablePeriodos = Datos.Select("up_cf_ContratosFormacionFacturacion_Select", "@IdContratoFormacion", uxcmbContratoFormacion.Valor)
 
             CargaGrid(myTablePeriodos, uxgrd)
 
