@@ -201,12 +201,13 @@ Partial Public Class FacturacionForm
     ''' Shows the password dialog against sContraseña and returns whether it was validated.
     ''' </summary>
     Private Function ComprobarContraseña() As Boolean
-        Dim comprobarcontraseñaform As New RecursosCF.ComprobarContraseñaForm()
+        Using comprobarcontraseñaform As New RecursosCF.ComprobarContraseñaForm()
 
-        comprobarcontraseñaform.ContraseñaCorrecta = sContraseña
-        comprobarcontraseñaform.StartPosition = FormStartPosition.CenterScreen
-        comprobarcontraseñaform.ShowDialog()
-        Return comprobarcontraseñaform.Validado
+            comprobarcontraseñaform.ContraseñaCorrecta = sContraseña
+            comprobarcontraseñaform.StartPosition = FormStartPosition.CenterScreen
+            comprobarcontraseñaform.ShowDialog()
+            Return comprobarcontraseñaform.Validado
+        End Using
     End Function
 
     Private Sub uxbtnPasarABasicPyme_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxbtnPasarABasicPyme.Click
@@ -364,6 +365,8 @@ Partial Public Class FacturacionForm
             If ex.Class = 16 Then
                 MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Atención")
                 Me.Cursor = Cursors.Default
+            Else
+                Log(ex, Me)
             End If
         Catch ex As Exception
             Log(ex, Me)
