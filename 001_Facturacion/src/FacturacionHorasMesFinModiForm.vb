@@ -70,6 +70,7 @@ Public Class FacturacionHorasMesFinModiForm
 
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             ControlErrores.Log(ex, Me)
         End Try
     End Sub
