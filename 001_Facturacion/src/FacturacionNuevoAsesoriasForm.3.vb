@@ -96,6 +96,7 @@ Partial Public Class FacturacionNuevoAsesoriasForm
 
         Catch ex As Exception
             Log(ex, Me, True, "[ActualizaGrid]")
+            Me.Cursor = Cursors.Default
         End Try
 
     End Sub
@@ -384,6 +385,7 @@ Partial Public Class FacturacionNuevoAsesoriasForm
         myComprobarContraseñaForm.ShowDialog()
 
         ComprobarContraseña = myComprobarContraseñaForm.Validado
+        myComprobarContraseñaForm.Dispose()
 
     End Function
 
