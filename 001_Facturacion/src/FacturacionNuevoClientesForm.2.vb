@@ -41,9 +41,9 @@ Partial Public Class FacturacionNuevoClientesForm
                 ' The value is only set when the load left items in the combo, so an empty list
                 ' keeps no selection.
                 If uxcmbPeriodo.Items.Count > 0 Then
-                    ' Integer division by 4 then an offset of 105, so January to March give 105,
-                    ' April to July give 106, August to November give 107 and December gives 108.
-                    uxcmbPeriodo.SelectedValue = Today.Month \ 4 + 1 + 104
+                    ' Month less one, integer division by 3, then an offset of 105, so January to March
+                    ' give 105, April to June 106, July to September 107 and October to December 108.
+                    uxcmbPeriodo.SelectedValue = (Today.Month - 1) \ 3 + 1 + 104
                 End If
             Else
                 CargaTipos(uxcmbPeriodo, RecursosCF.ComunCF.Datos.TipoDefinicion.Mes)
