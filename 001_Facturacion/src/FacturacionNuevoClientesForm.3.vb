@@ -346,11 +346,12 @@ Partial Public Class FacturacionNuevoClientesForm
 #End Region
 
     Private Function ComprobarContraseña() As Boolean
-        Dim formContraseña As New RecursosCF.ComprobarContraseñaForm()
-        formContraseña.ContraseñaCorrecta = sContraseña
-        formContraseña.StartPosition = FormStartPosition.CenterScreen
-        formContraseña.ShowDialog()
-        Return formContraseña.Validado
+        Using formContraseña As New RecursosCF.ComprobarContraseñaForm()
+            formContraseña.ContraseñaCorrecta = sContraseña
+            formContraseña.StartPosition = FormStartPosition.CenterScreen
+            formContraseña.ShowDialog()
+            Return formContraseña.Validado
+        End Using
     End Function
 
     Private Sub PintaGridSuperior()
