@@ -79,7 +79,7 @@ Partial Public Class FacturacionNuevoEmpresasColaboradorasForm
         Try
             myDataTableDetalle = Me.myThreadConsultaGridSuperior.DataTable
             PintaGridSuperior()
-            If Me.myThreadConsultaGridInferior.Estado = Recursos.Comun.Threads.ThreadConsulta.EstadoThread.Consultando Then
+            If Me.myThreadConsultaGridInferior.Estado <> Recursos.Comun.Threads.ThreadConsulta.EstadoThread.Consultando Then
                 Me.Cursor = System.Windows.Forms.Cursors.Default
             End If
             Me.uxgrdContratosAFacturar.Cursor = System.Windows.Forms.Cursors.Default
@@ -351,11 +351,12 @@ Partial Public Class FacturacionNuevoEmpresasColaboradorasForm
 
         ' The dialog checks the typed text against sContraseña and is shown modally, so Validado
         ' is read only after it closes.
-        Dim myFrm As New RecursosCF.ComprobarContraseñaForm
-        myFrm.ContraseñaCorrecta = Me.sContraseña
-        myFrm.StartPosition = FormStartPosition.CenterScreen
-        myFrm.ShowDialog()
-        Return myFrm.Validado
+        Using myFrm As New RecursosCF.ComprobarContraseñaForm
+            myFrm.ContraseñaCorrecta = Me.sContraseña
+            myFrm.StartPosition = FormStartPosition.CenterScreen
+            myFrm.ShowDialog()
+            Return myFrm.Validado
+        End Using
 
     End Function
     Private Sub PintaGridSuperior()
