@@ -27,9 +27,9 @@ Partial Public Class FacturacionNuevoForm
             ' shown.
             If iIdTipoEntidad = 41 Then
                 CargaTipos(uxcmbPeriodo, TipoDefinicion.TrimestresDelAño)
-                ' Integer division by 4 picks the preselected entry; for example, March gives 3 \
-                ' 4 = 0, so 0 + 1 + 104 = 105.
-                If uxcmbPeriodo.Items.Count > 0 Then uxcmbPeriodo.SelectedValue = (Today.Month \ 4 + 1) + 104
+                ' Integer division by 3 picks the preselected entry; for example, March gives (3 -
+                ' 1) \ 3 = 0, so 0 + 1 + 104 = 105.
+                If uxcmbPeriodo.Items.Count > 0 Then uxcmbPeriodo.SelectedValue = ((Today.Month - 1) \ 3 + 1) + 104
             Else
                 CargaTipos(uxcmbPeriodo, TipoDefinicion.MesesDelAño)
                 ' The month is offset into the type values; for example, January gives 1 + 92 =
