@@ -227,13 +227,15 @@ Partial Public Class FacturacionNuevoForm
     ''' </summary>
     Private Function ComprobarContraseña() As Boolean
 
-        Dim frm As New ComprobarContraseñaForm
+        Using frm As New ComprobarContraseñaForm
 
-        frm.ContraseñaCorrecta = sContraseña
-        frm.StartPosition = FormStartPosition.CenterScreen
-        frm.ShowDialog()
+            frm.ContraseñaCorrecta = sContraseña
+            frm.StartPosition = FormStartPosition.CenterScreen
+            frm.ShowDialog()
 
-        Return frm.Validado
+            Return frm.Validado
+
+        End Using
 
     End Function
 
@@ -427,6 +429,8 @@ Partial Public Class FacturacionNuevoForm
             If mySqlException.Class = 16 Then
                 MsgBox(mySqlException.Message, MsgBoxStyle.OkOnly, "Atención")
                 Cursor = Cursors.Default
+            Else
+                Log(mySqlException, Me)
             End If
 
         Catch ex As Exception
