@@ -146,7 +146,7 @@ Public Class FacturacionTarifasAsesoriasModiForm
             End If
 
             ' Si es de tipo "Alta por tramos"
-            If uxcmbTipoTarifa.ValorNullableOfInteger = 126 AndAlso myTableTramos.Rows.Count = 0 Then
+            If uxcmbTipoTarifa.ValorNullableOfInteger = 126 AndAlso myTableTramos.Select(String.Empty, String.Empty, DataViewRowState.CurrentRows).Length = 0 Then
                 ' A tier tariff needs at least one tier.
                 uxErrorProvider.SetError(uxgrd, "Atención. Debe de introducir al menos un tramo de tarifa.")
                 valido = False
