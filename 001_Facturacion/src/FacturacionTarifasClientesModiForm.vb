@@ -100,7 +100,7 @@ Public Class FacturacionTarifasClientesModiForm
             If Validacion Then
                 For Each uxRowFactura As DataGridViewRow In uxgrdTarifas.Rows
                     ' Only DBNull counts as missing here; a cell holding Nothing is not caught.
-                    If uxRowFactura.Cells(uxColumnFechaInicio.Name).Value Is DBNull.Value OrElse uxRowFactura.Cells(uxColumnFechaInicio.Name).Value Is DBNull.Value _
+                    If uxRowFactura.Cells(uxColumnFechaInicio.Name).Value Is DBNull.Value OrElse uxRowFactura.Cells(uxColumnFechaFin.Name).Value Is DBNull.Value _
                     OrElse uxRowFactura.Cells(uxColumnPrecio.Name).Value Is DBNull.Value _
                     OrElse uxRowFactura.Cells(uxColumnPrecioEso.Name).Value Is DBNull.Value _
                     OrElse uxRowFactura.Cells(uxColumnPrecioEsoVersion2.Name).Value Is DBNull.Value Then
@@ -169,15 +169,19 @@ Public Class FacturacionTarifasClientesModiForm
         For Each uxRow As DataGridViewRow In uxgrdTarifas.Rows
             If uxRow.Index <> 0 AndAlso uxRow.Cells(uxColumnFechaInicio.Name).Value IsNot Nothing AndAlso uxRow.Cells(uxColumnFechaInicio.Name).Value IsNot DBNull.Value Then
                 Dim uxFechaInicio As Date = CDate(uxRow.Cells(uxColumnFechaInicio.Name).Value)
-                Dim uxFechaFinAnterior As Date = CDate(uxgrdTarifas.Rows(uxRow.Index - 1).Cells(uxColumnFechaFin.Name).Value)
-                If Not DateAdd(DateInterval.Day, -1, uxFechaInicio) = uxFechaFinAnterior Then
-                    uxRow.Cells(uxColumnFechaInicio.Name).Value = DateAdd(DateInterval.Day, 1, uxFechaFinAnterior)
+                If IsDate(uxgrdTarifas.Rows(uxRow.Index - 1).Cells(uxColumnFechaFin.Name).Value) Then
+                    Dim uxFechaFinAnterior As Date = CDate(uxgrdTarifas.Rows(uxRow.Index - 1).Cells(uxColumnFechaFin.Name).Value)
+                    If Not DateAdd(DateInterval.Day, -1, uxFechaInicio) = uxFechaFinAnterior Then
+                        uxRow.Cells(uxColumnFechaInicio.Name).Value = DateAdd(DateInterval.Day, 1, uxFechaFinAnterior)
+                    End If
                 End If
 
-                Dim uxFechaFin As Date = CDate(uxRow.Cells(uxColumnFechaFin.Name).Value)
-                uxFechaInicio = CDate(uxRow.Cells(uxColumnFechaInicio.Name).Value)
-                If uxFechaFin < uxFechaInicio Then
-                    uxRow.Cells(uxColumnFechaFin.Name).Value = New DateTime(uxFechaInicio.Year, uxFechaInicio.Month, Date.DaysInMonth(uxFechaInicio.Year, uxFechaInicio.Month))
+                If IsDate(uxRow.Cells(uxColumnFechaFin.Name).Value) Then
+                    Dim uxFechaFin As Date = CDate(uxRow.Cells(uxColumnFechaFin.Name).Value)
+                    uxFechaInicio = CDate(uxRow.Cells(uxColumnFechaInicio.Name).Value)
+                    If uxFechaFin < uxFechaInicio Then
+                        uxRow.Cells(uxColumnFechaFin.Name).Value = New DateTime(uxFechaInicio.Year, uxFechaInicio.Month, Date.DaysInMonth(uxFechaInicio.Year, uxFechaInicio.Month))
+                    End If
                 End If
             End If
         Next
