@@ -128,7 +128,7 @@ Public Class FacturacionTarifasEmpresasColaboradorasModiForm
             ' All three checks always run, so every faulty field gets its marker at once, and each
             ' passing check clears its own marker with an empty message.
             If uxcmbTarifaGeneral.ValorNullableOfInteger = 0 AndAlso _
-               uxfndEmpresaColaboradora.ValorNullableOfInteger = 0 Then
+               uxfndEmpresaColaboradora.ValorNullableOfInteger.GetValueOrDefault() = 0 Then
 
                 uxErrorProvider.SetError(uxfndEmpresaColaboradora, "Por favor, seleccione una entidad colaboradora.")
                 valido = False
