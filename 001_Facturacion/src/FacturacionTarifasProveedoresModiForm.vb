@@ -73,6 +73,7 @@ Public Class FacturacionTarifasProveedoresModiForm
             Me.Cursor = Cursors.Default
             Exit Sub
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             ControlErrores.Log(ex, Me)
         End Try
     End Sub
@@ -107,7 +108,7 @@ Public Class FacturacionTarifasProveedoresModiForm
                         dFechaFinAct = CDate(.Rows(i).Cells(Me.uxColumnFechaFin.Index).Value)
 
                         'El periodo entre la fecha de inicio y la de fin tiene que ser de al menos un mes
-                        If DateDiff(DateInterval.Day, dFechaIniAct, dFechaFinAct) < DateTime.DaysInMonth(dFechaIniAct.Year, dFechaIniAct.Month) Then
+                        If DateDiff(DateInterval.Day, dFechaIniAct, dFechaFinAct) + 1 < DateTime.DaysInMonth(dFechaIniAct.Year, dFechaIniAct.Month) Then
                             .Rows(i).Cells(Me.uxColumnFechaInicio.Index).Style.BackColor = Color.LightSalmon
                             bFechasCorrectas = False
                         Else
