@@ -34,14 +34,14 @@ Public Class AcuerdosModiForm
             End If
 
             ' A zero or negative identifier counts as no consultant chosen.
-            If Not (uxcmbConsultor.ValorNullableOfInteger > 0) Then
+            If Not (If(uxcmbConsultor.ValorNullableOfInteger, 0) > 0) Then
                 uxErrorProvider.SetError(uxcmbConsultor, "Por favor, selecciona un consultor.")
                 valido = False
             Else
                 uxErrorProvider.SetError(uxcmbConsultor, String.Empty)
             End If
 
-            If Not (uxfndAsesorias.ValorNullableOfInteger > 0) Then
+            If Not (If(uxfndAsesorias.ValorNullableOfInteger, 0) > 0) Then
                 uxErrorProvider.SetError(uxfndAsesorias, "Por favor, selecciona una asesoría.")
                 valido = False
             Else
