@@ -119,6 +119,7 @@ Private Sub uxButtonGuardar_Click(ByVal sender As System.Object, ByVal e As Syst
 
         Cursor = Cursors.Default
     Catch ex As Exception
+        Cursor = Cursors.Default
         Recursos.Comun.ControlErrores.Log(ex, Me)
     End Try
 End Sub
@@ -129,7 +130,7 @@ End Sub
 ''' </summary>
 Private Function Validacion() As Boolean
     Dim myGestorParametros As New Recursos.Comun.Datos.GestorParametros()
-    Dim myTipoDocumentoIdentificacion As Recursos.Comun.Datos.RegExp.TipoDocumentoIdentificacion
+    Dim myTipoDocumentoIdentificacion As Recursos.Comun.Datos.RegExp.TipoDocumentoIdentificacion = Recursos.Comun.Datos.RegExp.TipoDocumentoIdentificacion.DNI
     Try
         Validacion = True
         ' Reset on every run so a warning from an earlier save attempt does not trigger the
@@ -184,7 +185,7 @@ Private Function Validacion() As Boolean
                             Case 17
                                 myTipoDocumentoIdentificacion = Recursos.Comun.Datos.RegExp.TipoDocumentoIdentificacion.NIF
                         End Select
-                        If Not Recursos.Comun.Datos.RegExp.ValidarDocumentoIdentificacion(uxtxtDocumentoIdentificacion.Text, Recursos.Comun.Datos.RegExp.TipoDocumentoIdentificacion.DNI) Then
+                        If Not Recursos.Comun.Datos.RegExp.ValidarDocumentoIdentificacion(uxtxtDocumentoIdentificacion.Text, myTipoDocumentoIdentificacion) Then
                             .SetError(uxtxtDocumentoIdentificacion, "El " & uxcmbTipoDocumentoIdentificacion.Text & " no es válido.")
                             Validacion = False
                         Else
@@ -192,7 +193,7 @@ Private Function Validacion() As Boolean
                         End If
                     Else
                         ' En caso de que sea pasaporte que esté informado no más
-                        If uxtxtDocumentoIdentificacion.Text = String.Empty Then
+                        If uxtxtDocumentoIdentificacion.Text.Trim = String.Empty Then
                             .SetError(uxtxtDocumentoIdentificacion, "Debe introducir el pasaporte.")
                             Validacion = False
                         Else
@@ -219,6 +220,7 @@ Private Function Validacion() As Boolean
             End If
         End With
     Catch ex As Exception
+        Validacion = False
         Recursos.Comun.ControlErrores.Log(ex, Me)
     End Try
 
