@@ -31,6 +31,7 @@ Public Class CambioMasivoConsultorForm
     Public Overrides Function ValidarDatos() As Boolean
         Try
             Dim bRetorno As Boolean = True
+            uxErrorProvider.SetError(LabelCombo1, "")
             ' A value of "0" on either side, or the same manager in both combos, is rejected, and
             ' the error is always shown on the first combo. And evaluates every operand, so an
             ' empty SelectedValue throws here and the Catch returns False.
@@ -44,7 +45,7 @@ Public Class CambioMasivoConsultorForm
                 End If
 
             Else
-                uxErrorProvider.SetError(LabelCombo1, "Los consultores no pueden ser el mismo")
+                uxErrorProvider.SetError(LabelCombo1, If(LabelCombo1.ComboBox.SelectedValue.ToString.Equals("0") Or LabelCombo2.ComboBox.SelectedValue.ToString.Equals("0"), "Debe seleccionar ambos consultores", "Los consultores no pueden ser el mismo"))
                 bRetorno = False
                 Return bRetorno
             End If
