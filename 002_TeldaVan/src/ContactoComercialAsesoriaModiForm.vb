@@ -142,6 +142,7 @@ Public Class ContactoComercialAsesoriaModiForm
             Cursor = Cursors.Default
 
         Catch ex As Exception
+            Cursor = Cursors.Default
             ControlErrores.Log(ex, Me)
         End Try
 
