@@ -61,10 +61,12 @@ Public Class ContratosFormacionComunicacionBajaModiForm
             End If
 
         Catch ex As SqlClient.SqlException
-            ' Only severity 16 errors are shown. Other SQL errors are neither shown nor logged.
+            ' Only severity 16 errors are shown. Other SQL errors are logged.
             If ex.Class = 16 Then
                 MsgBox(ex.Message, , "Atención")
                 Cursor = Cursors.Default
+            Else
+                Recursos.Comun.ControlErrores.Log(ex, Me)
             End If
         Catch ex As Exception
             Recursos.Comun.ControlErrores.Log(ex, Me)
@@ -81,8 +83,8 @@ Public Class ContratosFormacionComunicacionBajaModiForm
                     ' DateDiff counts days from the picked date to FechaFinReal, so a positive
                     ' result means the end date is later. For example, picked 10 March and end 12
                     ' March gives 2, which is rejected; the same day gives 0 and passes. Only a
-                    ' single contract is checked.
-                    If myDataTable.Rows.Count = 1 AndAlso DateDiff(DateInterval.Day, uxpckFechaComunicacionBaja.Value, CDate(myDataTable.Rows(0)("FechaFinReal"))) > 0 Then
+                    ' single contract with a known end date is checked.
+                    If myDataTable.Rows.Count = 1 AndAlso Not myDataTable.Rows(0)("FechaFinReal") Is DBNull.Value AndAlso DateDiff(DateInterval.Day, uxpckFechaComunicacionBaja.Value, CDate(myDataTable.Rows(0)("FechaFinReal"))) > 0 Then
                         .SetError(uxpckFechaComunicacionBaja, "La fecha de comunicación de baja debe ser posterior a la fecha de fin (o baja) del contrato (" & CStr(myDataTable.Rows(0)("FechaFinReal")) & ")")
                         Validacion = False
                     Else
@@ -92,6 +94,7 @@ Public Class ContratosFormacionComunicacionBajaModiForm
 
             End With
         Catch ex As Exception
+            Validacion = False
             Recursos.Comun.ControlErrores.Log(ex, Me)
         End Try
     End Function
@@ -141,6 +144,9 @@ Public Class ContratosFormacionComunicacionBajaModiForm
             If ex.Class = 16 Then
                 MsgBox(ex.Message, , "Atención")
                 Cursor = Cursors.Default
+            Else
+                Cursor = Cursors.Default
+                Recursos.Comun.ControlErrores.Log(ex, Me)
             End If
         Catch ex As Exception
             Recursos.Comun.ControlErrores.Log(ex, Me)
