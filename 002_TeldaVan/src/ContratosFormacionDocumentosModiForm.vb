@@ -49,11 +49,13 @@ Public Class ContratosFormacionDocumentosModiForm
                 Return
             End If
 
-            ' When load found no row, a blank one is added so the update still has a row to send;
-            ' otherwise the loaded row is edited.
+            ' When load found no row, a blank one with the record's id is added as if loaded, so the
+            ' update still has a row to send; otherwise the loaded row is edited.
             If myDataTable.Rows.Count = 0 Then
                 myReg = myDataTable.NewRow
+                myReg.Item(NombreIdRegistro) = Id
                 myDataTable.Rows.Add(myReg)
+                myReg.AcceptChanges()
             Else
                 myReg = myDataTable.Rows(0)
             End If
@@ -88,6 +90,7 @@ Public Class ContratosFormacionDocumentosModiForm
 
             Cursor = Cursors.Default
         Catch ex As Exception
+            Cursor = Cursors.Default
             Log(ex, Me)
         End Try
     End Sub
