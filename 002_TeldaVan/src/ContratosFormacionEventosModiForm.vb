@@ -108,6 +108,7 @@ Public Class ContratosFormacionEventosModiForm
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             ControlErrores.Log(ex, Me)
         End Try
 
@@ -261,7 +262,7 @@ Public Class ContratosFormacionEventosModiForm
                 End If
             ElseIf sAlias = "InformeCotizacionSS" Then
                 ' Informe ContizacionSS.
-                If uxgrdEventos.CurrentCell.OwningColumn Is uxColumnDato AndAlso CStr(uxgrdEventos.CurrentCell.Value) <> String.Empty Then
+                If uxgrdEventos.CurrentCell.OwningColumn Is uxColumnDato AndAlso CStr(IsNull(uxgrdEventos.CurrentCell.Value, String.Empty)) <> String.Empty Then
 
                     Me.Cursor = Cursors.AppStarting
                     myReportExternoPlantillaForm = New ReportExternoPlantillaForm
