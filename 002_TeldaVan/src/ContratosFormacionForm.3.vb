@@ -316,11 +316,13 @@ Partial Public Class ContratosFormacionForm
                 If uxfltFechaOrdenEnvio.Checked Then
                     myGestorParametros.Add(uxfltFechaOrdenEnvio.NombreParametroDesde, uxfltFechaOrdenEnvio.ValorDesde)
                     myGestorParametros.Add(uxfltFechaOrdenEnvio.NombreParametroHasta, uxfltFechaOrdenEnvio.ValorHasta)
+                    CreaCadenaFiltro(uxToolStripStatusLabelFiltro.Text, uxfltFechaOrdenEnvio.CadenaFiltrado)
                 End If
 
                 If uxfltFechaEnvio.Checked Then
                     myGestorParametros.Add(uxfltFechaEnvio.NombreParametroDesde, uxfltFechaEnvio.ValorDesde)
                     myGestorParametros.Add(uxfltFechaEnvio.NombreParametroHasta, uxfltFechaEnvio.ValorHasta)
+                    CreaCadenaFiltro(uxToolStripStatusLabelFiltro.Text, uxfltFechaEnvio.CadenaFiltrado)
                 End If
 
                 If uxfltcmbEntDeudora.Checked Then
