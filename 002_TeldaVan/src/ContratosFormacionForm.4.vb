@@ -121,6 +121,9 @@ Partial Public Class ContratosFormacionForm
             If ex.Class = 16 Then
                 MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Atención")
                 Me.Cursor = Cursors.Default
+            Else
+                Me.Cursor = Cursors.Default
+                Log(ex, Me)
             End If
         Catch ex As Exception
             Log(ex, Me)
@@ -209,6 +212,9 @@ Partial Public Class ContratosFormacionForm
             If ex.Class = 16 Then
                 MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Atención")
                 Me.Cursor = Cursors.Default
+            Else
+                Me.Cursor = Cursors.Default
+                Log(ex, Me)
             End If
         Catch ex As Exception
             Log(ex, Me)
