@@ -108,8 +108,8 @@ Partial Public Class ContratosFormacionModiForm
         If CInt(IsNullOrNothing(uxfndAsesoria.Valor, 0)) <> 0 Then
             'Carga los datos de la Asesoria 
             myDataRowEntidad = Recursos.Comun.Datos.SelectRegistro("up_cf_Entidades_Select", "@IdEntidad", uxfndAsesoria.Valor)
-            iConsultorCliente = IsNullOrNothing(myDataRowEntidad.Item("ConsultorCliente"), 0)
             If Not myDataRowEntidad Is Nothing Then
+                iConsultorCliente = IsNullOrNothing(myDataRowEntidad.Item("ConsultorCliente"), 0)
 
                 If Not myDataRowEntidad.Item("IdPrescriptor") Is DBNull.Value Then _
                     iIdPrescriptor = myDataRowEntidad.Item("IdPrescriptor")
@@ -350,7 +350,11 @@ Partial Public Class ContratosFormacionModiForm
             ' The selected row is edited in place, so an already stored row becomes Modified,
             ' while a row added in this session stays Added.
             With myDataRow
-                .Item("FechaInicio") = Me.uxpckFechaInicioInterrupcion.Valor
+                If uxpckFechaInicioInterrupcion.DateChecked Then
+                    .Item("FechaInicio") = Me.uxpckFechaInicioInterrupcion.Valor
+                Else
+                    .Item("FechaInicio") = DBNull.Value
+                End If
                 If uxpckFechaFinInterrupcion.DateChecked Then
                     .Item("FechaFin") = uxpckFechaFinInterrupcion.Valor
                 Else
