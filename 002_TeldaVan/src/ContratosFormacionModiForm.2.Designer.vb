@@ -293,7 +293,7 @@ Partial Public Class ContratosFormacionModiForm
         Me.uxlblDCCotizacionEntidadCliente.Tag = "1"
         Me.uxlblDCCotizacionEntidadCliente.Text = "Dígitos control"
         Me.uxtxtNumCuentaCotizacionEntidadCliente.Location = New System.Drawing.Point(151, 38)
-        Me.uxtxtNumCuentaCotizacionEntidadCliente.MaxLength = 4
+        Me.uxtxtNumCuentaCotizacionEntidadCliente.MaxLength = 7
         Me.uxtxtNumCuentaCotizacionEntidadCliente.Name = "uxtxtNumCuentaCotizacionEntidadCliente"
         Me.uxtxtNumCuentaCotizacionEntidadCliente.Size = New System.Drawing.Size(94, 21)
         Me.uxtxtNumCuentaCotizacionEntidadCliente.TabIndex = 5
