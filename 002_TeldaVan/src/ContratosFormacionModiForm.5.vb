@@ -406,6 +406,7 @@ Partial Public Class ContratosFormacionModiForm
                     Recursos.Comun.ControlUX.PonerValor(.Item("IdEntidadCentroFormacion"), Me.uxcmbCentroFormacion)
 
                     Me.uxcmbEntidadDeudoraComision.ParametrosSelect.Parametros("@IdCentroDeudorModi").Value = Me.iIdCentroDeudorModi
+                    Me.uxcmbEntidadDeudoraComision.CargaDatosAhora()
                     Recursos.Comun.ControlUX.PonerValor(.Item("IdEntidadDeudoraComision"), Me.uxcmbEntidadDeudoraComision)
 
                     'HorarioFormativo:
@@ -461,16 +462,19 @@ Partial Public Class ContratosFormacionModiForm
             Me.bCargando = False
 
             Me.ResumeLayout()
-            ' The cursor goes back to the default only on the successful path.
+            ' The cursor goes back to the default here, and also in the Catch below.
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
 
-            ' Any failure is logged against this form, and every later step is skipped. This
-            ' includes the dependent list loads, the Alumno and EntidadCliente enabling, turning
-            ' on uxbtnGuardar, clearing bCargando, ResumeLayout and the cursor reset. The controls
-            ' keep whatever had been filled before the failure.
+            ' Any failure is logged against this form, and the later filling steps are skipped.
+            ' This includes the dependent list loads, the Alumno and EntidadCliente enabling and
+            ' turning on uxbtnGuardar. bCargando is cleared, layout resumed and the cursor reset.
+            ' The controls keep whatever had been filled before the failure.
             Recursos.Comun.ControlErrores.Log(ex, Me)
+            Me.bCargando = False
+            Me.ResumeLayout()
+            Me.Cursor = Cursors.Default
 
         End Try
 
