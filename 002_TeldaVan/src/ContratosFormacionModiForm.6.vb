@@ -15,8 +15,7 @@ Partial Public Class ContratosFormacionModiForm
     ''' <summary>
     ''' Checks every field of the contract and returns True only when no blocking error was found.
     ''' Blocking errors go to uxErrorProvider. Soft warnings go to uxErrorProviderSugerencias and
-    ''' never change the result. If an exception is thrown, it is logged and the value reached so
-    ''' far is returned.
+    ''' never change the result. If an exception is thrown, it is logged and False is returned.
     ''' </summary>
     Private Function Validacion() As Boolean
         Dim bValidacion As Boolean
@@ -671,6 +670,7 @@ Partial Public Class ContratosFormacionModiForm
 
         Catch ex As System.Exception
             ControlErrores.Log(ex, Me)
+            bValidacion = False
         End Try
 
         Return bValidacion
