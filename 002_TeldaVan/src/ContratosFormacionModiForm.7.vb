@@ -74,6 +74,7 @@ Partial Public Class ContratosFormacionModiForm
 
         Catch ex As Exception
             Recursos.Comun.ControlErrores.Log(ex, Me)
+            ValidarCuentaBancaria = False
         End Try
 
     End Function
