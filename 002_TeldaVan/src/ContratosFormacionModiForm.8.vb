@@ -167,6 +167,7 @@ Partial Public Class ContratosFormacionModiForm
                 cccTextos = cccTextos & uxtxtCccEntidadClienteOficina.Text.Trim & "-"
                 cccTextos = cccTextos & uxtxtCccEntidadClienteDigitosControl.Text.Trim & "-"
                 cccTextos = cccTextos & uxtxtCccEntidadClienteNumeroCuenta.Text.Trim
+                If cccTextos.Replace("-", String.Empty).Equals(String.Empty) Then cccTextos = "-sin nº cuenta-"
 
                 ' String.Equals is ordinal and case-sensitive. Any difference in a part,
                 ' including leading zeros, counts as a change.
@@ -525,6 +526,7 @@ Partial Public Class ContratosFormacionModiForm
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception : Comun.ControlErrores.Log(ex, Me)
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
