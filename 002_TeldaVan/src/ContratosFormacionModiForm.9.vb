@@ -82,7 +82,7 @@ Partial Class ContratosFormacionModiForm
             ' unless the form is in view mode.
             uxbtnGuardar.Enabled = False
 
-            myThread = New Threads.ThreadConsulta(Me, sProcedimiento, myDataTableEntidadCliente)
+            myThread = New Threads.ThreadConsulta(Me, sProcedimiento, myDataTable)
 
             With myThread
 
