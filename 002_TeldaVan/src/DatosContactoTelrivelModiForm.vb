@@ -81,6 +81,7 @@ Public Class DatosContactoTelrivelModiForm
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             ControlErrores.Log(ex, Me)
         End Try
     End Sub
@@ -184,6 +185,16 @@ Public Class DatosContactoTelrivelModiForm
                     ControlUX.PonerValor(.Item("DireccionDescripcion"), uxTextBoxDireccionObservaciones)
 
                 End With
+            Else
+                uxTextBoxContacto.Text = ""
+                uxTextBoxTelefono.Text = ""
+                uxTextBoxTelefonoObservaciones.Text = ""
+                uxTextBoxFax.Text = ""
+                uxTextBoxFaxObservaciones.Text = ""
+                uxTextBoxEmail.Text = ""
+                uxTextBoxEmailObservaciones.Text = ""
+                uxTextBoxDireccion.Text = ""
+                uxTextBoxDireccionObservaciones.Text = ""
             End If
 
 
