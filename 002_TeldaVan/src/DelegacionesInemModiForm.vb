@@ -109,6 +109,7 @@ Public Class DelegacionesInemModiForm
             Cursor = Cursors.Default
 
         Catch ex As Exception
+            Cursor = Cursors.Default
             ControlErrores.Log(ex, Me)
         End Try
     End Sub
