@@ -120,6 +120,7 @@ Public Class DocumentosModiForm
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Log(ex, Me)
         End Try
 
@@ -134,7 +135,7 @@ Public Class DocumentosModiForm
             ' error_ is True when the input is valid; it turns False only for an empty name.
             error_ = True
 
-            If String.IsNullOrEmpty(uxTextBoxNombre.Text) Then
+            If String.IsNullOrEmpty(uxTextBoxNombre.Text.Trim()) Then
                 uxErrorProvider.SetError(uxTextBoxNombre, "Por favor, introduzca un nombre.")
                 error_ = False
                 ' Stops at the first failed check.
