@@ -298,7 +298,7 @@ Partial Public Class EntidadesForm
                 Exit Sub
             End If
 
-            If MsgBox("¿Confirma la eliminación del registro?", CType(MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, MsgBoxStyle), "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox("¿Confirma la eliminación del registro?", CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question, MsgBoxStyle), "Confirmación") = MsgBoxResult.Yes Then
                 Me.Cursor = Cursors.WaitCursor
                 ' The database delete runs before the grid changes. If Execute throws, the row
                 ' stays in the grid and the counter is not updated.
@@ -314,11 +314,12 @@ Partial Public Class EntidadesForm
 
         Catch ex As SqlClient.SqlException
             ' Only severity 16 errors, which carry a message meant for the user, are shown here.
-            ' Any other SqlException ends in this catch without a message, and the general handler
-            ' below never sees it, so the cursor stays as it was.
+            ' Any other SqlException is logged, and the cursor is restored in both cases.
+            Me.Cursor = Cursors.Default
             If ex.Class = 16 Then
                 MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Atención")
-                Me.Cursor = Cursors.Default
+            Else
+                ControlErrores.Log(ex, Me)
             End If
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
