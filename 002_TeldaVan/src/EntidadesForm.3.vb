@@ -62,7 +62,6 @@ Partial Public Class EntidadesForm
          ' VerContactosComerciales, inside ConfigurarModuloContactos.
          Select Case TipoDefinicion
             Case RecursosCF.ComunCF.Datos.TipoDefinicion.Proveedor
-               EliminaBotonBarra(uxToolStripFacturacion, uxToolStripButtonTarifasProveedor)
                EliminaBotonBarra(uxToolStripContactos, uxToolStripButtonVerContactosComerciales)
                uxfltExportable.Visible = True
             Case RecursosCF.ComunCF.Datos.TipoDefinicion.Persona
