@@ -73,7 +73,7 @@ Partial Public Class EntidadesModiForm
                 If Not uxPictureBoxLogotipo.Image Is Nothing Then
                     ' The logo is always re-encoded as JPEG, whatever format it was loaded in.
                     uxPictureBoxLogotipo.Image.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
-                    .Item("Logotipo") = ms.GetBuffer
+                    .Item("Logotipo") = ms.ToArray
                 Else
                     .Item("Logotipo") = DBNull.Value
                 End If
