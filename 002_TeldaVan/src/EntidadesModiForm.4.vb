@@ -30,7 +30,7 @@ Partial Public Class EntidadesModiForm
             ' record skips this check.
             If Me.Id = 0 _
                   AndAlso Me.TipoDefinicion = RecursosCF.ComunCF.Datos.TipoDefinicion.Empresa _
-                  AndAlso Me.uxfndCliente.ValorNullableOfInteger = 0 Then
+                  AndAlso Me.uxfndCliente.ValorNullableOfInteger.GetValueOrDefault() = 0 Then
                 errorProviderTemporero.SetError(Me.uxfndCliente, "Por favor, seleccione un cliente")
                 bOk = False
             Else
@@ -274,9 +274,10 @@ Partial Public Class EntidadesModiForm
 
             errorProviderTemporero = Nothing
         Catch ex As Exception
-            ' Any exception ends validation here. Later checks do not run, and bOk is returned as
-            ' it stood.
+            ' Any exception ends validation here. Later checks do not run, and the record is
+            ' reported as not valid.
             Comun.ControlErrores.Log(ex, Me)
+            bOk = False
         End Try
 
         Return bOk
