@@ -120,6 +120,7 @@ Public Class OcupacionesProfesionalesForm
                 Cursor = Cursors.Default
             End If
         Catch ex As Exception
+            Cursor = Cursors.Default
             Log(ex, Me)
         End Try
     End Sub
