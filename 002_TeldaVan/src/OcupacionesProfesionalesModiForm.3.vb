@@ -125,6 +125,7 @@ Partial Public Class OcupacionesProfesionalesModiForm
 
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Log(ex, Me)
         End Try
     End Sub
@@ -136,7 +137,7 @@ Partial Public Class OcupacionesProfesionalesModiForm
     Private Function Validacion() As Boolean
         Try
             Validacion = True
-            If String.IsNullOrEmpty(uxtxtNombre.Text) Then
+            If String.IsNullOrEmpty(uxtxtNombre.Text.Trim) Then
                 uxErrorProvider.SetError(uxtxtNombre, "Por favor, introduzca un nombre.")
                 Validacion = False
             Else
@@ -258,16 +259,22 @@ Partial Public Class OcupacionesProfesionalesModiForm
             ' Blocks the form until the helper exits, so the document record is created only after
             ' the transfer has run.
             utilidadsincronizar.WaitForExit()
+            Dim iCodigoSalida As Integer = utilidadsincronizar.ExitCode
+            utilidadsincronizar.Dispose()
 
-            ' Deletes the document previously linked for this type before creating the new one, so
-            ' at most one programme document is linked. The row comes from the table filled by
-            ' CompruebaDocumentos.
-            If myDataTableProgramaFormativo.Rows.Count > 0 Then
-                Recursos.Comun.Datos.Execute("up_cf_Documentos_Delete", "IdDocumento", myDataTableProgramaFormativo.Rows(0).Item("IdDocumento"))
+            If iCodigoSalida = 0 Then
+                ' Deletes the document previously linked for this type before creating the new one, so
+                ' at most one programme document is linked. The row comes from the table filled by
+                ' CompruebaDocumentos.
+                If myDataTableProgramaFormativo.Rows.Count > 0 Then
+                    Recursos.Comun.Datos.Execute("up_cf_Documentos_Delete", "IdDocumento", myDataTableProgramaFormativo.Rows(0).Item("IdDocumento"))
+                End If
+
+                ficherodocumento = New System.IO.FileInfo(uxtxtProgramaFormativo.Text)
+                RecursosCF.ComunCF.Datos.CreaDocumento("Ocupación Profesional - Programa Formativo", iDirectorio, ficherodocumento.Name, ficherodocumento.Extension, RecursosCF.ComunCF.Datos.TipoDocumento.OcupacionProfesionalPF, Id, RecursosCF.ComunCF.Datos.TipoPropietario.OcupacionesProfesionales)
+            Else
+                MsgBox("No se pudo subir el archivo de programa formativo.", MsgBoxStyle.Exclamation, "Atención")
             End If
-
-            ficherodocumento = New System.IO.FileInfo(uxtxtProgramaFormativo.Text)
-            RecursosCF.ComunCF.Datos.CreaDocumento("Ocupación Profesional - Programa Formativo", iDirectorio, ficherodocumento.Name, ficherodocumento.Extension, RecursosCF.ComunCF.Datos.TipoDocumento.OcupacionProfesionalPF, Id, RecursosCF.ComunCF.Datos.TipoPropietario.OcupacionesProfesionales)
 
         End If
 
@@ -281,15 +288,21 @@ Partial Public Class OcupacionesProfesionalesModiForm
             utilidadsincronizar.StartInfo.Arguments += """" & "/c " & dtClave.Rows(0).Item("Contrasena") & """" & " "
             utilidadsincronizar.Start()
             utilidadsincronizar.WaitForExit()
+            Dim iCodigoSalida As Integer = utilidadsincronizar.ExitCode
+            utilidadsincronizar.Dispose()
 
-            ' Same rule as the programme: the previous certificate document is deleted before the
-            ' new one is created.
-            If myDataTableCertificadoProfesionalidad.Rows.Count > 0 Then
-                Recursos.Comun.Datos.Execute("up_cf_Documentos_Delete", "IdDocumento", myDataTableCertificadoProfesionalidad.Rows(0).Item("IdDocumento"))
+            If iCodigoSalida = 0 Then
+                ' Same rule as the programme: the previous certificate document is deleted before the
+                ' new one is created.
+                If myDataTableCertificadoProfesionalidad.Rows.Count > 0 Then
+                    Recursos.Comun.Datos.Execute("up_cf_Documentos_Delete", "IdDocumento", myDataTableCertificadoProfesionalidad.Rows(0).Item("IdDocumento"))
+                End If
+
+                ficherodocumento = New System.IO.FileInfo(uxtxtCertificadoProfesionalidad.Text)
+                RecursosCF.ComunCF.Datos.CreaDocumento("Ocupación Profesional - Certificado de Profesionalidad", iDirectorio, ficherodocumento.Name, ficherodocumento.Extension, RecursosCF.ComunCF.Datos.TipoDocumento.OcupacionProfesionalCP, Id, RecursosCF.ComunCF.Datos.TipoPropietario.OcupacionesProfesionales)
+            Else
+                MsgBox("No se pudo subir el archivo de certificado de profesionalidad.", MsgBoxStyle.Exclamation, "Atención")
             End If
-
-            ficherodocumento = New System.IO.FileInfo(uxtxtCertificadoProfesionalidad.Text)
-            RecursosCF.ComunCF.Datos.CreaDocumento("Ocupación Profesional - Certificado de Profesionalidad", iDirectorio, ficherodocumento.Name, ficherodocumento.Extension, RecursosCF.ComunCF.Datos.TipoDocumento.OcupacionProfesionalCP, Id, RecursosCF.ComunCF.Datos.TipoPropietario.OcupacionesProfesionales)
         End If
     End Sub
 
