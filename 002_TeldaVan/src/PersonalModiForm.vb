@@ -260,6 +260,7 @@ Public Class PersonalModiForm
         Catch ex As Exception
 
             Log(ex, Me)
+            Cursor = Cursors.Default
 
         End Try
 
@@ -281,7 +282,7 @@ Public Class PersonalModiForm
 
                 ' A partner is required only for new records; when editing the combo is disabled
                 ' and its value is not checked.
-                If Id = 0 AndAlso uxcmbPersonalTelrivel.ValorNullableOfInteger = 0 Then
+                If Id = 0 AndAlso uxcmbPersonalTelrivel.ValorNullableOfInteger.GetValueOrDefault() = 0 Then
                     .SetError(uxcmbPersonalTelrivel, "Por favor, seleccione el personal telrivel")
                     Validacion = False
                 Else
@@ -425,6 +426,7 @@ Public Class PersonalModiForm
 
         Catch ex As Exception
             Log(ex, Me)
+            Validacion = False
         End Try
 
     End Function
@@ -454,6 +456,8 @@ Public Class PersonalModiForm
 
         Catch ex As Exception
             Log(ex, Me)
+            If Not ModoVer Then uxbtnGuardar.Enabled = True
+            Cursor = Cursors.Default
         End Try
 
     End Sub
