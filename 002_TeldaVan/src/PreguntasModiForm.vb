@@ -190,35 +190,35 @@ Public Class PreguntasModiForm
         Try
             bResult = True
 
-            If String.IsNullOrEmpty(uxTextBoxPregunta.Text) Then
+            If String.IsNullOrEmpty(uxTextBoxPregunta.Text.Trim) Then
                 uxErrorProvider.SetError(uxTextBoxPregunta, "Por favor, introduzca la pregunta.")
                 bResult = False
             Else
                 uxErrorProvider.SetError(uxTextBoxPregunta, "")
             End If
 
-            If String.IsNullOrEmpty(uxTextBoxRespuestaA.Text) Then
+            If String.IsNullOrEmpty(uxTextBoxRespuestaA.Text.Trim) Then
                 uxErrorProvider.SetError(uxTextBoxRespuestaA, "Por favor, introduzca la respuesta A.")
                 bResult = False
             Else
                 uxErrorProvider.SetError(uxTextBoxRespuestaA, "")
             End If
 
-            If String.IsNullOrEmpty(uxTextBoxRespuestaB.Text) Then
+            If String.IsNullOrEmpty(uxTextBoxRespuestaB.Text.Trim) Then
                 uxErrorProvider.SetError(uxTextBoxRespuestaB, "Por favor, introduzca la respuesta B.")
                 bResult = False
             Else
                 uxErrorProvider.SetError(uxTextBoxRespuestaB, "")
             End If
 
-            If String.IsNullOrEmpty(uxTextBoxRespuestaC.Text) Then
+            If String.IsNullOrEmpty(uxTextBoxRespuestaC.Text.Trim) Then
                 uxErrorProvider.SetError(uxTextBoxRespuestaC, "Por favor, introduzca la respuesta C.")
                 bResult = False
             Else
                 uxErrorProvider.SetError(uxTextBoxRespuestaC, "")
             End If
 
-            If String.IsNullOrEmpty(uxTextBoxRespuestaD.Text) Then
+            If String.IsNullOrEmpty(uxTextBoxRespuestaD.Text.Trim) Then
                 uxErrorProvider.SetError(uxTextBoxRespuestaD, "Por favor, introduzca la respuesta D.")
                 bResult = False
             Else
