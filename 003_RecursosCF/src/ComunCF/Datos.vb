@@ -1322,7 +1322,7 @@ Public Class Datos
                             'Si el archivo contiene el prefijo de exportación del Globe para esa entidad
                             If fileName.Name.Contains(prefijo & "_") Then
                                 'Y denttro del archivo aparece el identificador que estamos buscando
-                                If fileName.Name.Contains("_" & CStr(fila(campoId))) Then
+                                If System.IO.Path.GetFileNameWithoutExtension(fileName.Name).EndsWith(prefijo & "_" & CStr(fila(campoId)), System.StringComparison.Ordinal) Then
                                     'Eliminamos el registro de la lista que vamos a exportar.
                                     dtOrigen.Rows.RemoveAt(i)
                                     ' The inner loop must stop once row i is removed. If another
