@@ -81,18 +81,19 @@ Public Class FuncionesExternas
 
             ' Creamos el proceso synergy
             DatosConfiguracionGlobe("DirectorioEjecutableImportacion") = CStr(DatosConfiguracionGlobe("DirectorioEjecutableImportacion")).TrimEnd("/"c, "\"c)
-            Dim eproceso As Process = New Process()
-            ' The trim above drops trailing slashes so appending "\ASIMPORT.EXE" gives one
-            ' separator, e.g. "C:\Imp\" becomes "C:\Imp\ASIMPORT.EXE". The trimmed value is
-            ' written back into the configuration row.
-            eproceso.StartInfo.FileName = CStr(DatosConfiguracionGlobe("DirectorioEjecutableImportacion")) & "\ASIMPORT.EXE"
-            ' The import reads the file just written at gestorDocumentos.Ruta. Only the -T target
-            ' differs between the four exports: debtors, creditors, invoices and glentries.
-            eproceso.StartInfo.Arguments = "-rservidor-globe.empresa.example -D" & CStr(DatosConfiguracionGlobe("BaseDatosEjecutableImportacion")) & " -u -~ I -URL" & gestorDocumentos.Ruta & " -Tdebtors -OPT18 -Oauto"
-            eproceso.Start()
-            ' Blocks the calling UI thread until the import tool exits, so the viewer opened above
-            ' only responds afterwards.
-            eproceso.WaitForExit()
+            Using eproceso As Process = New Process()
+                ' The trim above drops trailing slashes so appending "\ASIMPORT.EXE" gives one
+                ' separator, e.g. "C:\Imp\" becomes "C:\Imp\ASIMPORT.EXE". The trimmed value is
+                ' written back into the configuration row.
+                eproceso.StartInfo.FileName = CStr(DatosConfiguracionGlobe("DirectorioEjecutableImportacion")) & "\ASIMPORT.EXE"
+                ' The import reads the file just written at gestorDocumentos.Ruta. Only the -T target
+                ' differs between the four exports: debtors, creditors, invoices and glentries.
+                eproceso.StartInfo.Arguments = "-rservidor-globe.empresa.example -D" & CStr(DatosConfiguracionGlobe("BaseDatosEjecutableImportacion")) & " -u -~ I -URL""" & gestorDocumentos.Ruta & """ -Tdebtors -OPT18 -Oauto"
+                eproceso.Start()
+                ' Blocks the calling UI thread until the import tool exits, so the viewer opened above
+                ' only responds afterwards.
+                eproceso.WaitForExit()
+            End Using
 
         Catch ex As Exception
             ' The user is told the entity id before the exception is logged.
