@@ -96,6 +96,7 @@ Public Class DocumentacioninformacionGeneralModiForm
             Me.Close()
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Comun.ControlErrores.Log(ex, Me)
         End Try
     End Sub
@@ -108,7 +109,7 @@ Public Class DocumentacioninformacionGeneralModiForm
         Try
             Validacion = True
 
-            If String.IsNullOrEmpty(uxTextBoxTitulo.Text) Then
+            If String.IsNullOrEmpty(uxTextBoxTitulo.Text.Trim) Then
                 uxErrorProvider.SetError(uxTextBoxTitulo, "Por favor, introduzca un título.")
                 Validacion = False
             Else
