@@ -180,7 +180,9 @@ Public Class AvisosArchivosAdjuntosForm
             ' through FormClosed after Me.Close.
             myDataTableArchivosAdjuntos.DefaultView.RowFilter = uxColumnIdAviso.DataPropertyName & " <> " & iIdAviso
             'borrar lo que es igual
-            myDataTableArchivosAdjuntos = myDataTableArchivosAdjuntos.DefaultView.ToTable
+            Dim myDataTableFiltrada As DataTable = myDataTableArchivosAdjuntos.DefaultView.ToTable
+            myDataTableArchivosAdjuntos.DefaultView.RowFilter = String.Empty
+            myDataTableArchivosAdjuntos = myDataTableFiltrada
 
             For Each Registro As DataRow In myDataTableArchivosAdjuntosInterno.Rows
                 newRow = myDataTableArchivosAdjuntos.NewRow        'create the new row
@@ -239,7 +241,7 @@ Public Class AvisosArchivosAdjuntosForm
 
         Try
 
-            If e.ColumnIndex = uxColumnEliminar.Index Then
+            If e.ColumnIndex = uxColumnEliminar.Index AndAlso e.RowIndex >= 0 Then
                 CogeRegistroActual(uxgrdArchivosAdjuntos).Delete()
                 ' AcceptChanges removes the deleted row from Rows. Otherwise Salir would loop over
                 ' a Deleted row and reading its values would throw.
