@@ -241,9 +241,9 @@ Public Class AvisosEnviarAvisoGenericoPorEventoModiForm
             PonerValor(EnvioAvisosPorEvento.ParametrosProcedimientoSql("@DestinatariosCCO").Value, uxtxtListaCCO)
             PonerValor(EnvioAvisosPorEvento.ParametrosProcedimientoSql("@Asunto").Value, uxtxtAsunto)
 
-            Replace(uxtxtDestinatarios.Valor, " ", String.Empty)
-            Replace(uxtxtListaCC.Valor, " ", String.Empty)
-            Replace(uxtxtListaCCO.Valor, " ", String.Empty)
+            uxtxtDestinatarios.Valor = If(Replace(uxtxtDestinatarios.Valor, " ", String.Empty), String.Empty)
+            uxtxtListaCC.Valor = If(Replace(uxtxtListaCC.Valor, " ", String.Empty), String.Empty)
+            uxtxtListaCCO.Valor = If(Replace(uxtxtListaCCO.Valor, " ", String.Empty), String.Empty)
 
             ' The liquidation and notification types load the text into the formatted editor; any
             ' other type loads it into the plain box.
@@ -528,13 +528,18 @@ Public Class AvisosEnviarAvisoGenericoPorEventoModiForm
 
             uxErrorProvider.SetError(uxtxtDestinatarioPruebaEnvio, String.Empty)
 
-            ' The first record's owner is stored here, so later calls to ParchearTextos keep only
-            ' that owner's record.
+            ' The first record's owner is stored here for the preview, and the previous value is
+            ' restored afterwards for later calls to ParchearTextos.
+            Dim oIdPropietarioAnterior As Object = EnvioAvisosPorEvento.ParametrosProcedimientoSql("@IdPropietario_1").Value
             EnvioAvisosPorEvento.ParametrosProcedimientoSql("@Asunto").Value = dDataTable.Rows(0).Item("Asunto")
             EnvioAvisosPorEvento.ParametrosProcedimientoSql("@Texto").Value = dDataTable.Rows(0).Item("Texto")
             EnvioAvisosPorEvento.ParametrosProcedimientoSql("@IdPropietario_1").Value = dDataTable.Rows(0).Item("IdPropietario")
 
-            EnvioAvisosPorEvento.Previsualizar()
+            Try
+                EnvioAvisosPorEvento.Previsualizar()
+            Finally
+                EnvioAvisosPorEvento.ParametrosProcedimientoSql("@IdPropietario_1").Value = oIdPropietarioAnterior
+            End Try
 
         Catch ex As Exception
             Log(ex, Me)
@@ -741,16 +746,14 @@ Public Class AvisosEnviarAvisoGenericoPorEventoModiForm
 
                 Dim sNombreArchivo As String
                 Dim sRutaArchivo As String
-                Dim sExtension As String
                 For Each sRutaArchivo In myOpenFileDialog.FileNames
                     dDataRowArchivoAdjunto = myDataTableArchivosAdjuntos.NewRow
 
                     sNombreArchivo = New IO.FileInfo(sRutaArchivo).Name
-                    sExtension = New IO.FileInfo(sRutaArchivo).Extension
                     ' Only the path is stored; the binary column stays DBNull, so the send reads
                     ' from the path.
                     dDataRowArchivoAdjunto.Item(uxColumnRutaArchivoAdjunto.DataPropertyName) = sRutaArchivo
-                    dDataRowArchivoAdjunto.Item(uxColumnNombreArchivoAdjunto.DataPropertyName) = sNombreArchivo.Replace("." + sExtension, String.Empty)
+                    dDataRowArchivoAdjunto.Item(uxColumnNombreArchivoAdjunto.DataPropertyName) = IO.Path.GetFileNameWithoutExtension(sNombreArchivo)
                     myDataTableArchivosAdjuntos.Rows.Add(dDataRowArchivoAdjunto)
                 Next
             End If
@@ -820,6 +823,8 @@ Public Class AvisosEnviarAvisoGenericoPorEventoModiForm
 
         Catch ex As Exception
             Log(ex, Me)
+        Finally
+            FormDestinatarios.Dispose()
         End Try
     End Sub
 
@@ -877,9 +882,8 @@ Public Class AvisosEnviarAvisoGenericoPorEventoModiForm
             If uxListViewCampos.SelectedItems.Count = 0 Then Exit Sub
             sText = uxtxtTextoSinFormato.Valor
             uxListViewCampos.SelectedItems(0).ForeColor = Color.Salmon
-            ' The last six characters of the current text are dropped before the placeholder is
-            ' appended. A text shorter than six characters makes Mid raise, which is logged.
-            sText = Mid(sText, 1, sText.Length - 6) + CStr(e.Data.GetData(DataFormats.Text))
+            ' The placeholder is appended at the end of the current text.
+            sText = sText + CStr(e.Data.GetData(DataFormats.Text))
             uxtxtTextoSinFormato.Valor = sText
 
         Catch ex As Exception
