@@ -145,6 +145,7 @@ Public Class AvisosEnviarRegistroModiForm
 
     Public Overrides Sub GuardarDatos(ByRef enlaces As Recursos.Comun.Datos.GestorEnlaces)
         Try
+            bDatosGuardadosCorrectamente = True
             enlaces.ParametrosExtra.Add("@CuentaRemitente", uxfndIdRemitente.TextoTextBox)
             enlaces.ParametrosExtra.Add("@IdIdentidad", Recursos.Declaraciones.GLOBAL_IdIdentidad)
         Catch ex As Exception
