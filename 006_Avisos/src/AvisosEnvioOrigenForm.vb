@@ -673,6 +673,12 @@ Public Class AvisosEnvioOrigenForm
 
             Call ControlErrores.Log(ex, Me)
 
+            myEnvioAvisosOrigen.Prueba = False
+            myEnvioAvisosOrigen.ArchivosAdjuntosAdicionales = Nothing
+            Me.uxBarraProgreso.Visible = False
+            Me.uxlblInformacionEnvios.Visible = False
+            Me.Cursor = Cursors.Default
+
             Me.ResumeLayout()
 
         End Try
@@ -801,6 +807,11 @@ Public Class AvisosEnvioOrigenForm
         Catch ex As Exception
 
             Call ControlErrores.Log(ex, Me)
+
+            myEnvioAvisosOrigen.ArchivosAdjuntosAdicionales = Nothing
+            Me.uxBarraProgreso.Visible = False
+            Me.uxlblInformacionEnvios.Visible = False
+            Me.Cursor = Cursors.Default
 
             Me.ResumeLayout()
 
