@@ -55,9 +55,8 @@ Public Class AvisosFondosForm
             End If
 
             Dim ficheroPreview As String = WindowsAPI.CogerCarpetaTemporalGalvara() + "\" + Datos.GenerarTimeStamp() + ".html"
-            ' CType of a DBNull header or footer throws InvalidCastException, so the catch logs it
-            ' and no preview opens.
-            Dim sb As String = CType(row.Item(uxColumnCabecera.DataPropertyName), String) + "<br/><br/><br/>Aquí irá el texto del aviso.<br/><br/><br/>" + CType(row.Item(uxColumnPie.DataPropertyName), String)
+            ' Convert.ToString turns a DBNull header or footer into an empty string.
+            Dim sb As String = Convert.ToString(row.Item(uxColumnCabecera.DataPropertyName)) + "<br/><br/><br/>Aquí irá el texto del aviso.<br/><br/><br/>" + Convert.ToString(row.Item(uxColumnPie.DataPropertyName))
 
             ' FormKC folds compatibility characters, e.g. "ﬁ" becomes "fi". Encoding.Unicode
             ' writes a UTF-16 byte order mark, which lets the viewer detect the encoding.
@@ -129,7 +128,9 @@ Public Class AvisosFondosForm
         Try
             ' sender is the process started in Previsualizar, so FileName is the preview path.
             Dim editProccess = DirectCast(sender, Process)
-            System.IO.File.Delete(editProccess.StartInfo.FileName)
+            Dim ficheroPreview As String = editProccess.StartInfo.FileName
+            editProccess.Dispose()
+            System.IO.File.Delete(ficheroPreview)
         Catch ex As Exception
             Recursos.Comun.ControlErrores.Log(ex, Me)
         End Try
