@@ -110,6 +110,7 @@ Partial Public Class AvisosForm
 
             ' ShowDialog is modal, so the rows are refreshed only after the send dialog closes.
             oAvisosEnviarAvisosModiForm.ShowDialog()
+            oAvisosEnviarAvisosModiForm.Dispose()
             ActualizaGridVariosRegistros(Me.uxgrdAvisos, Me.ProcSelect, Me.NombreIdRegistro, "@CadenaIdsAvisos", cadenaIdsAvisos)
         Catch ex As Exception
             Log(ex, Me)
@@ -128,10 +129,9 @@ Partial Public Class AvisosForm
                 ' A null id becomes 0, and 0 is then passed both to the delete procedure and to
                 ' the attachment lookup.
                 Dim IdTest As Integer = IsNullOrNothing(dRegistro(Me.NombreIdRegistro), 0)
-                ' The notice row is deleted before its attachments. If reflection or an attachment
-                ' deletion throws after this point, the catch only logs it, and EliminarRegistro
-                ' and PintarGrid are not reached.
-                Execute(Me.ProcDelete, Me.NombreId, IdTest)
+                ' The attachments are deleted before the notice row. If reflection or an attachment
+                ' deletion throws, the catch only logs it, and the notice row is neither deleted
+                ' nor removed from the grid.
 
                 'Eliminamos también los archivos adjuntos
                 Dim ogenerico As Object = Nothing
@@ -150,6 +150,8 @@ Partial Public Class AvisosForm
                 For Each drArchivo As DataRow In dtResultado.Rows
                     otipoGenerico.GetMethod("EliminarArchivo").Invoke(ogenerico, New Object() {CInt(drArchivo("IdArchivo")), Nothing})
                 Next
+
+                Execute(Me.ProcDelete, Me.NombreId, IdTest)
 
                 EliminarRegistro(Me.uxgrdAvisos)
                 ' Pintar grid
