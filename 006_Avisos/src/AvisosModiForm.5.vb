@@ -336,7 +336,9 @@ Partial Public Class AvisosModiForm
             uxgrdParametros.ParametrosGuardar.Parametros("@IdIdentidad").ValorPorDefecto = GLOBAL_IdIdentidad
             uxgrdParametros.GuardaDatos()
         Catch ex As Exception
-            ControlErrores.Log(ex, Me)
+            ' Shown once, by the save that called this.
+            ControlErrores.Log(ex, Me, False)
+            Throw
         End Try
     End Sub
 
