@@ -200,10 +200,10 @@ Partial Public Class AvisosRegistroForm
                     If Not myRow("Nombre") Is DBNull.Value Then
                         uxfltIdAviso.TextBox.Text = myRow("Nombre")
                     End If
+                    ' The filter is checked only when a matching notification row is returned.
+                    uxfltIdAviso.Checked = True
+                    uxfltIdAviso.Valor = myRow(uxColumnIdAviso.DataPropertyName)
                 End If
-                ' The filter is checked even when no matching notification row is returned.
-                uxfltIdAviso.Checked = True
-                uxfltIdAviso.Valor = myRow(uxColumnIdAviso.DataPropertyName)
             End If
 
             ' Se configura el filtro de tipo(s) de propietario(s) si hay que ponerle uno predeterminado.
@@ -349,6 +349,7 @@ Partial Public Class AvisosRegistroForm
                 End If
             End If
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             ControlErrores.Log(ex, Me)
         End Try
     End Sub
