@@ -56,7 +56,9 @@ Partial Public Class AvisosRegistroForm
             ' temporary file.
             myProcess.EnableRaisingEvents = True
             AddHandler myProcess.Exited, AddressOf myProcess_Exited
-            myProcess.Start()
+            If Not myProcess.Start() Then
+                myProcess.Dispose()
+            End If
 
         Catch ex As Exception
             ' Tratamiento de errores
@@ -153,7 +155,9 @@ Partial Public Class AvisosRegistroForm
             Dim myProcess As Process = CType(sender, Process)
             ' This deletes the file the process was started with. If it is still in use, Delete
             ' throws and the error is only logged.
-            System.IO.File.Delete(myProcess.StartInfo.FileName)
+            Dim sFichero As String = myProcess.StartInfo.FileName
+            myProcess.Dispose()
+            System.IO.File.Delete(sFichero)
 
         Catch ex As Exception
             ' Tratamiento de errores
@@ -231,6 +235,9 @@ Partial Public Class AvisosRegistroForm
         Catch ex As Exception
             ' Tratamiento de errores
             Log(ex, Me)
+        Finally
+            ' Restaurar cursor
+            Cursor = Cursors.Default
         End Try
 
     End Sub
@@ -380,11 +387,13 @@ Partial Public Class AvisosRegistroForm
                 End Select
                 ' Se comprueba el tipo de acceso sobre el detalle del aviso
                 Select Case CType(IsNull(myRow.Cells(uxColumnIdTipoAccesoRegistroAviso.Name).Value, 0), Integer)
-                    ' This check runs after the one on the aviso and paints the same row again.
+                    ' This check runs after the one on the aviso and keeps its not-visible styling.
                     Case 12
                         PintarFilaGrid(myRow, uxlblNoVisibleColor.ForeColor, TipoColor.Default, uxlblNoVisibleColor.Font.Style)
                     Case Else
-                        PintarFilaGrid(myRow, uxgrd.DefaultCellStyle.ForeColor, TipoColor.Default, uxgrd.DefaultCellStyle.Font.Style)
+                        If CType(IsNull(myRow.Cells(uxColumnIdTipoAccesoAviso.Name).Value, 0), Integer) <> 12 Then
+                            PintarFilaGrid(myRow, uxgrd.DefaultCellStyle.ForeColor, TipoColor.Default, uxgrd.DefaultCellStyle.Font.Style)
+                        End If
                 End Select
 
             Next
