@@ -66,7 +66,9 @@ Namespace ComunAvisos
         sNombre = nombre
 
       Catch ex As Exception
-        ControlErrores.LogModulo(ex, Me)
+        ' Shown once, by the Crear function that called this.
+        ControlErrores.LogModulo(ex, Me, False)
+        Throw
       End Try
 
     End Sub
@@ -174,6 +176,7 @@ Namespace ComunAvisos
         For Each archivo As DataRow In archivos.Rows
           oArchivo = New Archivo
           gestorArchivos = New GestorArchivos2
+          sRuta = String.Empty
 
           oArchivo.IdArchivo = 0
           oArchivo.Nombre = CStr(archivo(campoNombreArchivo))
