@@ -11,6 +11,7 @@ Namespace ComunAvisos
 
     Private sCadenaIdsRegistroAvisoGenerados As String
     Private myGestorParametros As Datos.GestorParametros
+    Private bEnvioFallido As Boolean
 
 #End Region
 
@@ -74,7 +75,10 @@ Namespace ComunAvisos
 
         CambiarCursor(Cursors.WaitCursor)
 
-        If Not DatosValidos() Then Exit Sub
+        If Not DatosValidos() Then
+          CambiarCursor(Cursors.Default)
+          Exit Sub
+        End If
 
         GestorParametros = New GestorParametros
 
@@ -85,6 +89,8 @@ Namespace ComunAvisos
         EjecutarProcedimientoAlmacenadoEnvio()
 
         CambiarCursor(Cursors.Default)
+
+        If bEnvioFallido Then Exit Sub
 
         MostrarResumen()
 
@@ -141,6 +147,8 @@ Namespace ComunAvisos
 
       Try
 
+        bEnvioFallido = False
+
         GestorParametros.Add("@CadenaIdsRegistroAvisoGenerados", string.empty, SqlDbType.VarChar, 8000, ParameterDirection.InputOutput)
 
         Datos.Execute("up_av_EnviarAvisos", GestorParametros)
@@ -150,8 +158,10 @@ Namespace ComunAvisos
       Catch ex As SqlException
         ' si el job ya esta en ejecucion se va un error controlando que no se desactive la excepcion
         ControlErrores.LogModulo(ex, Iif(ex.Number = 22022, False, True))
+        bEnvioFallido = (ex.Number <> 22022)
       Catch ex As Exception
         ControlErrores.LogModulo(ex)
+        bEnvioFallido = True
       End Try
       
     End Sub
