@@ -248,7 +248,7 @@ Public Class EnvioAvisosPorEvento
 
             If Not EnvioConfirmado() Then Exit Try
             CambiarCursor(Cursors.WaitCursor)
-            If Not DatosValidos() Then Exit Try
+            If Not DatosValidos() Then CambiarCursor(Cursors.Default) : Exit Try
 
             ' A fresh parameter set keeps values from an earlier run from being sent again.
             GestorParametros = New Recursos.Comun.Datos.GestorParametros
@@ -288,7 +288,10 @@ Public Class EnvioAvisosPorEvento
                 Me.Form.Cursor = Cursors.WaitCursor
             End If
 
-            If Not DatosValidos() Then Exit Try
+            If Not DatosValidos() Then
+                If Me.Form IsNot Nothing Then Me.Form.Cursor = Cursors.Default
+                Exit Try
+            End If
 
             GestorParametros = New Recursos.Comun.Datos.GestorParametros
             EstablecerTipoEjecucion(DatosAvisos.TiposEjecucion.PorEvento)
