@@ -54,6 +54,8 @@ Public Class AlertasModiForm
             If myDataTable.Rows.Count > 0 Then
 
                 PonerValor(myDataTable.Rows(0)("Resuelta"), uxchkResuelta)
+                ' Checking the box raised uxchkResuelta_CheckedChanged, which cleared the stored channel.
+                PonerValor(myDataTable.Rows(0)("IdTipoMedio"), uxcmbTipoMedio)
             End If
 
         Catch ex As Exception
@@ -125,7 +127,7 @@ Public Class AlertasModiForm
                 uxpckFechaResolucion.Enabled = True
                 uxcmbPersonal.Enabled = True
                 uxcmbTipoMedio.Enabled = True
-                uxcmbTipoMedio.ComboBox.SelectedIndex = -1
+                If Id = 0 Then uxcmbTipoMedio.ComboBox.SelectedIndex = -1
             End If
 
 
