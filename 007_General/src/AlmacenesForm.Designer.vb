@@ -176,6 +176,7 @@ Partial Class AlmacenesForm
         '
         'uxgbxLeyendaPredeterminado
         '
+        Me.uxgbxLeyendaPredeterminado.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.uxgbxLeyendaPredeterminado.Controls.Add(Me.uxlblNoPredeterminado)
         Me.uxgbxLeyendaPredeterminado.Controls.Add(Me.uxlblPredeterminado)
         Me.uxgbxLeyendaPredeterminado.Controls.Add(Me.uxlblNoPredeterminadoImagen)
