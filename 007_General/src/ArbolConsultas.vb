@@ -119,6 +119,7 @@ Partial Public Class ArbolConsultas
         Me.Nodes.Clear()
         ' When Raiz is set, level-0 nodes hang from it instead of from the control.
         If Not Raiz Is Nothing Then
+            Raiz.Nodes.Clear()
             Me.Nodes.Add(Raiz)
             nodos = Raiz.Nodes
         Else
