@@ -67,6 +67,8 @@ Public Class ArbolConsultas_v2
 
     Private bCancelarClickNodo As Boolean = False
 
+    Private Shared ReadOnly myFuenteLink As New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Underline)
+
     Public Sub New()
         MyBase.New()
         'Esta llamada es exigida por el Diseñador de Windows Forms.
@@ -85,7 +87,9 @@ Public Class ArbolConsultas_v2
         ' Types and icons are rebuilt on every table change. Dictionary.Add throws if IdTipo
         ' repeats in the type query.
         myArrayTipos.Clear()
+        Dim myImageListAnterior As ImageList = Me.ImageList
         Me.ImageList = New ImageList
+        If myImageListAnterior IsNot Nothing Then myImageListAnterior.Dispose()
 
 
         For Each tp In Recursos.Comun.Datos.Select("up_ArbolConsulta_Tipos_Select").Rows
@@ -130,16 +134,16 @@ Public Class ArbolConsultas_v2
     End Sub
 
     Private Sub Me_BeforeExpand(ByVal sender As Object, ByVal e As TreeViewCancelEventArgs) Handles Me.BeforeExpand
-        ' Only user expand/collapse raises this flag; Expand() called from code reports Unknown.
+        ' Only mouse expand/collapse raises this flag; Expand() called from code reports Unknown.
         ' Clicking the plus/minus also raises NodeMouseClick, and the flag swallows that one click
         ' so toggling does not open a form.
-        If e.Action = TreeViewAction.Expand Then
+        If e.Action = TreeViewAction.Expand AndAlso Control.MouseButtons <> System.Windows.Forms.MouseButtons.None Then
             bCancelarClickNodo = True
         End If
     End Sub
 
     Private Sub Me_BeforeCollapse(ByVal sender As Object, ByVal e As TreeViewCancelEventArgs) Handles Me.BeforeCollapse
-        If e.Action = TreeViewAction.Collapse Then
+        If e.Action = TreeViewAction.Collapse AndAlso Control.MouseButtons <> System.Windows.Forms.MouseButtons.None Then
             bCancelarClickNodo = True
         End If
     End Sub
@@ -178,6 +182,7 @@ Public Class ArbolConsultas_v2
                     myForm.Id = nod.Id
 
                     myForm.ShowDialog()
+                    myForm.Dispose()
                 End If
             End If
         End If
@@ -264,7 +269,7 @@ Public Class ArbolConsultas_v2
             ' below then overrides both.
             If MyColor <> Nothing Then i.ForeColor = MyColor
             If myFormulario Then
-                i.NodeFont = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Underline)
+                i.NodeFont = myFuenteLink
                 i.ForeColor = Color.Blue
             End If
 
