@@ -195,6 +195,7 @@ Public Class ArchivoCopiarOtroPropietarioModiForm
         Else
             ' Without a type row, the owner search has no procedure to run.
             uxfndPropietario.ProcSelect = String.Empty
+            sFormulario = String.Empty
         End If
 
     End Sub
@@ -226,6 +227,7 @@ Public Class ArchivoCopiarOtroPropietarioModiForm
             'Asignamos el registro seleccionado en el formulario de búsqueda.
             Me.uxfndPropietario.TextoTextBox = oForm.NombreRegistroSeleccionado
             Me.uxfndPropietario.Valor = oForm.IdRegistroSeleccionado
+            oForm.Dispose()
 
         Catch ex As Exception
             'Dado que el formulario asignado por el usuario puede no existir y ese error no es 
