@@ -95,13 +95,15 @@ Partial Public Class Archivos2Form
             ElseIf uxoptCrearArchivo.Checked Then
                 IdArchivo = DuplicarRegistro(0, 0, 1, Nothing, Nothing, False, DataRowArchivo, 0)
                 Datos.Execute("up_Archivos_Propietarios_Delete_PorIdArchivo", "@IdArchivo", IdArchivo)
-                Parametros = New GestorParametros
-                Parametros.Add("@IdArchivoPropietario", 0, ParameterDirection.Output)
-                Parametros.Add("@IdArchivo", IdArchivo)
-                Parametros.Add("@IdTipoPropietario", myPropiedadesDatos.IdTipoPropietario)
-                Parametros.Add("@IdPropietario", myPropiedadesDatos.IdPropietario)
-                Parametros.Add("@IdIdentidad", GLOBAL_IdIdentidad)
-                Execute("up_Archivos_Propietarios_Insert", Parametros)
+                If IdArchivo <> 0 Then
+                    Parametros = New GestorParametros
+                    Parametros.Add("@IdArchivoPropietario", 0, ParameterDirection.Output)
+                    Parametros.Add("@IdArchivo", IdArchivo)
+                    Parametros.Add("@IdTipoPropietario", myPropiedadesDatos.IdTipoPropietario)
+                    Parametros.Add("@IdPropietario", myPropiedadesDatos.IdPropietario)
+                    Parametros.Add("@IdIdentidad", GLOBAL_IdIdentidad)
+                    Execute("up_Archivos_Propietarios_Insert", Parametros)
+                End If
             End If
             ' The grid is refreshed to show the new copy when one was made, otherwise the dropped
             ' file.
@@ -167,6 +169,8 @@ Partial Public Class Archivos2Form
                             ' not overwrite each other in the temporary folder.
                             If BajarArchivo(CType(Datarow("IdArchivo"), Integer), sCarpetaTemporalArchivos & IIf(sCarpetaTemporalArchivos.EndsWith("\"), "", "\") & Datarow("IdArchivo") & Datarow("Documento"), False, False) Then
                                 FormularioVisualizador.Ruta = sCarpetaTemporalArchivos & IIf(sCarpetaTemporalArchivos.EndsWith("\"), "", "\") & Datarow("IdArchivo") & Datarow("Documento")
+                            Else
+                                Exit Sub
                             End If
                     End Select
                 ' Any other working mode returns without opening the viewer.
@@ -178,6 +182,8 @@ Partial Public Class Archivos2Form
             FormularioVisualizador.ShowDialog()
         Catch ex As Exception
             Log(ex, Me)
+        Finally
+            FormularioVisualizador.Dispose()
         End Try
     End Sub
 
