@@ -17,7 +17,7 @@ Public Class Archivos2DialogoDirectoModiForm
 
         With PropiedadesImagenes
             .AltoMaximo = 0
-            .AltoMaximo = 0
+            .AnchoMaximo = 0
             .AutoReducir = False
         End With
 
