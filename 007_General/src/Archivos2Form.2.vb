@@ -114,7 +114,7 @@ Partial Public Class Archivos2Form
         End With
         With myPropiedadesImagenes
             .AltoMaximo = 0
-            .AltoMaximo = 0
+            .AnchoMaximo = 0
             .AutoReducir = False
         End With
         With myPropiedadesModosTrabajoVisibles
