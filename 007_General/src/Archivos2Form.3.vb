@@ -149,7 +149,6 @@ Partial Public Class Archivos2Form
             uxgrd.Columns(uxColumnFechaModificacionArchivo.Name).DisplayIndex = 15 + DesplazamientosOtrasColumnas
             uxgrd.Columns(uxColumnFechaCreacionRegistro.Name).DisplayIndex = 16 + DesplazamientosOtrasColumnas
             uxgrd.Columns(uxColumnFechaModificacionRegistro.Name).DisplayIndex = 17 + DesplazamientosOtrasColumnas
-            uxgrd.Columns(uxColumnIdArchivo.Name).DisplayIndex = 18 + DesplazamientosOtrasColumnas
             uxgrd.Columns(uxColumnCarpeta.Name).DisplayIndex = 19 + DesplazamientosOtrasColumnas
             uxgrd.Columns(uxColumnTamano.Name).DisplayIndex = 20 + DesplazamientosOtrasColumnas
             uxgrd.Columns(uxColumnRutaDestino.Name).DisplayIndex = 21 + DesplazamientosOtrasColumnas
