@@ -141,6 +141,7 @@ Partial Public Class Archivos2Form
 							Else
 								' Asignar archivos a todos los propietarios
 								For Each strIdArchivoPropietario As String In Comun.Datos.CogeListaValores(myPropiedadesDatos.CadenaIdsPropietario, ","c)
+									myGestorParametros = New Comun.Datos.GestorParametros
 									myGestorParametros.Add("@IdArchivoPropietario", 0, System.Data.ParameterDirection.Output)
 									myGestorParametros.Add("@IdArchivo", myRow("IdArchivo"))
 									myGestorParametros.Add("@IdTipoPropietario", uxfltTipoPropietario.Valor)
@@ -160,6 +161,8 @@ Partial Public Class Archivos2Form
 			End With
 		Catch ex As Exception
 			Comun.ControlErrores.Log(ex, Me)
+		Finally
+			myArchivosForm.Dispose()
 		End Try
 	End Sub
 
@@ -255,6 +258,7 @@ Partial Public Class Archivos2Form
 				'No se confirma.
 			End If
 		Catch ex As Exception
+			Me.Cursor = Cursors.Default
 			Comun.ControlErrores.Log(ex, Me, True, "No se ha podido borrar el registro.")
 		End Try
 	End Sub
