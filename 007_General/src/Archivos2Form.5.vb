@@ -40,10 +40,10 @@ Partial Public Class Archivos2Form
                                 Dim stream As IO.MemoryStream = New IO.MemoryStream()
                                 stream.Write(myVarbinary, 0, myVarbinary.Length)
                                 stream.Position = 0
-                                ' The stored bytes are decoded as UTF-8. The signed copy is also
-                                ' written as UTF-8 from OuterXml, so both ends use the same
-                                ' encoding.
-                                Docu.LoadXml(System.Text.Encoding.UTF8.GetString(stream.ToArray))
+                                ' The stored bytes are decoded by the xml reader from their own
+                                ' declaration. The signed copy is written in that same encoding,
+                                ' so both ends use the same encoding.
+                                Docu.Load(stream)
 
                                 stream.Close()
 
@@ -64,7 +64,10 @@ Partial Public Class Archivos2Form
                         ' firma-e)" added to its name. Replace is case-sensitive here, so
                         ' "Factura.xml" becomes "Factura (con firma-e).xml" but an upper-case
                         ' ".XML" gets no suffix.
-                        xBytes = System.Text.Encoding.UTF8.GetBytes(Docu.OuterXml)
+                        Dim vDeclaracion As System.Xml.XmlDeclaration = TryCast(Docu.FirstChild, System.Xml.XmlDeclaration)
+                        Dim vCodificacion As System.Text.Encoding = System.Text.Encoding.UTF8
+                        If vDeclaracion IsNot Nothing AndAlso Not String.IsNullOrEmpty(vDeclaracion.Encoding) Then vCodificacion = System.Text.Encoding.GetEncoding(vDeclaracion.Encoding)
+                        xBytes = vCodificacion.GetBytes(Docu.OuterXml)
                         '*** Vamos a crear un duplicado 
                         Dim vIdArchivo As Integer = DuplicarRegistro(vDr(uxColumnVersionPrincipal.DataPropertyName), _
                                                                      vDr(uxColumnVersionSecundaria.DataPropertyName), _
@@ -93,7 +96,7 @@ Partial Public Class Archivos2Form
                                 ' becomes "C:\Arch\912\". A path with no "\57\" segment is left as
                                 ' it is.
                                 Dim vNuevaRuta As String = Replace(vDr("RutaDestino"), "\" & vDr("IdArchivo") & "\", "\" & vIdArchivo & "\")
-                                Comun.Datos.ConvertirBinarioEnArchivo(vNuevaRuta & vDr(uxColumnDocumento.DataPropertyName), xBytes)
+                                Comun.Datos.ConvertirBinarioEnArchivo(vNuevaRuta & Replace(vDr(uxColumnDocumento.DataPropertyName), ".xml", " (con firma-e).xml"), xBytes)
                                 Comun.Datos.Execute("up_Archivos_Update_RutaDestino", "@IdArchivo", vIdArchivo, _
                                                     "@RutaDestino", vNuevaRuta)
                             Case Enumerados.ModoGuardadoArchivosEntidad.ConVarbinaryYRuta
@@ -101,7 +104,7 @@ Partial Public Class Archivos2Form
                                                     "@Archivo", xBytes)
                                 vDr("RutaDestino") = vDr("RutaDestino").ToString & IIf(vDr("RutaDestino").ToString.EndsWith("\"), String.Empty, "\")
                                 Dim vNuevaRuta As String = Replace(vDr("RutaDestino"), "\" & vDr("IdArchivo") & "\", "\" & vIdArchivo & "\")
-                                Comun.Datos.ConvertirBinarioEnArchivo(vNuevaRuta & vDr(uxColumnDocumento.DataPropertyName), xBytes)
+                                Comun.Datos.ConvertirBinarioEnArchivo(vNuevaRuta & Replace(vDr(uxColumnDocumento.DataPropertyName), ".xml", " (con firma-e).xml"), xBytes)
                                 Comun.Datos.Execute("up_Archivos_Update_RutaDestino", "@IdArchivo", vIdArchivo, _
                                                     "@RutaDestino", vNuevaRuta)
                         End Select
@@ -242,6 +245,8 @@ Partial Public Class Archivos2Form
         Catch ex As Exception
 
             ControlErrores.Log(ex, Me)
+        Finally
+            SaveFile.Dispose()
         End Try
 
 
