@@ -52,6 +52,8 @@ Partial Public Class Archivos2Form
                     .ResumeLayout()
                     .Show()
                 End With
+            Else
+                myVisualizadorGrandeForm.ResumeLayout()
             End If
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
@@ -212,6 +214,16 @@ Partial Public Class Archivos2Form
                         MsgBox("El archivo no se ha podido copiar, no se pudo acceder a la ruta para guardarlo. La ruta es: """ & nuevaRuta & """", MsgBoxStyle.Information, "Crear archivo")
                         Return 0
                     End Try
+
+                    If copiamosArchivo = 1 And Not dr.Item("RutaDestino") Is DBNull.Value Then
+                        ' Only a file kept in a folder must be found there before its copy is made.
+                        Dim modoGuardadoOrigen As Integer = CInt(IsNullOrNothing(dr!ModoGuardado, 0))
+                        If (modoGuardadoOrigen = TipoModoGuardado.Ruta OrElse modoGuardadoOrigen = TipoModoGuardado.COPIAR) AndAlso _
+                           Not File.Exists(dr!RutaDestino & dr!Documento) Then
+                            MsgBox("El archivo no se ha podido copiar, no se encontró el archivo de origen.", MsgBoxStyle.Information, "Copiar archivo")
+                            Return 0
+                        End If
+                    End If
 
                     ' InputOutput: this sends the source id, and after Execute it holds the id of
                     ' the new duplicate. Every later use of @IdArchivo refers to the new record.
