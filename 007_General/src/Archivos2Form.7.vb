@@ -39,6 +39,7 @@ Partial Public Class Archivos2Form
 
 
             Catch ex As Exception
+                Log(ex, Me)
 
             End Try
         End If
@@ -47,10 +48,11 @@ Partial Public Class Archivos2Form
     Private Sub DescargarArchivo(ByVal ruta As String, ByVal binario() As Byte)
         Try
             ' FileMode.Create overwrites any existing file at the path.
-            Dim myStream As New FileStream(ruta, FileMode.Create)
+            Using myStream As New FileStream(ruta, FileMode.Create)
 
-            myStream.Write(binario, 0, binario.Length)
-            myStream.Close()
+                myStream.Write(binario, 0, binario.Length)
+                myStream.Close()
+            End Using
         Catch ex As Exception
             Log(ex, Me)
         End Try
@@ -93,8 +95,8 @@ Partial Public Class Archivos2Form
             Dim Bajar As New GestorArchivos2
             ' The result is True whenever DescargarArchivo returns without throwing. If it
             ' throws, the function keeps its default of False.
-            BajarArchivo = True
             Bajar.DescargarArchivo(idArchivo, direccionDestino, New BarraProgresoTransferencia2, asincrono, abrirArchivo)
+            BajarArchivo = True
         Catch ex As Exception
             Log(ex, Me)
         End Try
@@ -251,7 +253,15 @@ Partial Public Class Archivos2Form
         Dim fileContents(stmIn.Length) As Byte
         Dim zipStream As New System.IO.Compression.GZipStream(stmIn, System.IO.Compression.CompressionMode.Decompress, False)
         stmIn.Position = 0
-        zipStream.Read(fileContents, 0, stmIn.Length)
+        Dim stmOut As New MemoryStream
+        Dim bufferLectura(4095) As Byte
+        Dim iLeidos As Integer = zipStream.Read(bufferLectura, 0, bufferLectura.Length)
+        Do While iLeidos > 0
+            stmOut.Write(bufferLectura, 0, iLeidos)
+            iLeidos = zipStream.Read(bufferLectura, 0, bufferLectura.Length)
+        Loop
+        fileContents = stmOut.ToArray()
+        stmOut.Close()
         ConvertirBinarioEnArchivo(ruta, fileContents)
         zipStream.Close()
         zipStream.Dispose()
@@ -341,6 +351,11 @@ Partial Public Class Archivos2Form
         Try
             Dim RutaArchivo As String = e.Ruta
             If My.Computer.FileSystem.FileExists(RutaArchivo) Then
+                If TesteoArchivo IsNot Nothing Then
+                    RemoveHandler TesteoArchivo.ArchivoCerrado, AddressOf GuardadoArchivo
+                    RemoveHandler TesteoArchivo.FechaModificacionCambiada, AddressOf GuardadoArchivo
+                    TesteoArchivo.FinalizarTesteo()
+                End If
                 TesteoArchivo = New TesteadorArchivos(RutaArchivo)
                 TesteoArchivo.IdArchivo = e.IdArchivo
                 TesteoArchivo.RutaDestino = e.Ruta
