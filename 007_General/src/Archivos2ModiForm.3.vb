@@ -19,17 +19,17 @@ Partial Public Class Archivos2ModiForm
                     If Not myPropiedadesModosTrabajoVisibles.VerModoCarpetaTrabajo AndAlso
                         .Item(i).Valor = 3 Then
                         uxcmbModoTrabajo.CustomTable.Remove(.Item(i))
-                        i -= 1
+                        Continue For
                     End If
                     If Not myPropiedadesModosTrabajoVisibles.VerModoAccesoDirecto AndAlso
                         .Item(i).Valor = 2 Then
                         uxcmbModoTrabajo.CustomTable.Remove(.Item(i))
-                        i -= 1
+                        Continue For
                     End If
                     If Not myPropiedadesModosTrabajoVisibles.VerModoCopiadoArchivo AndAlso
                         .Item(i).Valor = 1 Then
                         uxcmbModoTrabajo.CustomTable.Remove(.Item(i))
-                        i -= 1
+                        Continue For
                     End If
                 End With
             Next
@@ -276,7 +276,7 @@ Partial Public Class Archivos2ModiForm
                                 End If
                             End If
                         Else
-                            If MsgBox("La imagen tiene un alto o un ancho mayor al permitido; ¿quiere reducirla automaticamente a una escala menor?", MsgBoxStyle.Information, "Autoreducir imagen") = MsgBoxResult.Ok Then
+                            If (.AltoMaximo <> 0 And .AnchoMaximo <> 0) AndAlso (img.Height > .AltoMaximo Or img.Width > .AnchoMaximo) AndAlso MsgBox("La imagen tiene un alto o un ancho mayor al permitido; ¿quiere reducirla automaticamente a una escala menor?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Autoreducir imagen") = MsgBoxResult.Yes Then
                                 ' Reduction is offered only when both limits are set. With either
                                 ' limit at 0 the image is kept as it is.
                                 If .AltoMaximo <> 0 And .AnchoMaximo <> 0 Then
@@ -298,16 +298,18 @@ Partial Public Class Archivos2ModiForm
 
                                         'lo guardamos en Carpeta temporal.
                                         img2.Save(myPropiedadesDatos.NombreArchivo & "_Pequena.jpeg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                                        img2.Dispose()
                                         uxtxtArchivoOrigen.Valor = myPropiedadesDatos.NombreArchivo & "_Pequena.jpeg"
                                         VisualizarArchivo(myPropiedadesDatos.NombreArchivo & "_Pequena.jpeg", True)
                                         myPropiedadesDatos.NombreArchivo &= "_Pequena"
-                                        sNombreDocumentoDefinitivo = myPropiedadesDatos.NombreArchivo & "_Pequena.jpeg"
+                                        sNombreDocumentoDefinitivo = myPropiedadesDatos.NombreArchivo & ".jpeg"
                                     End If
                                 End If
 
                             End If
 
                         End If
+                        img.Dispose()
                     End If
                 End With
                 With myPropiedadesVarias
@@ -351,7 +353,8 @@ Partial Public Class Archivos2ModiForm
                         sCarpetaAComprobar = CStr(IIf(sRutaDestino <> "" AndAlso sRutaDestino.EndsWith("\"), Mid(sRutaDestino, 1, Len(sRutaDestino) - 1), sRutaDestino))
                     Else
                         With myDataTable.Rows(0)
-                            sCarpetaAComprobar = CStr(IIf(CStr(.Item("RutaDestino")) <> "" AndAlso CStr(.Item("RutaDestino")).EndsWith("\"), Mid(CStr(.Item("RutaDestino")), 1, Len(CStr(.Item("RutaDestino"))) - 1), CStr(.Item("RutaDestino"))))
+                            Dim sRutaFila As String = CStr(IsNullOrNothing(.Item("RutaDestino"), sRutaDestino & CStr(Me.Id) & "\"))
+                            sCarpetaAComprobar = CStr(IIf(sRutaFila <> "" AndAlso sRutaFila.EndsWith("\"), Mid(sRutaFila, 1, Len(sRutaFila) - 1), sRutaFila))
                         End With
 
                     End If
