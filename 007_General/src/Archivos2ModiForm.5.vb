@@ -152,8 +152,8 @@ Partial Public Class Archivos2ModiForm
     Private Sub uxbtnEscanear_Click(sender As Object, e As EventArgs) Handles uxbtnEscanear.Click
         Dim sDirectorio As String = ""
         Dim oDataSet As DataSet
-        Dim pipeClient As IO.Pipes.NamedPipeClientStream
-        Dim read As IO.StreamReader
+        Dim pipeClient As IO.Pipes.NamedPipeClientStream = Nothing
+        Dim read As IO.StreamReader = Nothing
 
         Try
             Try
@@ -176,7 +176,10 @@ Partial Public Class Archivos2ModiForm
                 oDataSet.ReadXml(read)
                 myDataTableEscaner = oDataSet.Tables(0)
             Catch ex As Exception
-
+                Throw
+            Finally
+                If read IsNot Nothing Then read.Dispose()
+                If pipeClient IsNot Nothing Then pipeClient.Dispose()
             End Try
             ' The first row's RutaCompleta becomes the visible source. All rows are joined with
             ' commas into Archivos, and their Imagen names without extension into uxtxtNombre. For
@@ -312,13 +315,13 @@ Partial Public Class Archivos2ModiForm
     Private Sub ArchivosModiForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
             ' Cleanup applies only to existing records with a Documento. It deletes the copy at
-            ' sCarpetaTemporalArchivos\Documento and skips it while the file is in use, so an open
+            ' sCarpetaTemporalArchivos\IdArchivo & Documento and skips it while the file is in use, so an open
             ' viewer doesn't make DeleteFile throw.
             If Not bNuevoRegistro Then
                 If Not CStr(Datos.IsNullOrNothing(myDataTable.Rows(0).Item("Documento"), String.Empty)) = String.Empty Then
-                    If My.Computer.FileSystem.FileExists(Declaraciones.sCarpetaTemporalArchivos & "\" & CStr(myDataTable.Rows(0).Item("Documento"))) Then
-                        If Not WindowsAPI.ArchivoEnUso(Declaraciones.sCarpetaTemporalArchivos & "\" & CStr(myDataTable.Rows(0).Item("Documento"))) Then
-                            My.Computer.FileSystem.DeleteFile(Declaraciones.sCarpetaTemporalArchivos & "\" & CStr(myDataTable.Rows(0).Item("Documento")))
+                    If My.Computer.FileSystem.FileExists(Declaraciones.sCarpetaTemporalArchivos & "\" & CStr(myDataTable.Rows(0).Item("IdArchivo")) & CStr(myDataTable.Rows(0).Item("Documento"))) Then
+                        If Not WindowsAPI.ArchivoEnUso(Declaraciones.sCarpetaTemporalArchivos & "\" & CStr(myDataTable.Rows(0).Item("IdArchivo")) & CStr(myDataTable.Rows(0).Item("Documento"))) Then
+                            My.Computer.FileSystem.DeleteFile(Declaraciones.sCarpetaTemporalArchivos & "\" & CStr(myDataTable.Rows(0).Item("IdArchivo")) & CStr(myDataTable.Rows(0).Item("Documento")))
                         End If
                     End If
                 End If
@@ -405,6 +408,7 @@ Partial Public Class Archivos2ModiForm
                     ' controls are hidden.
                     uxtxtRutaDestino.Visible = False
                     uxtxtDireccionWeb.Visible = False
+                    uxtxtDireccionFtp.Visible = False
                     uxchkEliminarArchivoOrigen.Visible = False
                     uxchkIgualarNombre.Visible = False
                     uxcmbModoGuardado.Visible = False
@@ -412,6 +416,7 @@ Partial Public Class Archivos2ModiForm
                     uxtxtArchivoOrigen.Texto = "Carpeta"
                     uxtxtRutaDestino.Visible = False
                     uxtxtDireccionWeb.Visible = False
+                    uxtxtDireccionFtp.Visible = False
                     uxchkEliminarArchivoOrigen.Visible = False
                     uxchkIgualarNombre.Visible = False
                     uxcmbModoGuardado.Visible = False
