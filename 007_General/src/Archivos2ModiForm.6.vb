@@ -130,6 +130,8 @@ Partial Public Class Archivos2ModiForm
             uxtxtOcr.Valor = frmAmpliarTexto.Texto
         Catch ex As Exception
             Log(ex, Me)
+        Finally
+            frmAmpliarTexto.Dispose()
         End Try
     End Sub
 
