@@ -194,6 +194,7 @@ Public Class Archivos2ModoArbolForm
                         myFormArchivos_Down.Filtrar(Nothing, Nothing)
                     End If
 
+                    myFormArchivos_Down.PropiedadesVisuales.CargarDatosAlIniciar = True
                     myFormArchivos_Down.PropiedadesDatos.IdTipoPropietario = tvNodo.Tipo.IdTipoPropietarioArchivo
                     myFormArchivos_Down.PropiedadesDatos.IdPropietario = tvNodo.Id
                     myFormArchivos_Down.PropiedadesDatos.NombrePropietario = tvNodo.Nombre
@@ -212,6 +213,7 @@ Public Class Archivos2ModoArbolForm
                         myFormArchivos_Down.Filtrar(Nothing, Nothing)
                     End If
 
+                    myFormArchivos_Down.PropiedadesVisuales.CargarDatosAlIniciar = True
                     myFormArchivos_Down.PropiedadesDatos.IdTipoPropietario = tvNodo.Tipo.IdTipoPropietarioArchivo
                     myFormArchivos_Down.PropiedadesDatos.IdPropietario = tvNodo.Id
                     myFormArchivos_Down.PropiedadesDatos.NombrePropietario = tvNodo.Nombre
