@@ -17,7 +17,7 @@ Public Class Archivos2ReducidoModiForm
         End With
         With Me.PropiedadesImagenes
             .AltoMaximo = 0
-            .AltoMaximo = 0
+            .AnchoMaximo = 0
             .AutoReducir = False
         End With
         With Me.PropiedadesModosTrabajoVisibles
