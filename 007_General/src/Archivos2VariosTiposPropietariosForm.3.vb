@@ -355,13 +355,9 @@ Partial Public Class Archivos2VariosTiposPropietariosForm
 
                     Dim myGestorArchivos As New ModuloArchivos.GestorArchivos2
 
-                    ' A copy already in the temporary folder is reused instead of being downloaded
-                    ' again.
-                    If Not My.Computer.FileSystem.FileExists(sRutaArchivoOrg) Then
-
-                        myGestorArchivos.DescargarArchivo(CInt(dr("IdArchivo")), sRutaArchivoOrg, Nothing, False, False)
-
-                    End If
+                    ' The temporary copy is downloaded again each time so it matches the stored
+                    ' file.
+                    myGestorArchivos.DescargarArchivo(CInt(dr("IdArchivo")), sRutaArchivoOrg, Nothing, False, False)
 
                     ' If any file is still missing after the download attempt, the whole merge is
                     ' abandoned without a message.
@@ -399,23 +395,24 @@ Partial Public Class Archivos2VariosTiposPropietariosForm
                 Exit Sub
             End If
 
-            ' Every selected row goes on to print. There is no extension or ModoTrabajo check here
-            ' as there is in the merge.
+            ' Selected rows go on to print, except work folders and rows with no stored document.
+            ' There is no extension check here as there is in the merge.
             If MsgBox("¿Desea imprimir los archivos seleccionados en la impresora por defecto?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Imprimir") <> MsgBoxResult.Yes Then
                 Exit Sub
             End If
 
             For Each dr In drCol
+                If CInt(dr("ModoTrabajo")) = ModuloArchivos.TipoModoTrabajo.CarpetaTrabajo OrElse _
+                   CStr(IsNullOrNothing(dr("Documento"), "")) = "" Then
+                    Continue For
+                End If
+
                 sRutaArchivoOrg = sCarpetaTemporalArchivos & "\" & CStr(dr("IdArchivo")) & CStr(dr("Documento"))
 
                 Dim myGestorArchivos As New ModuloArchivos.GestorArchivos2
 
-                ' An existing temporary copy is printed as is, without being refreshed.
-                If Not My.Computer.FileSystem.FileExists(sRutaArchivoOrg) Then
-
-                    myGestorArchivos.DescargarArchivo(CInt(dr("IdArchivo")), sRutaArchivoOrg, Nothing, False, False)
-
-                End If
+                ' The temporary copy is downloaded again each time so it matches the stored file.
+                myGestorArchivos.DescargarArchivo(CInt(dr("IdArchivo")), sRutaArchivoOrg, Nothing, False, False)
 
                 ImprimirPDF(sRutaArchivoOrg)
 
