@@ -214,7 +214,7 @@ Partial Public Class Archivos2VariosTiposPropietariosForm
 
                 uxfltPropietario.Valor = CType(oIntFrm, ControlUX.GalvaraFormBusqueda).IdRegistroSeleccionado
             Catch ex As Exception
-
+                ControlErrores.Log(ex, CType(Me, GalvaraFormBusqueda))
             End Try
         End If
 
@@ -230,6 +230,8 @@ Partial Public Class Archivos2VariosTiposPropietariosForm
 
         Catch ex As Exception
             ControlErrores.Log(ex, CType(Me, GalvaraFormBusqueda))
+        Finally
+            If Not oEscritor Is Nothing Then oEscritor.Close()
         End Try
     End Sub
 
@@ -264,6 +266,7 @@ Partial Public Class Archivos2VariosTiposPropietariosForm
 
             myGestorArchivos.DescargarArchivo(idArchivo, direccionDestino, New BarraProgresoTransferencia2, asincrono, abrirArchivo)
         Catch ex As Exception
+            BajarArchivo = False
             ControlErrores.Log(ex, CType(Me, GalvaraFormBusqueda))
         End Try
     End Function
@@ -336,6 +339,12 @@ Partial Public Class Archivos2VariosTiposPropietariosForm
                 If Not My.Computer.FileSystem.FileExists(e.Ruta) Then
                     MsgBox("No tiene acceso a la ruta donde se encuentra el archivo.", MsgBoxStyle.Information, "Abrir")
                     Exit Sub
+                End If
+                If Not TesteoArchivo Is Nothing Then
+                    RemoveHandler TesteoArchivo.ArchivoCerrado, AddressOf GuardadoArchivo
+                    RemoveHandler TesteoArchivo.FechaModificacionCambiada, AddressOf GuardadoArchivo
+                    TesteoArchivo.FinalizarTesteo()
+                    TesteoArchivo = Nothing
                 End If
                 TesteoArchivo = New TesteadorArchivos(e.Ruta)
                 TesteoArchivo.IdArchivo = e.IdArchivo
