@@ -55,6 +55,8 @@ Partial Public Class Archivos2VariosTiposPropietariosForm
                         ' 12informe.pdf and 15informe.pdf.
                         If BajarArchivo(CInt(Datarow("IdArchivo")), sCarpetaTemporalArchivos & IIf(sCarpetaTemporalArchivos.EndsWith("\"), "", "\") & Datarow("IdArchivo") & Datarow("Documento"), False, False) Then
                             ofrmV.Ruta = sCarpetaTemporalArchivos & IIf(sCarpetaTemporalArchivos.EndsWith("\"), "", "\") & Datarow("IdArchivo") & Datarow("Documento")
+                        Else
+                            Exit Sub
                         End If
                     End If
                     ' Set before ShowDialog so the viewer opens ready to print.
@@ -65,6 +67,8 @@ Partial Public Class Archivos2VariosTiposPropietariosForm
             Exit Sub
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
+        Finally
+            ofrmV.Dispose()
         End Try
     End Sub
 
