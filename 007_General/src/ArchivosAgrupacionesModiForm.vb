@@ -221,6 +221,7 @@ Public Class ArchivosAgrupacionesModiForm
             Dim fila As DataRow = CogeRegistroActual(uxgrd)
             If fila Is Nothing Then
                 MsgBox("Debe seleccionar un registro", MsgBoxStyle.Information, "Eliminar archivo")
+                Exit Sub
             End If
 
             EliminarRegistro(uxgrd)
@@ -629,7 +630,13 @@ Public Class ArchivosAgrupacionesModiForm
     Private Sub MostrarEnVisualizador(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
 
-            Dim row As DataRow = CogeRegistroActual(uxgrd)
+            Dim row As DataRow
+
+            If CType(sender, DataGridView).Name = uxgrd.Name Then
+                row = CogeRegistroActual(uxgrd)
+            Else
+                row = CogeRegistroActual(uxgrdDetalles)
+            End If
             If row Is Nothing Then Exit Sub
 
             If Me.myVisualizadorGrandeForm Is Nothing Then
@@ -785,10 +792,10 @@ Public Class ArchivosAgrupacionesModiForm
         Try
             Dim gestor As New GestorArchivos2
 
-            BajarArchivo = True
-
             gestor.DescargarArchivo(idArchivo, direccionDestino, _
                                     New BarraProgresoTransferencia2, asincrono, abrirTrasDescargar)
+
+            BajarArchivo = True
 
         Catch ex As Exception
             Log(ex, Me)
@@ -949,6 +956,12 @@ Public Class ArchivosAgrupacionesModiForm
             If Not My.Computer.FileSystem.FileExists(e.Ruta) Then
                 MsgBox("No tiene acceso a la ruta donde se encuentra el archivo.", MsgBoxStyle.Information, "Abrir")
                 Exit Sub
+            End If
+
+            If Me.TesteoArchivo IsNot Nothing Then
+                RemoveHandler Me.TesteoArchivo.ArchivoCerrado, AddressOf GuardadoArchivo
+                RemoveHandler Me.TesteoArchivo.FechaModificacionCambiada, AddressOf GuardadoArchivo
+                Me.TesteoArchivo.FinalizarTesteo()
             End If
 
             Me.TesteoArchivo = New TesteadorArchivos(e.Ruta)
