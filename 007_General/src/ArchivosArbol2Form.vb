@@ -17,7 +17,7 @@ Public Class ArchivosArbol2Form : Inherits Recursos.Comun.ControlUX.GalvaraForm
     ''' <summary>
     ''' Starts signalled. AfterNodeSelect waits on it before rebuilding the list, LoadLV1Images
     ''' resets it, and DoLoadLv sets it again. A new folder listing therefore waits until the
-    ''' previous icon pass has finished.
+    ''' previous icon pass has been handed to the UI thread.
     ''' </summary>
     Private Shared Event1 As New ManualResetEvent(True)
 
@@ -174,8 +174,8 @@ Public Class ArchivosArbol2Form : Inherits Recursos.Comun.ControlUX.GalvaraForm
     End Sub
 
     ''' <summary>
-    ''' EliminarFamilia catches its own exceptions, so the node is removed from the tree whatever
-    ''' the database calls did.
+    ''' EliminarFamilia passes its exceptions on, so the node is only removed from the tree when
+    ''' the database calls succeed.
     ''' </summary>
     Private Sub EliminarNodo(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
@@ -276,7 +276,7 @@ Public Class ArchivosArbol2Form : Inherits Recursos.Comun.ControlUX.GalvaraForm
                     "@IdPropietarioDato", dataRow.Item("IdArchivosArbol"))
 
         Catch ex As Exception
-            ControlErrores.Log(ex, Me)
+            Throw
         End Try
     End Sub
 
@@ -285,9 +285,9 @@ Public Class ArchivosArbol2Form : Inherits Recursos.Comun.ControlUX.GalvaraForm
     ''' </summary>
     Private Sub AgregarFamilia(ByVal treeNode As TreeNode)
         Dim Parametros As New GestorParametros
+        Dim dataRow As DataRow = Nothing
         Try
             With myDataTable
-                Dim dataRow As DataRow
                 dataRow = .Rows.Add
                 dataRow.Item("Nombre") = treeNode.Text
                 If treeNode.Parent Is Nothing Then
@@ -314,6 +314,7 @@ Public Class ArchivosArbol2Form : Inherits Recursos.Comun.ControlUX.GalvaraForm
                 treeNode.SelectedImageIndex += 1 'Evita que se visualice en rojo
             End With
         Catch ex As Exception
+            If treeNode.Tag Is Nothing AndAlso dataRow IsNot Nothing Then myDataTable.Rows.Remove(dataRow)
             ControlErrores.Log(ex, Me)
         End Try
     End Sub
@@ -340,6 +341,7 @@ Public Class ArchivosArbol2Form : Inherits Recursos.Comun.ControlUX.GalvaraForm
                 treeNode.Tag = dataRow
             End With
         Catch ex As Exception
+            CType(treeNode.Tag, DataRow).Item("Nombre") = treeNode.Text
             ControlErrores.Log(ex, Me)
         End Try
     End Sub
@@ -415,6 +417,10 @@ Public Class ArchivosArbol2Form : Inherits Recursos.Comun.ControlUX.GalvaraForm
                     ' yet, and AgregarFamilia reads treeNode.Text.
                     e.Node.Text = e.Label
                     AgregarFamilia(e.Node)
+                    If e.Node.Tag Is Nothing Then
+                        e.CancelEdit = True
+                        e.Node.Remove()
+                    End If
                 End If
             Else
                 If e.Label = String.Empty Then
@@ -422,6 +428,7 @@ Public Class ArchivosArbol2Form : Inherits Recursos.Comun.ControlUX.GalvaraForm
                 Else
                     CType(e.Node.Tag, DataRow).Item("Nombre") = e.Label
                     ModificarFamilia(e.Node)
+                    If CStr(CType(e.Node.Tag, DataRow).Item("Nombre")) <> e.Label Then e.CancelEdit = True
                 End If
             End If
         Catch ex As Exception
@@ -854,19 +861,19 @@ Public Class ArchivosArbol2Form : Inherits Recursos.Comun.ControlUX.GalvaraForm
     ' insert image in running thread
     Private Sub DoLoadLv()
 
-        ' On the worker thread this re-enters itself through Invoke, so the loop always runs on
-        ' the UI thread.
+        ' On the worker thread this re-enters itself through BeginInvoke, so the loop always runs
+        ' on the UI thread.
         If uxListViewArchivos.InvokeRequired Then
             Dim d As New GetListViewItems(AddressOf DoLoadLv)
-            Me.Invoke(d)
+            Me.BeginInvoke(d)
         Else
             For Each item As ListViewItem In uxListViewArchivos.Items
                 ' list view images
                 item.ImageIndex = SystemImageListManager.GetIconIndex(CType(item.Tag, CShItem), False, False)
             Next
         End If
-        ' Reached both inside the Invoke call and again on the worker thread afterwards. Setting a
-        ' ManualResetEvent twice has no extra effect.
+        ' Reached both inside the queued call on the UI thread and on the worker thread once the
+        ' call is queued. Setting a ManualResetEvent twice has no extra effect.
         Event1.Set()
     End Sub
 
