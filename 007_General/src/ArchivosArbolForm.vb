@@ -185,8 +185,8 @@ Public Class ArchivosArbolForm
         Try
             Dim frm As New CamposEspecificosDatosModiForm()
             ' Fields are looked up by IdArchivosArbolPrincipal while the values are stored against
-            ' this node's own id. Rows added by AgregarFamilia never set that column, so CInt on
-            ' DBNull fails and is logged until the tree is reloaded.
+            ' this node's own id. AgregarFamilia sets that column on new subnodes to the id of
+            ' their root.
             frm.IdPropietarioCampo = CInt(CType(uxTreeViewFamilias.SelectedNode.Tag, DataRow)("IdArchivosArbolPrincipal"))
             frm.IdPropietarioDato = CInt(CType(uxTreeViewFamilias.SelectedNode.Tag, DataRow)("IdArchivosArbol"))
             frm.IdCampoEspecificoTipoPropietario = IdCampoEspecificoTipoPropietario
@@ -208,7 +208,7 @@ Public Class ArchivosArbolForm
 
             ' Children are deleted before their parent, depth first. For A > B > C the order is C,
             ' B, A, so no row is deleted while rows under it still exist. A failure on one node is
-            ' logged inside that call, and the loop goes on with its siblings and the parent.
+            ' passed up to EliminarNodo, which logs it; this stops the loop and keeps the node shown.
             If treeNode.Nodes.Count > 0 Then
                 For Each treeNodeHijo In treeNode.Nodes
                     EliminarFamilia(treeNodeHijo)
@@ -233,14 +233,14 @@ Public Class ArchivosArbolForm
                     "@IdPropietarioDato", dataRow("IdArchivosArbol"))
 
         Catch ex As Exception
-            ControlErrores.Log(ex, Me)
+            Throw
         End Try
     End Sub
 
     Private Sub AgregarFamilia(ByVal treeNode As TreeNode)
         Dim oParam As New GestorParametros
+        Dim dataRow As DataRow = Nothing
         Try
-            Dim dataRow As DataRow
 
             ' The new row goes into myDataTable so the in-memory table stays in step with the
             ' tree. Its id is unknown until the insert returns it.
@@ -274,8 +274,18 @@ Public Class ArchivosArbolForm
             treeNode.Tag = dataRow
             treeNode.SelectedImageIndex += 1
 
+            ' A subnode's specific fields are those of its root.
+            Dim treeNodeRaiz As TreeNode = treeNode
+            Do While treeNodeRaiz.Parent IsNot Nothing
+                treeNodeRaiz = treeNodeRaiz.Parent
+            Loop
+            If treeNodeRaiz IsNot treeNode Then
+                dataRow("IdArchivosArbolPrincipal") = CType(treeNodeRaiz.Tag, DataRow)("IdArchivosArbol")
+            End If
+
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
+            If treeNode.Tag Is Nothing AndAlso dataRow IsNot Nothing Then myDataTable.Rows.Remove(dataRow)
         End Try
     End Sub
 
@@ -530,6 +540,11 @@ Public Class ArchivosArbolForm
                     e.Node.Text = e.Label
 
                     AgregarFamilia(e.Node)
+                    ' A node whose insert failed has no Tag and is taken off the tree.
+                    If e.Node.Tag Is Nothing Then
+                        e.CancelEdit = True
+                        e.Node.Remove()
+                    End If
                 End If
             Else
                 If e.Label = String.Empty Then
@@ -597,8 +612,10 @@ Public Class ArchivosArbolForm
                     uxToolStripMenuItemNuevoPadre.Visible = False
 
                     uxToolStripMenuItemEliminar.Visible = True
+                    uxToolStripMenuItemEliminar.Enabled = True
                     uxToolStripMenuItemNuevoHijo.Visible = True
                     uxToolStripMenuItemModificar.Visible = True
+                    uxToolStripMenuItemModificar.Enabled = True
 
                     uxToolStripMenuItemAñadirCamposEspeciales.Visible = False
 
@@ -685,9 +702,12 @@ Public Class ArchivosArbolForm
     ''' </summary>
     Private Sub ArchivosArbolForm_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
-            ' Every key first reads the selected row. With no node selected this throws, so even
-            ' F6 to F8 do nothing, and the error is logged.
-            Dim iPermdFamilia As Integer = CInt(CType(uxTreeViewFamilias.SelectedNode.Tag, DataRow)("ArbolPadreGalvara"))
+            ' Every key first reads the selected row. With no node selected, a node without a row
+            ' or a null value, 0 is used.
+            Dim iPermdFamilia As Integer = 0
+            If uxTreeViewFamilias.SelectedNode IsNot Nothing AndAlso uxTreeViewFamilias.SelectedNode.Tag IsNot Nothing AndAlso Not CType(uxTreeViewFamilias.SelectedNode.Tag, DataRow).IsNull("ArbolPadreGalvara") Then
+                iPermdFamilia = CInt(CType(uxTreeViewFamilias.SelectedNode.Tag, DataRow)("ArbolPadreGalvara"))
+            End If
 
             Select Case e.KeyCode
                 Case Keys.F2
@@ -695,7 +715,7 @@ Public Class ArchivosArbolForm
                         ModificarNodo(sender, e)
                     End If
                 Case Keys.Delete
-                    If iPermdFamilia = 0 Then
+                    If iPermdFamilia = 0 AndAlso Not uxtxtBuscar.Focused Then
                         EliminarNodo(sender, e)
                     End If
                 Case Keys.F3
