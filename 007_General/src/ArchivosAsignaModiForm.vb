@@ -99,6 +99,7 @@ Public Class ArchivosAsignaModiForm
             sFormulario = IsNullOrNothing(dtTmp.Rows(0).Item("Formulario"), "")
         Else
             uxfndPropietario.ProcSelect = String.Empty
+            sFormulario = String.Empty
         End If
         'EL USUARIO DEBERÁ ESCOGER EL PROPIETARIO FINAL: UNA PERSONA, UN GRUPO O UN EQUIPO INFORMÁTICO,
     End Sub
@@ -125,8 +126,9 @@ Public Class ArchivosAsignaModiForm
                 frmBusqueda.ShowDialog()
                 uxfndPropietario.TextoTextBox = frmBusqueda.NombreRegistroSeleccionado
                 uxfndPropietario.Valor = frmBusqueda.IdRegistroSeleccionado
+                frmBusqueda.Dispose()
             Catch ex As Exception
-
+                Log(ex, Me)
             End Try
         End If
 
