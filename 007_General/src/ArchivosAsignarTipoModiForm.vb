@@ -110,6 +110,7 @@ Public Class ArchivosAsignarTipoModiForm
             myArchivosTiposModiForm.Size = New System.Drawing.Size(560, 240)
             myArchivosTiposModiForm.MaximizeBox = False
             myArchivosTiposModiForm.ShowDialog()
+            myArchivosTiposModiForm.Dispose()
         Catch ex As Exception
             Log(ex, Me)
         End Try
