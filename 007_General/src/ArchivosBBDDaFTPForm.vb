@@ -54,6 +54,7 @@ Public Class ArchivosBBDDaFTPForm
         mySqlCommand.CommandText = "SELECT idarchivo,ModoGuardado FROM archivos WHERE ModoGuardado=2"
         mySqlDataAdapter.SelectCommand = mySqlCommand
         mySqlDataAdapter.Fill(myDataTable)
+        mySqlCommand.Connection.Close()
 
         iNumeroArchivos = myDataTable.Rows.Count
         uxlblTotal.Text = "Nº de archivos: " & iNumeroArchivos.ToString
@@ -78,6 +79,7 @@ Public Class ArchivosBBDDaFTPForm
         mySqlCommand.CommandText = "SELECT idarchivo,ModoGuardado FROM archivos WHERE ModoGuardado=2"
         mySqlDataAdapter.SelectCommand = mySqlCommand
         mySqlDataAdapter.Fill(myDataTable)
+        mySqlCommand.Connection.Close()
 
         iNumeroArchivos = myDataTable.Rows.Count
         uxlblTotal.Text = "Nº de archivos: " & iNumeroArchivos.ToString
@@ -171,6 +173,7 @@ Public Class ArchivosBBDDaFTPForm
                         peticionFTP.Method = WebRequestMethods.Ftp.DeleteFile
 
                         Dim respuestaFtp As FtpWebResponse = DirectCast(peticionFTP.GetResponse(), FtpWebResponse)
+                        respuestaFtp.Close()
                     Catch
                     End Try
 
@@ -184,6 +187,7 @@ Public Class ArchivosBBDDaFTPForm
                         peticionFTP.Method = WebRequestMethods.Ftp.RemoveDirectory
 
                         Dim respuestaFtp As FtpWebResponse = DirectCast(peticionFTP.GetResponse(), FtpWebResponse)
+                        respuestaFtp.Close()
                     Catch
                     End Try
 
@@ -198,6 +202,7 @@ Public Class ArchivosBBDDaFTPForm
                     peticionFTP.Method = WebRequestMethods.Ftp.MakeDirectory
 
                     Dim respuestaFtp2 As FtpWebResponse = DirectCast(peticionFTP.GetResponse(), FtpWebResponse)
+                    respuestaFtp2.Close()
 
 
                     peticionFTP = DirectCast(WebRequest.Create(sDireccionFtp), FtpWebRequest)
@@ -217,28 +222,29 @@ Public Class ArchivosBBDDaFTPForm
 
                     Dim mstream As New MemoryStream(bytesArchivo)
 
-                    Dim sr As Stream = peticionFTP.GetRequestStream()
+                    Using sr As Stream = peticionFTP.GetRequestStream()
 
-                    bytesEscritos = mstream.Read(buffer, 0, iBufferSize)
-
-                    While Not bytesEscritos = 0
-                        sr.Write(buffer, 0, bytesEscritos)
                         bytesEscritos = mstream.Read(buffer, 0, iBufferSize)
 
-                        ' iProgresoProceso is the value the UI thread copies into the bar. The
-                        ' number passed to ReportProgress is ignored by the handler.
-                        iProgresoProceso = uxProgressBar.Value + bytesEscritos
+                        While Not bytesEscritos = 0
+                            sr.Write(buffer, 0, bytesEscritos)
+                            bytesEscritos = mstream.Read(buffer, 0, iBufferSize)
+
+                            ' iProgresoProceso is the value the UI thread copies into the bar. The
+                            ' number passed to ReportProgress is ignored by the handler.
+                            iProgresoProceso = uxProgressBar.Value + bytesEscritos
+                            myHilo.ReportProgress(10)
+                            SetArchivoText(uxProgressBar.Value.ToString & " de " & uxProgressBar.Maximum.ToString & " bytes")
+                        End While
+
+                        ' Set to the maximum so the bar ends full whatever the chunk sums came to.
+                        iProgresoProceso = uxProgressBar.Maximum
                         myHilo.ReportProgress(10)
-                        SetArchivoText(uxProgressBar.Value.ToString & " de " & uxProgressBar.Maximum.ToString & " bytes")
-                    End While
+                        SetArchivoText(uxProgressBar.Maximum.ToString & " de " & uxProgressBar.Maximum.ToString & " bytes")
 
-                    ' Set to the maximum so the bar ends full whatever the chunk sums came to.
-                    iProgresoProceso = uxProgressBar.Maximum
-                    myHilo.ReportProgress(10)
-                    SetArchivoText(uxProgressBar.Maximum.ToString & " de " & uxProgressBar.Maximum.ToString & " bytes")
-
-                    sr.Close()
-                    sr.Dispose()
+                        sr.Close()
+                        sr.Dispose()
+                    End Using
                     mstream.Close()
                     mstream.Dispose()
 
@@ -277,13 +283,13 @@ Public Class ArchivosBBDDaFTPForm
                     ' 99), 100 elements. An empty download gives an empty array.
                     Dim bytesFTP(0 To leng) As Byte
                     fstream.Seek(0, SeekOrigin.Begin)
-                    fstream.Read(bytesFTP, 0, leng)
+                    fstream.Read(bytesFTP, 0, leng + 1)
                     fstream.Flush()
                     fstream.Close()
 
                     ' A mismatch keeps the database copy and counts the file as corrupt, but the
                     ' record is still switched to ModoGuardado=4 below.
-                    If Not GetCheckSum(bytesFTP) = GetCheckSum(CType(myDataTableTemp.Rows(0)("archivo"), Byte())) Then
+                    If Not ArchivosIguales(bytesFTP, CType(myDataTableTemp.Rows(0)("archivo"), Byte())) Then
                         bagregarArchivo = False
                         iArchivosCorruptos = iArchivosCorruptos + 1
                     Else
@@ -296,7 +302,7 @@ Public Class ArchivosBBDDaFTPForm
                     mySqlCommand.Connection.Open()
                     mySqlCommand.CommandTimeout = 500
 
-                    ' Archivo is set to NULL only when the checksums matched. Tamano is the
+                    ' Archivo is set to NULL only when the copies matched. Tamano is the
                     ' progress maximum, which is the blob length in bytes.
                     mySqlCommand.CommandText = "UPDATE dbo.Archivos SET " & IIf(bagregarArchivo, "Archivo=NULL,", "").ToString &
                     " Tamano=" & uxProgressBar.Maximum &
@@ -318,6 +324,7 @@ Public Class ArchivosBBDDaFTPForm
 
 
             Catch
+                If mySqlCommand IsNot Nothing AndAlso mySqlCommand.Connection IsNot Nothing Then mySqlCommand.Connection.Close()
             End Try
         Next
 
@@ -348,7 +355,11 @@ Public Class ArchivosBBDDaFTPForm
         If iArchivosCorruptos > 0 Then
             sCadenaCorruptos = vbCrLf & iArchivosCorruptos & " archivo(s) no se ha(n) subido correctamente al FTP, y no se ha(n) eliminado de la base de datos."
         End If
-        sCadenaMensaje = "Proceso completado. "
+        If e.Error IsNot Nothing Then
+            sCadenaMensaje = "Proceso interrumpido: " & e.Error.Message & " "
+        Else
+            sCadenaMensaje = "Proceso completado. "
+        End If
 
         MsgBox(sCadenaMensaje & sCadenaCuentaTamanos & sCadenaCorruptos, MsgBoxStyle.Information, "FTP")
 
@@ -414,6 +425,14 @@ Public Class ArchivosBBDDaFTPForm
             End If
         Next
         Return cksum
+    End Function
+
+    Private Function ArchivosIguales(ByVal a() As Byte, ByVal b() As Byte) As Boolean
+        If a.Length <> b.Length Then Return False
+        For i As Integer = 0 To a.Length - 1
+            If a(i) <> b(i) Then Return False
+        Next
+        Return True
     End Function
 
 #End Region
