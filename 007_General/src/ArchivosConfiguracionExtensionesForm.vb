@@ -217,7 +217,7 @@ Public Partial Class ArchivosConfiguracionExtensionesForm
                         ' Notices go out only when at least one entry has IdTipo=2. The filter is
                         ' cleared again afterwards so other users of the table see every row.
                         If myDataTableGeneradorEnvios.DefaultView.ToTable.Rows.Count > 0 Then
-                            For i As Integer = 0 To myDataTableGeneradorEnvios.Rows.Count - 1
+                            For i As Integer = 0 To myDataTableGeneradorEnvios.DefaultView.Count - 1
                                 ' Each notice gets a detached copy of the row's values, built
                                 ' before currentRow is deleted further down.
                                 Dim subRow As DataRow = currentRow.Table.NewRow
@@ -271,6 +271,8 @@ Public Partial Class ArchivosConfiguracionExtensionesForm
 
             'Tipo de actualización
             iTipoActualizacionGrid = Recursos.Comun.ControlUX.TipoActualizacionGrid.Normal
+
+            Me.Cursor = System.Windows.Forms.Cursors.Default
 
             Recursos.Comun.ControlErrores.Log(ex, Me)
 
