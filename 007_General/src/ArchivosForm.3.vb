@@ -537,13 +537,14 @@ Partial Class ArchivosForm
             ' Starting a process on a file path opens it in the program associated with its
             ' extension.
             If CType(r.Item("ModoTrabajo"), Integer) <> 3 Then
-                Dim oProcess As New Process()
-                oProcess.StartInfo.FileName = stoarchivo
-                oProcess.EnableRaisingEvents = True
-                oProcess.Start()
+                Using oProcess As New Process()
+                    oProcess.StartInfo.FileName = stoarchivo
+                    oProcess.EnableRaisingEvents = True
+                    oProcess.Start()
+                End Using
             Else
                 'Mostramos la carpeta que contiene los archivos
-                Shell("explorer.exe root = " & CType(r.Item("RutaDestino"), String), AppWinStyle.NormalFocus)
+                Shell("explorer.exe /root,""" & CType(r.Item("RutaDestino"), String) & """", AppWinStyle.NormalFocus)
             End If
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
@@ -600,6 +601,8 @@ Partial Class ArchivosForm
 
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
+        Finally
+            oformulario.Dispose()
         End Try
     End Sub
 End Class
