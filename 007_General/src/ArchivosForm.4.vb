@@ -158,6 +158,8 @@ Partial Public Class ArchivosForm
                             Dim oReq As System.Net.WebRequest = System.Net.WebRequest.Create(Replace(oDRArchivo("DireccionWeb"), "/" & oDRArchivo("IdArchivo") & "/", "/") & "BorrarCarpeta.aspx?IdArchivo=" & oDRArchivo("IdArchivo"))
                             Dim resp As System.Net.WebResponse = oReq.GetResponse()
                             Dim dataStream As System.IO.Stream = resp.GetResponseStream()
+                            dataStream.Close()
+                            resp.Close()
 
                         Case TipoModoGuardado.GuardarEnAlmacenamientoFTP
                             Dim sServidor As String = "ftp://" & oDRArchivo("UsuarioFtp") & ":" & oDRArchivo("ContrasenaFtp") & "@" & oDRArchivo("ServidorFtp") & "/" & oDRArchivo("IdArchivo") & "/" & oDRArchivo("Documento")
@@ -208,7 +210,7 @@ Partial Public Class ArchivosForm
                         End If
 
                         'Comprobar si esta guardado dentro de la base de datos o fuera de ella.
-                        If oDRArchivo("ModoGuardado") <> TipoModoGuardado.GuardarEnBaseDeDatos Then
+                        If oDRArchivo("ModoGuardado") <> TipoModoGuardado.GuardarEnBaseDeDatos AndAlso oDRArchivo("ModoGuardado") <> TipoModoGuardado.GuardarEnAlmacenamientoFTP AndAlso oDRArchivo("ModoGuardado") <> TipoModoGuardado.GuardarEnAlmacenamientoWeb Then
                             If Not My.Computer.FileSystem.FileExists(oDRArchivo("RutaDestino") & "\" & oDRArchivo("Documento")) Then
                                 MsgBox("No tiene acceso a la ruta donde se encuentra el archivo.", MsgBoxStyle.Information, "Imprimir")
                                 Exit Sub
@@ -237,6 +239,8 @@ Partial Public Class ArchivosForm
             End If
         Catch ex As Exception
             Log(ex, Me)
+        Finally
+            oVisorForm.Dispose()
         End Try
     End Sub
 
@@ -295,9 +299,9 @@ Partial Public Class ArchivosForm
                 oGestorOutlook.Asunto = String.Empty
                 oGestorOutlook.Mensaje = String.Empty
                 oGestorOutlook.MostrarMail()
-                ' Only copies downloaded for files of GuardarEnBaseDeDatos mode are deleted here.
+                ' Only copies downloaded for files not in Galvara storage are deleted here.
                 For Each oDRArchivo As DataRow In lista
-                    If CInt(oDRArchivo("ModoGuardado")) = TipoModoGuardado.GuardarEnBaseDeDatos AndAlso My.Computer.FileSystem.FileExists(CogerCarpetaTemporalGalvara() & oDRArchivo("Documento")) Then
+                    If CInt(oDRArchivo("ModoGuardado")) <> TipoModoGuardado.GuardarEnAlmacenamientoGalvara AndAlso My.Computer.FileSystem.FileExists(CogerCarpetaTemporalGalvara() & oDRArchivo("Documento")) Then
                         My.Computer.FileSystem.DeleteFile(CogerCarpetaTemporalGalvara() & oDRArchivo("Documento"))
                     End If
                 Next
