@@ -294,7 +294,7 @@ Partial Public Class ArchivosForm
             ' sFormulario is split at its last dot. Everything before the dot is the assembly
             ' name, and the whole string is the type name. For example, "Ventas.ClientesForm"
             ' loads type "Ventas.ClientesForm" from assembly "Ventas". A value with no dot makes
-            ' Mid throw, and the empty Catch swallows it like any other failure.
+            ' Mid throw, and the Catch logs it like any other failure.
             separador = InStrRev(sFormulario, ".")
 
             sNombreFamilia = Mid(sFormulario, 1, separador - 1)
@@ -319,7 +319,7 @@ Partial Public Class ArchivosForm
             '* en la creacion de una instancia, no hay ningun formulario con ese nombre ,
             '* se ha definido el formulario pero no se ha incluido en el Merge di spli
             '* el template no esta en la database
-
+            Log(ex, Me)
         End Try
 
     End Sub
