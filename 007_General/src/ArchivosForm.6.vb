@@ -4,9 +4,9 @@ Partial Public Class ArchivosForm
 
 #Region "Baja y Extraer archivos"
     ''' <summary>
-    ''' Copies a stored file to direccionDestino. Returns False only when the synchronous path finds
-    ''' the destination open or the source file missing. Every other outcome returns True, including
-    ''' an empty query result and a logged exception.
+    ''' Copies a stored file to direccionDestino. Returns False when the synchronous path finds
+    ''' the destination open or the source file missing, or when an exception is logged. Every other
+    ''' outcome returns True, including an empty query result.
     ''' </summary>
     Private Function BajarArchivo(ByVal idArchivo As Integer, ByVal direccionDestino As String, ByVal direccionOrigen As String, ByVal modoGuardado As Recursos.ModuloArchivos.TipoModoGuardado, ByVal nombreArchivo As String, ByVal servidorFtp As String, ByVal usuarioFtp As String, ByVal contrasenaFtp As String, ByVal asincrono As Boolean, Optional ByVal abrirArchivo As Boolean = True) As Boolean
         Dim bArchivoEncontrado As Boolean = True
@@ -77,6 +77,7 @@ Partial Public Class ArchivosForm
             End If
         Catch ex As Exception
             Recursos.Comun.ControlErrores.Log(ex, Me)
+            bArchivoEncontrado = False
         End Try
         Return bArchivoEncontrado
     End Function
@@ -240,9 +241,16 @@ Salir:
     Private Sub DescomprimirArchivo(ByVal ruta As String, ByVal binario() As Byte)
         Dim ms = New IO.MemoryStream(binario)
         Dim zipStream As System.IO.Compression.GZipStream = New System.IO.Compression.GZipStream(ms, IO.Compression.CompressionMode.Decompress, False)
-        Dim archivoDescomprimido(ms.Length) As Byte
+        Dim msSalida = New IO.MemoryStream()
+        Dim bufer(4095) As Byte
         ms.Position = 0
-        zipStream.Read(archivoDescomprimido, 0, ms.Length)
+        Dim iLeidos As Integer = zipStream.Read(bufer, 0, bufer.Length)
+        While iLeidos > 0
+            msSalida.Write(bufer, 0, iLeidos)
+            iLeidos = zipStream.Read(bufer, 0, bufer.Length)
+        End While
+        Dim archivoDescomprimido() As Byte = msSalida.ToArray()
+        msSalida.Close()
         Recursos.Comun.Datos.ConvertirBinarioEnArchivo(ruta, archivoDescomprimido)
 
         zipStream.Close()
