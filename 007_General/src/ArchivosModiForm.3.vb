@@ -25,15 +25,10 @@ Partial Public Class ArchivosModiForm
                 MyCampo = uxcmbModoTrabajo.CustomTable
                 If Not bVerModoCarpetaTrabajo AndAlso MyCampo(i).Valor = 3 Then
                     uxcmbModoTrabajo.CustomTable.Remove(MyCampo(i))
-                    i = i - 1
-                End If
-                If Not bVerModoAccesoDirecto AndAlso MyCampo(i).Valor = 2 Then
+                ElseIf Not bVerModoAccesoDirecto AndAlso MyCampo(i).Valor = 2 Then
                     uxcmbModoTrabajo.CustomTable.Remove(MyCampo(i))
-                    i = i - 1
-                End If
-                If Not bVerModoCopiadoArchivo AndAlso MyCampo(i).Valor = 1 Then
+                ElseIf Not bVerModoCopiadoArchivo AndAlso MyCampo(i).Valor = 1 Then
                     uxcmbModoTrabajo.CustomTable.Remove(MyCampo(i))
-                    i = i - 1
                 End If
             Next
 
@@ -272,7 +267,7 @@ Partial Public Class ArchivosModiForm
 
                     Else
                         'hay archivo
-                        sExamen = sCarpetaTemporalArchivos & "\" & myDataTable.Rows(0)("Documento").ToString()
+                        sExamen = sCarpetaTemporalArchivos & "\" & DevuelveNombre(myDataTable.Rows(0)("Documento")) & CStr(myDataTable.Rows(0)("IdArchivo")) & DevuelveExtension(myDataTable.Rows(0)("Documento"))
                     End If
 
                 End If
@@ -283,10 +278,11 @@ Partial Public Class ArchivosModiForm
 
             If My.Computer.FileSystem.FileExists(sExamen) Then
                 ' Images are checked only when the source file was changed in this session.
-                ' The extension test is a substring search in the list of image types.
-                If Not uxtxtArchivoOrigen.Valor = "" And bArchivoModificado And Not InStr("jpg,jpeg,png,bmp,gif", DevuelveExtension(uxtxtArchivoOrigen.Valor)) = 0 Then
+                ' The extension, without its dot, is looked up as a whole entry in the list of
+                ' image types.
+                If Not uxtxtArchivoOrigen.Valor = "" And bArchivoModificado And Not InStr(",jpg,jpeg,png,bmp,gif,", "," & Mid(DevuelveExtension(uxtxtArchivoOrigen.Valor), 2) & ",") = 0 Then
                     'Es una imagen y está comprobada, tanto el ancho como el alto máximo.
-                    Dim informacionImagen As Image = Image.FromFile(uxtxtArchivoOrigen.Valor)
+                    Using informacionImagen As Image = Image.FromFile(uxtxtArchivoOrigen.Valor)
                     ' When auto-reduce is on, limits are not reported as errors. The user is
                     ' offered a shrink instead.
                     If informacionImagen IsNot DBNull.Value And bAutoReducir = False Then
@@ -308,8 +304,8 @@ Partial Public Class ArchivosModiForm
                             End If
                         End If
                     Else
-                        Select Case MsgBox("La imagen tiene un alto o un ancho mayor al permitido; ¿quiere reducirla automaticamente a una escala menor?", MsgBoxStyle.Information, "Autoreducir imagen")
-                            Case MsgBoxResult.Ok
+                        Select Case MsgBox("La imagen tiene un alto o un ancho mayor al permitido; ¿quiere reducirla automaticamente a una escala menor?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Autoreducir imagen")
+                            Case MsgBoxResult.Yes
                                 ' Shrinking needs both limits to be non-zero and at least one
                                 ' dimension to be over its limit. Otherwise nothing is
                                 ' changed.
@@ -332,16 +328,18 @@ Partial Public Class ArchivosModiForm
                                     ' original format, and it then replaces the source file
                                     ' and the preview.
                                     imagenEscalada.Save(sNombreArchivo & "_Pequena.jpeg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                                    imagenEscalada.Dispose()
                                     uxtxtArchivoOrigen.Valor = sNombreArchivo & "_Pequena.jpeg"
                                     VisualizarArchivo(sNombreArchivo & "_Pequena.jpeg", True)
 
                                     sNombreArchivo = sNombreArchivo & "_Pequena"
-                                    sNombreDocumentoDefinitivo = sNombreArchivo & "_Pequena.jpeg"
+                                    sNombreDocumentoDefinitivo = sNombreArchivo & ".jpeg"
                                 End If
                             Case Else
 
                         End Select
                     End If
+                    End Using
                 End If
 
                 ' Internal mode (2) always gets a size limit even when none was configured,
