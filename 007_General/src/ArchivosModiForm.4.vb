@@ -192,12 +192,9 @@ Partial Public Class ArchivosModiForm
                                 sDireccionFtp = uxtxtDireccionFtp.Valor
                         End Select
                     End If
-                    ' Nothing to copy when the target equals the source. This exit also skips the
-                    ' owner links, the preview close, the specific fields and the remote deletion
-                    ' below.
-                    If sRutaDestino + sNombreDocumentoDefinitivo = sArchivoOrigen Then
-                        Exit Sub
-                    End If
+                    ' Nothing to copy when the target equals the source, so the copy below is
+                    ' skipped and the rest of the save still runs.
+                    If sRutaDestino + sNombreDocumentoDefinitivo <> sArchivoOrigen Then
                     myGestorArchivos = New GestorArchivos
                     myGestorArchivos.Subir = True
                     myGestorArchivos.Destino = sRutaDestino + sNombreDocumentoDefinitivo
@@ -256,6 +253,7 @@ Partial Public Class ArchivosModiForm
                     ' Starts the transfer. If anything above or here throws, the handler calls
                     ' ProcesoErroneo.
                     myGestorArchivos.InicializarCopia()
+                    End If
             End Select
             If bNuevoRegistro Then
                 '/////////////////////////////////////////////////////////////////////////////////////////////////////////////
@@ -327,8 +325,8 @@ Partial Public Class ArchivosModiForm
             myVisualizador.Close()
             ' The preview is closed before the specific fields are saved and the old remote copy
             ' is removed.
-            myVisualizador = Nothing
             uxgbxVisualizador.Controls.Remove(myVisualizador)
+            myVisualizador = Nothing
             '*******************************************************************************************************
             ComunGeneral.Otros.CamposEspecificosGuardarDatos(myListCampos, _
                                           iIdCampoEspecificoTipoPropietarioArchivosTipos, _
@@ -348,6 +346,7 @@ Partial Public Class ArchivosModiForm
                                                                        & "&Nombre=" _
                                                                        & CStr(myDataTable.Rows(0).Item("Documento")))
                         Dim oResponse As WebResponse = oRequest.GetResponse
+                        oResponse.Close()
                     Case 4
                         Dim URLFtp As String
                         ' The FTP path mirrors the upload layout: server, id folder, stored name.
