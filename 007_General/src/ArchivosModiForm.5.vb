@@ -26,7 +26,7 @@ Partial Public Class ArchivosModiForm
                 sRutaEscaneado = My.Application.Info.DirectoryPath
 
                 'Se crea el objeto pipe Cliente para reconocer el pipe del server
-                Dim pipeClient = New System.IO.Pipes.NamedPipeClientStream("localhost", "PipeEscaner", System.IO.Pipes.PipeDirection.In, System.IO.Pipes.PipeOptions.None)
+                Using pipeClient As New System.IO.Pipes.NamedPipeClientStream("localhost", "PipeEscaner", System.IO.Pipes.PipeDirection.In, System.IO.Pipes.PipeOptions.None)
 
                 'Aquí se lanza el ejecutable del escaner
                 Process.Start(sRutaEscaneado & "\Escaneado.exe")
@@ -49,10 +49,13 @@ Partial Public Class ArchivosModiForm
                 ' table is used.
                 dsReceivedData.ReadXml(pipeReader)
                 dt = dsReceivedData.Tables(0)
+                End Using
             Catch ex As Exception
-                ' Any failure launching the scanner or reading its data leaves dt as Nothing. The
-                ' name block is then skipped, but the lines after it still run.
+                ' Any failure launching the scanner or reading its data is logged and the scan
+                ' is abandoned without changing the record.
                 Dim myEx As Exception = ex
+                Recursos.Comun.ControlErrores.Log(myEx, Me, True, String.Empty)
+                Exit Sub
             End Try
 
             If dt IsNot Nothing Then
@@ -133,7 +136,7 @@ Partial Public Class ArchivosModiForm
             Else
                 'Crear Process
                 Dim x As Integer
-                x = Shell("explorer.exe root = " & myDataTable.Rows(0)("RutaDestino"), AppWinStyle.NormalFocus)
+                x = Shell("explorer.exe /root,""" & myDataTable.Rows(0)("RutaDestino").ToString & """", AppWinStyle.NormalFocus)
             End If
 
         Catch ex As Exception
