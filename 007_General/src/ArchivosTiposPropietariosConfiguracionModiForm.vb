@@ -58,6 +58,7 @@ Public Class ArchivosTiposPropietariosConfiguracionModiForm
             Comun.ControlUX.PonerValor(GLOBAL_ArchivosTipoAlmacenamientoActual, uxcmbAlmacenamientoActual)
             Comun.ControlUX.PonerValor(GLOBAL_ArchivosDireccionDestino, uxtxtRutaDestino)
             Comun.ControlUX.PonerValor(GLOBAL_ArchivosDireccionWeb, uxtxtDireccionWeb)
+            Comun.ControlUX.PonerValor(GLOBAL_ArchivosPaginaWebSubir, uxtxtPaginaWebSubir)
             Comun.ControlUX.PonerValor(GLOBAL_ArchivosServidorFtp, uxtxtServidorFtp)
             Comun.ControlUX.PonerValor(GLOBAL_ArchivosUsuarioFtp, uxtxtUsuarioFtp)
             Comun.ControlUX.PonerValor(GLOBAL_ArchivosContrasenaFtp, uxtxtContrasenaFtp)
