@@ -172,8 +172,14 @@ Public Class AulasForm
             ' The owners popup hides itself when it loses focus.
             AddHandler uxgrdDetallesPropietarios.LostFocus, Sub() uxgrdDetallesPropietarios.Visible = False
 
-            ' The files panel hides when the main grid loses focus.
-            AddHandler uxgrd.LostFocus, Sub() myPanelArchivosAsignados.Visible = False
+            ' The files panel hides when the main grid loses focus, unless focus moved into the panel.
+            AddHandler uxgrd.LostFocus, Sub()
+                                            Me.BeginInvoke(New MethodInvoker(Sub()
+                                                                                 If Not myPanelArchivosAsignados.ContainsFocus Then
+                                                                                     myPanelArchivosAsignados.Visible = False
+                                                                                 End If
+                                                                             End Sub))
+                                        End Sub
 
             If String.IsNullOrEmpty(CIF_Propietario) = False Then
                 ' Checking the type filter enables uxfltPropietario through its handler. In this
