@@ -265,11 +265,13 @@ Partial Public Class AulasModiForm
                 frm20.ShowDialog()
                 Me.uxfndPropietario.TextoTextBox = frm20.NombreRegistroSeleccionado
                 Me.uxfndPropietario.Valor = frm20.IdRegistroSeleccionado
+                frm20.Dispose()
             Else
                 frm.ModoSeleccion = True
                 frm.ShowDialog()
                 Me.uxfndPropietario.TextoTextBox = frm.NombreRegistroSeleccionado
                 Me.uxfndPropietario.Valor = frm.IdRegistroSeleccionado
+                frm.Dispose()
             End If
 
 
@@ -381,8 +383,10 @@ Partial Public Class AulasModiForm
                 Return False
             End If
 
-            Me.uxErrorProvider.SetError(Me.uxfndPropietario, String.Empty)
-            Me.uxErrorProvider.SetError(Me.uxcmbPropietario, String.Empty)
+            If Resultado Then
+                Me.uxErrorProvider.SetError(Me.uxfndPropietario, String.Empty)
+                Me.uxErrorProvider.SetError(Me.uxcmbPropietario, String.Empty)
+            End If
 
             Return Resultado
         Catch ex As Exception
