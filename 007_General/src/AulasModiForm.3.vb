@@ -27,6 +27,7 @@ Partial Public Class AulasModiForm
             myDataTableTipoMateriales.DefaultView.RowFilter = " IdTipoMaterial = " & uxfndTipoMaterial.Valor
             If myDataTableTipoMateriales.DefaultView.ToTable.Rows.Count > 0 Then
                 uxErrorProvider.SetError(Me.uxfndTipoMaterial, "Este tipo de material ya se ha añadido.")
+                myDataTableTipoMateriales.DefaultView.RowFilter = Nothing
                 Exit Sub
             End If
             ' The filter has to be cleared before the new row is added so the view is not left
