@@ -121,8 +121,8 @@ Public Class AulasOtrasOcupacionesModiForm
     End Sub
 
     ''' <summary>
-    ''' Day rows are saved under the current Id. Errors are logged and not rethrown, so the caller
-    ''' is not told that the day rows failed to save.
+    ''' Day rows are saved under the current Id. Errors are logged and rethrown, so the caller
+    ''' is told that the day rows failed to save.
     ''' </summary>
     Public Overrides Sub GuardarOtrosDatos()
         Try
@@ -142,7 +142,8 @@ Public Class AulasOtrasOcupacionesModiForm
             myActualizaGestor2.Actualiza()
             myActualizaGestor2 = Nothing
         Catch ex As Exception
-            Log(ex, Me, True, "[GuardarOtrosDatos]")
+            Log(ex, Me, False, "[GuardarOtrosDatos]")
+            Throw
         End Try
 
     End Sub
