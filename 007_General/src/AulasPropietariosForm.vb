@@ -339,11 +339,13 @@ Public Class AulasPropietariosForm
                     formulario20.ShowDialog()
                     uxfltPropietario.TextoTextBox = formulario20.NombreRegistroSeleccionado
                     uxfltPropietario.Valor = formulario20.IdRegistroSeleccionado
+                    formulario20.Dispose()
                 Else
                     formulario.ModoSeleccion = True
                     formulario.ShowDialog()
                     uxfltPropietario.TextoTextBox = formulario.NombreRegistroSeleccionado
                     uxfltPropietario.Valor = formulario.IdRegistroSeleccionado
+                    formulario.Dispose()
                 End If
             End If
         Catch ex As Exception
