@@ -218,7 +218,7 @@ Public Class BarCode
                 Dim directorioApp As String = My.Application.Info.DirectoryPath
                 ' The client is created before the scanner starts. Connect then waits up to 10
                 ' s for the scanner to open the pipe server.
-                Dim sPipeEscaner As NamedPipeClientStream = New NamedPipeClientStream("localhost", "PipeEscaner", PipeDirection.In, PipeOptions.None)
+                Using sPipeEscaner As NamedPipeClientStream = New NamedPipeClientStream("localhost", "PipeEscaner", PipeDirection.In, PipeOptions.None)
 
                 System.Diagnostics.Process.Start(directorioApp & "\Escaneado.exe")
 
@@ -230,7 +230,7 @@ Public Class BarCode
                 End Try
 
 
-                Dim srPipeEscaner As StreamReader = New StreamReader(sPipeEscaner)
+                Using srPipeEscaner As StreamReader = New StreamReader(sPipeEscaner)
                 Dim ds As New DataSet
 
                 ' ReadXml reads to the end of the stream, so the scanner must close its end
@@ -239,6 +239,8 @@ Public Class BarCode
 
                 ' The first table must have the columns Imagen and RutaCompleta.
                 dt = ds.Tables(0)
+                End Using
+                End Using
 
             Catch ex As Exception
                 ex = ex
