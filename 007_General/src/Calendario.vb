@@ -119,8 +119,17 @@ Public Class Calendario
         ' painting cells that have no Bitmap or Tag yet.
         bFormateando = True
         uxgrd.SuspendLayout()
+        Dim imagenesAnteriores As New List(Of IDisposable)
+        For Each fila As DataGridViewRow In uxgrd.Rows
+            For Each celda As DataGridViewCell In fila.Cells
+                If TypeOf celda.Value Is IDisposable Then imagenesAnteriores.Add(DirectCast(celda.Value, IDisposable))
+            Next
+        Next
         uxgrd.Columns.Clear()
         uxgrd.Rows.Clear()
+        For Each imagen As IDisposable In imagenesAnteriores
+            imagen.Dispose()
+        Next
 
         Select Case Formato
             Case eFormato.Año, eFormato.AñoPersonalizado
@@ -255,10 +264,12 @@ Public Class Calendario
                             Case 7 'domingo
                                 grafCel.DrawString("D", fuente, Brushes.Black, 0, 0)
                         End Select
+                        grafCel.Dispose()
                     End If
                 Next
             Next
         End If
+        fuente.Dispose()
         uxgrd.ResumeLayout()
     End Sub
     Private Sub MarcarDiasNoValidos()
@@ -329,11 +340,11 @@ Public Class Calendario
                         cel.ToolTipText = cel.ToolTipText & vbCr & vbLf & fecha.ToString
                         ' The one BitArray is shared by every hour cell, so it is reset each time.
                         mb.SetAll(False)
-                        ' Marks the slots of this hour the event covers. CInt rounds half to even:
-                        ' start 9:25 with 10-minute slots gives CInt(2.5) = 2. An end exactly on
+                        ' Marks the slots of this hour the event covers, partly covered ones
+                        ' included: start 9:25 with 10-minute slots starts at slot 2. An end exactly on
                         ' the hour marks no slot in that hour, though the cell still gets the
                         ' colour and tooltip.
-                        For j As Integer = If(i = fecha.HoraInicio.Hour, CInt(fecha.HoraInicio.Minute / Me.IntervaloMinutos), 0) To If(i = fecha.HoraFin.Hour, CInt(fecha.HoraFin.Minute / Me.IntervaloMinutos) - 1, mb.Count - 1)
+                        For j As Integer = If(i = fecha.HoraInicio.Hour, fecha.HoraInicio.Minute \ Me.IntervaloMinutos, 0) To If(i = fecha.HoraFin.Hour, (fecha.HoraFin.Minute + Me.IntervaloMinutos - 1) \ Me.IntervaloMinutos - 1, mb.Count - 1)
                             mb(j) = True
                         Next
                         PintaCeldaColor(cel, mb)
@@ -376,12 +387,11 @@ Public Class Calendario
     End Sub
 
     Private Sub uxgrd_CellMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
-        Dim cMenu As New ContextMenuStrip()
-        Dim cbYear As New ToolStripComboBox()
-
         ' Only a right-click on the top-left corner in Año builds the year list, 1 to 9999; the
         ' menu stays set on the grid afterwards.
         If Formato = eFormato.Año AndAlso e.Button = MouseButtons.Right AndAlso e.RowIndex = -1 AndAlso e.ColumnIndex = -1 Then
+            Dim cMenu As New ContextMenuStrip()
+            Dim cbYear As New ToolStripComboBox()
             For year As Integer = Date.MinValue.Year To Date.MaxValue.Year
                 cbYear.Items.Add(year)
             Next
@@ -389,7 +399,9 @@ Public Class Calendario
 
             cbYear.ComboBox.DropDownStyle = ComboBoxStyle.Simple
             cbYear.ComboBox.SelectedItem = Me.FechaActual.Year
+            Dim menuAnterior As ContextMenuStrip = uxgrd.ContextMenuStrip
             uxgrd.ContextMenuStrip = cMenu
+            If menuAnterior IsNot Nothing Then menuAnterior.Dispose()
 
             AddHandler cbYear.SelectedIndexChanged, AddressOf CambiarAño
         End If
@@ -482,42 +494,50 @@ Public Class Calendario
         ' rest, leaving equal vertical stripes: 3 colours in 30 px start at 0, 10 and 20. With no
         ' colours the cell stays white.
         For i As Integer = 0 To listColores.Count - 1
-            grafico.FillRectangle(New SolidBrush(listColores.Item(i)),
-                CInt(i * (Me.tamañoCelda.Width / listColores.Count)), 0,
-                Me.tamañoCelda.Width,
-                Me.tamañoCelda.Height)
+            Using pincel As New SolidBrush(listColores.Item(i))
+                grafico.FillRectangle(pincel,
+                    CInt(i * (Me.tamañoCelda.Width / listColores.Count)), 0,
+                    Me.tamañoCelda.Width,
+                    Me.tamañoCelda.Height)
+            End Using
         Next
 
         ' The selection frame is drawn into the image itself, so it only moves when the cell is
         ' repainted.
         If cell.Selected Then grafico.DrawRectangle(Pens.Black, 0, 0, Me.tamañoCelda.Width - 1, Me.tamañoCelda.Height - 1)
+        grafico.Dispose()
     End Sub
     Private Sub PintaCeldaColor(ByRef cell As DataGridViewCell, ByVal color As Color)
         Dim grafico As Graphics = Graphics.FromImage(DirectCast(cell.Value, Image))
         grafico.Clear(color)
 
         If cell.Selected Then grafico.DrawRectangle(Pens.Black, 0, 0, Me.tamañoCelda.Width - 1, Me.tamañoCelda.Height - 1)
+        grafico.Dispose()
     End Sub
     Private Sub PintaCeldaColor(ByRef cell As DataGridViewCell, ByVal myBitArray As BitArray)
         Dim grafico As Graphics = Graphics.FromImage(DirectCast(cell.Value, Image))
         Dim listColores As List(Of Color) = DirectCast(cell.Tag, List(Of Color))
 
-        ' The bitmap is not cleared first, so this draws over what PonerEnBlanco left. Each colour
-        ' starts lower by Height / count and runs to the bottom; across, only slots set in
-        ' myBitArray are filled, each one pixel wider than a slot so neighbours overlap.
-        For i As Integer = 0 To listColores.Count - 1
+        ' The bitmap is not cleared first, so this draws over what PonerEnBlanco and earlier calls
+        ' left; only the newest colour is drawn here, earlier ones having been drawn with their own
+        ' slots. Each colour starts lower by Height / count and runs to the bottom; across, only
+        ' slots set in myBitArray are filled, each one pixel wider than a slot so neighbours overlap.
+        For i As Integer = listColores.Count - 1 To listColores.Count - 1
             For j As Integer = 0 To myBitArray.Count - 1
                 If myBitArray(j) = True Then
-                    grafico.FillRectangle(New SolidBrush(listColores.Item(i)),
-                        CInt(j * (Me.tamañoCelda.Width / myBitArray.Count)),
-                        CInt(i * (Me.tamañoCelda.Height / listColores.Count)),
-                         CInt(Me.tamañoCelda.Width / myBitArray.Count) + 1,
-                         Me.tamañoCelda.Height - 1)
+                    Using pincel As New SolidBrush(listColores.Item(i))
+                        grafico.FillRectangle(pincel,
+                            CInt(j * (Me.tamañoCelda.Width / myBitArray.Count)),
+                            CInt(i * (Me.tamañoCelda.Height / listColores.Count)),
+                             CInt(Me.tamañoCelda.Width / myBitArray.Count) + 1,
+                             Me.tamañoCelda.Height - 1)
+                    End Using
                 End If
             Next
         Next
 
         If cell.Selected Then grafico.DrawRectangle(Pens.Black, 0, 0, Me.tamañoCelda.Width - 1, Me.tamañoCelda.Height - 1)
+        grafico.Dispose()
     End Sub
 
 End Class
