@@ -238,7 +238,7 @@ Public Class CalendariosForm
             Dim regUsuario As DataRow = Comun.ControlUX.CogeRegistroActual(uxgrd)
             If regUsuario Is Nothing Then
                 MsgBox("Seleccione un registro.", MsgBoxStyle.Information, "Eliminar registro.")
-                Return eliminar
+                Return False
             End If
             Dim dtPropietarios As DataTable = Comun.Datos.Select("up_Calendarios_Propietarios_Select", "@IdCalendario", regUsuario.Item(NombreIdRegistro))
             ' A calendar with zero or one owner is deleted without this extra question. If an
