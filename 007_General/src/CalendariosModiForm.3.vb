@@ -277,10 +277,10 @@ Partial Public Class CalendariosModiForm
           vRowHorario(uxColumnHorarioNombreDiaSemana.DataPropertyName) = UCase(WeekdayName(vIndex + 1))
           vRowHorario(uxColumnHorarioHoraInicio.DataPropertyName) = uxpckHorarioInicio.DateTimePicker.Value
           vRowHorario(uxColumnHorarioHoraFin.DataPropertyName) = uxpckHorarioFin.DateTimePicker.Value
-          ' TimeSpan.Hours keeps only the whole-hour part, so 08:00 to 15:30 stores 7, not 7.5. If
-          ' the two picker values also differ in date, the days are dropped too: one day and two
-          ' hours stores 2.
-          vRowHorario(uxColumnHorarioNumeroHoras.DataPropertyName) = (uxpckHorarioFin.DateTimePicker.Value - uxpckHorarioInicio.DateTimePicker.Value).Hours
+          ' TimeSpan.TotalHours keeps the whole span in hours, so 08:00 to 15:30 stores 7.5. If
+          ' the two picker values also differ in date, the days are counted too: one day and two
+          ' hours stores 26.
+          vRowHorario(uxColumnHorarioNumeroHoras.DataPropertyName) = (uxpckHorarioFin.DateTimePicker.Value - uxpckHorarioInicio.DateTimePicker.Value).TotalHours
           vRowHorario(uxColumnHorarioDescripcion.DataPropertyName) = uxtxtDescripcion.Valor
           vRowHorario(uxColumnHorarioObservaciones.DataPropertyName) = uxtxtObservaciones.Valor
           vRowHorario(uxColumnHorarioValorColor.DataPropertyName) = uxpbxColorHorario.BackColor.ToArgb()
