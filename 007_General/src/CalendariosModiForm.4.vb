@@ -248,7 +248,8 @@ Partial Public Class CalendariosModiForm
             Next
 
         Catch ex As Exception
-            ControlErrores.Log(ex, Me)
+            ControlErrores.Log(ex, Me, False)
+            Throw
         End Try
     End Sub
 
