@@ -54,7 +54,7 @@ Public Class CalendariosTiposUsuarioForm
     End Sub
 
     ''' <summary>
-    ''' Returns False only when the selected type still has calendars assigned.
+    ''' Returns False when the selected type still has calendars assigned or the check fails.
     ''' </summary>
     Public Overrides Function ComprobacionEliminar() As Boolean
 
@@ -79,6 +79,7 @@ Public Class CalendariosTiposUsuarioForm
 
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
+            permitirEliminar = False
         End Try
 
 
