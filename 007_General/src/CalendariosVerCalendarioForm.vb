@@ -82,8 +82,8 @@ Public Class CalendariosVerCalendarioForm
             With uxgrd.Rows(e.RowIndex)
                 ' The Color column has no DataPropertyName. Its cell is painted from the hidden
                 ' ValorColor value, and white is used when that value is null.
-                .Cells(e.ColumnIndex).Style.BackColor = Color.FromArgb(IsNullOrNothing(.Cells(uxColumnValorColor.Index).Value, Color.White))
-                .Cells(e.ColumnIndex).Style.SelectionBackColor = Color.FromArgb(IsNullOrNothing(.Cells(uxColumnValorColor.Index).Value, Color.White))
+                .Cells(e.ColumnIndex).Style.BackColor = Color.FromArgb(IsNullOrNothing(.Cells(uxColumnValorColor.Index).Value, Color.White.ToArgb()))
+                .Cells(e.ColumnIndex).Style.SelectionBackColor = Color.FromArgb(IsNullOrNothing(.Cells(uxColumnValorColor.Index).Value, Color.White.ToArgb()))
             End With
         End If
     End Sub
@@ -169,9 +169,9 @@ Public Class CalendariosVerCalendarioForm
                 If Not IsNullOrNothing(drDia("HoraFin")) Then evento.HoraFin = drDia("HoraFin")
                 uxCalendario.MarcarFecha(evento)
             Next
-            ' Day and month are both 1, so either culture order gives January 1 of the chosen
-            ' year.
-            uxCalendario.FechaActual = CDate("01/01/" & uxnudAño.Valor)
+            ' The date is built from its parts, so it is January 1 of the chosen year in any
+            ' culture.
+            uxCalendario.FechaActual = New Date(CInt(uxnudAño.Valor), 1, 1)
             uxCalendario.MostrarFechas()
         Catch ex As Exception
             Log(ex, Me)
