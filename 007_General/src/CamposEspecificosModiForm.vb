@@ -164,6 +164,8 @@ Public Class CamposEspecificosModiForm
             CargarDatos()
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
+        Finally
+            oFormulario.Dispose()
         End Try
     End Sub
 
@@ -360,6 +362,7 @@ Public Class CamposEspecificosModiForm
                             ofila.Cells(uxColumnValores.Index).ToolTipText = "Asignar valores"
                         Else
                             ofila.Cells(uxColumnValores.Index).Value = CType(GLOBAL_ResourceManager.GetObject("LibroCancel16"), Bitmap)
+                            ofila.Cells(uxColumnValores.Index).ToolTipText = String.Empty
                         End If
 
                 End Select
