@@ -91,7 +91,8 @@ Public Class CamposEspecificosValoresPosiblesArbolModiForm
 
             Me.ActualizarInsertarRegistros()
         Catch ex As Exception
-            Recursos.Comun.ControlErrores.Log(ex, Me)
+            Recursos.Comun.ControlErrores.Log(ex, Me, False)
+            Throw
         End Try
     End Sub
 
@@ -171,7 +172,8 @@ Public Class CamposEspecificosValoresPosiblesArbolModiForm
                 nOrden += 1
             Next
         Catch ex As Exception
-            Recursos.Comun.ControlErrores.Log(ex, Me)
+            ' Logged once by GuardarOtrosDatos, not at every level of the recursion.
+            Throw
         End Try
     End Sub
 
@@ -338,7 +340,7 @@ Public Class CamposEspecificosValoresPosiblesArbolModiForm
 
     Private Sub uxTree_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles uxTree.DragDrop
         Try
-            If mDropp IsNot Nothing Then
+            If mDropp IsNot Nothing AndAlso mDropp IsNot mDragg Then
                 ' The dragged node is taken out first, so the target's index is read from the list
                 ' without it.
                 uxTree.Nodes.Remove(mDragg)
