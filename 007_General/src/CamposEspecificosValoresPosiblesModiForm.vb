@@ -74,7 +74,8 @@ Public Class CamposEspecificosValoresPosiblesModiForm
             uxgrdCampos.ParametrosGuardar.Parametros("@IdCampoEspecifico").ValorPorDefecto = iIdCampoEspecifico
             uxgrdCampos.GuardaDatos()
         Catch ex As Exception
-            Log(ex, Me)
+            Log(ex, Me, False)
+            Throw
         End Try
     End Sub
 
@@ -108,6 +109,7 @@ Public Class CamposEspecificosValoresPosiblesModiForm
 
         Catch ex As Exception
             Log(ex, Me)
+            uxgrdCampos.PermitirEliminarRegistrosSeleccionadosActualmente = False
         End Try
 
     End Sub
