@@ -99,6 +99,7 @@ Public Class CentrosTrabajoAsignaModiForm
             sFormulario = CType(IsNullOrNothing(dRowTipo("Formulario"), ""), String)
         Else
             uxfndPropietario.ProcSelect = String.Empty
+            sFormulario = String.Empty
         End If
     End Sub
 
@@ -128,12 +129,14 @@ Public Class CentrosTrabajoAsignaModiForm
 
                     uxfndPropietario.TextoTextBox = frmFormularioBusqueda20.NombreRegistroSeleccionado
                     uxfndPropietario.Valor = frmFormularioBusqueda20.IdRegistroSeleccionado
+                    frmFormularioBusqueda20.Dispose()
                 Else
                     frmFormularioBusqueda.ModoSeleccion = True
                     frmFormularioBusqueda.ShowDialog()
 
                     uxfndPropietario.TextoTextBox = frmFormularioBusqueda.NombreRegistroSeleccionado
                     uxfndPropietario.Valor = frmFormularioBusqueda.IdRegistroSeleccionado
+                    frmFormularioBusqueda.Dispose()
 
                 End If
 
