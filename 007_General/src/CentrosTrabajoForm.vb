@@ -243,11 +243,13 @@ Public Class CentrosTrabajoForm
                     ' The selection is copied back however the dialog was closed.
                     uxfltPropietario.TextoTextBox = oForm2.NombreRegistroSeleccionado
                     uxfltPropietario.Valor = oForm2.IdRegistroSeleccionado
+                    oForm2.Dispose()
                 Else
                     oForm.ModoSeleccion = True
                     oForm.ShowDialog()
                     uxfltPropietario.TextoTextBox = oForm.NombreRegistroSeleccionado
                     uxfltPropietario.Valor = oForm.IdRegistroSeleccionado
+                    oForm.Dispose()
                 End If
             End If
         Catch ex As Exception
@@ -331,6 +333,7 @@ Public Class CentrosTrabajoForm
 
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
+            ComprobacionEliminar = False
         End Try
 
     End Function
