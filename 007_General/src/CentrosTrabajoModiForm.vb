@@ -192,11 +192,13 @@ Public Class CentrosTrabajoModiForm
                     oNewForm20.ShowDialog()
                     uxfndPropietario.TextoTextBox = oNewForm20.NombreRegistroSeleccionado
                     uxfndPropietario.Valor = oNewForm20.IdRegistroSeleccionado
+                    oNewForm20.Dispose()
                 Else
                     oNewForm.ModoSeleccion = True
                     oNewForm.ShowDialog()
                     uxfndPropietario.TextoTextBox = oNewForm.NombreRegistroSeleccionado
                     uxfndPropietario.Valor = oNewForm.IdRegistroSeleccionado
+                    oNewForm.Dispose()
 
                 End If
 
