@@ -102,6 +102,7 @@ Public Class CheckListAsignacionModiForm
                 ' the database.
                 If Not myDataTableCheckLists Is Nothing AndAlso myDataTableCheckLists.DefaultView.Count > 0 Then
                     uxErrorProvider.SetError(uxfndCheckList, "Este checklist ya está añadido.")
+                    myDataTableCheckLists.DefaultView.RowFilter = Nothing
                     Exit Sub
                 Else
                     uxErrorProvider.SetError(uxfndCheckList, String.Empty)
@@ -131,22 +132,27 @@ Public Class CheckListAsignacionModiForm
                 ' when a save returns 0.
                 myDataTableCheckLists.Rows.Add(dataTableRow)
 
-                If bAsignarVariosPropietarios Then
-                    Dim idsPropietarios() As String = Split(sCadenaIdsPropietarios, ",", , CompareMethod.Binary)
-                    If idsPropietarios.Length > 0 Then
-                        For Each id As String In idsPropietarios
-                            If ValidarChecklistPropietario(uxfndCheckList.Valor, Datos.IsNullOrNothing(id, 0)) Then
-                                ' With several owners the row keeps only the id returned for the
-                                ' last owner that got a new assignment; owners that already had
-                                ' this checklist are skipped and leave it unchanged.
-                                dataTableRow("IdCheckListPropietario") = GuardarCheckListPropietario(uxfndCheckList.Valor, Datos.IsNullOrNothing(id, 0))
-                            End If
-                        Next
+                Try
+                    If bAsignarVariosPropietarios Then
+                        Dim idsPropietarios() As String = Split(sCadenaIdsPropietarios, ",", , CompareMethod.Binary)
+                        If idsPropietarios.Length > 0 Then
+                            For Each id As String In idsPropietarios
+                                If ValidarChecklistPropietario(uxfndCheckList.Valor, Datos.IsNullOrNothing(id, 0)) Then
+                                    ' With several owners the row keeps only the id returned for the
+                                    ' last owner that got a new assignment; owners that already had
+                                    ' this checklist are skipped and leave it unchanged.
+                                    dataTableRow("IdCheckListPropietario") = GuardarCheckListPropietario(uxfndCheckList.Valor, Datos.IsNullOrNothing(id, 0))
+                                End If
+                            Next
+                        End If
+                    Else
+                        ' Guardar el checklist
+                        dataTableRow("IdCheckListPropietario") = GuardarCheckListPropietario(uxfndCheckList.Valor, iIdPropietario)
                     End If
-                Else
-                    ' Guardar el checklist
-                    dataTableRow("IdCheckListPropietario") = GuardarCheckListPropietario(uxfndCheckList.Valor, iIdPropietario)
-                End If
+                Catch
+                    myDataTableCheckLists.Rows.Remove(dataTableRow)
+                    Throw
+                End Try
 
 
                 ' Clears the picker after a successful add so the next checklist can be chosen.
@@ -196,9 +202,8 @@ Public Class CheckListAsignacionModiForm
 
             Return idCheckListPropietario
         Catch ex As Exception
-            ControlErrores.Log(ex, Me)
-            ' A failed insert returns 0, the same value a null output gives.
-            Return 0
+            ' A failed insert is passed on to the caller, which logs it.
+            Throw
         End Try
     End Function
 
@@ -210,7 +215,7 @@ Public Class CheckListAsignacionModiForm
         Try
             Datos.Execute("up_MCL_CheckLists_Propietarios_Delete", "@IdCheckListPropietario", idCheckListPropietario)
         Catch ex As Exception
-            ControlErrores.Log(ex, Me)
+            Throw
         End Try
     End Sub
 
