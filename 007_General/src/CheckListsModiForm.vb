@@ -106,6 +106,8 @@ Public Class CheckListsModiForm
                 Exit Sub
             End If
 
+            If Not ValidarPregunta() Then Exit Sub
+
             CubrirPregunta(myRow)
 
             BorrarControlesPreguntas()
