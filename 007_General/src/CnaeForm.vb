@@ -90,7 +90,7 @@ Public Class CnaeForm
         ' The year filter is checked and disabled in the designer. The empty-table guard keeps the
         ' (0) index below from failing. Select with an empty filter returns every row sorted by
         ' IdCnaeAño descending, so (0) is the highest id: with ids 1, 2 and 3, year 3 is chosen.
-        If uxfltAñoCnae.Checked AndAlso uxfltAñoCnae.ComboBox.DataSource IsNot Nothing AndAlso CType(uxfltAñoCnae.ComboBox.DataSource, Data.DataTable).Rows.Count > 0 Then
+        If iIdAñoCnae = 0 AndAlso uxfltAñoCnae.Checked AndAlso uxfltAñoCnae.ComboBox.DataSource IsNot Nothing AndAlso CType(uxfltAñoCnae.ComboBox.DataSource, Data.DataTable).Rows.Count > 0 Then
             'Se fuerza a que al cargar el año se seleccione el ultimo para que salgan los datos sin más
             'que sin esto no lo hace si es una ventana en pantalla completa
             PonerValor(CType(uxfltAñoCnae.ComboBox.DataSource, Data.DataTable).Select(String.Empty, " IdCnaeAño DESC")(0)("IdCnaeAño"), uxfltAñoCnae.ComboBox)
