@@ -573,6 +573,8 @@ Public Class Otros
             End If
             Return resultado
         Catch ex As Exception
+            resultado.bPermitirModificacion = False
+            resultado.sCausa = ex.Message
             Return resultado
         End Try
     End Function
@@ -856,7 +858,7 @@ Public Class Otros
             rutaOrigenUsada = String.Empty
             If usarFTP Then
                 rutaOrigenUsada = "ftp://" & usuarioFtp.Replace("@", "%40").Replace(".", "%2E") & "@" & servidorFtp & "/" & rutaOrigen
-                rutaOrigenBarraFinal = "ftp://" & usuarioFtp.Replace("@", "%40").Replace(".", "%2E") & ":" & contraseñaFtp.Replace("@", "%40").Replace(".", "%2E") & "@" & servidorFtp & "/" & rutaOrigen
+                rutaOrigenBarraFinal = "ftp://" & usuarioFtp.Replace("@", "%40").Replace(".", "%2E") & ":" & Uri.EscapeDataString(contraseñaFtp).Replace(".", "%2E") & "@" & servidorFtp & "/" & rutaOrigen
                 listaArchivos = Actualizacion.CogeListaArchivosFtp(rutaOrigenBarraFinal)
             Else
                 rutaOrigenUsada = rutaOrigen
@@ -867,6 +869,7 @@ Public Class Otros
             End If
             For Each rutaArchivoCarpeta As String In listaArchivos
                 Try
+                    idArchivo = 0
                     rutaArchivo = rutaArchivoCarpeta.TrimStart("/"c).TrimStart("\"c)
                     If rutaArchivo.ToLower() = "thumbs.db" Then Continue For
                     gp = New Comun.Datos.GestorParametros
@@ -943,18 +946,22 @@ Public Class Otros
             request.KeepAlive = False
             Dim response As System.Net.FtpWebResponse
             response = CType(request.GetResponse, System.Net.FtpWebResponse)
-            Dim responseStream As Stream = response.GetResponseStream
+            Dim responseStream As Stream = Nothing
             Dim ms As New MemoryStream
-            Dim buffer(1024) As Byte
-            While (True)
-                Dim bytesRead As Integer = responseStream.Read(buffer, 0, buffer.Length)
-                If bytesRead = 0 Then Exit While
-                ms.Write(buffer, 0, bytesRead)
-            End While
-            DescargaArchivoFtp = ms.ToArray
-            responseStream.Close()
-            ms.Close()
-            response.Close()
+            Try
+                responseStream = response.GetResponseStream
+                Dim buffer(1024) As Byte
+                While (True)
+                    Dim bytesRead As Integer = responseStream.Read(buffer, 0, buffer.Length)
+                    If bytesRead = 0 Then Exit While
+                    ms.Write(buffer, 0, bytesRead)
+                End While
+                DescargaArchivoFtp = ms.ToArray
+            Finally
+                If responseStream IsNot Nothing Then responseStream.Close()
+                ms.Close()
+                response.Close()
+            End Try
         Catch ex As Exception
             ControlErrores.LogModulo(ex)
             Return Nothing
