@@ -110,9 +110,9 @@ Public Class ConfiguracionSociedadModiForm
 
     Public Overrides Sub GuardarOtrosDatos()
         Try
-            ' Both clears are needed because the table names are added again on every save, and
-            ' adding a name that already exists throws.
-            myDataSet.Clear()
+            ' The tables are taken out, not emptied, because the table names are added again on
+            ' every save, and adding a name that already exists throws. Their rows stay: the grid
+            ' table is also the session table.
             myDataSet.Tables.Clear()
             GLOBAL_IdSociedad = CInt(uxcmbSociedad.Valor)
             GLOBAL_IdAlmacen = CInt(Comun.Datos.IsNullOrNothing(uxcmbAlmacen.Valor, 0))
@@ -134,7 +134,7 @@ Public Class ConfiguracionSociedadModiForm
             myDataSet.Tables("IdSociedad").Rows.Add(rowIdSciedad)
             myDataSet.Tables("IdAlmacen").Rows.Add(rowIdAlmacen)
             ' When a combo is 0 or unassigned, its table is left out of the file and its global
-            ' keeps its previous value.
+            ' is set to 0.
             If CInt(Comun.Datos.IsNullOrNothing(uxcmbCentroTrabajo.Valor, 0)) > 0 Then
                 GLOBAL_IdCentroTrabajo = CInt(uxcmbCentroTrabajo.Valor)
                 myDataSet.Tables.Add("IdCentroTrabajo")
@@ -142,6 +142,8 @@ Public Class ConfiguracionSociedadModiForm
                 Dim rowIdCentroTrabajo As DataRow = myDataSet.Tables("IdCentroTrabajo").NewRow()
                 rowIdCentroTrabajo("Valor") = GLOBAL_IdCentroTrabajo
                 myDataSet.Tables("IdCentroTrabajo").Rows.Add(rowIdCentroTrabajo)
+            Else
+                GLOBAL_IdCentroTrabajo = 0
             End If
             If CInt(Comun.Datos.IsNullOrNothing(uxcmbCaja.Valor, 0)) > 0 Then
                 GLOBAL_IdCaja = CInt(uxcmbCaja.Valor)
@@ -150,6 +152,8 @@ Public Class ConfiguracionSociedadModiForm
                 Dim rowIdCaja As DataRow = myDataSet.Tables("IdCaja").NewRow()
                 rowIdCaja("Valor") = GLOBAL_IdCaja
                 myDataSet.Tables("IdCaja").Rows.Add(rowIdCaja)
+            Else
+                GLOBAL_IdCaja = 0
             End If
             If CInt(Comun.Datos.IsNullOrNothing(uxcmbAlmacenDestino.Valor, 0)) > 0 Then
                 GLOBAL_IdAlmacenDestino = CInt(uxcmbAlmacenDestino.Valor)
@@ -158,6 +162,8 @@ Public Class ConfiguracionSociedadModiForm
                 Dim rowIdAlmacenDestino As DataRow = myDataSet.Tables("IdAlmacenDestino").NewRow()
                 rowIdAlmacenDestino("Valor") = GLOBAL_IdAlmacenDestino
                 myDataSet.Tables("IdAlmacenDestino").Rows.Add(rowIdAlmacenDestino)
+            Else
+                GLOBAL_IdAlmacenDestino = 0
             End If
 
             ' The whole file is rewritten on every save.
