@@ -214,7 +214,7 @@ Public Class ContabilidadAnaliticaAsientosModiForm
             For Each dr As DataRow In myTableLineas.Rows
                 If dr.RowState <> DataRowState.Deleted AndAlso IsNumeric(dr("Debe")) = False Then
                     ValidarDatos = False
-                    uxErrorProvider.SetError(uxnudDebe, "El Debe de la línea nº " & CStr(dr("NumeroOrden")) & " no es un dato numérico.")
+                    uxErrorProvider.SetError(uxnudDebe, "El Debe de la línea nº " & CStr(dr("NumOrden")) & " no es un dato numérico.")
                     Exit For
                 Else
                     uxErrorProvider.SetError(uxnudDebe, String.Empty)
@@ -222,7 +222,7 @@ Public Class ContabilidadAnaliticaAsientosModiForm
 
                 If dr.RowState <> DataRowState.Deleted AndAlso IsNumeric(dr("Haber")) = False Then
                     ValidarDatos = False
-                    uxErrorProvider.SetError(uxnudHaber, "El Haber de la línea nº " & CStr(dr("NumeroOrden")) & " no es un dato numérico.")
+                    uxErrorProvider.SetError(uxnudHaber, "El Haber de la línea nº " & CStr(dr("NumOrden")) & " no es un dato numérico.")
                     Exit For
                 Else
                     uxErrorProvider.SetError(uxnudHaber, String.Empty)
@@ -262,7 +262,7 @@ Public Class ContabilidadAnaliticaAsientosModiForm
 
                 ' Lines added before the header was saved carry Id 0. They take the header's Id
                 ' here so they are written under it.
-                If dr.RowState <> DataRowState.Deleted AndAlso CInt(dr.Item("IdAsientoAnalitica")) <> Id Then
+                If dr.RowState <> DataRowState.Deleted AndAlso (IsNull(dr.Item("IdAsientoAnalitica")) OrElse CInt(dr.Item("IdAsientoAnalitica")) <> Id) Then
                     dr.Item("IdAsientoAnalitica") = Id
                 End If
             Next
@@ -343,7 +343,9 @@ Public Class ContabilidadAnaliticaAsientosModiForm
 
                     ' Existing lines are cleared only when the financial line's account has
                     ' analytic accounts. If it has none, the current lines stay as they are.
-                    myTableLineas.Clear()
+                    For i As Integer = myTableLineas.Rows.Count - 1 To 0 Step -1
+                        If myTableLineas.Rows(i).RowState <> DataRowState.Deleted Then myTableLineas.Rows(i).Delete()
+                    Next
 
                     For Each filaAnalitica As DataRow In table.Rows
 
