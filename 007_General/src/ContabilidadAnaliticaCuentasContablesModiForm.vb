@@ -137,7 +137,7 @@ Public Class ContabilidadAnaliticaCuentasContablesModiForm
             If Not dataRow Is Nothing AndAlso CInt(dataRow("IdCuentaContableAnalitica")) <> Id Then
                 uxErrorProvider.SetError(uxtxtCodigoCuenta, "La cuenta analítica introducida ya existe en el ejercicio seleccionado.")
                 ValidarDatos = False
-            Else
+            ElseIf Not String.IsNullOrEmpty(uxtxtCodigoCuenta.Valor.Trim) Then
                 uxErrorProvider.SetError(uxtxtCodigoCuenta, String.Empty)
             End If
 
