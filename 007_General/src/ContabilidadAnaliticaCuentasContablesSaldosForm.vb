@@ -67,15 +67,15 @@ Public Class ContabilidadAnaliticaCuentasContablesSaldosForm
                 parametros.Add("@FechaAsientoHasta", uxfltFechaHasta.Valor)
             ElseIf uxfltMesHasta.Checked And Not row Is Nothing Then
                 ' Last day of the chosen month in the fiscal year's "Año". For February in a leap
-                ' year, DaysInMonth gives 29. The string is built day/month/year before CDate
-                ' parses it.
+                ' year, DaysInMonth gives 29. The date is built from year, month and day
+                ' directly.
                 Dim MaxFechaMes As Integer = Date.DaysInMonth(CInt(row("Año")), CInt(uxfltMesHasta.Valor))
-                parametros.Add("@FechaAsientoHasta", CDate(MaxFechaMes & "/" & CStr(uxfltMesHasta.Valor) & "/" & CStr(row("Año"))))
+                parametros.Add("@FechaAsientoHasta", New Date(CInt(row("Año")), CInt(uxfltMesHasta.Valor), MaxFechaMes))
             ElseIf uxfltTrimestreHasta.Checked And Not row Is Nothing Then
                 ' A quarter maps to its closing month, quarter × 3. Quarter 2 gives month 6 and 30
                 ' days, so the cut-off is the 30th of June of that year.
                 Dim MaxFechaMes As Integer = Date.DaysInMonth(CInt(row("Año")), (CInt(uxfltTrimestreHasta.Valor) * 3))
-                parametros.Add("@FechaAsientoHasta", CDate(MaxFechaMes & "/" & (CInt(uxfltTrimestreHasta.Valor) * 3) & "/" & CStr(row("Año"))))
+                parametros.Add("@FechaAsientoHasta", New Date(CInt(row("Año")), CInt(uxfltTrimestreHasta.Valor) * 3, MaxFechaMes))
             End If
         Catch ex As Exception
             Recursos.Comun.ControlErrores.Log(ex, Me)
