@@ -333,6 +333,7 @@ Partial Public Class ContabilidadAsientosForm
             PintaGrid()
             AcoplarFormularioModificacion()
         Catch ex As System.Exception
+            Me.Cursor = Cursors.Default
             Comun.ControlErrores.Log(ex, Me, True, "No se ha podido borrar el registro.")
         End Try
     End Sub
@@ -354,6 +355,7 @@ Partial Public Class ContabilidadAsientosForm
                 Me.Cursor = Cursors.Default
             End If
         Catch ex As System.Exception
+            Me.Cursor = Cursors.Default
             Comun.ControlErrores.Log(ex, Me)
         End Try
 
@@ -446,6 +448,7 @@ Partial Public Class ContabilidadAsientosForm
                         .Id = CInt(Comun.Datos.IsNullOrNothing(row("IdPropietario"), 0))
                         .ModoVer = True
                         .ShowDialog()
+                        .Dispose()
                     End With
                 Else
                     MsgBox("Opción no disponible para este tipo de propietario.", MsgBoxStyle.OkOnly, "Ver documento de origen")
