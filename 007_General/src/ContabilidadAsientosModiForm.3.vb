@@ -220,6 +220,7 @@ salirFecha:
             Else
 
                 Me.uxErrorProviderDescuadre.SetError(Me.uxlblEuro, String.Empty)
+                Me.uxErrorProviderDescuadre.Tag = 0
 
             End If
 
