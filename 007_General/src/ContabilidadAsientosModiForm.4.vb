@@ -334,6 +334,8 @@ Partial Public Class ContabilidadAsientosModiForm
             Me.uxfndDescripcionLinea.TextoTextBox = formAmpliarTexto.Texto
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
+        Finally
+            formAmpliarTexto.Dispose()
         End Try
     End Sub
 
@@ -559,7 +561,11 @@ Partial Public Class ContabilidadAsientosModiForm
                     ' SelectionChanged again. Without the flag the unsaved-changes question would
                     ' be asked again for the row being restored.
                     bCambiandoDeFila = True
-                    uxgrd.CurrentCell = uxgrd.Rows(iFilaSeleccionada).Cells(uxColumnNumeroOrden.Name)
+                    If iFilaSeleccionada >= 0 Then
+                        uxgrd.CurrentCell = uxgrd.Rows(iFilaSeleccionada).Cells(uxColumnNumeroOrden.Name)
+                    Else
+                        uxgrd.CurrentCell = Nothing
+                    End If
                     bCambiandoDeFila = False
 
                 End If
