@@ -58,6 +58,7 @@ Partial Public Class FacturacionNuevoEmpresasColaboradorasForm
 
         Catch ex As Exception
             Recursos.Comun.ControlErrores.Log(ex, Me, True, "[ActualizaGrid]")
+            Me.Cursor = System.Windows.Forms.Cursors.Default
         End Try
 
     End Sub
@@ -92,7 +93,7 @@ Partial Public Class FacturacionNuevoEmpresasColaboradorasForm
         Try
             myDataTableBasicPyme = Me.myThreadConsultaGridInferior.DataTable
             Me.PintaGridInferior()
-            If Me.myThreadConsultaGridSuperior.Estado = Recursos.Comun.Threads.ThreadConsulta.EstadoThread.Consultando Then
+            If Me.myThreadConsultaGridSuperior.Estado <> Recursos.Comun.Threads.ThreadConsulta.EstadoThread.Consultando Then
                 Me.Cursor = System.Windows.Forms.Cursors.Default
             End If
             Me.uxgrdFacturacionReal.Cursor = System.Windows.Forms.Cursors.Default
