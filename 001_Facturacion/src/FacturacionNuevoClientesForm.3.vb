@@ -92,6 +92,7 @@ Partial Public Class FacturacionNuevoClientesForm
             End If
         Catch ex As Exception
             Log(ex, Me, True, "[ActualizaGrid]")
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
