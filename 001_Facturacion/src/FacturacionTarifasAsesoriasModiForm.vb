@@ -130,7 +130,7 @@ Public Class FacturacionTarifasAsesoriasModiForm
             End If
 
             ' Si no es tarifa general y no ha seleccionado asesoría
-            If uxcmbTarifaGeneral.ValorNullableOfInteger = 0 AndAlso uxfndAsesorias.ValorNullableOfInteger = 0 Then
+            If uxcmbTarifaGeneral.ValorNullableOfInteger = 0 AndAlso uxfndAsesorias.ValorNullableOfInteger.GetValueOrDefault() = 0 Then
                 uxErrorProvider.SetError(uxfndAsesorias, "Por favor, seleccione una asesoría.")
                 valido = False
             Else
