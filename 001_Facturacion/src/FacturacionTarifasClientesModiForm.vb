@@ -81,6 +81,7 @@ Public Class FacturacionTarifasClientesModiForm
             Cursor = Cursors.Default
 
         Catch ex As Exception
+            Cursor = Cursors.Default
             Comun.ControlErrores.Log(ex, Me)
         End Try
 
