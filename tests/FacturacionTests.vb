@@ -175,6 +175,40 @@ Public Class FacturacionTests
                     [Is].EqualTo({({New Date(2026, 1, 1), New Date(2026, 6, 30), 10D, CInt(RecursosCF.ComunCF.Datos.TipoPeriodicidad.Asesoria)}), ({New Date(2026, 7, 1), New Date(2026, 12, 31), 12D, CInt(RecursosCF.ComunCF.Datos.TipoPeriodicidad.Asesoria)})}))
     End Sub
 
+    ' F4: a supplier's tariff of a single month, first to last day, is a whole month and is saved.
+    <Test>
+    Public Sub TarifaDeProveedorDeUnMes()
+        Dim asesoria = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Asesoría Miño", "@IdTipoEntidad", 41)
+        Dim lista = AbreDesdeMenu(Of TeldaVan.EntidadesForm)("Entidades: asesorias")
+        Busca(lista)
+        SeleccionaFila(lista, "uxgrdEntidades", 0)
+        Pulsa(lista, "uxToolStripButtonTarifasProveedor")
+        Dim modi = Hijo(Of FacturacionTarifasProveedoresModiForm)()
+        Dim grid = Control(Of MultiDataGridView)(modi, "uxgrdTarifas")
+        Espera(Function() grid.DataSource IsNot Nothing)
+        Menu(grid, "AñadirRegistro")
+        Escribe(grid, "uxColumnFechaInicio", "01/07/2026")
+        Escribe(grid, "uxColumnFechaFin", "31/07/2026")
+        Escribe(grid, "uxColumnPorcentajeTarifa", "10")
+        Assert.That(Responde(Sub() Control(Of Button)(modi, "uxbtnGuardar").PerformClick()), [Is].EqualTo({"¿Confirma que desea guardar los datos?"}))
+        Assert.That(modi.IsDisposed, [Is].True)
+        Assert.That(Datos.Select("up_cf_FacturacionTarifasProveedores_Select", "@IdEntidadProveedor", asesoria).Rows.Cast(Of DataRow)().Select(Function(r) {CDate(r("FechaInicio")), CDate(r("FechaFin"))}),
+                    [Is].EqualTo({({New Date(2026, 7, 1), New Date(2026, 7, 31)})}))
+    End Sub
+
+    ' F5: a client's tariff whose end date is emptied is not saved.
+    <Test>
+    Public Sub TarifaDeClientesSinFechaDeFin()
+        For Each año In {2025, 2026}
+            Inserta("up_cf_FacturacionTarifasClientes_Insert", "@IdFacturacionTarifaCliente", "@FechaInicio", New Date(año, 1, 1), "@FechaFin", New Date(año, 12, 31),
+                    "@Precio", 450, "@PrecioEso", 500, "@PrecioEsoVersion2", 520)
+        Next
+        Dim modi = AbreDesdeMenu(Of FacturacionTarifasClientesModiForm)()
+        CType(Control(Of DataGridView)(modi, "uxgrdTarifas").Rows(1).DataBoundItem, DataRowView).Row("FechaFin") = DBNull.Value
+        Assert.That(Responde(Sub() Control(Of Button)(modi, "uxbtnGuardar").PerformClick()), [Is].EqualTo({"¿Confirma que desea guardar los datos?", "Por favor, cubra todos los valores editables."}))
+        Assert.That(Datos.Select("up_cf_FacturacionTarifasClientes_Select").Rows.Cast(Of DataRow)().Select(Function(r) CDate(r("FechaFin")).Year), [Is].EqualTo({2025, 2026}))
+    End Sub
+
     ' F5: the clients' tariffs, from the main window.
     <Test>
     Public Sub TarifasDeClientes()
