@@ -96,7 +96,7 @@ Partial Public Class ContratosFormacionModiForm
                             .SetError(uxtxtDocumentoIdentificacionEntidadCliente, String.Empty)
                         End If
                     Else
-                        If uxtxtDocumentoIdentificacionEntidadCliente.Text = String.Empty Then
+                        If uxtxtDocumentoIdentificacionEntidadCliente.Text.Trim = String.Empty Then
                             .SetError(uxtxtDocumentoIdentificacionEntidadCliente, "Debe introducir el pasaporte")
                             bValidacion = False
                         Else
@@ -326,7 +326,7 @@ Partial Public Class ContratosFormacionModiForm
                             .SetError(uxtxtDocumentoIdentificacionAlumno, String.Empty)
                         End If
                     Else
-                        If uxtxtDocumentoIdentificacionAlumno.Text = String.Empty Then
+                        If uxtxtDocumentoIdentificacionAlumno.Text.Trim = String.Empty Then
                             .SetError(uxtxtDocumentoIdentificacionAlumno, "Debe introducir el pasaporte.")
                             bValidacion = False
                         Else
