@@ -93,7 +93,7 @@ Partial Public Class EntidadesModiForm
                                 errorProviderTemporero.SetError(Me.uxtxtDocumentoIdentificacion, String.Empty)
                             End If
                         Else
-                            If Me.uxtxtDocumentoIdentificacion.Text = String.Empty Then
+                            If Me.uxtxtDocumentoIdentificacion.Text.Trim = String.Empty Then
                                 errorProviderTemporero.SetError(Me.uxtxtDocumentoIdentificacion, "Debe introducir el pasaporte.")
                                 bOk = False
                             Else
