@@ -348,7 +348,7 @@ Public Class PersonalModiForm
 
                         Else
                             ' Si es pasaporte, simplemente que no puede ser vacío
-                            If uxtxtDocumentoIdentificacion.Text = String.Empty Then
+                            If uxtxtDocumentoIdentificacion.Text.Trim = String.Empty Then
                                 .SetError(uxtxtDocumentoIdentificacion, "Debe introducir el pasaporte")
                                 Validacion = False
                             End If
