@@ -418,7 +418,7 @@ Partial Public Class OcupacionesProfesionalesModiForm
 
     Private Sub uxbtnAñadir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxbtnAñadir.Click
 
-        If String.IsNullOrEmpty(uxtxtModulo.Text) Then
+        If String.IsNullOrEmpty(uxtxtModulo.Text.Trim) Then
             MsgBox("Escriba el nombre del módulo.", MsgBoxStyle.Exclamation, "Atención")
             uxtxtModulo.Focus()
             Exit Sub
@@ -451,7 +451,7 @@ Partial Public Class OcupacionesProfesionalesModiForm
 
     Private Sub uxbtnModificar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxbtnModificar.Click
 
-        If String.IsNullOrEmpty(uxtxtModulo.Text) Then
+        If String.IsNullOrEmpty(uxtxtModulo.Text.Trim) Then
             MsgBox("Escriba el nombre del módulo.", MsgBoxStyle.Exclamation, "Atención")
             uxtxtModulo.Focus()
             Exit Sub
