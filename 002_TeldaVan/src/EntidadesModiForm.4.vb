@@ -311,6 +311,8 @@ Partial Public Class EntidadesModiForm
 
         Catch ex As Exception
             Comun.ControlErrores.Log(ex, Me)
+            If Not Me.ModoVer Then Me.uxbtnGuardar.Enabled = True
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
