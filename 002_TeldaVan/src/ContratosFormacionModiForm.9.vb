@@ -414,6 +414,8 @@ Partial Class ContratosFormacionModiForm
         Catch ex As Exception
 
             Log(ex, Me)
+            If Not ModoVer Then uxbtnGuardar.Enabled = True
+            Cursor = Cursors.Default
 
         End Try
 
