@@ -502,4 +502,35 @@ Public Class TeldaVanTests
         Pulsa(lista, "uxToolStripButtonTarifasProveedor")
         Assert.That(Hijo(Of Facturacion.FacturacionTarifasEmpresasColaboradorasForm)().IdEntidadProveedor, [Is].EqualTo(CInt(Filas(lista, "uxgrdEntidades")(0)("IdEntidad"))))
     End Sub
+    ' T7: a student identified by a valid NIE is saved, checked as a NIE and not as a DNI.
+    <Test>
+    Public Sub AlumnoConNie()
+        Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 12, "@IdTipoDefinicion", 4, "@Nombre", "NIE")
+        Inserta("up_cf_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", 5, "@Nombre", "Hombre")
+        Dim alumno = AbreDesdeMenu(Of AlumnosModiForm)()
+        Control(Of ComboBox)(alumno, "uxcmbTipoDocumentoIdentificacion").SelectedValue = 12
+        Texto(alumno, "uxtxtNombre").Text = "Iván"
+        Texto(alumno, "uxtxtPrimerApellido").Text = "Popov"
+        Texto(alumno, "uxtxtDocumentoIdentificacion").Text = "X1234567L"
+        Texto(alumno, "uxtxtNuss").Text = "281234567840"
+        Acepta(Sub() Control(Of Button)(alumno, "uxbtnGuardar").PerformClick())
+        Assert.That(alumno.IsDisposed, "the NIE is refused")
+        Dim fila = Comun.Datos.Select("up_cf_Alumnos_Select", "@Nombre", "Iván").Rows.Cast(Of DataRow)().Single()
+        Assert.That({fila("DocumentoIdentificacion"), fila("IdTipoDocumentoIdentificacion")}, [Is].EqualTo({"X1234567L", 12}))
+    End Sub
+
+    ' T3: an agreement with its consultant and description but no advisory firm chosen is refused.
+    <Test>
+    Public Sub AcuerdoSinAsesoria()
+        Dim consultor = Inserta("up_cf_Personal_Insert", "@IdPersonal", "@NombreCompleto", "Rosa Díaz", "@Consultor", 1)
+        Dim lista = AbreDesdeMenu(Of AcuerdosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim acuerdo = Hijo(Of AcuerdosModiForm)()
+        Control(Of LabelCombo)(acuerdo, "uxcmbConsultor").Valor = consultor
+        Control(Of LabelText)(acuerdo, "uxtxtDescripcion").Valor = "Acuerdo marco"
+        Acepta(Sub() Control(Of Button)(acuerdo, "uxbtnGuardar").PerformClick())
+        Assert.That(acuerdo.IsDisposed, [Is].False, "saved without an advisory firm")
+        Assert.That(Aviso(acuerdo, Control(Of LabelBuscar)(acuerdo, "uxfndAsesorias")), [Is].EqualTo("Por favor, selecciona una asesoría."))
+        Assert.That(Comun.Datos.Select("up_cf_Acuerdos_Select").Rows, [Is].Empty)
+    End Sub
 End Class
