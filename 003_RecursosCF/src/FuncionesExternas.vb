@@ -169,12 +169,13 @@ Public Class FuncionesExternas
 
             ' Creamos el proceso synergy
             DatosConfiguracionGlobe("DirectorioEjecutableImportacion") = CStr(DatosConfiguracionGlobe("DirectorioEjecutableImportacion")).TrimEnd("/"c, "\"c)
-            Dim eproceso As Process = New Process()
-            eproceso.StartInfo.FileName = CStr(DatosConfiguracionGlobe("DirectorioEjecutableImportacion")) & "\ASIMPORT.EXE"
-            ' Same flow as the customer export, with import target "creditors".
-            eproceso.StartInfo.Arguments = "-rservidor-globe.empresa.example -D" & CStr(DatosConfiguracionGlobe("BaseDatosEjecutableImportacion")) & " -u -~ I -URL" & gestorDocumentos.Ruta & " -Tcreditors -OPT18 -Oauto"
-            eproceso.Start()
-            eproceso.WaitForExit()
+            Using eproceso As Process = New Process()
+                eproceso.StartInfo.FileName = CStr(DatosConfiguracionGlobe("DirectorioEjecutableImportacion")) & "\ASIMPORT.EXE"
+                ' Same flow as the customer export, with import target "creditors".
+                eproceso.StartInfo.Arguments = "-rservidor-globe.empresa.example -D" & CStr(DatosConfiguracionGlobe("BaseDatosEjecutableImportacion")) & " -u -~ I -URL""" & gestorDocumentos.Ruta & """ -Tcreditors -OPT18 -Oauto"
+                eproceso.Start()
+                eproceso.WaitForExit()
+            End Using
 
         Catch ex As Exception
             MsgBox("Ha ocurrido una excepción al generar el archivo del proveedor con el Id " & idEntidad)
@@ -250,11 +251,12 @@ Public Class FuncionesExternas
             DatosConfiguracionGlobe("DirectorioEjecutableImportacion") = CStr(DatosConfiguracionGlobe("DirectorioEjecutableImportacion")).TrimEnd("/"c, "\"c)
             ' The generation date is already stored at this point, so a failing import leaves it
             ' recorded.
-            Dim eproceso As Process = New Process()
-            eproceso.StartInfo.FileName = CStr(DatosConfiguracionGlobe("DirectorioEjecutableImportacion")) & "\ASIMPORT.EXE"
-            eproceso.StartInfo.Arguments = "-rservidor-globe.empresa.example -D" & CStr(DatosConfiguracionGlobe("BaseDatosEjecutableImportacion")) & " -u -~ I -URL" & gestorDocumentos.Ruta & " -Tinvoices -OPT18 -Oauto"
-            eproceso.Start()
-            eproceso.WaitForExit()
+            Using eproceso As Process = New Process()
+                eproceso.StartInfo.FileName = CStr(DatosConfiguracionGlobe("DirectorioEjecutableImportacion")) & "\ASIMPORT.EXE"
+                eproceso.StartInfo.Arguments = "-rservidor-globe.empresa.example -D" & CStr(DatosConfiguracionGlobe("BaseDatosEjecutableImportacion")) & " -u -~ I -URL""" & gestorDocumentos.Ruta & """ -Tinvoices -OPT18 -Oauto"
+                eproceso.Start()
+                eproceso.WaitForExit()
+            End Using
 
         Catch ex As Exception
             ' Invoice exports only log the error; no message is shown to the user.
@@ -323,11 +325,12 @@ Public Class FuncionesExternas
 
             ' Creamos el proceso synergy
             DatosConfiguracionGlobe("DirectorioEjecutableImportacion") = CStr(DatosConfiguracionGlobe("DirectorioEjecutableImportacion")).TrimEnd("/"c, "\"c)
-            Dim eproceso As Process = New Process()
-            eproceso.StartInfo.FileName = CStr(DatosConfiguracionGlobe("DirectorioEjecutableImportacion")) & "\ASIMPORT.EXE"
-            eproceso.StartInfo.Arguments = "-rservidor-globe.empresa.example -D" & CStr(DatosConfiguracionGlobe("BaseDatosEjecutableImportacion")) & " -u -~ I -URL" & gestorDocumentos.Ruta & " -Tglentries -OPT18 -Oauto"
-            eproceso.Start()
-            eproceso.WaitForExit()
+            Using eproceso As Process = New Process()
+                eproceso.StartInfo.FileName = CStr(DatosConfiguracionGlobe("DirectorioEjecutableImportacion")) & "\ASIMPORT.EXE"
+                eproceso.StartInfo.Arguments = "-rservidor-globe.empresa.example -D" & CStr(DatosConfiguracionGlobe("BaseDatosEjecutableImportacion")) & " -u -~ I -URL""" & gestorDocumentos.Ruta & """ -Tglentries -OPT18 -Oauto"
+                eproceso.Start()
+                eproceso.WaitForExit()
+            End Using
 
         Catch ex As Exception
             Comun.ControlErrores.LogModulo(ex, False)
