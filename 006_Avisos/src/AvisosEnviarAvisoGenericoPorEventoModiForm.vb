@@ -764,7 +764,7 @@ Public Class AvisosEnviarAvisoGenericoPorEventoModiForm
 
     Private Sub uxgrdArchivosAdjuntos_CellClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles uxgrdArchivosAdjuntos.CellClick
         Try
-            If e.ColumnIndex = uxColumnEliminarArchivoAdjunto.Index Then
+            If e.ColumnIndex = uxColumnEliminarArchivoAdjunto.Index AndAlso e.RowIndex >= 0 Then
                 ' AcceptChanges removes the deleted row from Rows. Without it, the attachment
                 ' loops in the send methods would meet a Deleted row, and reading its columns
                 ' raises.
