@@ -941,6 +941,9 @@ Public Class AvisosEnviarAvisoGenericoPorEventoModiForm
     End Sub
 
     Private Sub EnviarRegistros(ByVal registros As DataTable, ByVal prueba As Boolean)
+        ' Each record's send sets its owner; the value before is restored at the end, so a later
+        ' send does not keep only the last record.
+        Dim oIdPropietarioAnterior As Object = EnvioAvisosPorEvento.ParametrosProcedimientoSql("@IdPropietario_1").Value
         Try
             bEnviando = True
             ' El usuario ya ha confirmado el envío en este formulario.
@@ -958,6 +961,7 @@ Public Class AvisosEnviarAvisoGenericoPorEventoModiForm
         Catch ex As Exception
             Log(ex, Me)
         Finally
+            EnvioAvisosPorEvento.ParametrosProcedimientoSql("@IdPropietario_1").Value = oIdPropietarioAnterior
             bEnviando = False
             Progreso(Sub() myAvisosProgresoEnvioForm.HabilitarBotonSalir())
         End Try
