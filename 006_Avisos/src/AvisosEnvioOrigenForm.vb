@@ -751,6 +751,12 @@ Public Class AvisosEnvioOrigenForm
 
             Call ControlErrores.Log(ex, Me)
 
+            myEnvioAvisosOrigen.Prueba = False
+            myEnvioAvisosOrigen.ArchivosAdjuntosAdicionales = Nothing
+            Me.uxBarraProgreso.Visible = False
+            Me.uxlblInformacionEnvios.Visible = False
+            Me.Cursor = Cursors.Default
+
             Me.ResumeLayout()
 
         End Try
