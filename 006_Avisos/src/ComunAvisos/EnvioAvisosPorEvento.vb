@@ -351,7 +351,9 @@ Public Class EnvioAvisosPorEvento
     Private Sub myProcess_Exited(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             Dim Process As Process = CType(sender, Process)
-            System.IO.File.Delete(Process.StartInfo.FileName)
+            Dim RutaFichero As String = Process.StartInfo.FileName
+            Process.Dispose()
+            System.IO.File.Delete(RutaFichero)
         Catch ex As Exception
             ControlErrores.LogModulo(ex)
         End Try
