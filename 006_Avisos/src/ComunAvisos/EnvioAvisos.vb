@@ -11,7 +11,7 @@ Namespace ComunAvisos
 
     Private sCadenaIdsRegistroAvisoGenerados As String
     Private myGestorParametros As Datos.GestorParametros
-    Private bEnvioFallido As Boolean
+    Protected bEnvioFallido As Boolean
 
 #End Region
 

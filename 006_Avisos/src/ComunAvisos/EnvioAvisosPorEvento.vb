@@ -270,6 +270,7 @@ Public Class EnvioAvisosPorEvento
             EstablecerDestinatarioPrueba()
             EjecutarProcedimientoAlmacenadoEnvio()
             CambiarCursor(Cursors.Default)
+            If bEnvioFallido Then Exit Try
             MostrarResumen()
             OnFinProcesado()
         Catch ex As Exception
