@@ -369,10 +369,9 @@ Partial Public Class AvisosRegistroForm
                 ElseIf MsgBox("¿Confirma que desea eliminar el registro seleccionado?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Pregunta") = MsgBoxResult.Yes Then
                     Dim myId As Integer
                     myId = Datos.IsNullOrNothing(myRow.Item(NombreIdRegistro), 0)
-                    ' The record is deleted first. Its attachments are then looked up by owner
-                    ' type GLOBAL_IdTipoPropietarioRegistroAvisos and the deleted record's id, and
-                    ' removed one by one.
-                    Datos.Execute(ProcDelete, NombreId, myId)
+                    ' The attachments are looked up by owner type
+                    ' GLOBAL_IdTipoPropietarioRegistroAvisos and the record's id, and removed one by
+                    ' one before the record itself. If that throws, the record stays, in the grid too.
                     Dim myDataTable As DataTable
                     Dim myType As Type = Nothing
                     Dim myObjeto As Object = Nothing
@@ -388,6 +387,7 @@ Partial Public Class AvisosRegistroForm
                     For Each myDataRowArchivoAdjunto In myDataTable.Rows
                         myType.GetMethod("EliminarArchivo").Invoke(myObjeto, New Object() {CInt(myDataRowArchivoAdjunto.Item("IdArchivo")), Nothing})
                     Next
+                    Datos.Execute(ProcDelete, NombreId, myId)
                     ' The row is removed from the grid locally instead of re-running the search,
                     ' so the other loaded rows and the current filters stay as they were.
                     ControlUX.EliminarRegistro(uxgrd)
