@@ -43,4 +43,17 @@ Public Class GestionWebTests
         Acepta(Sub() Control(Of Button)(modi, "uxButtonGuardar").PerformClick())
         Assert.That(Documentos().Select(Function(r) r("Titulo")), [Is].EquivalentTo({"Calendario", "Matrícula 2026"}))
     End Sub
+
+    ' A title of spaces only is refused like an empty one, instead of being saved as an empty title.
+    <Test>
+    Public Sub TituloDeSoloEspaciosSeRechaza()
+        Dim modi = Abre(0)
+        Control(Of TextBox)(modi, "uxTextBoxTitulo").Text = "   "
+        Control(Of TextBox)(modi, "uxTextBoxDescripcion").Text = "Requisitos de acceso"
+        Control(Of ComboBoxI)(modi, "uxComboBoxIPublicar").Valor = 1
+        Acepta(Sub() Control(Of Button)(modi, "uxButtonGuardar").PerformClick())
+        Assert.That(modi.IsDisposed, [Is].False)
+        Assert.That(Aviso(modi, Control(Of TextBox)(modi, "uxTextBoxTitulo")), [Is].EqualTo("Por favor, introduzca un título."))
+        Assert.That(Documentos(), [Is].Empty)
+    End Sub
 End Class
