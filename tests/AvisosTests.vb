@@ -273,6 +273,29 @@ Public Class AvisosTests
         Assert.That(envio.ParametrosProcedimientoSql("@Texto").Value, [Is].EqualTo("Hola Ana, su recibo está pendiente."))
     End Sub
 
+    ' A8 the same notice sent first to a test mobile, then for real: the real send still reaches every record, not only the last one tested.
+    <Test>
+    Public Sub AvisoGenericoPorEventoTrasEnvioDePrueba()
+        Dim sms As Integer = DatosAvisos.TiposAvisoPorEvento.EnvioSmsCartera
+        Comun.Datos.Execute("up_av_Avisos_Insert", "@IdAviso", 1, "@IdTipoAvisoPorEvento", sms, "@IdTipoEnvio", 6, "@TipoEnvio", "SMS")
+        Dim rejilla = Clientes()
+        CType(rejilla.DataSource, DataTable).Rows(1)("Movil") = "698765432"
+        rejilla.SelectAll()
+        Dim envio As New EnvioAvisosPorEvento With {.CadenaIdsTipoAvisoPorEvento = CStr(sms)}
+        Dim formulario As New AvisosEnviarAvisoGenericoPorEventoModiForm With {.EnvioAvisosPorEvento = envio, .DataGridView = rejilla, .CampoDestinatarios = "Movil", .CampoIdPropietario = "IdCliente", .MdiParent = Principal}
+        formulario.Show()
+        Texto(formulario, "uxtxtTextoSinFormato").Valor = "Hola <#Nombre#>, su recibo está pendiente."
+        Texto(formulario, "uxtxtDestinatarioPruebaEnvio").Valor = "600000000"
+        Acepta(Sub() Control(Of Button)(formulario, "uxbtnEnviarPrueba").PerformClick())
+        Dim prueba = Hijo(Of AvisosProgresoEnvioForm)()
+        Espera(Function() Control(Of Button)(prueba, "uxbtnSalir").Enabled, 20)
+        Assert.That(formulario.Enviar(), [Is].True)
+        Dim progreso = Hijo(Of AvisosProgresoEnvioForm)()
+        Assert.That(progreso, [Is].Not.SameAs(prueba))
+        Espera(Function() Control(Of Button)(progreso, "uxbtnSalir").Enabled, 20)
+        Assert.That(progreso.DataTableDestinatarios.Rows.Cast(Of DataRow)().Select(Function(r) r("EstadoEnvioAvisoPorEvento").ToString()), [Is].EqualTo({"Enviado", "Enviado"}))
+    End Sub
+
     ' A12 a manual run of saved notices, and a resend of a log record, reach the database's sending procedure and end.
     <Test>
     Public Sub EnvioManual()
