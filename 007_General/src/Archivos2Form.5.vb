@@ -283,11 +283,9 @@ Partial Public Class Archivos2Form
                             ' "Contrato.pdf" give "<temp>\57Contrato.pdf".
                             sNombreArchivo = Declaraciones.sCarpetaTemporalArchivos & "\" & .Item("IdArchivo") & .Item("Documento")
                             Dim gesDescarga As New Recursos.ModuloArchivos.GestorArchivos2
-                            ' A file already in the temp folder is reused and not downloaded
-                            ' again.
-                            If Not My.Computer.FileSystem.FileExists(sNombreArchivo) Then
-                                gesDescarga.DescargarArchivo(CInt(.Item("IdArchivo")), sNombreArchivo, Nothing, False, False)
-                            End If
+                            ' The temp copy is downloaded again each time so it matches the
+                            ' stored file.
+                            gesDescarga.DescargarArchivo(CInt(.Item("IdArchivo")), sNombreArchivo, Nothing, False, False)
 
                             ' If any one file cannot be downloaded, the whole merge is abandoned
                             ' without a message, and nothing is combined.
