@@ -167,7 +167,7 @@ Partial Public Class Archivos2ModiForm
 
         With myPropiedadesImagenes
             .AltoMaximo = 0
-            .AltoMaximo = 0
+            .AnchoMaximo = 0
             .AutoReducir = False
         End With
 
