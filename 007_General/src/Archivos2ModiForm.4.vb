@@ -401,17 +401,17 @@ Partial Public Class Archivos2ModiForm
     End Sub
 
     ''' <summary>
-    ''' Deletes the temporary copy named after the stored Documento. This happens only for existing
-    ''' records and only when the file is not in use.
+    ''' Deletes the temporary copy named after the Id and the stored Documento. This happens only
+    ''' for existing records and only when the file is not in use.
     ''' </summary>
     Private Sub myVisualizador_VisualizadorDescargado(ByVal sender As Object, ByVal e As System.EventArgs) Handles myVisualizador.VisualizadorDescargado
         Try
             'para que al cerrar el visualizdor si has hecho editando de borre la copia que se ha utilizado
             If Not bNuevoRegistro Then
                 If myDataTable.Rows(0).Item("Archivo") IsNot Nothing Then
-                    If My.Computer.FileSystem.FileExists(sCarpetaTemporalArchivos & "\" & CStr(IsNullOrNothing(myDataTable.Rows(0).Item("Documento"), ""))) Then
-                        If Not WindowsAPI.ArchivoEnUso(sCarpetaTemporalArchivos & "\" & CStr(IsNullOrNothing(myDataTable.Rows(0).Item("Documento"), ""))) Then
-                            My.Computer.FileSystem.DeleteFile(sCarpetaTemporalArchivos & "\" & CStr(IsNullOrNothing(myDataTable.Rows(0).Item("Documento"), "")))
+                    If My.Computer.FileSystem.FileExists(sCarpetaTemporalArchivos & "\" & CStr(myDataTable.Rows(0).Item("IdArchivo")) & CStr(IsNullOrNothing(myDataTable.Rows(0).Item("Documento"), ""))) Then
+                        If Not WindowsAPI.ArchivoEnUso(sCarpetaTemporalArchivos & "\" & CStr(myDataTable.Rows(0).Item("IdArchivo")) & CStr(IsNullOrNothing(myDataTable.Rows(0).Item("Documento"), ""))) Then
+                            My.Computer.FileSystem.DeleteFile(sCarpetaTemporalArchivos & "\" & CStr(myDataTable.Rows(0).Item("IdArchivo")) & CStr(IsNullOrNothing(myDataTable.Rows(0).Item("Documento"), "")))
                         End If
                     End If
                 End If
