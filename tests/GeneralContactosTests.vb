@@ -525,4 +525,16 @@ Public Class GeneralContactosTests
         Assert.That(Columna(lista, "IdIncidencia"), [Is].Empty)
         Assert.That(mensajes.Where(Function(m) m.StartsWith("No se han encontrado los avisos indicados (7)")).Count(), [Is].EqualTo(2))
     End Sub
+    ''' <summary>G33: an alert kept as resolved opens with the channel it was resolved through.</summary>
+    <Test>
+    Public Sub AlertaResueltaConservaSuMedio()
+        Registra("up_Tipos_Insert", "@IdTipo", 7, "@Nombre", "Impago", "@IdTipoDefinicion", 52)
+        Registra("up_Tipos_Insert", "@IdTipo", 8, "@Nombre", "Teléfono", "@IdTipoDefinicion", 53)
+        Registra("up_Alertas_Insert", "@IdAlerta", 1, "@Descripcion", "Recibo devuelto", "@IdTipoAlerta", 7, "@Resuelta", True, "@IdTipoMedio", 8, "@FechaResolucion", #3/2/2026#)
+        Dim lista = AbreDesdeMenu(Of AlertasForm)()
+        Assert.That(Columna(lista, "Descripcion"), [Is].EqualTo({"Recibo devuelto"}))
+        Dim modi = Modifica(Of AlertasModiForm)(lista)
+        Assert.That(Control(Of CheckBox)(modi, "uxchkResuelta").Checked, [Is].True)
+        Assert.That(Control(Of LabelCombo)(modi, "uxcmbTipoMedio").Valor, [Is].EqualTo(8))
+    End Sub
 End Class
