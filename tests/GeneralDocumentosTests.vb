@@ -557,4 +557,25 @@ Public Class GeneralDocumentosTests
         Assert.That(CType(Control(Of DataGridView)(campos, "uxgrdCampos").DataSource, DataTable).ParentRelations.Count, [Is].EqualTo(1))
         Assert.That(If(IO.File.Exists(errores), IO.File.ReadAllText(errores), String.Empty).Substring(anotados), [Is].Empty)
     End Sub
+    ' G50: a new version, file copied, of a file kept in the database, as the host's list gives it (no folder of its own).
+    <Test>
+    Public Sub NuevaVersionDeUnArchivoEnLaBaseDeDatos()
+        ArchivoDelHost("up_Archivos_Insert")
+        Dim lista = Elige(Of Archivos2Form)(AbreDesdeMenu(Of ArchivosAgrupacionesModiForm)(), "uxfndArchivo")
+        Pulsa(lista, "uxToolStripButtonBuscar")
+        SeleccionaFila(lista, "uxgrd", 0)
+        Responde(Sub() Pulsa(lista, "uxToolStripButtonNuevaVersionConArchivo"), DialogResult.Yes, DialogResult.No)
+        Assert.That(Comun.Datos.Select("up_Archivos_Select", "@IdArchivo", 2).Rows.Count, [Is].EqualTo(1))
+    End Sub
+    ' G50: a new version, file copied, of a file kept in a folder that no longer holds it is refused before it is made.
+    <Test>
+    Public Sub NuevaVersionDeUnArchivoQueYaNoEstaEnSuCarpeta()
+        Comun.Datos.Execute("up_Archivos_Insert", "@IdArchivo", 1, "@Nombre", "Acta", "@Documento", "acta.txt", "@VersionPrincipal", 1, "@VersionSecundaria", 0,
+                            "@ModoGuardado", 1, "@ModoTrabajo", 1, "@RutaDestino", IO.Path.Combine(myCarpeta, "1") & "\")
+        Dim lista = Elige(Of Archivos2Form)(AbreDesdeMenu(Of ArchivosAgrupacionesModiForm)(), "uxfndArchivo")
+        Pulsa(lista, "uxToolStripButtonBuscar")
+        SeleccionaFila(lista, "uxgrd", 0)
+        Responde(Sub() Pulsa(lista, "uxToolStripButtonNuevaVersionConArchivo"), DialogResult.Yes, DialogResult.No)
+        Assert.That(Columna("up_Archivos_Select", "IdArchivo"), [Is].EqualTo({1}))
+    End Sub
 End Class
