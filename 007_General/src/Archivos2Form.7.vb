@@ -36,6 +36,7 @@ Partial Public Class Archivos2Form
                 ' These values are read only after the modal dialog has closed.
                 Me.uxfltPropietario.TextoTextBox = obj.NombreRegistroSeleccionado
                 Me.uxfltPropietario.Valor = obj.IdRegistroSeleccionado
+                obj.Dispose()
 
 
             Catch ex As Exception
