@@ -213,6 +213,7 @@ Partial Public Class Archivos2VariosTiposPropietariosForm
                 uxfltPropietario.TextoTextBox = CType(oIntFrm, ControlUX.GalvaraFormBusqueda).NombreRegistroSeleccionado
 
                 uxfltPropietario.Valor = CType(oIntFrm, ControlUX.GalvaraFormBusqueda).IdRegistroSeleccionado
+                oIntFrm.Dispose()
             Catch ex As Exception
                 ControlErrores.Log(ex, CType(Me, GalvaraFormBusqueda))
             End Try
