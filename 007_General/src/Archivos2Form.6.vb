@@ -505,8 +505,9 @@ Partial Public Class Archivos2Form
 
             Else
                 ' With no configuration row for the type, the owner lookup gets no procedure and
-                ' sFormulario keeps its previous value.
+                ' no search form.
                 uxfltPropietario.ProcSelect = String.Empty
+                sFormulario = String.Empty
             End If
         Catch ex As Exception
             Log(ex, Me)
