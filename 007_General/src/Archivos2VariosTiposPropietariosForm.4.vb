@@ -180,6 +180,7 @@ Partial Public Class Archivos2VariosTiposPropietariosForm
                 sFormulario = dt.Rows(0)("Formulario")
             Else
                 uxfltPropietario.ProcSelect = String.Empty
+                sFormulario = String.Empty
 
             End If
         Catch ex As Exception
