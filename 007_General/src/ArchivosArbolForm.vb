@@ -308,6 +308,8 @@ Public Class ArchivosArbolForm
             treeNode.Tag = dataRow
 
         Catch ex As Exception
+            ' The row goes back to the name still shown, so the caller can cancel the edit.
+            CType(treeNode.Tag, DataRow)("Nombre") = treeNode.Text
             ControlErrores.Log(ex, Me)
         End Try
     End Sub
@@ -556,6 +558,7 @@ Public Class ArchivosArbolForm
                     CType(e.Node.Tag, DataRow)("Nombre") = e.Label
 
                     ModificarFamilia(e.Node)
+                    If CStr(CType(e.Node.Tag, DataRow)("Nombre")) <> e.Label Then e.CancelEdit = True
 
                 End If
             End If
