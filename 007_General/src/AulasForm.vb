@@ -470,11 +470,13 @@ Public Class AulasForm
                     myForm20.ShowDialog()
                     uxfltPropietario.TextoTextBox = myForm20.NombreRegistroSeleccionado
                     uxfltPropietario.Valor = myForm20.IdRegistroSeleccionado
+                    myForm20.Dispose()
                 Else
                     myForm.ModoSeleccion = True
                     myForm.ShowDialog()
                     uxfltPropietario.TextoTextBox = myForm.NombreRegistroSeleccionado
                     uxfltPropietario.Valor = myForm.IdRegistroSeleccionado
+                    myForm.Dispose()
                 End If
 
             End If
