@@ -313,6 +313,7 @@ Partial Public Class ArchivosForm
                 .ShowDialog()
                 uxfltPropietario.TextoTextBox = .NombreRegistroSeleccionado
                 uxfltPropietario.Valor = .IdRegistroSeleccionado
+                .Dispose()
             End With
         Catch ex As Exception
             'Se produce en los siguientes casos:
