@@ -129,10 +129,11 @@ Partial Public Class ArchivosModiForm
             ' Folder mode opens RutaDestino in Explorer. Every other mode starts the file with its
             ' associated application.
             If CType(myDataTable.Rows(0)("ModoTrabajo"), ModuloArchivos.TipoModoTrabajo) <> ModuloArchivos.TipoModoTrabajo.Carpeta Then
-                Dim myProcess As New Diagnostics.Process
-                myProcess.StartInfo.FileName = sRutaAbrir
-                myProcess.EnableRaisingEvents = True
-                myProcess.Start()
+                Using myProcess As New Diagnostics.Process
+                    myProcess.StartInfo.FileName = sRutaAbrir
+                    myProcess.EnableRaisingEvents = True
+                    myProcess.Start()
+                End Using
             Else
                 'Crear Process
                 Dim x As Integer
