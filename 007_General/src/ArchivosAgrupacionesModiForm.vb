@@ -458,6 +458,7 @@ Public Class ArchivosAgrupacionesModiForm
             If BajarArchivo(row("IdArchivo"), ruta, False, False) Then
                 Dim visualizador As New VisualizadorForm With {.Ruta = ruta, .CargarProceso = False, .Imprimir = True}
                 visualizador.ShowDialog()
+                visualizador.Dispose()
             End If
         Catch ex As Exception
             Log(ex, Me)
