@@ -578,4 +578,24 @@ Public Class GeneralDocumentosTests
         Responde(Sub() Pulsa(lista, "uxToolStripButtonNuevaVersionConArchivo"), DialogResult.Yes, DialogResult.No)
         Assert.That(Columna("up_Archivos_Select", "IdArchivo"), [Is].EqualTo({1}))
     End Sub
+
+    ' G53: the Delete key pressed while typing in the families' search box edits the text: no family is offered for deletion.
+    <Test>
+    Public Sub ArbolDeArchivosSuprimirAlBuscar()
+        Comun.Datos.Execute("up_ArchivosArbol_Insert", "@IdArchivosArbol", 1, "@Nombre", "Contratos", "@ArbolPadreGalvara", 0)
+        Dim arbol = AbreDesdeMenu(Of ArchivosArbolForm)()
+        Dim familias = Control(Of TreeView)(arbol, "uxTreeViewFamilias")
+        familias.SelectedNode = familias.Nodes(0)
+        ' The tree's own search, not the one of the files list docked beside it.
+        Dim propio = Function(nombre As String) arbol.Controls.Find(nombre, True).Single(Function(c) c.FindForm() Is arbol)
+        CType(propio("uxbtnBuscar"), Button).PerformClick()
+        Dim buscar = CType(propio("uxtxtBuscar"), TextBox)
+        buscar.Text = "Contr"
+        buscar.Focus()
+        Application.DoEvents()
+        Assert.That(buscar.Focused, [Is].True)
+        Dim tecla = GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Assert.That(Responde(Sub() tecla.Invoke(arbol, {New KeyEventArgs(Keys.Delete)})), [Is].Empty)
+        Assert.That(Columna("up_ArchivosArbol_Select", "Nombre"), [Is].EqualTo({"Contratos"}))
+    End Sub
 End Class
