@@ -308,12 +308,12 @@ Public Class Calendario
                 For Each fecha As Evento In BuscarFechaMarcada(Me.FechaActual)
                     For i As Integer = fecha.HoraInicio.Hour To fecha.HoraFin.Hour
                         For j As Integer = 0 To uxgrd.ColumnCount - 1
-                            ' In the start and end hours only slots inside the event are painted.
-                            ' With 10-minute slots, start 9:25 gives 2.5 > j up to j = 2, so 9 h
-                            ' starts at column 3; end 11:15 gives 1.5 < j from j = 2, so 11 h
-                            ' keeps columns 0 and 1.
+                            ' In the start and end hours only slots the event covers, partly covered
+                            ' ones included, are painted. With 10-minute slots, start 9:25 gives
+                            ' 2 > j up to j = 1, so 9 h starts at column 2; end 11:15 gives 1.5 < j
+                            ' from j = 2, so 11 h keeps columns 0 and 1.
                             If i = fecha.HoraInicio.Hour Then 'Es la hora de inicial
-                                If fecha.HoraInicio.Minute / Me.IntervaloMinutos > j Then
+                                If fecha.HoraInicio.Minute \ Me.IntervaloMinutos > j Then
                                     Continue For
                                 End If
                             End If
