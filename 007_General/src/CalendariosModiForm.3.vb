@@ -321,7 +321,7 @@ Partial Public Class CalendariosModiForm
       ' Cargamos los datos del horario
       vRowHorario(uxColumnHorarioHoraInicio.DataPropertyName) = uxpckHorarioInicio.DateTimePicker.Value
       vRowHorario(uxColumnHorarioHoraFin.DataPropertyName) = uxpckHorarioFin.DateTimePicker.Value
-      vRowHorario(uxColumnHorarioNumeroHoras.DataPropertyName) = (uxpckHorarioFin.DateTimePicker.Value - uxpckHorarioInicio.DateTimePicker.Value).Hours
+      vRowHorario(uxColumnHorarioNumeroHoras.DataPropertyName) = (uxpckHorarioFin.DateTimePicker.Value - uxpckHorarioInicio.DateTimePicker.Value).TotalHours
       vRowHorario(uxColumnHorarioValorColor.DataPropertyName) = uxpbxColorHorario.BackColor.ToArgb()
 
       ' Reposicionamos el grid y el grid de días
