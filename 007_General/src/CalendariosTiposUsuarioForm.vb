@@ -54,7 +54,8 @@ Public Class CalendariosTiposUsuarioForm
     End Sub
 
     ''' <summary>
-    ''' Returns False when the selected type still has calendars assigned or the check fails.
+    ''' Returns False when no type is selected, the selected type still has calendars assigned or
+    ''' the check fails.
     ''' </summary>
     Public Overrides Function ComprobacionEliminar() As Boolean
 
@@ -67,6 +68,7 @@ Public Class CalendariosTiposUsuarioForm
             rowTipoCalendario = ControlUX.CogeRegistroActual(Me.uxgrd)
             If rowTipoCalendario Is Nothing Then
                 MsgBox("Seleccione un registro.", MsgBoxStyle.Information, "Eliminar registro.")
+                permitirEliminar = False
             Else
                 ' Any calendar row linked to the selected type blocks deletion. A Nothing result
                 ' counts as no calendars.
