@@ -320,6 +320,7 @@ Public Class CentrosTrabajoForm
             oRow = ControlUX.CogeRegistroActual(Me.uxgrd)
             If oRow Is Nothing Then
                 MsgBox("Seleccione un registro.", MsgBoxStyle.Information, "Eliminar registro.")
+                ComprobacionEliminar = False
                 Exit Function
             End If
 
