@@ -210,6 +210,7 @@ Public Class CentrosTrabajoForm
                 uxColumnPropietario.HeaderText = CStr(oRow("Nombre"))
             Else
                 uxfltPropietario.ProcSelect = String.Empty
+                sFormulario = String.Empty
             End If
 
         Catch ex As Exception
