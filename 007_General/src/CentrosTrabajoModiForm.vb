@@ -160,6 +160,7 @@ Public Class CentrosTrabajoModiForm
                 ' With no row for the type, the finder has no select procedure and so loads
                 ' nothing.
                 uxfndPropietario.ProcSelect = String.Empty
+                sFormulario = String.Empty
             End If
 
         Catch ex As Exception
