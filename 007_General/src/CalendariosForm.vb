@@ -153,6 +153,7 @@ Public Class CalendariosForm
             Else
                 ' With no type row, the owner search has no procedure to run.
                 uxfltPropietario.ProcSelect = String.Empty
+                sFormulario = String.Empty
             End If
         Catch ex As Exception
             Comun.ControlErrores.Log(ex, Me)
