@@ -325,9 +325,11 @@ Public Class CamposEspecificosModiForm
                 If bMostrarAdjuntos Then
                     Dim oFormulario As New CamposEspecificosValoresPosiblesArbolModiForm With {.IdCampoEspecifico = CInt(odr("IdCampoEspecifico"))}
                     oFormulario.ShowDialog()
+                    oFormulario.Dispose()
                 Else
                     Dim oFormulario As New CamposEspecificosValoresPosiblesModiForm With {.IdCampoEspecifico = CInt(odr("IdCampoEspecifico"))}
                     oFormulario.ShowDialog()
+                    oFormulario.Dispose()
                 End If
             End If
         Catch ex As Exception
