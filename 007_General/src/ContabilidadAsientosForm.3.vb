@@ -491,6 +491,7 @@ Partial Public Class ContabilidadAsientosForm
             End If
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Log(ex, Me)
         End Try
     End Sub
