@@ -361,13 +361,14 @@ Public Class ContactosSinAgruparForm
 
     Public Overrides Function ComprobacionEliminar() As Boolean
         Try
-            ' The result starts as True. Exit Function and any logged exception leave it True.
+            ' The result starts as True. No selected record or a logged exception makes it False.
             ComprobacionEliminar = True
             Dim drr As DataRow
             Dim dtrPropietarios As DataTable
             drr = Comun.ControlUX.CogeRegistroActual(uxgrd)
             If drr Is Nothing Then
                 MsgBox("Seleccione un registro.", MsgBoxStyle.Information, "Eliminar registro.")
+                ComprobacionEliminar = False
                 Exit Function
             End If
             dtrPropietarios = Comun.Datos.Select("up_Contactos_Propietarios_Select", "@IdContacto", drr.Item(NombreIdRegistro))
@@ -380,6 +381,7 @@ Public Class ContactosSinAgruparForm
             End If
         Catch ex As Exception
             Comun.ControlErrores.Log(ex, Me)
+            ComprobacionEliminar = False
         End Try
     End Function
 
