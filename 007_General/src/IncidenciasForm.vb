@@ -782,7 +782,7 @@ Public Class IncidenciasForm
             ComprobacionEliminar = True
 
             Dim drand As DataRow = CogeRegistroActual(uxgrd)
-            If drand Is Nothing Then MsgBox("Seleccione un registro.", MsgBoxStyle.Information, "Eliminar registro.") : Exit Function
+            If drand Is Nothing Then MsgBox("Seleccione un registro.", MsgBoxStyle.Information, "Eliminar registro.") : Return False
 
             ' Número propietarios
             Dim dtPropietariosIncidencia As DataTable = [Select]("up_nc_Incidencias_Propietarios_Select", "@IdIncidencia", drand(Me.NombreIdRegistro))
@@ -794,6 +794,7 @@ Public Class IncidenciasForm
             End If
         Catch ex As Exception
             ControlErrores.Log(ex, Me, True, "[ComprobacionEliminar]")
+            ComprobacionEliminar = False
         End Try
     End Function
 
