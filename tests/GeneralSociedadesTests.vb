@@ -590,4 +590,25 @@ Public Class GeneralSociedadesTests
         Guarda(calendario)
         Assert.That(Columna(lista, "Descripcion"), [Is].EqualTo({"Turnos 2027"}))
     End Sub
+
+    ''' <summary>A timetable calendar made from the companies' Calendarios menu: Mondays from 8:00 to 15:30 are stored as
+    ''' 7.5 hours, not 7.</summary>
+    <Test>
+    Public Sub HorarioDeHorasNoEnteras()
+        Inserta("up_CalendariosTiposUsuario_Insert", "@IdCalendarioTipoUsuario", "@Nombre", "Turnos", "@TipoHorario", 1, "@IdTipoPropietario", 4)
+        Dim sociedades = AbreSociedades()
+        CType(MenuCalendarios(sociedades).DropDownItems(0), ToolStripMenuItem).DropDownItems(0).PerformClick()
+        Dim lista = Hijo(Of CalendariosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of CalendariosModiForm)()
+        Control(Of LabelText)(modi, "uxtxtDescripcion").Valor = "Turnos 2027"
+        Control(Of PictureBox)(modi, "uxpbxColor").BackColor = Color.LightGreen
+        Control(Of CheckBoxI)(modi, "uxchkLunes").Checked = True
+        Control(Of LabelDate)(modi, "uxpckHorarioInicio").DateTimePicker.Value = Today.AddHours(8)
+        Control(Of LabelDate)(modi, "uxpckHorarioFin").DateTimePicker.Value = Today.AddHours(15.5)
+        Control(Of Button)(modi, "uxbtnAñadirHorario").PerformClick()
+        Guarda(modi)
+        Assert.That(Columna(lista, "Descripcion"), [Is].EqualTo({"Turnos 2027"}))
+        Assert.That(Comun.Datos.Select("up_CalendariosDias_Select").Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("NumeroHoras"))), [Is].EqualTo({7.5D}))
+    End Sub
 End Class
