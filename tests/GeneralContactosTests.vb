@@ -537,4 +537,20 @@ Public Class GeneralContactosTests
         Assert.That(Control(Of CheckBox)(modi, "uxchkResuelta").Checked, [Is].True)
         Assert.That(Control(Of LabelCombo)(modi, "uxcmbTipoMedio").Valor, [Is].EqualTo(8))
     End Sub
+
+    ''' <summary>A checklist already in the owner's list is refused, and the list still shows every checklist assigned.</summary>
+    <Test>
+    Public Sub CheckListRepetidoEnLaAsignacion()
+        Registra("up_MCL_CheckLists_Insert", "@IdCheckList", 3, "@Nombre", "Apertura", "@Fecha", Today)
+        Registra("up_MCL_CheckLists_Insert", "@IdCheckList", 4, "@Nombre", "Cierre", "@Fecha", Today)
+        Dim asignacion As New CheckListAsignacionModiForm With {.IdTipoPropietario = 6, .IdPropietario = 9, .MdiParent = Principal}
+        asignacion.Show()
+        For Each id In {3, 4, 3}
+            Control(Of LabelBuscar)(asignacion, "uxfndCheckList").Valor = id
+            Control(Of Button)(asignacion, "uxbtnAñadir").PerformClick()
+        Next
+        Assert.That(Aviso(asignacion, "uxfndCheckList"), [Is].EqualTo("Este checklist ya está añadido."))
+        Assert.That(Filas(asignacion, "uxgrdAsignados").Select(Function(r) r("Nombre")), [Is].EqualTo({"Apertura", "Cierre"}))
+        Assert.That(Comun.Datos.Select("up_MCL_CheckLists_Propietarios_Select", "@IdPropietario", 9).Rows.Count, [Is].EqualTo(2))
+    End Sub
 End Class
