@@ -61,8 +61,8 @@ Partial Public Class FacturacionForm : Inherits Recursos.Comun.ControlUX.Galvara
             Dim myDataTableGlobe As DataTable = Recursos.Comun.Datos.Select("up_cf_Entidades_Select", "@IdsEntidades", SQLempresas)
 
             ' Walk backwards because RemoveAt shifts later rows down, so a forward loop would skip
-            ' the row after each removal. Rows marked "1" or "2" are dropped, so what remains are
-            ' the parties that still have to be exported; an empty or null flag counts as not
+            ' the row after each removal. Rows not marked "1" (not in Globe) or "2" (in Globe with
+            ' differences) are dropped, so what remains are the parties that still have to be
             ' exported.
             For myDIGlobe = myDataTableGlobe.Rows.Count - 1 To 0 Step -1
                 If (CogeTextoSinNulos(myDataTableGlobe.Rows(myDIGlobe)("EntidadExisteEnGlobe")) <> "1" AndAlso CogeTextoSinNulos(myDataTableGlobe.Rows(myDIGlobe)("EntidadExisteEnGlobe")) <> "2") Then
