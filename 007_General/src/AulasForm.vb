@@ -430,6 +430,7 @@ Public Class AulasForm
                 sFormulario = CStr(myData("Formulario"))
             Else
                 uxfltPropietario.ProcSelect = String.Empty
+                sFormulario = String.Empty
             End If
 
         Catch ex As Exception
