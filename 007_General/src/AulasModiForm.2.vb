@@ -219,6 +219,7 @@ Partial Public Class AulasModiForm
             Else
                 ' With no type row, the finder has no select procedure to search with.
                 Me.uxfndPropietario.ProcSelect = String.Empty
+                sFormulario = String.Empty
 
             End If
         Catch ex As Exception
