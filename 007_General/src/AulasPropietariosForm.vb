@@ -298,6 +298,7 @@ Public Class AulasPropietariosForm
             Else
                 ' With no type row the owner filter has no procedure to load from.
                 uxfltPropietario.ProcSelect = String.Empty
+                Me.sFormulario = String.Empty
             End If
         Catch ex As Exception
             Log(ex, Me)
