@@ -231,7 +231,7 @@ Partial Public Class Archivos2ModiForm
                         Case ModuloArchivos.TipoModoTrabajo.RemotoACarpeta
                             ' A folder is opened in Explorer rather than previewed. Exit Sub skips
                             ' VisualizarVisualizador so the viewer stays hidden.
-                            Shell("explorer.exe root = " & uxtxtArchivoOrigen.Valor, AppWinStyle.NormalFocus)
+                            Shell("explorer.exe /root,""" & uxtxtArchivoOrigen.Valor & """", AppWinStyle.NormalFocus)
                             OcultarVisualizador()
                             Exit Sub
                     End Select
@@ -239,7 +239,7 @@ Partial Public Class Archivos2ModiForm
                     If Not Id = 0 Then
                         Select Case CInt(uxcmbModoTrabajo.Valor)
                             Case ModuloArchivos.TipoModoTrabajo.RemotoACarpeta
-                                Shell("explorer.exe root = " & CStr(myDataTable.Rows(0).Item("RutaDestino")), AppWinStyle.NormalFocus)
+                                Shell("explorer.exe /root,""" & CStr(myDataTable.Rows(0).Item("RutaDestino")) & """", AppWinStyle.NormalFocus)
                                 OcultarVisualizador()
                                 Exit Sub
                             Case ModuloArchivos.TipoModoTrabajo.RemotoACarga
