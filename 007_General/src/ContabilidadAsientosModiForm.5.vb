@@ -30,8 +30,8 @@ Partial Public Class ContabilidadAsientosModiForm
                     item.Image = GLOBAL_ResourceManager.GetObject(Datos.IsNullOrNothing(item.Tag, String.Empty))
                 Next
                 uxContextMenuStripRecibirLineasDesde.Show(uxchkRecibirLineasDesde, _
-                                                          uxchkRecibirLineasDesde.Location.X, _
-                                                          uxchkRecibirLineasDesde.Location.Y)
+                                                          0, _
+                                                          0)
             ElseIf uxchkRecibirLineasDesde.Checked = False Then
                 uxContextMenuStripRecibirLineasDesde.Visible = False
             End If
