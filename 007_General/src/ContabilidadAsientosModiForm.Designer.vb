@@ -674,7 +674,7 @@ Partial Class ContabilidadAsientosModiForm
         'uxbtnBajar
         '
         Me.uxbtnBajar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.uxbtnBajar.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.uxbtnBajar.DialogResult = System.Windows.Forms.DialogResult.None
         Me.uxbtnBajar.Location = New System.Drawing.Point(972, 253)
         Me.uxbtnBajar.Name = "uxbtnBajar"
         Me.uxbtnBajar.Size = New System.Drawing.Size(24, 23)
