@@ -127,19 +127,21 @@ Public Class ContabilidadAsientosPlantillasCopiarForm
             End If
 
             ' Que el destino sea distinto del origen
-            If CInt(uxcmbEjercicioOrigen.Valor) = CInt(uxcmbEjercicioDestino.Valor) Then
-                uxErrorProvider.SetError(uxcmbEjercicioDestino, "El ejercicio de origen debe ser diferente al ejercicio de destino.")
-                bContinuarProceso = False
-            Else
-                uxErrorProvider.SetError(uxcmbEjercicioDestino, String.Empty)
-                ' Reached only when both years differ. The digit counts come from the selected
-                ' year rows, so templates are copied only between years whose account codes have
-                ' the same length.
-                If uxnudNumeroDigitosPlanContableEjercicioOrigen.Valor <> uxnudNumeroDigitosPlanContableEjercicioDestino.Valor Then
-                    uxErrorProvider.SetError(uxcmbEjercicioDestino, "No se pueden copiar las plantillas porque el número de díjitos de los ejercicios de origen y destino no coinciden.")
+            If bContinuarProceso Then
+                If CInt(uxcmbEjercicioOrigen.Valor) = CInt(uxcmbEjercicioDestino.Valor) Then
+                    uxErrorProvider.SetError(uxcmbEjercicioDestino, "El ejercicio de origen debe ser diferente al ejercicio de destino.")
                     bContinuarProceso = False
                 Else
                     uxErrorProvider.SetError(uxcmbEjercicioDestino, String.Empty)
+                    ' Reached only when both years differ. The digit counts come from the selected
+                    ' year rows, so templates are copied only between years whose account codes have
+                    ' the same length.
+                    If uxnudNumeroDigitosPlanContableEjercicioOrigen.Valor <> uxnudNumeroDigitosPlanContableEjercicioDestino.Valor Then
+                        uxErrorProvider.SetError(uxcmbEjercicioDestino, "No se pueden copiar las plantillas porque el número de díjitos de los ejercicios de origen y destino no coinciden.")
+                        bContinuarProceso = False
+                    Else
+                        uxErrorProvider.SetError(uxcmbEjercicioDestino, String.Empty)
+                    End If
                 End If
             End If
 
