@@ -346,7 +346,7 @@ Partial Class ContabilidadAsientosPlantillasModiForm
         'uxbtnBajar
         '
         Me.uxbtnBajar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.uxbtnBajar.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.uxbtnBajar.DialogResult = System.Windows.Forms.DialogResult.None
         Me.uxbtnBajar.Location = New System.Drawing.Point(972, 263)
         Me.uxbtnBajar.Name = "uxbtnBajar"
         Me.uxbtnBajar.Size = New System.Drawing.Size(24, 23)
