@@ -309,7 +309,7 @@ Public Class ContabilidadAsientosPlantillasModiForm
                 If Me.myAsientoPlantillaTipo = ContabilidadAsientosPlantillasForm.AsientoPlantillaTipo.Ejercicio Then
                     .Add("IdCuentaContable", "@IdCuentaContable")
                 ElseIf Me.myAsientoPlantillaTipo = ContabilidadAsientosPlantillasForm.AsientoPlantillaTipo.PlanGeneral Then
-                    .Add("IdPlanGeneralCuenta", "@IdPlanGeneralCuenta ")
+                    .Add("IdPlanGeneralCuenta", "@IdPlanGeneralCuenta")
                 End If
                 .Add("Tipo", "@Tipo")
                 .Add("Descripcion", "@Descripcion")
