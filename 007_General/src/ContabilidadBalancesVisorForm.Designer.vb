@@ -375,7 +375,7 @@ Partial Class ContabilidadBalancesVisorForm
         Me.uxfltTrimestreDesde.TabIndex = 11
         Me.uxfltTrimestreDesde.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.uxfltTrimestreDesde.ThousandsSeparator = False
-        Me.uxfltTrimestreDesde.TipoComparacion = Recursos.Comun.ControlUX.CadenaArgs.BUSCAR_MENOR_QUE
+        Me.uxfltTrimestreDesde.TipoComparacion = Recursos.Comun.ControlUX.CadenaArgs.BUSCAR_MAYOR_QUE
         Me.uxfltTrimestreDesde.UpDownAlign = System.Windows.Forms.LeftRightAlignment.Right
         '
         'uxfltMes

@@ -47,6 +47,7 @@ Namespace Comun
         End Enum
 
         Public Enum CadenaArgs
+            BUSCAR_MAYOR_QUE
             BUSCAR_MENOR_QUE
             BuscarporCualquierParte
             COMPARACION_CONTIENE
