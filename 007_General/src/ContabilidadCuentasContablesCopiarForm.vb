@@ -120,6 +120,7 @@ Public Class ContabilidadCuentasContablesCopiarForm
             '###########################################################################
             ' Los ejercicios de origen y destino no pueden ser el mismo
             '###########################################################################
+            If Not ValidarDatos Then Return False
             If CInt(uxcmbEjercicioOrigen.Valor) = CInt(uxcmbEjercicioDestino.Valor) Then
                 uxErrorProvider.SetError(uxcmbEjercicioDestino, "El ejercicio de origen debe ser diferente al ejercicio de destino.")
                 Return False
