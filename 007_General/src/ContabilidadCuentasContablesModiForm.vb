@@ -405,13 +405,15 @@ Public Class ContabilidadCuentasContablesModiForm
                 If bAvanzar Then
                     Me.uxgbxContabilidadAnalitica.Enabled = False
 
-                    For Each myDataRow In Me.myDataTableContabilidadAnalitica.Rows
+                    For Each myDataRow In Me.myDataTableContabilidadAnalitica.Select()
                         If myDataRow.RowState <> DataRowState.Deleted Then
                             ' Lines are only marked Deleted here. The database rows are removed
                             ' when GuardarOtrosDatos runs the Delete procedure.
                             myDataRow.Delete()
                         End If
                     Next
+                Else
+                    Me.uxchkContabilidadAnalitica.Checked = True
                 End If
             End If
         Catch ex As Exception
