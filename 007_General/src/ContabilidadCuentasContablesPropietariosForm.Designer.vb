@@ -337,7 +337,7 @@ Partial Class ContabilidadCuentasContablesPropietariosForm
         Me.uxfltCuentaContableSexta.Margin = New System.Windows.Forms.Padding(0)
         Me.uxfltCuentaContableSexta.MinimumSize = New System.Drawing.Size(0, 24)
         Me.uxfltCuentaContableSexta.Name = "uxfltCuentaContableSexta"
-        Me.uxfltCuentaContableSexta.NombreParametro = "@CuentaContableTercera"
+        Me.uxfltCuentaContableSexta.NombreParametro = "@CuentaContableSexta"
         Me.uxfltCuentaContableSexta.Size = New System.Drawing.Size(252, 24)
         Me.uxfltCuentaContableSexta.TabIndex = 9
         Me.uxfltCuentaContableSexta.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
@@ -364,7 +364,7 @@ Partial Class ContabilidadCuentasContablesPropietariosForm
         Me.uxfltCuentaContableQuinta.Margin = New System.Windows.Forms.Padding(0)
         Me.uxfltCuentaContableQuinta.MinimumSize = New System.Drawing.Size(0, 24)
         Me.uxfltCuentaContableQuinta.Name = "uxfltCuentaContableQuinta"
-        Me.uxfltCuentaContableQuinta.NombreParametro = "@CuentaContableTercera"
+        Me.uxfltCuentaContableQuinta.NombreParametro = "@CuentaContableQuinta"
         Me.uxfltCuentaContableQuinta.Size = New System.Drawing.Size(252, 24)
         Me.uxfltCuentaContableQuinta.TabIndex = 8
         Me.uxfltCuentaContableQuinta.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
@@ -391,7 +391,7 @@ Partial Class ContabilidadCuentasContablesPropietariosForm
         Me.uxfltCuentaContableCuarta.Margin = New System.Windows.Forms.Padding(0)
         Me.uxfltCuentaContableCuarta.MinimumSize = New System.Drawing.Size(0, 24)
         Me.uxfltCuentaContableCuarta.Name = "uxfltCuentaContableCuarta"
-        Me.uxfltCuentaContableCuarta.NombreParametro = "@CuentaContableTercera"
+        Me.uxfltCuentaContableCuarta.NombreParametro = "@CuentaContableCuarta"
         Me.uxfltCuentaContableCuarta.Size = New System.Drawing.Size(252, 24)
         Me.uxfltCuentaContableCuarta.TabIndex = 7
         Me.uxfltCuentaContableCuarta.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
