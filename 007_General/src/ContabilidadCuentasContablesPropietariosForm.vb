@@ -246,6 +246,9 @@ Public Class ContabilidadCuentasContablesPropietariosForm
             uxfltCuentaContablePrimera.Texto = "C.C. Entidad 1"
             uxfltCuentaContableSegunda.Texto = "C.C. Entidad 2"
             uxfltCuentaContableTercera.Texto = "C.C. Entidad 3"
+            uxfltCuentaContableCuarta.Texto = "C.C. Entidad 4"
+            uxfltCuentaContableQuinta.Texto = "C.C. Entidad 5"
+            uxfltCuentaContableSexta.Texto = "C.C. Entidad 6"
 
             uxfltCuentaContablePrimera.Enabled = True
             uxfltCuentaContableSegunda.Enabled = True
