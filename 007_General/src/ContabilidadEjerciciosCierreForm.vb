@@ -536,7 +536,7 @@ Public Class ContabilidadEjerciciosCierreForm
                         uxgrdEquivalencias.Rows(e.RowIndex).Cells(uxColumnEquivalenciaEstado.Name).Value = "Existe"
                     Else
                         'Se debe crear
-                        uxgrdEquivalencias.Rows(e.RowIndex).Cells(uxColumnEquivalenciaNombreCuentaContableApertura.Name).Value = uxgrdEquivalencias.Rows(e.RowIndex).Cells(uxColumnEquivalenciaNombreCuentaContableApertura.Name).Value
+                        uxgrdEquivalencias.Rows(e.RowIndex).Cells(uxColumnEquivalenciaNombreCuentaContableApertura.Name).Value = uxgrdEquivalencias.Rows(e.RowIndex).Cells(uxColumnEquivalenciaNombreCuentaContableCierre.Name).Value
                         uxgrdEquivalencias.Rows(e.RowIndex).Cells(uxColumnEquivalenciaIdEstado.Name).Value = 2
                         uxgrdEquivalencias.Rows(e.RowIndex).Cells(uxColumnEquivalenciaEstado.Name).Value = "Se creará"
                     End If
@@ -547,9 +547,13 @@ Public Class ContabilidadEjerciciosCierreForm
             If EquivalenciasValidas() Then
                 If bCrearCuentaEnDestino Then
                     ' Accounts are created only after confirmation. If the user declines, the rows
-                    ' stay in state 2 while the opening is still shown.
+                    ' stay in state 2 and the opening is hidden.
                     If MsgBox("Atención, se van a guardar las cuentas equivalentes en el ejercicio de apertura. ¿Continuar?", MsgBoxStyle.YesNo, "Guardar eqivalencias.") = MsgBoxResult.Yes Then
                         GuardarEquivalencias()
+                    Else
+                        OcultarApertura()
+                        PintaGridEquivalencias()
+                        Exit Sub
                     End If
                 End If
                 ' Runs after every accepted edit and rebuilds the opening accounts from the
