@@ -159,7 +159,8 @@ Public Class ContabilidadEjerciciosModiForm
             Next
 
         Catch ex As Exception
-            ControlErrores.Log(ex, Me)
+            ControlErrores.Log(ex, Me, False)
+            Throw
         End Try
     End Sub
 
