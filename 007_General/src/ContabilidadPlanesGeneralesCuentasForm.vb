@@ -130,6 +130,15 @@ Public Class ContabilidadPlanesGeneralesCuentasForm
         PintarGrid()
     End Sub
 
+    Private oFuenteNegrita As Font
+
+    Private Sub ContabilidadPlanesGeneralesCuentasForm_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        If oFuenteNegrita IsNot Nothing Then
+            oFuenteNegrita.Dispose()
+            oFuenteNegrita = Nothing
+        End If
+    End Sub
+
     Private Sub PintarGrid()
         Try
             ' Binding is suspended while row styles change and resumed afterwards; an exception in
@@ -139,7 +148,8 @@ Public Class ContabilidadPlanesGeneralesCuentasForm
                 ' Only rows whose code length is 1 turn bold; other rows keep the grid's default
                 ' font.
                 If CInt(oRow.Cells(Me.uxColumnLongitudCodigoCuenta.Name).Value) = 1 Then
-                    oRow.DefaultCellStyle.Font = New Font(DefaultFont, FontStyle.Bold)
+                    If oFuenteNegrita Is Nothing Then oFuenteNegrita = New Font(DefaultFont, FontStyle.Bold)
+                    oRow.DefaultCellStyle.Font = oFuenteNegrita
                 End If
             Next
             Me.uxgrd.BindingContext(Me.uxgrd.DataSource).ResumeBinding()
