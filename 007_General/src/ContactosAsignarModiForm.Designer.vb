@@ -88,7 +88,7 @@ Partial Class ContactosAsignarModiForm
         'uxgbx_Realizador
         '
         Me.uxgbx_Realizador.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
-            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+            Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.uxgbx_Realizador.Controls.Add(Me.uxfndPropietario_Realizador)
         Me.uxgbx_Realizador.Controls.Add(Me.uxbtnBuscar_Realizador)
         Me.uxgbx_Realizador.Controls.Add(Me.uxtxtNombrePropietario_Realizador)
