@@ -99,6 +99,7 @@ Public Class ContactosAsignarModiForm
         Else
             ' With no row for the type, the finder has no procedure to query.
             uxfndPropietario_Realizador.ProcSelect = String.Empty
+            sFormulario_Realizador = String.Empty
         End If
     End Sub
     ''' <summary>
@@ -136,6 +137,10 @@ Public Class ContactosAsignarModiForm
                 uxfndPropietario_Realizador.TextoTextBox = frmBusqueda.NombreRegistroSeleccionado
                 uxfndPropietario_Realizador.Valor = frmBusqueda.IdRegistroSeleccionado
             Catch ex As Exception
+                Recursos.Comun.ControlErrores.Log(ex, Me)
+            Finally
+                If frm IsNot Nothing Then frm.Dispose()
+                If frmBusqueda IsNot Nothing Then frmBusqueda.Dispose()
             End Try
         End If
     End Sub
@@ -162,6 +167,7 @@ Public Class ContactosAsignarModiForm
             sFormulario_Asociado = CStr(Recursos.Comun.Datos.IsNullOrNothing(DataTableTiposPropietarios.Rows(0)("Formulario"), ""))
         Else
             uxfndPropietario_Asociado.ProcSelect = String.Empty
+            sFormulario_Asociado = String.Empty
         End If
     End Sub
     ''' <summary>
@@ -192,6 +198,7 @@ Public Class ContactosAsignarModiForm
                 uxfndPropietario_Asociado.TextoTextBox = frmBusqueda.NombreRegistroSeleccionado
                 uxfndPropietario_Asociado.Valor = frmBusqueda.IdRegistroSeleccionado
             Catch ex As Exception
+                Recursos.Comun.ControlErrores.Log(ex, Me)
             End Try
         End If
     End Sub
