@@ -173,11 +173,13 @@ Public Class ContactosClasificacionesConfiguracionModiForm
                     busqueda20.ShowDialog()
                     uxfndRealizador.TextoTextBox = busqueda20.NombreRegistroSeleccionado
                     uxfndRealizador.Valor = busqueda20.IdRegistroSeleccionado
+                    busqueda20.Dispose()
                 Else
                     busqueda.ModoSeleccion = True
                     busqueda.ShowDialog()
                     uxfndRealizador.TextoTextBox = busqueda.NombreRegistroSeleccionado
                     uxfndRealizador.Valor = busqueda.IdRegistroSeleccionado
+                    busqueda.Dispose()
                 End If
 
             Catch ex As Exception
