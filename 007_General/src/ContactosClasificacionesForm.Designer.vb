@@ -167,7 +167,6 @@ Partial Class ContactosClasificacionesForm
         Me.uxgrdAsociados.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(120, Byte), Integer), CType(CType(167, Byte), Integer), CType(CType(184, Byte), Integer))
         Me.uxgrdAsociados.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.uxgrdAsociados.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.uxColumnIdContactoClasificacionContactoTipoPropietario, Me.uxColumnIdContactoTipoPropietario, Me.uxColumnTipoPropietario})
-        Me.uxgrdAsociados.ContextMenuStrip = Me.uxMenuGrid
         Me.uxgrdAsociados.GridColor = System.Drawing.Color.LightSkyBlue
         Me.uxgrdAsociados.Location = New System.Drawing.Point(228, 227)
         Me.uxgrdAsociados.Name = "uxgrdAsociados"
@@ -222,6 +221,7 @@ Partial Class ContactosClasificacionesForm
         Me.uxgrd.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(120, Byte), Integer), CType(CType(167, Byte), Integer), CType(CType(184, Byte), Integer))
         Me.uxgrd.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.uxgrd.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.uxColumnIdContactoClasificacion, Me.uxColumnNombre, Me.uxColumnDescripcion, Me.uxColumnActivo})
+        Me.uxgrd.ContextMenuStrip = Me.uxMenuGrid
         Me.uxgrd.GridColor = System.Drawing.Color.LightSkyBlue
         Me.uxgrd.Location = New System.Drawing.Point(3, 84)
         Me.uxgrd.Name = "uxgrd"
