@@ -65,8 +65,7 @@ Public Class ContactosClasificacionesForm
         Dim TbEliminar As New DataTable
 
         Try
-            ' Starts as True, so the check passes when there is no current row, and also when the
-            ' query throws, since the error is only logged.
+            ' Starts as True, so the check passes when there is no current row.
             Resultado = True
             RegistroActual = Recursos.Comun.ControlUX.CogeRegistroActual(uxgrd)
 
@@ -80,6 +79,7 @@ Public Class ContactosClasificacionesForm
                 End If
             End If
         Catch ex As Exception
+            Resultado = False
             Log(ex, Me)
         End Try
         Return Resultado
@@ -118,9 +118,10 @@ Public Class ContactosClasificacionesForm
             ' The grid starts hidden, and while it stays hidden no query runs.
             If Me.uxgrdAsociados.Visible Then
                 Registro = Recursos.Comun.ControlUX.CogeRegistroActual(uxgrd)
-                ' With no current row this exits without clearing the grid, so the previous rows
-                ' stay shown.
+                ' With no current row the grid is cleared and the method exits.
                 If Registro Is Nothing Then
+                    Me.uxgrdAsociados.DataSource = Nothing
+                    Me.uxgrdAsociados.Rows.Clear()
                     Exit Sub
                 End If
                 ' The key is read through NombreIdRegistro, so that column name and the parameter
