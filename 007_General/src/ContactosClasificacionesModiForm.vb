@@ -179,11 +179,12 @@ Public Class ContactosClasificacionesModiForm
                 Exit Function
             End If
 
-            ' With Valor 3 the filter is "IdContactoTipoPropietario = 3". DefaultView shows
+            ' With Valor 3 the filter is "IdContactoTipoPropietario = 3". A separate view shows
             ' current rows only, so a kind deleted from the grid can be added again.
-            Me.myDataTableAsociados.DefaultView.RowFilter = "IdContactoTipoPropietario = " & CStr(Me.uxcmbAsociado.Valor)
+            Dim dvAsociados As New DataView(Me.myDataTableAsociados)
+            dvAsociados.RowFilter = "IdContactoTipoPropietario = " & CStr(Me.uxcmbAsociado.Valor)
 
-            If Me.myDataTableAsociados.DefaultView.ToTable.Rows.Count > 0 Then
+            If dvAsociados.Count > 0 Then
                 uxErrorProvider.SetError(Me.uxcmbAsociado, "Este tipo de propietario ya se asigno.")
                 ValidarTipoPropietario = False
                 Exit Function
