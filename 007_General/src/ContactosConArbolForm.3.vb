@@ -396,6 +396,7 @@ Partial Public Class ContactosConArbolForm : Inherits GalvaraFormBusqueda20
             iTipoActualizacionGrid = -1
         Catch ex As Exception
             iTipoActualizacionGrid = -1
+            Me.Cursor = Cursors.Default
             Log(ex, Me, True, "No se ha podido borrar el contacto.")
         End Try
 
@@ -514,6 +515,7 @@ Partial Public Class ContactosConArbolForm : Inherits GalvaraFormBusqueda20
 
                     uxfltPropietario_Asociado.TextoTextBox = objFrmBusquedaMejorado.NombreRegistroSeleccionado
                     uxfltPropietario_Asociado.Valor = objFrmBusquedaMejorado.IdRegistroSeleccionado
+                    objFrmBusquedaMejorado.Dispose()
                 Else
 
                     objFrmBusqueda.ModoSeleccion = True
@@ -521,6 +523,7 @@ Partial Public Class ContactosConArbolForm : Inherits GalvaraFormBusqueda20
 
                     uxfltPropietario_Asociado.TextoTextBox = objFrmBusqueda.NombreRegistroSeleccionado
                     uxfltPropietario_Asociado.Valor = objFrmBusqueda.IdRegistroSeleccionado
+                    objFrmBusqueda.Dispose()
                 End If
 
 
