@@ -465,12 +465,14 @@ Public Class ContactosModiForm
                 oFormulario20.ShowDialog()
                 Me.uxfndPropietario_Asociado.TextoTextBox = oFormulario20.NombreRegistroSeleccionado
                 Me.uxfndPropietario_Asociado.Valor = oFormulario20.IdRegistroSeleccionado
+                oFormulario20.Dispose()
 
             Else
                 oFormulario.ModoSeleccion = True
                 oFormulario.ShowDialog()
                 Me.uxfndPropietario_Asociado.TextoTextBox = oFormulario.NombreRegistroSeleccionado
                 Me.uxfndPropietario_Asociado.Valor = oFormulario.IdRegistroSeleccionado
+                oFormulario.Dispose()
             End If
 
         Catch ex As Exception
@@ -538,12 +540,14 @@ Public Class ContactosModiForm
                 oFormulario20.ShowDialog()
                 Me.uxfndPropietario_Realizador.TextoTextBox = oFormulario20.NombreRegistroSeleccionado
                 Me.uxfndPropietario_Realizador.Valor = oFormulario20.IdRegistroSeleccionado
+                oFormulario20.Dispose()
 
             Else
                 oFormulario.ModoSeleccion = True
                 oFormulario.ShowDialog()
                 Me.uxfndPropietario_Realizador.TextoTextBox = oFormulario.NombreRegistroSeleccionado
                 Me.uxfndPropietario_Realizador.Valor = oFormulario.IdRegistroSeleccionado
+                oFormulario.Dispose()
             End If
 
         Catch ex As Exception
@@ -668,6 +672,8 @@ Public Class ContactosModiForm
     Protected Overrides Sub OnClosed(ByVal e As System.EventArgs)
         Dim oForm As New ContactosModiForm
         Try
+            Me.myTimer.Stop()
+            Me.myTimer.Dispose()
             MyBase.OnClosed(e)
             ' A follow-up opens only if all of these hold: GuardarDatos got as far as setting
             ' bGuardado, Recontacto was raised by the Recontacto combo handler, the combo still
@@ -865,7 +871,7 @@ Public Class ContactosModiForm
             If CType(uxoptRealizado.Checked, Boolean) Then
                 ' A contact already stored as realizado keeps its stored start time, and Contador
                 ' stays disabled because this return comes before Contador is enabled.
-                If Me.Id > 0 AndAlso Not Me.myDataTable Is Nothing AndAlso Me.myDataTable.Rows.Count > 0 AndAlso CType(Me.myDataTable.Rows(0)("PlanificadoRealizado"), Integer) = 1 Then Return
+                If Me.Id > 0 AndAlso Not Me.myDataTable Is Nothing AndAlso Me.myDataTable.Rows.Count > 0 AndAlso CInt(Recursos.Comun.Datos.IsNull(Me.myDataTable.Rows(0)("PlanificadoRealizado"), 0)) = 1 Then Return
                 ' When an existing planned contact is switched to realizado, its start becomes
                 ' today and now, so a counter started afterwards measures from this moment.
                 If Me.Id > 0 Then
