@@ -55,6 +55,7 @@ Public Class ContactosPermisosForm
 
             Else
                 uxfltPropietario_Realizador.ProcSelect = String.Empty
+                sFormulario_Realizador = String.Empty
             End If
         Catch ex As Exception
             Recursos.Comun.ControlErrores.Log(ex, Me, True, "[uxfltTipoPropietario_Realizador_SelectedValueChanged]")
@@ -102,11 +103,13 @@ Public Class ContactosPermisosForm
                     formulario20.ShowDialog()
                     uxfltPropietario_Realizador.TextoTextBox = formulario20.NombreRegistroSeleccionado
                     uxfltPropietario_Realizador.Valor = formulario20.IdRegistroSeleccionado
+                    formulario20.Dispose()
                 Else
                     formulario.ModoSeleccion = True
                     formulario.ShowDialog()
                     uxfltPropietario_Realizador.TextoTextBox = formulario.NombreRegistroSeleccionado
                     uxfltPropietario_Realizador.Valor = formulario.IdRegistroSeleccionado
+                    formulario.Dispose()
                 End If
 
 
@@ -145,7 +148,7 @@ Public Class ContactosPermisosForm
             End If
 
             ' Only an explicit Yes deletes the selected grid row.
-            If MsgBox("¿Confirma la eliminación del registro seleccionado?", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox("¿Confirma la eliminación del registro seleccionado?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Confirmación") = MsgBoxResult.Yes Then
                 Recursos.Comun.ControlUX.EliminarRegistro(uxgrd)
             End If
 
