@@ -218,12 +218,14 @@ Public Class ContactosPermisosModiForm
                     ' The selection is copied only after the modal dialog returns.
                     Me.uxfndPropietario_Realizador.TextoTextBox = GalvaraFormBusqueda20.NombreRegistroSeleccionado
                     Me.uxfndPropietario_Realizador.Valor = GalvaraFormBusqueda20.IdRegistroSeleccionado
+                    GalvaraFormBusqueda20.Dispose()
                 Else
                     GalvaraFormBusqueda.ModoSeleccion = True
                     GalvaraFormBusqueda.ShowDialog()
 
                     Me.uxfndPropietario_Realizador.TextoTextBox = GalvaraFormBusqueda.NombreRegistroSeleccionado
                     Me.uxfndPropietario_Realizador.Valor = GalvaraFormBusqueda.IdRegistroSeleccionado
+                    GalvaraFormBusqueda.Dispose()
                 End If
 
             End If
