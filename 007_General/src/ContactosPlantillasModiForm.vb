@@ -147,9 +147,13 @@ Public Class ContactosPlantillasModiForm
                         ' A day counts as active only when its total hours are above 0 after CInt.
                         ' For example, 0.4 hours rounds to 0 and leaves the day unchecked.
                         If CInt(Datos.IsNullOrNothing(rwHorario.Item("Dia"), 0)) = nDia AndAlso CInt(Datos.IsNullOrNothing(rwHorario.Item("HorasTotales"), 0)) > 0 Then
+                            bInicializando = True
                             arrChkDiasSemana(nDia - 1).Checked = True
+                            bInicializando = False
                         Else
+                            bInicializando = True
                             arrChkDiasSemana(nDia - 1).Checked = False
+                            bInicializando = False
                         End If
                     End If
                 Next
@@ -971,6 +975,7 @@ Public Class ContactosPlantillasModiForm
         uxgrdFechas.Rows(iFilasGrid.HoraTardeFin).Cells(1).Value = ""
         uxgrdFechas.Rows(iFilasGrid.HorasTotales).Cells(1).Value = 0
         uxgrdFechas.Rows(iFilasGrid.Llamadas).Cells(1).Value = 0
+        uxgrdFechas.Columns(1).Tag = True
     End Sub
 
     Private Sub uxchkMartes_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxchkMartes.CheckedChanged
@@ -982,6 +987,7 @@ Public Class ContactosPlantillasModiForm
         uxgrdFechas.Rows(iFilasGrid.HoraTardeFin).Cells(2).Value = ""
         uxgrdFechas.Rows(iFilasGrid.HorasTotales).Cells(2).Value = 0
         uxgrdFechas.Rows(iFilasGrid.Llamadas).Cells(2).Value = 0
+        uxgrdFechas.Columns(2).Tag = True
     End Sub
 
     Private Sub uxchkMiercoles_CheckeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxchkMiercoles.CheckedChanged
@@ -993,6 +999,7 @@ Public Class ContactosPlantillasModiForm
         uxgrdFechas.Rows(iFilasGrid.HoraTardeFin).Cells(3).Value = ""
         uxgrdFechas.Rows(iFilasGrid.HorasTotales).Cells(3).Value = 0
         uxgrdFechas.Rows(iFilasGrid.Llamadas).Cells(3).Value = 0
+        uxgrdFechas.Columns(3).Tag = True
     End Sub
 
     Private Sub uxchkJueves_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxchkJueves.CheckedChanged
@@ -1004,6 +1011,7 @@ Public Class ContactosPlantillasModiForm
         uxgrdFechas.Rows(iFilasGrid.HoraTardeFin).Cells(4).Value = ""
         uxgrdFechas.Rows(iFilasGrid.HorasTotales).Cells(4).Value = 0
         uxgrdFechas.Rows(iFilasGrid.Llamadas).Cells(4).Value = 0
+        uxgrdFechas.Columns(4).Tag = True
     End Sub
 
     Private Sub uxchkViernes_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxchkViernes.CheckedChanged
@@ -1015,6 +1023,7 @@ Public Class ContactosPlantillasModiForm
         uxgrdFechas.Rows(iFilasGrid.HoraTardeFin).Cells(5).Value = ""
         uxgrdFechas.Rows(iFilasGrid.HorasTotales).Cells(5).Value = 0
         uxgrdFechas.Rows(iFilasGrid.Llamadas).Cells(5).Value = 0
+        uxgrdFechas.Columns(5).Tag = True
     End Sub
 
     Private Sub uxchkSabado_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxchkSabado.CheckedChanged
@@ -1026,6 +1035,7 @@ Public Class ContactosPlantillasModiForm
         uxgrdFechas.Rows(iFilasGrid.HoraTardeFin).Cells(6).Value = ""
         uxgrdFechas.Rows(iFilasGrid.HorasTotales).Cells(6).Value = 0
         uxgrdFechas.Rows(iFilasGrid.Llamadas).Cells(6).Value = 0
+        uxgrdFechas.Columns(6).Tag = True
     End Sub
 
     Private Sub uxchkDomingo_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxchkDomingo.CheckedChanged
@@ -1037,6 +1047,7 @@ Public Class ContactosPlantillasModiForm
         uxgrdFechas.Rows(iFilasGrid.HoraTardeFin).Cells(7).Value = ""
         uxgrdFechas.Rows(iFilasGrid.HorasTotales).Cells(7).Value = 0
         uxgrdFechas.Rows(iFilasGrid.Llamadas).Cells(7).Value = 0
+        uxgrdFechas.Columns(7).Tag = True
     End Sub
 #End Region
 
