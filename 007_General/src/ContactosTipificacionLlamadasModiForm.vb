@@ -231,7 +231,7 @@ Public Class ContactosTipificacionLlamadasModiForm
         Try
             If Me.uxTree.SelectedNode IsNot Nothing AndAlso _
             ValidarBorrado(Me.uxTree.SelectedNode) AndAlso _
-            MsgBox("¿Confirma a eliminación do rexistro?", CType(MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, MsgBoxStyle), "Confirmación") = MsgBoxResult.Yes Then
+            MsgBox("¿Confirma a eliminación do rexistro?", CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question, MsgBoxStyle), "Confirmación") = MsgBoxResult.Yes Then
                 Eliminar(Me.uxTree.SelectedNode)
                 Me.uxTree.SelectedNode.Remove()
             End If
@@ -320,8 +320,8 @@ Public Class ContactosTipificacionLlamadasModiForm
             mDropp = DirectCast(sender, TreeView).GetNodeAt(q)
             If mDropp IsNot Nothing Then 'hay nodo?
                 'Se cicla desde el extremo
-                Dim node = mDropp.Parent
-                ' Walks up the ancestors of the drop target. If the dragged node is one of them,
+                Dim node = mDropp
+                ' Walks up from the drop target through its ancestors. If the dragged node is one of them,
                 ' the move is refused, so a node cannot be dropped inside its own subtree.
                 While node IsNot Nothing AndAlso node IsNot mDragg
                     node = node.Parent
