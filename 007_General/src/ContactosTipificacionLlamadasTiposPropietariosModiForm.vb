@@ -281,11 +281,9 @@ Public Class ContactosTipificacionLlamadasTiposPropietariosModiForm
             End If
 
             ' Valor has already passed the CInt check, so the filter compares against a number.
-            ' DefaultView shows only current rows, so an owner type removed earlier can be added
-            ' again.
-            myDataTableAsociados.DefaultView.RowFilter = "IdContactoTipoPropietario = " & CStr(uxcmbAsociado.Valor)
-
-            If myDataTableAsociados.DefaultView.ToTable.Rows.Count > 0 Then
+            ' Select returns only current rows, so an owner type removed earlier can be added
+            ' again. The grid's view is not filtered.
+            If myDataTableAsociados.Select("IdContactoTipoPropietario = " & CStr(uxcmbAsociado.Valor)).Length > 0 Then
                 uxErrorProvider.SetError(uxcmbAsociado, "Este tipo de propietario ya se asigno.")
                 Return False
             End If
