@@ -78,11 +78,12 @@ Public Class ControlCopiasSeguridadForm
                 myDataTable.Columns.Add(New DataColumn("Fecha", Type.GetType("System.DateTime")))
                 uxColumnFecha.DataPropertyName = "Fecha"
                 For Each row In Me.myDataTable.Rows
-                    connString = "user id='" & myDES.Decrypt(CStr(row(uxColumnUsuario.DataPropertyName)))
-                    connString &= "';data source='" & CStr(row(uxColumnServidor.DataPropertyName)) & ","
-                    connString &= CStr(Datos.IsNullOrNothing(row(uxColumnPuerto.DataPropertyName), 1433))
-                    connString &= "';password='" & myDES.Decrypt(CStr(row(uxColumnPassword.DataPropertyName)))
-                    connString &= "';Connection Timeout=5;"
+                    connString = (New SqlConnectionStringBuilder() With { _
+                        .UserID = myDES.Decrypt(CStr(row(uxColumnUsuario.DataPropertyName))), _
+                        .DataSource = CStr(row(uxColumnServidor.DataPropertyName)) & "," & _
+                            CStr(Datos.IsNullOrNothing(row(uxColumnPuerto.DataPropertyName), 1433)), _
+                        .Password = myDES.Decrypt(CStr(row(uxColumnPassword.DataPropertyName))), _
+                        .ConnectTimeout = 5}).ConnectionString
                     conn = New SqlConnection(connString)
                     Try
                         'Intentamos abrir una conexión con el servidor de SQL que existe en la base de datos
@@ -93,26 +94,30 @@ Public Class ControlCopiasSeguridadForm
                     If conn.State = ConnectionState.Open Then
                         row("Estado") = Estado.Conectado
                         'Establecida la conexión, podemos comprobar cuando se realizó el último backup completo
-                        cmd = New SqlCommand(Query, conn)
-                        cmd.Parameters.AddWithValue("BaseDatos", row(uxColumnBaseDatos.DataPropertyName))
-                        cmd.CommandTimeout = 10
-                        reader = cmd.ExecuteReader()
+                        Try
+                            cmd = New SqlCommand(Query, conn)
+                            cmd.Parameters.AddWithValue("BaseDatos", row(uxColumnBaseDatos.DataPropertyName))
+                            cmd.CommandTimeout = 10
+                            reader = cmd.ExecuteReader()
 
-                        If reader IsNot Nothing Then
-                            If reader.Read Then
-                                'Tenemos la fecha de la última copia de seguridad
-                                fechaCopia = CDate(reader("Fecha"))
-                                row("Fecha") = fechaCopia
-                                'Ahora hay que comprobar que es reciente
-                                If (DateDiff(DateInterval.Day, fechaCopia, Today) > 3) Then
-                                    'La copia es antigua
-                                    row("Estado") = Estado.CopiaAntigua
-                                Else
-                                    'La copia es actual
-                                    row("Estado") = Estado.CopiaActual
+                            If reader IsNot Nothing Then
+                                If reader.Read Then
+                                    'Tenemos la fecha de la última copia de seguridad
+                                    fechaCopia = CDate(reader("Fecha"))
+                                    row("Fecha") = fechaCopia
+                                    'Ahora hay que comprobar que es reciente
+                                    If (DateDiff(DateInterval.Day, fechaCopia, Today) > 3) Then
+                                        'La copia es antigua
+                                        row("Estado") = Estado.CopiaAntigua
+                                    Else
+                                        'La copia es actual
+                                        row("Estado") = Estado.CopiaActual
+                                    End If
                                 End If
                             End If
-                        End If
+                        Catch ex As Exception
+                            ControlErrores.Log(ex, Me)
+                        End Try
                     Else
                         row("Estado") = Estado.Erroneo
                     End If
