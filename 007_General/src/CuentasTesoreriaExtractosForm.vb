@@ -107,9 +107,8 @@ Public Class CuentasTesoreriaExtractosForm
                 Exit Sub
             End If
 
-            ' The company comes from the filter, while the due-payments form takes it from the
-            ' selected row.
-            frmMovimientos.IdSociedad = CType(Me.uxfltSociedad.Valor, Integer)
+            ' The company comes from the selected row, as in the due-payments form.
+            frmMovimientos.IdSociedad = CType(drExt(Me.uxColumnIdSociedad.DataPropertyName), Integer)
             frmMovimientos.IdTesoreria = CType(drExt(Me.uxColumnIdTesoreria.DataPropertyName), Integer)
             ' The hidden numeric month column is used because the visible month column holds the
             ' month name.
