@@ -567,7 +567,7 @@ Partial Class CuentasTesoreriaExtractosModiForm
         'uxbtnAñadir
         '
         Me.uxbtnAñadir.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.uxbtnAñadir.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.uxbtnAñadir.DialogResult = System.Windows.Forms.DialogResult.None
         Me.uxbtnAñadir.Location = New System.Drawing.Point(929, 20)
         Me.uxbtnAñadir.Name = "uxbtnAñadir"
         Me.uxbtnAñadir.Size = New System.Drawing.Size(32, 28)
