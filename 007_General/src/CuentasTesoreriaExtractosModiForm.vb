@@ -126,6 +126,8 @@ Public Class CuentasTesoreriaExtractosModiForm
                 Exit Sub
             End If
 
+            If Id = 0 Then CargarAutomaticoMovimientos()
+
         Catch ex As Exception
             Log(ex, Me)
         End Try
