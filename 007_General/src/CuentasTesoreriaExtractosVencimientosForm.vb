@@ -211,6 +211,7 @@ Public Class CuentasTesoreriaExtractosVencimientosForm
                 End If
             End If
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Log(ex, Me, True, "No se ha podido borrar el registro.")
         End Try
     End Sub
@@ -227,9 +228,9 @@ Public Class CuentasTesoreriaExtractosVencimientosForm
         Dim frmModi As New CuentasTesoreriaExtractosVencimientosModiForm
         frmModi.IdSociedad = IdSociedad
         ' The detail form gets the statement only when its filter is checked. It receives the
-        ' IdTesoreriaExtractoTarjeta property, not the filter's current value.
+        ' filter's current value.
         If uxfltExtractos.Checked Then
-            frmModi.IdTesoreriaExtractoTarjeta = IdTesoreriaExtractoTarjeta
+            frmModi.IdTesoreriaExtractoTarjeta = CInt(uxfltExtractos.Valor)
         End If
 
         Return frmModi
