@@ -124,7 +124,7 @@ Public Class CuentasTesoreriaExtractosVencimientosModiForm
             ValidarDatos = True
 
             ' Seleccione tarjeta
-            If uxcmbTarjeta.ValorNullableOfInteger = 0 Then
+            If uxcmbTarjeta.ValorNullableOfInteger.GetValueOrDefault() = 0 Then
                 uxErrorProvider.SetError(uxcmbTarjeta, "Por favor, seleccione una tarjeta.")
                 ValidarDatos = False
             Else
@@ -213,8 +213,8 @@ Public Class CuentasTesoreriaExtractosVencimientosModiForm
             myParametros.Add("@Año", uxnudAño.Valor)
             Dim dr As DataRow = Recursos.Comun.Datos.SelectRegistro("up_Tesorerias_ExtractosTarjetas_Select", myParametros)
             If Not dr Is Nothing Then
-                ' Only a matching statement changes the Id sent on save, along with the totals
-                ' shown.
+                ' A matching statement sets the Id sent on save, along with the totals shown;
+                ' with no match both are cleared.
                 IdTesoreriaExtractoTarjeta = dr("IdTesoreriaExtractoTarjeta")
                 ' Shown with "N" formatting (two decimals, group separators) and read back later
                 ' with CDec, so both use the current culture.
@@ -224,6 +224,14 @@ Public Class CuentasTesoreriaExtractosVencimientosModiForm
                     ' Next instalment number. Example: 2 existing instalments give 3.
                     uxtxtNumeroVencimiento.Valor = CInt(dr("NumVencimientos")) + 1
                     uxnudImporte.Valor = (CDec(uxtxtImportePendiente.Valor) * uxnudPorcentajeImporte.Valor) / 100
+                End If
+            Else
+                IdTesoreriaExtractoTarjeta = 0
+                uxtxtImporte.Valor = Format(0D, "N")
+                uxtxtImportePendiente.Valor = Format(0D, "N")
+                If Me.Id = 0 Then
+                    uxtxtNumeroVencimiento.Valor = 1
+                    uxnudImporte.Valor = 0
                 End If
             End If
 
