@@ -117,8 +117,8 @@ Public Class CuentasTesoreriaForm
                 Exit Sub
             End If
 
-            ' The company comes from the filter, not from the selected row.
-            frm.IdSociedad = uxfltSociedad.Valor
+            ' The company comes from the selected row, not from the filter.
+            frm.IdSociedad = Dr.Item("IdSociedad")
             frm.IdPropietario = Dr.Item(NombreIdRegistro)
             ' The owner type defaults to 0 unless the caller sets IdTiposPropietariosContabilidad
             ' before the form is shown.
