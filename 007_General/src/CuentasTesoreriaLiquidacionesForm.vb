@@ -146,6 +146,7 @@ Public Class CuentasTesoreriaLiquidacionesForm
                 Cursor = Cursors.Default
             End If
         Catch ex As Exception
+            Cursor = Cursors.Default
             Log(ex, Me, True, "No se ha podido borrar el registro.")
         End Try
     End Sub
