@@ -293,10 +293,12 @@ Public Class CuentasTesoreriaLiquidacionesModiForm
 #Region " EventosFormulario "
 
     Private Sub uxoptIngreso_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxoptIngreso.CheckedChanged
-        ' Changing the type always clears the withholding, and withholding stays editable only for
-        ' income. An expense therefore ends up with the withholding cleared, so its total is just
-        ' the amount.
-        uxtxtRetencion.BorrarValor()
+        ' Changing the type clears the withholding, except while the form is loading, and withholding
+        ' stays editable only for income. An expense therefore ends up with the withholding cleared,
+        ' so its total is just the amount.
+        If bCargando = False Then
+            uxtxtRetencion.BorrarValor()
+        End If
 
         uxtxtRetencion.Enabled = uxoptIngreso.Checked
 
@@ -320,13 +322,17 @@ Public Class CuentasTesoreriaLiquidacionesModiForm
 
     Private Sub CalcularTotal()
 
-        ' Both fields must be numeric, or the total keeps its previous value. While loading,
-        ' nothing is recalculated. Example: amount 1000 and withholding 150 give a total of
-        ' 850.00.
+        ' The amount, and for income the withholding, must be numeric, or the total keeps its
+        ' previous value. While loading, nothing is recalculated. Example: amount 1000 and
+        ' withholding 150 give a total of 850.00.
         If bCargando = False _
         AndAlso IsNumeric(uxtxtImporte.Valor) = True _
-        AndAlso IsNumeric(uxtxtRetencion.Valor) = True Then ' Para que no salte la validación al cargar el formulario.
-            uxtxtTotal.Valor = Format(CDec(uxtxtImporte.Valor) - CDec(uxtxtRetencion.Valor), "N")
+        AndAlso (uxoptIngreso.Checked = False OrElse IsNumeric(uxtxtRetencion.Valor) = True) Then ' Para que no salte la validación al cargar el formulario.
+            If uxoptIngreso.Checked = True Then
+                uxtxtTotal.Valor = Format(CDec(uxtxtImporte.Valor) - CDec(uxtxtRetencion.Valor), "N")
+            Else
+                uxtxtTotal.Valor = Format(CDec(uxtxtImporte.Valor), "N")
+            End If
         End If
 
     End Sub
