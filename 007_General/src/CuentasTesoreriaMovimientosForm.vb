@@ -50,9 +50,9 @@ Public Class CuentasTesoreriaMovimientosForm
             If IdTipoPropietarioMovimiento > 0 Then
                 uxfltTipo.Checked = True
                 uxfltTipo.ListBox.SelectedItems.Clear()
-                ' SetSelected takes a position in the loaded list, so IdTipoPropietarioMovimiento
-                ' is used as an index and is not matched against IdTipo.
-                uxfltTipo.ListBox.SetSelected(IdTipoPropietarioMovimiento, True)
+                ' SelectedValue matches IdTipoPropietarioMovimiento against the value of each loaded
+                ' item, so the position of the type in the list does not matter.
+                uxfltTipo.ListBox.SelectedValue = IdTipoPropietarioMovimiento
                 uxfltTipo.Enabled = False
             End If
             If Not String.IsNullOrEmpty(CadenaIdsPropietarioMovimiento) Then
