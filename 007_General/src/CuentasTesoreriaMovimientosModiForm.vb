@@ -110,7 +110,14 @@ Public Class CuentasTesoreriaMovimientosModiForm
                 uxErrorProvider.SetError(uxtxtConcepto, String.Empty)
             End If
 
-            ' The period check runs only when the concept is valid.
+            If IsNumeric(uxtxtImporte.Valor) = False Then
+                uxErrorProvider.SetError(uxtxtImporte, "Por favor, introduzca un importe válido.")
+                bDatosValidos = False
+            Else
+                uxErrorProvider.SetError(uxtxtImporte, String.Empty)
+            End If
+
+            ' The period check runs only when the concept and the amount are valid.
             If bDatosValidos = True Then
                 bDatosValidos = ContabilidadValidarDatos()
             End If
