@@ -230,11 +230,10 @@ Public Class CuentasTesoreriaSaldosForm
 
             Dim dcGastos, dcIngresos As Decimal
             ' Totals come from the loaded table, not from the grid rows, so sorting never changes
-            ' them. A null amount makes CDec throw, and the catch then leaves the previous totals
-            ' on screen.
+            ' them. A null amount counts as zero.
             For Each drFila As DataRow In myDataTable.Rows
-                dcIngresos += CDec(drFila.Item(uxColumnIngresos.DataPropertyName))
-                dcGastos += CDec(drFila.Item(uxColumnGastos.DataPropertyName))
+                If Not drFila.IsNull(uxColumnIngresos.DataPropertyName) Then dcIngresos += CDec(drFila.Item(uxColumnIngresos.DataPropertyName))
+                If Not drFila.IsNull(uxColumnGastos.DataPropertyName) Then dcGastos += CDec(drFila.Item(uxColumnGastos.DataPropertyName))
             Next
 
             uxtxtIngresos.Valor = Format(dcIngresos, "##,##0.00")
