@@ -118,7 +118,7 @@ Public Class CuentasTesoreriaTraspasosForm
                 sMensajeConfirmacion = "¿Confirma la eliminación del registro?"
             End If
 
-            If MsgBox(sMensajeConfirmacion, MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox(sMensajeConfirmacion, MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Confirmación") = MsgBoxResult.Yes Then
                 If ComprobacionEliminar() Then
                     Cursor = Cursors.WaitCursor
 
