@@ -108,6 +108,7 @@ Public Class CurriculumsAsignaModiForm
             sFormulario = IsNullOrNothing(dtTable.Rows(0).Item("Formulario"), "")
         Else
             uxfndPropietario.ProcSelect = String.Empty
+            sFormulario = String.Empty
         End If
 
     End Sub
@@ -148,6 +149,7 @@ Public Class CurriculumsAsignaModiForm
 
                     Me.uxfndPropietario.TextoTextBox = oFrmBusqueda20.NombreRegistroSeleccionado
                     Me.uxfndPropietario.Valor = oFrmBusqueda20.IdRegistroSeleccionado
+                    oFrmBusqueda20.Dispose()
 
                 Else
 
@@ -156,11 +158,12 @@ Public Class CurriculumsAsignaModiForm
 
                     Me.uxfndPropietario.TextoTextBox = oFrmBusqueda.NombreRegistroSeleccionado
                     Me.uxfndPropietario.Valor = oFrmBusqueda.IdRegistroSeleccionado
+                    oFrmBusqueda.Dispose()
 
                 End If
 
             Catch ex As Exception
-
+                Log(ex, Me)
             End Try
         End If
 
