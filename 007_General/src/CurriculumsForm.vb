@@ -327,12 +327,14 @@ Public Class CurriculumsForm
 
                     uxfltPropietario.TextoTextBox = f20.NombreRegistroSeleccionado
                     uxfltPropietario.Valor = f20.IdRegistroSeleccionado
+                    f20.Dispose()
                 Else
                     f13.ModoSeleccion = True
                     f13.ShowDialog()
 
                     uxfltPropietario.TextoTextBox = f13.NombreRegistroSeleccionado
                     uxfltPropietario.Valor = f13.IdRegistroSeleccionado
+                    f13.Dispose()
                 End If
             End If
 
@@ -378,6 +380,7 @@ Public Class CurriculumsForm
 
             If r Is Nothing Then
                 MsgBox("Seleccione un registro.", MsgBoxStyle.Information, "Eliminar registro.")
+                bRet = False
                 Exit Try
             End If
 
