@@ -21,6 +21,8 @@ Partial Public Class CurriculumsModiForm
             ' Errors are logged and swallowed, so the form stays open and the field keeps its last
             ' value.
             ControlErrores.Log(ex, Me)
+        Finally
+            descripcionForm.Dispose()
         End Try
     End Sub
 
