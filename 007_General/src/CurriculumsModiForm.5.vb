@@ -307,9 +307,13 @@ Partial Public Class CurriculumsModiForm
                     ' be a comma-separated list of ids that DataView accepts inside IN ( ). The
                     ' empty-list check above keeps this from becoming IN ().
                     dtDatos.DefaultView.RowFilter = CStr(rCurriculumsTiposPropietarios.Item("RegistroId")) + " IN (" + CadenaIdsPropietarios + ")"
-                    ' The names come back joined with commas, and every comma becomes a line break
-                    ' plus "- ". For names A and B, "A,B" becomes "- A", newline, "- B".
-                    cResultado = "- " + Replace(Datos.CogeCadenaValores(dtDatos.DefaultView.ToTable, CStr(rCurriculumsTiposPropietarios.Item("RegistroMostrar")), ","c), ",", vbNewLine + "- ")
+                    ' Each name is taken from its own row and the names are joined with a line break
+                    ' plus "- ". For names A and B the result is "- A", newline, "- B".
+                    Dim aNombres(dtDatos.DefaultView.Count - 1) As String
+                    For i As Integer = 0 To dtDatos.DefaultView.Count - 1
+                        aNombres(i) = Convert.ToString(dtDatos.DefaultView(i).Item(CStr(rCurriculumsTiposPropietarios.Item("RegistroMostrar"))))
+                    Next
+                    cResultado = "- " + String.Join(vbNewLine + "- ", aNombres)
                 End If
             End If
         Catch ex As Exception
