@@ -70,6 +70,7 @@ Public Class DireccionesEnvioAsignaModiForm
             sFormulario = CStr(IsNullOrNothing(Row("Formulario"), ""))
         Else
             uxfndPropietario.ProcSelect = String.Empty
+            sFormulario = String.Empty
         End If
     End Sub
 
@@ -91,11 +92,13 @@ Public Class DireccionesEnvioAsignaModiForm
                     FormBusqueda20.ShowDialog()
                     uxfndPropietario.TextoTextBox = FormBusqueda20.NombreRegistroSeleccionado
                     uxfndPropietario.Valor = FormBusqueda20.IdRegistroSeleccionado
+                    FormBusqueda20.Dispose()
                 Else
                     FormBusqueda.ModoSeleccion = True
                     FormBusqueda.ShowDialog()
                     uxfndPropietario.TextoTextBox = FormBusqueda.NombreRegistroSeleccionado
                     uxfndPropietario.Valor = FormBusqueda.IdRegistroSeleccionado
+                    FormBusqueda.Dispose()
                 End If
             End If
         Catch ex As Exception
