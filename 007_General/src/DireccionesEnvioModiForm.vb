@@ -162,11 +162,13 @@ Public Class DireccionesEnvioModiForm
                     oForm.ShowDialog()
                     Me.uxfndPropietario.TextoTextBox = oForm.NombreRegistroSeleccionado
                     Me.uxfndPropietario.Valor = oForm.IdRegistroSeleccionado
+                    oForm.Dispose()
                 Else
                     oForm2.ModoSeleccion = True
                     oForm2.ShowDialog()
                     Me.uxfndPropietario.TextoTextBox = oForm2.NombreRegistroSeleccionado
                     Me.uxfndPropietario.Valor = oForm2.IdRegistroSeleccionado
+                    oForm2.Dispose()
                 End If
             End If
         Catch ex As Exception
