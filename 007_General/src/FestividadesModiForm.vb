@@ -47,8 +47,10 @@ Public Class FestividadesModiForm
                     ' AcceptChanges first turns an added row into an unchanged one, so Delete only
                     ' marks it as deleted and leaves it in Rows. Deleting an added row removes it
                     ' outright, which would alter the collection during the For Each.
-                    myDataDataRow.AcceptChanges()
-                    myDataDataRow.Delete()
+                    If myDataDataRow.RowState <> DataRowState.Deleted Then
+                        myDataDataRow.AcceptChanges()
+                        myDataDataRow.Delete()
+                    End If
                 Next
             End If
             uxfndLugar.TextBox.Text = ""
@@ -79,6 +81,9 @@ Public Class FestividadesModiForm
             Dim myDataDataRow As DataRow
             ' Needs the table loaded by PostInicializacion, or this throws and is only logged.
             ' Only one of the three id columns is filled; the others stay null.
+            If Recursos.Comun.Datos.IsNullOrNothing(uxfndLugar.Valor, 0) = 0 Then
+                MsgBox("Debe selecionar un lugar", MsgBoxStyle.Information, "Añadir lugar") : Exit Sub
+            End If
             myDataDataRow = myDataTableLugares.NewRow
             With myDataDataRow
                 .Item("Nombre") = uxfndLugar.TextoTextBox
