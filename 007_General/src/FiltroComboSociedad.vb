@@ -40,9 +40,11 @@ Public Class FiltroComboSociedad
                     ' If the current company is not in the list, the first company is chosen
                     ' instead.
                     If Me.ComboBox.SelectedIndex = -1 And Me.ComboBox.Items.Count > 0 Then Me.ComboBox.SelectedIndex = 0
+                    bPrimerChequeo = False
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            Recursos.Comun.ControlErrores.Log(ex, Me)
         End Try
     End Sub
 
