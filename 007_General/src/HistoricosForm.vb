@@ -6,6 +6,7 @@ Public Class HistoricosForm
     Inherits Recursos.Comun.ControlUX.GalvaraFormBusqueda20
 
     Private iRowIndex As Integer = -1
+    Private oUltimoRegistro As DataRow = Nothing
     Private bPermitirConfiguracionMenuGrid As Boolean = True
 
 #Region "Properties"
@@ -118,9 +119,9 @@ Public Class HistoricosForm
 
         Try
             ' CellEnter fires for every cell, so the snapshot is parsed again only when the row
-            ' changes.
-            If e.RowIndex <> iRowIndex Then
-                m_Dr = CogeRegistroActual(uxgrd)
+            ' or the record under it changes.
+            m_Dr = CogeRegistroActual(uxgrd)
+            If e.RowIndex <> iRowIndex OrElse m_Dr IsNot oUltimoRegistro Then
                 If m_Dr IsNot Nothing Then
                     Dim stringReader As New System.IO.StringReader(m_Dr("RegistroXML").ToString)
                     m_MyXMLData = New System.Data.DataSet
@@ -148,6 +149,7 @@ Public Class HistoricosForm
                 ' This is updated only after a successful load, so a failed row is retried on the
                 ' next cell entered.
                 iRowIndex = e.RowIndex
+                oUltimoRegistro = m_Dr
             End If
 
         Catch ex As System.Exception
@@ -196,10 +198,11 @@ Public Class HistoricosForm
                 End If
             End While
 
-            'Cargamos los campos de nuevo
-            If uxfltCampos.Checked Then
-                uxfltCampos.CargaDatos()
-            End If
+        End If
+
+        'Cargamos los campos de nuevo
+        If uxfltCampos.Checked Then
+            uxfltCampos.CargaDatos()
         End If
     End Sub
 
