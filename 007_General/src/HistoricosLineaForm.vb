@@ -209,7 +209,7 @@ Public Class HistoricosLineaForm
                     ' Identity and date columns are skipped so that only data fields are
                     ' highlighted.
                     If Not uxgrd.Columns(j).Name = "IdIdentidad" AndAlso Not uxgrd.Columns(j).Name = "FechaModificacion" Then
-                        If CStr(uxgrd.Rows(i).Cells(j).Value) <> CStr(uxgrd.Rows(i - 1).Cells(j).Value) Then
+                        If Not Object.Equals(uxgrd.Rows(i).Cells(j).Value, uxgrd.Rows(i - 1).Cells(j).Value) Then
                             uxgrd.Rows(i - 1).Cells(j).Style.BackColor = Color.Salmon
                         End If
                     End If
