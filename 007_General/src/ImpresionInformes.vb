@@ -825,9 +825,9 @@ Partial Public Class ImpresionInformes
 
         Dim myPropiedadesDatosModi As New ModuloArchivos.PropiedadesDatosModi
         With myPropiedadesDatosModi
-            ' TrimEnd treats the extension as a set of characters. For "informe.pdf" the set
-            ' is '.', 'p', 'd', 'f' and the result is "informe".
-            .NombreArchivo = myInfoArchivo.Name.TrimEnd(myInfoArchivo.Extension.ToCharArray()).TrimEnd(".")
+            ' The extension is removed from the name. For "informe.pdf" the result is
+            ' "informe".
+            .NombreArchivo = IO.Path.GetFileNameWithoutExtension(myInfoArchivo.Name)
             .IdTipoPropietario = iIdTipoPropietario
             .IdPropietario = idPropietario
             .CadenaIdsPropietario = idsPropietarios
@@ -1598,6 +1598,8 @@ Partial Public Class ImpresionInformes
         End With
 
         Datos.Execute("up_in_Informes_Update_Scripts", myGestorParametros)
+
+        Return True
 
     End Function
 
