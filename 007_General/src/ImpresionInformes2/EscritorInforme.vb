@@ -89,7 +89,7 @@ Public MustInherit Class EscritorInforme
                                "@IdInforme", informe.InformeBase.DataRow("IdInforme"))
         For Each registroParametroInforme As DataRow In dataTable.Rows
             j += 1
-            ReDim Preserve parametros(j) : parametros.SetValue(informe.ListaRegistros(0)(CStr(registroParametroInforme("CampoValor"))), j)
+            ReDim Preserve parametros(j) : parametros.SetValue(If(informe.ListaRegistros.Count > 0, informe.ListaRegistros(0)(CStr(registroParametroInforme("CampoValor"))), Nothing), j)
         Next
         Return parametros
     End Function
