@@ -143,6 +143,7 @@ Partial Public Class ImpresionInformes2
 
         For Each rowInforme As DataRow In Me.DataTableInformes.Rows
             informe = CrearInformeDesdeDataRow(rowInforme)
+            If informe Is Nothing Then Continue For
 
             'Si se generan informes individuales
             If CStr(informe.DataRow("TipoImpresion")) = "Individual" Then
@@ -196,6 +197,7 @@ Partial Public Class ImpresionInformes2
                 If Not proceso.HasExited Then
                     proceso.Kill()
                 End If
+                proceso.Dispose()
 
                 My.Computer.FileSystem.DeleteFile(sRutaDestino)
             Else
