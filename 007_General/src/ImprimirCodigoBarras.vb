@@ -241,13 +241,14 @@ Public Class ImprimirCodigoBarras
             If CInt(myDataSet.Tables("Informes").Rows(0).Item("Comprimido")) = 1 Then
                 Dim sRutaExe As String = Comun.WindowsAPI.CogerCarpetaTemporalGalvara & "\Informes\" & sNombreInforme.Substring(0, InStrRev(sNombreInforme, ".")) & "exe"
                 Comun.Datos.ConvertirBinarioEnArchivo(sRutaExe, myDataSet.Tables("Informes").Rows(0).Item("Informe"))
-                Dim myProceso As New Process
-                myProceso.StartInfo.FileName = sRutaExe
-                myProceso.Start()
-                myProceso.WaitForExit()
-                If Not myProceso.HasExited Then
-                    myProceso.Kill()
-                End If
+                Using myProceso As New Process
+                    myProceso.StartInfo.FileName = sRutaExe
+                    myProceso.Start()
+                    myProceso.WaitForExit()
+                    If Not myProceso.HasExited Then
+                        myProceso.Kill()
+                    End If
+                End Using
                 My.Computer.FileSystem.DeleteFile(sRutaExe)
             Else
                 Comun.Datos.ConvertirBinarioEnArchivo(sRuta, myDataSet.Tables("Informes").Rows(0).Item("Informe"))
