@@ -46,8 +46,7 @@ Public Class IncidenciasClasificacionesForm
         Dim dt As New DataTable
 
         Try
-            ' Set before the lookup, so the check also passes when no row is selected or the query
-            ' throws.
+            ' Set before the lookup, so the check also passes when no row is selected.
             ComprobacionEliminar = True
 
             dr = CogeRegistroActual(uxgrd)
@@ -66,6 +65,7 @@ Public Class IncidenciasClasificacionesForm
 
         Catch ex As Exception
             Log(ex, Me, True, "[ComprobacionEliminar]")
+            ComprobacionEliminar = False
         End Try
 
     End Function
