@@ -133,7 +133,7 @@ Partial Class IncidenciasClasificacionesModiForm
         'uxbtnEliminar
         '
         Me.uxbtnEliminar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.uxbtnEliminar.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.uxbtnEliminar.DialogResult = System.Windows.Forms.DialogResult.None
         Me.uxbtnEliminar.Enabled = False
         Me.uxbtnEliminar.Location = New System.Drawing.Point(575, 286)
         Me.uxbtnEliminar.Name = "uxbtnEliminar"
@@ -145,7 +145,7 @@ Partial Class IncidenciasClasificacionesModiForm
         'uxbtnAñadir
         '
         Me.uxbtnAñadir.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.uxbtnAñadir.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.uxbtnAñadir.DialogResult = System.Windows.Forms.DialogResult.None
         Me.uxbtnAñadir.Enabled = False
         Me.uxbtnAñadir.Location = New System.Drawing.Point(575, 256)
         Me.uxbtnAñadir.Name = "uxbtnAñadir"
