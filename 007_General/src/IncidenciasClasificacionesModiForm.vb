@@ -226,8 +226,8 @@ Public Class IncidenciasClasificacionesModiForm
                 Return False
             End If
             'Verificamos que el tipo de propietario no se haya asignado en el grid
-            myDataTableAsociados.DefaultView.RowFilter = "IdTipoPropietario = " & CStr(uxcmbAsociado.Valor)
-            If myDataTableAsociados.DefaultView.ToTable.Rows.Count > 0 Then
+            ' Select looks at the current rows without filtering the grid's view.
+            If myDataTableAsociados.Select("IdTipoPropietario = " & CStr(uxcmbAsociado.Valor)).Length > 0 Then
                 uxErrorProvider.SetError(uxcmbAsociado, "Este tipo de propietario ya se asigno.")
                 Return False
             End If
