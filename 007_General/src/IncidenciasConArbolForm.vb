@@ -675,9 +675,9 @@ Public Class IncidenciasConArbolForm
                 uxSplitContainerRaiz.Top = uxGroupBoxFiltros.Top + uxGroupBoxFiltros.Height
             Else
                 ' When hiding, the grid grows by the filter height but never past the content
-                ' panel minus 4. With content 683, grid 571 and filters 98: 571 + 98 = 669 ≤ 683,
+                ' panel minus 4. With content 683, grid 571 and filters 98: 571 + 98 = 669 ≤ 679,
                 ' so the height becomes 669.
-                If uxToolStripContainer.ContentPanel.Height >= uxSplitContainerRaiz.Height + uxGroupBoxFiltros.Height Then
+                If uxToolStripContainer.ContentPanel.Height - 4 >= uxSplitContainerRaiz.Height + uxGroupBoxFiltros.Height Then
                     uxSplitContainerRaiz.Height = uxSplitContainerRaiz.Height + uxGroupBoxFiltros.Height
                 Else
                     uxSplitContainerRaiz.Height = uxToolStripContainer.ContentPanel.Height - 4
