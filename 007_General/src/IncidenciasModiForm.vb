@@ -259,6 +259,7 @@ Public Class IncidenciasModiForm
 
             If Me.bCargado Then
                 If IsNumeric(Me.uxcmbTipoPropietario_Asociado.Valor) AndAlso Me.IdCampoEspecificoTipoPropietario_TipoIncidencia > 0 Then
+                    Me.uxSplitContainer.Panel2Collapsed = False
                     Me.myListCampos_TipoIncidencia = CamposEspecificosCargarCampos(Me, Me.uxTableLayoutPanel_TipoIncidencia, _
                                                              Me.IdCampoEspecificoTipoPropietario_TipoIncidencia, _
                                                              Me.uxcmbTipoPropietario_Asociado.Valor, Me.Id, Me.sContraseña)
@@ -392,11 +393,13 @@ Public Class IncidenciasModiForm
                     oFormBusq20.ShowDialog()
                     Me.uxfndPropietario_Asociado.TextoTextBox = oFormBusq20.NombreRegistroSeleccionado
                     Me.uxfndPropietario_Asociado.Valor = oFormBusq20.IdRegistroSeleccionado
+                    oFormBusq20.Dispose()
                 Else
                     oFormBusq.ModoSeleccion = True
                     oFormBusq.ShowDialog()
                     Me.uxfndPropietario_Asociado.TextoTextBox = oFormBusq.NombreRegistroSeleccionado
                     Me.uxfndPropietario_Asociado.Valor = oFormBusq.IdRegistroSeleccionado
+                    oFormBusq.Dispose()
                 End If
             Catch ex As Exception
                 ControlErrores.Log(ex, Me, True, "[uxfndPropietario_Asociado_ClickBoton]")
@@ -428,11 +431,13 @@ Public Class IncidenciasModiForm
                     oFormBusq20.ShowDialog()
                     Me.uxfndPropietario_Realizador.TextoTextBox = oFormBusq20.NombreRegistroSeleccionado
                     Me.uxfndPropietario_Realizador.Valor = oFormBusq20.IdRegistroSeleccionado
+                    oFormBusq20.Dispose()
                 Else
                     oFormBusq.ModoSeleccion = True
                     oFormBusq.ShowDialog()
                     Me.uxfndPropietario_Realizador.TextoTextBox = oFormBusq.NombreRegistroSeleccionado
                     Me.uxfndPropietario_Realizador.Valor = oFormBusq.IdRegistroSeleccionado
+                    oFormBusq.Dispose()
                 End If
             Catch ex As Exception
                 ControlErrores.Log(ex, Me, True, "[uxfndPropietario_Realizador_ClickBoton]")
@@ -464,11 +469,13 @@ Public Class IncidenciasModiForm
                     oFormBusq20.ShowDialog()
                     Me.uxfndPropietario_Resolucion.TextoTextBox = oFormBusq20.NombreRegistroSeleccionado
                     Me.uxfndPropietario_Resolucion.Valor = oFormBusq20.IdRegistroSeleccionado
+                    oFormBusq20.Dispose()
                 Else
                     oFormBusq.ModoSeleccion = True
                     oFormBusq.ShowDialog()
                     Me.uxfndPropietario_Resolucion.TextoTextBox = oFormBusq.NombreRegistroSeleccionado
                     Me.uxfndPropietario_Resolucion.Valor = oFormBusq.IdRegistroSeleccionado
+                    oFormBusq.Dispose()
                 End If
             Catch ex As Exception
                 ControlErrores.Log(ex, Me, True, "[uxfndPropietario_Resolucion_ClickBoton]")
@@ -519,15 +526,23 @@ Public Class IncidenciasModiForm
             Else
                 Me.uxErrorProvider.SetError(Me.uxpckFechaCreacion, String.Empty)
             End If
-            ' The typed text is checked, not the selected id, so text with no matching record
-            ' still passes this test.
-            If String.IsNullOrEmpty(Me.uxfndPropietario_Realizador.TextBox.Text) Then
+            If String.IsNullOrEmpty(Me.uxpckFecha.Valor) Then
+                Me.uxErrorProvider.SetError(Me.uxpckFecha, "Por favor, introduzca una fecha.")
+                ValidarDatos = False
+            Else
+                Me.uxErrorProvider.SetError(Me.uxpckFecha, String.Empty)
+            End If
+            ' Both the typed text and the selected id are checked, so text with no matching
+            ' record does not pass this test.
+            If String.IsNullOrEmpty(Me.uxfndPropietario_Realizador.TextBox.Text) _
+                OrElse Me.uxfndPropietario_Realizador.ValorNullableOfInteger.GetValueOrDefault() <= 0 Then
                 Me.uxErrorProvider.SetError(Me.uxfndPropietario_Realizador, "Por favor, seleccione el registro que crea la incidencia.")
                 ValidarDatos = False
             Else
                 Me.uxErrorProvider.SetError(Me.uxfndPropietario_Realizador, String.Empty)
             End If
-            If String.IsNullOrEmpty(Me.uxfndPropietario_Asociado.TextBox.Text) Then
+            If String.IsNullOrEmpty(Me.uxfndPropietario_Asociado.TextBox.Text) _
+                OrElse Me.uxfndPropietario_Asociado.ValorNullableOfInteger.GetValueOrDefault() <= 0 Then
                 Me.uxErrorProvider.SetError(Me.uxfndPropietario_Asociado, "Por favor, seleccione el registro al que se asocia la incidencia.")
                 ValidarDatos = False
             Else
