@@ -260,7 +260,7 @@ Public Class IncidenciasTipificacionModiForm
     Private Sub uxTree_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles uxTree.DragDrop
         Try
             ' Check that there is a TreeNode being dragged.
-            If mDropp Is Nothing = False Then
+            If mDropp Is Nothing = False AndAlso Not mDropp Is mDragg Then
                 ' Remove the node from its current location and
                 ' insert it at the drop location.
                 uxTree.Nodes.Remove(mDragg)
