@@ -162,7 +162,7 @@ Partial Class IncidenciasTipificacionTiposPropietariosModiForm
         'uxbtnEliminar
         '
         Me.uxbtnEliminar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.uxbtnEliminar.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.uxbtnEliminar.DialogResult = System.Windows.Forms.DialogResult.None
         Me.uxbtnEliminar.Enabled = False
         Me.uxbtnEliminar.Location = New System.Drawing.Point(479, 172)
         Me.uxbtnEliminar.Name = "uxbtnEliminar"
@@ -174,7 +174,7 @@ Partial Class IncidenciasTipificacionTiposPropietariosModiForm
         'uxbtnAñadir
         '
         Me.uxbtnAñadir.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.uxbtnAñadir.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.uxbtnAñadir.DialogResult = System.Windows.Forms.DialogResult.None
         Me.uxbtnAñadir.Enabled = False
         Me.uxbtnAñadir.Location = New System.Drawing.Point(479, 142)
         Me.uxbtnAñadir.Name = "uxbtnAñadir"
