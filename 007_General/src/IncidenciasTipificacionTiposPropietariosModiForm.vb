@@ -165,10 +165,9 @@ Public Class IncidenciasTipificacionTiposPropietariosModiForm
                 Return False
             Else
                 'Antes de insertar, comprobamos que no exista.
-                myDataTableAsociados.DefaultView.RowFilter = "IdTipoPropietario = " & CStr(uxcmbAsociado.Valor)
-                ' DefaultView shows only current rows by default, so a type removed earlier in
-                ' this session can be added again.
-                If myDataTableAsociados.DefaultView.ToTable.Rows.Count > 0 Then
+                ' Select returns only current rows, so a type removed earlier in this session can be
+                ' added again. The grid's view is not filtered.
+                If myDataTableAsociados.Select("IdTipoPropietario = " & CStr(uxcmbAsociado.Valor)).Length > 0 Then
                     uxErrorProvider.SetError(uxcmbAsociado, "Este tipo de propietario ya se asigno.")
                     Return False
                 End If
