@@ -65,11 +65,13 @@ Public Class InformesActualizacionForm
             If Me.iIdClienteAplicacion = Nothing Then
                 MsgBox("No se ha introducido el ID del cliente en la aplicación.", MsgBoxStyle.Exclamation, "Error")
                 Me.Close()
+                Exit Sub
             End If
 
             If Me.iIdOrigenImpresion = Nothing Then
                 MsgBox("No se ha introducido el ID del origen de impresión.", MsgBoxStyle.Exclamation, "Error")
                 Me.Close()
+                Exit Sub
             End If
 
 
@@ -411,7 +413,7 @@ Public Class InformesActualizacionForm
                     Dim ds As New DataSet
                     ds.ReadXml(sReader)
 
-                    If ds Is Nothing Then
+                    If ds Is Nothing OrElse FaltanTablasInforme(ds) Then
 
                         MsgBox("No se ha cargado correctamente los datos del informe " & CStr(rowerSolvaza.Item("Nombre")) & ".", MsgBoxStyle.Exclamation, "Actualizar")
 
@@ -861,16 +863,29 @@ Public Class InformesActualizacionForm
 
     End Sub
 
+    Private Function FaltanTablasInforme(ByVal ds As DataSet) As Boolean
+        For Each nombre As String In New String() {"Informes", "Informes_OrigenesImpresion", "OrigenesImpresion", _
+                                                   "Informes_OrigenesImpresion_TiposDato", "TiposDato", "Consultas", _
+                                                   "Sustituciones", "TablasWord", "TablasWordPersonalizado", "Imagenes", _
+                                                   "Parametros", "Filtros"}
+            If ds.Tables(nombre) Is Nothing Then Return True
+        Next
+        For Each nombre As String In New String() {"Informes", "Informes_OrigenesImpresion", "OrigenesImpresion"}
+            If ds.Tables(nombre).Rows.Count = 0 Then Return True
+        Next
+        Return False
+    End Function
+
     Private Sub uxgrdInformes_CellDoubleClick(ByVal sender As Object, ByVal e As EventArgs) _
         Handles uxgrdInformes.CellDoubleClick
         Try
             Dim _dataRow As DataRow
             If uxgrdInformes.Rows.Count > 0 Then
                 _dataRow = CogeRegistroActual(uxgrdInformes)
-                ' Double-click turns No or Actualizado into Sí. Sí and any other value become No.
+                ' Double-click turns No or Actualizado into Sí. Sí becomes No, and Eliminado is kept.
                 If CStr(_dataRow.Item("Actualizar")) = "No" OrElse CStr(_dataRow.Item("Actualizar")) = "Actualizado" Then
                     _dataRow.Item("Actualizar") = "Sí"
-                Else
+                ElseIf CStr(_dataRow.Item("Actualizar")) <> "Eliminado" Then
                     _dataRow.Item("Actualizar") = "No"
                 End If
             End If
