@@ -258,7 +258,7 @@ Public Class InformesConfiguracionEnviosModiForm
         ' Attachment types are always deleted. They are reinserted only when the checkbox is on,
         ' and then only for rows with Asignado = 1 (null counts as 0).
         Execute("up_in_ConfiguracionEnvios_TiposArchivos_Delete", "@IdConfiguracionEnvios", Id)
-        If uxchkIncluirAdjuntos.Checked Then
+        If uxchkIncluirAdjuntos.Checked AndAlso myDataTableIncluirAdjuntos IsNot Nothing Then
             For Each myRow In myDataTableIncluirAdjuntos.Rows
                 If CInt(IsNull(myRow("Asignado"), 0)) = 1 Then
                     myGestor = New GestorParametros
@@ -326,7 +326,7 @@ Public Class InformesConfiguracionEnviosModiForm
         uxgrdIncluirAdjuntos.Enabled = uxchkIncluirAdjuntos.Checked
 
         ' Turning attachments off marks every type as not assigned, so re-enabling starts empty.
-        If Not uxchkIncluirAdjuntos.Checked Then
+        If Not uxchkIncluirAdjuntos.Checked AndAlso myDataTableIncluirAdjuntos IsNot Nothing Then
             Dim myRow As DataRow
             For Each myRow In myDataTableIncluirAdjuntos.Rows
                 myRow("Asignado") = 0
