@@ -27,6 +27,7 @@ Public Class InformesConsultasEmailModiForm
             If iIdOrigenImpresion = Nothing Then
                 MsgBox("No se ha introducido el ID del origen de impresión.", MsgBoxStyle.Exclamation, "Error")
                 Me.Close()
+                Exit Sub
             End If
 
             Recursos.Comun.ControlUX.CargaIconos(Me)
