@@ -121,7 +121,7 @@ Public Class InformesFiltrosValoresForm
         End Try
     End Sub
 
-    Private Sub uxfltFiltro_CheckedChanged(sender As Object, e As System.EventArgs) Handles uxfltFiltro.CheckedChanged
+    Private Sub uxfltFiltro_CheckedChanged(sender As Object, e As System.EventArgs) Handles uxfltFiltro.CheckedChanged, uxfltFiltro.SelectedValueChanged
         Dim dr As DataRow
         Try
 
