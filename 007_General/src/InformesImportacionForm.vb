@@ -119,6 +119,8 @@ Public Class InformesImportacionForm
     End Sub
 
     Private Sub Guardar(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim bArchivosEnUso As Boolean
+
         Try
             For Each dataRowArchivos As DataRow In myDataTableArchivos.Rows
                 If My.Computer.FileSystem.FileExists(GLOBAL_Ruta & "\" & CStr(dataRowArchivos("Ensamblado"))) Then
@@ -131,6 +133,7 @@ Public Class InformesImportacionForm
 
                                 If ArchivoEnUso(dataRowArchivos("Archivo")) = True Then
                                     MsgBox("Puede que el archivo " & CStr(dataRowArchivos("Archivo")) & " esté en uso.", MsgBoxStyle.Information, "Información")
+                                    bArchivosEnUso = True
                                 Else
                                     Dim myGestorDocumentos As New GestorDocumentos
                                     myGestorDocumentos.Ruta = dataRowArchivos("Archivo")
@@ -157,7 +160,11 @@ Public Class InformesImportacionForm
                 End If
             Next
 
-            MsgBox("Datos importados correctamente.", MsgBoxStyle.Information, "Información")
+            If bArchivosEnUso Then
+                MsgBox("No se han importado todos los datos.", MsgBoxStyle.Information, "Información")
+            Else
+                MsgBox("Datos importados correctamente.", MsgBoxStyle.Information, "Información")
+            End If
         Catch ex As Exception
             Log(ex, Me)
         End Try
@@ -289,7 +296,9 @@ Public Class InformesImportacionForm
                     stringReader = New IO.StringReader(anotoEnBBDDWS.ObtenerInformesTodo(myDataRow("IdInforme"), idOrigenImpresion, GLOBAL_IdAplicacionDistribucion, idClienteAplicacion))
                     dataSetInforme.ReadXml(stringReader)
 
-                    If dataSetInforme Is Nothing Then
+                    If dataSetInforme.Tables("Informes") Is Nothing OrElse dataSetInforme.Tables("Informes").Rows.Count = 0 _
+                        OrElse dataSetInforme.Tables("Informes_OrigenesImpresion") Is Nothing OrElse dataSetInforme.Tables("Informes_OrigenesImpresion").Rows.Count = 0 _
+                        OrElse dataSetInforme.Tables("OrigenesImpresion") Is Nothing OrElse dataSetInforme.Tables("OrigenesImpresion").Rows.Count = 0 Then
                         MsgBox("No se ha cargado correctamente los datos del informe " & CStr(myDataRow("Nombre")) & ".", MsgBoxStyle.Exclamation, "Actualizar")
                         GoTo siguiente
                     End If
@@ -371,16 +380,16 @@ Public Class InformesImportacionForm
                     End If
 
                     myGestorParametros = New GestorParametros
-                    myGestorParametros.Add("@IdOrigenImpresion", iIdOrigenImpresion)
+                    myGestorParametros.Add("@IdOrigenImpresion", idOrigenImpresion)
                     myGestorParametros.Add("@Nombre", dataTableOrigenesImpresion.Rows(0)("Nombre"))
                     myGestorParametros.Add("@IdAplicacion", dataTableOrigenesImpresion.Rows(0)("IdAplicacion"))
-                    If Datos.Select("up_in_OrigenesImpresion_Select", "@IdOrigenImpresion", iIdOrigenImpresion).Rows.Count = 0 Then
+                    If Datos.Select("up_in_OrigenesImpresion_Select", "@IdOrigenImpresion", idOrigenImpresion).Rows.Count = 0 Then
                         Datos.Execute("up_in_OrigenesImpresion_Insert", myGestorParametros)
                     Else
                         Datos.Execute("up_in_OrigenesImpresion_Update", myGestorParametros)
                     End If
 
-                    Datos.Execute("up_in_Informes_OrigenesImpresion_TiposDato_Delete_IdInforme", "@IdInforme", myDataRow("IdInforme"), "@IdOrigenImpresion", iIdOrigenImpresion)
+                    Datos.Execute("up_in_Informes_OrigenesImpresion_TiposDato_Delete_IdInforme", "@IdInforme", myDataRow("IdInforme"), "@IdOrigenImpresion", idOrigenImpresion)
                     For Each dataCatchRowInformesOrigenesImpresionTiposDato In dataTableInformesOrigenesImpresionTiposDato.Rows
                         myGestorParametros = New GestorParametros
                         myGestorParametros.Add("@IdInformeOrigenImpresionTipoDato", dataCatchRowInformesOrigenesImpresionTiposDato("IdInformeOrigenImpresionTipoDato"))
@@ -525,6 +534,7 @@ siguiente:
                 End If
             End If
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Log(ex, Me)
         End Try
     End Sub
