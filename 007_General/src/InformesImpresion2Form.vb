@@ -41,6 +41,7 @@ Public Class InformesImpresion2Form
     ''' DiseñadorActiveReport_FormClosed reads it to save the edited file back.
     ''' </summary>
     Private myDataRowInformeEditado As DataRow
+    Private myInformesEditados As New Dictionary(Of Form, DataRow)
     Private WithEvents myInformesConfiguracionEnviosForm As InformesConfiguracionEnviosForm
     Private _ResaltarBotonActualizacion As Boolean
     ''' <summary>
@@ -392,7 +393,7 @@ Public Class InformesImpresion2Form
                 Next
             Next
         Catch ex As Exception
-
+            ControlErrores.Log(ex, Me)
         End Try
     End Sub
 
@@ -607,6 +608,7 @@ Public Class InformesImpresion2Form
             Dim oForm As New InformesPersonalizadosConfiguracionModiForm
             oForm.Id = 1
             oForm.ShowDialog()
+            oForm.Dispose()
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
         End Try
@@ -836,6 +838,7 @@ Public Class InformesImpresion2Form
                             If bPersonalizado Then
                                 oFormulario = CType(oForm, Form)
                                 AddHandler oFormulario.FormClosed, AddressOf DiseñadorActiveReport_FormClosed
+                                myInformesEditados(oFormulario) = myDataRowInformeEditado
                             End If
 
 
@@ -876,11 +879,14 @@ Public Class InformesImpresion2Form
 
     ''' <summary>
     ''' Reads the designed file back from the temporary folder and stores it for the report in
-    ''' myDataRowInformeEditado. That field holds only the last .rpx opened, so it decides which
-    ''' report is saved.
+    ''' myDataRowInformeEditado. That field is first set to the row kept for the closing designer,
+    ''' so each designer saves its own report.
     ''' </summary>
     Private Sub DiseñadorActiveReport_FormClosed(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
+            Dim oFormularioCerrado As Form = CType(sender, Form)
+            myDataRowInformeEditado = myInformesEditados(oFormularioCerrado)
+            myInformesEditados.Remove(oFormularioCerrado)
             Dim sRutaServidor As String = Recursos.Comun.WindowsAPI.CogerCarpetaTemporalGalvara & "\Informes\" & myDataRowInformeEditado("Nombre").ToString.ToLower
             Dim byInforme As Byte() = Recursos.Comun.Datos.ConvertirArchivoEnBinario(sRutaServidor)
 
@@ -1004,7 +1010,8 @@ Public Class InformesImpresion2Form
                 uxfndPlantilla.Valor = 0
             End If
             ActualizarConfiguracionEnvios()
-        Catch
+        Catch ex As Exception
+            ControlErrores.Log(ex, Me)
         End Try
     End Sub
 
@@ -1111,8 +1118,12 @@ Public Class InformesImpresion2Form
         If uxbtnActualizar.InvokeRequired Then
             Dim oCodigoLlamada As New MostrarBotonActualizacionesCallBack(AddressOf MostrarBotonActualizaciones)
             ' Invoke blocks the worker until the UI thread has run this call again with the same
-            ' value.
-            Me.Invoke(oCodigoLlamada, New Object() {bActualizar})
+            ' value. If the form has been closed meanwhile, there is nothing to highlight.
+            Try
+                uxbtnActualizar.Invoke(oCodigoLlamada, New Object() {bActualizar})
+            Catch ex As ObjectDisposedException
+            Catch ex As InvalidOperationException
+            End Try
         Else
             ResaltarBotonActualizacion = bActualizar
             If bActualizar Then
