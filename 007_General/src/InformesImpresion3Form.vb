@@ -32,9 +32,11 @@ Public Class InformesImpresion3Form
     Private sTextoImprimir As String = "Imprimir"
     ''' <summary>
     ''' Holds the row of the most recent .rpx opened for editing. DiseñadorActiveReport_FormClosed
-    ''' reads the file name and the original bytes from it.
+    ''' reads the file name and the original bytes from the row kept for each designer in
+    ''' myDictInformesEditados.
     ''' </summary>
     Private myDataRowInformeEditado As DataRow
+    Private myDictInformesEditados As New Dictionary(Of Form, DataRow)
     Private WithEvents myInformesConfiguracionEnviosForm As InformesConfiguracionEnviosForm
     ''' <summary>
     ''' Replaced by CargarElementosOrigen. CellClick compares column indexes against the instance
@@ -270,7 +272,7 @@ Public Class InformesImpresion3Form
     End Sub
 
     Private Sub CargarConsultasEmail()
-        ' Errors here are swallowed without logging. Addresses already merged stay in the table.
+        ' Errors here are logged. Addresses already merged stay in the table.
         Try
             ' An Email column is ensured in both the DataTable and the grid before any query runs,
             ' so the merge below can write to it.
@@ -305,7 +307,7 @@ Public Class InformesImpresion3Form
                         ' Both ids go through CInt, so CampoId must hold integer values.
                         If CInt(_drRegistro(myImpresionInformes.CampoId)) = CInt(_drEmail("Id")) Then
                             If Datos.CogeTextoSinNulos(_drEmail("Email")) <> String.Empty _
-                                AndAlso Not Datos.CogeTextoSinNulos(_drRegistro("Email")).ToLower.Contains(Datos.CogeTextoSinNulos(_drEmail("Email")).ToLower) Then
+                                AndAlso Not Datos.CogeTextoSinNulos(_drRegistro("Email")).ToLower.Split(";"c).Contains(Datos.CogeTextoSinNulos(_drEmail("Email")).ToLower) Then
 
                                 If Datos.CogeTextoSinNulos(_drRegistro("Email")) = String.Empty Then
                                     _drRegistro("Email") = _drEmail("Email")
@@ -318,7 +320,8 @@ Public Class InformesImpresion3Form
                 Next
             Next
 
-        Catch
+        Catch ex As Exception
+            Call Recursos.Comun.ControlErrores.Log(ex, Me)
         End Try
     End Sub
 
@@ -571,6 +574,7 @@ Public Class InformesImpresion3Form
                             If bGuardarEnBD Then
                                 frmInformePadre = CType(objInformePadre, Form)
                                 AddHandler frmInformePadre.FormClosed, AddressOf DiseñadorActiveReport_FormClosed
+                                myDictInformesEditados(frmInformePadre) = myDataRowInformeEditado
                             End If
                         End If
 
@@ -623,12 +627,14 @@ Public Class InformesImpresion3Form
 
     Private Sub DiseñadorActiveReport_FormClosed(sender As Object, e As EventArgs)
         Try
-            Dim sRuta As String = WindowsAPI.CogerCarpetaTemporalGalvara & "\Informes\" & myDataRowInformeEditado("Nombre").ToString.ToLower
+            Dim drInforme As DataRow = myDictInformesEditados(CType(sender, Form))
+            myDictInformesEditados.Remove(CType(sender, Form))
+            Dim sRuta As String = WindowsAPI.CogerCarpetaTemporalGalvara & "\Informes\" & drInforme("Nombre").ToString.ToLower
             Dim arrInforme As Byte() = Datos.ConvertirArchivoEnBinario(sRuta)
-            ' The update runs only when the file bytes differ from those loaded when the designer
-            ' was opened.
-            Dim bEstanIgual As Boolean = arrInforme IsNot Nothing AndAlso CType(myDataRowInformeEditado("Informe"), Byte()).SequenceEqual(arrInforme)
-            If Not bEstanIgual Then Call Datos.Execute("up_in_Informes_Update_Informe", "@IdInforme", myDataRowInformeEditado("IdInforme"), "@Informe", arrInforme)
+            ' The update runs only when the file was read and its bytes differ from those loaded
+            ' when the designer was opened.
+            Dim bEstanIgual As Boolean = arrInforme IsNot Nothing AndAlso CType(drInforme("Informe"), Byte()).SequenceEqual(arrInforme)
+            If Not bEstanIgual AndAlso arrInforme IsNot Nothing Then Call Datos.Execute("up_in_Informes_Update_Informe", "@IdInforme", drInforme("IdInforme"), "@Informe", arrInforme)
         Catch ex As Exception
             Call Recursos.Comun.ControlErrores.Log(ex, Me)
         End Try
@@ -776,6 +782,7 @@ Public Class InformesImpresion3Form
             ' value if it had been set earlier.
             uxchkAgruparEnBlanco.Checked = IIf(CInt(_drConfiguracion("AgruparEnBlanco")) = 1, True, False)
             uxchkEnviarSinVisualizar.Checked = IIf(CInt(_drConfiguracion("EnviarSinVisualizar")) = 1, True, False)
+            uxchkAgruparInformes.Enabled = False
             ' The settings are also written directly because CheckedChanged fires only on a real
             ' change, and the AgruparEmail handler can force AgruparInformes. This keeps
             ' ConfiguracionEnviar equal to the profile.
@@ -827,7 +834,11 @@ Public Class InformesImpresion3Form
 
     Private Sub ComprobarActualizaciones()
         ' Runs on a worker thread.
-        MostrarBotonActualizaciones(myImpresionInformes.ComprobarActualizaciones)
+        Try
+            MostrarBotonActualizaciones(myImpresionInformes.ComprobarActualizaciones)
+        Catch ex As Exception
+            ' The check is optional; if it fails or the form is gone, the button stays as it is.
+        End Try
     End Sub
 
     Delegate Sub MostrarBotonActualizacionesCallBack(ByVal actualizar As Boolean)
@@ -838,7 +849,7 @@ Public Class InformesImpresion3Form
         If IsDisposed OrElse Not IsHandleCreated Then Exit Sub
         If uxbtnActualizar.InvokeRequired Then
             Dim d As New MostrarBotonActualizacionesCallBack(AddressOf MostrarBotonActualizaciones)
-            Me.Invoke(d, New Object() {actualizar})
+            uxbtnActualizar.Invoke(d, New Object() {actualizar})
         Else
             If (actualizar) Then
                 Call ControlUX.LlamaAtencion(uxbtnActualizar, 200, 40, Color.OrangeRed, 3)
