@@ -8,6 +8,7 @@ Public Class InformesImpresionBasicoForm
     Inherits Recursos.Comun.ControlUX.GalvaraForm
 
     Private myDataRowInformeEditado As DataRow
+    Private myDiccionarioInformesEditados As New Dictionary(Of Object, DataRow)
     Private myDataSetImpresoras As DataSet
     ''' <summary>
     ''' This stays true until the first Shown has finished.
@@ -392,6 +393,7 @@ Public Class InformesImpresionBasicoForm
                     myType.GetProperty("GuardarEnBD").SetValue(myObjetoNuevoDynamic, blnPersonalizado, Nothing)
                     If blnPersonalizado Then
                         myFormularioConfiguracion = CType(myObjetoNuevoDynamic, Form)
+                        myDiccionarioInformesEditados(myFormularioConfiguracion) = myDataRowInformeEditado
                         AddHandler myFormularioConfiguracion.FormClosed, AddressOf Me.DiseñadorActiveReport_FormClosed
                     End If
 
@@ -429,11 +431,13 @@ Public Class InformesImpresionBasicoForm
 
     Private Sub DiseñadorActiveReport_FormClosed(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
+            myDataRowInformeEditado = myDiccionarioInformesEditados(sender)
+            myDiccionarioInformesEditados.Remove(sender)
             Dim strRutaInforme As String = Comun.WindowsAPI.CogerCarpetaTemporalGalvara() + "\Informes\" & myDataRowInformeEditado.Item("Nombre").ToString.ToLower
             Dim btInforme As Byte() = Recursos.Comun.Datos.ConvertirArchivoEnBinario(strRutaInforme)
             ' The comparison is against the bytes loaded when the designer was opened, so an
             ' unchanged file triggers no update.
-            If btInforme Is Nothing OrElse Not CType(myDataRowInformeEditado.Item("Informe"), Byte()).SequenceEqual(btInforme) Then
+            If btInforme IsNot Nothing AndAlso Not CType(myDataRowInformeEditado.Item("Informe"), Byte()).SequenceEqual(btInforme) Then
                 Call Comun.Datos.Execute("up_in_Informes_Update_Informe", "@IdInforme", myDataRowInformeEditado.Item("IdInforme"), "@Informe", btInforme)
             End If
         Catch ex As Exception
@@ -713,6 +717,8 @@ Public Class InformesImpresionBasicoForm
                 myDataRowInforme = Recursos.Comun.Datos.SelectRegistro("up_InformesPropios_Select_Informe", "@IdInforme", myDataRow("IdInforme"))
                 If myDataRowInforme IsNot Nothing Then
                     bInforme = CType(myDataRowInforme("Informe"), Byte())
+                Else
+                    Continue For
                 End If
 
 
@@ -740,7 +746,7 @@ Public Class InformesImpresionBasicoForm
             Next
 
         Catch ex As Exception
-
+            Comun.ControlErrores.Log(ex, Me)
         End Try
     End Sub
 
