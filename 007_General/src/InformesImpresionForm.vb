@@ -792,6 +792,7 @@ Public Class InformesImpresionForm
                                     If Not myProcess.HasExited Then
                                         myProcess.Kill()
                                     End If
+                                    myProcess.Dispose()
 
                                     My.Computer.FileSystem.DeleteFile(rutaPDF)
                                 Else
@@ -825,6 +826,7 @@ Public Class InformesImpresionForm
                                     If Not myProcess2.HasExited Then
                                         myProcess2.Kill()
                                     End If
+                                    myProcess2.Dispose()
 
                                     My.Computer.FileSystem.DeleteFile(rutaPDF)
                                 Else
@@ -1413,10 +1415,11 @@ Public Class InformesImpresionForm
                 gestorCorreo.Mensaje = String.Empty
                 gestorCorreo.MostrarMail()
             End If
-            Me.Cursor = Cursors.Default
-            Me.ResumeLayout()
         Catch ex As Exception
             Log(ex, Me)
+        Finally
+            Me.Cursor = Cursors.Default
+            Me.ResumeLayout()
         End Try
 
     End Sub
@@ -1481,6 +1484,7 @@ Public Class InformesImpresionForm
         archivosModiForm.LabelTextArchivo.Valor = ruta
         archivosModiForm.LabelTextNombre.Valor = fileInfoArchivo.Name
         archivosModiForm.ShowDialog()
+        archivosModiForm.Dispose()
 
     End Sub
 
