@@ -193,6 +193,8 @@ Public Class InformesPersonalizadosModiForm
                     ElseIf dt.Rows.Count = 1 AndAlso CInt(dt.Rows(0)("IdInforme")) <> Me.Id Then
                         uxErrorProvider.SetError(uxtxtDescripcion, "La descripción es igual a la de otro informe.")
                         bCampoCorrecto = False
+                    Else
+                        uxErrorProvider.SetError(uxtxtDescripcion, String.Empty)
                     End If
                 Else
                     uxErrorProvider.SetError(uxtxtDescripcion, String.Empty)
@@ -291,6 +293,8 @@ salir:
             End If
         Catch ex As Exception
             Log(ex, Me)
+        Finally
+            dlg.Dispose()
         End Try
     End Sub
 End Class
