@@ -31,7 +31,8 @@ Public Class LabelComboSociedad
                     Recursos.Comun.ControlUX.PonerValor(Declaraciones.GLOBAL_IdSociedad, Me.ComboBox)
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            Recursos.Comun.ControlErrores.Log(ex, Me)
         End Try
     End Sub
 End Class
