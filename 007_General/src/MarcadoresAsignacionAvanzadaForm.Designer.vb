@@ -92,7 +92,7 @@ Partial Class MarcadoresAsignacionAvanzadaForm
         'uxbtnAsignar
         '
         Me.uxbtnAsignar.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.uxbtnAsignar.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.uxbtnAsignar.DialogResult = System.Windows.Forms.DialogResult.None
         Me.uxbtnAsignar.Location = New System.Drawing.Point(967, 390)
         Me.uxbtnAsignar.Name = "uxbtnAsignar"
         Me.uxbtnAsignar.Size = New System.Drawing.Size(32, 28)
@@ -124,7 +124,7 @@ Partial Class MarcadoresAsignacionAvanzadaForm
         'uxbtnDesasignarTodos
         '
         Me.uxbtnDesasignarTodos.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.uxbtnDesasignarTodos.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.uxbtnDesasignarTodos.DialogResult = System.Windows.Forms.DialogResult.None
         Me.uxbtnDesasignarTodos.Location = New System.Drawing.Point(967, 492)
         Me.uxbtnDesasignarTodos.Name = "uxbtnDesasignarTodos"
         Me.uxbtnDesasignarTodos.Size = New System.Drawing.Size(32, 28)
