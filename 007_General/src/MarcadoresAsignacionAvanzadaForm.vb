@@ -90,8 +90,9 @@ Public Class MarcadoresAsignacionAvanzadaForm
                 Return New DataTable
             End If
         Catch ex As Exception
-            ' Any failure returns an empty table without logging, so the form opens with no
+            ' Any failure is logged and returns an empty table, so the form opens with no
             ' assignments.
+            ControlErrores.Log(ex, Me, True, "[CargarDatos]")
             Return New DataTable
         End Try
     End Function
