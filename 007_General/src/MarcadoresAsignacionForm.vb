@@ -113,7 +113,7 @@ Public Class MarcadoresAsignacionForm
 
     Public Overrides Function ValidarDatos() As Boolean
         ValidarDatos = True
-        If uxcmbMarcador.ValorNullableOfInteger <= 0 Then
+        If uxcmbMarcador.ValorNullableOfInteger.GetValueOrDefault() <= 0 Then
             uxErrorProvider.SetError(uxcmbMarcador, "Por favor, seleccione un registro.")
             ValidarDatos = False
         Else
