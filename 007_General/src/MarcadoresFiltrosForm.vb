@@ -76,7 +76,7 @@ Public Class MarcadoresFiltrosForm
                 ' grid shows those values on opening.
                 Dim cadenaIDsMarcadores As String = Comun.Datos.CogeCadenaValores(viewValores.ToTable(), "IdMarcador", ","c)
 
-                Dim viewMarcadores = New DataView(Me.myTableMarcadores, "IdMarcador IN (" & cadenaIDsMarcadores & ")", String.Empty, DataViewRowState.CurrentRows)
+                Dim viewMarcadores = New DataView(Me.myTableMarcadores, "IdMarcador IN (" & IIf(Not String.IsNullOrEmpty(cadenaIDsMarcadores), cadenaIDsMarcadores, 0) & ")", String.Empty, DataViewRowState.CurrentRows)
                 For Each fila As DataRowView In viewMarcadores
                     fila("Check") = True
                 Next
@@ -133,11 +133,12 @@ Public Class MarcadoresFiltrosForm
                 Me.CadenaValoresFiltro = Comun.Datos.CogeCadenaValores(Me.myTableValores.DefaultView.ToTable(), "IdMarcadorValor", ","c)
 
                 If Me.uxchkGuardarPorDefecto.Checked Then
-                    Dim gp As New Comun.Datos.GestorParametros
-                    gp.Add("@IdMarcadorFiltroPorDefecto", 0, ParameterDirection.Output)
-                    gp.Add("@IdMarcador", 0)
-                    gp.Add("@CadenaIdsFiltro", Me.CadenaValoresFiltro)
-                    Comun.Datos.Execute("up_mc_Marcador_FiltroPorDefecto_Insert", gp)
+                    Using gp As New Comun.Datos.GestorParametros
+                        gp.Add("@IdMarcadorFiltroPorDefecto", 0, ParameterDirection.Output)
+                        gp.Add("@IdMarcador", 0)
+                        gp.Add("@CadenaIdsFiltro", Me.CadenaValoresFiltro)
+                        Comun.Datos.Execute("up_mc_Marcador_FiltroPorDefecto_Insert", gp)
+                    End Using
                 End If
 
             End If
