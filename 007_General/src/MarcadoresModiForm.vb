@@ -223,6 +223,7 @@ Public Class MarcadoresModiForm
                 MuestraColor(Me, New EventArgs)
             End If
 
+            myColorPicker.Dispose()
             myColorPicker = Nothing
 
         Catch ex As Exception
@@ -626,7 +627,7 @@ Public Class MarcadoresModiForm
                     uxErrorProvider.SetError(Me.uxcmbTipoUsuario, String.Empty)
                 End If
 
-                If Not uxcmbUsuario.ValorNullableOfInteger > 0 Then
+                If Not uxcmbUsuario.ValorNullableOfInteger.GetValueOrDefault() > 0 Then
                     uxErrorProvider.SetError(Me.uxcmbUsuario, "Por favor, seleccione el usuario.")
                     myBooleValidado = False
                 ElseIf myTableSeguridad.Select("IdIdentidad = " & uxcmbUsuario.Valor.ToString).Length > 0 Then 
