@@ -224,7 +224,7 @@ Public Class MatrizArchivosIntegrantesForm
             uxgrd.Columns("Tipo de integrante").Width = 120
 
             ' Cargamos todos los tipos de archivos que puede haber asignados al integrante.
-            myDataTableTiposArchivos = Datos.Select("up_MatrizArchivos_TiposArchivos_Select", "@IdMatrizArchivo", IdMatrizArchivo)
+            myDataTableTiposArchivos = Datos.Select("up_MatrizArchivos_TiposArchivos_Select", "@IdMatrizArchivo", If(uxfltMatricesArchivos.Checked AndAlso CInt(IsNullOrNothing(uxfltMatricesArchivos.Valor, 0)) <> 0, CInt(uxfltMatricesArchivos.Valor), IdMatrizArchivo))
 
             ' Cargamos todos los tipos de estados para establecer un Objeto ComboBox en cada columna que contenga una cabecera de tipo archivo
             myDataTable = Datos.Select("dbo.up_TiposCerrados_Select", "@IdTipoDefinicion", 21)
@@ -232,6 +232,10 @@ Public Class MatrizArchivosIntegrantesForm
             ' array follows the procedure's column order, which must put -1 under IdTipo and the
             ' text under Nombre.
             myDataTable.LoadDataRow(New Object() {-1, 0, "No requerido"}, True)
+
+            For Each myColumnaEstado As DataGridViewComboBoxColumn In uxgrd.Columns.OfType(Of DataGridViewComboBoxColumn)().Where(Function(c) IsNumeric(c.Tag)).ToList()
+                uxgrd.Columns.Remove(myColumnaEstado)
+            Next
 
             ' Añadimos todos los tipos de archivo del integrante al Grid.
             For Each myDataColumn As DataColumn In myDataTableIntegrantes.Columns
@@ -262,6 +266,9 @@ Public Class MatrizArchivosIntegrantesForm
                     End If
                 End If
             Next
+
+            If uxgrd.Columns.Contains("uxColumnDesactivarAviso") Then uxgrd.Columns.Remove("uxColumnDesactivarAviso")
+            If uxgrd.Columns.Contains("uxColumnActivo") Then uxgrd.Columns.Remove("uxColumnActivo")
 
             myDataColumnCheckBox = New DataGridViewCheckBoxColumn
 
