@@ -324,6 +324,7 @@ Partial Public Class MatrizArchivosModiForm
 
                 uxfndPropietario.TextoTextBox = myForm.NombreRegistroSeleccionado
                 uxfndPropietario.Valor = myForm.IdRegistroSeleccionado
+                myForm.Dispose()
             End If
 
         Catch ex As Exception
@@ -334,16 +335,17 @@ Partial Public Class MatrizArchivosModiForm
     Private Sub uxcmbTipoArchivo_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxcmbTipoArchivo.SelectedValueChanged
         Try
             ' Cargamos la descripción del tipo de archivo seleccionado
-            sDescripcionTArchivo = (From myRow As DataRow In Datos.Select("up_ArchivosTipos_Select", "@IdArchivoTipo", uxcmbTipoArchivo.Valor) _
-                 Select myRow.Item("Descripcion")).FirstOrDefault().ToString()
+            sDescripcionTArchivo = IsNullOrNothing((From myRow As DataRow In Datos.Select("up_ArchivosTipos_Select", "@IdArchivoTipo", uxcmbTipoArchivo.Valor) _
+                 Select myRow.Item("Descripcion")).FirstOrDefault(), "").ToString()
 
 
         Catch ex As Exception
-
+            sDescripcionTArchivo = String.Empty
+            Log(ex, Me, True, "[uxcmbTipoArchivo_SelectedValueChanged]")
         End Try
 
-        ' This runs outside the Try, so the description box is filled even when the lookup throws
-        ' and the catch swallows it.
+        ' This runs outside the Try, so the description box is filled (empty) even when the lookup
+        ' throws.
         uxtxtDescripcion.Valor = sDescripcionTArchivo
     End Sub
 
