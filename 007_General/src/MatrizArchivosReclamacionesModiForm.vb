@@ -53,7 +53,7 @@ Public Class MatrizArchivosReclamacionesModiForm
             ValidarDatos = True
 
             ' Only the member is checked here; the date and description are not.
-            If uxcmbMatrizIntegrante.ValorNullableOfInteger > 0 = False Then
+            If Not (uxcmbMatrizIntegrante.ValorNullableOfInteger.GetValueOrDefault() > 0) Then
                 Me.uxErrorProvider.SetError(Me.uxcmbMatrizIntegrante, "Por favor, seleccione un integrante de matriz.")
                 ValidarDatos = False
                 Exit Function
@@ -114,7 +114,7 @@ Public Class MatrizArchivosReclamacionesModiForm
     Private Sub uxbtnAñadirTipoArchivo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxbtnAñadirTipoArchivo.Click
         Try
 
-            If uxcmbTipoArchivo.ValorNullableOfInteger > 0 = False Then
+            If Not (uxcmbTipoArchivo.ValorNullableOfInteger.GetValueOrDefault() > 0) Then
                 MsgBox("Atención. Debe seleccionar un tipo de archivo.", MsgBoxStyle.Information, "Añadir tipo de archivo.")
                 Exit Sub
             End If
