@@ -118,8 +118,8 @@ Public Class ModuloCampañasForm
 
     Public Overrides Function ComprobacionEliminar() As Boolean
         Try
-            ' Deletion is allowed by default and is refused only when the members query returns at
-            ' least one row.
+            ' Deletion is allowed by default and is refused when the members query returns at least
+            ' one row or fails.
             ComprobacionEliminar = True
             Dim myTable As DataTable = Datos.Select("up_cp_CampañasIntegrantes_Select", "@IdCampaña", ControlUX.CogeRegistroActual(Me.uxgrd).Item(Me.NombreIdRegistro))
             If myTable.Rows.Count > 0 Then
@@ -127,6 +127,7 @@ Public Class ModuloCampañasForm
                 MsgBox("Atención. No se puede eliminar el registro porque tiene integrantes asignados.", MsgBoxStyle.Information, "Eliminar registro")
             End If
         Catch ex As Exception
+            ComprobacionEliminar = False
             Log(ex, Me, True, "[ComprobacionEliminar]")
         End Try
     End Function
