@@ -209,13 +209,13 @@ Public Class ModuloCampañasAñadirIntegrantesModiForm
     Private Function ValidacionLinea() As Boolean
         Try
             Dim ok As Boolean = True
-            If uxcmbTipo.ValorNullableOfInteger > 0 = False Then
+            If Not (uxcmbTipo.ValorNullableOfInteger > 0).GetValueOrDefault() Then
                 uxErrorProvider.SetError(uxcmbTipo, "Por favor, selecciona un tipo de integrante.")
                 ok = False
             Else
                 uxErrorProvider.SetError(uxcmbTipo, String.Empty)
             End If
-            If uxfndIntegrante.ValorNullableOfInteger > 0 = False Then
+            If Not (uxfndIntegrante.ValorNullableOfInteger > 0).GetValueOrDefault() Then
                 uxErrorProvider.SetError(uxfndIntegrante, "Por favor, selecciona un integrante.")
                 ok = False
             Else
