@@ -106,7 +106,7 @@ Public Class ModuloCampañasIntegrantesModiForm
         Try
             ValidarDatos = True
 
-            If uxcmbCampaña.ValorNullableOfInteger > 0 = False Then
+            If uxcmbCampaña.ValorNullableOfInteger.GetValueOrDefault() > 0 = False Then
                 uxErrorProvider.SetError(uxcmbCampaña, "Por favor, seleccione una campaña.")
                 ValidarDatos = False
             Else
