@@ -158,6 +158,7 @@ Public Class ModuloCampañasModiForm
                     oFormularioNew.ShowDialog()
                     uxfndResponsable.TextoTextBox = oFormularioNew.NombreRegistroSeleccionado
                     uxfndResponsable.Valor = oFormularioNew.IdRegistroSeleccionado
+                    oFormularioNew.Dispose()
 
                 Else
 
@@ -165,6 +166,7 @@ Public Class ModuloCampañasModiForm
                     oFormulario.ShowDialog()
                     uxfndResponsable.TextoTextBox = oFormulario.NombreRegistroSeleccionado
                     uxfndResponsable.Valor = oFormulario.IdRegistroSeleccionado
+                    oFormulario.Dispose()
 
                 End If
 
@@ -521,6 +523,7 @@ Public Class ModuloCampañasModiForm
                     oFormularioNew.ShowDialog()
                     uxfndPersonal.TextoTextBox = oFormularioNew.NombreRegistroSeleccionado
                     uxfndPersonal.Valor = oFormularioNew.IdRegistroSeleccionado
+                    oFormularioNew.Dispose()
 
                 Else
 
@@ -528,6 +531,7 @@ Public Class ModuloCampañasModiForm
                     oFormulario.ShowDialog()
                     uxfndPersonal.TextoTextBox = oFormulario.NombreRegistroSeleccionado
                     uxfndPersonal.Valor = oFormulario.IdRegistroSeleccionado
+                    oFormulario.Dispose()
 
                 End If
 
@@ -758,6 +762,7 @@ Public Class ModuloCampañasModiForm
                         oFormularioNew.ShowDialog()
                         uxfndOrientadoA.TextoTextBox = oFormularioNew.NombreRegistroSeleccionado
                         uxfndOrientadoA.Valor = oFormularioNew.IdRegistroSeleccionado
+                        oFormularioNew.Dispose()
 
                     Else
 
@@ -765,6 +770,7 @@ Public Class ModuloCampañasModiForm
                         oFormulario.ShowDialog()
                         uxfndOrientadoA.TextoTextBox = oFormulario.NombreRegistroSeleccionado
                         uxfndOrientadoA.Valor = oFormulario.IdRegistroSeleccionado
+                        oFormulario.Dispose()
 
                     End If
 
