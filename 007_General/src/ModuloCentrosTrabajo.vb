@@ -90,6 +90,7 @@ Public Class ModuloCentrosTrabajo
             myFila = Recursos.Comun.ControlUX.CogeRegistroActual(myForm.GridPrincipal)
             If myFila Is Nothing Then
                 MsgBox("No hay registros seleccionados.", MsgBoxStyle.Information, "Centros de trabajo")
+                myCentrosTrabajoForm.Dispose()
                 Exit Sub
             End If
             myCentrosTrabajoForm.IdTipoPropietario = iIdTipoPropietario
@@ -101,6 +102,7 @@ Public Class ModuloCentrosTrabajo
         Catch ex As Exception
 
             Recursos.Comun.ControlErrores.Log(ex, myForm)
+            myCentrosTrabajoForm.Dispose()
 
         End Try
 
