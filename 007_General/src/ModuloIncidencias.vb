@@ -241,7 +241,7 @@ Public Class ModuloIncidencias
             f.IdTipoPropietario_Asociado = Me.IdTipoPropietario_Asociado
             f.IdTipoPropietario_Realizador = Me.IdTipoPropietario_Realizador
             f.IdTipoPropietario_Resolutor = Me.IdTipoPropietario_Resolutor
-            f.IdPropietario_Asociado = v.Item(myForm.NombreIdRegistro)
+            f.IdPropietario_Asociado = v.Item(Me.NombreIdRegistro)
             f.IdPropietario_Realizador = Me.IdPropietario_Realizador
             f.ProcSelectArbolConsulta = Me.ProcSelectArbolConsulta
             ' getValue returns DBNull for an unknown key; 0 is the fallback value passed with it.
@@ -273,7 +273,7 @@ Public Class ModuloIncidencias
             Dim f As New IncidenciasModiForm
             f.IdTipoPropietario_Asociado = Me.IdTipoPropietario_Asociado
             f.IdTipoPropietario_Realizador = Me.IdTipoPropietario_Realizador
-            f.IdPropietario_Asociado = v.Item(myForm.NombreIdRegistro)
+            f.IdPropietario_Asociado = v.Item(Me.NombreIdRegistro)
             f.IdPropietario_Realizador = Me.IdPropietario_Realizador
             f.IdCampoEspecificoTipoPropietario_Incidencia = IsNullOrNothing(Config.instance.getValue("CamposEspecificos_IdTipoPropietario_Incidencias"), 0)
             f.MdiParent = GLOBAL_FormularioPrincipalInstancia
