@@ -325,13 +325,14 @@ Public Class MoodleManager
 
         ' GetResponse throws a WebException on an HTTP error status or a connection failure,
         ' so no string is returned in that case.
-        Dim response As HttpWebResponse = request.GetResponse()
+        Using response As HttpWebResponse = request.GetResponse()
 
-        Dim dataStream As Stream = response.GetResponseStream()
-        Dim oStreamReader As New StreamReader(dataStream)
-        ' The whole body is read as one string. Callers treat an empty string as "no data".
-        respuesta = oStreamReader.ReadToEnd()
-        response.Close()
+            Dim dataStream As Stream = response.GetResponseStream()
+            Using oStreamReader As New StreamReader(dataStream)
+                ' The whole body is read as one string. Callers treat an empty string as "no data".
+                respuesta = oStreamReader.ReadToEnd()
+            End Using
+        End Using
 
         Return respuesta
     End Function
@@ -345,12 +346,13 @@ Public Class MoodleManager
         request.Method = "POST"
         request.ContentType = "application/x-www-form-urlencoded"
 
-        Dim response As HttpWebResponse = request.GetResponse()
+        Using response As HttpWebResponse = request.GetResponse()
 
-        Dim dataStream As Stream = response.GetResponseStream()
-        Dim oStreamReader As New StreamReader(dataStream)
-        respuesta = oStreamReader.ReadToEnd()
-        response.Close()
+            Dim dataStream As Stream = response.GetResponseStream()
+            Using oStreamReader As New StreamReader(dataStream)
+                respuesta = oStreamReader.ReadToEnd()
+            End Using
+        End Using
 
         Return respuesta
     End Function
