@@ -370,16 +370,18 @@ Public Class ModuloPunteos
         Try
             grid = myFormBusqueda.GridPrincipal
 
-            grid.Columns.Remove(grid.Columns("uxColumnPunteo"))
-            grid.Columns.Remove(grid.Columns("uxColumnObservacionPunteo"))
+            If grid.Columns("uxColumnPunteo") IsNot Nothing Then grid.Columns.Remove("uxColumnPunteo")
+            If grid.Columns("uxColumnObservacionPunteo") IsNot Nothing Then grid.Columns.Remove("uxColumnObservacionPunteo")
 
             dtOrigen = grid.DataSource
 
             ' Removes every merged field from the source table, so that a later merge starts from
             ' the plain results.
-            For Each dcolumn As DataColumn In myDataTablePunteos.Columns
-                If Not dtOrigen.Columns(dcolumn.ColumnName) Is Nothing Then dtOrigen.Columns.Remove(dcolumn.ColumnName)
-            Next
+            If myDataTablePunteos IsNot Nothing Then
+                For Each dcolumn As DataColumn In myDataTablePunteos.Columns
+                    If Not dtOrigen.Columns(dcolumn.ColumnName) Is Nothing Then dtOrigen.Columns.Remove(dcolumn.ColumnName)
+                Next
+            End If
 
             ' Commits the row states, so the values written by the edit handlers are not left
             ' pending in the source table.
@@ -424,13 +426,15 @@ Public Class ModuloPunteos
         Dim dt As DataTable
         Dim drow As DataRow
         Dim drowTemp As DataRow
+        Dim drowEditada As DataRow
 
         Try
             dt = CType(myFormBusqueda.GridPrincipal.DataSource, DataTable)
+            drowEditada = CType(myFormBusqueda.GridPrincipal.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
 
-            idPropietario = dt.Rows(e.RowIndex)(myFormBusqueda.NombreIdRegistro)
-            idObservaciones = dt.Rows(e.RowIndex)("IdMarcadorValorPunteo")
-            idMarcadorValor = Datos.IsNullOrNothing(dt.Rows(e.RowIndex)("ObservacionesPunteo"), String.Empty)
+            idPropietario = drowEditada(myFormBusqueda.NombreIdRegistro)
+            idObservaciones = drowEditada("IdMarcadorValorPunteo")
+            idMarcadorValor = Datos.IsNullOrNothing(drowEditada("ObservacionesPunteo"), String.Empty)
 
             drow = Datos.CompruebaValorRegistro(myDataTablePunteos, "IdPropietarioPunteo", idPropietario)
 
