@@ -32,8 +32,8 @@ Public Class MonedasModiForm
 
       ValidarDatos = True
 
-      ' Only null or empty fails, so a name of spaces passes.
-      If String.IsNullOrEmpty(uxtxtNombre.Valor) Then
+      ' A name that is null, empty or only spaces fails.
+      If String.IsNullOrWhiteSpace(uxtxtNombre.Valor) Then
 
         uxErrorProvider.SetError(uxtxtNombre, "Por favor, introduzca un nombre.")
         ValidarDatos = False
