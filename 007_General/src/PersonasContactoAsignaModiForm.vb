@@ -65,6 +65,7 @@ Public Class PersonasContactoAsignaModiForm
         Else
             ' With no row for the type, the lookup has no procedure to load from.
             uxfndPropietario.ProcSelect = String.Empty
+            sFormulario = String.Empty
         End If
     End Sub
 
@@ -95,11 +96,13 @@ Public Class PersonasContactoAsignaModiForm
                     oTypeBusqueda20.ShowDialog()
                     uxfndPropietario.TextoTextBox = oTypeBusqueda20.NombreRegistroSeleccionado
                     uxfndPropietario.Valor = oTypeBusqueda20.IdRegistroSeleccionado
+                    oTypeBusqueda20.Dispose()
                 Else
                     oTypeBusqueda.ModoSeleccion = True
                     oTypeBusqueda.ShowDialog()
                     uxfndPropietario.TextoTextBox = oTypeBusqueda.NombreRegistroSeleccionado
                     uxfndPropietario.Valor = oTypeBusqueda.IdRegistroSeleccionado
+                    oTypeBusqueda.Dispose()
                 End If
             End If
         Catch ex As Exception
