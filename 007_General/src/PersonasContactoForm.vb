@@ -230,6 +230,7 @@ Public Class PersonasContactoForm
                         .ShowDialog()
                         Me.uxfltPropietario.TextoTextBox = .NombreRegistroSeleccionado
                         Me.uxfltPropietario.Valor = .IdRegistroSeleccionado
+                        .Dispose()
                     End With
                 Else
                     With fNavigationService
@@ -237,6 +238,7 @@ Public Class PersonasContactoForm
                         .ShowDialog()
                         Me.uxfltPropietario.TextoTextBox = .NombreRegistroSeleccionado
                         Me.uxfltPropietario.Valor = .IdRegistroSeleccionado
+                        .Dispose()
                     End With
                 End If
 
@@ -404,6 +406,7 @@ Public Class PersonasContactoForm
                 Me.Cursor = System.Windows.Forms.Cursors.Default
             End If
         Catch ex As Exception
+            Me.Cursor = System.Windows.Forms.Cursors.Default
             Recursos.Comun.ControlErrores.Log(ex, Me)
         End Try
     End Sub
