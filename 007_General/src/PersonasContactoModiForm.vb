@@ -225,7 +225,7 @@ Public Class PersonasContactoModiForm
                     Parametros.Add("@IdPropietario", uxfndPropietario.Valor)
                     Parametros.Add("@IdPersonaContactoPropietario", intIdPersonaContactoPropietario)
                     Parametros.Add("@IdIdentidad", Declaraciones.GLOBAL_IdIdentidad)
-                    Parametros.Add("@IdTipoPropietario", Me.IdTipoPropietario)
+                    Parametros.Add("@IdTipoPropietario", uxcmbTipoPropietario.ValorNullableOfInteger)
                     Datos.Execute("up_PersonasContacto_Propietarios_Update_Predeterminado", Parametros)
 
                 End If
