@@ -118,7 +118,7 @@ Public Class PlataformasElearningInstanciasCursosModiForm
             End If
         Else
             If Not String.IsNullOrEmpty(uxtxtCodContenido.TextBox.Text) And Not String.IsNullOrEmpty(uxtxtNombreContenido.TextBox.Text) Then
-                Dim resultado As DataRow() = myDataTableContenidos.Select("CodContenido = " & uxtxtCodContenido.Valor.ToString)
+                Dim resultado As DataRow() = myDataTableContenidos.Select("CodContenido = '" & uxtxtCodContenido.Valor.ToString.Replace("'", "''") & "'")
 
                 If resultado.Length = 0 Then
 
