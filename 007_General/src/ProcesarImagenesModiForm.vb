@@ -76,10 +76,10 @@ Public Class ProcesarImagenesModiForm
                     If Not Directory.Exists(Me.uxtxtDirectorioOrigen.Valor & "\Procesados") Then
                         Directory.CreateDirectory(Me.uxtxtDirectorioOrigen.Valor & "\Procesados")
                     End If
-                    If File.Exists(CStr(dr("RutaCompleta"))) Then
+                    If File.Exists(CStr(dr("RutaCompleta"))) AndAlso Not File.Exists(Me.uxtxtDirectorioOrigen.Valor & "\Procesados\" & CStr(dr("Imagen"))) Then
                         ' The destination is a single Procesados folder under the chosen folder,
-                        ' keyed by Imagen, even for files found in subfolders. File.Move throws if
-                        ' a file with that name already exists there.
+                        ' keyed by Imagen, even for files found in subfolders. A file is left in
+                        ' place if a file with that name already exists there.
                         File.Move(CStr(dr("RutaCompleta")), Me.uxtxtDirectorioOrigen.Valor & "\Procesados\" & CStr(dr("Imagen")))
                     End If
                 End If
@@ -119,15 +119,16 @@ Public Class ProcesarImagenesModiForm
         ' An empty folder leaves the current rows untouched rather than clearing the grid.
         If Me.uxtxtDirectorioOrigen.Valor = "" Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
-
-        myDataTable.Rows.Clear()
-        ' The scan returns a new table that replaces myDataTable, so the columns defined in
-        ' PostInicializacion only shape the first, empty table. GuardarOtrosDatos depends on this
-        ' table having Seleccionar, RutaCompleta, Imagen, IdTipoPropietario and IdRegistro.
-        myDataTable = myBarCode.EscanearDirectorio(Me.uxtxtDirectorioOrigen.Valor, bIncluirSubdirectorios, "", EtiquetasCogerCodigoBarrasAnterior)
-        Recursos.Comun.ControlUX.CargaGrid(myDataTable, uxgrd)
-
-        Me.Cursor = Cursors.Default
+        Try
+            myDataTable.Rows.Clear()
+            ' The scan returns a new table that replaces myDataTable, so the columns defined in
+            ' PostInicializacion only shape the first, empty table. GuardarOtrosDatos depends on this
+            ' table having Seleccionar, RutaCompleta, Imagen, IdTipoPropietario and IdRegistro.
+            myDataTable = myBarCode.EscanearDirectorio(Me.uxtxtDirectorioOrigen.Valor, bIncluirSubdirectorios, "", EtiquetasCogerCodigoBarrasAnterior)
+            Recursos.Comun.ControlUX.CargaGrid(myDataTable, uxgrd)
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
     Private Sub uxchkIncluirSubdirectorios_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -148,11 +149,15 @@ Public Class ProcesarImagenesModiForm
 
     Private Sub uxbtnEscanear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxbtnEscanear.Click
         Me.Cursor = Cursors.WaitCursor
-        myDataTable.Rows.Clear()
-        myDataTable = myBarCode.Escanear(EtiquetasCogerCodigoBarrasAnterior)
-        Recursos.Comun.ControlUX.CargaGrid(myDataTable, uxgrd)
-
-        Me.Cursor = Cursors.Default
+        Try
+            myDataTable.Rows.Clear()
+            myDataTable = myBarCode.Escanear(EtiquetasCogerCodigoBarrasAnterior)
+            Recursos.Comun.ControlUX.CargaGrid(myDataTable, uxgrd)
+        Catch ex As Exception
+            Recursos.Comun.ControlErrores.Log(ex, Me)
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
     Private Sub uxbtnConfiguracion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxbtnConfiguracion.Click
