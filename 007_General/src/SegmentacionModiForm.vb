@@ -272,7 +272,7 @@ Public Class SegmentacionModiForm
                 Exit Sub
             End If
 
-            If MsgBox("¿Confirma la eliminación del registro seleccionado?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, "Confirmación") <> MsgBoxResult.Yes Then
+            If MsgBox("¿Confirma la eliminación del registro seleccionado?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Confirmación") <> MsgBoxResult.Yes Then
                 Exit Sub
             End If
 
