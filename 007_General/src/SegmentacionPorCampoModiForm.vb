@@ -157,9 +157,9 @@ Public Class SegmentacionPorCampoModiForm
             myGestor.Actualiza()
             myGestor = Nothing
         Catch ex As Exception
-            ' Errors are logged and not rethrown, so the caller is not told that the values failed
-            ' to save.
-            ControlErrores.Log(ex, Me, True, "[GuardarOtrosDatos]")
+            ' Errors are logged and rethrown, so the caller is told that the values failed to save.
+            ControlErrores.Log(ex, Me, False, "[GuardarOtrosDatos]")
+            Throw
         End Try
     End Sub
 
