@@ -122,7 +122,7 @@ Public Class SociedadesForm
                 Exit Sub
             End If
 
-            If MsgBox("¿Confirma la eliminación del registro?", vbQuestion + vbCritical + vbYesNo, "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox("¿Confirma la eliminación del registro?", vbQuestion + vbYesNo, "Confirmación") = MsgBoxResult.Yes Then
 
                 If Me.ComprobacionEliminar = True Then
                     ' Borramos
@@ -165,6 +165,9 @@ Public Class SociedadesForm
 
         Catch ex As Exception
             Call Log(ex, Me, True, "No se ha podido borrar la sociedad.")
+
+        Finally
+            Me.Cursor = Cursors.Default
 
         End Try
 
@@ -577,7 +580,7 @@ Public Class SociedadesForm
             With MyArchivosModiForm
 
                 .ModoGuardado = ModuloArchivos.TipoModoGuardado.Nuevo
-                .RutaDestino = CStr(IIf(DT.Rows.Count > 0, CStr(DT.Rows(0).Item("RutaDocumentos")), ""))
+                .RutaDestino = If(DT.Rows.Count > 0 AndAlso Not IsDBNull(DT.Rows(0).Item("RutaDocumentos")), CStr(DT.Rows(0).Item("RutaDocumentos")), "")
                 .AltoMaximo = 0
                 .AnchoMaximo = 0
                 .AutoReducir = False
