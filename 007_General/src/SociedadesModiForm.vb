@@ -206,12 +206,16 @@ Public Class SociedadesModiForm
                 ' A wider logo keeps its width and gets a taller canvas. Example: 400x100 (ratio
                 ' 4) goes on a 400x217 canvas, with white bands above and below.
                 If tamañooriginal > 1.84 Then
-                    FixedSize(uxPictureBoxLogo.Image, uxPictureBoxLogo.Image.Width, uxPictureBoxLogo.Image.Width / 1.84).Save(d, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    Using imgAjustada As System.Drawing.Image = FixedSize(uxPictureBoxLogo.Image, uxPictureBoxLogo.Image.Width, uxPictureBoxLogo.Image.Width / 1.84)
+                        imgAjustada.Save(d, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    End Using
                 Else
                     ' A narrower logo keeps its height and gets a wider canvas. Example: 100x100
                     ' (ratio 1) goes on a 184x100 canvas, with white bands at the sides.
                     If tamañooriginal < 1.84 Then
-                        FixedSize(uxPictureBoxLogo.Image, uxPictureBoxLogo.Image.Height * 1.84, uxPictureBoxLogo.Image.Height).Save(d, System.Drawing.Imaging.ImageFormat.Jpeg)
+                        Using imgAjustada As System.Drawing.Image = FixedSize(uxPictureBoxLogo.Image, uxPictureBoxLogo.Image.Height * 1.84, uxPictureBoxLogo.Image.Height)
+                            imgAjustada.Save(d, System.Drawing.Imaging.ImageFormat.Jpeg)
+                        End Using
                     Else
                         uxPictureBoxLogo.Image.Save(d, System.Drawing.Imaging.ImageFormat.Jpeg)
                     End If
@@ -278,8 +282,7 @@ Public Class SociedadesModiForm
 
     Private Sub uxbtnRutaSello_Click(sender As System.Object, e As System.EventArgs) Handles uxbtnRutaSello.Click
         Try
-            uxOpenFileDialog.ShowDialog()
-            If uxOpenFileDialog.FileName <> "" Then
+            If uxOpenFileDialog.ShowDialog() = DialogResult.OK AndAlso uxOpenFileDialog.FileName <> "" Then
                 uxtxtRutaSello.Valor = uxOpenFileDialog.FileName
                 uxPictureBoxSello.ImageLocation = uxOpenFileDialog.FileName
             End If
@@ -323,6 +326,7 @@ Public Class SociedadesModiForm
         Try
             uxtxtRutaLogo.Valor = ""
             uxPictureBoxLogo.ImageLocation = Nothing
+            uxPictureBoxLogo.Image = Nothing
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
         End Try
@@ -332,6 +336,7 @@ Public Class SociedadesModiForm
         Try
             uxtxtRutaSello.Valor = ""
             uxPictureBoxSello.ImageLocation = Nothing
+            uxPictureBoxSello.Image = Nothing
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
         End Try
@@ -350,9 +355,8 @@ Public Class SociedadesModiForm
 
     Private Sub uxbtnRutaEmp_Click(sender As System.Object, e As System.EventArgs) Handles uxbtnRutaEmp.Click
         Try
-            uxOpenFileDialog.ShowDialog()
-            If uxOpenFileDialog.FileName <> "" Then
-                uxtxtDirectorioDocumentosEmpresa.Valor = uxOpenFileDialog.FileName
+            If uxFolderBrowserDialog.ShowDialog() = DialogResult.OK AndAlso uxFolderBrowserDialog.SelectedPath <> "" Then
+                uxtxtDirectorioDocumentosEmpresa.Valor = uxFolderBrowserDialog.SelectedPath
             End If
         Catch ex As Exception
             ControlErrores.Log(ex, Me)
