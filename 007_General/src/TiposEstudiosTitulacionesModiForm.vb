@@ -54,7 +54,8 @@ Public Class TiposEstudiosTitulacionesModiForm
             uxPanelAsignacionTiposEstudiosTitulaciones.GuardaDatosAsignados()
             bEstudioCambiado = False
         Catch ex As Exception
-            Log(ex, Me)
+            Log(ex, Me, False)
+            Throw
         End Try
     End Sub
 
