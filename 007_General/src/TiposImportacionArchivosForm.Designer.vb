@@ -499,7 +499,7 @@ Partial Class TiposImportacionArchivosForm
         Me.NombreId = "@IdTipoImportacionArchivo"
         Me.NombreIdRegistro = "IdTipoImportacionArchivo"
         Me.NombreMostrarModoSeleccion = "Nombre"
-        Me.NombreValorModoSeleccion = "IdTipoImportacionArchivos"
+        Me.NombreValorModoSeleccion = "IdTipoImportacionArchivo"
         Me.Posicion = New System.Drawing.Point(15, 15)
         Me.ProcDelete = "up_TiposImportacionArchivos_Delete"
         Me.ProcInsert = ""
