@@ -132,6 +132,7 @@ Public Class TiposImportacionArchivosForm
 
             End If
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             ControlErrores.Log(ex, Me)
         End Try
     End Sub
