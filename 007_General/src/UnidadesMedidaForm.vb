@@ -73,6 +73,7 @@ Public Class UnidadesMedidaForm
                 Me.Cursor = Cursors.Default
             End If
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Recursos.Comun.ControlErrores.Log(ex, Me, True, "No se ha podido borrar la unidad de medida.")
         End Try
     End Sub
@@ -85,12 +86,12 @@ Public Class UnidadesMedidaForm
             End If
 
             If MsgBox("¿Desea cambiar la unidad de medida por defecto en la aplicación?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Unidad de medida por defecto aplicación") = MsgBoxResult.Yes Then
+                Recursos.Comun.Datos.Execute("up_UnidadesMedida_Update_PorDefecto", "@IdUnidadMedida", CType(dr("IdUnidadMedida"), Object))
                 Recursos.Comun.ControlUX.SuspendDrawing(Me.uxgrd)
                 ' The grid rows are reset before the selected row is marked, so the selected row
                 ' ends up as the only one showing "Sí". Only rows currently loaded in the grid are
                 ' reset here.
                 Me.PonerPorDefectoNo()
-                Recursos.Comun.Datos.Execute("up_UnidadesMedida_Update_PorDefecto", "@IdUnidadMedida", CType(dr("IdUnidadMedida"), Object))
                 dr.Item("PorDefecto") = 1
                 dr.Item("PorDefectoTexto") = "Sí"
                 Recursos.Comun.ControlUX.ResumeDrawing(Me.uxgrd)
