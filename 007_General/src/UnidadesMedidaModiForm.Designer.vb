@@ -224,7 +224,7 @@ Partial Class UnidadesMedidaModiForm
         Me.uxcmbConversionInicial.MargenPanelControles = -100
         Me.uxcmbConversionInicial.Margin = New System.Windows.Forms.Padding(0)
         Me.uxcmbConversionInicial.MiembroMostrar = "Nombre"
-        Me.uxcmbConversionInicial.MiembroValor = "@IdUnidadMedida"
+        Me.uxcmbConversionInicial.MiembroValor = "IdUnidadMedida"
         Me.uxcmbConversionInicial.MinimumSize = New System.Drawing.Size(0, 24)
         Me.uxcmbConversionInicial.ModoSeleccionLista = Recursos.Comun.ControlUX.ModoSeleccionLista.SinSeleccion
         Me.uxcmbConversionInicial.Name = "uxcmbConversionInicial"
