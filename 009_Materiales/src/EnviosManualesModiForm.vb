@@ -350,7 +350,7 @@ Public Class EnviosManualesModiForm
                             PonerValor(CStr(IsNullOrNothingOrEmpty(rowContrato.Item("CodigoPaisAlumno"), String.Empty)), uxtxtCodigoPais)
                             ' The mobile number is preferred. The landline is used when the mobile
                             ' is null or empty.
-                            PonerValor(CStr(IsNullOrNothingOrEmpty(rowContrato.Item("TelefonoMovilAlumno"), rowContrato.Item("TelefonoFijoAlumno"))), uxtxtTelefono)
+                            PonerValor(CStr(IsNullOrNothingOrEmpty(rowContrato.Item("TelefonoMovilAlumno"), IsNullOrNothingOrEmpty(rowContrato.Item("TelefonoFijoAlumno"), String.Empty))), uxtxtTelefono)
 
                         Case 141
                             PonerValor(CStr(IsNullOrNothingOrEmpty(rowContrato.Item("RazonSocialEntidadCliente"), String.Empty)), uxtxtNombre)
@@ -411,10 +411,12 @@ Public Class EnviosManualesModiForm
 
     Private Sub CargarDatosOrdenEnvio()
         Try
-            ' Only the shipment types are emptied. The order's material lines below are appended
-            ' to the current list without the duplicate check used elsewhere.
+            ' The shipment types and material lines are emptied, so the order's lines below
+            ' replace the current list.
             uxgrdTiposEnvio.SelectAll()
             EliminaListaRegistrosSeleccionados(uxgrdTiposEnvio)
+            uxgrdManuales.SelectAll()
+            EliminaListaRegistrosSeleccionados(uxgrdManuales)
 
 
             ' With no order, the types stay cleared and the address is left as it was.
