@@ -109,6 +109,7 @@ Public Class MaterialesModiForm
             Close()
             Cursor = Cursors.Default
         Catch ex As Exception
+            Cursor = Cursors.Default
             Log(ex, Me)
         End Try
     End Sub
@@ -128,7 +129,7 @@ Public Class MaterialesModiForm
             Validacion = True
 
             'Valida el nombre
-            If String.IsNullOrEmpty(uxTextBoxNombre.Text) Then
+            If String.IsNullOrEmpty(uxTextBoxNombre.Text.Trim) Then
                 uxErrorProvider.SetError(uxTextBoxNombre, "Por favor, introduzca un nombre.")
                 Validacion = False
                 Exit Function
