@@ -196,7 +196,6 @@ Partial Class OrdenEnvioMaterialesForm
         Me.uxgrdMateriales.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(120, Byte), Integer), CType(CType(167, Byte), Integer), CType(CType(184, Byte), Integer))
         Me.uxgrdMateriales.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.uxgrdMateriales.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.uxColumnIdEnvioManuales, Me.uxColumnMaterial, Me.uxColumnTipoMaterial, Me.uxColumnCantidad})
-        Me.uxgrdMateriales.ContextMenuStrip = Me.uxMenuGrid
         Me.uxgrdMateriales.GridColor = System.Drawing.Color.LightSkyBlue
         Me.uxgrdMateriales.Location = New System.Drawing.Point(263, 338)
         Me.uxgrdMateriales.Name = "uxgrdMateriales"
@@ -263,6 +262,7 @@ Partial Class OrdenEnvioMaterialesForm
         Me.uxgrd.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(120, Byte), Integer), CType(CType(167, Byte), Integer), CType(CType(184, Byte), Integer))
         Me.uxgrd.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.uxgrd.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.uxColumnIdContratoFormacionOrdenEnvioMaterial, Me.uxColumnIdEnvioManual, Me.uxColumnCodigo, Me.uxColumnFechaCelebracion, Me.uxColumnEstadoFormacion, Me.uxColumnTipo, Me.uxColumnNifAlumno, Me.uxColumnAlumno, Me.uxColumnCliente, Me.uxColumnModalidad, Me.uxColumnManuales, Me.uxColumnFechaOrdenEnvio, Me.uxColumnEnvio, Me.uxColumnFechaEnvio, Me.uxColumnEnviado})
+        Me.uxgrd.ContextMenuStrip = Me.uxMenuGrid
         Me.uxgrd.GridColor = System.Drawing.Color.LightSkyBlue
         Me.uxgrd.Location = New System.Drawing.Point(3, 148)
         Me.uxgrd.Name = "uxgrd"
