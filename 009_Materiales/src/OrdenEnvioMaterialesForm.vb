@@ -6,13 +6,13 @@ Public Class OrdenEnvioMaterialesForm
     Inherits GalvaraFormBusqueda20
 
     ''' <summary>
-    ''' WithEvents lets FinGuardado be handled. Only the form most recently opened here raises it
+    ''' Each form opened here is wired with AddHandler, so every one of them raises FinGuardado
     ''' into this screen.
     ''' </summary>
     Private WithEvents myEnvioManualesModiForm As EnviosManualesModiForm
     ''' <summary>
     ''' RealizarEnvio, Etiquetas and ExcelMailBoxes all overwrite this row. The refresh after a
-    ''' shipment is saved uses whichever row the last of them stored.
+    ''' shipment is saved uses the order id of the form that saved it.
     ''' </summary>
     Private myDataRowCreacionEnvio As DataRow
 
@@ -42,6 +42,14 @@ Public Class OrdenEnvioMaterialesForm
         MyBase.PostInicializacion()
 
         uxfltEnvioMaterial.Valor = 0
+        ' This filter is set before the automatic search below, so that first result is limited
+        ' to unsent orders.
+        If EnviadoNo Then
+            uxfltEnvioMaterial.Checked = True
+            ' Value 0 is the same value RealizarEnvio treats as not sent.
+            PonerValor(0, uxfltEnvioMaterial.ComboBox)
+        End If
+
         ' IdContratoFormacion is an Integer, so comparing it to Nothing compares it to 0. The
         ' filter is locked to a contract only when the id is non-zero and the code is non-empty.
         If Not IdContratoFormacion = Nothing And Not CodigoContratoFormacion = String.Empty Then
@@ -53,14 +61,6 @@ Public Class OrdenEnvioMaterialesForm
             ' contract nor turn the filter off.
             uxfltContratoFormacion.CheckBox.Enabled = False
             Me.Busqueda()
-        End If
-
-        ' This filter is set after the automatic search above, so that first result is not limited
-        ' to unsent orders.
-        If EnviadoNo Then
-            uxfltEnvioMaterial.Checked = True
-            ' Value 0 is the same value RealizarEnvio treats as not sent.
-            PonerValor(0, uxfltEnvioMaterial.ComboBox)
         End If
     End Sub
 
@@ -84,6 +84,7 @@ Public Class OrdenEnvioMaterialesForm
                 Exit Sub
             End If
             myEnvioManualesModiForm = New EnviosManualesModiForm()
+            AddHandler myEnvioManualesModiForm.FinGuardado, AddressOf myEnvioManualesModiForm_FinGuardado
             With myEnvioManualesModiForm
                 .IdContratoFormacionOrdenEnvioMaterial = Datos.IsNullOrNothing(myDataRowCreacionEnvio("IdContratoFormacionOrdenEnvioMaterial"), 0)
                 .IdContratoFormacion = Datos.IsNullOrNothing(myDataRowCreacionEnvio("IdContratoFormacion"), 0)
@@ -230,10 +231,10 @@ Public Class OrdenEnvioMaterialesForm
         uxfltContratoFormacion.ControlEnlazado = New TeldaVan.ContratosFormacionForm
     End Sub
 
-    Private Sub myEnvioManualesModiForm_FinGuardado(ByVal sender As Object, ByVal e As System.EventArgs) Handles myEnvioManualesModiForm.FinGuardado
+    Private Sub myEnvioManualesModiForm_FinGuardado(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             ' Refreshes only that order by its id, so its Enviado value shows the new shipment.
-            ActualizaGrid(myDataRowCreacionEnvio(Me.NombreIdRegistro))
+            ActualizaGrid(CType(sender, EnviosManualesModiForm).IdContratoFormacionOrdenEnvioMaterial)
         Catch ex As Exception
             Log(ex, Me)
         End Try
