@@ -27,6 +27,12 @@ Partial Public Class OrdenEnvioMaterialesModiForm
                 Exit Sub
             End If
 
+            ' The same shipment type may appear only once in the order.
+            If CompruebaValorRegistro(myDataTableTiposEnvio, "IdTipoEnvio", uxcmbTipoEnvio.Valor) IsNot Nothing Then
+                MsgBox("El tipo de envío ya se encuentra en la lista.", MsgBoxStyle.Information, "Atención")
+                Exit Sub
+            End If
+
             Dim myRow As DataRow
 
             myRow = myDataTableTiposEnvio.NewRow
@@ -34,8 +40,8 @@ Partial Public Class OrdenEnvioMaterialesModiForm
             myRow("IdTipoEnvio") = uxcmbTipoEnvio.Valor
             myRow("TipoEnvio") = uxcmbTipoEnvio.ComboBox.Text
 
-            ' The type row is added before its materials are loaded; adding a type already in the
-            ' grid adds a second row.
+            ' The type row is added before its materials are loaded; a type already in the grid is
+            ' not added again.
             myDataTableTiposEnvio.Rows.Add(myRow)
 
             ' Rellenamos los materiales del semestre en ese tipo de envío.
