@@ -81,6 +81,7 @@ Public Class TiposMaterialesModiForm
 
             Cursor = Cursors.Default
         Catch ex As Exception
+            Cursor = Cursors.Default
             Log(ex, Me)
         End Try
     End Sub
