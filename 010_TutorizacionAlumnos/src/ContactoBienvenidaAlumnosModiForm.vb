@@ -156,8 +156,7 @@ Public Class ContactoBienvenidaAlumnosModiForm
             '-- Confirmar que se quieren guardar los datos
             If MsgBox("¿Confirma que desea guardar los datos?", _
                                 MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Confirmación") <> MsgBoxResult.Yes Then
-                ' The cursor must be reset on every early exit, because the Catch below does not
-                ' reset it.
+                ' The cursor must be reset on every early exit.
                 Me.Cursor = Cursors.Default
                 Exit Sub
             End If
@@ -168,7 +167,7 @@ Public Class ContactoBienvenidaAlumnosModiForm
                 Exit Sub
             End If
 
-            myDataRow = myDataTable.Rows(0)
+            If myDataTable IsNot Nothing AndAlso myDataTable.Rows.Count > 0 Then myDataRow = myDataTable.Rows(0)
 
             '-- Cargar el DataRow con todos los datos del UX
             myParametros.Add("@IdContratoFormacion", iIdContratoFormacion)
@@ -215,6 +214,7 @@ Public Class ContactoBienvenidaAlumnosModiForm
 
         Catch ex As Exception
             ' On failure nothing signals completion and the form stays open with its data.
+            Me.Cursor = Cursors.Default
             Log(ex, Me)
 
         End Try
