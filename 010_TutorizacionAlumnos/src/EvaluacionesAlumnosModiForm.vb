@@ -187,6 +187,7 @@ Public Class EvaluacionesAlumnosModiForm
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Log(ex, Me)
         End Try
 
