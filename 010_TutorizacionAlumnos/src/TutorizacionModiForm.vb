@@ -244,6 +244,7 @@ Public Class TutorizacionModiForm
             Me.Close()
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Call ControlErrores.Log(ex, Me)
         End Try
     End Sub
@@ -344,8 +345,9 @@ Public Class TutorizacionModiForm
             ODataTable = Recursos.Comun.Datos.Select("up_cf_Alumnos_Select", oGestor)
 
             If ODataTable.Rows.Count = 0 Then
-                ' When there is no match, the Tag and the student label keep their previous
-                ' values.
+                ' When there is no match, the Tag and the student label are cleared.
+                Me.uxTextBoxDocIdentificacion.Tag = Nothing
+                uxLabelDatosAlumno.Text = ""
                 MsgBox("No existe un alumno que corresponda al documento de identificación", MsgBoxStyle.Information, "Contratos de Formación")
             Else
                 Me.uxTextBoxDocIdentificacion.Tag = ODataTable.Rows(0)("IdAlumno").ToString
