@@ -232,6 +232,7 @@ Public Class ContactosSinAgruparForm
                 sFormulario_Asociado = drTipoContactoPropietarioFiltro.Item("Formulario").ToString       'Este campo viene grabado con el nombre de la clase y el formulario '
             Else
                 uxfltPropietario_Asociado.ProcSelect = String.Empty
+                sFormulario_Asociado = String.Empty
             End If
         Catch ex As Exception
             Comun.ControlErrores.Log(ex, Me)
@@ -262,12 +263,14 @@ Public Class ContactosSinAgruparForm
                     newForm.ShowDialog()
                     uxfltPropietario_Asociado.TextoTextBox = newForm.NombreRegistroSeleccionado
                     uxfltPropietario_Asociado.Valor = newForm.IdRegistroSeleccionado
+                    newForm.Dispose()
                 Else
                     ' Hay formularios que todavia utilizan el original.
                     newForm20.ModoSeleccion = True
                     newForm20.ShowDialog()
                     uxfltPropietario_Asociado.TextoTextBox = newForm20.NombreRegistroSeleccionado
                     uxfltPropietario_Asociado.Valor = newForm20.IdRegistroSeleccionado
+                    newForm20.Dispose()
                 End If
             Catch ex As Exception
                 Comun.ControlErrores.Log(ex, Me)
@@ -304,6 +307,7 @@ Public Class ContactosSinAgruparForm
                 sFormulario_Realizador = drTipoContactoPropietarioFiltro.Item("Formulario").ToString       'Este campo viene grabado con el nombre de la clase y el formulario '
             Else
                 uxfltPropietario_Realizador.ProcSelect = String.Empty
+                sFormulario_Realizador = String.Empty
             End If
         Catch ex As Exception
             Comun.ControlErrores.Log(ex, Me)
@@ -330,12 +334,14 @@ Public Class ContactosSinAgruparForm
                     newForm.ShowDialog()
                     uxfltPropietario_Realizador.TextoTextBox = newForm.NombreRegistroSeleccionado
                     uxfltPropietario_Realizador.Valor = newForm.IdRegistroSeleccionado
+                    newForm.Dispose()
                 Else
                     ' Hay formularios que todavia utilizan el original.
                     newForm20.ModoSeleccion = True
                     newForm20.ShowDialog()
                     uxfltPropietario_Realizador.TextoTextBox = newForm20.NombreRegistroSeleccionado
                     uxfltPropietario_Realizador.Valor = newForm20.IdRegistroSeleccionado
+                    newForm20.Dispose()
                 End If
             Catch ex As Exception
                 Comun.ControlErrores.Log(ex, Me)
