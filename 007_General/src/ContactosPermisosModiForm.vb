@@ -170,6 +170,7 @@ Public Class ContactosPermisosModiForm
             Else
                 ' An unknown type leaves the finder with no procedure, so it loads nothing.
                 Me.uxfndPropietario_Realizador.ProcSelect = String.Empty
+                Me.sFormulario_Realizador = String.Empty
             End If
 
         Catch ex As Exception
