@@ -210,6 +210,7 @@ Public Class ContactosPlantillasModiForm
                 ' With no matching type the search control is left with no procedure and loads
                 ' nothing.
                 uxfndPropietario_Realizador.ProcSelect = String.Empty
+                sFormulario_Realizador = String.Empty
             End If
 
         Catch ex As Exception
