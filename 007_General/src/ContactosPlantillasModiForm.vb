@@ -263,12 +263,14 @@ Public Class ContactosPlantillasModiForm
 
                 uxfndPropietario_Realizador.TextoTextBox = form20.NombreRegistroSeleccionado
                 uxfndPropietario_Realizador.Valor = form20.IdRegistroSeleccionado
+                form20.Dispose()
             Else
                 form.ModoSeleccion = True
                 form.ShowDialog()
 
                 uxfndPropietario_Realizador.TextoTextBox = form.NombreRegistroSeleccionado
                 uxfndPropietario_Realizador.Valor = form.IdRegistroSeleccionado
+                form.Dispose()
             End If
 
         Catch ex As Exception
