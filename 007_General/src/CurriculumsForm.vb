@@ -296,6 +296,7 @@ Public Class CurriculumsForm
             Else
                 ' With no type row, the picker is left with no data procedure.
                 uxfltPropietario.ProcSelect = String.Empty
+                sFormulario = String.Empty
             End If
 
         Catch ex As Exception
