@@ -165,7 +165,7 @@ Public Class CuentasTesoreriaForm
                 MsgBox("Por favor, seleccione un registro.", MsgBoxStyle.Information, "Atención")
                 Exit Sub
             End If
-            frm.IdSociedad = uxfltSociedad.Valor
+            frm.IdSociedad = Dr.Item("IdSociedad")
             frm.IdTesoreria = Dr.Item(NombreIdRegistro)
             frm.MdiParent = Declaraciones.GLOBAL_FormularioPrincipalInstancia
             frm.Show()
@@ -187,7 +187,7 @@ Public Class CuentasTesoreriaForm
                 MsgBox("Por favor, seleccione un registro.", MsgBoxStyle.Information, "Atención")
                 Exit Sub
             End If
-            frm.IdSociedad = uxfltSociedad.Valor
+            frm.IdSociedad = Dr.Item("IdSociedad")
             frm.IdTesoreria = Dr.Item(NombreIdRegistro)
             frm.MdiParent = Declaraciones.GLOBAL_FormularioPrincipalInstancia
             frm.Show()
@@ -209,7 +209,7 @@ Public Class CuentasTesoreriaForm
                 MsgBox("Por favor, seleccione un registro.", MsgBoxStyle.Information, "Atención")
                 Exit Sub
             End If
-            frm.IdSociedad = uxfltSociedad.Valor
+            frm.IdSociedad = Dr.Item("IdSociedad")
             frm.IdTesoreria = Dr.Item(NombreIdRegistro)
             frm.MdiParent = Declaraciones.GLOBAL_FormularioPrincipalInstancia
             frm.Show()
@@ -231,7 +231,7 @@ Public Class CuentasTesoreriaForm
                 MsgBox("Por favor, seleccione una cuenta de tarjeta.", MsgBoxStyle.Information, "Atención")
                 Exit Sub
             End If
-            frm.IdSociedad = uxfltSociedad.Valor
+            frm.IdSociedad = Dr.Item("IdSociedad")
             frm.IdTesoreria = Dr.Item(NombreIdRegistro)
             frm.MdiParent = Declaraciones.GLOBAL_FormularioPrincipalInstancia
             frm.Show()
