@@ -116,7 +116,7 @@ Public Class CuentasTesoreriaLiquidacionesForm
                 sMensajeConfirmación = "¿Confirma la eliminación del registro?"
             End If
 
-            vOpcMsgBox = MsgBox(sMensajeConfirmación, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, "Confirmación")
+            vOpcMsgBox = MsgBox(sMensajeConfirmación, MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Confirmación")
 
             'Si se confirma... Pasamos a eliminar el registro.
             If vOpcMsgBox = MsgBoxResult.Yes AndAlso ComprobacionEliminar() Then
