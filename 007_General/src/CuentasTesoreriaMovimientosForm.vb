@@ -226,6 +226,7 @@ Public Class CuentasTesoreriaMovimientosForm
                 End If
             End If
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Recursos.Comun.ControlErrores.Log(ex, Me, True, "No se ha podido borrar el registro.")
         End Try
 
