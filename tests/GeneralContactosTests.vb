@@ -553,4 +553,21 @@ Public Class GeneralContactosTests
         Assert.That(Filas(asignacion, "uxgrdAsignados").Select(Function(r) r("Nombre")), [Is].EqualTo({"Apertura", "Cierre"}))
         Assert.That(Comun.Datos.Select("up_MCL_CheckLists_Propietarios_Select", "@IdPropietario", 9).Rows.Count, [Is].EqualTo(2))
     End Sub
+
+    ''' <summary>A template with stored hours opens with its days and hours as stored, and saving it keeps them.</summary>
+    <Test>
+    Public Sub PlantillaGuardadaConservaSuHorario()
+        Registra("up_ContactosPlantillas_Insert", "@IdContactoPlantilla", 1, "@Nombre", "Mañanas", "@Intervalo", 0)
+        Registra("up_ContactosPlantillasHorarios_Insert", "@IdContactoPlantillaHorario", 1, "@IdContactoPlantilla", 1, "@Dia", 1, "@NombreDia", "lunes",
+                 "@InicioMañana", "09:00", "@FinMañana", "13:00", "@HorasTotales", 4)
+        Dim modi As New ContactosPlantillasModiForm With {.Id = 1, .MdiParent = Principal}
+        modi.Show()
+        Application.DoEvents()
+        Assert.That(Control(Of CheckBox)(modi, "uxchkLunes").Checked, [Is].True)
+        Dim dias = Control(Of DataGridView)(modi, "uxgrdFechas")
+        Assert.That({dias.Rows(1).Cells(1).Value, dias.Rows(2).Cells(1).Value}.Select(Function(v) Convert.ToString(v)), [Is].EqualTo({"09:00", "13:00"}))
+        Guarda(modi)
+        Dim lunes = Comun.Datos.Select("up_ContactosPlantillasHorarios_Select", "@IdContactoPlantilla", 1).Select("Dia = 1")
+        Assert.That(Convert.ToString(lunes.Single()("InicioMañana")), [Is].EqualTo("09:00"))
+    End Sub
 End Class
