@@ -818,4 +818,23 @@ Public Class GeneralContabilidadTests
         Dim partidas = Registros("up_cb_BalancesPartidas_Select").OrderBy(Function(r) r("NumeroOrden")).ToArray()
         Assert.That({partidas(1)("IdBalancePartidaPadre"), partidas(1)("Nivel")}, [Is].EqualTo({partidas(0)("IdBalancePartida"), 2}))
     End Sub
+
+    ''' <summary>A settlement switched to expense after its withholding was typed is totalled and saved at its whole amount.</summary>
+    <Test>
+    Public Sub LiquidacionDeGastoSinRetencion()
+        Dim tesoreria = AbreTesoreria()
+        Inserta("up_bp_Tesorerias_Insert", "@IdTesoreria", "@IdSociedad", 1, "@Nombre", "Banco")
+        Pulsa(tesoreria, "uxToolStripButtonVerLiquidaciones")
+        Dim lista = Hijo(Of CuentasTesoreriaLiquidacionesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim liquidacion = Hijo(Of CuentasTesoreriaLiquidacionesModiForm)()
+        Control(Of LabelText)(liquidacion, "uxtxtConcepto").Valor = "Comisiones"
+        Control(Of LabelDate)(liquidacion, "uxpckFecha").Valor = Today
+        Control(Of LabelText)(liquidacion, "uxtxtImporte").Valor = "100"
+        Control(Of LabelText)(liquidacion, "uxtxtRetencion").Valor = "19"
+        Control(Of RadioButtonI)(liquidacion, "uxoptGasto").Checked = True
+        Assert.That(Control(Of LabelText)(liquidacion, "uxtxtTotal").Valor, [Is].EqualTo("100,00"))
+        Pulsa(liquidacion, "uxToolStripButtonGuardar")
+        Assert.That(Convert.ToDecimal(Registros("up_Tesorerias_Liquidaciones_Select").Single()("Total")), [Is].EqualTo(100D))
+    End Sub
 End Class
