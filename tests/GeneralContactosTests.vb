@@ -570,4 +570,30 @@ Public Class GeneralContactosTests
         Dim lunes = Comun.Datos.Select("up_ContactosPlantillasHorarios_Select", "@IdContactoPlantilla", 1).Select("Dia = 1")
         Assert.That(Convert.ToString(lunes.Single()("InicioMañana")), [Is].EqualTo("09:00"))
     End Sub
+
+    ''' <summary>Every owner type added to a call subcategory stays listed, so each can be seen and removed.</summary>
+    <Test>
+    Public Sub TiposDePropietarioDeUnaTipificacion()
+        TipoPaises("up_ContactosTiposPropietarios_Insert", 4)
+        Registra("up_ContactosTiposPropietarios_Insert", "@IdTipoPropietario", 5, "@Nombre", "Provincias")
+        Dim modi = AbreDesdeMenu(Of ContactosTipificacionLlamadasModiForm)()
+        Dim arbol = Control(Of TreeView)(modi, "uxTree")
+        Campo(Of ToolStripMenuItem)(modi, "uxToolStripMenuItemNuevo").PerformClick()
+        Etiqueta(arbol, arbol.Nodes(0), "Comercial")
+        arbol.SelectedNode = arbol.Nodes(0)
+        Campo(Of ToolStripMenuItem)(modi, "uxToolStripMenuItemNuevoHijo").PerformClick()
+        Etiqueta(arbol, arbol.Nodes(0).Nodes(0), "Venta")
+        Guarda(modi)
+        modi = AbreDesdeMenu(Of ContactosTipificacionLlamadasModiForm)()
+        arbol = Control(Of TreeView)(modi, "uxTree")
+        arbol.SelectedNode = arbol.Nodes(0).Nodes(0)
+        Campo(Of ToolStripMenuItem)(modi, "uxToolStripMenuItemAsignarAsociados").PerformClick()
+        Dim asociados = Hijo(Of ContactosTipificacionLlamadasTiposPropietariosModiForm)()
+        Control(Of RadioButton)(asociados, "uxoptValidoAsociadosSeleccionados").Checked = True
+        For Each tipo In {4, 5}
+            Control(Of LabelCombo)(asociados, "uxcmbAsociado").Valor = tipo
+            Control(Of Button)(asociados, "uxbtnAñadir").PerformClick()
+        Next
+        Assert.That(Filas(asociados, "uxgrdAsociados").Select(Function(r) Convert.ToInt32(r("IdContactoTipoPropietario"))), [Is].EqualTo({4, 5}))
+    End Sub
 End Class
