@@ -62,7 +62,8 @@ Public Class FiltroComboSociedad
                     bPrimerChequeo = False
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            Recursos.Comun.ControlErrores.Log(ex, Me)
         End Try
 
     End Sub
