@@ -134,6 +134,7 @@ Public Class DireccionesEnvioModiForm
             Else
                 ' With no row for this type, the finder has no procedure to load from.
                 Me.uxfndPropietario.ProcSelect = String.Empty
+                sFormulario = String.Empty
             End If
         Catch ex As Exception
             Log(ex, Me)
