@@ -255,6 +255,7 @@ Public Class IncidenciasModiForm
             Else
                 ' An unknown type leaves the finder with no procedure, so it loads nothing.
                 Me.uxfndPropietario_Asociado.ProcSelect = String.Empty
+                Me.sFormulario_Asociado = String.Empty
             End If
 
             If Me.bCargado Then
@@ -324,6 +325,7 @@ Public Class IncidenciasModiForm
                 Me.sFormulario_Realizador = Comun.Datos.IsNullOrNothing(dr.Item("Formulario"), "")
             Else
                 Me.uxfndPropietario_Realizador.ProcSelect = String.Empty
+                Me.sFormulario_Realizador = String.Empty
             End If
         Catch ex As Exception
             ControlErrores.Log(ex, Me, True, "[uxcmbTipoPropietario_Realizador_SelectedValueChanged]")
@@ -358,6 +360,7 @@ Public Class IncidenciasModiForm
                     Me.sFormulario_Resolucion = Comun.Datos.IsNullOrNothing(dr.Item("Formulario"), "")
                 Else
                     .ProcSelect = String.Empty
+                    Me.sFormulario_Resolucion = String.Empty
                 End If
             End With
         Catch ex As Exception
