@@ -481,6 +481,7 @@ Public Class IncidenciasConArbolForm
                     ' An unknown type leaves the owner filter with no procedure, so it cannot load
                     ' a list.
                     .ProcSelect = String.Empty
+                    sFormulario_Asociado = String.Empty
                 End If
 
             End With
@@ -592,6 +593,7 @@ Public Class IncidenciasConArbolForm
 
                 Else
                     .ProcSelect = String.Empty
+                    sFormulario_Realizador = String.Empty
                 End If
 
             End With
