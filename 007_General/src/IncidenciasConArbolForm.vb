@@ -540,6 +540,7 @@ Public Class IncidenciasConArbolForm
 
                     uxfltPropietario_Asociado.TextoTextBox = intefazFormulario.NombreRegistroSeleccionado
                     uxfltPropietario_Asociado.Valor = intefazFormulario.IdRegistroSeleccionado
+                    intefazFormulario.Dispose()
 
                 Else
 
@@ -548,6 +549,7 @@ Public Class IncidenciasConArbolForm
 
                     uxfltPropietario_Asociado.TextoTextBox = intefazFormulario10.NombreRegistroSeleccionado
                     uxfltPropietario_Asociado.Valor = intefazFormulario10.IdRegistroSeleccionado
+                    intefazFormulario10.Dispose()
 
                 End If
 
@@ -646,6 +648,7 @@ Public Class IncidenciasConArbolForm
 
                     uxfltPropietario_Realizador.TextoTextBox = intefazFormulario.NombreRegistroSeleccionado
                     uxfltPropietario_Realizador.Valor = intefazFormulario.IdRegistroSeleccionado
+                    intefazFormulario.Dispose()
 
                 Else
 
@@ -654,6 +657,7 @@ Public Class IncidenciasConArbolForm
 
                     uxfltPropietario_Realizador.TextoTextBox = intefazFormulario10.NombreRegistroSeleccionado
                     uxfltPropietario_Realizador.Valor = intefazFormulario10.IdRegistroSeleccionado
+                    intefazFormulario10.Dispose()
 
                 End If
 
