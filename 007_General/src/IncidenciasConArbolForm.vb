@@ -809,6 +809,7 @@ Public Class IncidenciasConArbolForm
 
         Catch ex As Exception
             Log(ex, Me, True, "[ComprobacionEliminar]")
+            lRes = False
         End Try
 
         Return lRes
