@@ -378,4 +378,31 @@ Public Class GeneralMaestrosTests
         Dim edita = Hijo(Of LocalidadesModiForm)()
         Assert.That({Control(Of LabelBuscar)(edita, "uxfndProvincia").TextoTextBox, Control(Of CheckBox)(edita, "uxchkProvincia").Checked}, [Is].EqualTo({"Sevilla", True}))
     End Sub
+
+    ' A saved festivity whose kind of place is changed twice: its saved place is deleted on saving.
+    <Test>
+    Public Sub FestividadesTipoCambiadoDosVeces()
+        For Each tipo In {102, 103}
+            Comun.Datos.Execute("up_TiposCerrados_Insert", "@IdTipo", tipo, "@Nombre", "Tipo " & tipo, "@IdTipoDefinicion", 17)
+        Next
+        Dim idPais = Inserta("up_Paises_Insert", "@IdPais", "@Nombre", "España")
+        Dim lista = AbreDesdeMenu(Of FestividadesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of FestividadesModiForm)()
+        Texto(modi, "uxtxtDescripcion").Valor = "Año nuevo"
+        Control(Of LabelDate)(modi, "uxpckFecha").Valor = New Date(2025, 1, 1)
+        Control(Of LabelCombo)(modi, "uxcmbTipo").Valor = 102
+        Control(Of LabelBuscar)(modi, "uxfndLugar").Valor = idPais
+        Control(Of Button)(modi, "uxbtnSociedadNuevo").PerformClick()
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Dim edita = Hijo(Of FestividadesModiForm)()
+        Control(Of LabelCombo)(edita, "uxcmbTipo").Valor = 103
+        Control(Of LabelCombo)(edita, "uxcmbTipo").Valor = 102
+        Control(Of Button)(edita, "uxbtnGuardar").PerformClick()
+        Dim lugares = Comun.Datos.Select("up_Festividades_Lugares_Select", "@IdFestividad", Filas(lista, "uxgrd").Single()("IdFestividad"))
+        Assert.That(lugares.Rows, [Is].Empty)
+    End Sub
 End Class
