@@ -596,4 +596,21 @@ Public Class GeneralContactosTests
         Next
         Assert.That(Filas(asociados, "uxgrdAsociados").Select(Function(r) Convert.ToInt32(r("IdContactoTipoPropietario"))), [Is].EqualTo({4, 5}))
     End Sub
+
+    ' An incident whose associated owner is typed but matches no record is not saved with an empty owner.
+    <Test>
+    Public Sub IncidenciaConPropietarioEscritoSinRegistro()
+        TipoPaises("up_nc_IncidenciasTiposPropietarios_Insert", 6)
+        Registra("up_Paises_Insert", "@IdPais", 9, "@Nombre", "Francia")
+        Dim lista = AbreDesdeMenu(Of IncidenciasForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of IncidenciasModiForm)()
+        modi.uxcmbTipoPropietario_Asociado.Valor = 6
+        modi.uxfndPropietario_Asociado.TextoTextBox = "Alemania"
+        Control(Of LabelCombo)(modi, "uxcmbTipoPropietario_Realizador").Valor = 6
+        Control(Of LabelBuscar)(modi, "uxfndPropietario_Realizador").Valor = 9
+        Guarda(modi)
+        Assert.That(Columna(lista, "IdIncidencia"), [Is].Empty)
+        Assert.That(Aviso(modi, "uxfndPropietario_Asociado"), [Is].EqualTo("Por favor, seleccione el registro al que se asocia la incidencia."))
+    End Sub
 End Class
