@@ -381,7 +381,7 @@ Public Class InformesImpresion2Form
                     For Each oFilaConsultaEjecutada As DataRow In dtConsultaDatosEJecutada.Rows
                         If CInt(oFilaDataTableElementosOrigen(myImpresionInformes.CampoValorId)) = CInt(oFilaConsultaEjecutada("Id")) AndAlso _
                             Recursos.Comun.Datos.CogeTextoSinNulos(oFilaConsultaEjecutada("Email")) <> String.Empty AndAlso _
-                            Not (Recursos.Comun.Datos.CogeTextoSinNulos(oFilaDataTableElementosOrigen("Email")).ToLower.Contains(Recursos.Comun.Datos.CogeTextoSinNulos(oFilaConsultaEjecutada("Email")).ToLower)) Then
+                            Not (Recursos.Comun.Datos.CogeTextoSinNulos(oFilaDataTableElementosOrigen("Email")).ToLower.Split(";"c).Contains(Recursos.Comun.Datos.CogeTextoSinNulos(oFilaConsultaEjecutada("Email")).ToLower)) Then
                             If Recursos.Comun.Datos.CogeTextoSinNulos(oFilaDataTableElementosOrigen("Email")) = String.Empty Then
                                 oFilaDataTableElementosOrigen("Email") = oFilaConsultaEjecutada("Email")
                             Else
