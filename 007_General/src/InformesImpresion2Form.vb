@@ -1047,6 +1047,7 @@ Public Class InformesImpresion2Form
             uxchkAgruparEmail.Checked = If(CInt(drConfiguracionEnvios("AgruparEmail")) = 1, True, False)
             uxchkAgruparEnBlanco.Checked = If(CInt(drConfiguracionEnvios("AgruparEnBlanco")) = 1, True, False)
             uxchkEnviarSinVisualizar.Checked = If(CInt(drConfiguracionEnvios("EnviarSinVisualizar")) = 1, True, False)
+            uxchkAgruparInformes.Enabled = False
 
             ' Written directly as well, because a check box whose state does not change raises no
             ' CheckedChanged.
