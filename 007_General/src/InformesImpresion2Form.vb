@@ -890,7 +890,7 @@ Public Class InformesImpresion2Form
             Dim sRutaServidor As String = Recursos.Comun.WindowsAPI.CogerCarpetaTemporalGalvara & "\Informes\" & myDataRowInformeEditado("Nombre").ToString.ToLower
             Dim byInforme As Byte() = Recursos.Comun.Datos.ConvertirArchivoEnBinario(sRutaServidor)
 
-            If Not CType(myDataRowInformeEditado("Informe"), Byte()).Equals(byInforme) Then
+            If byInforme IsNot Nothing AndAlso Not CType(myDataRowInformeEditado("Informe"), Byte()).Equals(byInforme) Then
                 Recursos.Comun.Datos.Execute("up_in_Informes_Update_Informe", "@IdInforme", myDataRowInformeEditado("IdInforme"), "@Informe", byInforme)
             End If
 
