@@ -499,7 +499,7 @@ Public Class InformesImportacionForm
                 ElseIf CStr(myDataRow("Actualizar")) = "Eliminado" Then
                     ' TiposDato
                     dataTableTiposDatoUsados = New DataTable
-                    dataTableTiposDatoUsados = Datos.Select("up_in_Informes_OrigenesImpresion_TiposDato_Select_TiposDato", "@IdInforme", myDataRow("IdInforme"), "@IdOrigenImpresion", iIdOrigenImpresion)
+                    dataTableTiposDatoUsados = Datos.Select("up_in_Informes_OrigenesImpresion_TiposDato_Select_TiposDato", "@IdInforme", myDataRow("IdInforme"), "@IdOrigenImpresion", idOrigenImpresion)
                     If dataTableTiposDatoUsados Is Nothing Then
                         MsgBox("No se ha cargado correctamente los tipos de dato del informe " & CStr(myDataRow("Nombre")) & " para su eliminación.", MsgBoxStyle.Exclamation, "Actualizar")
                         GoTo siguiente
@@ -509,7 +509,7 @@ Public Class InformesImportacionForm
                     Datos.Execute("up_in_Informes_Delete", "@IdInforme", myDataRow("IdInforme"))
 
                     ' OrigenesImpresion
-                    Datos.Execute("up_in_OrigenesImpresion_Delete_NoUsados", "@IdOrigenImpresion", iIdOrigenImpresion)
+                    Datos.Execute("up_in_OrigenesImpresion_Delete_NoUsados", "@IdOrigenImpresion", idOrigenImpresion)
 
                     ' TiposDato
                     For Each myDataRowTiposDatoUsados In dataTableTiposDatoUsados.Rows
