@@ -431,4 +431,24 @@ Public Class GeneralInformesTests
             servidor.Detener()
         End Try
     End Sub
+    ' G67 for records with no owner type: a send configuration that includes attachments is saved and listed.
+    <Test>
+    Public Sub ConfiguracionDeEnviosConAdjuntosSinTipoPropietario()
+        Datos.Execute("up_in_OrigenesImpresion_Insert", "@IdOrigenImpresion", 1, "@Nombre", "Clientes")
+        Dim registros As New DataTable
+        registros.Columns.Add("IdSociedad", GetType(Integer))
+        registros.Rows.Add(4)
+        Dim impresion = AbreImpresion(registros, "IdSociedad")
+        Control(Of CheckBox)(impresion, "uxchkPrueba").Checked = True
+        Control(Of CheckBox)(impresion, "uxchkPlantilla").Checked = True
+        Dim lista = Elige(Of InformesConfiguracionEnviosForm)(impresion, "uxfndPlantilla")
+
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of InformesConfiguracionEnviosModiForm)()
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Facturas a clientes"
+        Control(Of LabelText)(modi, "uxtxtAsunto").Valor = "Su factura"
+        Control(Of CheckBox)(modi, "uxchkIncluirAdjuntos").Checked = True
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Asunto")), [Is].EqualTo({"Su factura"}))
+    End Sub
 End Class
