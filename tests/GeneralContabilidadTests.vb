@@ -837,4 +837,22 @@ Public Class GeneralContabilidadTests
         Pulsa(liquidacion, "uxToolStripButtonGuardar")
         Assert.That(Convert.ToDecimal(Registros("up_Tesorerias_Liquidaciones_Select").Single()("Total")), [Is].EqualTo(100D))
     End Sub
+
+    ''' <summary>The journal's marker assignment saved with no marker chosen: it asks for one and assigns nothing.</summary>
+    <Test>
+    Public Sub PunteoSinMarcadorNoSeGuarda()
+        Inserta("up_cb_AsientosLineas_Insert", "@IdAsientoLinea", "@IdAsiento", 1, "@NumeroAsiento", 1, "@NumeroIntroduccion", 1, "@FechaAsiento", Today,
+                "@DescripcionAsiento", "Asiento 1", "@NumeroAsientoProvisional", 1, "@Debe", 10D, "@Haber", 0D)
+        Comun.Datos.Execute("up_mc_TipoPropietario_Insert", "@IdTipoPropietario", 1, "@CampoID", "IdAsiento")
+        Comun.Datos.Execute("up_mc_Marcador_Insert", "@IdMarcador", 1, "@IdTipoMarcador", 1, "@IdTipoPropietario", 1, "@Nombre", "Revisión")
+        Dim diario = AbreDesdeMenu(Of ContabilidadAsientosForm)()
+        Control(Of Button)(diario, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(diario, "uxgrd", 0)
+        Control(Of ToolStrip)(diario, "uxToolStripPunteos").Items("uxToolStripButtonAsignarPunteo").PerformClick()
+        Dim asignacion = Hijo(Of MarcadoresAsignacionForm)()
+        Control(Of LabelCombo)(asignacion, "uxcmbMarcador").Valor = Nothing
+        Assert.That(Acepta(Sub() Control(Of Button)(asignacion, "uxbtnGuardar").PerformClick()), [Is].EqualTo(0))
+        Assert.That(asignacion.IsDisposed, [Is].False)
+        Assert.That(Aviso(asignacion, "uxcmbMarcador"), [Is].EqualTo("Por favor, seleccione un registro."))
+    End Sub
 End Class
