@@ -362,7 +362,7 @@ Public Class ModuloCampañasModiForm
             'Validar Estado
             ValidacionLineaEstado = True
 
-            If uxcmbEstadoIntegrante.ValorNullableOfInteger > 0 = False Then
+            If uxcmbEstadoIntegrante.ValorNullableOfInteger.GetValueOrDefault() > 0 = False Then
                 uxErrorProvider.SetError(uxcmbEstadoIntegrante, "Por favor, selecciona un estado.")
                 ValidacionLineaEstado = False
             Else
@@ -600,7 +600,7 @@ Public Class ModuloCampañasModiForm
             'Validar Personal
             ValidacionLineaPersonal = True
 
-            If uxfndPersonal.ValorNullableOfInteger > 0 = False Then
+            If uxfndPersonal.ValorNullableOfInteger.GetValueOrDefault() > 0 = False Then
                 uxErrorProvider.SetError(uxfndPersonal, "Por favor, selecciona un personal asignado.")
                 ValidacionLineaPersonal = False
             Else
@@ -824,14 +824,14 @@ Public Class ModuloCampañasModiForm
             'Validar tipo orientado a
             ValidacionLineaOrientadoA = True
 
-            If uxcmbTipoOrientadoA.ValorNullableOfInteger > 0 = False Then
+            If uxcmbTipoOrientadoA.ValorNullableOfInteger.GetValueOrDefault() > 0 = False Then
                 uxErrorProvider.SetError(uxcmbTipoOrientadoA, "Por favor, selecciona un tipo orientado a.")
                 ValidacionLineaOrientadoA = False
             Else
                 uxErrorProvider.SetError(uxcmbTipoOrientadoA, String.Empty)
             End If
 
-            If uxfndOrientadoA.ValorNullableOfInteger > 0 = False Then
+            If uxfndOrientadoA.ValorNullableOfInteger.GetValueOrDefault() > 0 = False Then
                 uxErrorProvider.SetError(uxfndOrientadoA, "Por favor, selecciona un propietario.")
                 ValidacionLineaOrientadoA = False
             Else
@@ -956,7 +956,7 @@ Public Class ModuloCampañasModiForm
             'Validar tipo propietario
             ValidacionLineaMarcador = True
 
-            If uxcmbTipoPropietario.ValorNullableOfInteger > 0 = False Then
+            If uxcmbTipoPropietario.ValorNullableOfInteger.GetValueOrDefault() > 0 = False Then
                 uxErrorProvider.SetError(uxcmbTipoPropietario, "Por favor, selecciona un tipo de integrante")
                 ValidacionLineaMarcador = False
             Else
@@ -964,7 +964,7 @@ Public Class ModuloCampañasModiForm
             End If
 
             'Validar Tipo Marcador
-            If uxcmbTipoMarcador.ValorNullableOfInteger > 0 = False Then
+            If uxcmbTipoMarcador.ValorNullableOfInteger.GetValueOrDefault() > 0 = False Then
                 uxErrorProvider.SetError(uxcmbTipoMarcador, "Por favor, selecciona un tipo de marcador")
                 ValidacionLineaMarcador = False
             Else
@@ -972,7 +972,7 @@ Public Class ModuloCampañasModiForm
             End If
 
             'Validar marcador
-            If uxcmbMarcador.ValorNullableOfInteger > 0 = False Then
+            If uxcmbMarcador.ValorNullableOfInteger.GetValueOrDefault() > 0 = False Then
                 uxErrorProvider.SetError(uxcmbMarcador, "Por favor, selecciona un marcador")
                 ValidacionLineaMarcador = False
             Else
