@@ -95,7 +95,7 @@ Public Class SegmentacionModiForm
             End If
 
             'Tipo de integrante
-            If (uxcmbTipoIntegrante.ValorNullableOfInteger > 0) = False Then
+            If (uxcmbTipoIntegrante.ValorNullableOfInteger.GetValueOrDefault() > 0) = False Then
                 uxErrorProvider.SetError(uxcmbTipoIntegrante, "Por favor, seleccione el tipo de integrante.")
                 myRet = False
                 Exit Try
@@ -295,7 +295,7 @@ Public Class SegmentacionModiForm
             myValido = True
 
             'Comprueba si se ha introducido el integrante
-            If (uxfndPropietario.ValorNullableOfInteger > 0) = False Then
+            If (uxfndPropietario.ValorNullableOfInteger.GetValueOrDefault() > 0) = False Then
                 uxErrorProvider.SetError(uxfndPropietario, "Por favor, selecciona un integrante.")
                 myValido = False
             Else
