@@ -263,7 +263,7 @@ Public Class SegmentacionPorCampoModiForm
         Try
             Dim myResultado As Boolean = True
 
-            If Not uxfndPropietario.ValorNullableOfInteger > 0 Then
+            If Not (uxfndPropietario.ValorNullableOfInteger > 0).GetValueOrDefault() Then
                 'Esta validación se realiza así para que ErrorProvider muestre el icono y color en rojo.
                 uxErrorProvider.SetError(uxfndPropietario, "Por favor, selecciona un valor.")
                 myResultado = False
