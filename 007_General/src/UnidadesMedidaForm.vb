@@ -51,11 +51,11 @@ Public Class UnidadesMedidaForm
             If (AvisoEnUso("No se puede eliminar el registro seleccionado porque se está visualizando.", dr)) Then
                 Exit Sub
             End If
-            If MsgBox("¿Confirma la eliminación del registro?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox("¿Confirma la eliminación del registro?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Confirmación") = MsgBoxResult.Yes Then
                 ' NumeroConversiones is a hidden column. Units that have conversions need a second
                 ' confirmation, and No cancels the delete.
                 If CInt(dr("NumeroConversiones")) > 0 Then
-                    If MsgBox("¿Está seguro de la eliminación del registro? Contiene conversiones relacionadas.", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "Confirmación") = MsgBoxResult.No Then
+                    If MsgBox("¿Está seguro de la eliminación del registro? Contiene conversiones relacionadas.", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Confirmación") = MsgBoxResult.No Then
                         Exit Sub
                     End If
                 End If
