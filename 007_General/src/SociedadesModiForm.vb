@@ -268,8 +268,7 @@ Public Class SociedadesModiForm
 
     Private Sub uxbtnRutaLogo_Click(sender As System.Object, e As System.EventArgs) Handles uxbtnRutaLogo.Click
         Try
-            uxOpenFileDialog.ShowDialog()
-            If uxOpenFileDialog.FileName <> "" Then
+            If uxOpenFileDialog.ShowDialog() = DialogResult.OK AndAlso uxOpenFileDialog.FileName <> "" Then
                 ' The path box has no field or parameter name. Only the image bytes reach the
                 ' database, never the path.
                 uxtxtRutaLogo.Valor = uxOpenFileDialog.FileName
@@ -344,8 +343,7 @@ Public Class SociedadesModiForm
 
     Private Sub uxbtnRutaDocumentos_Click(sender As System.Object, e As System.EventArgs) Handles uxbtnRutaDocumentos.Click
         Try
-            uxFolderBrowserDialog.ShowDialog()
-            If uxFolderBrowserDialog.SelectedPath <> "" Then
+            If uxFolderBrowserDialog.ShowDialog() = DialogResult.OK AndAlso uxFolderBrowserDialog.SelectedPath <> "" Then
                 uxtxtRutaDocumentos.Valor = uxFolderBrowserDialog.SelectedPath
             End If
         Catch ex As Exception
