@@ -298,12 +298,14 @@ Public Class PersonasContactoModiForm
 
                     uxfndPropietario.TextoTextBox = Formulario.NombreRegistroSeleccionado
                     uxfndPropietario.Valor = Formulario.IdRegistroSeleccionado
+                    Formulario.Dispose()
                 Else
                     FormularioB.ModoSeleccion = True
                     FormularioB.ShowDialog()
 
                     uxfndPropietario.TextoTextBox = FormularioB.NombreRegistroSeleccionado
                     uxfndPropietario.Valor = FormularioB.IdRegistroSeleccionado
+                    FormularioB.Dispose()
                 End If
 
 
