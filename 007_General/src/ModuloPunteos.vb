@@ -211,6 +211,7 @@ Public Class ModuloPunteos
             frm.ShowDialog()
             CadenaValoresFiltro = frm.CadenaValoresFiltro
             myFormBusqueda.InformacionPunteos.CadenaValoresFiltro = CadenaValoresFiltro
+            frm.Dispose()
         Catch ex As Exception
             ControlErrores.Log(ex, myFormBusqueda)
         End Try
