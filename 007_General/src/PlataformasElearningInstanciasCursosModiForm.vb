@@ -99,7 +99,7 @@ Public Class PlataformasElearningInstanciasCursosModiForm
     Private Sub uxbtnAddContenido_Click(sender As Object, e As System.EventArgs) Handles uxbtnAddContenido.Click
         If uxcmbAsistido.Valor.ToString.Equals("1") Then
             If Not String.IsNullOrEmpty(uxcmbCodContenido.ComboBox.Text) Then
-                Dim resultado As DataRow() = myDataTableContenidos.Select("CodContenido = " & uxcmbCodContenido.Valor.ToString)
+                Dim resultado As DataRow() = myDataTableContenidos.Select("CodContenido = '" & uxcmbCodContenido.Valor.ToString.Replace("'", "''") & "'")
 
                 If resultado.Length = 0 Then
                     Dim nuevoRegistro As DataRow = myDataTableContenidos.NewRow
