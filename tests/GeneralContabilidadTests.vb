@@ -855,4 +855,31 @@ Public Class GeneralContabilidadTests
         Assert.That(asignacion.IsDisposed, [Is].False)
         Assert.That(Aviso(asignacion, "uxcmbMarcador"), [Is].EqualTo("Por favor, seleccione un registro."))
     End Sub
+
+    ''' <summary>A mark given in the journal after the user sorted it is saved for the entry of the row edited, not for
+    ''' the entry at that position of the unsorted results.</summary>
+    <Test>
+    Public Sub PunteoEnElDiarioOrdenado()
+        For Each asiento In {1, 2}
+            Inserta("up_cb_AsientosLineas_Insert", "@IdAsientoLinea", "@IdAsiento", asiento, "@NumeroAsiento", asiento, "@NumeroIntroduccion", asiento, "@FechaAsiento", Today,
+                    "@DescripcionAsiento", "Asiento " & asiento, "@NumeroAsientoProvisional", asiento, "@Debe", 10D, "@Haber", 0D)
+        Next
+        Comun.Datos.Execute("up_mc_TipoPropietario_Insert", "@IdTipoPropietario", 1, "@CampoID", "IdAsiento")
+        Comun.Datos.Execute("up_mc_Marcador_Insert", "@IdMarcador", 1, "@IdTipoMarcador", 1, "@IdTipoPropietario", 1, "@Nombre", "Revisión")
+        Comun.Datos.Execute("up_mc_MarcadorValor_Insert", "@IdMarcadorValor", 1, "@IdMarcador", 1, "@Marcador", "Revisión", "@Nombre", "Revisado", "@Color", Color.Red.ToArgb())
+        Inserta("up_mc_Marca_Insert", "@IdMarca", "@IdMarcadorValor", 1, "@IdPropietario", 2)
+        Dim diario = AbreDesdeMenu(Of ContabilidadAsientosForm)()
+        Control(Of Button)(diario, "uxbtnBuscar").PerformClick()
+        diario.Activate()
+        Dim punteos = CType(If(Principal.MainMenuStrip.Items("Punteos"), diario.MenuStrip.Items("Punteos")), ToolStripMenuItem)
+        Dim mostrar = CType(punteos.DropDownItems("Mostrar punteo"), ToolStripMenuItem)
+        CType(mostrar.DropDownItems.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "Revisión"), ToolStripMenuItem).PerformClick()
+        ' The user sorts the journal by entry, last first: the first entry is now the grid's second row.
+        Dim grid = Control(Of DataGridView)(diario, "uxgrd")
+        grid.Sort(grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "NumeroAsiento"), ComponentModel.ListSortDirection.Descending)
+        Assert.That(CInt(CType(grid.Rows(1).DataBoundItem, DataRowView).Row("IdAsiento")), [Is].EqualTo(1))
+        CType(grid.Rows(1).DataBoundItem, DataRowView).Row("IdMarcadorValorPunteo") = 1
+        GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(grid.Columns("uxColumnPunteo").Index, 1)})
+        Assert.That(Registros("up_mc_Marca_Select", "@IdMarcador", 1).Select(Function(r) Convert.ToInt32(r("IdPropietario"))), [Is].EquivalentTo({1, 2}))
+    End Sub
 End Class
