@@ -613,4 +613,18 @@ Public Class GeneralContactosTests
         Assert.That(Columna(lista, "IdIncidencia"), [Is].Empty)
         Assert.That(Aviso(modi, "uxfndPropietario_Asociado"), [Is].EqualTo("Por favor, seleccione el registro al que se asocia la incidencia."))
     End Sub
+
+    ''' <summary>G41: a member added from the members' list opened with no campaign, and saved without choosing one, is
+    ''' refused with the campaign's message and not stored.</summary>
+    <Test>
+    Public Sub IntegranteSinCampaña()
+        Dim lista As New ModuloCampañasIntegrantesForm With {.MdiParent = Principal}
+        lista.Show()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ModuloCampañasIntegrantesModiForm)()
+        Texto(modi, "uxtxtNombre").Valor = "Ana"
+        Guarda(modi)
+        Assert.That(Comun.Datos.Select("up_cp_CampañasIntegrantes_Select").Rows.Count, [Is].EqualTo(0))
+        Assert.That(Aviso(modi, "uxcmbCampaña"), [Is].EqualTo("Por favor, seleccione una campaña."))
+    End Sub
 End Class
