@@ -362,7 +362,7 @@ Public Class EnviosManualesModiForm
                             PonerValor(rowContrato.Item("PaisEntidadCliente"), uxcmbPais, ModoSeleccionLista.TextoSelecionadoValorAnterior)
                             PonerValor(CStr(IsNullOrNothingOrEmpty(rowContrato.Item("CodigoPaisEntidadCliente"), String.Empty)), uxtxtCodigoPais)
                             ' Same mobile-then-landline rule for the client entity.
-                            PonerValor(CStr(IsNullOrNothingOrEmpty(rowContrato.Item("TelefonoMovilEntidadCliente"), rowContrato.Item("TelefonoFijoEntidadCliente"))), uxtxtTelefono)
+                            PonerValor(CStr(IsNullOrNothingOrEmpty(rowContrato.Item("TelefonoMovilEntidadCliente"), IsNullOrNothingOrEmpty(rowContrato.Item("TelefonoFijoEntidadCliente"), String.Empty))), uxtxtTelefono)
 
                     End Select
                 End If
