@@ -273,6 +273,12 @@ Public Class EnviosManualesModiForm
                 Exit Sub
             End If
 
+            ' The same shipment type may appear only once in the shipment.
+            If CompruebaValorRegistro(myDataTableTiposEnvio, "IdTipoEnvio", uxcmbTipoEnvio.Valor) IsNot Nothing Then
+                MsgBox("El tipo de envío ya se encuentra en la lista.", MsgBoxStyle.Information Or MsgBoxStyle.OkOnly, "Atención")
+                Exit Sub
+            End If
+
             Dim row As DataRow = myDataTableTiposEnvio.NewRow
             row.Item("IdTipoEnvio") = uxcmbTipoEnvio.Valor
             row.Item("TipoEnvio") = uxcmbTipoEnvio.ComboBox.Text
