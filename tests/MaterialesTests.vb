@@ -217,4 +217,16 @@ Public Class MaterialesTests
         Assert.That(visores.Select(Function(v) IO.Path.GetFileName(v.Ruta)), [Is].EquivalentTo({"Carta - 1.doc", "Carta - 2.doc"}))
         Assert.That(visores.Select(Function(v) IO.File.ReadAllText(v.Ruta)), [Is].EqualTo({"Estimado alumno", "Estimado alumno"}))
     End Sub
+    ''' <summary>M3: a name of only spaces is refused, as an empty one is.</summary>
+    <Test>
+    Public Sub MaterialConNombreDeEspacios()
+        Inserta("up_cf_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", CInt(RecursosCF.ComunCF.Datos.TipoDefinicion.TiposMateriales), "@Nombre", "Libro")
+        Dim modi = AbreDesdeMenu(Of MaterialesModiForm)()
+        Control(Of TextBox)(modi, "uxTextBoxCodigo").Text = "M-2"
+        Control(Of TextBox)(modi, "uxTextBoxNombre").Text = "   "
+        Acepta(Sub() Control(Of Button)(modi, "uxButtonGuardar").PerformClick())
+        Assert.That(Comun.Datos.Select("up_cf_Materiales_Select", "@Codigo", "M-2").Rows.Count, [Is].EqualTo(0))
+        Assert.That(Aviso(modi, Control(Of TextBox)(modi, "uxTextBoxNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
+    End Sub
+
 End Class
