@@ -229,4 +229,20 @@ Public Class MaterialesTests
         Assert.That(Aviso(modi, Control(Of TextBox)(modi, "uxTextBoxNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
     End Sub
 
+    ''' <summary>M2: choosing another order of the contract replaces the materials of the first one.</summary>
+    <Test>
+    Public Sub EnvioManualCambiandoDeOrden()
+        Dim contrato = Siembra()
+        Dim ordenes = Enumerable.Range(1, 2).Select(Function(n) Inserta("up_cf_ContratosFormacionOrdenEnvioMateriales_Insert", "@IdContratoFormacionOrdenEnvioMaterial",
+                                                                          "@IdContratoFormacion", contrato, "@IdTipoDireccionEnvio", 0, "@NombreEnvio", "Academia")).ToList()
+        Inserta("up_cf_ContratosFormacionOrdenEnvioMaterialesLineas_Insert", "@IdContratoFormacionOrdenEnvioMaterialesLinea", "@IdContratoFormacionOrdenEnvioMaterial", ordenes(0), "@IdManual", 1, "@Manual", "Cocina", "@Cantidad", 1)
+        Inserta("up_cf_ContratosFormacionOrdenEnvioMaterialesLineas_Insert", "@IdContratoFormacionOrdenEnvioMaterialesLinea", "@IdContratoFormacionOrdenEnvioMaterial", ordenes(1), "@IdManual", 2, "@Manual", "Sala", "@Cantidad", 3)
+        Dim lista = AbreDesdeMenu(Of EnviosManualesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim envio = Hijo(Of EnviosManualesModiForm)()
+        Control(Of LabelBuscar)(envio, "uxfndContratoFormacion").Valor = contrato
+        Control(Of LabelCombo)(envio, "uxcmbOrdenEnvio").Valor = ordenes(0)
+        Control(Of LabelCombo)(envio, "uxcmbOrdenEnvio").Valor = ordenes(1)
+        Assert.That(Filas(envio, "uxgrdManuales").Select(Function(r) r("Manual") & "x" & r("Cantidad")), [Is].EqualTo({"Salax3"}))
+    End Sub
 End Class
