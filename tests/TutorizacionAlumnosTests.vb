@@ -96,4 +96,30 @@ Public Class TutorizacionAlumnosTests
         Dim contacto = Comun.Datos.Select("up_cf_ContratosFormacion_ContactoBienvenida_Select", "@IdContratoFormacion", id).Rows.Cast(Of DataRow)().Single()
         Assert.That({contacto("Consulta"), contacto("Respuesta"), contacto("CPDirEnvioMaterial"), contacto("idProvinciaDirEnvioMaterial")}, [Is].EqualTo({"¿Recibió el material?", "Aún no", "27400", lugo}))
     End Sub
+    ''' <summary>E1: a new query whose document is changed to one of no student is not saved for the student shown before.</summary>
+    <Test>
+    Public Sub NuevaConsultaConDocumentoSinAlumno()
+        Dim tutora = Inserta("up_cf_Personal_Insert", "@IdPersonal", "@NombreCompleto", "Rosa Díaz")
+        Inserta("up_cf_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", 4, "@Nombre", "DNI")
+        Dim contrato = Inserta("up_cf_ContratosFormacion_Insert", "@IdContratoFormacion", "@TutorizacionAlumnosCF", "Hostal Sil - Camarero")
+        Inserta("up_cf_TutorizacionAlumnos_Insert", "@IdTutorizacionAlumnos", "@IdContratoFormacion", contrato, "@IdAlumno", 7, "@IdTipoDocumentoIdentificacion", 1,
+            "@DocumentoIdentificacion", "33333333P", "@Alumno", "Luis Gómez", "@IdPersonalTutor", tutora, "@FechaConsulta", #4/1/2026#, "@Consulta", "¿Fecha del examen?")
+        Dim examen = Inserta("up_cf_ExamenesContratosFormacion_Insert", "@IdExamenContratoFormacion", "@IdContratoFormacion", contrato)
+        Evaluacion(examen, contrato, "Luis Gómez", DBNull.Value)
+        Dim seguimiento As New EvaluacionesAlumnosModiForm With {.Id = examen, .MdiParent = Principal}
+        seguimiento.Show()
+        Control(Of Button)(seguimiento, "uxbtnNuevaConsulta").PerformClick()
+        Dim consulta = Hijo(Of TutorizacionModiForm)()
+
+        Dim documento = Control(Of TextBox)(consulta, "uxTextBoxDocIdentificacion")
+        documento.Focus()
+        Application.DoEvents()
+        documento.Text = "99999999X"
+        Assert.That(Acepta(Sub() Control(Of TextBox)(consulta, "uxTextBoxConsulta").Focus()), [Is].EqualTo(1))
+        Control(Of ComboBox)(consulta, "uxComboBoxTutor").SelectedValue = tutora
+        Control(Of TextBox)(consulta, "uxTextBoxConsulta").Text = "¿Y el certificado?"
+        Acepta(Sub() Control(Of Button)(consulta, "uxButtonGuardar").PerformClick())
+        Assert.That(Comun.Datos.Select("up_cf_TutorizacionAlumnos_Select", "@Consulta", "¿Y el certificado?").Rows.Count, [Is].EqualTo(0))
+        Assert.That(consulta.IsDisposed, [Is].False)
+    End Sub
 End Class
