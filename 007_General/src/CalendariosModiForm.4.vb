@@ -403,7 +403,7 @@ Partial Public Class CalendariosModiForm
                 If oDataRowPropietario IsNot Nothing Then
                     oTablaDatosPropietario = Datos.Select(oDataRowPropietario.Item("ProcedimientoSelect"))
                     oTablaDatosPropietario.DefaultView.RowFilter = CStr(oDataRowPropietario.Item("RegistroId")) & " IN (" & CadenaIdsPropietarios & ")"
-                    cResultado = "- " & Replace(Datos.CogeCadenaValores(oTablaDatosPropietario.DefaultView.ToTable, oDataRowPropietario.Item("RegistroMostrar"), ","c), ",", vbCrLf & "- ")
+                    cResultado = "- " & String.Join(vbCrLf & "- ", oTablaDatosPropietario.DefaultView.ToTable.Rows.Cast(Of DataRow)().Where(Function(r) Not IsDBNull(r(oDataRowPropietario.Item("RegistroMostrar")))).Select(Function(r) CStr(r(oDataRowPropietario.Item("RegistroMostrar")))))
                 End If
             End If
         Catch ex As Exception
