@@ -199,6 +199,9 @@ Public Class ContactosAsignarModiForm
                 uxfndPropietario_Asociado.Valor = frmBusqueda.IdRegistroSeleccionado
             Catch ex As Exception
                 Recursos.Comun.ControlErrores.Log(ex, Me)
+            Finally
+                If frm IsNot Nothing Then frm.Dispose()
+                If frmBusqueda IsNot Nothing Then frmBusqueda.Dispose()
             End Try
         End If
     End Sub
