@@ -882,4 +882,52 @@ Public Class GeneralContabilidadTests
         GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(grid.Columns("uxColumnPunteo").Index, 1)})
         Assert.That(Registros("up_mc_Marca_Select", "@IdMarcador", 1).Select(Function(r) Convert.ToInt32(r("IdPropietario"))), [Is].EquivalentTo({1, 2}))
     End Sub
+
+    ''' <summary>An account's analytic lines, added and then dropped by unticking its box, are not saved with it.</summary>
+    <Test>
+    Public Sub LineasAnaliticasQuitadasAlDesmarcar()
+        Dim año = Ejercicio(2025)
+        Dim formacion = Inserta("up_cb_CuentasContablesAnalitica_Insert", "@IdCuentaContableAnalitica", "@IdSociedad", 1, "@IdEjercicio", año, "@CodigoCuenta", "A01", "@Nombre", "Formación", "@CodigoCuentaNombre", "A01 Formación")
+        Dim lista = AbreDesdeMenu(Of ContabilidadCuentasContablesForm)()
+        Control(Of FiltroComboSociedad)(lista, "uxfltSociedad").Valor = 1
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ContabilidadCuentasContablesModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbEjercicio").Valor = año
+        Control(Of LabelText)(modi, "uxtxtCodigoCuenta").Valor = "62900001"
+        Control(Of LabelText)(modi, "uxtxtNombre").Valor = "Gastos"
+        Control(Of TabControl)(modi, "uxTabControl").SelectedTab = Control(Of TabPage)(modi, "uxTabPageContabilidadAnalitica")
+        Control(Of CheckBoxI)(modi, "uxchkContabilidadAnalitica").Checked = True
+        For Each porcentaje In {60, 40}
+            Control(Of LabelBuscar)(modi, "uxfndContabilidadAnaliticaCuentaContable").Valor = formacion
+            Control(Of LabelNumeric)(modi, "uxnudContabilidadAnaliticaPorcentaje").Valor = porcentaje
+            Control(Of Button)(modi, "uxbtnContabilidadAnaliticaAñadir").PerformClick()
+        Next
+        Control(Of CheckBoxI)(modi, "uxchkContabilidadAnalitica").Checked = False
+        Control(Of Button)(modi, "uxbtnGuardar").PerformClick()
+        Assert.That(Registros("up_cb_CuentasContables_Select", "@CodigoCuenta", "62900001").Count, [Is].EqualTo(1))
+        Assert.That(Registros("up_cb_CuentasContables_CuentasContablesAnalitica_Select"), [Is].Empty)
+    End Sub
+
+    ''' <summary>A template line of a general chart of accounts is saved with its account.</summary>
+    <Test>
+    Public Sub LineaDePlantillaDePlanContable()
+        Inserta("up_Sociedades_Insert", "@IdSociedad", "@NombreComercial", "Galvara")
+        Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
+        Dim clientes = Inserta("up_cb_PlanesGeneralesCuentas_Insert", "@IdPlanGeneralCuenta", "@IdPlanGeneral", 1, "@CodigoCuenta", "430", "@LongitudCodigoCuenta", 3, "@CodigoNombreCuenta", "430 Clientes")
+        Dim planes = AbreDesdeMenu(Of ContabilidadPlanesGeneralesCuentasForm)()
+        Control(Of FiltroCombo)(planes, "uxcmbPlanGeneral").Valor = 1
+        Control(Of Button)(planes, "uxbtnBuscar").PerformClick()
+        Pulsa(planes, "uxToolStripButtonAsientosPlantillas")
+        Pulsa(Hijo(Of ContabilidadAsientosPlantillasForm)(), "uxToolStripButtonNuevo")
+        Dim plantilla = Hijo(Of ContabilidadAsientosPlantillasModiForm)()
+        Control(Of LabelComboSociedad)(plantilla, "uxcmbSociedad").Valor = 1
+        Control(Of LabelCombo)(plantilla, "uxcmbPlanGeneral").Valor = 1
+        Control(Of LabelText)(plantilla, "uxtxtDescripcion").Valor = "Venta a clientes"
+        Control(Of LabelBuscar)(plantilla, "uxfndCuentaContable").Valor = clientes
+        Control(Of LabelText)(plantilla, "uxtxtDescripcionLinea").Valor = "Cliente"
+        Control(Of LabelCombo)(plantilla, "uxcmbTipo").Valor = 0
+        Control(Of Button)(plantilla, "uxbtnAñadir").PerformClick()
+        Control(Of Button)(plantilla, "uxbtnGuardar").PerformClick()
+        Assert.That(Convert.ToInt32(Registros("up_cb_AsientosPlantillasLineas_Select").Single()("IdPlanGeneralCuenta")), [Is].EqualTo(clientes))
+    End Sub
 End Class
