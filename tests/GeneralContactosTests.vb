@@ -627,4 +627,33 @@ Public Class GeneralContactosTests
         Assert.That(Comun.Datos.Select("up_cp_CampañasIntegrantes_Select").Rows.Count, [Is].EqualTo(0))
         Assert.That(Aviso(modi, "uxcmbCampaña"), [Is].EqualTo("Por favor, seleccione una campaña."))
     End Sub
+
+    ''' <summary>A classification of contacts or of incidents valid only for the kinds chosen: each kind added stays in its list.</summary>
+    <Test>
+    Public Sub ClasificacionParaDosTiposDeAsociado()
+        TipoPaises("up_ContactosTiposPropietarios_Insert", 4)
+        Registra("up_ContactosTiposPropietarios_Insert", "@IdTipoPropietario", 5, "@Nombre", "Alumnos")
+        Dim contactos = AbreDesdeMenu(Of ContactosSinAgruparForm)()
+        Pulsa(contactos, "uxToolStripButtonContactosClasificacion")
+        Pulsa(Hijo(Of ContactosClasificacionesForm)(), "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ContactosClasificacionesModiForm)()
+        Control(Of RadioButton)(modi, "uxoptValidoAsociadosSeleccionados").Checked = True
+        For Each tipo In {4, 5}
+            Control(Of LabelCombo)(modi, "uxcmbAsociado").Valor = tipo
+            Control(Of Button)(modi, "uxbtnAñadir").PerformClick()
+        Next
+        Assert.That(Filas(modi, "uxgrdAsociados").Select(Function(r) r("IdContactoTipoPropietario")), [Is].EqualTo({4, 5}))
+
+        ' The same for a classification of incidents.
+        TipoPaises("up_nc_IncidenciasTiposPropietarios_Insert", 6)
+        Registra("up_nc_IncidenciasTiposPropietarios_Insert", "@IdTipoPropietario", 7, "@Nombre", "Alumnos")
+        Pulsa(AbreDesdeMenu(Of IncidenciasClasificacionesForm)(), "uxToolStripButtonNuevo")
+        Dim incidencias = Hijo(Of IncidenciasClasificacionesModiForm)()
+        Control(Of RadioButton)(incidencias, "uxoptValidoAsociadosSeleccionados").Checked = True
+        For Each tipo In {6, 7}
+            Control(Of LabelCombo)(incidencias, "uxcmbAsociado").Valor = tipo
+            Control(Of Button)(incidencias, "uxbtnAñadir").PerformClick()
+        Next
+        Assert.That(Filas(incidencias, "uxgrdAsociados").Select(Function(r) Convert.ToInt32(r("IdTipoPropietario"))), [Is].EqualTo({6, 7}))
+    End Sub
 End Class
