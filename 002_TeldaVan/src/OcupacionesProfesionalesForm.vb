@@ -106,7 +106,7 @@ Public Class OcupacionesProfesionalesForm
             If AvisoEnUso("No se puede eliminar el registro seleccionado porque se está visualizando.", dr) Then
                 Exit Sub
             End If
-            If MsgBox("¿Confirma la eliminación del registro?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox("¿Confirma la eliminación del registro?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Confirmación") = MsgBoxResult.Yes Then
                 Cursor = Cursors.WaitCursor
                 ' The database delete runs before the local row is touched. If Execute throws, the
                 ' row stays in the grid.
