@@ -479,7 +479,7 @@ Public Class ContactosPermisosModiForm
                 MsgBox("Seleccione un registro.", MsgBoxStyle.Information, "Eliminar")
             Else
 
-                If MsgBox("¿Confirma la eliminación del registro seleccionado?", MsgBoxStyle.Question Or MsgBoxStyle.Critical Or MsgBoxStyle.YesNo, "Confirmación") = MsgBoxResult.Yes Then
+                If MsgBox("¿Confirma la eliminación del registro seleccionado?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Confirmación") = MsgBoxResult.Yes Then
                     Recursos.Comun.ControlUX.EliminarRegistro(Me.uxgrd)
                 End If
 
