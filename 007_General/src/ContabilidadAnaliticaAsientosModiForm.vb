@@ -417,7 +417,7 @@ Public Class ContabilidadAnaliticaAsientosModiForm
                 Exit Sub
             End If
 
-            If MsgBox("¿Confirma la eliminación de la línea seleccionada?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox("¿Confirma la eliminación de la línea seleccionada?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Confirmación") = MsgBoxResult.Yes Then
 
                 ' Order matters: the row is deleted before the totals and numbering are refreshed,
                 ' so neither counts it.
