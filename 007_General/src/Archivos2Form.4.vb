@@ -234,7 +234,7 @@ Partial Public Class Archivos2Form
 			If myRowRegistroActual(NombreIdRegistro) Is System.DBNull.Value Then Exit Sub
 			If AvisoEnUso("No se puede eliminar el registro seleccionado porque se está visualizando.", _
 				myRowRegistroActual) Then Exit Sub
-			If MsgBox("¿Confirma la eliminación del registro?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "Confirmación") = MsgBoxResult.Yes Then
+			If MsgBox("¿Confirma la eliminación del registro?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Confirmación") = MsgBoxResult.Yes Then
 				If ComprobacionEliminar() Then
 					' Trabajar con el ratón de espera
 					Me.Cursor = Cursors.WaitCursor
