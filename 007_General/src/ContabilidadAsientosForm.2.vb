@@ -312,7 +312,7 @@ Partial Public Class ContabilidadAsientosForm
                 strMensaje = "¿Confirma la eliminación del registro?"
             End If
 
-            If MsgBox(strMensaje, CType(MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, MsgBoxStyle), "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox(strMensaje, CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question, MsgBoxStyle), "Confirmación") = MsgBoxResult.Yes Then
                 If ComprobacionEliminar() Then
                     Me.Cursor = Cursors.WaitCursor
                     ' The database delete runs before the local table is touched. If it throws,
@@ -346,7 +346,7 @@ Partial Public Class ContabilidadAsientosForm
         Try
 
             ' The confirmation names the company and year shown in the filter combos.
-            If MsgBox("Atención: Se va a proceder a renumerar los asientos de la sociedad " & uxfltSociedad.ComboBox.Text & " del ejercio " & uxfltEjercicio.ComboBox.Text & ", ordenados por fecha. ¿Desea continuar?", CType(MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question, MsgBoxStyle), "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox("Atención: Se va a proceder a renumerar los asientos de la sociedad " & uxfltSociedad.ComboBox.Text & " del ejercio " & uxfltEjercicio.ComboBox.Text & ", ordenados por fecha. ¿Desea continuar?", CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question, MsgBoxStyle), "Confirmación") = MsgBoxResult.Yes Then
                 Me.Cursor = Cursors.WaitCursor
                 ' The procedure receives only the fiscal-year filter's parameter name and value.
                 Comun.Datos.Execute("up_cb_Asientos_Update_RenumerarAsientos", uxfltEjercicio.NombreParametro, uxfltEjercicio.Valor)
