@@ -250,7 +250,7 @@ Public Class TiposModiJerarquicoForm
     ''' </summary>
     Private Sub Eliminar(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxbtnEliminar.Click, uxToolStripMenuItemEliminarCascada.Click, uxToolStripMenuItemEliminarUnico.Click
         Try
-            If MsgBox("¿Confirma la eliminación del registro?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox("¿Confirma la eliminación del registro?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Confirmación") = MsgBoxResult.Yes Then
                 Dim ids As String = String.Empty
                 ids = Me.CompruebaEliminar(Me.uxTreeViewTipos.SelectedNode, ids)
                 'si no estaba bloqueado...
