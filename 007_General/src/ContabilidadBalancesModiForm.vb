@@ -380,7 +380,7 @@ Public Class ContabilidadBalancesModiForm
                 Exit Sub
             End If
 
-            If MsgBox("¿Confirma la eliminación de la línea seleccionada?", MsgBoxStyle.Critical Or MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox("¿Confirma la eliminación de la línea seleccionada?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Confirmación") = MsgBoxResult.Yes Then
 
                 ' Children of the removed item move up one level to its parent before it is
                 ' deleted.
@@ -578,7 +578,7 @@ Public Class ContabilidadBalancesModiForm
                 Exit Sub
             End If
 
-            If MsgBox("¿Confirma la eliminación de la línea seleccionada?", MsgBoxStyle.Critical Or MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox("¿Confirma la eliminación de la línea seleccionada?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Confirmación") = MsgBoxResult.Yes Then
 
                 Dim rowBorrar As DataRow = Nothing
 
