@@ -392,7 +392,7 @@ Public Class MarcadoresModiForm
                 MsgBox("Seleccione un registro.", MsgBoxStyle.Information, "Eliminar")
                 Exit Sub
             End If
-            If MsgBox("¿Confirma la eliminación del registro seleccionado?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox("¿Confirma la eliminación del registro seleccionado?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Confirmación") = MsgBoxResult.Yes Then
 
                 ' Only rows that already have a numeric IdMarcadorValor are checked for linked
                 ' records. Rows added in this session are removed without a query.
@@ -558,7 +558,7 @@ Public Class MarcadoresModiForm
                 Exit Sub
             End If
 
-            If MsgBox("¿Confirma la eliminación del registro seleccionado?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox("¿Confirma la eliminación del registro seleccionado?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Confirmación") = MsgBoxResult.Yes Then
                 Recursos.Comun.ControlUX.EliminarRegistro(Me.uxgrdSeguridad)
                 RestablecerDatosLineaSeguridad()
             End If
