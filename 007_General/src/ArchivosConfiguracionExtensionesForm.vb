@@ -163,7 +163,7 @@ Public Partial Class ArchivosConfiguracionExtensionesForm
             End If
 
             ' Hay registro seleccionado
-            If MsgBox("¿Confirma la eliminación del registro?", MsgBoxStyle.Critical Or MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox("¿Confirma la eliminación del registro?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2, "Confirmación") = MsgBoxResult.Yes Then
 
                 'Se ejecuta la comprobación particular del formulario y, si se ha borrado el elemento, se prosigue
                 If ComprobacionEliminar() Then
