@@ -74,7 +74,7 @@ Partial Public Class ContabilidadAsientosModiForm
                 MsgBox("Seleccione un registro.", MsgBoxStyle.Information, "Eliminar")
             Else
                 If MsgBox("¿Confirma la eliminación de la línea seleccionada?", _
-                          MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Confirmación") = MsgBoxResult.Yes Then
+                          MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Confirmación") = MsgBoxResult.Yes Then
                     Comun.ControlUX.EliminarRegistro(uxgrd)
                     RestablecerDatosLinea()
                     ' Totals are recalculated before renumbering. Both steps exclude the deleted
