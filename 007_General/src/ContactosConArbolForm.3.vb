@@ -307,7 +307,7 @@ Partial Public Class ContactosConArbolForm : Inherits GalvaraFormBusqueda20
                 End If
             End If
             ' DefaultButton2 makes No the default answer, so pressing Enter does not delete.
-            If MsgBox("¿Confirma la eliminación del registro?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox("¿Confirma la eliminación del registro?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Confirmación") = MsgBoxResult.Yes Then
                 If ComprobacionEliminar() Then
                     Me.Cursor = Cursors.WaitCursor
                     If GLOBAL_UsoBloqueoDocumentos OrElse GLOBAL_UsoActividadDocumentos Then
