@@ -379,7 +379,7 @@ Partial Public Class ContactosForm
             End If
 
             ' DefaultButton2 makes No the default answer, so pressing Enter does not delete.
-            If MsgBox("¿Confirma la eliminación del registro?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox("¿Confirma la eliminación del registro?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Confirmación") = MsgBoxResult.Yes Then
 
                 If ComprobacionEliminar() Then
 
