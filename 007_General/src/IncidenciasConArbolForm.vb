@@ -310,7 +310,7 @@ Public Class IncidenciasConArbolForm
 
             ' AndAlso means ComprobacionEliminar, which may ask a second question, runs only after
             ' the user answers Yes.
-            If MsgBox("¿Confirma la eliminación del registro?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "Confirmación") = MsgBoxResult.Yes AndAlso ComprobacionEliminar() Then
+            If MsgBox("¿Confirma la eliminación del registro?", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "Confirmación") = MsgBoxResult.Yes AndAlso ComprobacionEliminar() Then
                 Cursor = Cursors.WaitCursor
 
                 ' The user's own document lock is removed before the delete is attempted. If the
