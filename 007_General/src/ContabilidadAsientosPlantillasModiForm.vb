@@ -424,7 +424,7 @@ Public Class ContabilidadAsientosPlantillasModiForm
                 Exit Sub
             End If
 
-            If MsgBox("¿Confirma la eliminación de la línea seleccionada?", vbCritical Or vbYesNo Or vbQuestion, "Confirmación") = vbYes Then
+            If MsgBox("¿Confirma la eliminación de la línea seleccionada?", vbYesNo Or vbQuestion, "Confirmación") = vbYes Then
                 EliminarRegistro(uxgrd)
                 Me.RestablecerDatosLinea()
                 ActualizarNumeroOrden()
