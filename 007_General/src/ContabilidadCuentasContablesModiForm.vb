@@ -458,7 +458,7 @@ Public Class ContabilidadCuentasContablesModiForm
 
             If myDataRow Is Nothing Then Exit Sub
 
-            If MsgBox("¿Confirma la eliminación de la línea seleccionada?", CType(MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question, MsgBoxStyle), "Confirmación") = MsgBoxResult.Yes Then
+            If MsgBox("¿Confirma la eliminación de la línea seleccionada?", CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question, MsgBoxStyle), "Confirmación") = MsgBoxResult.Yes Then
                 myTiposDatosParametro = New Datos.GestorParametros
                 myTiposDatosParametro.Add("@IdCuentaContableCuentaAnalitica", myDataRow("IdCuentaContableCuentaAnalitica"))
                 myDataRowComprobar = Datos.SelectRegistro("up_cb_CuentasContables_CuentasContablesAnalitica_PermitirEliminar", myTiposDatosParametro)
