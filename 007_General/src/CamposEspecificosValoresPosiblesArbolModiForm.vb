@@ -311,7 +311,7 @@ Public Class CamposEspecificosValoresPosiblesArbolModiForm
     Private Sub uxToolStripMenuItemEliminar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uxToolStripMenuItemEliminar.Click
         Try
             ' Marcar a borrar
-            If uxTree.SelectedNode IsNot Nothing AndAlso Me.ValidarBorrado(uxTree.SelectedNode) AndAlso MsgBox("¿Confirma a eliminación do rexistro?", CType(CInt(MsgBoxStyle.YesNo) + CInt(MsgBoxStyle.Question) + CInt(MsgBoxStyle.Critical), MsgBoxStyle), "Confirmación") = MsgBoxResult.Yes Then
+            If uxTree.SelectedNode IsNot Nothing AndAlso Me.ValidarBorrado(uxTree.SelectedNode) AndAlso MsgBox("¿Confirma a eliminación do rexistro?", CType(CInt(MsgBoxStyle.YesNo) + CInt(MsgBoxStyle.Question), MsgBoxStyle), "Confirmación") = MsgBoxResult.Yes Then
                 Me.Eliminar(uxTree.SelectedNode)
                 uxTree.SelectedNode.Remove()
             End If
