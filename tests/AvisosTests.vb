@@ -13,7 +13,7 @@ Public Class AvisosTests
         Return Filas(formulario, "uxgrd").Select(Function(r) r(nombre)).ToArray()
     End Function
 
-    ' A9: FTP accounts; the password is kept encoded and shown decoded.
+    ' FTP accounts; the password is kept encoded and shown decoded.
     <Test>
     Public Sub CuentasFTP()
         Dim lista = AbreDesdeMenu(Of AvisosCuentasFTPForm)()
@@ -70,7 +70,7 @@ Public Class AvisosTests
         lista.SeleccionaRegistroActual()
     End Sub
 
-    ' A1 notice definitions, A2 its log, A5 its send origins: from the list of notices.
+    ' Notice definitions, their log and their send origins: from the list of notices.
     <Test>
     Public Sub Avisos()
         Comun.Datos.Execute("up_av_RegistroAvisos_Insert", "@IdRegistroAviso", 1, "@IdAviso", 1, "@NombreAviso", "Primero", "@IdTipoEstadoEnvio", 16, "@TieneArchivosAdjuntos", 0, "@IdTipoEnvio", 4)
@@ -138,7 +138,7 @@ Public Class AvisosTests
         Assert.That(Filas(origenes, "uxgrd").Select(Function(r) {r("DescripcionOrigenEnvio"), r("NombreAviso")}), [Is].EqualTo({New Object() {"Facturas emitidas", "Primero"}}))
     End Sub
 
-    ' A2: a logged notice sent again from its log: the send dialog is modal, and its sender finder's list opens over it and hands back the account picked.
+    ' A logged notice sent again from its log: the send dialog is modal, and its sender finder's list opens over it and hands back the account picked.
     ' Its recipient's form opens from the log on the recipient's record, named as the sending job (SQL Server's) logs it, "Assembly.Class".
     <Test>
     Public Sub EnvioDeUnRegistroConSuRemitente()
@@ -185,7 +185,7 @@ Public Class AvisosTests
         Assert.That(destinatario, [Is].EqualTo("España"))
     End Sub
 
-    ' A6 general configuration (one record), with A3 templates and A4 service providers picked from it.
+    ' General configuration (one record), with templates and service providers picked from it.
     <Test>
     Public Sub ConfiguracionGeneral()
         Dim modi = AbreDesdeMenu(Of AvisosConfiguracionGeneralModiForm)()
@@ -207,7 +207,7 @@ Public Class AvisosTests
         Assert.That(Comun.Datos.Select("up_av_ConfiguracionGeneralAvisos_Select").Rows.Cast(Of DataRow)().Select(Function(r) r("RutaTemporalArchivosAdjuntosEmail")), [Is].EqualTo({"/tmp/otra"}))
     End Sub
 
-    ' A10 send origins: a repeated name is refused; delete from the list.
+    ' Send origins: a repeated name is refused; delete from the list.
     <Test>
     Public Sub OrigenesEnvio()
         Dim lista = AbreDesdeMenu(Of AvisosOrigenesEnvioForm)()
@@ -226,7 +226,7 @@ Public Class AvisosTests
         Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
     End Sub
 
-    ' A11 recipient templates: a template needs a name; its sending mode is kept.
+    ' Recipient templates: a template needs a name; its sending mode is kept.
     <Test>
     Public Sub PlantillasDestinatarios()
         Dim lista = AbreDesdeMenu(Of AvisosPlantillasDestinatariosForm)()
@@ -257,7 +257,7 @@ Public Class AvisosTests
         Return grid
     End Function
 
-    ' A8 a generic event notice for the records of a grid: each record with a valid mobile is sent, with progress.
+    ' A generic event notice for the records of a grid: each record with a valid mobile is sent, with progress.
     <Test>
     Public Sub AvisoGenericoPorEvento()
         Dim sms As Integer = DatosAvisos.TiposAvisoPorEvento.EnvioSmsCartera
@@ -273,7 +273,7 @@ Public Class AvisosTests
         Assert.That(envio.ParametrosProcedimientoSql("@Texto").Value, [Is].EqualTo("Hola Ana, su recibo está pendiente."))
     End Sub
 
-    ' A8 the same notice sent first to a test mobile, then for real: the real send still reaches every record, not only the last one tested.
+    ' The same notice sent first to a test mobile, then for real: the real send still reaches every record, not only the last one tested.
     <Test>
     Public Sub AvisoGenericoPorEventoTrasEnvioDePrueba()
         Dim sms As Integer = DatosAvisos.TiposAvisoPorEvento.EnvioSmsCartera
@@ -296,7 +296,7 @@ Public Class AvisosTests
         Assert.That(progreso.DataTableDestinatarios.Rows.Cast(Of DataRow)().Select(Function(r) r("EstadoEnvioAvisoPorEvento").ToString()), [Is].EqualTo({"Enviado", "Enviado"}))
     End Sub
 
-    ' A12 a manual run of saved notices, and a resend of a log record, reach the database's sending procedure and end.
+    ' A manual run of saved notices, and a resend of a log record, reach the database's sending procedure and end.
     <Test>
     Public Sub EnvioManual()
         Comun.Datos.Execute("up_av_Avisos_Insert", "@IdAviso", 7, "@Nombre", "Semanal")

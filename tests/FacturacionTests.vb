@@ -3,7 +3,7 @@ Imports Recursos
 Imports Recursos.Comun
 Imports Facturacion
 
-' F1-F12: invoicing and tariffs, on the stand-in database.
+' Invoicing and tariffs, on the stand-in database.
 <TestFixture>
 Public Class FacturacionTests
     Inherits Pantallas
@@ -90,7 +90,7 @@ Public Class FacturacionTests
         Assert.That(Datos.Select("up_cf_FacturacionBPymeLineas_Select", "@IdFacturacionBPyme", nueva("IdFacturacionBPyme")).Rows.Count, [Is].EqualTo(1))
     End Sub
 
-    ' F1 in the generic screen: a period's invoices pushed to BasicPyme, once.
+    ' In the generic screen: a period's invoices pushed to BasicPyme, once.
     <Test>
     Public Sub PasaUnPeriodoABasicPyme()
         Dim cliente = Prepara()
@@ -147,7 +147,7 @@ Public Class FacturacionTests
         Assert.That({tarifa("IdEntidadProveedor"), tarifa("PorcentajeTarifa")}, [Is].EqualTo({empresa, 5}))
     End Sub
 
-    ' F4: a supplier's tariffs, from the advisory firms' list (Tarifas): periods and percentages added and typed in the grid as a user does; a period with no rate refused.
+    ' A supplier's tariffs, from the advisory firms' list (Tarifas): periods and percentages added and typed in the grid as a user does; a period with no rate refused.
     <Test>
     Public Sub TarifasDeProveedores()
         Dim asesoria = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Asesoría Miño", "@IdTipoEntidad", 41)
@@ -175,7 +175,7 @@ Public Class FacturacionTests
                     [Is].EqualTo({({New Date(2026, 1, 1), New Date(2026, 6, 30), 10D, CInt(RecursosCF.ComunCF.Datos.TipoPeriodicidad.Asesoria)}), ({New Date(2026, 7, 1), New Date(2026, 12, 31), 12D, CInt(RecursosCF.ComunCF.Datos.TipoPeriodicidad.Asesoria)})}))
     End Sub
 
-    ' F4: a supplier's tariff of a single month, first to last day, is a whole month and is saved.
+    ' A supplier's tariff of a single month, first to last day, is a whole month and is saved.
     <Test>
     Public Sub TarifaDeProveedorDeUnMes()
         Dim asesoria = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Asesoría Miño", "@IdTipoEntidad", 41)
@@ -196,7 +196,7 @@ Public Class FacturacionTests
                     [Is].EqualTo({({New Date(2026, 7, 1), New Date(2026, 7, 31)})}))
     End Sub
 
-    ' F5: a client's tariff whose end date is emptied is not saved.
+    ' A client's tariff whose end date is emptied is not saved.
     <Test>
     Public Sub TarifaDeClientesSinFechaDeFin()
         For Each año In {2025, 2026}
@@ -209,7 +209,7 @@ Public Class FacturacionTests
         Assert.That(Datos.Select("up_cf_FacturacionTarifasClientes_Select").Rows.Cast(Of DataRow)().Select(Function(r) CDate(r("FechaFin")).Year), [Is].EqualTo({2025, 2026}))
     End Sub
 
-    ' F5: the clients' tariffs, from the main window.
+    ' The clients' tariffs, from the main window.
     <Test>
     Public Sub TarifasDeClientes()
         Dim modi = AbreDesdeMenu(Of FacturacionTarifasClientesModiForm)()
@@ -223,7 +223,7 @@ Public Class FacturacionTests
         Assert.That(Datos.SelectRegistro("up_cf_FacturacionTarifasClientes_Select", "@IdFacturacionTarifaCliente", id)("Precio"), [Is].EqualTo(470))
     End Sub
 
-    ' F6: a type of supplier tariff, its general percentage and a percentage for each supplier, made and picked
+    ' A type of supplier tariff, its general percentage and a percentage for each supplier, made and picked
     ' in the suppliers' list that the finder's button opens; with no supplier, Añadir warns and adds no line.
     <Test>
     Public Sub TiposDeTarifasDeProveedores()
@@ -261,7 +261,7 @@ Public Class FacturacionTests
         Assert.That(Filas(modi, "uxgrd").Where(Function(r) r("IdEntidad").ToString() = empresa.ToString()).Select(Function(r) r("Entidad")), [Is].EqualTo({"Talleres Ría"}))
     End Sub
 
-    ' F7: the billing periods of a contract, from the tariff mark of its row in the clients' invoicing.
+    ' The billing periods of a contract, from the tariff mark of its row in the clients' invoicing.
     <Test>
     Public Sub PeriodosDeFacturacionDeUnContrato()
         Dim cliente = Prepara()
@@ -291,7 +291,7 @@ Public Class FacturacionTests
         Assert.That(CInt(Datos.SelectRegistro("up_cf_ContratosFormacionFacturacion_Select", "@IdContratoFormacionFacturacion", periodo)("Horas_manual")), [Is].EqualTo(38))
     End Sub
 
-    ' F8: the export configuration of a training centre, opened as TeldaVan's entities screen opens it.
+    ' The export configuration of a training centre, opened as TeldaVan's entities screen opens it.
     <Test>
     Public Sub ConfiguracionDeExportacion()
         Dim norte = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Centro Norte")
@@ -319,7 +319,7 @@ Public Class FacturacionTests
         Assert.That(Control(Of LabelText)(modi, "uxtxtContraseña").Valor, [Is].EqualTo("segunda"))
     End Sub
 
-    ' F9: the hours of the last month of the contracts, from the main window.
+    ' The hours of the last month of the contracts, from the main window.
     <Test>
     Public Sub HorasDelMesDeFin()
         Dim dia = Inserta("up_cf_FacturacionHorasMesFin_Insert", "@IdFacturacionHorasMesFin", "@Dia", 15, "@Horas", 60, "@HorasVersion2", 50, "@HorasVersion3Nuevos", 40, "@HorasVersion3Prorrogas", 30)
@@ -337,7 +337,7 @@ Public Class FacturacionTests
         Return lista
     End Function
 
-    ' F10: the audit of Globe against the clients: months in columns, the totals row marked where they differ.
+    ' The audit of Globe against the clients: months in columns, the totals row marked where they differ.
     <Test>
     Public Sub AuditoriaDeGlobe()
         For Each fila In {"Facturas de clientes", "Facturas en Globe", "Diferencia", "Porcentaje"}
@@ -351,7 +351,7 @@ Public Class FacturacionTests
         Assert.That(grid.Rows(2).Cells("Febrero").Style.ForeColor, [Is].Not.EqualTo(Color.Red))
     End Sub
 
-    ' F11: the monthly invoicing summary.
+    ' The monthly invoicing summary.
     <Test>
     Public Sub ResumenMensual()
         Datos.Execute("up_cf_FacturacionClientesResumenMenual_Insert", "@Cliente", "Hostal Sol", "@Marzo", 450)
@@ -359,7 +359,7 @@ Public Class FacturacionTests
         Assert.That(Filas(lista, "uxgrd").Single()("Marzo"), [Is].EqualTo(450))
     End Sub
 
-    ' F12: the consultant's dashboard, the years' columns marked.
+    ' The consultant's dashboard, the years' columns marked.
     <Test>
     Public Sub CuadroDeMando()
         Datos.Execute("up_cf_PanelControlConsultor_Insert", "@Descripción", "Contratos", "@Año 2026", 12, "@Total general", 40)

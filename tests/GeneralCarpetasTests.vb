@@ -2,7 +2,7 @@ Imports NUnit.Framework
 Imports Recursos
 Imports General
 
-' G59: a hot folder, from the main window's menu, on the stand-in database.
+' A hot folder, from the main window's menu, on the stand-in database.
 <TestFixture>
 Public Class GeneralCarpetasTests
     Inherits Pantallas

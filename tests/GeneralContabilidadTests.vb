@@ -2,7 +2,7 @@ Imports NUnit.Framework
 Imports Recursos
 Imports General
 
-' G72-G88: General's accounting and treasury, from the main window's menu, on the stand-in database.
+' General's accounting and treasury, from the main window's menu, on the stand-in database.
 <TestFixture>
 Public Class GeneralContabilidadTests
     Inherits Pantallas
@@ -237,7 +237,7 @@ Public Class GeneralContabilidadTests
         Dim año = Ejercicio(2025)
         Dim otro = Ejercicio(2026)
         Dim clientes = Cuenta(año, "43000001", "Clientes")
-        ' G77: with a general plan, the list still shows the year's template (its hidden plan filter narrows nothing).
+        ' With a general plan, the list still shows the year's template (its hidden plan filter narrows nothing).
         Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
         Dim ejercicios = AbreDesdeMenu(Of ContabilidadEjerciciosForm)()
         Control(Of Button)(ejercicios, "uxbtnBuscar").PerformClick()
@@ -611,7 +611,7 @@ Public Class GeneralContabilidadTests
         Assert.That(Hijo(Of CuentasTesoreriaMovimientosForm)().IdTesoreria, [Is].EqualTo(Convert.ToInt32(Filas(saldos, "uxgrd")(0)("IdTesoreria"))))
     End Sub
 
-    ''' <summary>A7 the notices screen of two transfers, opened from the transfers' list after two notices were made from it
+    ''' <summary>The notices screen of two transfers, opened from the transfers' list after two notices were made from it
     ''' for one: it lists them (SQL Server's select finds them through their links to the screen's send origin, made on the
     ''' origins' screen); with both left out nothing is sent; each is sent for both transfers, handed to up_av_EnviarAvisos.</summary>
     <Test>
@@ -715,7 +715,7 @@ Public Class GeneralContabilidadTests
         Assert.That(Registros("up_mc_Marca_Select", "@IdMarcador", 1).Select(Function(r) Convert.ToInt32(r("IdPropietario"))), [Is].EquivalentTo({1, 2}))
     End Sub
 
-    ''' <summary>G78 a second balance starts with no accounts and saves its own: the accounts' select by balance joins in
+    ''' <summary>A second balance starts with no accounts and saves its own: the accounts' select by balance joins in
     ''' each account's balance from its item.</summary>
     <Test>
     Public Sub SegundoBalance()
@@ -777,7 +777,7 @@ Public Class GeneralContabilidadTests
         Return lista
     End Function
 
-    ''' <summary>A7 a transfer's notices screen, reopened after two notices were made from it while no send origin of that
+    ''' <summary>A transfer's notices screen, reopened after two notices were made from it while no send origin of that
     ''' name exists: neither is linked to the screen's origin, so neither is listed.</summary>
     <Test>
     Public Sub AvisosDeUnTraspasoReabiertos()
@@ -788,7 +788,7 @@ Public Class GeneralContabilidadTests
         Assert.That(Filas(Hijo(Of Avisos.AvisosEnvioOrigenForm)(), "uxgrdAvisos"), [Is].Empty)
     End Sub
 
-    ''' <summary>A7 two notices made from a transfer's notices screen, with the screen's send origin made in the origins'
+    ''' <summary>Two notices made from a transfer's notices screen, with the screen's send origin made in the origins'
     ''' screen: each is linked to the origin by a link of its own key (the screen gives the key as 0).</summary>
     <Test>
     Public Sub DosAvisosDeUnTraspasoLigadosASuOrigen()
@@ -798,7 +798,7 @@ Public Class GeneralContabilidadTests
                     [Is].EqualTo({({1, 1, 1}), ({2, 2, 1})}))
     End Sub
 
-    ''' <summary>G78 an item placed under another in the balance's parent list, which the screen fills again after each
+    ''' <summary>An item placed under another in the balance's parent list, which the screen fills again after each
     ''' item: it is saved with its parent's id, a level below it (the screen counts the first item's "Sin Asignar",
     ''' 0, as a parent: level 1, so its child's is 2).</summary>
     <Test>

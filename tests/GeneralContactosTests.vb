@@ -2,7 +2,7 @@ Imports NUnit.Framework
 Imports Recursos
 Imports General
 
-' G33–G48: contacts, incidents, campaigns and CRM, from the main window on the stand-in database.
+' Contacts, incidents, campaigns and CRM, from the main window on the stand-in database.
 <TestFixture>
 Public Class GeneralContactosTests
     Inherits Pantallas
@@ -117,7 +117,7 @@ Public Class GeneralContactosTests
                                                                       Sub(modi) Control(Of LabelCombo)(modi, "uxcmbTipoIntegrante").Valor = 3)
     End Sub
 
-    ''' <summary>G44 a segmentation by field with a value: opened again, it shows its member type and field, locked (SQL Server's
+    ''' <summary>A segmentation by field with a value: opened again, it shows its member type and field, locked (SQL Server's
     ''' select gives the field that it saved as IdTipoPropietario and that field's member type), and saves again.</summary>
     <Test>
     Public Sub SegmentacionesPorCampo()
@@ -348,7 +348,7 @@ Public Class GeneralContactosTests
         Return If(IO.File.Exists(errores), IO.File.ReadAllText(errores), String.Empty)
     End Function
 
-    ''' <summary>G33: a contact added from the contacts' screen, refused first without who makes it; listed, counted and edited.
+    ''' <summary>A contact added from the contacts' screen, refused first without who makes it; listed, counted and edited.
     ''' On a fresh data file, no classification configured yet: the edit screen's handlers fail on none.
     ''' A greyed filter narrows nothing: the realizer's owner, greyed when its type is unticked.</summary>
     <Test>
@@ -390,7 +390,7 @@ Public Class GeneralContactosTests
         Assert.That(Columna(lista, "Observaciones"), [Is].EqualTo({"Segunda llamada"}))
     End Sub
 
-    ''' <summary>G34: the classifications, from the contacts' screen without groups, and their configuration: a realizador's default.</summary>
+    ''' <summary>The classifications, from the contacts' screen without groups, and their configuration: a realizador's default.</summary>
     <Test>
     Public Sub ClasificacionesDeContactos()
         TipoPaises("up_ContactosTiposPropietarios_Insert", 4)
@@ -428,7 +428,7 @@ Public Class GeneralContactosTests
         Assert.That(guardada, [Is].EqualTo({New Object() {Columna(lista, "IdContactoClasificacion")(0), 4, 9, 1}}))
         Assert.That(Anotado().Substring(anotados), [Is].Empty)
     End Sub
-    ''' <summary>G41: campaigns added, found by name, renamed, and their members' screen opened from the list.</summary>
+    ''' <summary>Campaigns added, found by name, renamed, and their members' screen opened from the list.</summary>
     <Test>
     Public Sub Campañas()
         Dim anotados = Anotado().Length
@@ -442,7 +442,7 @@ Public Class GeneralContactosTests
         Assert.That(Hijo(Of ModuloCampañasIntegrantesForm)().IdCampaña, [Is].EqualTo(CInt(Filas(lista, "uxgrd")(0)("IdCampaña"))))
     End Sub
 
-    ''' <summary>G41: a campaign's marker of a member type (the marker made from the journal's markers bar), opened again,
+    ''' <summary>A campaign's marker of a member type (the marker made from the journal's markers bar), opened again,
     ''' shows the marker's and the member type's names.</summary>
     <Test>
     Public Sub MarcadorDeUnaCampaña()
@@ -468,7 +468,7 @@ Public Class GeneralContactosTests
         Assert.That(Filas(modi, "uxgrdMarcadores").Select(Function(r) r("TipoPropietario") & "|" & r("Marcador")), [Is].EqualTo({"Asientos|Revisión"}))
     End Sub
 
-    ''' <summary>G41: the campaigns' print screen, switched on by the campaigns' configuration, opens in version 2.</summary>
+    ''' <summary>The campaigns' print screen, switched on by the campaigns' configuration, opens in version 2.</summary>
     <Test>
     Public Sub ImpresionDeCampañasEnVersion2()
         Comun.Datos.Execute("up_cp_Configuracion_Insert", "@IdConfiguracion", 1, "@Version", 2, "@Clave", "Informes_IdOrigenImpresion_Campaña", "@Valor", "150")
@@ -484,7 +484,7 @@ Public Class GeneralContactosTests
         Assert.That(impresion.ImpresionInformes.DataTableElementosOrigen.Rows.Cast(Of DataRow)().Select(Function(r) r("Nombre")), [Is].EqualTo({"Verano"}))
     End Sub
 
-    ''' <summary>G44: with no member type or field to choose, a segmentation by field is not saved: the screen asks for them.</summary>
+    ''' <summary>With no member type or field to choose, a segmentation by field is not saved: the screen asks for them.</summary>
     <Test>
     Public Sub SegmentacionPorCampoSinCampo()
         Dim lista = AbreDesdeMenu(Of SegmentacionPorCampoForm)()
@@ -497,7 +497,7 @@ Public Class GeneralContactosTests
         Assert.That(Columna(lista, "Denominacion"), [Is].Empty)
     End Sub
 
-    ''' <summary>G38: the incidents' notice by event (its generator is existing data: no screen makes one) is sent for each incident
+    ''' <summary>The incidents' notice by event (its generator is existing data: no screen makes one) is sent for each incident
     ''' deleted; the send looks its notice up first, and none is made here.</summary>
     <Test>
     Public Sub AvisoPorEventoDeIncidencias()
@@ -525,7 +525,7 @@ Public Class GeneralContactosTests
         Assert.That(Columna(lista, "IdIncidencia"), [Is].Empty)
         Assert.That(mensajes.Where(Function(m) m.StartsWith("No se han encontrado los avisos indicados (7)")).Count(), [Is].EqualTo(2))
     End Sub
-    ''' <summary>G33: an alert kept as resolved opens with the channel it was resolved through.</summary>
+    ''' <summary>An alert kept as resolved opens with the channel it was resolved through.</summary>
     <Test>
     Public Sub AlertaResueltaConservaSuMedio()
         Registra("up_Tipos_Insert", "@IdTipo", 7, "@Nombre", "Impago", "@IdTipoDefinicion", 52)
@@ -614,7 +614,7 @@ Public Class GeneralContactosTests
         Assert.That(Aviso(modi, "uxfndPropietario_Asociado"), [Is].EqualTo("Por favor, seleccione el registro al que se asocia la incidencia."))
     End Sub
 
-    ''' <summary>G41: a member added from the members' list opened with no campaign, and saved without choosing one, is
+    ''' <summary>A member added from the members' list opened with no campaign, and saved without choosing one, is
     ''' refused with the campaign's message and not stored.</summary>
     <Test>
     Public Sub IntegranteSinCampaña()

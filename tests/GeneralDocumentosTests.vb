@@ -3,7 +3,7 @@ Imports NUnit.Framework
 Imports Recursos
 Imports General
 
-' G49-G62, G105: General's documents, from the main window's menu, on the stand-in database.
+' General's documents, from the main window's menu, on the stand-in database.
 <TestFixture>
 Public Class GeneralDocumentosTests
     Inherits Pantallas
@@ -77,7 +77,7 @@ Public Class GeneralDocumentosTests
         Return vistos
     End Function
 
-    ' G57: extension rules, kept in the database and in the program's table of them.
+    ' Extension rules, kept in the database and in the program's table of them.
     <Test>
     Public Sub ExtensionesDeArchivos()
         ' The procedure gives the rule's text of Comprimible; the stand-in keeps the column it is given.
@@ -101,7 +101,7 @@ Public Class GeneralDocumentosTests
         Assert.That(GLOBAL_ArchivosConfiguracionExtensiones.Select("Extension='pdf'"), [Is].Empty)
     End Sub
 
-    ' G56: where the files of an owner type are kept, listed by the owner type's name; a folder needs its path.
+    ' Where the files of an owner type are kept, listed by the owner type's name; a folder needs its path.
     <Test>
     Public Sub AlmacenamientoPorTipoDePropietario()
         Comun.Datos.Execute("up_TiposPropietarios_Insert", "@IdTipoPropietario", 9, "@Nombre", "Albaranes")
@@ -119,7 +119,7 @@ Public Class GeneralDocumentosTests
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("NombreTipoPropietario")), [Is].EqualTo({"Albaranes"}))
     End Sub
 
-    ' G56: the files' general configuration updates the record a new database holds (Id 1); saved with no
+    ' The files' general configuration updates the record a new database holds (Id 1); saved with no
     ' upload page, the program's start still reads it.
     <Test>
     Public Sub ConfiguracionGeneralDeArchivos()
@@ -135,7 +135,7 @@ Public Class GeneralDocumentosTests
         Assert.That({CInt(GLOBAL_ArchivosTipoAlmacenamientoActual), GLOBAL_ArchivosDireccionDestino, GLOBAL_ArchivosPaginaWebSubir}, [Is].EqualTo({1, myCarpeta & "\", String.Empty}))
     End Sub
 
-    ' G58: a move of files' paths; the destination must exist; once saved its detail opens.
+    ' A move of files' paths; the destination must exist; once saved its detail opens.
     <Test>
     Public Sub MovimientosDeArchivos()
         Dim lista = AbreDesdeMenu(Of ArchivosMovimientosForm)()
@@ -152,7 +152,7 @@ Public Class GeneralDocumentosTests
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("RutaDestino")), [Is].EqualTo({myCarpeta}))
     End Sub
 
-    ' G62: the barcodes "#type#id#" of the images in a folder attach each image to its record.
+    ' The barcodes "#type#id#" of the images in a folder attach each image to its record.
     <Test>
     Public Sub ProcesarImagenes()
         Dim escritor As New ZXing.BarcodeWriter With {.Format = ZXing.BarcodeFormat.CODE_128, .Options = New ZXing.Common.EncodingOptions With {.Width = 400, .Height = 120}}
@@ -173,7 +173,7 @@ Public Class GeneralDocumentosTests
         Assert.That(Columna("up_Archivos_Propietarios_Select", "IdPropietario"), [Is].EqualTo({1234}))
     End Sub
 
-    ' G105: the text of a PDF, page by page.
+    ' The text of a PDF, page by page.
     <Test>
     Public Sub LeerTextoDePdf()
         Dim ruta As String = IO.Path.Combine(myCarpeta, "carta.pdf")
@@ -188,7 +188,7 @@ Public Class GeneralDocumentosTests
         Assert.That(LeerTextoArchivos.LeerPdf(ruta, 100).Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries), [Is].EqualTo({"Hola mundo", "Segunda linea"}))
         Assert.That(LeerTextoArchivos.LeerPdf2(ruta), Does.Contain("Hola mundo"))
     End Sub
-    ' G55: file types, and the owner types that may use them (all those of a new data file); a type needs its name.
+    ' File types, and the owner types that may use them (all those of a new data file); a type needs its name.
     <Test>
     Public Sub TiposDeArchivos()
         Dim lista = AbreDesdeMenu(Of ArchivosTiposForm)()
@@ -207,7 +207,7 @@ Public Class GeneralDocumentosTests
         Responde(Sub() Pulsa(lista, "uxToolStripButtonEliminar"))
         Assert.That(Columna("up_ArchivosTipos_Select", "Nombre"), [Is].Empty)
     End Sub
-    ' G61: an import type takes the files of its folder into the database, each import listed with its type's name; it
+    ' An import type takes the files of its folder into the database, each import listed with its type's name; it
     ' needs a folder or an FTP server.
     <Test>
     Public Sub ImportacionDeArchivos()
@@ -236,7 +236,7 @@ Public Class GeneralDocumentosTests
         Assert.That(importacion("RutaCompletaOriginal"), Does.EndWith("factura.txt"))
         Assert.That(importacion("TipoImportacionArchivo"), [Is].EqualTo("Facturas"))
     End Sub
-    ' G60: a document matrix of an owner type, which asks for the file type or member to add, and takes a file type that
+    ' A document matrix of an owner type, which asks for the file type or member to add, and takes a file type that
     ' has access for its owner type (made on the file types' screen); its members' documents; one with members is kept.
     <Test>
     Public Sub MatrizDeArchivos()
@@ -287,7 +287,7 @@ Public Class GeneralDocumentosTests
         Assert.That(Acepta(Sub() Pulsa(lista, "uxToolStripButtonEliminar")), [Is].GreaterThan(0))
         Assert.That(Columna("up_MatrizArchivos_Select", "Nombre"), [Is].EqualTo({"Documentación del alumno"}))
     End Sub
-    ' G49: the files of a record, from its list's files button (ArchivosForm, made from General.dll by its
+    ' The files of a record, from its list's files button (ArchivosForm, made from General.dll by its
     ' name): one kept in the database and linked to the record; a file is needed; deleting it.
     <Test>
     Public Sub ArchivosDeUnRegistro()
@@ -329,7 +329,7 @@ Public Class GeneralDocumentosTests
         Assert.That(Columna("up_Archivos_Select", "Documento"), [Is].EqualTo({"carta.txt"}))
     End Sub
 
-    ' G50: files with versions, from the bundles' file finder (Archivos2Form): a file over the size its
+    ' Files with versions, from the bundles' file finder (Archivos2Form): a file over the size its
     ' extension allows is refused; one kept in the database; a new version of it asked of the host.
     <Test>
     Public Sub ArchivosConVersiones()
@@ -365,7 +365,7 @@ Public Class GeneralDocumentosTests
         Comun.Datos.Execute(procedimiento, valores.ToArray())
     End Sub
 
-    ' G52: a bundle of files, each picked in the files' list; one file goes in once; a bundle needs its name.
+    ' A bundle of files, each picked in the files' list; one file goes in once; a bundle needs its name.
     <Test>
     Public Sub AgrupacionDeArchivos()
         ArchivoDelHost("up_Archivos_Insert")
@@ -388,7 +388,7 @@ Public Class GeneralDocumentosTests
         Assert.That(Columna("up_ArchivosAgrupaciones_Archivos_Select", "IdArchivoAgrupacion"), [Is].EquivalentTo({9, id}))
     End Sub
 
-    ' G53: the files' family tree: a family added by naming a new root and deleted; a family's files, one added to it alone
+    ' The files' family tree: a family added by naming a new root and deleted; a family's files, one added to it alone
     ' and listed under it alone, its list locked on the families' owner type.
     <Test>
     Public Sub ArbolDeArchivos()
@@ -429,7 +429,7 @@ Public Class GeneralDocumentosTests
         pulsaNodo(familias.Nodes(0).Nodes(0))
         Assert.That(Filas(archivos, "uxgrd").Select(Function(r) r("Documento")), [Is].EqualTo({"acta.txt"}))
     End Sub
-    ' G51: files of every owner type, with the records each belongs to; a work folder is not downloaded.
+    ' Files of every owner type, with the records each belongs to; a work folder is not downloaded.
     <Test>
     Public Sub ArchivosDeVariosTiposDePropietario()
         ArchivoDelHost("up_Archivos_Insert")
@@ -446,7 +446,7 @@ Public Class GeneralDocumentosTests
         Dim clic = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
         Assert.That(Acepta(Sub() clic.Invoke(grid, {New DataGridViewCellEventArgs(grid.Columns("uxColumnDescargar").Index, 0)})), [Is].EqualTo(1))
     End Sub
-    ' G54: several files lists at once, from a list that gives its owner sets (the files button of the years): a file made
+    ' Several files lists at once, from a list that gives its owner sets (the files button of the years): a file made
     ' in a year's files is linked to it under the years' owner type (27, which the main window gives the screen) and listed
     ' for that year, not for the other, and again when the year's files are opened once more; a family's file is not.
     <Test>
@@ -475,7 +475,7 @@ Public Class GeneralDocumentosTests
         Next
         Assert.That(Comun.Datos.Select("up_Archivos_Propietarios_Select", "@IdArchivo", 2).Rows.Cast(Of DataRow)().Select(Function(r) {r("IdTipoPropietario"), r("IdPropietario")}), [Is].EqualTo({({27, 1})}))
     End Sub
-    ' G49: a file kept on FTP (a server of this machine's, read from the files' configuration at the start) goes into the record's folder.
+    ' A file kept on FTP (a server of this machine's, read from the files' configuration at the start) goes into the record's folder.
     <Test>
     Public Sub ArchivoEnFtp()
         Dim ruta = Archivo("cv.txt", "Currículum de Luis")
@@ -520,7 +520,7 @@ Public Class GeneralDocumentosTests
         End Try
     End Sub
 
-    ' G52: a file made in the program, on a fresh data file, goes into a bundle (its copy read 'Carpeta' of no file).
+    ' A file made in the program, on a fresh data file, goes into a bundle (its copy read 'Carpeta' of no file).
     <Test>
     Public Sub AgrupacionConUnArchivoHechoEnElPrograma()
         Dim agrupacion = AbreDesdeMenu(Of ArchivosAgrupacionesModiForm)()
@@ -538,7 +538,7 @@ Public Class GeneralDocumentosTests
         Guarda(agrupacion)
         Assert.That(Columna("up_ArchivosAgrupaciones_Archivos_Select", "IdArchivo"), [Is].EqualTo({1}))
     End Sub
-    ' G55 on a fresh data file: a file type's "Campos específicos", opened from the file types' list, relates its
+    ' On a fresh data file: a file type's "Campos específicos", opened from the file types' list, relates its
     ' fields to their types with none yet (no custom field read of no column).
     <Test>
     Public Sub CamposEspecificosDeUnTipoDeArchivoNuevo()
@@ -557,7 +557,7 @@ Public Class GeneralDocumentosTests
         Assert.That(CType(Control(Of DataGridView)(campos, "uxgrdCampos").DataSource, DataTable).ParentRelations.Count, [Is].EqualTo(1))
         Assert.That(If(IO.File.Exists(errores), IO.File.ReadAllText(errores), String.Empty).Substring(anotados), [Is].Empty)
     End Sub
-    ' G50: a new version, file copied, of a file kept in the database, as the host's list gives it (no folder of its own).
+    ' A new version, file copied, of a file kept in the database, as the host's list gives it (no folder of its own).
     <Test>
     Public Sub NuevaVersionDeUnArchivoEnLaBaseDeDatos()
         ArchivoDelHost("up_Archivos_Insert")
@@ -567,7 +567,7 @@ Public Class GeneralDocumentosTests
         Responde(Sub() Pulsa(lista, "uxToolStripButtonNuevaVersionConArchivo"), DialogResult.Yes, DialogResult.No)
         Assert.That(Comun.Datos.Select("up_Archivos_Select", "@IdArchivo", 2).Rows.Count, [Is].EqualTo(1))
     End Sub
-    ' G50: a new version, file copied, of a file kept in a folder that no longer holds it is refused before it is made.
+    ' A new version, file copied, of a file kept in a folder that no longer holds it is refused before it is made.
     <Test>
     Public Sub NuevaVersionDeUnArchivoQueYaNoEstaEnSuCarpeta()
         Comun.Datos.Execute("up_Archivos_Insert", "@IdArchivo", 1, "@Nombre", "Acta", "@Documento", "acta.txt", "@VersionPrincipal", 1, "@VersionSecundaria", 0,
@@ -579,7 +579,7 @@ Public Class GeneralDocumentosTests
         Assert.That(Columna("up_Archivos_Select", "IdArchivo"), [Is].EqualTo({1}))
     End Sub
 
-    ' G53: the Delete key pressed while typing in the families' search box edits the text: no family is offered for deletion.
+    ' The Delete key pressed while typing in the families' search box edits the text: no family is offered for deletion.
     <Test>
     Public Sub ArbolDeArchivosSuprimirAlBuscar()
         Comun.Datos.Execute("up_ArchivosArbol_Insert", "@IdArchivosArbol", 1, "@Nombre", "Contratos", "@ArbolPadreGalvara", 0)

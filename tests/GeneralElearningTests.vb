@@ -3,7 +3,7 @@ Imports NUnit.Framework
 Imports Recursos
 Imports General
 
-' G89-G99, G103: General's e-learning platforms and administration screens on the stand-in database;
+' General's e-learning platforms and administration screens on the stand-in database;
 ' the e-learning platforms (SELF, Moodle) answer from their stand-in on this machine.
 <TestFixture>
 Public Class GeneralElearningTests
@@ -57,7 +57,7 @@ Public Class GeneralElearningTests
                        "@UrlSW", url, "@UsuarioSW", "admin", "@ContraseñaSW", New Comun.Datos.TripleDESGenerator("ModuloPlatafElearning").Encrypt(contraseña))
     End Function
 
-    ' G89: an instance of a platform picked (and added) in the platforms' list, its password kept encrypted.
+    ' An instance of a platform picked (and added) in the platforms' list, its password kept encrypted.
     <Test>
     Public Sub InstanciasDePlataformas()
         Dim lista = AbreDesdeMenu(Of PlataformasElearningInstanciasForm)()
@@ -90,7 +90,7 @@ Public Class GeneralElearningTests
         Assert.That(des.Decrypt(CStr(Columna("up_pe_PlataformasElearningInstancias_Select", "ContraseñaSW").Single())), [Is].EqualTo("secreta"))
     End Sub
 
-    ' G90, G103: a training action joined to a SELF instance; its campuses and courses come from the platform.
+    ' A training action joined to a SELF instance; its campuses and courses come from the platform.
     <Test>
     Public Sub InstanciaDeAccionFormativa()
         Inserta("up_gf_AccionesFormativas_Insert", "@IdAccionFormativa", "@Nombre", "Ofimática")
@@ -120,7 +120,7 @@ Public Class GeneralElearningTests
         Assert.That(Filas(lista, "uxgrd").Count, [Is].EqualTo(1))
     End Sub
 
-    ' G91, G103: a course joined to a Moodle instance; Moodle gives every course, the screen keeps the campus's.
+    ' A course joined to a Moodle instance; Moodle gives every course, the screen keeps the campus's.
     <Test>
     Public Sub InstanciaDeCurso()
         Dim id = Instancia(116, String.Empty)
@@ -141,7 +141,7 @@ Public Class GeneralElearningTests
         Assert.That(Filas(lista, "uxgrd").Count, [Is].EqualTo(1))
     End Sub
 
-    ' G103: SELF refuses the instance's user; the connector stops with its own message.
+    ' SELF refuses the instance's user; the connector stops with its own message.
     <Test>
     Public Sub AccesoRechazadoPorLaPlataforma()
         Dim id = Instancia(115, "equivocada")
@@ -151,7 +151,7 @@ Public Class GeneralElearningTests
         Assert.That(ex.Message, [Is].EqualTo("No se ha validado el acceso a la plataforma. El nombre de usuario o la contraseña son incorrectos."))
     End Sub
 
-    ' G92: the platforms (added from the users' list), the list following the chosen owner type, and an instance user.
+    ' The platforms (added from the users' list), the list following the chosen owner type, and an instance user.
     <Test>
     Public Sub PlataformasYUsuarios()
         Dim tipo = Inserta("up_pe_TiposPropietarios_Insert", "@IdTipoPropietario", "@Nombre", "Alumnos", "@ProcedimientoSelect", "up_pe_PlataformasElearningInstanciasAlumnos_Select")
@@ -179,7 +179,7 @@ Public Class GeneralElearningTests
         Assert.That(Columna("up_pe_PlataformasElearning_Select", "Usuario"), [Is].EqualTo({DBNull.Value, "luis"}))
     End Sub
 
-    ' G93: one lock of documents per company.
+    ' One lock of documents per company.
     <Test>
     Public Sub BloqueosDeDocumentos()
         Dim lista = AbreDesdeMenu(Of BloqueosRegistrosForm)()
@@ -198,7 +198,7 @@ Public Class GeneralElearningTests
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) CInt(r("IdSociedad"))), [Is].EqualTo({sociedad}))
     End Sub
 
-    ' G94: a saved query, chosen in the viewer, whose run is the database's own.
+    ' A saved query, chosen in the viewer, whose run is the database's own.
     <Test>
     Public Sub ConsultasSQL()
         Dim modi = AbreDesdeMenu(Of ConsultasSQLModiForm)()
@@ -218,7 +218,7 @@ Public Class GeneralElearningTests
         Assert.That(Filas(visor, "uxgrd"), [Is].Empty)
     End Sub
 
-    ' G95: a monitored server that does not answer is shown as failed; its edit screen decrypts the credentials.
+    ' A monitored server that does not answer is shown as failed; its edit screen decrypts the credentials.
     <Test>
     Public Sub CopiasDeSeguridad()
         Dim des As New Comun.Datos.TripleDESGenerator(Enumerable.Range(1, 24).Select(Function(b) CByte(b)).ToArray(), Enumerable.Range(1, 8).Select(Function(b) CByte(b)).ToArray())
@@ -241,7 +241,7 @@ Public Class GeneralElearningTests
         Assert.That(Aviso(modi, "uxtxtPassword"), [Is].EqualTo("Por favor, introduzca una contraseña de conexión."))
     End Sub
 
-    ' G96: the saved versions of a record, its snapshot shown field by field; the table picked in its filter named in the status.
+    ' The saved versions of a record, its snapshot shown field by field; the table picked in its filter named in the status.
     <Test>
     Public Sub Historicos()
         Dim tabla = Nuevo(Of HistoricosModificacionesTablasModiForm)(AbreDesdeMenu(Of HistoricosModificacionesTablasForm)())
@@ -264,7 +264,7 @@ Public Class GeneralElearningTests
         Assert.That(lista.ToolStripStatusLabelFiltro.Text, [Is].EqualTo("Tabla: Países"))
     End Sub
 
-    ' G97: the tables whose changes are kept.
+    ' The tables whose changes are kept.
     <Test>
     Public Sub TablasConHistorico()
         Dim lista = AbreDesdeMenu(Of HistoricosModificacionesTablasForm)()
@@ -284,7 +284,7 @@ Public Class GeneralElearningTests
         Assert.That(Columna("up_HistoricosModificacionesTablas_Select", "Nombre"), [Is].EqualTo({"Provincias"}))
     End Sub
 
-    ' G98: the change log, filtered by operation; an entry deleted.
+    ' The change log, filtered by operation; an entry deleted.
     <Test>
     Public Sub RegistroDeCambios()
         For Each operacion In {"Modificación", "Borrado"}
@@ -302,7 +302,7 @@ Public Class GeneralElearningTests
         Assert.That(Columna("up_RC_Log_Select", "Usuario"), [Is].EqualTo({"ana"}))
     End Sub
 
-    ' G99: the manuals are the signed-in user's; their list is the security database's own.
+    ' The manuals are the signed-in user's; their list is the security database's own.
     <Test>
     Public Sub ManualesDelUsuario()
         Recursos.Declaraciones.GLOBAL_IdUsuario = 3

@@ -3,7 +3,7 @@ Imports Recursos
 Imports Recursos.Comun
 Imports General
 
-' G64-G71, G100, G101: reports, printing and external functions, on the stand-in database.
+' Reports, printing and external functions, on the stand-in database.
 <TestFixture>
 Public Class GeneralInformesTests
     Inherits Pantallas
@@ -84,7 +84,7 @@ Public Class GeneralInformesTests
         "<Items><InvoiceLine><ItemDescription>Curso</ItemDescription><Quantity>1.00</Quantity><UnitPriceWithoutTax>100.000000</UnitPriceWithoutTax><TotalCost>100.000000</TotalCost>" &
         "<TaxesOutputs><Tax><TaxRate>21.00</TaxRate></Tax></TaxesOutputs><TaxesWithheld><Tax><TaxRate>0.00</TaxRate></Tax></TaxesWithheld></InvoiceLine></Items></Invoice></Invoices></Facturae>"
 
-    ' G100 through G101: a report whose external function imports a Facturae invoice as a supplier's.
+    ' A report whose external function imports a Facturae invoice as a supplier's.
     <Test>
     Public Sub FuncionExternaImportaFacturae()
         Informe("Factura.xml", "Importar Facturae", FacturaElectronica, "@FuncionExterna", 1, "@Ensamblado", "General.dll", "@Clase", "FuncionesExternas", "@Funcion", "ImportarFacturae")
@@ -98,7 +98,7 @@ Public Class GeneralInformesTests
         Dim linea As DataRow = Datos.SelectRegistro("up_FacturasProveedoresLineas_Select", "@IdFacturaProveedor", factura("IdFacturaProveedor"))
         Assert.That({linea("Concepto"), linea("PorcentajeIVAYRecargo"), linea("PorcentajeRetencion")}, [Is].EqualTo({"Curso", "21.00", "0.00"}))
     End Sub
-    ' G67: the print screen, its "Envío especial" ticked, picks a send configuration that its list screen adds, which files what it sends under a file
+    ' The print screen, its "Envío especial" ticked, picks a send configuration that its list screen adds, which files what it sends under a file
     ' type with access for the records' owner type (the companies' files, 11), made on the file types' screen.
     <Test>
     Public Sub ConfiguracionDeEnvios()
@@ -140,7 +140,7 @@ Public Class GeneralInformesTests
         Datos.Execute("up_in_OrigenesImpresion_Filtros_Insert", "@IdOrigenImpresionFiltro", 2, "@IdOrigenImpresion", 2, "@Nombre", "Comunidad", "@ProcedimientoSelect", "up_Comunidades_Select", "@RegistroId", "IdComunidad", "@RegistroNombre", "Nombre", "@ParametroCadenaIds", "@IdComunidad", "@Formulario", "", "@ParametroFiltrado", "")
     End Sub
 
-    ' G65: the filters of each print origin.
+    ' The filters of each print origin.
     <Test>
     Public Sub FiltrosPorOrigen()
         OrigenesConFiltros()
@@ -150,7 +150,7 @@ Public Class GeneralInformesTests
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Nombre")), [Is].EqualTo({"Comunidad"}))
     End Sub
 
-    ' G66: values of a filter for a report, chosen among the filter's own records.
+    ' Values of a filter for a report, chosen among the filter's own records.
     <Test>
     Public Sub ValoresDeFiltros()
         OrigenesConFiltros()
@@ -217,7 +217,7 @@ Public Class GeneralInformesTests
         Return servicio
     End Function
 
-    ' G68: the e-mail recipient queries of a print origin, brought up to date from the report service.
+    ' The e-mail recipient queries of a print origin, brought up to date from the report service.
     <Test>
     Public Sub ConsultasDeEmail()
         Datos.Execute("up_in_OrigenesImpresionConsultasEmail_Insert", "@IdOrigenImpresionConsultaEmail", 1, "@IdOrigenImpresion", 1, "@Nombre", "Email de la empresa", "@Consulta", "SELECT Email FROM Empresas", "@Version", 1, "@Seleccionado", 1, "@VersionTexto", "1", "@SeleccionadoTexto", "Sí")
@@ -245,7 +245,7 @@ Public Class GeneralInformesTests
             servidor.Detener()
         End Try
     End Sub
-    ' G69: a report's own type, among the types of its print origin.
+    ' A report's own type, among the types of its print origin.
     <Test>
     Public Sub TipoPropioDelInforme()
         Datos.Execute("up_in_OrigenesImpresion_Insert", "@IdOrigenImpresion", 1, "@Nombre", "Clientes")
@@ -268,7 +268,7 @@ Public Class GeneralInformesTests
         Pulsa(modi, "uxToolStripButtonGuardar")
         Assert.That(Datos.SelectRegistro("up_In_Informes_OrigenesImpresion_TiposPropios_Select", "@IdInforme", idInforme)("IdTipoInformePropio"), [Is].EqualTo(2))
     End Sub
-    ' G70 with the version 2 engine (InformesImpresion3Form, Recursos.ImpresionInformes2), as the manual shipments'
+    ' With the version 2 engine (InformesImpresion3Form, Recursos.ImpresionInformes2), as the manual shipments'
     ' list opens it (UsarVersion2): a Word letter filled by its external function for each record.
     <Test>
     Public Sub CartaDeCadaRegistroConElMotorDeVersion2()
@@ -290,7 +290,7 @@ Public Class GeneralInformesTests
         Assert.That(IO.File.ReadAllText(visor.Ruta), [Is].EqualTo("Ficha de Ana Pérez"))
     End Sub
 
-    ' G70 version 2 on a fresh data file: the reports that the manual shipments' print screen brings down with "Actualizar"
+    ' Version 2 on a fresh data file: the reports that the manual shipments' print screen brings down with "Actualizar"
     ' (which send no print type) are printed one file a record.
     <Test>
     Public Sub InformesTraidosConElMotorDeVersion2()
@@ -316,7 +316,7 @@ Public Class GeneralInformesTests
         End Try
     End Sub
 
-    ' G70: a report of the user's own, registered in the report service and added to the print screen.
+    ' A report of the user's own, registered in the report service and added to the print screen.
     <Test>
     Public Sub InformePersonalizadoRegistradoEnElServicio()
         Datos.Execute("up_in_OrigenesImpresion_Insert", "@IdOrigenImpresion", 1, "@Nombre", "Clientes")
@@ -345,7 +345,7 @@ Public Class GeneralInformesTests
             IO.File.Delete(plantilla)
         End Try
     End Sub
-    ' G63: barcode labels of records, printed through the basic print screen.
+    ' Barcode labels of records, printed through the basic print screen.
     <Test>
     Public Sub EtiquetasDeCodigoDeBarras()
         Informe("Etiquetas.rpt", "Etiquetas de cajas", "informe")
@@ -360,7 +360,7 @@ Public Class GeneralInformesTests
         Assert.That(motor.DataTableElementosOrigen.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("CodigoDescripcion")) & "x" & CStr(r("CantidadEtiquetas"))), [Is].EqualTo({"Caja Ax2", "Caja Bx2"}))
         Assert.That(motor.DataSet.Tables("DataTableEtiquetas").Rows.Count, [Is].EqualTo(4))
     End Sub
-    ' G70: the reports of each record sent by e-mail through Outlook's stand-in, one e-mail an address.
+    ' The reports of each record sent by e-mail through Outlook's stand-in, one e-mail an address.
     <Test>
     Public Sub EnvioPorEmailDeCadaRegistro()
         Informe("Ficha.xml", "Ficha del cliente", "<ficha/>")
@@ -379,7 +379,7 @@ Public Class GeneralInformesTests
         Dim enviados = IO.Directory.GetFiles(correo).Select(Function(f) String.Join("|", IO.File.ReadAllLines(f).Take(4)))
         Assert.That(enviados, [Is].EquivalentTo({"Enviado|Para: ana@example.com|Asunto: Ficha del cliente|Adjunto: Ficha - 12.xml", "Enviado|Para: luis@example.com|Asunto: Ficha del cliente|Adjunto: Ficha - 15.xml"}))
     End Sub
-    ' G71: the import screen, opened by its caller on a print origin, brings the origin's reports up to date
+    ' The import screen, opened by its caller on a print origin, brings the origin's reports up to date
     ' from the report service.
     <Test>
     Public Sub ImportacionDeInformesDelServicio()
@@ -408,7 +408,7 @@ Public Class GeneralInformesTests
             servidor.Detener()
         End Try
     End Sub
-    ' G71 on a fresh data file: the curricula's print screen, as their list opens it, brings its reports down with
+    ' On a fresh data file: the curricula's print screen, as their list opens it, brings its reports down with
     ' "Actualizar"; a new report is neither default nor custom, so each shows its mark (none read a default of no value).
     <Test>
     Public Sub InformesNuevosTraidosPorLaPantallaDeImpresion()
@@ -431,7 +431,7 @@ Public Class GeneralInformesTests
             servidor.Detener()
         End Try
     End Sub
-    ' G67 for records with no owner type: a send configuration that includes attachments is saved and listed.
+    ' For records with no owner type: a send configuration that includes attachments is saved and listed.
     <Test>
     Public Sub ConfiguracionDeEnviosConAdjuntosSinTipoPropietario()
         Datos.Execute("up_in_OrigenesImpresion_Insert", "@IdOrigenImpresion", 1, "@Nombre", "Clientes")

@@ -2,7 +2,7 @@ Imports NUnit.Framework
 Imports Recursos
 Imports General
 
-' G3-G19: General's master data, from the main window's menu, on the stand-in database.
+' General's master data, from the main window's menu, on the stand-in database.
 <TestFixture>
 Public Class GeneralMaestrosTests
     Inherits Pantallas
@@ -332,7 +332,7 @@ Public Class GeneralMaestrosTests
         Assert.That(tipos.Nodes(0).Nodes(0).Nodes(0).Name, [Is].EqualTo(CStr(master("IdTipo"))))
     End Sub
 
-    ''' <summary>G4 a locality's edit screen shows its province, the province's its community and country, and G5 the
+    ''' <summary>A locality's edit screen shows its province, the province's its community and country, and the
     ''' postal codes' list and edit screen its locality, province, community and country (their selects join in the names):
     ''' country, community, province, locality and postal code made on their screens.</summary>
     <Test>

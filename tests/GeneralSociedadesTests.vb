@@ -2,7 +2,7 @@ Imports NUnit.Framework
 Imports Recursos
 Imports General
 
-' G20-G32: companies and their owners' modules, from the main window's menu, on the stand-in database.
+' Companies and their owners' modules, from the main window's menu, on the stand-in database.
 <TestFixture>
 Public Class GeneralSociedadesTests
     Inherits Pantallas
@@ -124,7 +124,7 @@ Public Class GeneralSociedadesTests
         Guarda(modi)
         Assert.That(Columna(lista, "Valor"), [Is].EqualTo({"FAC"}))
         Assert.That(Columna(lista, "Descripcion"), [Is].EqualTo({"Serie de facturas"}))
-        ' G21 an edited value is checked against its description's expression, which the validation's select joins in.
+        ' An edited value is checked against its description's expression, which the validation's select joins in.
         SeleccionaFila(lista, "uxgrd", 0)
         Pulsa(lista, "uxToolStripButtonModificar")
         Dim edita = Hijo(Of SociedadConfiguracionModiForm)()
@@ -139,7 +139,7 @@ Public Class GeneralSociedadesTests
         Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
     End Sub
 
-    ''' <summary>G22 the user's company, warehouse and work centre, made on the companies' screen; the work centres offered
+    ''' <summary>The user's company, warehouse and work centre, made on the companies' screen; the work centres offered
     ''' are the company's (SQL Server's select gives each with its owner), not another company's.</summary>
     <Test>
     Public Sub SociedadAlmacenYCentroDelUsuario()
@@ -310,7 +310,7 @@ Public Class GeneralSociedadesTests
         Assert.That(Filas(lista, "uxgrd"), [Is].Empty)
     End Sub
 
-    ''' <summary>G27 each company's calendars, made from the companies' Calendarios menu: its list shows its own only (SQL
+    ''' <summary>Each company's calendars, made from the companies' Calendarios menu: its list shows its own only (SQL
     ''' Server's select finds them through their owner links), and each link gets its own number.</summary>
     <Test>
     Public Sub CalendariosDeCadaSociedad()
@@ -435,7 +435,7 @@ Public Class GeneralSociedadesTests
         grid.EditingControl.Text = nombre
     End Sub
 
-    ' G29: custom fields added in their grid as a user adds them (a second one too), a field's values from its values cell, one deleted and one that has data kept.
+    ' Custom fields added in their grid as a user adds them (a second one too), a field's values from its values cell, one deleted and one that has data kept.
     <Test>
     Public Sub CamposEspecificos()
         Dim sociedades = AbreSociedades()
@@ -520,7 +520,7 @@ Public Class GeneralSociedadesTests
     End Sub
 
     ' Issue 27: the files of a company, then of another while the first's screen is open, show the other's files.
-    ' G49, G60: a file made in a company's files, of a type with access for the companies' files (the only type its combo
+    ' A file made in a company's files, of a type with access for the companies' files (the only type its combo
     ' offers), is listed with its type's name for that company, not for the other, and again when the company's files are opened once more.
     <Test>
     Public Sub ArchivosDeOtraSociedad()

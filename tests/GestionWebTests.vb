@@ -2,7 +2,7 @@ Imports NUnit.Framework
 Imports Recursos
 Imports GestionWeb
 
-' W1: general documentation for the web, opened as its list would open it (the list is not in the repository).
+' General documentation for the web, opened as its list would open it (the list is not in the repository).
 <TestFixture>
 Public Class GestionWebTests
     Inherits Pantallas

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports NUnit.Framework
 
-' L1: the launcher starts the program given with /p, with the arguments of /a, and waits until it ends.
+' The launcher starts the program given with /p, with the arguments of /a, and waits until it ends.
 ' (The namespace Pruebas comes from the project's RootNamespace.)
 <TestFixture>
 Public Class LanzadorAplicacionesTests

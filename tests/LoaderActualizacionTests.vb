@@ -1,7 +1,7 @@
 Imports System.IO
 Imports NUnit.Framework
 
-' U1: the loader starts the updater Actualizacion.exe under the ProgramFiles folder with the arguments it builds.
+' The loader starts the updater Actualizacion.exe under the ProgramFiles folder with the arguments it builds.
 ' (The namespace Pruebas comes from the project's RootNamespace.)
 <TestFixture>
 Public Class LoaderActualizacionTests

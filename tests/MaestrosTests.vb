@@ -2,7 +2,7 @@ Imports NUnit.Framework
 Imports Recursos
 Imports General
 
-' G1 countries and G2 autonomous regions, from the main window's menu, on the stand-in database.
+' Countries and autonomous regions, from the main window's menu, on the stand-in database.
 <TestFixture>
 Public Class MaestrosTests
     Inherits Pantallas

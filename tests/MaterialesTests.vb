@@ -2,12 +2,12 @@ Imports NUnit.Framework
 Imports Recursos
 Imports Materiales
 
-' M1-M4: material shipments, from the main window's menu, on the stand-in database.
+' Material shipments, from the main window's menu, on the stand-in database.
 <TestFixture>
 Public Class MaterialesTests
     Inherits Pantallas
 
-    ''' <summary>M3: the first teaching material, with its type; a material with no name is refused.</summary>
+    ''' <summary>The first teaching material, with its type; a material with no name is refused.</summary>
     <Test>
     Public Sub MaterialDidactico()
         Dim libro = Inserta("up_cf_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", CInt(RecursosCF.ComunCF.Datos.TipoDefinicion.TiposMateriales), "@Nombre", "Libro")
@@ -25,7 +25,7 @@ Public Class MaterialesTests
         Assert.That({material("Nombre"), material("IdTipoMaterial")}, [Is].EqualTo({"Cocina básica", libro}))
     End Sub
 
-    ''' <summary>M4: the first material type of the manuals.</summary>
+    ''' <summary>The first material type of the manuals.</summary>
     <Test>
     Public Sub TipoDeMaterial()
         Dim modi = AbreDesdeMenu(Of TiposMaterialesModiForm)()
@@ -54,7 +54,7 @@ Public Class MaterialesTests
         Return contrato
     End Function
 
-    ''' <summary>M1: a shipment order of a contract with its shipment type, its materials and the student's address.</summary>
+    ''' <summary>A shipment order of a contract with its shipment type, its materials and the student's address.</summary>
     <Test>
     Public Sub OrdenDeEnvio()
         Dim contrato = Siembra()
@@ -96,7 +96,7 @@ Public Class MaterialesTests
         Assert.That(Filas(abierta, "uxgrdManuales").Select(Function(r) r("Manual") & "x" & r("Cantidad")).Concat(Filas(abierta, "uxgrdTiposEnvio").Select(Function(r) r("TipoEnvio").ToString())), [Is].EqualTo({"Cocinax1", "Salax2", "Mensajería"}))
         abierta.Close()
 
-        ' M2: the order's "Realizar envío" saves a shipment with the order's types and materials, by their names.
+        ' The order's "Realizar envío" saves a shipment with the order's types and materials, by their names.
         SeleccionaFila(lista, "uxgrd", 0)
         Pulsa(lista, "uxToolStripButtonRealizarEnvio")
         Dim envio = Hijo(Of EnviosManualesModiForm)()
@@ -107,7 +107,7 @@ Public Class MaterialesTests
         Assert.That(Comun.Datos.Select("up_cf_EnviosManuales_TiposEnvios_Select").Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("IdTipoEnvio"))), [Is].EqualTo({myMensajeria}))
     End Sub
 
-    ''' <summary>M1: the labels of an order through General's report engine, and its mail boxes in Excel's stand-in.</summary>
+    ''' <summary>The labels of an order through General's report engine, and its mail boxes in Excel's stand-in.</summary>
     <Test>
     Public Sub EtiquetasYBuzones()
         Dim orden = Inserta("up_cf_ContratosFormacionOrdenEnvioMateriales_Insert", "@IdContratoFormacionOrdenEnvioMaterial", "@IdContratoFormacion", 7, "@NombreEnvio", "Pérez, Ana")
@@ -132,7 +132,7 @@ Public Class MaterialesTests
         Assert.That(hoja, [Is].EqualTo({vbTab & vbTab & String.Join(vbTab, "600000000", "Ana", "Pérez, Ana", "Rúa Nova 2", "27001 Lugo", "Cocina", "Tarde", "No")}))
     End Sub
 
-    ''' <summary>M2: a manual shipment of a contract's order, which takes the order's address, types and materials;
+    ''' <summary>A manual shipment of a contract's order, which takes the order's address, types and materials;
     ''' it needs its dispatch date, is printed, and while it stands the order can't be deleted.</summary>
     <Test>
     Public Sub EnvioManual()
@@ -171,7 +171,7 @@ Public Class MaterialesTests
         Assert.That(Filas(ordenes, "uxgrd").Count, [Is].EqualTo(1))
     End Sub
 
-    ''' <summary>M1: an order's certificate of practical use from the list's print screen of version 2, filled by
+    ''' <summary>An order's certificate of practical use from the list's print screen of version 2, filled by
     ''' RecursosCF's external function in Word's stand-in.</summary>
     <Test>
     Public Sub CertificadoDesdeLaImpresionDeVersion2()
@@ -217,7 +217,7 @@ Public Class MaterialesTests
         Assert.That(visores.Select(Function(v) IO.Path.GetFileName(v.Ruta)), [Is].EquivalentTo({"Carta - 1.doc", "Carta - 2.doc"}))
         Assert.That(visores.Select(Function(v) IO.File.ReadAllText(v.Ruta)), [Is].EqualTo({"Estimado alumno", "Estimado alumno"}))
     End Sub
-    ''' <summary>M3: a name of only spaces is refused, as an empty one is.</summary>
+    ''' <summary>A name of only spaces is refused, as an empty one is.</summary>
     <Test>
     Public Sub MaterialConNombreDeEspacios()
         Inserta("up_cf_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", CInt(RecursosCF.ComunCF.Datos.TipoDefinicion.TiposMateriales), "@Nombre", "Libro")
@@ -229,7 +229,7 @@ Public Class MaterialesTests
         Assert.That(Aviso(modi, Control(Of TextBox)(modi, "uxTextBoxNombre")), [Is].EqualTo("Por favor, introduzca un nombre."))
     End Sub
 
-    ''' <summary>M2: choosing another order of the contract replaces the materials of the first one.</summary>
+    ''' <summary>Choosing another order of the contract replaces the materials of the first one.</summary>
     <Test>
     Public Sub EnvioManualCambiandoDeOrden()
         Dim contrato = Siembra()

@@ -2,7 +2,7 @@ Imports System.IO
 Imports NUnit.Framework
 Imports Recursos
 
-' R1 and R2: RecursosCF's external functions, called as General's report engine calls them.
+' RecursosCF's external functions, called as General's report engine calls them.
 <TestFixture>
 Public Class RecursosCFTests
     Inherits Pantallas

@@ -11,7 +11,7 @@ Public Class TeldaVanTests
         Return Control(Of TextBox)(formulario, nombre)
     End Function
 
-    ' T7: a student with its identity document; the same document again is refused.
+    ' A student with its identity document; the same document again is refused.
     <Test>
     Public Sub Alumnos()
         Inserta("up_cf_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", 4, "@Nombre", "DNI")
@@ -35,7 +35,7 @@ Public Class TeldaVanTests
         Assert.That({fila("Nombre"), fila("DocumentoIdentificacion"), fila("IdTipoSexo")}, [Is].EqualTo({"Ana", "12345678Z", 2}))
     End Sub
 
-    ' T10: the first INEM delegation, of a province.
+    ' The first INEM delegation, of a province.
     <Test>
     Public Sub DelegacionesInem()
         Dim lugo = Inserta("up_cf_Provincias_Insert", "@IdProvincia", "@Nombre", "Lugo")
@@ -50,7 +50,7 @@ Public Class TeldaVanTests
         Dim fila = Comun.Datos.Select("up_cf_DelegacionesInem_Select", "@IdProvincia", lugo).Rows.Cast(Of DataRow)().Single()
         Assert.That({fila("Nombre"), fila("IdProvincia"), fila("IdTipoDelegacionInem")}, [Is].EqualTo({"Oficina de Lugo", lugo, 1}))
     End Sub
-    ' T9: the company's contact data; each of its fields is required; saved again, it changes the owner's one row.
+    ' The company's contact data; each of its fields is required; saved again, it changes the owner's one row.
     <Test>
     Public Sub DatosContacto()
         Dim datos = AbreDesdeMenu(Of DatosContactoTelrivelModiForm)()
@@ -75,7 +75,7 @@ Public Class TeldaVanTests
         Assert.That(Comun.Datos.Select("up_cf_DatosContacto_Select_Telrivel").Rows.Cast(Of DataRow)().Select(Function(r) r("IdDatoContacto")), [Is].EqualTo({1}))
     End Sub
 
-    ' T11: the first document template, in a folder, with its types.
+    ' The first document template, in a folder, with its types.
     <Test>
     Public Sub Documentos()
         Dim carpeta = Inserta("up_cf_Directorios_Insert", "@IdDirectorio", "@Direccion", "Plantillas")
@@ -92,7 +92,7 @@ Public Class TeldaVanTests
         Assert.That({fila("NombreArchivo"), fila("IdDirectorio"), fila("IdsTipoDocumento")}, [Is].EqualTo({"programa", carpeta, "1"}))
     End Sub
 
-    ' T13: a question of an exam with its four answers, only one of them right.
+    ' A question of an exam with its four answers, only one of them right.
     <Test>
     Public Sub Preguntas()
         Dim anterior = Inserta("up_cf_ExamenesPreguntas_Insert", "@IdExamenPregunta", "@Pregunta", "¿Qué es un NUSS?", "@IdExamen", 4)
@@ -115,7 +115,7 @@ Public Class TeldaVanTests
         Dim respuestas = Comun.Datos.Select("up_cf_ExamenesRespuestas_Select", "@IdExamenPregunta", nueva("IdExamenPregunta")).Rows.Cast(Of DataRow)()
         Assert.That(respuestas.Select(Function(r) r("Respuesta") & "=" & r("Correcta")), [Is].EqualTo({"Respuesta A=0", "Respuesta B=0", "Respuesta C=1", "Respuesta D=0"}))
     End Sub
-    ' T4: the collective agreements' list, as the contract's finder opens it: add, filter, edit and delete.
+    ' The collective agreements' list, as the contract's finder opens it: add, filter, edit and delete.
     <Test>
     Public Sub Convenios()
         Dim lista As New ConveniosForm With {.MdiParent = Principal}
@@ -146,7 +146,7 @@ Public Class TeldaVanTests
         Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
         Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Denominacion")), [Is].EqualTo({"Hostelería"}))
     End Sub
-    ' T12: a member of staff made from the partner company's staff, with its types.
+    ' A member of staff made from the partner company's staff, with its types.
     <Test>
     Public Sub Personal()
         Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 11, "@IdTipoDefinicion", 4, "@Nombre", "NIF")
@@ -171,7 +171,7 @@ Public Class TeldaVanTests
         Assert.That({fila("Nombre"), fila("PrimerApellido"), fila("Email")}, [Is].EqualTo({"Marta", "Ríos", "marta@example.com"}))
         Assert.That(Comun.Datos.SelectRegistro("up_cf_Personal_Tipos_Select", "@IdPersonal", fila("IdPersonal"))("IdsTipoPersonal"), [Is].EqualTo("25"))
     End Sub
-    ' T8: an advisory firm's commercial contacts, as the entities' list opens them: add, edit and delete.
+    ' An advisory firm's commercial contacts, as the entities' list opens them: add, edit and delete.
     <Test>
     Public Sub ContactosComerciales()
         Dim asesoria = Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", "Asesoría Miño", "@IdTipoEntidad", 208)
@@ -221,7 +221,7 @@ Public Class TeldaVanTests
         Return Inserta("up_cf_Entidades_Insert", "@IdEntidad", "@NombreComercial", nombre, "@DocumentoIdentificacion", documento)
     End Function
 
-    ' T2: clients added from the main window's clients' list, of a client's type, the first one on an empty database with its contact data typed in its grids (a client's document already used refused), filtered, edited and deleted.
+    ' Clients added from the main window's clients' list, of a client's type, the first one on an empty database with its contact data typed in its grids (a client's document already used refused), filtered, edited and deleted.
     <Test>
     Public Sub Entidades()
         Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 12, "@IdTipoDefinicion", 4, "@Nombre", "CIF")
@@ -278,7 +278,7 @@ Public Class TeldaVanTests
         Assert.That(Comun.Datos.Select("up_cf_Entidades_Select").Rows.Cast(Of DataRow)().Select(Function(r) r("NombreComercial")), [Is].EqualTo({"Hostal Sil"}))
     End Sub
 
-    ' T6: a new advisory firm takes its names from the CRM client picked in the clients' list.
+    ' A new advisory firm takes its names from the CRM client picked in the clients' list.
     <Test>
     Public Sub ClientesCrm()
         Dim cliente = Inserta("up_fx_Clientes_Insert", "@IdCliente", "@Nombre", "Hostal Sil SL", "@NombreComercial", "Hostal Sil", "@RazonSocial", "Hostal Sil SL",
@@ -319,7 +319,7 @@ Public Class TeldaVanTests
         Assert.That(Control(Of LabelBuscar)(Hijo(Of EntidadesModiForm)(), "uxfndCliente").TextoTextBox, [Is].EqualTo("Bar Miño"))
     End Sub
 
-    ' T3: an agreement with an advisory firm picked from the entities; one without a description is refused.
+    ' An agreement with an advisory firm picked from the entities; one without a description is refused.
     <Test>
     Public Sub Acuerdos()
         Dim consultor = Inserta("up_cf_Personal_Insert", "@IdPersonal", "@NombreCompleto", "Rosa Díaz", "@Consultor", 1)
@@ -341,7 +341,7 @@ Public Class TeldaVanTests
         Assert.That(Control(Of LabelBuscar)(Hijo(Of AcuerdosModiForm)(), "uxfndAsesorias").TextoTextBox, [Is].EqualTo("Asesoría Miño"))
     End Sub
 
-    ' T5: the first occupation, with its training centre, a module, and its training programme sent to the FTP server; the new
+    ' The first occupation, with its training centre, a module, and its training programme sent to the FTP server; the new
     ' occupation's screen loads without error (it reads a new database's days for the materials and the student's start).
     <Test>
     Public Sub Ocupaciones()
@@ -385,7 +385,7 @@ Public Class TeldaVanTests
         Assert.That(Comun.Datos.SelectRegistro("up_cf_Documentos_Propietarios_Select", "@IdPropietario", id), [Is].Not.Null)
     End Sub
 
-    ' T1: training contracts: a contract found, its withdrawal dated (one without a date refused), extended, and opened.
+    ' Training contracts: a contract found, its withdrawal dated (one without a date refused), extended, and opened.
     <Test>
     Public Sub Contratos()
         ' A contract as its procedure gives it, with every column its screens read.
@@ -457,7 +457,7 @@ Public Class TeldaVanTests
         Assert.That(Aviso(modi, Control(Of CheckBox)(modi, "uxchkAnulado")), [Is].EqualTo("No se puede anular al tener períodos facturados."))
     End Sub
 
-    ' T1, communications: the date the students of a quarter were told is sent for the chosen contracts, and their letter goes to the report viewer.
+    ' Communications: the date the students of a quarter were told is sent for the chosen contracts, and their letter goes to the report viewer.
     <Test>
     Public Sub ComunicacionesDelTrimestre()
         For numero As Integer = 1 To 4
@@ -484,7 +484,7 @@ Public Class TeldaVanTests
         Assert.That(informe.Filtro, [Is].EqualTo("{vw_cf_ContratosFormacion_Trimestral.IdContratoFormacion} IN [" & contrato & "] AND {vw_cf_ContratosFormacion_Trimestral.Trimestre} = " & (trimestre - 104) & " AND {vw_cf_ContratosFormacion_Trimestral.Ano} = " & Today.Year))
     End Sub
 
-    ' T2/F3: a collaborating company added from the main window's collaborating companies' list, of its type, opens its tariffs from that list.
+    ' A collaborating company added from the main window's collaborating companies' list, of its type, opens its tariffs from that list.
     <Test>
     Public Sub TarifasDesdeEmpresasColaboradoras()
         Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 12, "@IdTipoDefinicion", 4, "@Nombre", "CIF")
@@ -502,7 +502,7 @@ Public Class TeldaVanTests
         Pulsa(lista, "uxToolStripButtonTarifasProveedor")
         Assert.That(Hijo(Of Facturacion.FacturacionTarifasEmpresasColaboradorasForm)().IdEntidadProveedor, [Is].EqualTo(CInt(Filas(lista, "uxgrdEntidades")(0)("IdEntidad"))))
     End Sub
-    ' T7: a student identified by a valid NIE is saved, checked as a NIE and not as a DNI.
+    ' A student identified by a valid NIE is saved, checked as a NIE and not as a DNI.
     <Test>
     Public Sub AlumnoConNie()
         Comun.Datos.Execute("up_cf_Tipos_Insert", "@IdTipo", 12, "@IdTipoDefinicion", 4, "@Nombre", "NIE")
@@ -519,7 +519,7 @@ Public Class TeldaVanTests
         Assert.That({fila("DocumentoIdentificacion"), fila("IdTipoDocumentoIdentificacion")}, [Is].EqualTo({"X1234567L", 12}))
     End Sub
 
-    ' T3: an agreement with its consultant and description but no advisory firm chosen is refused.
+    ' An agreement with its consultant and description but no advisory firm chosen is refused.
     <Test>
     Public Sub AcuerdoSinAsesoria()
         Dim consultor = Inserta("up_cf_Personal_Insert", "@IdPersonal", "@NombreCompleto", "Rosa Díaz", "@Consultor", 1)

@@ -2,7 +2,7 @@ Imports NUnit.Framework
 Imports Recursos
 Imports TutorizacionAlumnos
 
-' E1 evaluation follow-up and a new tutoring query; E2 welcome contact with a student.
+' Evaluation follow-up and a new tutoring query; welcome contact with a student.
 <TestFixture>
 Public Class TutorizacionAlumnosTests
     Inherits Pantallas
@@ -96,7 +96,7 @@ Public Class TutorizacionAlumnosTests
         Dim contacto = Comun.Datos.Select("up_cf_ContratosFormacion_ContactoBienvenida_Select", "@IdContratoFormacion", id).Rows.Cast(Of DataRow)().Single()
         Assert.That({contacto("Consulta"), contacto("Respuesta"), contacto("CPDirEnvioMaterial"), contacto("idProvinciaDirEnvioMaterial")}, [Is].EqualTo({"¿Recibió el material?", "Aún no", "27400", lugo}))
     End Sub
-    ''' <summary>E1: a new query whose document is changed to one of no student is not saved for the student shown before.</summary>
+    ''' <summary>A new query whose document is changed to one of no student is not saved for the student shown before.</summary>
     <Test>
     Public Sub NuevaConsultaConDocumentoSinAlumno()
         Dim tutora = Inserta("up_cf_Personal_Insert", "@IdPersonal", "@NombreCompleto", "Rosa Díaz")
