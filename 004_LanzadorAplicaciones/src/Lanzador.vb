@@ -1,4 +1,4 @@
-Module Module1
+Module Lanzador
 
     Sub Main(ByVal args() As String)
 
