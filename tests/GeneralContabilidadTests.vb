@@ -709,6 +709,9 @@ Public Class GeneralContabilidadTests
         Dim grid = Control(Of DataGridView)(diario, "uxgrd")
         Assert.That(grid.Columns("uxColumnPunteo").DisplayIndex, [Is].EqualTo(0))
         Assert.That(grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells("uxColumnPunteo").Value)), [Is].EqualTo({"", "1"}))
+        ' A new search keeps the marker shown: its marks come into the new rows.
+        Control(Of Button)(diario, "uxbtnBuscar").PerformClick()
+        Assert.That(grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) Convert.ToString(r.Cells("uxColumnPunteo").Value)), [Is].EqualTo({"", "1"}))
         ' The first entry marked in the grid: the module saves its mark with its owner and note.
         CType(grid.Rows(0).DataBoundItem, DataRowView).Row("IdMarcadorValorPunteo") = 1
         GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(grid.Columns("uxColumnPunteo").Index, 0)})

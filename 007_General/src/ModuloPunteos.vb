@@ -34,6 +34,8 @@ Public Class ModuloPunteos
         ' The menu is rebuilt each time the form is shown, so it lists the categories as they are
         ' at that moment.
         AddHandler CType(myFormBusqueda, Form).Shown, AddressOf myFormBusqueda_Shown
+        ' Each new search merges the active category's marks into its results.
+        AddHandler myFormBusqueda.myThreadConsulta.FinBusqueda, AddressOf ThreadConsulta_FinBusqueda
     End Sub
 
     Private Sub AgregaBarraModulo()
