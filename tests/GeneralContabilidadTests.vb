@@ -284,11 +284,20 @@ Public Class GeneralContabilidadTests
 
     <Test>
     Public Sub BalancesYSuVisor()
-        Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
-        Dim cuenta = Inserta("up_cb_PlanesGeneralesCuentas_Insert", "@IdPlanGeneralCuenta", "@IdPlanGeneral", 1, "@CodigoCuenta", "430", "@Nombre", "Clientes", "@CodigoNombreCuenta", "430 Clientes")
         Dim lista = AbreDesdeMenu(Of ContabilidadBalancesForm)()
+        ' No balance while there is no chart of accounts to choose.
         Pulsa(lista, "uxToolStripButtonNuevo")
         Dim balance = Hijo(Of ContabilidadBalancesModiForm)()
+        Control(Of LabelText)(balance, "uxtxtNombre").Valor = "Situación"
+        Pulsa(balance, "uxToolStripButtonGuardar")
+        Assert.That(Aviso(balance, "uxcmbPlanGeneral"), [Is].EqualTo("Por favor, seleccione un plan general contable."))
+        Assert.That(Registros("up_cb_Balances_Select"), [Is].Empty)
+        balance.Close()
+
+        Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
+        Dim cuenta = Inserta("up_cb_PlanesGeneralesCuentas_Insert", "@IdPlanGeneralCuenta", "@IdPlanGeneral", 1, "@CodigoCuenta", "430", "@Nombre", "Clientes", "@CodigoNombreCuenta", "430 Clientes")
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        balance = Hijo(Of ContabilidadBalancesModiForm)()
         Control(Of LabelCombo)(balance, "uxcmbPlanGeneral").Valor = 1
         Pulsa(balance, "uxToolStripButtonGuardar")
         Assert.That(Aviso(balance, "uxtxtNombre"), [Is].EqualTo("Por favor, introduzca un nombre para el balance."))

@@ -196,8 +196,8 @@ Public Class ContabilidadBalancesModiForm
                 uxErrorProvider.SetError(uxtxtNombre, String.Empty)
             End If
 
-            ' A chart id that is 0 or negative fails validation.
-            If Not uxcmbPlanGeneral.ValorNullableOfInteger > 0 Then
+            ' A chart id that is 0 or negative, or none chosen, fails validation.
+            If Not (uxcmbPlanGeneral.ValorNullableOfInteger > 0).GetValueOrDefault() Then
                 uxErrorProvider.SetError(uxcmbPlanGeneral, "Por favor, seleccione un plan general contable.")
                 ValidarDatos = False
             Else
