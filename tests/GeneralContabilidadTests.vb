@@ -754,6 +754,32 @@ Public Class GeneralContabilidadTests
         Assert.That(Registros("up_cb_Balances_Select").Select(Function(r) r("Nombre")), [Is].EqualTo({"Situación"}))
     End Sub
 
+    ''' <summary>An item deleted with its account before the balance is saved: only the other item's account is saved, with its item.</summary>
+    <Test>
+    Public Sub BalanceConUnaPartidaEliminada()
+        Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
+        Dim cuentas = {"430", "400"}.Select(Function(c) Inserta("up_cb_PlanesGeneralesCuentas_Insert", "@IdPlanGeneralCuenta", "@IdPlanGeneral", 1, "@CodigoCuenta", c, "@CodigoNombreCuenta", c)).ToList()
+        Dim lista = AbreDesdeMenu(Of ContabilidadBalancesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim balance = Hijo(Of ContabilidadBalancesModiForm)()
+        Control(Of LabelCombo)(balance, "uxcmbPlanGeneral").Valor = 1
+        Control(Of LabelText)(balance, "uxtxtNombre").Valor = "Situación"
+        For i = 0 To 1
+            Control(Of LabelText)(balance, "uxtxtPartida").Valor = {"Activo", "Pasivo"}(i)
+            Control(Of Button)(balance, "uxbtnAñadirPartida").PerformClick()
+            SeleccionaFila(balance, "uxgrdPartidas", i)
+            Control(Of LabelCombo)(balance, "uxcmbCuenta").Valor = cuentas(i)
+            Control(Of Button)(balance, "uxbtnAñadirCuenta").PerformClick()
+        Next
+        SeleccionaFila(balance, "uxgrdPartidas", 0)
+        Assert.That(Acepta(Sub() Control(Of Button)(balance, "uxbtnEliminarPartida").PerformClick()), [Is].EqualTo(1))
+        Pulsa(balance, "uxToolStripButtonGuardar")
+        Dim pasivo = Registros("up_cb_BalancesPartidas_Select").Single()
+        Assert.That(pasivo("Nombre"), [Is].EqualTo("Pasivo"))
+        Assert.That(Registros("up_cb_BalancesPartidasCuentas_Select").Select(Function(r) Convert.ToInt32(r("IdBalancePartida")) & "|" & Convert.ToInt32(r("IdPlanGeneralCuenta"))),
+                    [Is].EqualTo({Convert.ToInt32(pasivo("IdBalancePartida")) & "|" & cuentas(1)}))
+    End Sub
+
     ''' <summary>The send origin of the transfers' screen (its name), made on the origins' screen.</summary>
     Private Sub OrigenDeLosTraspasos()
         Dim origenes = AbreDesdeMenu(Of Avisos.AvisosOrigenesEnvioForm)()

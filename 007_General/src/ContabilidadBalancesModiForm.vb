@@ -391,6 +391,10 @@ Public Class ContabilidadBalancesModiForm
                         End If
                     End If
                 Next
+                ' The item's accounts go with it.
+                For Each rowCuenta As DataRow In myTableCuentas.Select("IdBalancePartida=" & row("IdBalancePartida").ToString)
+                    rowCuenta.Delete()
+                Next
 
                 EliminarRegistro(uxgrdPartidas)
 
