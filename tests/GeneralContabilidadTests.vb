@@ -232,6 +232,33 @@ Public Class GeneralContabilidadTests
         Assert.That(marcas(), [Is].EqualTo({"Sí"}))
     End Sub
 
+    ''' <summary>The stand-in database refuses from now on every row written to or deleted from the table, as SQL Server does on a constraint error.</summary>
+    Private Shared Sub Rechaza(ByVal tabla As String)
+        Dim tablas = CType(GetType(Comun.BaseDatosSustituta).GetMethod("Tablas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, Nothing), DataSet)
+        If Not tablas.Tables.Contains(tabla) Then tablas.Tables.Add(tabla)
+        AddHandler tablas.Tables(tabla).RowChanging, Sub(s, e) Throw New ConstraintException("Restricción de " & tabla)
+        AddHandler tablas.Tables(tabla).RowDeleting, Sub(s, e) Throw New ConstraintException("Restricción de " & tabla)
+    End Sub
+
+    ''' <summary>An entry whose lines the database refuses: the entry's screen stays open, not taken as saved.</summary>
+    <Test>
+    Public Sub AsientoConLineasRechazadas()
+        Dim año = Ejercicio(Now.Year)
+        Dim clientes = Cuenta(año, "43000001", "Clientes")
+        Dim ventas = Cuenta(año, "70000001", "Ventas")
+        Dim diario = AbreDesdeMenu(Of ContabilidadAsientosForm)()
+        Pulsa(diario, "uxToolStripButtonNuevo")
+        Dim asiento = Hijo(Of ContabilidadAsientosModiForm)()
+        Control(Of LabelComboSociedad)(asiento, "uxcmbSociedad").Valor = 1
+        Control(Of LabelCombo)(asiento, "uxcmbEjercicio").Valor = año
+        Control(Of LabelText)(asiento, "uxtxtDescripcion").Valor = "Factura 1"
+        AñadeLinea(asiento, clientes, 121, 0)
+        AñadeLinea(asiento, ventas, 0, 121)
+        Rechaza("AsientosLineas")
+        Control(Of Button)(asiento, "uxbtnGuardar").PerformClick()
+        Assert.That(asiento.IsDisposed, [Is].False)
+    End Sub
+
     <Test>
     Public Sub PlantillasDeAsientosYSuCopia()
         Dim año = Ejercicio(2025)

@@ -422,7 +422,8 @@ salirForEach:
             End With
 
         Catch ex As Exception
-            Recursos.Comun.ControlErrores.Log(ex, Me)
+            ' The base form's save shows the error and does not take the entry as saved.
+            Throw
         End Try
 
     End Sub
