@@ -807,6 +807,21 @@ Public Class GeneralContabilidadTests
                     [Is].EqualTo({Convert.ToInt32(pasivo("IdBalancePartida")) & "|" & cuentas(1)}))
     End Sub
 
+    ''' <summary>A balance whose items the database refuses: its screen stays open, not taken as saved.</summary>
+    <Test>
+    Public Sub BalanceConPartidasRechazadas()
+        Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
+        Dim lista = AbreDesdeMenu(Of ContabilidadBalancesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim balance = Hijo(Of ContabilidadBalancesModiForm)()
+        Control(Of LabelText)(balance, "uxtxtNombre").Valor = "Situación"
+        Control(Of LabelText)(balance, "uxtxtPartida").Valor = "Activo"
+        Control(Of Button)(balance, "uxbtnAñadirPartida").PerformClick()
+        Rechaza("BalancesPartidas")
+        Pulsa(balance, "uxToolStripButtonGuardar")
+        Assert.That(balance.IsDisposed, [Is].False)
+    End Sub
+
     ''' <summary>The send origin of the transfers' screen (its name), made on the origins' screen.</summary>
     Private Sub OrigenDeLosTraspasos()
         Dim origenes = AbreDesdeMenu(Of Avisos.AvisosOrigenesEnvioForm)()

@@ -282,7 +282,8 @@ Public Class ContabilidadBalancesModiForm
             enlacesCuenta = Nothing
 
         Catch ex As Exception
-            Log(ex, Me, True, "[GuardarOtrosDatos]")
+            ' The base form's save shows the error and does not take the balance as saved.
+            Throw
         End Try
 
     End Sub
