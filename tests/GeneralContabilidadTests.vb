@@ -807,6 +807,27 @@ Public Class GeneralContabilidadTests
                     [Is].EqualTo({Convert.ToInt32(pasivo("IdBalancePartida")) & "|" & cuentas(1)}))
     End Sub
 
+    ''' <summary>An item made the child of its own child is refused, as the item itself is: no loop of items.</summary>
+    <Test>
+    Public Sub BalanceSinPartidasEnBucle()
+        Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
+        Dim lista = AbreDesdeMenu(Of ContabilidadBalancesForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim balance = Hijo(Of ContabilidadBalancesModiForm)()
+        For Each partida In {"Activo", "Corriente"}
+            Control(Of LabelText)(balance, "uxtxtPartida").Valor = partida
+            Control(Of Button)(balance, "uxbtnAñadirPartida").PerformClick()
+        Next
+        ' Corriente under Activo, then Activo under Corriente.
+        For Each i In {1, 0}
+            SeleccionaFila(balance, "uxgrdPartidas", i)
+            Control(Of LabelCombo)(balance, "uxcmbPartidaPadre").Valor = CInt(Filas(balance, "uxgrdPartidas")(1 - i)("IdBalancePartida"))
+            Control(Of Button)(balance, "uxbtnModificarPartida").PerformClick()
+        Next
+        Assert.That(Aviso(balance, "uxcmbPartidaPadre"), [Is].EqualTo("Atención, no se puede asignar la partida como padre de si mismo."))
+        Assert.That(Convert.ToInt32(Filas(balance, "uxgrdPartidas")(0)("IdBalancePartidaPadre")), [Is].EqualTo(0))
+    End Sub
+
     ''' <summary>A balance whose items the database refuses: its screen stays open, not taken as saved.</summary>
     <Test>
     Public Sub BalanceConPartidasRechazadas()

@@ -82,8 +82,8 @@ Public Class ContabilidadBalancesModiForm
 
     ''' <summary>
     ''' Depth of an item: 0 when it has no parent or its parent id is not in the table, otherwise 1
-    ''' plus the parent's depth. The recursion has no guard against a parent loop; only the direct
-    ''' self-parent case is blocked on edit.
+    ''' plus the parent's depth. The recursion has no guard against a parent loop; the edit
+    ''' refuses any parent that would close one.
     ''' </summary>
     Private Function BuscarNivel(ByVal id As Integer) As Integer
 
@@ -441,8 +441,15 @@ Public Class ContabilidadBalancesModiForm
 
             End If
 
-            ' Repeats the self-parent check for both add and modify, marking the parent combo.
-            If row("IdBalancePartida").Equals(CInt(uxcmbPartidaPadre.Valor)) Then
+            ' Repeats the self-parent check for both add and modify, marking the parent combo. A
+            ' parent below the item counts as the item itself, since it would close a loop.
+            Dim idAncestro As Integer = CInt(uxcmbPartidaPadre.Valor)
+            Dim rowsAncestro As DataRow() = myTablePartidas.Select("IdBalancePartida=" & idAncestro)
+            Do While rowsAncestro.Length > 0 AndAlso Not row("IdBalancePartida").Equals(idAncestro) AndAlso Not IsDBNull(rowsAncestro(0)("IdBalancePartidaPadre"))
+                idAncestro = CInt(rowsAncestro(0)("IdBalancePartidaPadre"))
+                rowsAncestro = myTablePartidas.Select("IdBalancePartida=" & idAncestro)
+            Loop
+            If row("IdBalancePartida").Equals(idAncestro) Then
                 uxErrorProvider.SetError(uxcmbPartidaPadre, "Atención, no se puede asignar la partida como padre de si mismo.")
                 Exit Sub
             Else
