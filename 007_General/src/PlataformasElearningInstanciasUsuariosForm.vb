@@ -53,8 +53,8 @@ Public Class PlataformasElearningInstanciasUsuariosForm
     ''' Every action type gets the same edit form; tipoAccion is not used.
     ''' </summary>
     Public Overrides Function CogeFormularioAccion(ByVal tipoAccion As Recursos.Comun.ControlUX.TipoAccionEstandarFormulario) As Recursos.Comun.ControlUX.GalvaraFormModi20
-        Dim formulario As PlataformasElearningModiForm
-        formulario = New PlataformasElearningModiForm()
+        Dim formulario As PlataformasElearningInstanciasUsuariosModiForm
+        formulario = New PlataformasElearningInstanciasUsuariosModiForm()
         Return formulario
 
     End Function
