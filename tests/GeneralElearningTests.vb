@@ -151,24 +151,32 @@ Public Class GeneralElearningTests
         Assert.That(ex.Message, [Is].EqualTo("No se ha validado el acceso a la plataforma. El nombre de usuario o la contraseña son incorrectos."))
     End Sub
 
-    ' The platforms (added from the users' list), the list following the chosen owner type, and an instance user.
+    ' The instance users listed, changed and deleted by their own key, the platform of the same id untouched;
+    ' the list following the chosen owner type; a new instance user.
     <Test>
     Public Sub PlataformasYUsuarios()
         Dim tipo = Inserta("up_pe_TiposPropietarios_Insert", "@IdTipoPropietario", "@Nombre", "Alumnos", "@ProcedimientoSelect", "up_pe_PlataformasElearningInstanciasAlumnos_Select")
-        Inserta("up_pe_PlataformasElearningInstanciasAlumnos_Insert", "@IdPlataformaElearningInstanciaAlumno", "@Usuario", "ana", "@PlataformaElearningInstancia", "Campus virtual")
+        Inserta("up_pe_PlataformasElearningInstanciasAlumnos_Insert", "@IdPlataformaElearningInstanciaAlumno", "@Usuario", "eva", "@PlataformaElearningInstancia", "Campus virtual")
+        Inserta("up_pe_PlataformasElearning_Insert", "@IdPlataformaElearning", "@Codigo", "MDL", "@Nombre", "Moodle")
+        Inserta("up_pe_PlataformasElearningInstancias_Alumnos_Insert", "@IdPlataformaElearningInstanciaAlumno", "@Usuario", "ana", "@Contraseña", "vieja", "@PlataformaElearningInstancia", "Campus virtual")
         Dim lista = AbreDesdeMenu(Of PlataformasElearningInstanciasUsuariosForm)()
-        Dim modi = Nuevo(Of PlataformasElearningModiForm)(lista)
-        Texto(modi, "uxtxtNombre").Valor = "Moodle"
-        Guarda(modi)
-        Assert.That(Aviso(modi, "uxtxtCodigo"), [Is].EqualTo("Por favor, introduzca un código."))
-        Texto(modi, "uxtxtCodigo").Valor = "MDL"
-        Guarda(modi)
-        Assert.That(Columna("up_pe_PlataformasElearning_Select", "Codigo"), [Is].EqualTo({"MDL"}))
-        Assert.That(Filas(lista, "uxgrd").Count, [Is].EqualTo(1))
+        Busca(lista)
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Usuario")), [Is].EqualTo({"ana"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Dim edita = Hijo(Of PlataformasElearningInstanciasUsuariosModiForm)()
+        Assert.That(Texto(edita, "uxtxtUsuario").Valor, [Is].EqualTo("ana"))
+        Texto(edita, "uxtxtContraseña").Valor = "nueva"
+        Guarda(edita)
+        Assert.That(Columna("up_pe_PlataformasElearningInstancias_Alumnos_Select", "Contraseña"), [Is].EqualTo({"nueva"}))
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonEliminar")
+        Assert.That(Comun.Datos.Select("up_pe_PlataformasElearningInstancias_Alumnos_Select").Rows, [Is].Empty)
+        Assert.That(Columna("up_pe_PlataformasElearning_Select", "Nombre"), [Is].EqualTo({"Moodle"}))
 
         Control(Of LabelCombo)(lista, "uxcmbTipo").Valor = tipo
         Busca(lista)
-        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Usuario")), [Is].EqualTo({"ana"}))
+        Assert.That(Filas(lista, "uxgrd").Select(Function(r) r("Usuario")), [Is].EqualTo({"eva"}))
 
         Dim usuario = AbreDesdeMenu(Of PlataformasElearningInstanciasUsuariosModiForm)()
         Guarda(usuario)
@@ -176,7 +184,8 @@ Public Class GeneralElearningTests
         Texto(usuario, "uxtxtUsuario").Valor = "luis"
         Texto(usuario, "uxtxtContraseña").Valor = "clave"
         Guarda(usuario)
-        Assert.That(Columna("up_pe_PlataformasElearning_Select", "Usuario"), [Is].EqualTo({DBNull.Value, "luis"}))
+        Assert.That(Columna("up_pe_PlataformasElearningInstancias_Alumnos_Select", "Usuario"), [Is].EqualTo({"luis"}))
+        Assert.That(Columna("up_pe_PlataformasElearning_Select", "Nombre"), [Is].EqualTo({"Moodle"}))
     End Sub
 
     ' One lock of documents per company.
