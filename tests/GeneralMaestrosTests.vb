@@ -331,6 +331,21 @@ Public Class GeneralMaestrosTests
         Assert.That(CInt(master("IdTipoPadre")), [Is].EqualTo(idGrado))
         Assert.That(tipos.Nodes(0).Nodes(0).Nodes(0).Name, [Is].EqualTo(CStr(master("IdTipo"))))
     End Sub
+    ''' <summary>A type saved with no description is still a type in the tree: renaming it renames the type, not its definition.</summary>
+    <Test>
+    Public Sub TiposJerarquicosSinDescripcion()
+        Dim idDefinicion = Inserta("up_TiposDefiniciones_Insert", "@IdTipoDefinicion", "@Nombre", "Estudios", "@Descripcion", "", "@IdIdentidad", 0, "@EsTipo", 0)
+        Dim idGrado = Inserta("up_Tipos_Insert", "@IdTipo", "@IdTipoDefinicion", idDefinicion, "@Nombre", "Grado", "@Descripcion", DBNull.Value, "@IdIdentidad", 0, "@EsTipo", 1, "@IdTipoPadre", -1, "@Bloqueado", 0, "@PermiteSubtipo", 1)
+        Dim arbol As New TiposModiJerarquicoForm With {.IdTipoDefinicion = idDefinicion, .MdiParent = Principal}
+        arbol.Show()
+        Application.DoEvents()
+        Dim tipos = Control(Of TreeView)(arbol, "uxTreeViewTipos")
+        tipos.SelectedNode = tipos.Nodes(0).Nodes(0)
+        Control(Of TextBox)(arbol, "uxtxtNombre").Text = "Grado superior"
+        Control(Of Button)(arbol, "uxbtnModificar").PerformClick()
+        Assert.That(Comun.Datos.SelectRegistro("up_Tipos_Select", "@IdTipo", idGrado)("Nombre"), [Is].EqualTo("Grado superior"))
+        Assert.That(Columna("up_TiposDefiniciones_Select", "Nombre"), [Is].EqualTo({"Estudios"}))
+    End Sub
 
     ''' <summary>A locality's edit screen shows its province, the province's its community and country, and the
     ''' postal codes' list and edit screen its locality, province, community and country (their selects join in the names):

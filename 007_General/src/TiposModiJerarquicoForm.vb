@@ -117,7 +117,8 @@ Public Class TiposModiJerarquicoForm
                     Me.iIdIdentidad = CInt(Recursos.Comun.Datos.IsNullOrNothing(dataRow.Item("IdIdentidad"), 0))
                     Me.iIdTipoDefinicion = CInt(dataRow.Item("IdTipoDefinicion"))
                     Me.sNombre = CStr(dataRow.Item("Nombre"))
-                    Me.sDescripcion = CStr(dataRow.Item("Descripcion"))
+                    ' An entry saved with an empty description holds NULL there.
+                    Me.sDescripcion = CStr(Recursos.Comun.Datos.IsNullOrNothing(dataRow.Item("Descripcion"), String.Empty))
                     Me.btEsTipo = CByte(dataRow.Item("EsTipo"))
                     If Me.btEsTipo = 1 Then
                         Me.iIdTipo = CInt(dataRow.Item("IdTipo"))
