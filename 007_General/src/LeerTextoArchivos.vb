@@ -198,11 +198,12 @@ Public Class LeerTextoArchivos
                                 Dim bytes As Byte() = PdfReader.GetStreamBytesRaw(CType(pdfStream, PRStream))
                                 If Not IsNothing(bytes) Then
                                     Try
-                                        Using memStream As New MemoryStream(bytes)
-                                            memStream.Position = 0
-                                            Dim img As System.Drawing.Image = System.Drawing.Image.FromStream(memStream)
-                                            Resultado.Add(img)
-                                        End Using
+                                        ' The image reads its stream for as long as it lives, so
+                                        ' the stream is left open with it.
+                                        Dim memStream As New MemoryStream(bytes)
+                                        memStream.Position = 0
+                                        Dim img As System.Drawing.Image = System.Drawing.Image.FromStream(memStream)
+                                        Resultado.Add(img)
                                     Catch ignore As Exception
                                     End Try
                                 End If
