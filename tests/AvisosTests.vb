@@ -185,6 +185,25 @@ Public Class AvisosTests
         Assert.That(destinatario, [Is].EqualTo("España"))
     End Sub
 
+    ' A logged notice's text, seen in the browser from its log: its temporary file stays while the log is open and goes when it closes.
+    <Test>
+    Public Sub VerAvisoDeUnRegistro()
+        Comun.Datos.Execute("up_av_RegistroAvisos_Insert", "@IdRegistroAviso", 1, "@IdAviso", 1, "@NombreAviso", "Primero", "@IdTipoEstadoEnvio", 17, "@TieneArchivosAdjuntos", 0, "@IdTipoEnvio", 4, "@NombreTipoEnvio", "Email", "@Texto", "<p>Hola</p>")
+        Dim lista = AbreDesdeMenu(Of AvisosForm)()
+        NuevoAviso(lista, "Primero", "ana@ejemplo.es")
+        Control(Of Button)(lista, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(lista, "uxgrdAvisos", 0)
+        Pulsa(lista, "uxToolStripButtonRegistroAvisos")
+        Dim registro = Hijo(Of AvisosRegistroForm)()
+        SeleccionaFila(registro, "uxgrd", 0)
+        Dim carpeta = Comun.WindowsAPI.CogerCarpetaTemporalGalvara(), antes = IO.Directory.GetFiles(carpeta, "*.html")
+        Pulsa(registro, "uxToolStripButtonVerAviso")
+        Dim vistos = IO.Directory.GetFiles(carpeta, "*.html").Except(antes).ToArray()
+        Assert.That(vistos.Select(Function(f) IO.File.ReadAllText(f)), [Is].EqualTo({"<p>Hola</p>"}))
+        registro.Close()
+        Assert.That(vistos.Where(Function(f) IO.File.Exists(f)), [Is].Empty)
+    End Sub
+
     ' General configuration (one record), with templates and service providers picked from it.
     <Test>
     Public Sub ConfiguracionGeneral()

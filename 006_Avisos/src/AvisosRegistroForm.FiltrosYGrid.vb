@@ -29,6 +29,10 @@ Partial Public Class AvisosRegistroForm
 
 #Region "Declaraciones de procedimientos/funciones"
 
+    ' Ficheros temporales de los avisos vistos: se borran al cerrar el formulario, pues el
+    ' navegador los lee cuando quiere y el proceso lanzado no dice cuándo.
+    Private myFicherosTemporales As New List(Of String)
+
     Private Sub VerAviso(ByVal sender As Object, ByVal e As System.EventArgs)
 
         Try
@@ -48,12 +52,13 @@ Partial Public Class AvisosRegistroForm
             ' adds a UTF-16 byte order mark that the browser uses to detect the encoding.
             Dim sContenido As String = myRow.Item(uxColumnTexto.DataPropertyName).ToString().Normalize(NormalizationForm.FormKC)
             File.WriteAllText(myFileName, sContenido, Encoding.Unicode)
+            myFicherosTemporales.Add(myFileName)
 
             ' Abrir en el navegador por defecto que tenga el usuario
             Dim myProcess As New Process()
             myProcess.StartInfo.FileName = myFileName
-            ' Exited is raised only when EnableRaisingEvents is set, and its handler deletes the
-            ' temporary file.
+            ' Exited is raised only when EnableRaisingEvents is set, and its handler releases the
+            ' process. The temporary file is deleted when the form closes.
             myProcess.EnableRaisingEvents = True
             AddHandler myProcess.Exited, AddressOf myProcess_Exited
             If Not myProcess.Start() Then
@@ -151,13 +156,27 @@ Partial Public Class AvisosRegistroForm
 
         Try
 
-            ' Borrar fichero temporal 
+            ' The process that exits may only have handed the file to a browser already
+            ' running, so the file is kept until the form closes.
             Dim myProcess As Process = CType(sender, Process)
-            ' This deletes the file the process was started with. If it is still in use, Delete
-            ' throws and the error is only logged.
-            Dim sFichero As String = myProcess.StartInfo.FileName
             myProcess.Dispose()
-            System.IO.File.Delete(sFichero)
+
+        Catch ex As Exception
+            ' Tratamiento de errores
+            Log(ex, Me)
+        End Try
+
+    End Sub
+
+    Private Sub AvisosRegistroForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+
+        Try
+
+            ' Borrar los ficheros temporales de los avisos vistos. If one is still in use, Delete
+            ' throws and the error is only logged.
+            For Each sFichero As String In myFicherosTemporales
+                System.IO.File.Delete(sFichero)
+            Next
 
         Catch ex As Exception
             ' Tratamiento de errores
