@@ -379,6 +379,52 @@ Public Class GeneralInformesTests
         Dim enviados = IO.Directory.GetFiles(correo).Select(Function(f) String.Join("|", IO.File.ReadAllLines(f).Take(4)))
         Assert.That(enviados, [Is].EquivalentTo({"Enviado|Para: ana@example.com|Asunto: Ficha del cliente|Adjunto: Ficha - 12.xml", "Enviado|Para: luis@example.com|Asunto: Ficha del cliente|Adjunto: Ficha - 15.xml"}))
     End Sub
+    ' The record's files go with its report: one kept on FTP (a server of this machine's) comes from the server.
+    <Test>
+    Public Sub EnvioPorEmailConArchivoEnFtp()
+        Informe("Ficha.xml", "Ficha del cliente", "<ficha/>")
+        Dim correo = IO.Path.Combine(Recursos.Declaraciones.GLOBAL_Ruta, "Correo")
+        If IO.Directory.Exists(correo) Then IO.Directory.Delete(correo, True)
+        Dim raiz = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "Ftp_" & Guid.NewGuid().ToString("N"), "1")).Parent.FullName
+        IO.File.WriteAllText(IO.Path.Combine(raiz, "1", "cv.txt"), "Currículum de Ana")
+        Dim libre As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        libre.Start()
+        Dim puerto As Integer = CType(libre.LocalEndpoint, Net.IPEndPoint).Port, servidor As String = "127.0.0.1:" & puerto
+        libre.Stop()
+        Dim ftp = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p " & puerto & " -d """ & raiz & """ -u luis -P clave") With {.UseShellExecute = False, .RedirectStandardError = True})
+        Try
+            Espera(Function()
+                       Try
+                           Using New Net.Sockets.TcpClient("127.0.0.1", puerto)
+                           End Using
+                           Return True
+                       Catch ex As Net.Sockets.SocketException
+                           Return False
+                       End Try
+                   End Function)
+            ' As the files' screen saves a file kept on FTP.
+            Datos.Execute("up_Archivos_Insert", "@IdArchivo", 1, "@Nombre", "Currículum", "@Documento", "cv.txt", "@ModoTrabajo", 1, "@ModoGuardado", 4,
+                          "@DireccionFtp", "ftp://" & servidor & "/1/", "@ServidorFtp", servidor, "@UsuarioFtp", "luis", "@ContrasenaFtp", "clave")
+            Datos.Execute("up_Archivos_Propietarios_Insert", "@IdArchivoPropietario", 0, "@IdArchivo", 1, "@IdTipoPropietario", 11, "@IdPropietario", 12)
+            Dim registros As New DataTable
+            registros.Columns.Add("IdEntidad", GetType(Integer))
+            registros.Columns.Add("Email")
+            registros.Rows.Add(12, "ana@example.com")
+            Dim impresion = AbreImpresion(registros, "IdEntidad", 11)
+            impresion.ImpresionInformes.CampoValorEmail = "Email"
+            impresion.ImpresionInformes.IncluirAdjuntosModuloArchivos = True
+            Control(Of CheckBox)(impresion, "uxchkEnviarSinVisualizar").Checked = True
+            Control(Of Button)(impresion, "uxbtnEnviarEmail").PerformClick()
+
+            Dim adjuntos = IO.Directory.GetFiles(correo).SelectMany(Function(f) IO.File.ReadAllLines(f)).Where(Function(l) l.StartsWith("Adjunto: "))
+            Assert.That(adjuntos, [Is].EquivalentTo({"Adjunto: cv.txt", "Adjunto: Ficha - 12.xml"}))
+            Assert.That(IO.File.ReadAllText(IO.Path.Combine(Comun.WindowsAPI.CogerCarpetaTemporalGalvara(), "Adjuntos", "cv.txt")), [Is].EqualTo("Currículum de Ana"))
+        Finally
+            ftp.Kill()
+            ftp.WaitForExit()
+            IO.Directory.Delete(raiz, True)
+        End Try
+    End Sub
     ' The import screen, opened by its caller on a print origin, brings the origin's reports up to date
     ' from the report service.
     <Test>

@@ -1162,7 +1162,7 @@ Partial Public Class ImpresionInformes
             Select Case DirectCast(dataRowArchivo.Item("ModoGuardado"), ModuloArchivos.TipoModoGuardado)
                 Case ModuloArchivos.TipoModoGuardado.DiscoRed
                     sOrigen = CType(dataRowArchivo.Item("RutaDestino"), String) + CType(dataRowArchivo.Item("Documento"), String)
-                Case ModuloArchivos.TipoModoGuardado.FTP
+                Case ModuloArchivos.TipoModoGuardado.WebSite
                     sOrigen = CType(dataRowArchivo.Item("DireccionWeb"), String) + CType(dataRowArchivo.Item("Documento"), String)
                 Case CType(4, ModuloArchivos.TipoModoGuardado)
                     sOrigen = CType(dataRowArchivo.Item("Documento"), String)
@@ -1191,15 +1191,20 @@ Partial Public Class ImpresionInformes
             ' With no row for the id, the function falls through to the end and returns False,
             ' as it does on any exception.
             If myDataTable.Rows.Count > 0 Then
-                ' A stored binary is written out directly. Otherwise the file is copied from
-                ' the RutaDestino and Documento of the database row. Only this disk branch
-                ' checks whether the destination file is open.
+                ' A stored binary is written out directly. Otherwise a file kept on FTP (in its
+                ' own folder of the server) or on the web is fetched from there, and any other
+                ' is copied from the RutaDestino and Documento of the database row. Only this
+                ' branch checks whether the destination file is open.
                 If myDataTable.Rows(0).Item("Archivo") Is DBNull.Value Then
                     If My.Computer.FileSystem.FileExists(direccionDestino) AndAlso Comun.WindowsAPI.ArchivoEnUso(direccionDestino) Then
                         MsgBox("El archivo está abierto.", MsgBoxStyle.Information, "Abrir")
                         Return False
                     End If
-                    If My.Computer.FileSystem.FileExists(CType(myDataTable.Rows(0).Item("RutaDestino"), String) + CType(myDataTable.Rows(0).Item("Documento"), String)) Then
+                    If modoGuardado = ModuloArchivos.TipoModoGuardado.FTP OrElse modoGuardado = ModuloArchivos.TipoModoGuardado.WebSite Then
+                        Dim myGestorArchivos As New Recursos.GestorArchivos With {.Subir = False, .Destino = direccionDestino, .Tipo = modoGuardado, .NombreArchivo = nombreArchivo, .NombreArchivoValor = nombreArchivo, .Origen = direccionOrigen, .PaginaWeb = direccionOrigen,
+                                                                                 .ServidorFtp = servidorFtp.TrimEnd("/"c) + "/" + CStr(idArchivo) + "/", .UsuarioFtp = usuarioFtp, .ContrasenaFtp = contrasenaFtp}
+                        myGestorArchivos.InicializarCopia()
+                    ElseIf My.Computer.FileSystem.FileExists(CType(myDataTable.Rows(0).Item("RutaDestino"), String) + CType(myDataTable.Rows(0).Item("Documento"), String)) Then
                         IO.File.Copy(CType(myDataTable.Rows(0).Item("RutaDestino"), String) + CType(myDataTable.Rows(0).Item("Documento"), String), direccionDestino, True)
                     Else
                         MsgBox("No se encontró el archivo en la ruta: " + vbCrLf + CType(myDataTable.Rows(0).Item("RutaDestino"), String) + CType(myDataTable.Rows(0).Item("Documento"), String), MsgBoxStyle.Information, "Abrir")
