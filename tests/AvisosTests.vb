@@ -204,6 +204,20 @@ Public Class AvisosTests
         Assert.That(vistos.Where(Function(f) IO.File.Exists(f)), [Is].Empty)
     End Sub
 
+    ' A background previewed in the browser from its list: its temporary file stays while the list is open and goes when it closes.
+    <Test>
+    Public Sub PrevisualizarFondo()
+        Comun.Datos.Execute("up_av_Fondos_Insert", "@IdFondo", 1, "@Nombre", "Corporativo", "@Cabecera", "<h1>Empresa</h1>", "@Pie", "<p>Pie</p>")
+        Dim fondos = Elige(Of AvisosFondosForm)(AbreDesdeMenu(Of AvisosConfiguracionGeneralModiForm)(), "uxfndIdFondoEmail")
+        SeleccionaFila(fondos, "uxgrd", 0)
+        Dim carpeta = Comun.WindowsAPI.CogerCarpetaTemporalGalvara(), antes = IO.Directory.GetFiles(carpeta, "*.html")
+        Pulsa(fondos, "uxToolStripButtonPrevisualizar")
+        Dim vistos = IO.Directory.GetFiles(carpeta, "*.html").Except(antes).ToArray()
+        Assert.That(vistos.Select(Function(f) IO.File.ReadAllText(f)), [Is].EqualTo({"<h1>Empresa</h1><br/><br/><br/>Aquí irá el texto del aviso.<br/><br/><br/><p>Pie</p>"}))
+        fondos.Close()
+        Assert.That(vistos.Where(Function(f) IO.File.Exists(f)), [Is].Empty)
+    End Sub
+
     ' General configuration (one record), with templates and service providers picked from it.
     <Test>
     Public Sub ConfiguracionGeneral()

@@ -45,6 +45,10 @@ Public Class AvisosFondosForm
 
 #End Region
 
+    ' Ficheros temporales de las previsualizaciones: se borran al cerrar el formulario, pues el
+    ' navegador los lee cuando quiere y el proceso lanzado no dice cuándo.
+    Private myFicherosTemporales As New List(Of String)
+
     Private Sub Previsualizar(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             Dim row As DataRow = ControlUX.CogeRegistroActual(uxgrd)
@@ -61,12 +65,13 @@ Public Class AvisosFondosForm
             ' FormKC folds compatibility characters, e.g. "ﬁ" becomes "fi". Encoding.Unicode
             ' writes a UTF-16 byte order mark, which lets the viewer detect the encoding.
             IO.File.WriteAllText(ficheroPreview, sb.Normalize(System.Text.NormalizationForm.FormKC), System.Text.Encoding.Unicode)
+            myFicherosTemporales.Add(ficheroPreview)
 
             Dim myProcess As New Process()
 
             myProcess.StartInfo.FileName = ficheroPreview
-            ' Must be set before Start, or Exited never fires and the temporary preview file is
-            ' never deleted.
+            ' Must be set before Start, or Exited never fires and the process is never released.
+            ' The temporary preview file is deleted when the form closes.
             myProcess.EnableRaisingEvents = True
             ' Exited is raised on a thread-pool thread, so this handler must not touch the form's
             ' controls.
@@ -123,14 +128,25 @@ Public Class AvisosFondosForm
 #Region "PREVIEW"
     'Controlador del evento Exited del proceso myProcess, 
     'que ocurre cuando el proceso finaliza, 
-    'elimina el fichero temporal de la previsualización.
+    'libera el proceso. El proceso puede haber pasado el fichero a un navegador ya abierto,
+    'así que el fichero se guarda hasta que se cierra el formulario.
     Private Sub myProcess_Exited(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
-            ' sender is the process started in Previsualizar, so FileName is the preview path.
+            ' sender is the process started in Previsualizar.
             Dim editProccess = DirectCast(sender, Process)
-            Dim ficheroPreview As String = editProccess.StartInfo.FileName
             editProccess.Dispose()
-            System.IO.File.Delete(ficheroPreview)
+        Catch ex As Exception
+            Recursos.Comun.ControlErrores.Log(ex, Me)
+        End Try
+    End Sub
+
+    Private Sub AvisosFondosForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Try
+            ' Borrar los ficheros temporales de las previsualizaciones. If one is still in use,
+            ' Delete throws and the error is only logged.
+            For Each sFichero As String In myFicherosTemporales
+                System.IO.File.Delete(sFichero)
+            Next
         Catch ex As Exception
             Recursos.Comun.ControlErrores.Log(ex, Me)
         End Try
