@@ -475,7 +475,8 @@ Public Class GeneralDocumentosTests
         Next
         Assert.That(Comun.Datos.Select("up_Archivos_Propietarios_Select", "@IdArchivo", 2).Rows.Cast(Of DataRow)().Select(Function(r) {r("IdTipoPropietario"), r("IdPropietario")}), [Is].EqualTo({({27, 1})}))
     End Sub
-    ' A file kept on FTP (a server of this machine's, read from the files' configuration at the start) goes into the record's folder.
+    ' A file kept on FTP (a server of this machine's, read from the files' configuration at the start) goes into the record's folder,
+    ' and comes from there when it is sent by e-mail from the list.
     <Test>
     Public Sub ArchivoEnFtp()
         Dim ruta = Archivo("cv.txt", "Currículum de Luis")
@@ -514,6 +515,11 @@ Public Class GeneralDocumentosTests
             Dim fila = Comun.Datos.Select("up_Archivos_Select").Rows.Cast(Of DataRow)().Single()
             Assert.That(IO.File.ReadAllText(IO.Path.Combine(raiz, CStr(fila("IdArchivo")), "cv.txt")), [Is].EqualTo("Currículum de Luis"))
             Assert.That({fila("DireccionFtp"), fila("ServidorFtp")}, [Is].EqualTo({"ftp://" & servidor & "/" & CStr(fila("IdArchivo")) & "/", servidor}))
+            Dim correo = IO.Path.Combine(GLOBAL_Ruta, "Correo")
+            If IO.Directory.Exists(correo) Then IO.Directory.Delete(correo, True)
+            SeleccionaFila(lista, "uxgrd", 0)
+            Pulsa(lista, "uxToolStripButtonEnviarCorreo")
+            Assert.That(IO.Directory.GetFiles(correo).SelectMany(Function(f) IO.File.ReadAllLines(f)).Where(Function(l) l.StartsWith("Adjunto: ")), [Is].EqualTo({"Adjunto: cv.txt"}))
         Finally
             ftp.Kill()
             ftp.WaitForExit()

@@ -46,8 +46,8 @@ Partial Public Class ArchivosForm
             Else
                 Dim myDataTable As DataTable = Recursos.Comun.Datos.Select("up_Archivos_Select_ConVarbinary", "@IdArchivo", idArchivo)
                 If myDataTable.Rows.Count > 0 Then
-                    ' A null Archivo means the content lives on disk at RutaDestino plus Documento
-                    ' rather than in the database.
+                    ' A null Archivo means the content lives outside the database: on the FTP
+                    ' server for a file kept there, else on disk at RutaDestino plus Documento.
                     If myDataTable.Rows.Item(0).Item("Archivo") Is DBNull.Value Then
                         ' The copy below overwrites the destination, so an open destination is
                         ' reported instead of replaced.
@@ -58,9 +58,14 @@ Partial Public Class ArchivosForm
                                 Exit Function
                             End If
                         End If
-                        ' RutaDestino and Documento are joined with no separator, so RutaDestino
-                        ' must end with one.
-                        If My.Computer.FileSystem.FileExists(CStr(myDataTable.Rows.Item(0).Item("RutaDestino")) & CStr(myDataTable.Rows.Item(0).Item("Documento"))) Then
+                        ' A file kept on FTP is fetched from its own folder of the server, "servidor/42/"
+                        ' for id 42. Otherwise RutaDestino and Documento are joined with no separator,
+                        ' so RutaDestino must end with one.
+                        If modoGuardado = Recursos.ModuloArchivos.TipoModoGuardado.RutaFtp Then
+                            Dim myGestorArchivos As New Recursos.GestorArchivos With {.Subir = False, .Destino = direccionDestino, .Tipo = modoGuardado, .NombreArchivo = nombreArchivo, .NombreArchivoValor = nombreArchivo, .Origen = direccionOrigen,
+                                                                                     .ServidorFtp = servidorFtp.TrimEnd("/"c) + "/" + CStr(idArchivo) + "/", .UsuarioFtp = usuarioFtp, .ContrasenaFtp = contrasenaFtp}
+                            myGestorArchivos.InicializarCopia()
+                        ElseIf My.Computer.FileSystem.FileExists(CStr(myDataTable.Rows.Item(0).Item("RutaDestino")) & CStr(myDataTable.Rows.Item(0).Item("Documento"))) Then
                             System.IO.File.Copy(CStr(myDataTable.Rows.Item(0).Item("RutaDestino")) & CStr(myDataTable.Rows.Item(0).Item("Documento")), direccionDestino, True)
                         Else
                             MsgBox("No se encontró el archivo en la ruta: " & vbCrLf & CStr(myDataTable.Rows.Item(0).Item("RutaDestino")) & CStr(myDataTable.Rows.Item(0).Item("Documento")), MsgBoxStyle.Information, "Abrir")
