@@ -63,7 +63,8 @@ Public Class GestorArchivos
 
     Private Function DireccionRemota() As String
         If Tipo = TipoModoGuardado.FTP Then Return CarpetaFtp() & NombreArchivoValor
-        Return PaginaWeb.TrimEnd("/"c) & "/" & NombreArchivoValor
+        ' An upload names the page's folder; a download, the file's own address.
+        Return If(Subir, PaginaWeb.TrimEnd("/"c) & "/" & NombreArchivoValor, PaginaWeb)
     End Function
 
     ''' <summary>Runs the copy, then raises FinTransferencia.</summary>
