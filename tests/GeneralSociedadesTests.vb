@@ -611,4 +611,47 @@ Public Class GeneralSociedadesTests
         Assert.That(Columna(lista, "Descripcion"), [Is].EqualTo({"Turnos 2027"}))
         Assert.That(Comun.Datos.Select("up_CalendariosDias_Select").Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("NumeroHoras"))), [Is].EqualTo({7.5D}))
     End Sub
+
+    ''' <summary>The stand-in database refuses from now on every row written to the table, as SQL Server does on a constraint error.</summary>
+    Private Shared Sub Rechaza(ByVal tabla As String)
+        Dim tablas = CType(GetType(Comun.BaseDatosSustituta).GetMethod("Tablas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, Nothing), DataSet)
+        If Not tablas.Tables.Contains(tabla) Then tablas.Tables.Add(tabla)
+        AddHandler tablas.Tables(tabla).RowChanging, Sub(s, e) Throw New ConstraintException("Restricción de " & tabla)
+    End Sub
+
+    ''' <summary>A record of a module (work centre, shipping address) of the company Alfa, whose owner assignments the database
+    ''' refuses: the assignment screen stays open, not taken as saved.</summary>
+    Private Sub AsignacionRechazada(Of TLista As Form, TModi As Form, TAsigna As Form)(ByVal boton As String, ByVal tabla As String)
+        Inserta("up_" & tabla & "TiposPropietarios_Insert", "@IdTipoPropietario", "@Nombre", "Clientes", "@ParametroBuscar", "@Nombre", "@RegistroId", "Id",
+                "@RegistroMostrar", "Nombre", "@ProcedimientoSelect", "up_Clientes_Select", "@Formulario", "")
+        For Each cliente In {"Cliente Uno", "Cliente Dos"}
+            Inserta("up_" & tabla & "TiposPropietariosDatos_Insert", "@IdPropietario", "@IdTipoPropietario", 1, "@Propietario", cliente)
+        Next
+        Dim sociedades = AbreDesdeMenu(Of SociedadesForm)()
+        AñadeSociedad(sociedades, "Alfa")
+        Busca(sociedades)
+        AñadeDeSociedad(Of TLista, TModi)(sociedades, "Alfa", boton, "Sede")
+        Dim lista = Hijo(Of TLista)()
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonAsignarPropietario")
+        Dim asigna = Hijo(Of TAsigna)()
+        Control(Of LabelCombo)(asigna, "uxcmbTipoPropietario").Valor = 1
+        Control(Of LabelBuscar)(asigna, "uxfndPropietario").Valor = 2
+        Control(Of Button)(asigna, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(asigna, "uxgrdDisponibles", 0)
+        Control(Of Button)(asigna, "uxbtnAsignar").PerformClick()
+        Rechaza(tabla & "_Propietarios")
+        Guarda(asigna)
+        Assert.That(asigna.IsDisposed, [Is].False)
+    End Sub
+
+    <Test>
+    Public Sub CentrosDeTrabajoConAsignacionRechazada()
+        AsignacionRechazada(Of CentrosTrabajoForm, CentrosTrabajoModiForm, CentrosTrabajoAsignaModiForm)("uxToolStripButtonCentrosTrabajo", "CentrosTrabajo")
+    End Sub
+
+    <Test>
+    Public Sub DireccionesDeEnvioConAsignacionRechazada()
+        AsignacionRechazada(Of DireccionesEnvioForm, DireccionesEnvioModiForm, DireccionesEnvioAsignaModiForm)("uxToolStripButtonDireccionesEnvio", "DireccionesEnvio")
+    End Sub
 End Class

@@ -46,7 +46,7 @@ Public Class CentrosTrabajoAsignaModiForm
             uxPanelAsignacionPropietarios.ParametrosGuardar.Parametros.Item("@IdIdentidad").ValorPorDefecto = CStr(GLOBAL_IdIdentidad)
             uxPanelAsignacionPropietarios.GuardaDatosAsignados()
         Catch ex As Exception
-            Recursos.Comun.ControlErrores.Log(ex, Me)
+            Throw
         End Try
     End Sub
 

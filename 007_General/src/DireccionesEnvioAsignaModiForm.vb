@@ -128,7 +128,7 @@ Public Class DireccionesEnvioAsignaModiForm
             uxPanelAsignacionPropietarios.ParametrosGuardar.Parametros("@IdIdentidad").ValorPorDefecto = CStr(GLOBAL_IdIdentidad)
             uxPanelAsignacionPropietarios.GuardaDatosAsignados()
         Catch ex As Exception
-            Log(ex, Me)
+            Throw
         End Try
     End Sub
 
