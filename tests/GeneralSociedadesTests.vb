@@ -654,4 +654,15 @@ Public Class GeneralSociedadesTests
     Public Sub DireccionesDeEnvioConAsignacionRechazada()
         AsignacionRechazada(Of DireccionesEnvioForm, DireccionesEnvioModiForm, DireccionesEnvioAsignaModiForm)("uxToolStripButtonDireccionesEnvio", "DireccionesEnvio")
     End Sub
+
+    ''' <summary>A new work centre whose link to its company the database refuses is not taken as saved: its screen stays open.</summary>
+    <Test>
+    Public Sub CentroDeTrabajoSinEnlaceConSuSociedad()
+        Dim sociedades = AbreDesdeMenu(Of SociedadesForm)()
+        AñadeSociedad(sociedades, "Alfa")
+        Busca(sociedades)
+        Rechaza("CentrosTrabajo_Propietarios")
+        AñadeDeSociedad(Of CentrosTrabajoForm, CentrosTrabajoModiForm)(sociedades, "Alfa", "uxToolStripButtonCentrosTrabajo", "Sede")
+        Assert.That(Principal.MdiChildren.OfType(Of CentrosTrabajoModiForm)(), [Is].Not.Empty)
+    End Sub
 End Class

@@ -312,7 +312,7 @@ Public Class CentrosTrabajoModiForm
         Catch ex As Exception
             Dim oEx As Exception
             oEx = ex
-            Comun.ControlErrores.Log(oEx, Me)
+            Throw
 
         End Try
     End Sub
