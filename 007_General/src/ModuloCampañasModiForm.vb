@@ -292,7 +292,7 @@ Public Class ModuloCampañasModiForm
             EnlacesMarcadores = Nothing
 
         Catch ex As Exception
-            ControlErrores.Log(ex, Me, True, "[GuardarOtrosDatos]")
+            Throw
         End Try
 
     End Sub
