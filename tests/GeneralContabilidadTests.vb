@@ -232,14 +232,6 @@ Public Class GeneralContabilidadTests
         Assert.That(marcas(), [Is].EqualTo({"Sí"}))
     End Sub
 
-    ''' <summary>The stand-in database refuses from now on every row written to or deleted from the table, as SQL Server does on a constraint error.</summary>
-    Private Shared Sub Rechaza(ByVal tabla As String)
-        Dim tablas = CType(GetType(Comun.BaseDatosSustituta).GetMethod("Tablas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, Nothing), DataSet)
-        If Not tablas.Tables.Contains(tabla) Then tablas.Tables.Add(tabla)
-        AddHandler tablas.Tables(tabla).RowChanging, Sub(s, e) Throw New ConstraintException("Restricción de " & tabla)
-        AddHandler tablas.Tables(tabla).RowDeleting, Sub(s, e) Throw New ConstraintException("Restricción de " & tabla)
-    End Sub
-
     ''' <summary>An entry whose lines the database refuses: the entry's screen stays open, not taken as saved.</summary>
     <Test>
     Public Sub AsientoConLineasRechazadas()

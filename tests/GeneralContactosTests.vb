@@ -657,13 +657,6 @@ Public Class GeneralContactosTests
         Assert.That(Filas(incidencias, "uxgrdAsociados").Select(Function(r) Convert.ToInt32(r("IdTipoPropietario"))), [Is].EqualTo({6, 7}))
     End Sub
 
-    ''' <summary>The stand-in database refuses from now on every row written to the table, as SQL Server does on a constraint error.</summary>
-    Private Shared Sub Rechaza(ByVal tabla As String)
-        Dim tablas = CType(GetType(Comun.BaseDatosSustituta).GetMethod("Tablas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, Nothing), DataSet)
-        If Not tablas.Tables.Contains(tabla) Then tablas.Tables.Add(tabla)
-        AddHandler tablas.Tables(tabla).RowChanging, Sub(s, e) Throw New ConstraintException("Restricción de " & tabla)
-    End Sub
-
     ''' <summary>A campaign whose members' states the database refuses is not taken as saved: its screen stays open.</summary>
     <Test>
     Public Sub CampañaConEstadosRechazados()

@@ -612,13 +612,6 @@ Public Class GeneralSociedadesTests
         Assert.That(Comun.Datos.Select("up_CalendariosDias_Select").Rows.Cast(Of DataRow)().Select(Function(r) CDec(r("NumeroHoras"))), [Is].EqualTo({7.5D}))
     End Sub
 
-    ''' <summary>The stand-in database refuses from now on every row written to the table, as SQL Server does on a constraint error.</summary>
-    Private Shared Sub Rechaza(ByVal tabla As String)
-        Dim tablas = CType(GetType(Comun.BaseDatosSustituta).GetMethod("Tablas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, Nothing), DataSet)
-        If Not tablas.Tables.Contains(tabla) Then tablas.Tables.Add(tabla)
-        AddHandler tablas.Tables(tabla).RowChanging, Sub(s, e) Throw New ConstraintException("Restricción de " & tabla)
-    End Sub
-
     ''' <summary>A record of a module (work centre, shipping address) of the company Alfa, whose owner assignments the database
     ''' refuses: the assignment screen stays open, not taken as saved.</summary>
     Private Sub AsignacionRechazada(Of TLista As Form, TModi As Form, TAsigna As Form)(ByVal boton As String, ByVal tabla As String)
