@@ -817,7 +817,7 @@ Public Class GeneralContabilidadTests
             Control(Of Button)(balance, "uxbtnModificarPartida").PerformClick()
         Next
         Assert.That(Aviso(balance, "uxcmbPartidaPadre"), [Is].EqualTo("Atención, no se puede asignar la partida como padre de si mismo."))
-        Assert.That(Convert.ToInt32(Filas(balance, "uxgrdPartidas")(0)("IdBalancePartidaPadre")), [Is].EqualTo(0))
+        Assert.That(Filas(balance, "uxgrdPartidas")(0)("IdBalancePartidaPadre"), [Is].EqualTo(DBNull.Value))
     End Sub
 
     ''' <summary>A balance whose items the database refuses: its screen stays open, not taken as saved.</summary>
@@ -892,8 +892,8 @@ Public Class GeneralContabilidadTests
     End Sub
 
     ''' <summary>An item placed under another in the balance's parent list, which the screen fills again after each
-    ''' item: it is saved with its parent's id, a level below it (the screen counts the first item's "Sin Asignar",
-    ''' 0, as a parent: level 1, so its child's is 2).</summary>
+    ''' item: it is saved with its parent's id, a level below it. The first item, under "Sin Asignar", is shown
+    ''' unindented and saved at level 0 with no parent, as a loaded item without a parent is.</summary>
     <Test>
     Public Sub PartidaBajoOtra()
         Inserta("up_cb_PlanesGenerales_Insert", "@IdPlanGeneral", "@Nombre", "PGC 2007")
@@ -907,9 +907,11 @@ Public Class GeneralContabilidadTests
         Control(Of LabelText)(balance, "uxtxtPartida").Valor = "Caja"
         padre.SelectedIndex = padre.FindStringExact("Activo")
         Control(Of Button)(balance, "uxbtnAñadirPartida").PerformClick()
+        Assert.That(Filas(balance, "uxgrdPartidas").Select(Function(r) r("Nombre")), [Is].EqualTo({"Activo", " Caja"}))
         Pulsa(balance, "uxToolStripButtonGuardar")
         Dim partidas = Registros("up_cb_BalancesPartidas_Select").OrderBy(Function(r) r("NumeroOrden")).ToArray()
-        Assert.That({partidas(1)("IdBalancePartidaPadre"), partidas(1)("Nivel")}, [Is].EqualTo({partidas(0)("IdBalancePartida"), 2}))
+        Assert.That({partidas(0)("IdBalancePartidaPadre"), partidas(0)("Nivel")}, [Is].EqualTo({DBNull.Value, 0}))
+        Assert.That({partidas(1)("IdBalancePartidaPadre"), partidas(1)("Nivel")}, [Is].EqualTo({partidas(0)("IdBalancePartida"), 1}))
     End Sub
 
     ''' <summary>A settlement switched to expense after its withholding was typed is totalled and saved at its whole amount.</summary>

@@ -458,7 +458,8 @@ Public Class ContabilidadBalancesModiForm
 
             If Not row Is Nothing Then
 
-                row("IdBalancePartidaPadre") = uxcmbPartidaPadre.Valor
+                ' "Sin Asignar" (0) is kept as NULL, as a loaded item without a parent is, so it counts as level 0.
+                row("IdBalancePartidaPadre") = IIf(CInt(uxcmbPartidaPadre.Valor) = 0, DBNull.Value, uxcmbPartidaPadre.Valor)
                 row("Nombre") = uxtxtPartida.Valor
                 row("Ejercicio") = uxcmbEjercicio.Valor
                 ' The display text is kept for the grid column; only Ejercicio is saved.
