@@ -12,8 +12,9 @@ Public Class LeerTextoArchivos
 
 #Region " Leer archivos "
     Public Shared Function LeerWord(ByVal sArchivo As String) As String
+        Dim WA As Object = Nothing
         Try
-            Dim WA As Object = CreateObject("Word.Application")
+            WA = CreateObject("Word.Application")
             Dim oDoc As Object = WA.Documents.Open(sArchivo)
             Dim sTexto As String = oDoc.Content.Text()
             oDoc.Close()
@@ -25,7 +26,12 @@ Public Class LeerTextoArchivos
             Return Replace(sTexto, Chr(13), Chr(13) & Chr(10))
         Catch ex As Exception
             ' Any failure, including Word not being installed, returns an empty string, the same
-            ' as an empty document.
+            ' as an empty document. Word, once started, is quit without saving, so no hidden Word
+            ' stays behind; a Word that can no longer be reached is left as it is.
+            Try
+                If WA IsNot Nothing Then WA.Quit(False)
+            Catch
+            End Try
             Return ""
         End Try
     End Function
@@ -274,6 +280,16 @@ Public Class LeerTextoArchivos
             GC.Collect()
             Return sb.ToString
         Catch ex As Exception
+            ' The workbook is closed without saving and Excel is quit, so no hidden Excel stays
+            ' behind; an Excel that can no longer be reached is left as it is.
+            Try
+                If oSheet IsNot Nothing Then oSheet.Close(False)
+            Catch
+            End Try
+            Try
+                If oExcel IsNot Nothing Then oExcel.Quit()
+            Catch
+            End Try
             Return ""
         End Try
     End Function

@@ -359,9 +359,9 @@ Public Class ModuloCampañasAñadirIntegrantesModiForm
 
     Private Function LeerColumnaValoresExcel(archivo As String, columna As String, Optional valoresAMarcar As List(Of String) = Nothing) As List(Of String)
         Dim values As New List(Of String)
+        Dim ExcelApp As Object = Nothing
+        Dim Libro As Object = Nothing
         Try
-            Dim ExcelApp As Object
-            Dim Libro As Object
             Dim Hoja As Object
             Dim Fila As Integer, FilaValor As Integer
             Dim NColumnas As Integer
@@ -410,6 +410,16 @@ Public Class ModuloCampañasAñadirIntegrantesModiForm
             ' Forces collection so the released COM references to Excel are freed.
             GC.Collect()
         Catch e As Exception
+            ' The workbook is closed without saving and Excel is quit, so no hidden Excel stays
+            ' behind; an Excel that can no longer be reached is left as it is.
+            Try
+                If Libro IsNot Nothing Then Libro.Close(False)
+            Catch
+            End Try
+            Try
+                If ExcelApp IsNot Nothing Then ExcelApp.Quit()
+            Catch
+            End Try
             MsgBox("Atención. Se ha producido un error en la lectura de la hoja excel. " & e.Message)
         End Try
         Return values
