@@ -526,6 +526,39 @@ Public Class GeneralDocumentosTests
         End Try
     End Sub
 
+    ' A file kept in a folder (the files' configuration at the start names it) is opened from its edit screen: the
+    ' copy in the record's folder starts (here a script, which leaves a mark when it runs).
+    <Test>
+    Public Sub ArchivoEnCarpetaAbiertoDesdeSuFicha()
+        Dim marca = IO.Path.Combine(myCarpeta, "abierto")
+        Dim ruta = Archivo("abrir.sh", "#!/bin/sh" & vbLf & "touch """ & marca & """" & vbLf)
+        Process.Start("chmod", "+x """ & ruta & """").WaitForExit()
+        Dim destino = IO.Directory.CreateDirectory(IO.Path.Combine(myCarpeta, "destino")).FullName
+        Comun.Datos.Execute("up_ArchivosConfiguracion_Update", "@IdArchivosConfiguracion", 1, "@TipoAlmacenamientoActual", 1, "@RutaDestino", destino & "\", "@DireccionWeb", "/", "@PaginaWebSubir", "", "@ServidorFtp", "", "@UsuarioFtp", "", "@ContrasenaFtp", "")
+        Global.Principal.Inicio.Inicializa()
+        Comun.Datos.Execute("up_Curriculums_Insert", "@IdCurriculum", 4, "@Nombre", "Luis", "@Descripcion", "Luis Pena")
+        Dim curriculums = AbreDesdeMenu(Of CurriculumsForm)()
+        Control(Of Button)(curriculums, "uxbtnBuscar").PerformClick()
+        SeleccionaFila(curriculums, "uxgrd", 0)
+        Pulsa(curriculums, "uxToolStripButtonArchivos")
+        Pulsa(curriculums, "uxToolStripButtonVerArchivos")
+        Dim lista = Hijo(Of ArchivosForm)()
+        Pulsa(lista, "uxToolStripButtonNuevo")
+        Dim modi = Hijo(Of ArchivosModiForm)()
+        Control(Of LabelCombo)(modi, "uxcmbModoTrabajo").Valor = 1
+        Control(Of LabelCombo)(modi, "uxcmbModoGuardado").Valor = 1
+        EligeArchivo(ruta, Sub() Control(Of Button)(modi, "uxbtnExaminar").PerformClick())
+        Guarda(modi)
+        SeleccionaFila(lista, "uxgrd", 0)
+        Pulsa(lista, "uxToolStripButtonModificar")
+        Control(Of Button)(Hijo(Of ArchivosModiForm)(), "uxbtnAbrir").PerformClick()
+        For intento = 1 To 50
+            If IO.File.Exists(marca) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.That(IO.File.Exists(marca), [Is].True)
+    End Sub
+
     ' A file made in the program, on a fresh data file, goes into a bundle (its copy read 'Carpeta' of no file).
     <Test>
     Public Sub AgrupacionConUnArchivoHechoEnElPrograma()

@@ -108,8 +108,7 @@ Partial Public Class ArchivosModiForm
             End If
 
             Select Case CType(myDataTable.Rows(0)("ModoGuardado"), ModuloArchivos.TipoModoGuardado)
-                Case ModuloArchivos.TipoModoGuardado.Enlace
-                Case ModuloArchivos.TipoModoGuardado.Ruta
+                Case ModuloArchivos.TipoModoGuardado.Enlace, ModuloArchivos.TipoModoGuardado.Ruta
                     sRutaAbrir = myDataTable.Rows(0)("RutaDestino").ToString & Datos.IsNullOrNothing(myDataTable.Rows(0)("Documento").ToString, "")
                     ' In folder mode RutaDestino names a folder opened in Explorer below, so the
                     ' file existence check applies only to single files.

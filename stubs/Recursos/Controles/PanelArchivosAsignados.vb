@@ -36,6 +36,7 @@ Public Class PanelArchivosAsignados
                     formulario.CadenaIdsPropietario = CadenaIdsPropietarios
                     formulario.CadenaNombresPropietario = CadenaNombresPropietarios
                     formulario.CargarDatosAlIniciar = True
+                    formulario.RutaDestino = GLOBAL_ArchivosDireccionDestino
                     formulario.DireccionWeb = GLOBAL_ArchivosDireccionWeb
                     formulario.ServidorFtp = GLOBAL_ArchivosServidorFtp
                     formulario.UsuarioFtp = GLOBAL_ArchivosUsuarioFtp
